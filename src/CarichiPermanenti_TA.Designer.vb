@@ -1,0 +1,50 @@
+Partial Public NotInheritable Class CarichiPermanenti_TA
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tabC As System.Windows.Forms.TabPage
+    Friend WithEvents tabD As System.Windows.Forms.TabPage
+    Friend WithEvents tabE As System.Windows.Forms.TabPage
+    Friend WithEvents tabF As System.Windows.Forms.TabPage
+    Friend WithEvents tabG As System.Windows.Forms.TabPage
+    Friend WithEvents overloadTabs As System.Windows.Forms.TabControl
+    Friend WithEvents optionA2 As Opzione.opzione
+    Friend WithEvents optionA1 As Opzione.opzione
+    Public WithEvents frameA As System.Windows.Forms.GroupBox
+    Friend WithEvents altitudeBox As BoxNumerico.BoxNumerico
+    Friend WithEvents inclinationBox As BoxNumerico.BoxNumerico
+    Friend WithEvents optionB1 As Opzione.opzione
+    Friend WithEvents optionB2 As Opzione.opzione
+    Friend WithEvents optionB3 As Opzione.opzione
+    Friend WithEvents optionB4 As Opzione.opzione
+    Friend WithEvents optionB5 As Opzione.opzione
+    Friend WithEvents optionB6 As Opzione.opzione
+    Friend WithEvents optionB7 As Opzione.opzione
+    Friend WithEvents optionB8 As Opzione.opzione
+    Friend WithEvents optionB9 As Opzione.opzione
+    Friend WithEvents mantleBox As BoxNumerico.BoxNumerico
+    Friend WithEvents optionC1 As Opzione.opzione
+    Friend WithEvents optionC2 As Opzione.opzione
+    Friend WithEvents optionC3 As Opzione.opzione
+    Friend WithEvents optionC4 As Opzione.opzione
+    Friend WithEvents optionC5 As Opzione.opzione
+    Friend WithEvents screedBox As BoxNumerico.BoxNumerico
+    Friend WithEvents mantleLoadBox As BoxNumerico.BoxNumerico
+    Friend WithEvents optionD1 As Opzione.opzione
+    Friend WithEvents optionD2 As Opzione.opzione
+    Friend WithEvents optionD3 As Opzione.opzione
+    Friend WithEvents plasterBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents plasterBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents optionD4 As Opzione.opzione
+    Friend WithEvents optionD5 As Opzione.opzione
+    Friend WithEvents optionD6 As Opzione.opzione
+    Friend WithEvents plasterBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents optionE1 As Opzione.opzione
+    Friend WithEvents optionE2 As Opzione.opzione
+    Friend WithEvents noteELabel As System.Windows.Forms.Label
+    Friend WithEvents partitionBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents partitionBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents partitionBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents partitionBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents partitionLoadBox As BoxNumerico.BoxNumerico
+    Friend WithEvents optionF1 As Opzione.opzione
+End Class

@@ -1,0 +1,114 @@
+''' <summary>
+''' Dialog that picks the partition-wall distributed load; read carico and DescrizioneCarichi after
+''' it is hidden.
+''' </summary>
+Public NotInheritable Class ELST_00_Carichi_Tramezzi
+
+    ''' <summary>
+    ''' The first checked option in order 1..7 wins. Options 1-6 give fixed values; option 7 takes
+    ''' the typed value, which the box limits to 0..4. With nothing checked the result is 0.
+    ''' </summary>
+    Public ReadOnly Property carico() As Double
+        Get
+            Dim Appoggio As Double = 0
+            If Me.Opzione1.Checked Then
+                Return 0
+            ElseIf Me.Opzione2.Checked Then
+                Return 0.4
+            ElseIf Me.Opzione3.Checked Then
+                Return 0.8
+            ElseIf Me.Opzione4.Checked Then
+                Return 1.2
+            ElseIf Me.Opzione5.Checked Then
+                Return 1.6
+            ElseIf Me.Opzione6.Checked Then
+                Return 2.0
+            ElseIf Me.Opzione7.Checked Then
+                Return CaricoRipartitoTramezzatura.Valore
+            End If
+            Return Appoggio
+        End Get
+    End Property
+    '
+    Public ReadOnly Property DescrizioneCarichi() As String
+        Get
+            Return ba1()
+        End Get
+    End Property
+    '
+    '/*********************************************************************************/
+    '/*                               ELENCO PROCEDURE...                             */
+    '/*                            ------------------------                           */
+    '/* ba1...: Forma descrizione carichi.                                            */
+    '/*********************************************************************************/
+    '
+    '/*********************************************************************************/
+    '/*                  Forma Descrizione Carichi Scelti.                            */
+    '/*********************************************************************************/
+    Private Function ba1() As String
+        ' Each option is tested on its own and its text appended, so the result is an empty string
+        ' when nothing is checked.
+        ba1 = ""
+        If Me.Opzione1.Checked Then
+            ba1 = ba1 & " Nessun carico"
+        End If
+        '
+        If Me.Opzione2.Checked Then
+            ba1 = ba1 & "Carico <= 0.4 KN/mq"
+            ba1 = ba1 & Global.StringTable.StringTable.GetString(52446) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(0.4, -2), 4, 0) & Global.StringTable.StringTable.GetString(52546)
+        End If
+        '
+        If Me.Opzione3.Checked Then
+            ba1 = ba1 & "Carico <= 0.8 KN/mq"
+            ba1 = ba1 & Global.StringTable.StringTable.GetString(52682) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(0.8, -2), 4, 0) & Global.StringTable.StringTable.GetString(52782)
+        End If
+        '
+        If Me.Opzione4.Checked Then
+            ba1 = ba1 & "Carico <= 1.2 KN/mq"
+            ba1 = ba1 & Global.StringTable.StringTable.GetString(52918) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(1.2, -2), 4, 0) & Global.StringTable.StringTable.GetString(53018)
+        End If
+        '
+        If Me.Opzione5.Checked Then
+            ba1 = ba1 & "Carico <= 1.6 KN/mq"
+            ba1 = ba1 & Global.StringTable.StringTable.GetString(53154) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(1.6, -2), 4, 0) & Global.StringTable.StringTable.GetString(53254)
+        End If
+        '
+        If Me.Opzione6.Checked Then
+            ba1 = ba1 & "Carico <= 2 KN/mq"
+            ba1 = ba1 & Global.StringTable.StringTable.GetString(53390) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(2, -2), 4, 0) & Global.StringTable.StringTable.GetString(53490)
+        End If
+        '
+        If Me.Opzione7.Checked Then
+            ba1 = ba1 & "Valore Inserito di " & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue((Me.CaricoRipartitoTramezzatura.Valore), -2), 4, 0) & " KN/mq"
+        End If
+    End Function
+    '
+    '/*********************************************************************************/
+    '/*                   Esecuzioni Procedure da Lanciare nella Load.                */
+    '/*********************************************************************************/
+    Private Sub FORM_LOAD(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '
+        Global.Printing.ReportPrinter.CenterTitle(Me, 4.9)
+        '
+        Me.Nota_E.Text = "Studio Tecnico Esempio©4.9"
+        '
+        Me.Schede_Tramezzatura.SelectedIndex = 1
+    End Sub
+    ''' <summary>
+    ''' The box has no control box, so this button is the only way out.
+    ''' </summary>
+    Private Sub ESCI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ESCI.Click
+        ' Hiding instead of closing keeps the form and its controls alive, so the caller can still
+        ' read carico and DescrizioneCarichi.
+        Me.Visible = False
+    End Sub
+    '/*********************************************************************************/
+    '/*                      FOMULA IL PESO COMPLESSIVO.                              */
+    '/*********************************************************************************/
+    Private Sub PesoComplessivo(ByVal sender As Object, ByVal e As System.EventArgs) Handles Altezza.TextChanged, PesoMQ.TextChanged
+        ' Runs on every text change of either input, so the product is always current. Example:
+        ' 2.50 × 3.00 = 7.50. The input maximums of 4 × 5 give 20, which is exactly PesoML's
+        ' ValoreMassimo.
+        PesoML.Valore = PesoMQ.Valore * Altezza.Valore
+    End Sub
+End Class

@@ -1,0 +1,49 @@
+Partial Class ELST_2_VerSezQ
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents vertexY12 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX12 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY11 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX11 As BoxNumerico.BoxNumerico
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents stressTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents sectionPictureBox As System.Windows.Forms.PictureBox
+    Public WithEvents fraSollecitazioni As System.Windows.Forms.GroupBox
+    Friend WithEvents stressWarningLabel As System.Windows.Forms.Label
+    Friend WithEvents stressBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents stressBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents sS2 As System.Windows.Forms.Label
+    Public WithEvents sS1 As System.Windows.Forms.Label
+    Public WithEvents fraMateriali As System.Windows.Forms.GroupBox
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents cbAcciaio As System.Windows.Forms.ComboBox
+    Public WithEvents cbClasse As System.Windows.Forms.ComboBox
+    Public WithEvents sMateriali2 As System.Windows.Forms.Label
+    Public WithEvents sMateriali1 As System.Windows.Forms.Label
+    Public WithEvents cboTipoDiFerro As System.Windows.Forms.ComboBox
+    Public WithEvents cboTipoDiCls As System.Windows.Forms.ComboBox
+    Public WithEvents sS3 As System.Windows.Forms.Label
+    Friend WithEvents stressBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents barCountBox As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexCountBox As BoxNumerico.BoxNumerico
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents reinforcementTabPage As System.Windows.Forms.TabPage
+    Public WithEvents fraArmature As System.Windows.Forms.GroupBox
+    Friend WithEvents ironBox60 As FerriBox.ferribox
+    Friend WithEvents ironBox59 As FerriBox.ferribox
+    Friend WithEvents ironBox58 As FerriBox.ferribox
+    Friend WithEvents ironBox57 As FerriBox.ferribox
+    Friend WithEvents ironBox56 As FerriBox.ferribox
+    Friend WithEvents ironBox55 As FerriBox.ferribox
+    Friend WithEvents ironBox54 As FerriBox.ferribox
+    Friend WithEvents ironBox53 As FerriBox.ferribox
+    Friend WithEvents ironBox52 As FerriBox.ferribox
+    Friend WithEvents barY60 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX60 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY59 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX59 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY58 As BoxNumerico.BoxNumerico
+End Class

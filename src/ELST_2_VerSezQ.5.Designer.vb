@@ -1,0 +1,51 @@
+Partial Class ELST_2_VerSezQ
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents barY12 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX12 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY11 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX11 As BoxNumerico.BoxNumerico
+    Friend WithEvents ironBox11 As FerriBox.ferribox
+    Friend WithEvents ironBox10 As FerriBox.ferribox
+    Friend WithEvents ironBox9 As FerriBox.ferribox
+    Friend WithEvents ironBox8 As FerriBox.ferribox
+    Friend WithEvents ironBox7 As FerriBox.ferribox
+    Friend WithEvents ironBox6 As FerriBox.ferribox
+    Friend WithEvents ironBox5 As FerriBox.ferribox
+    Friend WithEvents ironBox4 As FerriBox.ferribox
+    Friend WithEvents ironBox3 As FerriBox.ferribox
+    Friend WithEvents ironBox2 As FerriBox.ferribox
+    Friend WithEvents barY10 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX10 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY9 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX9 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY8 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX8 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY7 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX7 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY6 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX6 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY5 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX5 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY4 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX4 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY3 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX3 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY2 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX2 As BoxNumerico.BoxNumerico
+    Friend WithEvents barY1 As BoxNumerico.BoxNumerico
+    Friend WithEvents barX1 As BoxNumerico.BoxNumerico
+    Friend WithEvents ironBox1 As FerriBox.ferribox
+    Public WithEvents CountComboBox As System.Windows.Forms.ComboBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents resultBox3 As BoxNumerico.BoxNumerico
+    Public WithEvents FirstCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents resultBox2 As BoxNumerico.BoxNumerico
+    Public WithEvents SecondCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents resultBox5 As BoxNumerico.BoxNumerico
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents resultBox4 As BoxNumerico.BoxNumerico
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents resultBox6 As BoxNumerico.BoxNumerico
+End Class

@@ -1,0 +1,539 @@
+Partial Public Class ELST_2_VerSezQ
+    Inherits System.Windows.Forms.Form
+
+    Dim Ci() As Double
+
+#Region " SUB AGGIORNAMENTO GUI"
+
+    Private Sub ResetInputs(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' The vertex and bar counts are zeroed before UpdateVertexRows and UpdateRowVisibility.
+        ' With zero counts, every row is hidden and the layout options are disabled.
+        GetNumericBox9().Valore = 0
+        GetNumericBox8().Valore = 0
+        GetNumericBox6().Valore = 0
+        GetNumericBox5().Valore = 0
+        GetNumericBox7().Valore = 0
+
+        Dim i As Integer
+        ' 40 vertex rows and 60 bar rows, indexed from 1, so each row array needs index 40 or 60.
+        For i = 1 To 40
+            _upperNumericBoxes(i).Valore = 0
+            _barBoxes(i).Valore = 0
+        Next
+
+        For i = 1 To 60
+            _ferriBoxes(i).Testo = StringTable.StringTable.rString(143568)
+            _coordinateBoxes(i).Valore = 0
+            _lastNumericBoxes(i).Valore = 0
+        Next
+
+        UpdateVertexRows()
+        UpdateRowVisibility()
+        ' The results are invalidated before UpdateCalculateState. With zero vertices, both
+        ' calculate buttons end up disabled.
+        _isCalculated = False
+
+        UpdateCalculateState()
+    End Sub
+
+    ' ###########################
+    '     GESTIONE DEL FOCUS
+    ' ###########################
+    Private Sub ShowControlHelp(ByVal sender As Object, ByVal e As EventArgs)
+        GetLabel1().BackColor = Color.LightGreen
+        ' CType throws InvalidCastException if this handler is attached to a control that is not a
+        ' BoxNumerico.
+        Select Case CType(sender, BoxNumerico.BoxNumerico).Name
+            Case StringTable.StringTable.rString(143574)
+                GetLabel1().Text = StringTable.StringTable.rString(143582)
+            Case StringTable.StringTable.rString(143632)
+                GetLabel1().Text = StringTable.StringTable.rString(143640)
+            Case StringTable.StringTable.rString(143718)
+                GetLabel1().Text = StringTable.StringTable.rString(143726)
+        End Select
+    End Sub
+
+    Private Sub ClearControlHelp(ByVal sender As Object, ByVal e As EventArgs)
+        GetLabel1().BackColor = Color.Transparent
+        GetLabel1().Text = ""
+        ' Leaving an input clears the results and the calculated flag, so a report is never built
+        ' from values that have since changed.
+        ClearResults()
+        _isCalculated = False
+
+        UpdateCalculateState()
+    End Sub
+
+    '  ############################
+    ' GESTIONE DISEGNI SCELTE 
+    ' ############################
+    Private Sub OnSizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' A size change makes the current results stale, so they are cleared before the rows are
+        ' rebuilt.
+        ClearResults()
+        _isCalculated = False
+
+        UpdateVertexRows()
+        UpdateCalculateState()
+    End Sub
+
+    Private Sub UpdateGroupEnabled(ByVal sender As Object, ByVal e As EventArgs)
+        UpdateVertexRows()
+        UpdateRowVisibility()
+        ' A group with a zero count is disabled, so no rows are edited for it.
+        If GetNumericBox9().ValoreIntero = 0 Then
+            fraGeometria.Enabled = False
+        Else
+            fraGeometria.Enabled = True
+        End If
+        If GetNumericBox8().ValoreIntero = 0 Then
+            fraArmature.Enabled = False
+        Else
+            fraArmature.Enabled = True
+        End If
+    End Sub
+
+    Private Sub OnCountReset(ByVal sender As Object, ByVal e As EventArgs) Handles cbAcciaio.SelectedIndexChanged, cbClasse.SelectedIndexChanged, CountComboBox.SelectedIndexChanged
+
+        ' Any change to these selections invalidates results computed with the old choice.
+        ClearResults()
+        _isCalculated = False
+        UpdateVertexRows()
+        UpdateCalculateState()
+    End Sub
+
+    Private Sub optFerro_click(ByVal sender As Object, ByVal e As EventArgs)
+
+        Dim FC As String = ""
+        Select Case CType(sender, Opzione.opzione).Name
+            Case StringTable.StringTable.rString(143802)
+                FC = StringTable.StringTable.rString(143822)
+            Case StringTable.StringTable.rString(143850)
+                FC = StringTable.StringTable.rString(143870)
+            Case StringTable.StringTable.rString(143878)
+                FC = StringTable.StringTable.rString(143898)
+            Case StringTable.StringTable.rString(143922)
+                FC = StringTable.StringTable.rString(143942)
+        End Select
+        ShowLayoutLabels(FC)
+    End Sub
+
+    Private Sub ApplyLayout(ByVal sender As Object, ByVal e As EventArgs)
+
+        Dim sez As String = ""
+        ' If more than one option is checked, the later test overwrites sez, so the order of these
+        ' four tests decides the layout.
+        If GetSectionOption().Checked Then sez = StringTable.StringTable.rString(143960)
+        If GetTypeOptionC().Checked Then sez = StringTable.StringTable.rString(143988)
+        If GetTypeOptionB().Checked Then sez = StringTable.StringTable.rString(143996)
+        If GetTypeOptionA().Checked Then sez = StringTable.StringTable.rString(144020)
+
+        ' Boxes that copy another box are set after that box in each case. For example,
+        ' Temperature copies Width, so moving a copy above its source would copy the old value.
+        Select Case sez
+            Case StringTable.StringTable.rString(144038)
+                get_WidthBox().Valore = 0
+                get_PressureBox().Valore = 0
+                get_TemperatureBox().Valore = 0
+                get_WeightBox().Valore = GetRateBox().Valore
+                get_DensityBox().Valore = GetMinBox().Valore
+                get_MassBox().Valore = GetRateBox().Valore
+                get_ApexBox().Valore = GetMinBox().Valore
+                get_SlantBox().Valore = 0
+            Case StringTable.StringTable.rString(144066)
+                ' Half-difference and half-sum of the two dimensions. With Max 60 and Min 30,
+                ' Width is 15 and Angle is 45.
+                get_WidthBox().Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
+                get_PressureBox().Valore = 0
+                get_TemperatureBox().Valore = get_WidthBox().Valore
+                get_WeightBox().Valore = GetRateBox().Valore - GetUnitBox().Valore
+                get_DensityBox().Valore = 0
+                get_MassBox().Valore = get_WeightBox().Valore
+                get_ApexBox().Valore = 0
+                get_SlantBox().Valore = GetRateBox().Valore
+                get_ChordBox().Valore = GetMaxBox().Valore
+                get_ApothemBox().Valore = GetRateBox().Valore
+                get_SurfaceBox().Valore = GetMaxBox().Valore
+                get_VolumeBox().Valore = get_WeightBox().Valore
+                get_AngleBox().Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                get_CircumferenceBox().Valore = get_WeightBox().Valore
+                get_DiameterBox().Valore = get_AngleBox().Valore
+                get_SideBox().Valore = 0
+            Case StringTable.StringTable.rString(144074)
+                get_WidthBox().Valore = 0
+                get_PressureBox().Valore = 0
+                get_TemperatureBox().Valore = 0
+                get_WeightBox().Valore = GetTotalBox().Valore
+                get_DensityBox().Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                get_MassBox().Valore = get_WeightBox().Valore
+                get_ApexBox().Valore = get_DensityBox().Valore
+                get_SlantBox().Valore = GetRateBox().Valore
+                get_ChordBox().Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                get_ApothemBox().Valore = get_SlantBox().Valore
+                get_SurfaceBox().Valore = get_ChordBox().Valore
+                get_VolumeBox().Valore = get_WeightBox().Valore
+                get_AngleBox().Valore = GetDiscountBox().Valore
+                get_CircumferenceBox().Valore = get_WeightBox().Valore
+                get_DiameterBox().Valore = get_AngleBox().Valore
+                get_SideBox().Valore = 0
+
+            Case StringTable.StringTable.rString(144098)
+                ' The branch is chosen so that the half-difference of Max and Discount is never
+                ' negative. With Max 40 and Discount 30, Base is 5. With Max 30 and Discount 40,
+                ' Chord is 5.
+                If GetMaxBox().Valore >= GetDiscountBox().Valore Then
+                    get_WidthBox().Valore = 0
+                    get_PressureBox().Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    get_TemperatureBox().Valore = 0
+                    get_WeightBox().Valore = GetRateBox().Valore
+                    get_DensityBox().Valore = GetMaxBox().Valore
+                    get_MassBox().Valore = get_WeightBox().Valore
+                    get_ApexBox().Valore = get_DensityBox().Valore
+                    get_SlantBox().Valore = get_PressureBox().Valore
+                    get_ChordBox().Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                    get_ApothemBox().Valore = get_SlantBox().Valore
+                    get_SurfaceBox().Valore = get_ChordBox().Valore
+                    get_VolumeBox().Valore = GetTotalBox().Valore
+                    get_AngleBox().Valore = GetMaxBox().Valore / 2 + GetDiscountBox().Valore / 2
+                    get_CircumferenceBox().Valore = get_VolumeBox().Valore
+                    get_DiameterBox().Valore = get_AngleBox().Valore
+                    get_SideBox().Valore = 0
+
+                    get_BaseBox().Valore = GetMaxBox().Valore / 2 - GetDiscountBox().Valore / 2
+                    GetOffsetBox().Valore = 0
+                    get_PerimeterBox().Valore = get_BaseBox().Valore
+
+                    get_AreaBox().Valore = get_VolumeBox().Valore
+                    GetNumericBox4().Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
+                    GetNumericBox3().Valore = get_VolumeBox().Valore
+                    GetNumericBox2().Valore = GetNumericBox4().Valore
+                    GetNumericBox15().Valore = get_PressureBox().Valore
+                Else
+                    get_WidthBox().Valore = 0
+                    get_PressureBox().Valore = 0
+                    get_TemperatureBox().Valore = 0
+                    get_WeightBox().Valore = GetTotalBox().Valore
+                    get_DensityBox().Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                    get_MassBox().Valore = get_WeightBox().Valore
+                    get_ApexBox().Valore = get_DensityBox().Valore
+                    get_SlantBox().Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    get_ChordBox().Valore = GetDiscountBox().Valore / 2 - GetMaxBox().Valore / 2
+                    get_ApothemBox().Valore = get_SlantBox().Valore
+                    get_SurfaceBox().Valore = get_ChordBox().Valore
+                    get_VolumeBox().Valore = GetRateBox().Valore
+                    get_AngleBox().Valore = GetDiscountBox().Valore / 2 + GetMaxBox().Valore / 2
+                    get_CircumferenceBox().Valore = get_VolumeBox().Valore
+                    get_DiameterBox().Valore = get_AngleBox().Valore
+                    get_SideBox().Valore = get_SlantBox().Valore
+
+                    get_BaseBox().Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                    GetOffsetBox().Valore = get_SlantBox().Valore
+                    get_PerimeterBox().Valore = get_BaseBox().Valore
+
+                    get_AreaBox().Valore = get_WeightBox().Valore
+                    GetNumericBox4().Valore = GetDiscountBox().Valore
+                    GetNumericBox3().Valore = get_WeightBox().Valore
+                    GetNumericBox2().Valore = GetNumericBox4().Valore
+                    GetNumericBox15().Valore = 0
+                End If
+        End Select
+    End Sub
+    Private Sub ShowLayoutLabels(ByVal e As String)
+        ' Everything is shown first and then each case hides its own rows, so rows hidden for an
+        ' earlier layout never stay hidden.
+        DimensionLabel1.Visible = True
+        GetMaxBox().Visible = True
+        DimensionLabel2.Visible = True
+        GetMinBox().Visible = True
+        DimensionLabel3.Visible = True
+        GetDiscountBox().Visible = True
+        DimensionLabel4.Visible = True
+        GetRateBox().Visible = True
+        DimensionLabel5.Visible = True
+        GetUnitBox().Visible = True
+        DimensionLabel6.Visible = True
+        GetTotalBox().Visible = True
+
+        Select Case e
+            Case StringTable.StringTable.rString(144116)
+                DimensionLabel1.Visible = False
+                GetMaxBox().Visible = False
+                DimensionLabel3.Visible = False
+                GetDiscountBox().Visible = False
+                DimensionLabel5.Visible = False
+                GetUnitBox().Visible = False
+                DimensionLabel6.Visible = False
+                GetTotalBox().Visible = False
+                DimensionLabel2.Text = StringTable.StringTable.rString(144144)
+                DimensionLabel4.Text = StringTable.StringTable.rString(144166)
+            Case StringTable.StringTable.rString(144194)
+                DimensionLabel3.Visible = False
+                GetDiscountBox().Visible = False
+                DimensionLabel6.Visible = False
+                GetTotalBox().Visible = False
+                DimensionLabel2.Text = StringTable.StringTable.rString(144202)
+                DimensionLabel4.Text = StringTable.StringTable.rString(144244)
+            Case StringTable.StringTable.rString(144286)
+                DimensionLabel1.Visible = False
+                GetMaxBox().Visible = False
+                DimensionLabel5.Visible = False
+                GetUnitBox().Visible = False
+                DimensionLabel2.Text = StringTable.StringTable.rString(144310)
+                DimensionLabel4.Text = StringTable.StringTable.rString(144352)
+            Case Else
+                DimensionLabel2.Text = StringTable.StringTable.rString(144394)
+                DimensionLabel4.Text = StringTable.StringTable.rString(144436)
+        End Select
+
+    End Sub
+
+
+    'Utilizzo delle routine
+    Private Sub ClearResults()
+        Label1.Text = ""
+        get_HeightBox().Valore = 0
+        GetNumericBox72().Valore = 0
+        GetNumericBox70().Valore = 0
+    End Sub
+    Private Sub UpdateVertexRows()
+        Dim i As Integer
+        ' The row loops assume the vertex count is at most 40, the number of vertex rows.
+        For i = 1 To GetNumericBox9().ValoreIntero
+            _upperNumericBoxes(i).Visible = True
+            _barBoxes(i).Visible = True
+        Next
+
+        For i = (GetNumericBox9().ValoreIntero + 1) To 40
+            _upperNumericBoxes(i).Visible = False
+            _barBoxes(i).Visible = False
+        Next
+
+        ' Only 4, 8 or 12 vertices enable the layout options. PerformClick raises the option's
+        ' Click event, so its handlers run as if the user had chosen it.
+        Select Case GetNumericBox9().ValoreIntero
+            Case 4
+                GetOptionsGroup().Enabled = True
+                GetSectionOption().Enabled = True
+                GetTypeOptionC().Enabled = False
+                GetTypeOptionB().Enabled = False
+                GetTypeOptionA().Enabled = False
+                GetSectionOption().PerformClick()
+            Case 8
+                GetOptionsGroup().Enabled = True
+                GetSectionOption().Enabled = False
+                GetTypeOptionC().Enabled = True
+                GetTypeOptionB().Enabled = True
+                GetTypeOptionA().Enabled = False
+                GetTypeOptionC().PerformClick()
+            Case 12
+                GetOptionsGroup().Enabled = True
+                GetSectionOption().Enabled = False
+                GetTypeOptionC().Enabled = False
+                GetTypeOptionB().Enabled = False
+                GetTypeOptionA().Enabled = True
+                GetTypeOptionA().PerformClick()
+            Case Else
+                ' Any other count leaves no option checked, so no layout stays selected for a
+                ' count it does not fit.
+                GetSectionOption().Checked = False
+                GetTypeOptionC().Checked = False
+                GetTypeOptionB().Checked = False
+                GetTypeOptionA().Checked = False
+                GetOptionsGroup().Enabled = False
+        End Select
+    End Sub
+    Private Sub UpdateRowVisibility()
+        Dim i As Integer
+        For i = 1 To GetNumericBox8().ValoreIntero
+            _ferriBoxes(i).Visible = True
+            _coordinateBoxes(i).Visible = True
+            _lastNumericBoxes(i).Visible = True
+        Next
+
+        For i = (GetNumericBox8().ValoreIntero + 1) To 60
+            _ferriBoxes(i).Visible = False
+            _coordinateBoxes(i).Visible = False
+            _lastNumericBoxes(i).Visible = False
+        Next
+    End Sub
+    Private Sub UpdateCalculateState()
+
+        ' Calculation needs at least 3 vertices and at least one nonzero load among the three load
+        ' boxes.
+        If (GetNumericBox9().ValoreIntero < 3) OrElse (GetNumericBox6().Valore = 0 And GetNumericBox5().Valore = 0 And GetNumericBox7().Valore = 0) Then
+            cmdCalcola.BackColor = Color.WhiteSmoke
+            cmdCalcola.Enabled = False
+            get_ActionButton().BackColor = Color.WhiteSmoke
+            get_ActionButton().Enabled = False
+        Else
+            cmdCalcola.BackColor = Color.LightYellow
+            cmdCalcola.Enabled = True
+            get_ActionButton().BackColor = Color.BlanchedAlmond
+            get_ActionButton().Enabled = True
+        End If
+    End Sub
+
+#End Region
+
+#Region " CALCOLA "
+
+    Private Sub ValidateOnLeave(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCalcola.Click
+
+        ' RunVerification runs only if the geometry checks pass. Each geometry check shows its own
+        ' message, so only a verification failure shows message 8 here.
+        If ValidateGeometry() = True Then
+            If RunVerification() = False Then
+                Dialogs.MessageDialogs.ShowOptionMessage(1, 8)
+                Exit Sub
+            End If
+        Else
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub CalculateOrValidate(ByVal sender As Object, ByVal e As EventArgs)
+        ' A result already computed is reused for the report without running the verification
+        ' again.
+        If _isCalculated = True Then
+            GenerateReport()
+        Else
+            If ValidateGeometry() = True AndAlso RunVerification() = False Then
+                Dialogs.MessageDialogs.ShowOptionMessage(1, 8)
+                Exit Sub
+            End If
+            GenerateReport()
+        End If
+    End Sub
+
+    Private Sub CloseForm(ByVal sender As Object, ByVal e As EventArgs) Handles cmdEsci.Click
+        Close()
+    End Sub
+
+    Private Sub CollectInputs()
+        '********************************************************
+        '     primo step: INPUT DATI SEZIONE DA VERIFICARE
+        '********************************************************
+        Dim i As Integer
+
+        'Numero punti
+        _barCount = GetNumericBox9().ValoreIntero
+
+        'Dimensioni archi sezione
+        For i = 1 To _barCount
+            _contourX(i) = _upperNumericBoxes(i).Valore
+            _contourY(i) = _barBoxes(i).Valore
+        Next
+
+        ' _barCount holds the vertex count and _nodeCount the bar count. The loops below fill the
+        ' 1-based arrays up to those counts.
+        _nodeCount = GetNumericBox8().ValoreIntero
+
+        'Caratteristiche e numero armatura elastica
+        For i = 1 To _nodeCount
+            _fiberArea(i) = _ferriBoxes(i).Area
+            _markerX(i) = _coordinateBoxes(i).Valore
+            _areaValues(i) = _lastNumericBoxes(i).Valore
+        Next
+
+        'Caratteristiche di sollecitazione
+        Ci(0) = GetNumericBox6().Valore
+        Ci(1) = GetNumericBox5().Valore
+        Ci(2) = GetNumericBox7().Valore
+
+        ' CDbl uses the current culture and throws InvalidCastException if the combo text is not
+        ' numeric.
+        _neutralAxisDepth = CDbl(CountComboBox.Text)
+        _coverDepth = GetAmountBox().Valore
+        '----------------------------------------------------
+
+        ' creazione array punti per il poligono chiuso
+        _contourX(_barCount + 1) = _contourX(1)
+        _contourY(_barCount + 1) = _contourY(1)
+        ' geoPolygon takes a 0-based array of the distinct vertices only, without the closing
+        ' copy.
+        Dim Poly(0 To _barCount - 1) As geoPoint
+        Dim j As Integer
+        For j = 0 To _barCount - 1
+            Poly(j) = New geoPoint(_contourX(j + 1), _contourY(j + 1))
+        Next j
+        ' definizione poligono
+        _boundaryPolygon = New geoPolygon(Poly)
+
+    End Sub
+    Private Function ValidateGeometry() As Boolean
+        ' CollectInputs must run first, because every check below reads the fields it fills.
+        CollectInputs()
+
+        ' Only a contour whose AreaConSegno is negative passes. A zero area and a positive area
+        ' each get their own message.
+        If GetPolygonOrientation(_boundaryPolygon) = 0 Then
+            Call Dialogs.MessageDialogs.ShowOptionMessage(1, 6)
+            Return False
+        End If
+        If GetPolygonOrientation(_boundaryPolygon) = 1 Then
+            Call Dialogs.MessageDialogs.ShowOptionMessage(1, 7)
+            Return False
+        End If
+        ' Checks run in order and stop at the first failure, so only one message is shown per
+        ' attempt.
+        If AllPointsInsidePolygon(_boundaryPolygon) = False Then
+            Call Dialogs.MessageDialogs.ShowOptionMessage(1, 4)
+            Return False
+        End If
+        If PointsClearOfEdges() = False Then
+            Call Dialogs.MessageDialogs.ShowOptionMessage(1, 5)
+            Return False
+        End If
+        Return True ' costruzione poligono ok
+
+    End Function
+
+    Private Function GetPolygonOrientation(ByVal poly As geoPolygon) As Byte
+        ' Return codes: 0 for zero signed area, 1 for positive, 2 for negative.
+        Dim signedArea As Double = poly.AreaConSegno()
+        If signedArea = 0 Then
+            Return 0
+        End If
+        If signedArea < 0 Then
+            Return 2
+        End If
+        Return 1
+    End Function
+
+    Private Function AllPointsInsidePolygon(ByVal poly As geoPolygon) As Boolean
+        Dim i As Integer
+        Dim pt As geoPoint
+        ' With no bars the loop does not run and the check passes.
+        For i = 1 To _nodeCount
+            ' A bar's position is taken from _markerX and _areaValues, the same pair used in
+            ' PointsClearOfEdges.
+            pt = New geoPoint(_markerX(i), _areaValues(i))
+            If Not poly.PtInPolygon(pt, True) Then
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+
+    Private Function PointsClearOfEdges() As Boolean
+        Dim i, j As Integer
+        Dim pt As geoPoint
+        For i = 1 To _nodeCount
+            pt = New geoPoint(_markerX(i), _areaValues(i))
+            For j = 1 To _barCount
+                ' A bar closer than 3 coordinate units to an edge fails, and exactly 3 passes.
+                ' Edges for which ContainsEdge returns True are not tested. CInt rounds half to
+                ' even, so 2.5 becomes 2 when passed to ContainsEdge.
+                If Not ContainsEdge(CInt(_contourX(j)), CInt(_contourY(j)), CInt(_contourX(j + 1)), CInt(_contourY(j + 1)), _barCount, _contourX, _contourY) AndAlso DistToSegment(_markerX(i), _areaValues(i), _contourX(j), _contourY(j), _contourX(j + 1), _contourY(j + 1)) < 3 Then
+                    Return False
+                End If
+            Next
+        Next
+        Return True
+    End Function
+
+#End Region
+
+End Class

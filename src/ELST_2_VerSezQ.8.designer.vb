@@ -1,0 +1,50 @@
+Partial Class ELST_2_VerSezQ
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents titleLabel As System.Windows.Forms.Label
+    Friend WithEvents subtitleLabel As System.Windows.Forms.Label
+    Friend WithEvents footerLabel As System.Windows.Forms.Label
+    Friend WithEvents helpLabel As System.Windows.Forms.Label
+    Friend WithEvents hintLabel As System.Windows.Forms.Label
+    Friend WithEvents errorLabel As System.Windows.Forms.Label
+    Friend WithEvents warningLabel As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents summaryLabel As System.Windows.Forms.Label
+    Friend WithEvents detailLabel As System.Windows.Forms.Label
+    Friend WithEvents input1 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input2 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input3 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input4 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input5 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input6 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input7 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input8 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input9 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input10 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input11 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input12 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input13 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input14 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input15 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input16 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input17 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input18 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input19 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input20 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input21 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input22 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input23 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input24 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input25 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input26 As BoxTesto.BoxTesto.BoxTesto
+    Friend WithEvents input27 As BoxTesto.BoxTesto.BoxTesto
+End Class

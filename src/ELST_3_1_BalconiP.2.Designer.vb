@@ -1,0 +1,42 @@
+Partial Public NotInheritable Class ELST_3_1_BalconiP
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents pbLavagna As System.Windows.Forms.PictureBox
+    Public WithEvents gbMateriali As System.Windows.Forms.GroupBox
+    Friend WithEvents MaterialNumericBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents MaterialNumericBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents MaterialNumericBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents MaterialNumericBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents cboTipoDiFerro As System.Windows.Forms.ComboBox
+    Public WithEvents Moment3Label As System.Windows.Forms.Label
+    Public WithEvents Tau1Label As System.Windows.Forms.Label
+    Public WithEvents lblSigma1 As System.Windows.Forms.Label
+    Public WithEvents Moment1Label As System.Windows.Forms.Label
+    Public WithEvents Moment2Label As System.Windows.Forms.Label
+    Public WithEvents gbTipo As System.Windows.Forms.GroupBox
+    Friend WithEvents TypeOption3 As Opzione.opzione
+    Friend WithEvents TypeOption2 As Opzione.opzione
+    Friend WithEvents TypeOption1 As Opzione.opzione
+    Public WithEvents gbZonaSismica As System.Windows.Forms.GroupBox
+    Friend WithEvents SeismicZoneLabel2 As System.Windows.Forms.Label
+    Friend WithEvents SeismicZoneNoOption As Opzione.opzione
+    Friend WithEvents SeismicZoneYesOption As Opzione.opzione
+    Public WithEvents gbCarichi As System.Windows.Forms.GroupBox
+    Friend WithEvents LoadNumericBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents LoadNumericBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents LoadNumericBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents LoadNumericBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents ConcreteClass2Label As System.Windows.Forms.Label
+    Public WithEvents ConcreteClass1Label As System.Windows.Forms.Label
+    Public WithEvents gbGeometria As System.Windows.Forms.GroupBox
+    Public WithEvents cboPutrella As System.Windows.Forms.ComboBox
+    Public WithEvents PermanentLoadLabel As System.Windows.Forms.Label
+    Friend WithEvents GeometryNumericBox10 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox9 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox8 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox7 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox2 As BoxNumerico.BoxNumerico
+End Class

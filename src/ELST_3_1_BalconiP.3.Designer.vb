@@ -1,0 +1,53 @@
+Partial Public NotInheritable Class ELST_3_1_BalconiP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GeometryNumericBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents AltGridLabel04 As Label
+    Public WithEvents AltGridLabel03 As Label
+    Public WithEvents AltGridLabel02 As Label
+    Public WithEvents AltGridLabel01 As Label
+    Public WithEvents AltGridLabel10 As Label
+    Public WithEvents AltGridLabel09 As Label
+    Public WithEvents AltGridLabel08 As Label
+    Public WithEvents AltGridLabel07 As Label
+    Public WithEvents AltGridLabel06 As Label
+    Public WithEvents GridLabel10 As Label
+    Public WithEvents GridLabel06 As Label
+    Public WithEvents GridLabel07 As Label
+    Public WithEvents GridLabel08 As Label
+    Public WithEvents GridLabel09 As Label
+    Public WithEvents GridLabel01 As Label
+    Public WithEvents GridLabel02 As Label
+    Public WithEvents GridLabel03 As Label
+    Public WithEvents GridLabel04 As Label
+    Public WithEvents gbTensioni As GroupBox
+    Friend WithEvents StressNumericBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox7 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents ResultLabel03 As Label
+    Public WithEvents ResultLabel01 As Label
+    Public WithEvents ResultLabel05 As Label
+    Public WithEvents lblSigma2 As Label
+    Public WithEvents TauLabel2 As Label
+    Public WithEvents ResultLabel06 As Label
+    Friend WithEvents EscButton As Button
+    Friend WithEvents GeometryNumericBox5 As BoxNumerico.BoxNumerico
+    Public WithEvents AltGridLabel05 As Label
+    Public WithEvents GridLabel05 As Label
+    Friend WithEvents SlabGroupBox As GroupBox
+    Friend WithEvents CorbelGroupBox As GroupBox
+    Public WithEvents GridLabel11 As System.Windows.Forms.Label
+    Public WithEvents GridLabel12 As System.Windows.Forms.Label
+    Friend WithEvents GeometryNumericBox12 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryNumericBox11 As BoxNumerico.BoxNumerico
+    Public WithEvents AltGridLabel11 As System.Windows.Forms.Label
+    Public WithEvents AltGridLabel12 As System.Windows.Forms.Label
+    Friend WithEvents AccidentalMaxOption As Opzione.opzione
+    Friend WithEvents AccidentalReducedOption As Opzione.opzione
+    Friend WithEvents StressNumericBox11 As BoxNumerico.BoxNumerico
+    Friend WithEvents StressNumericBox10 As BoxNumerico.BoxNumerico
+End Class

@@ -1,0 +1,49 @@
+Partial Class ELST_3_2_GradiniP
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents C2Label As System.Windows.Forms.Label
+    Public WithEvents C1Label As System.Windows.Forms.Label
+    Public WithEvents gbGeometria As System.Windows.Forms.GroupBox
+    Public WithEvents G04aLabel As System.Windows.Forms.Label
+    Public WithEvents G03aLabel As System.Windows.Forms.Label
+    Public WithEvents G02aLabel As System.Windows.Forms.Label
+    Public WithEvents G01aLabel As System.Windows.Forms.Label
+    Public WithEvents G06aLabel As System.Windows.Forms.Label
+    Public WithEvents G06Label As System.Windows.Forms.Label
+    Public WithEvents G01Label As System.Windows.Forms.Label
+    Public WithEvents G02Label As System.Windows.Forms.Label
+    Public WithEvents G03Label As System.Windows.Forms.Label
+    Public WithEvents G04Label As System.Windows.Forms.Label
+    Public WithEvents gbTensioni As System.Windows.Forms.GroupBox
+    Public WithEvents R01Label As System.Windows.Forms.Label
+    Friend WithEvents noteLabel As System.Windows.Forms.Label
+    Public WithEvents pbLavagna As System.Windows.Forms.PictureBox
+    Public WithEvents gbMateriali As System.Windows.Forms.GroupBox
+    Friend WithEvents m2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents m1Box As BoxNumerico.BoxNumerico
+    Public WithEvents Tau1Label As System.Windows.Forms.Label
+    Public WithEvents lblSigma1 As System.Windows.Forms.Label
+    Public WithEvents M1Label As System.Windows.Forms.Label
+    Public WithEvents gbTipo As System.Windows.Forms.GroupBox
+    Friend WithEvents typeOption3 As Opzione.opzione
+    Friend WithEvents typeOption2 As Opzione.opzione
+    Friend WithEvents typeOption1 As Opzione.opzione
+    Public WithEvents gbZonaSismica As System.Windows.Forms.GroupBox
+    Friend WithEvents seismicZone2Label As System.Windows.Forms.Label
+    Friend WithEvents seismicZoneNoOption As Opzione.opzione
+    Friend WithEvents seismicZoneYesOption As Opzione.opzione
+    Public WithEvents gbCarichi As System.Windows.Forms.GroupBox
+    Friend WithEvents load3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents load2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents load1Box As BoxNumerico.BoxNumerico
+    Public WithEvents R05Label As System.Windows.Forms.Label
+    Friend WithEvents geometry6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents geometry4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents geometry3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents geometry2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents geometry1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents stress1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents stress2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents stress3Box As BoxNumerico.BoxNumerico
+    Public WithEvents lblSigma2 As System.Windows.Forms.Label
+End Class

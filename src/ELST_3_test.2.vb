@@ -1,0 +1,438 @@
+Partial Public NotInheritable Class ELST_3_test
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents pbLavagnaSchema As System.Windows.Forms.PictureBox
+    Public WithEvents lblTau1 As System.Windows.Forms.Label
+    Public WithEvents lblSigma1 As System.Windows.Forms.Label
+    Public WithEvents gbZonaSismica As System.Windows.Forms.GroupBox
+    Public WithEvents InfoLabelOne As System.Windows.Forms.Label
+    Public WithEvents lblG02a As System.Windows.Forms.Label
+    Public WithEvents lblG02 As System.Windows.Forms.Label
+    Public WithEvents lblR05 As System.Windows.Forms.Label
+    Public WithEvents lblSigma2 As System.Windows.Forms.Label
+    Public WithEvents lblTau2 As System.Windows.Forms.Label
+    Public WithEvents cboPietra_Lastra As System.Windows.Forms.ComboBox
+    Public WithEvents lblGamma As System.Windows.Forms.Label
+    Public WithEvents lblG01 As System.Windows.Forms.Label
+
+    Dim BoxN() As BoxNumerico.BoxNumerico
+    Dim DatiMat() As SteelCatalog.SectionCatalog.SectionRecord
+
+    Private Sub OnFormLoad(sender As Object, e As System.EventArgs)
+
+        ' The image is loaded outside the Try below, so a missing file stops the load before the
+        ' material catalogue is read.
+        ProfileImage = New Bitmap(Formatting.NumberFormatter.DirGen & "bmpELST\ELST.BMP")
+        lblSigma2.Text = ChrW(&H3C3)
+        lblTau2.Text = ChrW(&H3C4)
+        lblSigma1.Text = ChrW(&H3C3)
+        lblTau1.Text = ChrW(&H3C4)
+        lblGamma.Text = ChrW(&H3B3)
+        ' These arrays are used from index 1, so every loop over them runs from 1.
+        BoxN(1) = BoxN_1_1
+        BoxN(2) = BoxN_1_2
+        BoxN(3) = BoxN_1_3
+        Inputs(1) = BoxFormula_1
+        Inputs(2) = BoxFormula_2
+        Inputs(3) = BoxFormula_3
+        Inputs(4) = BoxFormula_4
+        Inputs(5) = BoxFormula_5
+
+        _groundLabels(1) = lblG01
+        _groundLabels(2) = lblG02
+        _groundLabels(3) = lblG02a
+
+        PointXInputs(1) = BoxX_1
+        PointXInputs(2) = BoxX_2
+        PointXInputs(3) = BoxX_3
+        PointXInputs(4) = BoxX_4
+        PointXInputs(5) = BoxX_5
+        PointXInputs(6) = BoxX_6
+        PointXInputs(7) = BoxX_7
+        PointXInputs(8) = BoxX_8
+        PointXInputs(9) = BoxX_9
+        PointXInputs(10) = BoxX_10
+        PointXInputs(11) = BoxX_11
+        PointXInputs(12) = BoxX_12
+        PointXInputs(13) = BoxX_13
+        PointXInputs(14) = BoxX_14
+        PointXInputs(15) = BoxX_15
+        PointXInputs(16) = BoxX_16
+        PointXInputs(17) = BoxX_17
+        PointXInputs(18) = BoxX_18
+        PointXInputs(19) = BoxX_19
+        PointXInputs(20) = BoxX_20
+
+        PointYInputs(1) = BoxY_1
+        PointYInputs(2) = BoxY_2
+        PointYInputs(3) = BoxY_3
+        PointYInputs(4) = BoxY_4
+        PointYInputs(5) = BoxY_5
+        PointYInputs(6) = BoxY_6
+        PointYInputs(7) = BoxY_7
+        PointYInputs(8) = BoxY_8
+        PointYInputs(9) = BoxY_9
+        PointYInputs(10) = BoxY_10
+        PointYInputs(11) = BoxY_11
+        PointYInputs(12) = BoxY_12
+        PointYInputs(13) = BoxY_13
+        PointYInputs(14) = BoxY_14
+        PointYInputs(15) = BoxY_15
+        PointYInputs(16) = BoxY_16
+        PointYInputs(17) = BoxY_17
+        PointYInputs(18) = BoxY_18
+        PointYInputs(19) = BoxY_19
+        PointYInputs(20) = BoxY_20
+
+        ' The catalogue file is read as 10 skipped header lines, then the record count, then one
+        ' more discarded value, then seven fields per record in the order label, width, height,
+        ' depth, radius, perimeter, ratio.
+        Dim NumRighe, CR As Integer
+        Dim Linea As String
+        Dim Valore As Double
+        Dim NumeroEX As Integer
+        Try
+            NumeroEX = FreeFile()
+            FileOpen(NumeroEX, Formatting.NumberFormatter.DirGen & "Database\Materiali.mat", OpenMode.Input)
+            For CR = 1 To 10
+                Input(NumeroEX, Linea)
+            Next
+            Input(NumeroEX, NumRighe)
+            Input(NumeroEX, Linea)
+            ' ReDim gives NumRighe + 1 slots. Records fill 1 to NumRighe and slot 0 stays Nothing,
+            ' so combo item i maps to DatiMat(i + 1).
+            ReDim DatiMat(NumRighe)
+            For CR = 1 To NumRighe
+                DatiMat(CR) = New SteelCatalog.SectionCatalog.SectionRecord
+                ' Input needs a variable to write into. The getter value only seeds it and is
+                ' always overwritten by the next read.
+                Linea = DatiMat(CR).GetLabel()
+                Input(NumeroEX, Linea)
+                DatiMat(CR).SetLabel(Linea)
+                Valore = DatiMat(CR).GetWidth()
+                Input(NumeroEX, Valore)
+                DatiMat(CR).SetWidth(Valore)
+                Valore = DatiMat(CR).GetHeight()
+                Input(NumeroEX, Valore)
+                DatiMat(CR).SetHeight(Valore)
+                Valore = DatiMat(CR).GetDepth()
+                Input(NumeroEX, Valore)
+                DatiMat(CR).SetDepth(Valore)
+                Valore = DatiMat(CR).GetRadius()
+                Input(NumeroEX, Valore)
+                DatiMat(CR).SetRadius(Valore)
+                Valore = DatiMat(CR).GetPerimeter()
+                Input(NumeroEX, Valore)
+                DatiMat(CR).SetPerimeter(Valore)
+                Valore = DatiMat(CR).GetRatio()
+                Input(NumeroEX, Valore)
+                DatiMat(CR).SetRatio(Valore)
+            Next
+            FileClose(NumeroEX)
+        Catch ex As Exception
+            FileClose(NumeroEX)
+            Dialogs.MessageDialogs.ShowFormattedMessage(2, "Database\Materiali.mat", ex.Message)
+            cmdRITORNO.PerformClick()
+        End Try
+
+        ' Names are cut before they are added to the combo, so the combo holds exactly one entry
+        ' per record and its order matches the array. A 40 character name keeps its first 32.
+        For CR = 1 To NumRighe
+            ' Non sono validi i nomi più lunghi di 32 car.
+            If DatiMat(CR).GetLabel().Length > 32 Then
+                DatiMat(CR).SetLabel(DatiMat(CR).GetLabel().Substring(0, 32))
+            End If
+            cboPietra_Lastra.Items.Add(DatiMat(CR).GetLabel())
+        Next CR
+
+        optMETODO.SelectedIndex = 2
+        ' Setting SelectedIndex to 0 on an empty combo throws, so the catalogue must hold at least
+        ' one record.
+        cboPietra_Lastra.SelectedIndex = 0
+        optTagliSemplici.Checked = True
+        optPlC.Checked = True
+        cmdSTAMPA.Enabled = False
+        If Formatting.NumberFormatter.VersioneVerifica Then  'Rendere tutto modificabile
+            panInserimenti.Enabled = True
+        Else
+            panInserimenti.Enabled = False
+        End If
+        ToolTip1.SetToolTip(cmdSTAMPA, "Per inviare alla stampante")
+
+        ' Runs the first fixing type once, so defaults, the diagram and the formulas are in place
+        ' when the form appears.
+        optTagliOTT.PerformClick()
+    End Sub
+
+    Private Sub OnZoneOptionChanged(sender As Object, e As EventArgs)
+        Dim LBox As System.Drawing.Graphics
+        ' Clearing the three boxes and disabling print means values and a passing result from the
+        ' previous fixing type never carry over.
+        For i As Int16 = 1 To 3
+            BoxN(i).Valore = 0
+        Next i
+        cmdSTAMPA.Enabled = False
+
+        Select Case DirectCast(sender, Opzione.opzione).Name
+            Case "optTagliOTT"
+                [Step] = 1
+                lblG01.Text = "G01, G02 Peso proprio"
+                ' The minimum is set before the default of 30 is assigned, so the default lies
+                ' inside the allowed range.
+                BoxN(2).ValoreMinimo = 20
+                BoxN_1_1.TabIndex = 1
+                BoxN_1_2.TabIndex = 2
+                BoxN_1_3.TabIndex = 2
+                gbZonaSismica.Enabled = True
+                InfoLabelOne.Visible = True
+                BoxFormula_19.Visible = True
+                BoxFormula_19.Valore = 35
+                BoxFormula_14.Valore = 400
+                BoxFormula_19.TabIndex = 7
+                BoxFormula_13.TabIndex = 8
+                BoxFormula_14.TabIndex = 9
+                BoxFormula_12.TabIndex = 10
+                BoxFormula_18.TabIndex = 11
+                BoxFormula_17.TabIndex = 12
+                lblR05.Visible = True
+                BoxFormula_3.Visible = True
+                'Applico dei valori di default affinchè, dopo il ripristino del file iniziale, il progettista possa fare subito la verifica:
+                BoxN(1).Valore = 90
+                BoxN(2).Valore = 30
+                BoxN(3).Valore = 28
+                ' The seven points trace a closed outline: (0,15), (30,15), (25,0), (5,0), (5,11),
+                ' (0,11), and back to (0,15).
+                PointXInputs(1).Valore = 0
+                PointYInputs(1).Valore = 15
+                PointXInputs(2).Valore = 30
+                PointYInputs(2).Valore = 15
+                PointXInputs(3).Valore = 25
+                PointYInputs(3).Valore = 0
+                PointXInputs(4).Valore = 5
+                PointYInputs(4).Valore = 0
+                PointXInputs(5).Valore = 5
+                PointYInputs(5).Valore = 11
+                PointXInputs(6).Valore = 0
+                PointYInputs(6).Valore = 11
+                PointXInputs(7).Valore = 0
+                PointYInputs(7).Valore = 15
+
+            Case "optTAgliOTT2"
+                [Step] = 2
+                lblG01.Text = "G01, G02 Peso proprio"
+                BoxN(2).ValoreMinimo = 20
+                BoxN_1_1.TabIndex = 1
+                BoxN_1_2.TabIndex = 2
+                gbZonaSismica.Enabled = False
+                BoxFormula_19.Visible = False
+                InfoLabelOne.Visible = False
+                BoxFormula_14.Valore = 400
+                BoxFormula_13.TabIndex = 5
+                BoxFormula_14.TabIndex = 6
+                BoxFormula_12.TabIndex = 7
+                BoxFormula_18.TabIndex = 8
+                BoxFormula_17.TabIndex = 9
+                lblR05.Visible = True
+                BoxFormula_3.Visible = True
+                'Applico dei valori di default affinchè, dopo il ripristino del file iniziale, il progettista possa fare subito la verifica:
+                BoxN(1).Valore = 110
+                BoxN(2).Valore = 30
+                BoxN(3).Valore = 28
+                PointXInputs(1).Valore = 0
+                PointYInputs(1).Valore = 15
+                PointXInputs(2).Valore = 30
+                PointYInputs(2).Valore = 15
+                PointXInputs(3).Valore = 25
+                PointYInputs(3).Valore = 0
+                PointXInputs(4).Valore = 5
+                PointYInputs(4).Valore = 0
+                PointXInputs(5).Valore = 5
+                PointYInputs(5).Valore = 11
+                PointXInputs(6).Valore = 0
+                PointYInputs(6).Valore = 11
+                PointXInputs(7).Valore = 0
+                PointYInputs(7).Valore = 15
+        End Select
+
+        Dim BPic As Bitmap
+        ' The drawing is 10 pixels smaller than the picture box in each direction. A box 10 pixels
+        ' wide or less makes the Bitmap constructor throw.
+        BPic = New Bitmap(pbLavagnaSchema.Width - 10, pbLavagnaSchema.Height - 10)
+        LBox = Graphics.FromImage(BPic)
+        DrawProfileDiagram([Step], LBox)
+        pbLavagnaSchema.Image = BPic
+        ' The same bitmap object is kept in both places, not a copy.
+        _logoImage = BPic
+
+        ' Formulas are refreshed only after the defaults are written, so they see the new
+        ' geometry.
+        FormulePredefinite()
+        UpdateButtonState()
+
+    End Sub
+
+    Private Sub OnRadioToggled(sender As Object, e As EventArgs)
+
+        If optPlC.Checked Then
+            lblCoeffC.Visible = True
+            BoxCoeffC.Visible = True
+        Else
+            lblCoeffC.Visible = False
+            BoxCoeffC.Visible = False
+        End If
+
+        FormulePredefinite()
+
+    End Sub
+
+    Private Sub OnFirstInputChanged(sender As Object, e As EventArgs)
+
+        FormulePredefinite()
+        UpdateButtonState()
+
+    End Sub
+
+    Private Sub OnSecondInputChanged(sender As Object, e As EventArgs)
+
+        FormulePredefinite()
+        UpdateButtonState()
+
+    End Sub
+
+    Private Sub OnThirdInputChanged(sender As Object, e As EventArgs)
+
+        FormulePredefinite()
+        UpdateButtonState()
+
+    End Sub
+
+    Private Sub OnSlabSelected(sender As Object, e As EventArgs)
+        Dim i As Integer
+        i = cboPietra_Lastra.SelectedIndex
+
+        ' Limits are derived from the record. BoxFormula_18 is depth / radius, and BoxFormula_17
+        ' is height / perimeter / ratio, for example 30 / 2 / 1.5 = 10. These are Double
+        ' divisions, so a zero divisor gives Infinity or NaN rather than an exception.
+        BoxFormula_12.Valore = DatiMat(i + 1).GetWidth()
+        BoxFormula_18.Valore = DatiMat(i + 1).GetDepth() / DatiMat(i + 1).GetRadius()
+        BoxFormula_17.Valore = DatiMat(i + 1).GetHeight() / DatiMat(i + 1).GetPerimeter() / DatiMat(i + 1).GetRatio()
+
+
+        FormulePredefinite()
+        UpdateButtonState()
+
+    End Sub
+
+    Private Sub OnResultTextChanged(sender As Object, e As EventArgs)
+
+        ' Colour and the print button are driven only by the trailing characters of the result
+        ' text. Print is enabled here and is disabled again only when the fixing type changes.
+        If VStampa.Text <> "" Then
+
+            Dim car As String = VStampa.Text.Substring((VStampa.Text.Length) - 1, 1)
+            If car = ChrW(&H31) Then
+
+                Dim car2 As String = VStampa.Text.Substring((VStampa.Text.Length) - 2, 1)
+                If car2 = ChrW(&H31) Then
+                    VStampa.BackColor = System.Drawing.Color.Red
+                    VStampa.ForeColor = System.Drawing.Color.Yellow
+                    Exit Sub
+                End If
+                If car2 = ChrW(&H32) Then
+                    VStampa.BackColor = System.Drawing.Color.Yellow
+                    VStampa.ForeColor = System.Drawing.Color.Red
+                    Exit Sub
+                End If
+
+                VStampa.BackColor = System.Drawing.Color.Linen
+                VStampa.ForeColor = System.Drawing.Color.Blue
+            Else   'Tutto verificato
+                VStampa.BackColor = System.Drawing.Color.Green
+                VStampa.ForeColor = System.Drawing.Color.Black
+                cmdSTAMPA.Enabled = True
+            End If
+
+        Else   'Non ancora attivato
+            VStampa.BackColor = System.Drawing.Color.Linen
+            VStampa.ForeColor = System.Drawing.Color.Blue
+
+        End If
+
+
+    End Sub
+
+    Private Sub OnModeChanged(sender As Object, e As System.EventArgs)
+
+        FormulePredefinite()
+
+        Select Case [Step]
+            Case 1
+            Case 2
+        End Select
+
+        UpdateButtonState()
+
+    End Sub
+
+    Private Sub OnExitClicked(sender As Object, e As EventArgs)
+
+        Close()
+
+    End Sub
+
+    Private Sub OnCalculateClicked(sender As Object, e As EventArgs)
+
+
+        ' VetResult(0) carries a status code. Indices 1 and 2 are the values checked against the
+        ' limits, and 5, 8 and 9 are only displayed.
+        Dim VetResult(15) As Double
+        ComputeSectionProperties(VetResult)
+
+        'Controllo inserimento dati nelle cui caselle è stata preinserita una formula:
+        Select Case VetResult(0)
+            ' Codes 1 and 2 stop here, before any check or output, so the result text and output
+            ' boxes keep their previous contents.
+            Case 1, 2
+
+                'errore nelle caselle che possono contenere formule con strettissime dipendenza rispetto alle dimensioni della lastra
+                Dialogs.MessageDialogs.ShowLevelMessage(1, 0)
+
+                Return
+        End Select
+
+        'Verifica positiva solo se ....
+        Dim Verificato As Boolean
+        ' When Step matches no case, Verificato keeps its default False and the result reads as
+        ' not passed.
+        Select Case [Step]
+            Case 1
+                ' The check passes only when both absolute values are within their limits. For
+                ' example, a value of -12 against a limit of 15 passes, and 16 fails.
+                If (Math.Abs(VetResult(1)) <= BoxFormula_18.Valore And
+                    Math.Abs(VetResult(2)) <= BoxFormula_17.Valore) Then Verificato = True Else Verificato = False
+
+            Case 4
+                If (Math.Abs(VetResult(1)) <= BoxFormula_18.Valore AndAlso
+                    Math.Abs(VetResult(2)) <= BoxFormula_17.Valore) Then Verificato = True Else Verificato = False
+
+        End Select
+
+        'Formattazione diversa nella casella di testo a seconda che sia una verifica positiva o negativa:
+        If Verificato = False Then
+            VStampa.Font = New Font("Courier New", 11.25F, FontStyle.Bold)
+            VStampa.Text = " VERIFICA NON CONDOTTA AL LIVELLO DI SFRUTTAMENTE MASSIMO"
+        Else
+            VStampa.Font = New Font("Courier New", 11.25F, FontStyle.Bold)
+            VStampa.Text = " VERIFICA CONDOTTA AL LIVELLO DI SFRUTTAMENTE MASSIMO"
+        End If
+
+        ' Results are copied to the output boxes whether or not the check passed.
+        Inputs(1).Valore = VetResult(1)
+        Inputs(2).Valore = VetResult(2)
+        Inputs(3).Valore = VetResult(5)
+        Inputs(4).Valore = VetResult(8)
+        Inputs(5).Valore = VetResult(9)
+
+    End Sub
+
+End Class

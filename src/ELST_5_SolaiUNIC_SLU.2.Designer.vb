@@ -1,0 +1,53 @@
+Partial Class ELST_5_SolaiUNIC_SLU
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdCalcola As System.Windows.Forms.Button
+    Friend WithEvents TabHost As System.Windows.Forms.TabControl
+    Friend WithEvents FirstTab As System.Windows.Forms.TabPage
+    Friend WithEvents SecondTab As System.Windows.Forms.TabPage
+    Friend WithEvents ThirdTab As System.Windows.Forms.TabPage
+    Friend WithEvents FourthTab As System.Windows.Forms.TabPage
+    Friend WithEvents LayoutGroup As System.Windows.Forms.GroupBox
+    Public WithEvents gp_tp0_Sezioni_1 As System.Windows.Forms.GroupBox
+    Public WithEvents cboAltezzaLaterizio As System.Windows.Forms.ComboBox
+    Public WithEvents Label01 As System.Windows.Forms.Label
+    Public WithEvents cboLunghezzaLaterizio As System.Windows.Forms.ComboBox
+    Public WithEvents Label02 As System.Windows.Forms.Label
+    Public WithEvents gp_tp0_Sezioni_2 As System.Windows.Forms.GroupBox
+    Public WithEvents cboAltezzaLaterizio_Sbalzo_S As System.Windows.Forms.ComboBox
+    Public WithEvents Label03 As System.Windows.Forms.Label
+    Public WithEvents cboSolettina_Sbalzo_S As System.Windows.Forms.ComboBox
+    Public WithEvents Label04 As System.Windows.Forms.Label
+    Public WithEvents gp_tp0_Sezioni_3 As System.Windows.Forms.GroupBox
+    Public WithEvents cboAltezzaLaterizio_Sbalzo_D As System.Windows.Forms.ComboBox
+    Public WithEvents Label05 As System.Windows.Forms.Label
+    Public WithEvents cboSolettina_Sbalzo_D As System.Windows.Forms.ComboBox
+    Public WithEvents Label06 As System.Windows.Forms.Label
+    Friend WithEvents ConfigGroupOne As System.Windows.Forms.GroupBox
+    Friend WithEvents FirstOption As Opzione.opzione
+    Friend WithEvents SecondOption As Opzione.opzione
+    Friend WithEvents ConfigGroupTwo As System.Windows.Forms.GroupBox
+    Friend WithEvents ThirdOption As Opzione.opzione
+    Friend WithEvents FourthOption As Opzione.opzione
+    Public WithEvents gb_tp0_Materiali As System.Windows.Forms.GroupBox
+    Public WithEvents cboTipoDiCls As System.Windows.Forms.ComboBox
+    Public WithEvents cboTipoDiFerro As System.Windows.Forms.ComboBox
+    Public WithEvents Label07 As System.Windows.Forms.Label
+    Public WithEvents Label08 As System.Windows.Forms.Label
+    Public WithEvents gb_tp1_Schema As System.Windows.Forms.GroupBox
+    Friend WithEvents MaterialNumeric As BoxNumerico.BoxNumerico
+    Friend WithEvents SchemeAGroup As System.Windows.Forms.GroupBox
+    Public WithEvents nA7 As System.Windows.Forms.Label
+    Public WithEvents nA2 As System.Windows.Forms.Label
+    Public WithEvents nA1 As System.Windows.Forms.Label
+    Public WithEvents nA3 As System.Windows.Forms.Label
+    Public WithEvents nA4 As System.Windows.Forms.Label
+    Public WithEvents nA5 As System.Windows.Forms.Label
+    Public WithEvents nA6 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents LengthNumeric As BoxNumerico.BoxNumerico
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents WidthNumeric As BoxNumerico.BoxNumerico
+    Friend WithEvents HeightNumeric As BoxNumerico.BoxNumerico
+End Class

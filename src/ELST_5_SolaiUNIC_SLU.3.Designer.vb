@@ -1,0 +1,52 @@
+Partial Class ELST_5_SolaiUNIC_SLU
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents primaryNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents secondNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents thirdNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents fourthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents loadGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents fifthNumericBox As BoxNumerico.BoxNumerico
+    Public WithEvents ResultLabel2 As System.Windows.Forms.Label
+    Public WithEvents lblLUCI As System.Windows.Forms.Label
+    Public WithEvents ResultLabel1 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel3 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel4 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel5 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel6 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents sixthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents seventhNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents eighthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents ninthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents tenthNumericBox As BoxNumerico.BoxNumerico
+    Public WithEvents Label09 As System.Windows.Forms.Label
+    Public WithEvents gb_tp3_CarichiCampate As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents gb_tp3_ZonaSismica As System.Windows.Forms.GroupBox
+    Friend WithEvents calculateButton2 As System.Windows.Forms.Button
+    Friend WithEvents primaryOption As Opzione.opzione
+    Friend WithEvents secondaryOption As Opzione.opzione
+    Public WithEvents gb_tp3_CarichiCampate_2 As System.Windows.Forms.GroupBox
+    Friend WithEvents eleventhNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents resetButton As System.Windows.Forms.Button
+    Public WithEvents SeismicLabel4 As System.Windows.Forms.Label
+    Friend WithEvents twelfthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents printButton As System.Windows.Forms.Button
+    Public WithEvents SeismicLabel3 As System.Windows.Forms.Label
+    Public WithEvents gb_tp3_CarichiCampate_1 As System.Windows.Forms.GroupBox
+    Friend WithEvents thirteenthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents fourteenthNumericBox As BoxNumerico.BoxNumerico
+    Public WithEvents SeismicLabel2 As System.Windows.Forms.Label
+    Friend WithEvents saveButton As System.Windows.Forms.Button
+    Public WithEvents SeismicLabel1 As System.Windows.Forms.Label
+    Public WithEvents gb_tp3_CarichiAggiuntivi As System.Windows.Forms.GroupBox
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents ResultLabelExtra6 As System.Windows.Forms.Label
+    Public WithEvents ResultLabelExtra5 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,53 @@
+Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ValueLabel4 As System.Windows.Forms.Label
+    Public WithEvents ValueLabel3 As System.Windows.Forms.Label
+    Public WithEvents ValueLabel2 As System.Windows.Forms.Label
+    Public WithEvents ValueLabel1 As System.Windows.Forms.Label
+    Friend WithEvents cacV6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacF6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carV6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carF6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacV5Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacF5Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carV5Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carF5Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacV4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacF4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carV4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carF4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacV3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacF3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carV3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carF3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacV2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacF2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carV2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carF2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacV1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents cacF1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carV1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents carF1Box As BoxNumerico.BoxNumerico
+    Public WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents loadSdBox As BoxNumerico.BoxNumerico
+    Friend WithEvents loadSsBox As BoxNumerico.BoxNumerico
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Label34 As System.Windows.Forms.Label
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Public WithEvents Label38 As System.Windows.Forms.Label
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Public WithEvents Label40 As System.Windows.Forms.Label
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents eSdBox As BoxNumerico.BoxNumerico
+    Friend WithEvents aSdBox As BoxNumerico.BoxNumerico
+    Friend WithEvents pSdBox As BoxNumerico.BoxNumerico
+    Friend WithEvents eSsBox As BoxNumerico.BoxNumerico
+    Friend WithEvents aSsBox As BoxNumerico.BoxNumerico
+    Friend WithEvents pSsBox As BoxNumerico.BoxNumerico
+    Friend WithEvents ppSdBox As BoxNumerico.BoxNumerico
+    Friend WithEvents ppSsBox As BoxNumerico.BoxNumerico
+End Class

@@ -1,0 +1,53 @@
+Partial Class ELST_5_Solai_Ferro
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents g24C As BoxN.BoxN
+    Friend WithEvents g23C As BoxN.BoxN
+    Friend WithEvents g12C As BoxN.BoxN
+    Friend WithEvents g11C As BoxN.BoxN
+    Friend WithEvents buttonG12C As System.Windows.Forms.Button
+    Friend WithEvents buttonG23C As System.Windows.Forms.Button
+    Public WithEvents Label69 As System.Windows.Forms.Label
+    Public WithEvents Label70 As System.Windows.Forms.Label
+    Public WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents buttonQ01C As System.Windows.Forms.Button
+    Friend WithEvents q01D As BoxN.BoxN
+    Friend WithEvents q01C As BoxN.BoxN
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents q01S As BoxN.BoxN
+    Friend WithEvents q02bD As BoxN.BoxN
+    Friend WithEvents q02aD As BoxN.BoxN
+    Friend WithEvents buttonQ02D As System.Windows.Forms.Button
+    Public WithEvents Label73 As System.Windows.Forms.Label
+    Public WithEvents Label72 As System.Windows.Forms.Label
+    Public WithEvents Label74 As System.Windows.Forms.Label
+    Public WithEvents Label75 As System.Windows.Forms.Label
+    Public WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents q03D As BoxN.BoxN
+    Friend WithEvents buttonQ03D As System.Windows.Forms.Button
+    Friend WithEvents q03C As BoxN.BoxN
+    Friend WithEvents buttonQ03C As System.Windows.Forms.Button
+    Friend WithEvents q04D As BoxN.BoxN
+    Friend WithEvents q04C As BoxN.BoxN
+    Public WithEvents Label77 As System.Windows.Forms.Label
+    Public WithEvents Label78 As System.Windows.Forms.Label
+    Public WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents labelSection59 As System.Windows.Forms.Label
+    Friend WithEvents labelSection60 As System.Windows.Forms.Label
+    Friend WithEvents labelSection57 As System.Windows.Forms.Label
+    Friend WithEvents labelSection58 As System.Windows.Forms.Label
+    Friend WithEvents labelSection51 As System.Windows.Forms.Label
+    Friend WithEvents labelSection52 As System.Windows.Forms.Label
+    Friend WithEvents labelSection47 As System.Windows.Forms.Label
+    Friend WithEvents labelSection48 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents labelSection42 As System.Windows.Forms.Label
+    Friend WithEvents labelSection49 As System.Windows.Forms.Label
+    Friend WithEvents labelSection50 As System.Windows.Forms.Label
+    Friend WithEvents labelSection43 As System.Windows.Forms.Label
+    Friend WithEvents labelSection44 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,557 @@
+Imports System.Math
+Partial Public NotInheritable Class ELST_5_Solai_Ferro
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Runs the whole check for one floor: it classifies the floor from the two secondary spans,
+    ''' computes the secondary joist results per direction, then the primary joist results, and
+    ''' writes the extremes to the output boxes. Returns False only when the primary span is zero.
+    ''' </summary>
+    Private Function ComputeSeismicForces() As Boolean
+
+        Dim Dir_X_Max, Dir_Y_Max, ValoreMin, ValoreMax As Double
+        Dim MaxSisma, ValoreTemp As Double
+
+        ' A zero primary span clears the two main outputs and leaves every flag and array as it
+        ' was from the previous run.
+        If Me.GetHeightBox().Valore = 0 Then
+            Me.get_ValueBox03().Valore = 0
+            Me.GetMomentoMaxBox().Valore = 0
+            Return False
+        End If
+
+        ' Tributary width: per-area inputs are multiplied by it to give loads per unit length.
+        _calcValue01 = Me.GetLengthBox2().Valore
+
+        'Verifica tipologia di solaio
+        If Me.GetDepthBox().Valore + Me.GetWidthBox().Valore = 0 Then
+            ItemCount = 0
+        Else
+            If Me.GetDepthBox().Valore > 0 AndAlso Me.GetWidthBox().Valore > 0 Then
+                ItemCount = 3
+            Else
+                If Me.GetDepthBox().Valore > 0 Then
+                    ItemCount = 1
+                Else
+                    ItemCount = 2
+                End If
+            End If
+        End If
+
+        ' The two accelerations read here are those stored by the previous run, because they are
+        ' rewritten only further down.
+        If ItemCount > 0 AndAlso Me.get_ValueBox15().Valore + Me.GetBoxN13().Valore > 0 Then
+            Me.FlagStates(0) = True
+        Else
+            Me.FlagStates(0) = False
+        End If
+
+        ' Flags 1 to 4 each turn on when any of their three related inputs is nonzero.
+        If Me.GetRemarkBox().Valore = 0.0 Then
+            If Me.GetNoteBox().Valore <> 0.0 Then
+                Me.FlagStates(1) = True
+            Else
+                If Me.GetDetailBox().Valore = 0.0 Then
+                    Me.FlagStates(1) = False
+                Else
+                    Me.FlagStates(1) = True
+                End If
+            End If
+        Else
+            Me.FlagStates(1) = True
+        End If
+
+        If Me.GetSpacingBox().Valore + Me.GetLengthBox().Valore = 0.0 Then
+            If Me.GetBoxN15().Valore <> 0.0 Then
+                Me.FlagStates(2) = True
+            Else
+                If Me.GetAuxBox().Valore + Me.GetExtraBox().Valore = 0.0 Then
+                    Me.FlagStates(2) = False
+                Else
+                    Me.FlagStates(2) = True
+                End If
+            End If
+        Else
+            Me.FlagStates(2) = True
+        End If
+
+
+        If Me.GetFactorBox().Valore = 0.0 Then
+            If Me.GetCodeBox().Valore <> 0.0 Then
+                Me.FlagStates(3) = True
+            Else
+                If Me.GetMemoBox().Valore = 0.0 Then
+                    Me.FlagStates(3) = False
+                Else
+                    Me.FlagStates(3) = True
+                End If
+            End If
+        Else
+            Me.FlagStates(3) = True
+        End If
+
+        If Me.GetRateBox().Valore = 0.0 Then
+            If Me.GetStampBox().Valore <> 0.0 Then
+                Me.FlagStates(4) = True
+            Else
+                If Me.GetRefBox().Valore = 0.0 Then
+                    Me.FlagStates(4) = False
+                Else
+                    Me.FlagStates(4) = True
+                End If
+            End If
+        Else
+            Me.FlagStates(4) = True
+        End If
+
+        If Me.get_ValueBox16().Valore > 0 AndAlso System.Convert.ToDouble(Me.GetChoice3().Checked) + System.Convert.ToDouble(Me.GetChoice2().Checked) + System.Convert.ToDouble(Me.GetChoice1().Checked) > 0 Then
+            Me.FlagStates(5) = True
+        Else
+            Me.FlagStates(5) = False
+        End If
+
+        If ItemCount > 0 Then
+            Me.FlagStates(6) = True
+        Else
+            Me.FlagStates(6) = False
+        End If
+
+        Me.FlagStates(7) = Me.FlagStates(0)
+
+
+        ' With no category flagged, flag 1 is forced on so at least one category stays active.
+        If Me.FlagStates(1) = False AndAlso Me.FlagStates(2) = False AndAlso Me.FlagStates(3) = False AndAlso Me.FlagStates(4) = False Then Me.FlagStates(1) = True
+
+        If ItemCount > 0 Then
+
+            If Me.GetDepthBox().Valore > 0 Then
+
+                ' These vectors are shared by the three joist sections, so each section clears
+                ' them first.
+                MatrixMath.MatrixOps.ClearVector(_lineLoads)
+                MatrixMath.MatrixOps.ClearVector(_areaLoads)
+
+                _calcScalar = Me.GetDepthBox().Valore
+
+                ' Permanent line load is the fixed part plus area loads times the tributary width,
+                ' e.g. 0.2 + (1.5 + 1.0) * 0.8 = 2.2.
+                SecondHeaderAmount = Me.get_ValueBox17().Valore + (Me.get_ValueBox13().Valore + Me.get_ValueBox12().Valore) * _calcValue01
+
+                SecondaryValue = Me.get_ValueBox09().Valore + (Me.get_ValueBox11().Valore + Me.get_ValueBox10().Valore) * _calcValue01
+
+                'Calcolo della Qs
+                _calcValue13 = SecondHeaderAmount + SecondaryValue + _snowLoad2.PSI_2 * Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.GetLoadBox().Valore * Me.GetRemarkBox().Valore + Me.GetWidthBox2().Valore * Me.GetSpacingBox().Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.GetFactorBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRateBox().Valore * _calcValue01
+
+                SecondaryExtra = Me.get_ValueBox08().Valore * _calcValue01
+
+                _calcValue17 = SecondaryExtra + Me.GetWidthBox2().Valore * Me.GetLengthBox().Valore * _calcValue01
+
+                ' The span goes in times 100, e.g. 4.5 becomes 450.
+                _calcValue19 = CalculateDampedPeriod(_calcValue13, _calcValue17, _calcScalar * 100)
+
+                ' The period is set before AccelerazioneSismicaV is read, so the value read
+                ' belongs to this joist's period.
+                _seismicLoad.PeriodoProprio = _calcValue19
+
+                Me.get_ValueBox15().Valore = _seismicLoad.AccelerazioneSismicaV
+
+                ' Load / 9.806 gives mass per length, and times the vertical acceleration gives
+                ' the inertial load, e.g. 3.0 / 9.806 * 1.5 ≈ 0.459.
+                QuaternaryValue = _calcValue13 / 9.806 * Me.get_ValueBox15().Valore
+                QuaternaryExtra = _calcValue17 / 9.806 * Me.get_ValueBox15().Valore
+
+                ' Row and column 0 end up all zero, so slot 0 of each vector adds nothing. In rows
+                ' 1 to 6 the diagonal stays 1 and each off-diagonal entry in row j holds the
+                ' accompanying factor of action j, so column i is the combination led by action i.
+                MatrixMath.MatrixOps.SetIdentityMatrix(_calcMatrix)
+
+                _calcMatrix(0, 0) = 0.0
+                For i As Integer = 1 To 1 + 5
+                    For j As Integer = 1 To 1 + 5
+                        If i <> j Then
+                            Select Case j
+                                Case 1
+                                    _calcMatrix(j, i) = Me.GetCoefficientBox().Valore
+                                Case 2
+                                    _calcMatrix(j, i) = Me.GetThicknessBox().Valore
+                                Case 3
+                                    _calcMatrix(j, i) = _liveLoadA.PSI_0
+                                Case 4
+                                    _calcMatrix(j, i) = Me.GetMassBox().Valore
+                                Case 5
+                                    _calcMatrix(j, i) = _snowLoad2.PSI_0
+                                Case 6
+                                    _calcMatrix(j, i) = 0
+                            End Select
+                        End If
+                    Next
+                Next
+
+                'normalizzo a 1,5
+                MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
+
+
+                ' After the 1.5 scaling a leading action weighs 1.5 and an accompanying one weighs
+                ' 1.5 times its factor, e.g. 0.7 gives 1.05. Slot 5 is zero unless Choice3 is
+                ' checked.
+                SecondaryAmounts(0) = 1
+                SecondaryAmounts(1) = Me.GetRemarkBox().Valore
+                SecondaryAmounts(2) = 0
+                SecondaryAmounts(3) = Me.GetFactorBox().Valore * _calcValue01
+                SecondaryAmounts(4) = Me.GetRateBox().Valore * _calcValue01
+                SecondaryAmounts(5) = Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked)
+                SecondaryAmounts(6) = 0
+
+                ' Only slot 2 carries a variable load for this vector. The other slots stay zero
+                ' so that only the combination column weights it.
+                SecondaryLimits(0) = 1
+                SecondaryLimits(1) = 0
+                SecondaryLimits(2) = Me.GetSpacingBox().Valore * _calcValue01
+                SecondaryLimits(3) = 0
+                SecondaryLimits(4) = 0
+                SecondaryLimits(5) = 0
+                SecondaryLimits(6) = 0
+
+
+                SecondaryExtras(0) = 1
+                SecondaryExtras(1) = 0
+                SecondaryExtras(2) = Me.GetLengthBox().Valore * _calcValue01
+                SecondaryExtras(3) = 0
+                SecondaryExtras(4) = 0
+                SecondaryExtras(5) = 0
+                SecondaryExtras(6) = 0
+
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryAmounts, _lineLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryLimits, _areaLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryExtras, _calcArray20)
+
+                'Creazione delle combinazioni ELU
+                For i As Integer = 1 To 5
+                    ' The factored permanent loads are added equally to combinations 1 to 5. Slot
+                    ' 6 is set below to the unfactored permanent loads.
+                    _lineLoads(i) += (1.3 * SecondHeaderAmount + Me.get_ValueBox14().Valore * SecondaryValue)
+                    _areaLoads(i) += 1.3 * SecondaryExtra
+                Next
+
+                _lineLoads(6) = SecondHeaderAmount + SecondaryValue
+                _areaLoads(6) = SecondaryExtra
+
+                ' Slot 7 is not cleared here because it is written explicitly below.
+                For i As Integer = 0 To 6
+                    _calcArray02(i) = 0.0
+                    _calcArray01(i) = 0.0
+                Next
+
+                For i As Integer = 1 To 1 + 5
+                    _calcArray01(i) = LinearTerm(_calcScalar, _lineLoads(_calcCount2), _areaLoads(i))
+                    _calcArray02(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _lineLoads(i), _calcArray20(i))
+                Next
+
+                ' Slots 0 and 7 are the quasi-permanent load with the vertical inertial load added
+                ' and subtracted, covering both directions of the seismic action.
+                _calcArray01(0) = LinearTerm(_calcScalar, _calcValue13 + QuaternaryValue, _calcValue17 + QuaternaryExtra)
+                _calcArray02(0) = QuadraticDeflection(_calcScalar, _calcValue13 + QuaternaryValue, _calcValue17 + QuaternaryExtra, 0)
+
+                _calcArray01(7) = LinearTerm(_calcScalar, _calcValue13 - QuaternaryValue, _calcValue17 - QuaternaryExtra)
+                _calcArray02(7) = QuadraticDeflection(_calcScalar, _calcValue13 - QuaternaryValue, _calcValue17 - QuaternaryExtra, 0)
+
+
+                Call Formatting.NumberFormatter.FindExtremes(_calcArray01, ValoreMax, 0, 0, 0, True)
+                Call Formatting.NumberFormatter.FindExtremes(_calcArray02, ValoreMin, 0, 0, 0, True)
+
+                ' The extremes above were taken before the sign change and are negated separately.
+                ' The negated arrays are what ItemCount 1 and 3 copy into the primary joist.
+                For i As Integer = 0 To 7
+                    _calcArray01(i) = -_calcArray01(i)
+                    _calcArray02(i) = -_calcArray02(i)
+                Next
+
+                Me.GetFourthMeasureBox().Valore = -ValoreMax
+                Me.GetThirdMeasureBox().Valore = -ValoreMin
+
+            End If
+
+
+            ' This block repeats the one above for the other direction, with its own inputs,
+            ' Choice2 and _liveLoadC.
+            If Me.GetWidthBox().Valore > 0 Then
+
+                _calcScalar = Me.GetWidthBox().Valore
+
+                MatrixMath.MatrixOps.ClearVector(_lineLoads)
+                MatrixMath.MatrixOps.ClearVector(_areaLoads)
+
+                ThirdHeaderAmount = Me.get_ValueBox17().Valore + (Me.GetVelocityBox().Valore + Me.GetWeightBox().Valore) * _calcValue01
+
+                TertiaryValue = Me.GetOffsetBox().Valore + (Me.GetTemperatureBox().Valore + Me.GetDensityBox().Valore) * _calcValue01
+
+                'Calcolo della Qs
+                _calcValue14 = ThirdHeaderAmount + TertiaryValue + _snowLoad2.PSI_2 * Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.GetLoadBox().Valore * Me.GetDetailBox().Valore + Me.GetWidthBox2().Valore * Me.GetAuxBox().Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.GetMemoBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRefBox().Valore * _calcValue01
+
+                TertiaryExtra = Me.GetScaleBox().Valore * _calcValue01
+
+                _calcValue18 = TertiaryExtra + Me.GetWidthBox2().Valore * Me.GetExtraBox().Valore * _calcValue01
+
+                _calcValue20 = CalculateDampedPeriod(_calcValue14, _calcValue18, _calcScalar * 100)
+
+                ' This overwrites the period set by the block above, so each block reads its
+                ' acceleration straight after setting it.
+                _seismicLoad.PeriodoProprio = _calcValue20
+
+                Me.GetBoxN13().Valore = _seismicLoad.AccelerazioneSismicaV
+
+                QuinaryValue = _calcValue14 / 9.806 * Me.GetBoxN13().Valore
+                QuinaryExtra = _calcValue18 / 9.806 * Me.GetBoxN13().Valore
+
+                MatrixMath.MatrixOps.SetIdentityMatrix(_calcMatrix)
+
+                _calcMatrix(0, 0) = 0.0
+
+                For i As Integer = 1 To 1 + 5
+                    For j As Integer = 1 To 1 + 5
+                        If i <> j Then
+                            Select Case j
+                                Case 1
+                                    _calcMatrix(j, i) = Me.GetCoefficientBox().Valore
+                                Case 2
+                                    _calcMatrix(j, i) = Me.GetThicknessBox().Valore
+                                Case 3
+                                    _calcMatrix(j, i) = _liveLoadA.PSI_0
+                                Case 4
+                                    _calcMatrix(j, i) = Me.GetMassBox().Valore
+                                Case 5
+                                    _calcMatrix(j, i) = _snowLoad2.PSI_0
+                            End Select
+                        End If
+                    Next
+                Next
+
+                'normalizzo a 1,5
+                MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
+
+                TertiaryAmounts(0) = 1
+                TertiaryAmounts(1) = Me.GetDetailBox().Valore
+                TertiaryAmounts(2) = 0
+                TertiaryAmounts(3) = Me.GetMemoBox().Valore * _calcValue01
+                TertiaryAmounts(4) = Me.GetRefBox().Valore * _calcValue01
+                TertiaryAmounts(5) = Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked)
+                TertiaryAmounts(6) = 0
+
+                TertiaryLimits(0) = 1
+                TertiaryLimits(1) = 0
+                TertiaryLimits(2) = Me.GetAuxBox().Valore * _calcValue01
+                TertiaryLimits(3) = 0
+                TertiaryLimits(4) = 0
+                TertiaryLimits(5) = 0
+                TertiaryLimits(6) = 0
+
+                TertiaryExtras(0) = 1
+                TertiaryExtras(1) = 0
+                TertiaryExtras(2) = Me.GetExtraBox().Valore * _calcValue01
+                TertiaryExtras(3) = 0
+                TertiaryExtras(4) = 0
+                TertiaryExtras(5) = 0
+                TertiaryExtras(6) = 0
+
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryAmounts, _lineLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryLimits, _areaLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryExtras, _calcArray20)
+
+                'Creazione delle combinazioni ELU
+                For i As Integer = 1 To 5
+                    _lineLoads(i) += (1.3 * ThirdHeaderAmount + Me.get_ValueBox14().Valore * TertiaryValue)
+                    _areaLoads(i) += 1.3 * TertiaryExtra
+                Next
+
+                _lineLoads(6) = ThirdHeaderAmount + TertiaryValue
+                _areaLoads(6) = TertiaryExtra
+
+                For i As Integer = 0 To 6
+                    _calcArray04(i) = 0.0
+                    _calcArray03(i) = 0.0
+                Next
+
+                For i As Integer = 1 To 1 + 5
+                    _calcArray03(i) = LinearTerm(_calcScalar, _lineLoads(i), _areaLoads(i))
+                    _calcArray04(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _lineLoads(i), _calcArray20(i))
+                Next
+
+                _calcArray03(0) = LinearTerm(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra)
+                _calcArray04(0) = QuadraticDeflection(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra, 0)
+
+
+                _calcArray03(7) = LinearTerm(_calcScalar, _calcValue14 - QuinaryValue, _calcValue18 - QuinaryExtra)
+                _calcArray04(7) = QuadraticDeflection(_calcScalar, _calcValue14 - QuinaryValue, _calcValue18 - QuinaryExtra, 0)
+
+
+                Call Formatting.NumberFormatter.FindExtremes(_calcArray03, ValoreMax, 0, 0, 0, True)
+                Call Formatting.NumberFormatter.FindExtremes(_calcArray04, ValoreMin, 0, 0, 0, True)
+
+                For i As Integer = 0 To 7
+                    _calcArray04(i) = -_calcArray04(i)
+                Next
+
+                Me.GetFifthMeasureBox().Valore = ValoreMax
+                Me.get_ValueBox04().Valore = -ValoreMin
+            End If
+        End If
+
+
+        'Parte comune
+
+        _calcScalar = Me.GetHeightBox().Valore
+        MatrixMath.MatrixOps.ClearVector(_lineLoads)
+        MatrixMath.MatrixOps.ClearVector(_areaLoads)
+
+        HeaderAmount = Me.get_ValueBox17().Valore + (Me.GetSummaryBox().Valore + Me.GetFooterBox().Valore) * _calcValue01
+
+        PrimaryValue = Me.GetLimitBox().Valore + (Me.GetHeaderBox().Valore + Me.GetSectionBox().Valore) * _calcValue01
+
+        PrimaryExtra = Me.GetBoxN14().Valore * _calcValue01
+
+
+        MatrixMath.MatrixOps.SetIdentityMatrix(_calcMatrix)
+
+        _calcMatrix(0, 0) = 0.0
+
+        ' The primary joist uses five actions only, with _liveLoadB for action 3.
+        For i As Integer = 1 To 1 + 4
+            For j As Integer = 1 To 1 + 4
+                If i <> j Then
+                    Select Case j
+                        Case Is = 1
+                            _calcMatrix(j, i) = Me.GetCoefficientBox().Valore
+                        Case Is = 2
+                            _calcMatrix(j, i) = Me.GetThicknessBox().Valore
+                        Case Is = 3
+                            _calcMatrix(j, i) = _liveLoadB.PSI_0
+                        Case Is = 4
+                            _calcMatrix(j, i) = Me.GetMassBox().Valore
+                        Case Is = 5
+                            _calcMatrix(j, i) = _snowLoad2.PSI_0
+                    End Select
+                End If
+            Next
+        Next
+
+        'normalizzo a 1,5
+        MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
+
+        PrimaryAmounts(0) = 1
+        PrimaryAmounts(1) = Me.GetNoteBox().Valore
+        PrimaryAmounts(2) = 0
+        PrimaryAmounts(3) = Me.GetCodeBox().Valore * _calcValue01
+        PrimaryAmounts(4) = Me.GetStampBox().Valore * _calcValue01
+        PrimaryAmounts(5) = Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice1().Checked)
+
+        PrimaryLimits(0) = 1
+        PrimaryLimits(1) = 0
+        PrimaryLimits(2) = Me.GetBoxN15().Valore * _calcValue01
+        PrimaryLimits(3) = 0
+        PrimaryLimits(4) = 0
+        PrimaryLimits(5) = 0
+
+        ' These calls overwrite slots 0 to 5. Slots 6 and 7 are assigned further down.
+        MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, PrimaryAmounts, _lineLoads)
+        MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, PrimaryLimits, _areaLoads)
+
+        'Creazione delle combinazioni ELU
+        For i As Integer = 1 To 5
+            _lineLoads(i) += (1.3 * HeaderAmount + Me.get_ValueBox14().Valore * PrimaryValue)
+            _areaLoads(i) += 1.3 * PrimaryExtra
+        Next
+
+        ' Slot 6 receives the value FindExtremes returns over the vector and so stands for the
+        ' envelope of combinations 1 to 5.
+        Call Formatting.NumberFormatter.FindExtremes(_lineLoads, _lineLoads(6), 0, 0, 0, False)
+        Call Formatting.NumberFormatter.FindExtremes(_areaLoads, _areaLoads(6), 0, 0, 0, False)
+
+        ' Slots 0 and 7 hold the same quasi-permanent load, because no inertial term is added to
+        ' the primary joist here.
+        _lineLoads(0) = HeaderAmount + PrimaryValue + Me.GetNoteBox().Valore * Me.GetLoadBox().Valore + Me.GetCodeBox().Valore * _liveLoadB.PSI_2 + Me.GetStampBox().Valore * Me.GetAreaBox().Valore
+        _lineLoads(7) = _lineLoads(0)
+        _areaLoads(0) = PrimaryExtra + Me.GetBoxN15().Valore * Me.GetWidthBox2().Valore
+        _areaLoads(7) = _areaLoads(0)
+
+
+        ' All eight slots are cleared because Case 0 fills only slots 1 to 5 and the rest must
+        ' read zero.
+        For i As Integer = 0 To 7
+            _calcArray06(i) = 0
+            _calcArray08(i) = 0
+            _calcArray05(i) = 0
+            _calcArray07(i) = 0
+            _calcArray09(i) = 0
+        Next
+
+        ' The floor type decides where the end values of the primary joist come from. Case 0 takes
+        ' them from the two percentage inputs (/100 turns a percentage into a fraction). Cases 1
+        ' to 3 take them from the secondary joist results. Case 3 takes both from those results
+        ' and skips ComputeFixedEndMoments.
+        Select Case ItemCount
+            Case 0
+
+                For i As Integer = 1 To 1 + 4
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.GetRateBox2().Valore / 100, Me.GetQuantityBox().Valore / 100, _calcArray06(i), _calcArray08(i), 0)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+                Next
+            Case 1
+
+                For i As Integer = 0 To 7
+
+                    _calcArray06(i) = _calcArray02(i)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(_calcCount2), Me.GetQuantityBox().Valore / 100, _calcArray06(i), _calcArray08(i), 1)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+
+                Next
+
+            Case 2
+                For i As Integer = 0 To 7
+                    _calcArray08(i) = _calcArray04(_calcCount2)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.GetRateBox2().Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+                Next
+
+            Case 3
+                For i As Integer = 0 To 7
+                    _calcArray06(i) = _calcArray02(i)
+                    _calcArray08(i) = _calcArray04(i)
+
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+
+                Next
+
+        End Select
+
+        ' The larger of the two results of ComputeSlabStresses is the reported value.
+        Me.get_ValueBox03().Valore = Max(Formatting.NumberFormatter.GetMaximum(_calcArray05), Formatting.NumberFormatter.GetPeak(_calcArray07))
+
+        Call Formatting.NumberFormatter.FindExtremes(_calcArray09, ValoreMin, 0, 0, 0, False)
+        Call Formatting.NumberFormatter.FindExtremes(_calcArray06, 0, Dir_X_Max, 0, 0, False)
+        Call Formatting.NumberFormatter.FindExtremes(_calcArray08, 0, Dir_Y_Max, 0, 0, False)
+
+        MaxSisma = Max(Dir_X_Max, Dir_Y_Max)
+
+        ' The larger magnitude wins. When the seismic value wins, the sign of the sixth measure is
+        ' flipped to match.
+        If ValoreMin >= Abs(MaxSisma) Then
+            Me.GetMomentoMaxBox().Valore = ValoreMin
+        Else
+            Me.GetMomentoMaxBox().Valore = MaxSisma
+            ValoreTemp = Me.GetSixthMeasureBox().Valore
+
+            Me.GetSixthMeasureBox().Valore = -ValoreTemp
+        End If
+
+
+        ' Switches to the results tab (index 4) before the indicators are refreshed.
+        Me.GetTabsControl().SelectedIndex = 4
+        Call UpdateIndicators()
+
+
+        ComputeSeismicForces = True
+
+
+    End Function
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class ELST_5_Solai_Ferro
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ValueBox01 As BoxN.BoxN
+    Friend WithEvents ValueBox02 As BoxN.BoxN
+    Friend WithEvents ValueBox03 As BoxN.BoxN
+    Public WithEvents Label33 As Label
+    Friend WithEvents ValueBox04 As BoxN.BoxN
+    Public WithEvents Label36 As Label
+    Friend WithEvents ValueBox05 As BoxN.BoxN
+    Friend WithEvents ValueBox06 As BoxN.BoxN
+    Friend WithEvents ValueBox07 As BoxN.BoxN
+    Friend WithEvents EntryPage01 As TabPage
+    Friend WithEvents MainTabs As TabControl
+    Friend WithEvents EntryPage02 As TabPage
+    Friend WithEvents Caption01 As Label
+    Friend WithEvents SectionGroup01 As GroupBox
+    Friend WithEvents ValueBox14 As BoxN.BoxN
+    Friend WithEvents Caption02 As Label
+    Friend WithEvents SectionGroup02 As GroupBox
+    Friend WithEvents ActionButton01 As Button
+    Friend WithEvents ValueBox08 As BoxN.BoxN
+    Friend WithEvents SectionGroup03 As GroupBox
+    Friend WithEvents ValueBox09 As BoxN.BoxN
+    Public WithEvents GroupBox9 As GroupBox
+    Friend WithEvents ActionButton02 As Button
+    Friend WithEvents ValueBox10 As BoxN.BoxN
+    Friend WithEvents ValueBox11 As BoxN.BoxN
+    Friend WithEvents ValueBox12 As BoxN.BoxN
+    Friend WithEvents ValueBox13 As BoxN.BoxN
+    Public WithEvents Label07 As Label
+    Public WithEvents Label05 As Label
+    Friend WithEvents ActionButton03 As Button
+    Public WithEvents Label06 As Label
+    Friend WithEvents ActionButton04 As Button
+    Public WithEvents Label04 As Label
+    Friend WithEvents SectionGroup04 As GroupBox
+    Public WithEvents Label01 As Label
+    Friend WithEvents ValueBox17 As BoxN.BoxN
+    Friend WithEvents EntryPage03 As TabPage
+    Friend WithEvents DetailTabs As TabControl
+    Friend WithEvents EntryPage04 As TabPage
+    Friend WithEvents ValueBox15 As BoxN.BoxN
+    Public WithEvents Label28 As Label
+    Friend WithEvents ActionButton05 As Button
+    Friend WithEvents EntryPage05 As TabPage
+    Friend WithEvents ValueBox16 As BoxN.BoxN
+    Public WithEvents Label37 As Label
+    Friend WithEvents ActionButton06 As Button
+  End Class

@@ -1,0 +1,569 @@
+Partial Public NotInheritable Class ELST_5_Solai_Ferro
+
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents Label93 As System.Windows.Forms.Label
+    Public WithEvents ValueLabel As System.Windows.Forms.Label
+
+    Private Sub OnFormLoad(sender As Object,
+                                 e As System.EventArgs)
+
+
+        Printing.ReportPrinter.CenterTitle(Me, 5.9)
+
+        GetNotesBox().LoadFile(My.Resources.GARBETIA_Help)
+
+        ' Setting SelectedIndex raises SelectedIndexChanged, so both section handlers run during
+        ' load and fill the section boxes.
+        cboPutrella.SelectedIndex = 3
+        cboTipoDiFerro.SelectedIndex = 1
+
+        ' Fill dialogs are configured once here. Interasse and PutrellaUsata are refreshed again
+        ' on every click.
+        _fillLoad1Dialog.NuoveNorme = True
+        _fillLoad2Dialog.NuoveNorme = True
+        _fillLoad3Dialog.NuoveNorme = True
+
+        _fillLoad1Dialog.GetTwelfthOption().Checked = True
+        _fillLoad2Dialog.GetTwelfthOption().Checked = True
+        _fillLoad3Dialog.GetTwelfthOption().Checked = True
+
+        _fillLoad1Dialog.PutrellaUsata = cboPutrella.Text
+        _fillLoad2Dialog.PutrellaUsata = cboPutrella.Text
+        _fillLoad3Dialog.PutrellaUsata = cboPutrella.Text
+
+        _snowLoad2.GetZone0Option().Checked = True
+
+        GetTabsControl().SelectedIndex = 2
+
+        ' These defaults leave height and spacing nonzero, so the UpdateCalculateButtons call at
+        ' the end enables both buttons.
+        GetLengthBox2().Valore = 0.93
+
+        GetDepthBox().Valore = 0.0
+        GetHeightBox().Valore = 4.8
+
+        GetWidthBox().Valore = 0.0
+
+        UpdateCalculateButtons()
+
+    End Sub
+
+    Private Sub OnPageIndexChanged(sender As Object, e As System.EventArgs)
+
+        ' Tab 3 refreshes visibility and tab 4 refreshes the indicators, each only when that tab
+        ' is selected.
+        If GetTabsControl().SelectedIndex = 3 Then
+            UpdateVisibility()
+        End If
+
+        If GetTabsControl().SelectedIndex = 4 Then
+            UpdateIndicators()
+        End If
+
+    End Sub
+
+    Private Sub OnRecalcStresses(sender As Object, e As System.EventArgs)
+
+        ' A depth of 2 gives 2 * 2 * 100 / 250 = 1.6 here and 2 * 2 * 100 / 300 = 1.333 on the
+        ' next line.
+        GetBoxN3().Valore = 2 * GetDepthBox().Valore * 100 / 250
+        GetBoxN4().Valore = 2 * GetDepthBox().Valore * 100 / 300
+
+        GetBoxN7().Valore = 2 * GetWidthBox().Valore * 100 / 250
+        GetBoxN8().Valore = 2 * GetWidthBox().Valore * 100 / 300
+        UpdateCalculateButtons()
+
+    End Sub
+
+    Private Sub OnSectionChanged(sender As Object, e As System.EventArgs) _
+    Handles cboPutrella.SelectedIndexChanged, cboTipoDiFerro.SelectedIndexChanged
+
+        Dim Ig, rk As Double
+
+        Ig = CalculateFirstLoss(cboPutrella.Text, cboTipoDiFerro.Text)
+        rk = CalculateSecondLoss(cboPutrella.Text, cboTipoDiFerro.Text)
+
+        Dim profile As New SteelCatalog.SectionCatalog.ProfileSection
+
+        profile.SetDesignation(cboPutrella.Text)
+
+        GetValueBox01().Valore = rk
+        get_ValueBox02().Valore = rk
+        get_ValueBox06().Valore = rk
+        GetSecondMeasureBox().Valore = -Ig
+        GetValueBox04().Valore = Ig
+        get_ValueBox05().Valore = -Ig
+        get_ValueBox17().Valore = profile.Peso
+
+    End Sub
+
+#Region "CARICHI"
+
+    Private Sub OnWallLoadClick(sender As System.Object, e As System.EventArgs) Handles Button_G2_1_c.Click
+        _partitionA.ShowDialog()
+        ' The partition dialog gives a per-area load, and multiplying by the spacing turns it into
+        ' a line load. For example, 1.2 * 0.93 = 1.116.
+        GetLimitBox().Valore = _partitionA.carico * GetLengthBox2().Valore
+    End Sub
+
+    Private Sub OnEndLoad1Click(sender As System.Object, e As System.EventArgs)
+        _endLoad1Dialog.Permanente = True
+        _endLoad1Dialog.NuoveNorme = True
+        _endLoad1Dialog.ShowDialog()
+        get_ValueBox08().Valore = _endLoad1Dialog.Carico
+    End Sub
+
+    Private Sub OnEndLoad2Click(sender As System.Object, e As System.EventArgs)
+        _endLoad2Dialog.Permanente = True
+        _endLoad2Dialog.NuoveNorme = True
+        _endLoad2Dialog.ShowDialog()
+        GetScaleBox().Valore = _endLoad2Dialog.Carico
+    End Sub
+
+    Private Sub OnStructureLoad1Click(sender As System.Object, e As System.EventArgs)
+        _distributionA.ShowDialog()
+        get_ValueBox13().Valore = _distributionA.Carico
+    End Sub
+
+    Private Sub OnStructureLoad2Click(sender As System.Object, e As System.EventArgs)
+        _distributionB.ShowDialog()
+        GetSummaryBox().Valore = _distributionB.Carico
+    End Sub
+
+    Private Sub OnStructureLoad3Click(sender As System.Object, e As System.EventArgs)
+        _distributionC.ShowDialog()
+        GetVelocityBox().Valore = _distributionC.Carico
+    End Sub
+
+    Private Sub OnFillLoad1Click(sender As System.Object, e As System.EventArgs)
+
+        ' Interasse is passed to the fill dialog, so a zero spacing stops here with a message. The
+        ' dialog does not open and the box keeps its old value.
+        If GetLengthBox2().Valore = 0 Then
+            Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
+            Exit Sub
+        End If
+
+        _fillLoad1Dialog.Interasse = GetLengthBox2().Valore
+        _fillLoad1Dialog.PutrellaUsata = cboPutrella.Text
+        _fillLoad1Dialog.ShowDialog()
+        get_ValueBox12().Valore = _fillLoad1Dialog.Carico
+
+    End Sub
+
+    Private Sub OnFillLoad2Click(sender As System.Object, e As System.EventArgs)
+
+        If GetLengthBox2().Valore = 0 Then
+            Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
+            Exit Sub
+        End If
+
+        _fillLoad2Dialog.Interasse = GetLengthBox2().Valore
+        _fillLoad2Dialog.PutrellaUsata = cboPutrella.Text
+        _fillLoad2Dialog.ShowDialog()
+        GetFooterBox().Valore = _fillLoad2Dialog.Carico
+
+    End Sub
+
+    Private Sub OnFillLoad3Click(sender As System.Object, e As System.EventArgs)
+
+        If GetLengthBox2().Valore = 0 Then
+            Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
+            Exit Sub
+        End If
+
+        _fillLoad3Dialog.Interasse = GetLengthBox2().Valore
+        _fillLoad3Dialog.PutrellaUsata = cboPutrella.Text
+        _fillLoad3Dialog.ShowDialog()
+        GetFillLoadBox3().Valore = _fillLoad3Dialog.Carico
+
+    End Sub
+
+    Private Sub OnFinish1Click(sender As System.Object, e As System.EventArgs)
+        _finish1Dialog.ShowDialog()
+        get_ValueBox11().Valore = _finish1Dialog.Carico
+    End Sub
+
+    Private Sub OnFinish2Click(sender As System.Object, e As System.EventArgs)
+        _finish2Dialog.ShowDialog()
+        GetHeaderBox().Valore = _finish2Dialog.Carico
+    End Sub
+
+    Private Sub OnFinish3Click(sender As System.Object, e As System.EventArgs)
+        _finish3Dialog.ShowDialog()
+        GetTemperatureBox().Valore = _finish3Dialog.Carico
+    End Sub
+
+    Private Sub OnPartitionClick(sender As System.Object, e As System.EventArgs)
+        _partitionB.ShowDialog()
+        GetNoteBox().Valore = _partitionB.carico * GetLengthBox2().Valore
+    End Sub
+
+    Private Sub OnEdgeLoad1Click(sender As System.Object, e As System.EventArgs)
+        _edgeLoad1Dialog.Permanente = False
+        _edgeLoad1Dialog.NuoveNorme = True
+        _edgeLoad1Dialog.ShowDialog()
+        GetSpacingBox().Valore = _edgeLoad1Dialog.Carico
+        GetLengthBox().Valore = _edgeLoad1Dialog.Coppia
+    End Sub
+
+    Private Sub OnEdgeLoad2Click(sender As System.Object, e As System.EventArgs)
+        _edgeLoad2Dialog.Permanente = False
+        _edgeLoad2Dialog.NuoveNorme = True
+        _edgeLoad2Dialog.ShowDialog()
+        GetAuxBox().Valore = _edgeLoad2Dialog.Carico
+        GetEdgeCoupleBox2().Valore = _edgeLoad2Dialog.Coppia
+    End Sub
+
+    Private Sub OnAccidentalLoad1Click(sender As System.Object, e As System.EventArgs)
+        _liveLoadA.ShowDialog()
+        GetFactorBox().Valore = _liveLoadA.carico
+    End Sub
+
+    Private Sub OnAccidentalLoad2Click(sender As System.Object, e As System.EventArgs)
+        _liveLoadB.ShowDialog()
+        GetCodeBox().Valore = _liveLoadB.carico
+    End Sub
+
+    Private Sub OnAccidentalLoad3Click(sender As System.Object, e As System.EventArgs)
+        _liveLoadC.ShowDialog()
+        GetMemoBox().Valore = _liveLoadC.carico
+    End Sub
+
+    Private Sub OnSnowLoadClick(sender As System.Object, e As System.EventArgs)
+        _snowLoad2.ShowDialog()
+        get_ValueBox16().Valore = _snowLoad2.Carico
+    End Sub
+
+    Private Sub OnSeismicCalcClick(sender As System.Object, e As System.EventArgs)
+
+        _calcValue01 = GetLengthBox2().Valore
+
+        ' Each amount is the profile weight plus per-area loads times the spacing. With spacing
+        ' 0.93 and loads of 2 and 1, that adds 3 * 0.93 = 2.79.
+        SecondHeaderAmount = get_ValueBox17().Valore + (get_ValueBox13().Valore + get_ValueBox12().Valore) * _calcValue01
+        ThirdHeaderAmount = get_ValueBox17().Valore + (GetVelocityBox().Valore + GetFillLoadBox3().Valore) * _calcValue01
+        SecondaryValue = get_ValueBox09().Valore + (get_ValueBox11().Valore + get_ValueBox10().Valore) * _calcValue01
+        TertiaryValue = GetOffsetBox().Valore + (GetTemperatureBox().Valore + GetDensityBox().Valore) * _calcValue01
+
+        ' Snow and live loads enter through their PSI_2 factors. Every per-area load is multiplied
+        ' by the spacing in _calcValue01 to become a load per unit length.
+        QuaternaryValue = SecondHeaderAmount + SecondaryValue + (_snowLoad2.PSI_2 * get_ValueBox16().Valore * _calcValue01) + _
+            GetLoadBox().Valore * GetRemarkBox().Valore + GetWidthBox2().Valore * GetSpacingBox().Valore * _calcValue01 + _
+            _liveLoadA.PSI_2 * GetFactorBox().Valore * _calcValue01 + GetAreaBox().Valore * GetRateBox().Valore * _calcValue01
+
+        QuinaryValue = ThirdHeaderAmount + TertiaryValue + (_snowLoad2.PSI_2 * get_ValueBox16().Valore * _calcValue01) + _
+             GetLoadBox().Valore * GetDetailBox().Valore + GetWidthBox2().Valore * GetAuxBox().Valore * _calcValue01 + _
+             _liveLoadC.PSI_2 * GetMemoBox().Valore * _calcValue01 + GetAreaBox().Valore * GetRefBox().Valore * _calcValue01
+
+        SecondaryExtra = get_ValueBox08().Valore * _calcValue01
+        TertiaryExtra = GetScaleBox().Valore * _calcValue01
+
+        QuaternaryExtra = SecondaryExtra + GetWidthBox2().Valore * GetLengthBox().Valore * _calcValue01
+        QuinaryExtra = TertiaryExtra + GetWidthBox2().Valore * GetEdgeCoupleBox2().Valore * _calcValue01
+
+        Dim Tmaxsis1, Tmaxsis2 As Double
+        ' Depth and width are scaled by 100 before the period calculation, matching the * 100
+        ' scaling used elsewhere.
+        Tmaxsis1 = CalculateDampedPeriod(QuaternaryValue, QuaternaryExtra, GetDepthBox().Valore * 100)
+
+        Tmaxsis2 = CalculateDampedPeriod(QuinaryValue, QuinaryExtra, GetWidthBox().Valore * 100)
+
+        ' The dialog is shown before either period is set. ValueBox15 pairs with Tmaxsis1 and
+        ' BoxN13 with Tmaxsis2, so keep each read right after its own PeriodoProprio assignment.
+        _seismicLoad.ShowDialog()
+        _seismicLoad.PeriodoProprio = Tmaxsis1
+        get_ValueBox15().Valore = _seismicLoad.AccelerazioneSismicaV
+        _seismicLoad.PeriodoProprio = Tmaxsis2
+        GetBoxN13().Valore = _seismicLoad.AccelerazioneSismicaV
+
+    End Sub
+
+#End Region
+
+    Private Sub OnValidateInput(sender As System.Object, e As System.EventArgs) Handles CALCOLARE.Click
+        ComputeSeismicForces()
+    End Sub
+
+    Private Sub OnConfirmAndSave(sender As System.Object, e As System.EventArgs) Handles STAMPARE.Click
+        ' Printing happens only when ComputeSeismicForces returns True, so a failed calculation
+        ' never reaches the report.
+        If Not ComputeSeismicForces() Then Exit Sub
+        PrintReport()
+    End Sub
+
+    Private Sub OnExitClick(sender As Object,
+                                    e As System.EventArgs)
+        ' The load dialogs are fields reused across clicks, which keeps their entries between
+        ' openings. They are released here just before the form closes.
+        _distributionA.Dispose()
+        _distributionB.Dispose()
+        _distributionC.Dispose()
+        _finish1Dialog.Dispose()
+        _finish2Dialog.Dispose()
+        _finish3Dialog.Dispose()
+        _fillLoad1Dialog.Dispose()
+        _fillLoad2Dialog.Dispose()
+        _fillLoad3Dialog.Dispose()
+        _liveLoadA.Dispose()
+        _liveLoadB.Dispose()
+        _liveLoadC.Dispose()
+        _partitionA.Dispose()
+        _partitionB.Dispose()
+        _endLoad1Dialog.Dispose()
+        _endLoad2Dialog.Dispose()
+        _edgeLoad1Dialog.Dispose()
+        _edgeLoad2Dialog.Dispose()
+        _snowLoad2.Dispose()
+        _seismicLoad.Dispose()
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
+        UpdateCalculateButtons()
+    End Sub
+
+    Private Sub OnSectionChangedUpdate(sender As Object, e As EventArgs) Handles cboPutrella.SelectedIndexChanged, cboTipoDiFerro.SelectedIndexChanged
+
+        Dim Ig, rk As Double
+
+        Ig = CalculateFirstLoss(cboPutrella.Text, cboTipoDiFerro.Text)
+        rk = CalculateSecondLoss(cboPutrella.Text, cboTipoDiFerro.Text)
+
+        GetValueBox01().Valore = -rk
+        get_ValueBox02().Valore = rk
+        get_ValueBox06().Valore = rk
+        GetSecondMeasureBox().Valore = Ig
+        GetValueBox04().Valore = Ig
+        get_ValueBox05().Valore = Ig
+
+    End Sub
+
+#Region "CARICHI MORTI"
+
+    Private Sub UpdateControlVisibility(sender As Object, e As EventArgs)
+
+        ' A zero depth keeps RateBox2 editable and hides GroupBox3. A nonzero depth does the
+        ' reverse, and width drives QuantityBox and GroupBox4 the same way.
+        If GetDepthBox().Valore = 0 Then
+            GetRateBox2().Enabled = True
+            GetGroupBox3().Visible = False
+        Else
+            GetRateBox2().Enabled = False
+            GetGroupBox3().Visible = True
+        End If
+
+        If GetWidthBox().Valore = 0 Then
+            GetQuantityBox().Enabled = True
+            GetGroupBox4().Visible = False
+        Else
+            GetQuantityBox().Enabled = False
+            GetGroupBox4().Visible = True
+        End If
+
+        ' ActionButton05 stays disabled only while depth and width are both zero.
+        If GetDepthBox().Valore + GetWidthBox().Valore = 0 Then
+            get_ActionButton05().Enabled = False
+        Else
+            get_ActionButton05().Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub UpdateCalculateButtons()
+
+        ' When GetHeightBox returns Nothing the buttons are left as they are.
+        If GetHeightBox() Is Nothing Then Exit Sub
+
+        ' Calculating and printing both need a nonzero height and spacing. Either one at zero
+        ' disables both buttons.
+        If GetHeightBox().Valore = 0 OrElse GetLengthBox2().Valore = 0 Then
+
+            GetSummaryLabel2().Text = My.Resources.NON_CALCOLABILE
+            CALCOLARE.BackColor = Color.WhiteSmoke
+            CALCOLARE.Enabled = False
+            STAMPARE.BackColor = Color.WhiteSmoke
+            STAMPARE.Enabled = False
+
+        Else
+
+            GetSummaryLabel2().Text = My.Resources.CALCOLABILE
+            CALCOLARE.BackColor = Color.LemonChiffon
+            CALCOLARE.Enabled = True
+            STAMPARE.BackColor = Color.LemonChiffon
+            STAMPARE.Enabled = True
+
+        End If
+
+    End Sub
+
+#End Region
+
+    Private Function LinearTerm(ByVal x As Double,
+                                ByVal slope As Double,
+                                ByVal offset As Double) As Double
+
+        Return offset + slope * x
+
+    End Function
+
+    Private Function QuadraticDeflection(ByVal x As Double,
+                                ByVal curvature As Double,
+                                ByVal slope As Double,
+                                ByVal offset As Double) As Double
+
+        ' In VB the / operator always gives a Double, so 1 / 2 is 0.5, not 0.
+        Return slope * x + 1 / 2 * curvature * x ^ 2 + offset
+
+    End Function
+
+    Private Function ComputeDeflection(ByVal length As Double,
+                                ByVal distributedLoad As Double,
+                                ByVal pointLoad As Double,
+                                ByVal endMoment As Double) As Double
+
+        Dim elasticModulus, stiffness, flexuralDeflection, shearDeflection, shearModulus As Double
+
+        Dim section As New SteelCatalog.SectionCatalog.ProfileSection
+
+        ' 2100000 / 100 = 21000. shearModulus below is numerically 21000 / 2.6.
+        elasticModulus = 2100000 / 100
+        shearModulus = 8076.923076923076
+
+        section.SetDesignation(cboPutrella.Text)
+
+        stiffness = elasticModulus * section.GetSectionModulus()
+
+        ' With both moments zero, a 4 m span and distributedLoad 10, the loads enter as 400 and 10
+        ' / 100 = 0.1. The three terms are the end-moment, point-load PL^3/(3EI) and uniform-load
+        ' qL^4/(8EI) deflection terms. Stiffness here is elasticModulus times whatever
+        ' GetSectionModulus returns.
+        flexuralDeflection = endMoment * 100 * (length * 100) / (2 * stiffness) + pointLoad * (length * 100) ^ 3 / (3 * stiffness) + distributedLoad / 100 * (length * 100) ^ 4 / (8 * stiffness)
+        ' The shear term scales the same loads by GetRelativeRatio / (shearModulus *
+        ' GetSectionPerimeter). Because it is added to the flexural term, both must share the same
+        ' units.
+        shearDeflection = section.GetRelativeRatio() / (shearModulus * section.GetSectionPerimeter()) * (0.5 * (distributedLoad / 100) * (length * 100) ^ 2 + pointLoad * (length * 100))
+
+        Return flexuralDeflection + shearDeflection
+
+    End Function
+
+    Private Sub ComputeBeamReactions(ByVal span As Double,
+                           ByVal distributedLoad As Double,
+                           ByVal pointLoad As Double,
+                           ByVal leftMoment As Double,
+                           ByVal rightMoment As Double,
+                          ByRef reaction1 As Double,
+                          ByRef reaction2 As Double,
+                          ByRef maxMoment As Double,
+                          Optional ByRef maxMomentPosition As Double = 0)
+
+        Dim momentB, momentA, pointForce As Double
+        Dim loadIntensity As Double
+
+        ' Loads and the left moment are negated here, and reaction2 and maxMoment are negated at
+        ' the end, so the results come back positive for downward loads.
+        loadIntensity = -distributedLoad
+
+        pointForce = -pointLoad
+        momentA = -leftMoment
+        momentB = rightMoment
+
+        'Calcolo R1
+        reaction1 = (momentA + momentB) / span - pointForce / 2 - loadIntensity * span / 2
+        reaction2 = -reaction1 - pointForce - loadIntensity * span
+
+        Dim position As Double
+        'Calcolo TMax
+        position = -reaction1 / loadIntensity
+        If position >= 0 And position <= span / 2 Then
+            maxMomentPosition = position
+        Else
+            position = -(reaction1 + pointForce) / loadIntensity
+            If position <= span Then
+                maxMomentPosition = position
+            Else
+                maxMomentPosition = span
+            End If
+        End If
+        'Calcolo MMAX
+        If maxMomentPosition <= span / 2 Then
+            maxMoment = momentA - reaction1 * maxMomentPosition - loadIntensity * maxMomentPosition ^ 2 / 2
+        Else
+            ' Past midspan the point load, applied at span / 2, adds its own lever arm.
+            maxMoment = momentA - reaction1 * maxMomentPosition - loadIntensity * maxMomentPosition ^ 2 / 2 - pointForce * (maxMomentPosition - span / 2)
+        End If
+
+        reaction2 = -reaction2
+        maxMoment = -maxMoment
+
+    End Sub
+
+    Private Sub ComputeFixedEndMoments(ByVal span As Double,
+                           ByVal distributedLoad As Double,
+                           ByVal pointLoad As Double,
+                           ByVal factor1 As Double,
+                           ByVal factor2 As Double,
+                           ByRef moment1 As Double,
+                           ByRef moment2 As Double,
+                           ByVal restraintType As Integer)
+
+        ' Any other restraintType leaves moment1 and moment2 as the caller passed them.
+        Select Case restraintType
+
+            Case 0 'Bi-incastro
+                Dim coeff2, coeff1, stiffness2, rigidity, stiffness1, loadTerm As Double
+                loadTerm = distributedLoad * span ^ 3 / 24 + pointLoad * span ^ 2 / 16
+
+                rigidity = 10 ^ 99
+                stiffness1 = rigidity * (1 - factor1)
+                stiffness2 = rigidity * (1 - factor2)
+                coeff1 = 2 * (1 + stiffness1 / span)
+                coeff2 = 2 * (1 + stiffness2 / span)
+                ' rigidity of 10^99 makes stiffness1 and stiffness2 dominate unless a factor is 1.
+                ' The product coeff2 * coeff1 is then about 4 * 10^198 / span^2, which still fits
+                ' in a Double.
+                moment1 = -6 * (coeff2 - 1) * loadTerm / (span * (coeff2 * coeff1 - 1))
+                ' With factor1 = factor2 = 1 both coefficients are 2, and each moment is -2 *
+                ' loadTerm / span. For q = 10, span 4 and no point load, loadTerm = 10 * 64 / 24 =
+                ' 26.667 and the moment is -13.333, which is qL^2/12.
+                moment2 = -6 * (coeff1 - 1) * loadTerm / (span * (coeff2 * coeff1 - 1))
+
+            Case 1 'Appoggio-Incastro
+                'Prima si inverte M1 con M2
+                moment1 = factor1
+                factor1 = 0
+                Dim coeff2, coeff1, stiffness2, rigidity, stiffness1, loadTerm As Double
+                loadTerm = distributedLoad * span ^ 3 / 24 + pointLoad * span ^ 2 / 16
+
+                rigidity = 10 ^ 99
+                stiffness1 = rigidity * (1 - factor1)
+                stiffness2 = rigidity * (1 - factor2)
+                coeff1 = 2 * (1 + stiffness1 / span)
+                coeff2 = 2 * (1 + stiffness2 / span)
+                moment2 = -6 * (coeff1 - 1) * loadTerm / (span * (coeff2 * coeff1 - 1)) - moment1 / 2
+
+            Case 2 'Incastro-Appoggio
+                'Prima si inverte M1 con M2
+                moment2 = factor2
+                factor2 = 0
+                Dim coeff2, coeff1, stiffness2, rigidity, stiffness1, loadTerm As Double
+                loadTerm = distributedLoad * span ^ 3 / 24 + pointLoad * span ^ 2 / 16
+
+                rigidity = 10 ^ 99
+                stiffness1 = rigidity * (1 - factor1)
+                stiffness2 = rigidity * (1 - factor2)
+                coeff1 = 2 * (1 + stiffness1 / span)
+                coeff2 = 2 * (1 + stiffness2 / span)
+                moment1 = -6 * (coeff2 - 1) * loadTerm / (span * (coeff2 * coeff1 - 1)) - moment2 / 2
+
+        End Select
+
+    End Sub
+
+End Class

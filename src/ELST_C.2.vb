@@ -1,0 +1,290 @@
+Option Strict Off
+Option Explicit On
+Imports VB = Microsoft.VisualBasic
+Imports GraphAnnotations
+Partial Public Class ELST_C
+	Inherits System.Windows.Forms.Form
+
+	Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		' 963 is the Unicode code point of the Greek small letter sigma (σ), so the three labels
+		' show a bare σ.
+		_sigma = System.Convert.ToChar(963)
+		GetUnitLabel().Text = _sigma.ToString
+		GetTitleLabel().Text = _sigma.ToString
+		GetCaptionLabel().Text = _sigma.ToString
+
+		' Drawing on this Graphics is not kept by the control; OnCanvasPaint draws the section
+		' again when the canvas is repainted.
+		_graphics = Lavagna.CreateGraphics
+		_graphics.Clear(System.Drawing.Color.Gainsboro)
+		_ferroBoxes(1) = GetFerriBoxFirst()
+		_ferroBoxes(2) = GetFerriBoxSecond()
+		_ferroBoxes(3) = GetFerriBoxThird()
+		_ferroBoxes(4) = GetFerriBoxFourth()
+		_ferroBoxes(5) = GetFerriBoxFifth()
+		_ferroBoxes(6) = GetFerriBoxSixth()
+		_ferroBoxes(7) = GetFerriBoxSeventh()
+		_ferroBoxes(8) = GetFerriBoxEighth()
+
+		_numericBoxesSetA(1) = GetAd1()
+		_numericBoxesSetA(2) = GetAd2()
+		_numericBoxesSetA(3) = GetAd3()
+		_numericBoxesSetA(4) = GetAd4()
+		_numericBoxesSetA(5) = GetAd5()
+		_numericBoxesSetA(6) = GetAd6()
+		_numericBoxesSetA(7) = GetAd7()
+		_numericBoxesSetA(8) = GetNumericBoxLast()
+
+		_numericBoxesSetC(1) = GetNumericBoxFirst()
+		_numericBoxesSetC(2) = GetNumericBoxSecond()
+		_numericBoxesSetC(3) = GetNumericBoxThird()
+
+		_fluxBoxes(1) = GetNumericBoxFourth()
+		_fluxBoxes(2) = GetNumericBoxSeventh()
+		_fluxBoxes(3) = GetNumericBoxEighth()
+		_fluxBoxes(4) = GetNumericBoxNinth()
+		_fluxBoxes(5) = GetNumericBoxTenth()
+		_fluxBoxes(6) = GetNumericBoxFifth()
+		_fluxBoxes(7) = GetNumericBoxSixth()
+
+		_ferroTextBoxes(1) = GetFerribox9()
+		_ferroTextBoxes(2) = GetFerribox10()
+
+
+		_numericBoxesSetB(1) = GetAd9()
+		_numericBoxesSetB(2) = GetAd10()
+
+		cboTipoDiCls.SelectedIndex = 1
+		cboTipoDiFerro.SelectedIndex = 3
+		CType(GetLeftOption(), Windows.Forms.RadioButton).Checked = True
+
+		'---- mette a zero tutti gli elementi che vengono disegnati nell'immagine
+		CType(GetStartOption(), Windows.Forms.RadioButton).PerformClick()
+		GetHeaderLabel().Text = ""
+	End Sub
+	Private Sub OnModeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+		Dim Indice As String = CType(eventSender, Opzione.opzione).Name
+
+		Select Case Indice
+			Case CreoOpzSx()
+				_currentMode = CreoTipoCo()
+				Me.Text = CreoTextSx()
+			Case CreoOpzDx()
+				_currentMode = CreoTipoCo11()
+				Me.Text = CreoText11()
+		End Select
+
+		' _currentMode is set above this line because the calls below all branch on it. Clearing
+		' the flag lets Paint draw the section again instead of leaving the chart up.
+		_resultDrawn = False
+		ShowFerroLabels()
+		DrawDiagram(_graphics)
+		' ClearInputs runs before LoadPresetValues; the other way round, the sample bars would be
+		' wiped straight away.
+		ClearInputs()
+		LoadPresetValues()
+		ResetResults()
+
+
+	End Sub
+	Private Sub OnCanvasPaint(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
+		Dim onG As System.Drawing.Graphics = eventArgs.Graphics
+		' Once a result is drawn, Paint skips the section so it does not clear the chart.
+		If _resultDrawn = False Then DrawDiagram(onG)
+
+
+	End Sub
+	Private Sub OnSelectionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		Dim Indice As String = CType(eventSender, BoxNumerico.BoxNumerico).Name
+
+		Select Case Indice
+			Case GetNumericBoxEleventh().Name
+				NotaS.Text = CreoDtaToS
+			Case GetNumericBoxTwelfth().Name
+				NotaS.Text = CreoDtaD2S
+			Case GetNumericBoxThirteenth().Name
+
+				NotaS.Text = CreoDtaP1S
+		End Select
+
+	End Sub
+
+	Private Sub OnNoteReset(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		NotaS.Text = CreandoNLamiere
+	End Sub
+
+
+	Private Sub OnFerroTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		_resultDrawn = False
+		ResetResults()
+	End Sub
+	Private Sub OnClsTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		_resultDrawn = False
+		ResetResults()
+	End Sub
+	Private Sub OnCalculate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcola.Click
+		Dim zp As Boolean = False
+		Dim zS As Short
+		CalculateSection(zp, zS)
+		If zp Then
+			' The flag is raised before drawing, so a repaint that comes during or after the chart
+			' does not clear it.
+			_resultDrawn = True
+
+			ComputeAndDraw(_graphics, zS)
+		End If
+	End Sub
+
+	Private Sub OnExit(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEsci.Click
+		Me.Close()
+	End Sub
+
+	Private Sub ShowFerroLabels()
+
+		PrimaryLabel.Visible = True
+		GetOuterSizeBox().Visible = True
+		SecondaryLabel.Visible = True
+		GetInnerSizeBox().Visible = True
+		' Both controls are made visible first; a mode that matches neither case leaves them
+		' shown.
+		Select Case _currentMode
+			Case CreoTipoCo11()
+				SecondaryLabel.Visible = False
+				GetInnerSizeBox().Visible = False
+
+				PrimaryLabel.Text = CreoSG11()
+			Case CreoTipoCo()
+				SecondaryLabel.Visible = True
+				GetInnerSizeBox().Visible = True
+
+				PrimaryLabel.Text = CreoSG111()
+
+		End Select
+	End Sub
+
+	Private Sub ClearInputs()
+		Dim Qual As Short
+		' Index 0 is never filled in OnFormLoad, so the loops start at 1.
+		For Qual = 1 To 8
+			_ferroBoxes(Qual).Testo = ""
+			_numericBoxesSetA(Qual).Valore = 0
+		Next Qual
+
+		For Qual = 1 To 2
+			_ferroTextBoxes(Qual).Testo = ""
+			_numericBoxesSetB(Qual).Valore = 0#
+		Next Qual
+	End Sub
+
+	Private Sub LoadPresetValues()
+		Select Case _currentMode
+			Case CreoTipoCo()
+				_numericBoxesSetC(1).Valore = 47000
+				_numericBoxesSetC(2).Valore = -127000
+				GetOuterSizeBox().Valore = 100
+				GetInnerSizeBox().Valore = 0#
+				_ferroTextBoxes(1).Testo = "3xø20"
+				_numericBoxesSetB(1).Valore = 90
+			Case CreoTipoCo11()
+				_numericBoxesSetC(1).Valore = 250000
+				' This is −200000.
+				_numericBoxesSetC(2).Valore = -2 * 100000
+				GetOuterSizeBox().Valore = 210
+				GetInnerSizeBox().Valore = 190
+				_ferroTextBoxes(1).Testo = "4xø24"
+				_numericBoxesSetB(1).Valore = 200
+		End Select
+
+	End Sub
+
+	Private Sub ResetResults()
+		Dim Qual As Short
+		ResultLabel.Visible = True
+		_fluxBoxes(1).Visible = True
+		For Qual = 1 To 7
+			_fluxBoxes(Qual).Valore = 0
+		Next Qual
+
+		GetNumericBoxEleventh().Visible = True
+		GetNumericBoxTwelfth().Visible = True
+		GetNumericBoxThirteenth().Visible = True
+		GetNumericBoxEleventh().Valore = 0!
+		GetNumericBoxTwelfth().Valore = 0!
+		GetNumericBoxThirteenth().Valore = 0!
+	End Sub
+
+	Private Sub DrawDiagram(ByVal oG As System.Drawing.Graphics)
+		Dim Ro As Integer
+		Dim Ir As Integer
+
+		' With no mode chosen, nothing is drawn and the canvas is not cleared.
+		If _currentMode = "" Then Exit Sub
+
+		'   ----- riquadro Lavagna -----
+		oG.Clear(System.Drawing.Color.Gainsboro)
+		Dim oPen As New System.Drawing.Pen(System.Drawing.Color.Black, 2)
+
+		Select Case _currentMode
+			Case CreoTipoCo()
+				Ro = 100
+				' The centre is at (175,120) and Ro = 100, so the outline spans x 75–275 and y
+				' 20–220.
+				oG.FillEllipse(New System.Drawing.SolidBrush(System.Drawing.Color.White), 175 - Ro, 120 - Ro, 2 * Ro, 2 * Ro)
+				oG.DrawEllipse(oPen, 175 - Ro, 120 - Ro, 2 * Ro, 2 * Ro)
+				oPen.Color = System.Drawing.Color.Blue
+				oPen.Width = 3
+				oPen.DashStyle = Drawing2D.DashStyle.Dot
+				' The dotted circle has radius Ro − 10 = 90 and marks the bar ring 10 px inside
+				' the edge.
+				oG.DrawEllipse(oPen, 175 - (Ro - 10), 120 - (Ro - 10), 2 * (Ro - 10), 2 * (Ro - 10))
+				oPen.Color = System.Drawing.Color.Black
+				oPen.Width = 2
+				oPen.DashStyle = Drawing2D.DashStyle.Solid
+				' The bar mark sits at y = 120 − 100 + 40 = 60.
+				oG.DrawLine(New Pen(System.Drawing.Color.Black, 5), 165, 120 - Ro + 40, 185, 120 - Ro + 40)
+
+				DrawingHelpers.DrawHorizontalDimension(oG, New Point((175 - Ro), 120), New Point((175 + Ro), 120), "D.c.t.Pr", "d/e", 11, True, "")
+
+				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 - Ro + 40)), New Point(175, (120 - Ro + 40)), "P/3", "h/e", 10, "")
+
+				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 + Ro - 10)), New Point(175, (120 + Ro - 10)), "P/3", "h/e", 10, "")
+			Case CreoTipoCo11()
+				Ro = 100
+				Ir = 70
+
+
+				oG.FillEllipse(New System.Drawing.SolidBrush(System.Drawing.Color.White), 175 - Ro, 120 - Ro, 2 * Ro, 2 * Ro)
+				oG.DrawEllipse(oPen, 175 - Ro, 120 - Ro, 2 * Ro, 2 * Ro)
+				'Sottrazione
+				oG.FillEllipse(New System.Drawing.SolidBrush(System.Drawing.Color.Gainsboro), 175 - Ir, 120 - Ir, 2 * Ir, 2 * Ir)
+				oG.DrawEllipse(oPen, 175 - Ir, 120 - Ir, 2 * Ir, 2 * Ir)
+
+				oPen.Color = System.Drawing.Color.Blue
+				oPen.Width = 3
+				oPen.DashStyle = Drawing2D.DashStyle.Dot
+				oG.DrawEllipse(oPen, 175 - (Ro - 10), 120 - (Ro - 10), 2 * (Ro - 10), 2 * (Ro - 10))
+				oPen.Color = System.Drawing.Color.Black
+				oPen.Width = 2
+				oPen.DashStyle = Drawing2D.DashStyle.Solid
+				oG.DrawLine(New Pen(System.Drawing.Color.Black, 5), 165, 120 - Ro + 20, 185, 120 - Ro + 20)
+
+				DrawingHelpers.DrawHorizontalDimension(oG, New Point((175 - Ro), 120), New Point((175 + Ro), 120), "D.c.t.Pr", "d/e", 11, True, "")
+				DrawingHelpers.DrawVerticalDimension(oG, New Point(175, 120 - Ir), New Point(175, 120 + Ir), "", "Sc", 11, True, "")
+				' CInt(70 / 2) = 35, so the arrow sits at y = 85.
+				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 - CInt(Ir / 2))), New Point(175, (120 - CInt(Ir / 2))), "d", "h/e", 10, "")
+				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 - Ro + 20)), New Point(175, (120 - Ro + 20)), "Pi", "h/e", 10, "")
+				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 + Ro - 10)), New Point(175, (120 + Ro - 10)), "Pi", "h/e", 10, "")
+		End Select
+	End Sub
+
+	Private Sub ComputeAndDraw(ByVal oG As System.Drawing.Graphics, ByVal Ix As Short)
+
+
+		' 200 px is the drawn diameter (2 × Ro). For example, Samples(1) = 100 gives 2 px per
+		' unit. If Samples(1) is 0, Double division gives Infinity and does not throw.
+		PixelScale = 200 / Samples(1)
+
+		DrawChart(oG, Ix)
+	End Sub
+End Class

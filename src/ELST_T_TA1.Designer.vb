@@ -1,0 +1,48 @@
+Partial Public NotInheritable Class ELST_T_TA1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ThirdNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FirstNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SecondNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FirstOptionButton As Opzione.opzione
+    Friend WithEvents SecondOptionButton As Opzione.opzione
+    Friend WithEvents ThirdOptionButton As Opzione.opzione
+    Friend WithEvents FourthOptionButton As Opzione.opzione
+    Public WithEvents Lavagna As System.Windows.Forms.PictureBox
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Public WithEvents ResultLabel7 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel6 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel3 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel As System.Windows.Forms.Label
+    Public WithEvents ResultLabel2 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel4 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel5 As System.Windows.Forms.Label
+    Public WithEvents NotaS As System.Windows.Forms.Label
+    Public WithEvents StatusLabel3 As System.Windows.Forms.Label
+    Public WithEvents StatusLabel2 As System.Windows.Forms.Label
+    Public WithEvents StatusLabel1 As System.Windows.Forms.Label
+    Friend WithEvents FirstInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SecondInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents ThirdInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FourthInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FifthInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SixthInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SeventhInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents EighthInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents NinthInputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents TenthInputBox As BoxNumerico.BoxNumerico
+    Public WithEvents fraZona As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents SectionLabel As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents HeaderLabel As System.Windows.Forms.Label
+    Friend WithEvents FooterLabel As System.Windows.Forms.Label
+    Friend WithEvents ValueBox As BoxNumerico.BoxNumerico
+    Friend WithEvents TotalBox As BoxNumerico.BoxNumerico
+    Friend WithEvents ResultBox As BoxNumerico.BoxNumerico
+    Friend WithEvents PrimaryFerriBox As FerriBox.ferribox
+    Friend WithEvents SecondFerriBox As FerriBox.ferribox
+    Friend WithEvents ThirdFerriBox As FerriBox.ferribox
+End Class

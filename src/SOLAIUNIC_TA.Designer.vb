@@ -1,0 +1,46 @@
+Partial Public NotInheritable Class SolaiUNIC_TA
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cboTipoDiCls As System.Windows.Forms.ComboBox
+    Public WithEvents cboTavellone As System.Windows.Forms.ComboBox
+    Public WithEvents cboTipoDiFerro As System.Windows.Forms.ComboBox
+    Public WithEvents fraDATIGEO As System.Windows.Forms.GroupBox
+    Public WithEvents cboSolettina As System.Windows.Forms.ComboBox
+    Public WithEvents lblNumeroCampate As System.Windows.Forms.Label
+    Public WithEvents fraPOSIZIONE As System.Windows.Forms.GroupBox
+    Friend WithEvents zoneNoOption As Opzione.opzione
+    Friend WithEvents zoneYesOption As Opzione.opzione
+    Friend WithEvents spanCountBox As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents widthBox7 As BoxNumerico.BoxNumerico
+    Public WithEvents CountLabel6 As System.Windows.Forms.Label
+    Public WithEvents CountLabel5 As System.Windows.Forms.Label
+    Public WithEvents CountLabel4 As System.Windows.Forms.Label
+    Public WithEvents CountLabel3 As System.Windows.Forms.Label
+    Public WithEvents CountLabel2 As System.Windows.Forms.Label
+    Public WithEvents CountLabel1 As System.Windows.Forms.Label
+    Friend WithEvents crossBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents crossBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents button2 As System.Windows.Forms.Button
+    Public WithEvents SectionLabel3 As System.Windows.Forms.Label
+    Public WithEvents SectionLabel1 As System.Windows.Forms.Label
+    Public WithEvents SectionLabel2 As System.Windows.Forms.Label
+    Public WithEvents SectionLabel4 As System.Windows.Forms.Label
+    Public WithEvents MomentLabel1 As System.Windows.Forms.Label
+    Public WithEvents MomentLabel3 As System.Windows.Forms.Label
+    Public WithEvents MomentLabel2 As System.Windows.Forms.Label
+    Public WithEvents lblAltezzaSolettina As System.Windows.Forms.Label
+    Friend WithEvents button0 As System.Windows.Forms.Button
+    Friend WithEvents button3 As System.Windows.Forms.Button
+End Class

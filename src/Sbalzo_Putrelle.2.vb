@@ -1,0 +1,563 @@
+Partial Public NotInheritable Class Sbalzo_Putrelle
+    Inherits Form
+
+    Private Sub InitializeForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Attenzione1.Visible = False
+        Attenzione2.Visible = False
+
+        ' Anything drawn through this Graphics is lost when the panel repaints, so OnCanvasPaint
+        ' redraws with the paint event's own Graphics.
+        _drawingGraphics = Lavagna.CreateGraphics
+
+        _drawingGraphics.Clear(Color.Gainsboro)
+
+        'Loads values in arrays.
+
+        _mainBoxes(1) = GetSecondNumericBox()
+        _mainBoxes(2) = GetFirstNumericBox()
+        _mainBoxes(3) = GetLoadBox3()
+        _mainBoxes(4) = GetLoadBox4()
+        _mainBoxes(5) = GetLoadBox5()
+        _mainBoxes(6) = GetLoadBox6()
+
+        _loadLabels(1) = ResultLabel1
+        _loadLabels(2) = ResultLabel2
+        _loadLabels(3) = ResultLabel3
+        _loadLabels(4) = ResultLabel4
+        _loadLabels(5) = ResultLabel5
+        _loadLabels(6) = ResultLabel6
+
+        _directBoxes(1) = GetSpanNumericBox()
+        _directBoxes(2) = GetLoadNumericBox()
+
+        _spanBoxes(1) = GetResultBox1()
+        _spanBoxes(2) = GetResultBox2()
+        _spanBoxes(3) = GetHeightNumericBox()
+        _spanBoxes(4) = GetWidthNumericBox()
+
+        _reactionLabels(1) = ReactionLabel1
+        _reactionLabels(2) = ReactionLabel2
+
+        _endBoxes(1) = GetFourthNumericBox()
+        _endBoxes(2) = GetThirdNumericBox()
+
+        _valueBoxes(1) = GetReactionNumericBox()
+        _valueBoxes(2) = GetLengthNumericBox()
+
+        _sectionLabels(1) = EccentricLabel1
+        _sectionLabels(2) = EccentricLabel2
+
+        _resultLabels(1) = Attenzione1
+        _resultLabels(2) = Attenzione2
+
+        _pointLabels(1) = PanelLabel1
+        _pointLabels(2) = PanelLabel2
+
+        ' These settings raise SelectedIndexChanged, which fills the steel limits, the profile
+        ' weight and the block and fill loads, clears the results and redraws.
+        cboPutrella.SelectedIndex = 3
+        cboTipoDiFerro.SelectedIndex = 1
+
+        'Settaggio grandezza tavellone di default
+        cboTavellone.SelectedIndex = 20
+
+        DirectCast(GetOptionRadioButton(), RadioButton).Checked = True
+        DirectCast(_municipalSeismic.C3(), RadioButton).Checked = True
+        DirectCast(_municipalSeismic.C4(), RadioButton).Checked = True
+        DirectCast(_accidentalLoads.C3(), RadioButton).Checked = True
+        _permanentLoads.txtF().Valore = 100
+        _fillLoads.NuoveNorme = False
+        DirectCast(_fillLoads.C3(), RadioButton).Checked = True
+
+        _fillLoads.PutrellaUsataOLD = Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text)
+        _fillLoads.TavelloneUsatoOld = cboTavellone.Text
+
+        _endLoadCalc.NuoveNorme = False
+        DirectCast(_endLoadCalc.O17(), RadioButton).Checked = True
+        _endLoadCalc.gamma().Valore = 1.1
+
+        DirectCast(_endLoadCalc.C18(), RadioButton).Checked = True
+        'carico1
+        _mainBoxes(1).Valore = _accidentalLoads.carico
+        'carico2
+        _mainBoxes(2).Valore = _permanentLoads.carico
+
+        'carico 5
+        _mainBoxes(5).Valore = _fillLoads.Carico
+
+        _valueBoxes(1).Valore = _endLoadCalc.Carico
+        _valueBoxes(2).Valore = _endLoadCalc.Coppia
+        ' This raises the click so the handlers bound to this option run once with all the
+        ' defaults in place.
+        DirectCast(GetOptionRadioButton(), RadioButton).PerformClick()
+        UpdateButtonStates()
+
+    End Sub
+
+
+    Private Sub UpdateLoadThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If (_mainBoxes(3) IsNot Nothing) Then
+            If (GetDefaultNumericBox() Is Nothing) Then
+                Exit Sub
+            End If
+
+            ' For example, a value of 0.04 gives load 3 = 1.0.
+            _mainBoxes(3).Valore = 25 * GetDefaultNumericBox().Valore
+        End If
+
+    End Sub
+
+    Private Sub OnIronTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged
+
+        _directBoxes(1).Valore = Formatting.NumberFormatter.ProprietaFerro(cboTipoDiFerro.Text).getFykmax
+        _directBoxes(2).Valore = Formatting.NumberFormatter.ProprietaFerro(cboTipoDiFerro.Text).getFtkmax
+    End Sub
+
+    Private Sub OnTavelloneChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTavellone.SelectedIndexChanged
+
+        _mainBoxes(4).Valore = Formatting.NumberFormatter.PesoTavellone(cboTavellone.Text)
+
+        _fillLoads.PutrellaUsataOLD = Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text)
+        _fillLoads.TavelloneUsatoOld = cboTavellone.Text
+        _mainBoxes(5).Valore = _fillLoads.Carico
+
+    End Sub
+
+
+    Private Sub OnPutrellaChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPutrella.SelectedIndexChanged
+
+        _endBoxes(1).Valore = Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).Peso
+
+        _fillLoads.PutrellaUsataOLD = Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text)
+        _fillLoads.TavelloneUsatoOld = cboTavellone.Text
+        _mainBoxes(5).Valore = _fillLoads.Carico
+
+    End Sub
+
+    Private Sub UpdateWarningVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' This exits only when both labels are missing.
+        If (_resultLabels(1) Is Nothing AndAlso _resultLabels(2) Is Nothing) Then
+            Exit Sub
+        End If
+
+
+        ' _spanBoxes(3) is this same box, so this compares the bending stress with the limit taken
+        ' from the steel type.
+        If GetHeightNumericBox().Valore <= GetSpanNumericBox().Valore Then
+            _resultLabels(1).Visible = False
+
+        Else
+            _resultLabels(1).Visible = True
+
+        End If
+
+        ' _spanBoxes(4) is this same box, so this compares the shear stress with the second steel
+        ' limit.
+        If GetWidthNumericBox().Valore <= GetLoadNumericBox().Valore Then
+            _resultLabels(2).Visible = False
+        Else
+            _resultLabels(2).Visible = True
+
+        End If
+
+    End Sub
+
+    Private Sub OnLoadModeChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+
+            GetExitButton().Visible = True
+
+        Else
+            GetExitButton().Visible = False
+
+        End If
+        ResetResults()
+        UpdateButtonStates()
+        If (_drawingGraphics Is Nothing) Then
+            Exit Sub
+        End If
+
+        Disegna(_drawingGraphics)
+
+    End Sub
+
+    Private Sub OnCanvasPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
+
+        Dim ag As Graphics = e.Graphics
+        Disegna(ag)
+
+    End Sub
+
+    Private Sub ValidateResultText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' An empty text must exit here, because Substring at Length - 1 would throw on it.
+        If GetNoteLabel().Text = "" Then
+            GetNoteLabel().BackColor = Color.Moccasin
+            GetNoteLabel().ForeColor = Color.Crimson
+            Exit Sub
+        End If
+        'VERIFICA ULTIMO CARATTERE
+        If (GetNoteLabel().Text.Substring(GetNoteLabel().Text.Length - 1, 1) = StringTable.StringTable.GetString(253098)) Then
+            GetNoteLabel().BackColor = Color.Coral
+            GetNoteLabel().ForeColor = Color.White
+        Else
+            GetNoteLabel().BackColor = Color.Moccasin
+            GetNoteLabel().ForeColor = Color.Crimson
+        End If
+    End Sub
+
+    Private Sub RefreshOnPutrellaInput(ByVal sender As Object, ByVal e As EventArgs)
+        ResetResults()
+        UpdateButtonStates()
+        If (_drawingGraphics Is Nothing) Then
+            Exit Sub
+        End If
+
+        Disegna(_drawingGraphics)
+    End Sub
+
+    Private Sub RefreshOnIronInput(ByVal sender As Object, ByVal e As EventArgs)
+        ResetResults()
+        UpdateButtonStates()
+        If (_drawingGraphics Is Nothing) Then
+            Exit Sub
+        End If
+
+        Disegna(_drawingGraphics)
+    End Sub
+
+    Private Sub RefreshOnTavelloneInput(ByVal sender As Object, ByVal e As EventArgs) Handles cboTavellone.SelectedIndexChanged, cboTipoDiFerro.SelectedIndexChanged, cboPutrella.SelectedIndexChanged
+        ResetResults()
+        UpdateButtonStates()
+        If (_drawingGraphics Is Nothing) Then
+            Exit Sub
+        End If
+
+        Disegna(_drawingGraphics)
+    End Sub
+
+    Private Sub OnCalculateRequested(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCalcola.Click
+        If (GetLengthBox().Valore <> 0) Then
+            Calculate()
+        Else
+            Dialogs.MessageDialogs.ShowOptionMessage(1, 2)
+
+        End If
+
+    End Sub
+
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEsci.Click
+
+        ' ShowDialog leaves these forms alive so they can be reopened, so they are disposed here
+        ' before closing.
+        _accidentalLoads.Dispose()
+        _permanentLoads.Dispose()
+        _fillLoads.Dispose()
+        _municipalSeismic.Dispose()
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub OnPrintClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
+        If (GetLengthBox().Valore <> 0) Then
+            ' Both branches calculate and print; a report number other than zero only adds a
+            ' notice first.
+            If (_selectedIndex = 0) Then
+                Calculate()
+                PrintReport()
+
+            Else
+                Dialogs.MessageDialogs.ShowMessage(3, MessageBoxIcon.Exclamation, MessageBoxButtons.OK)
+                Calculate()
+                PrintReport()
+
+            End If
+        Else
+            Dialogs.MessageDialogs.ShowOptionMessage(1, 2)
+
+        End If
+
+    End Sub
+
+    Private Sub EditLoadOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        'APRE MENU CARICHI E PASSA CARICO DEFINITO ALLA VARIABILE PRECEDENTE
+
+        _accidentalLoads.ShowDialog()
+        ' The value is read back whatever button closed the dialog.
+        _mainBoxes(1).Valore = _accidentalLoads.carico
+
+    End Sub
+
+    Private Sub EditLoadTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        'APRE MENU CARICHI E PASSA CARICO DEFINITO ALLA VARIABILE PRECEDENTE
+
+        _permanentLoads.ShowDialog()
+        _mainBoxes(2).Valore = _permanentLoads.carico
+
+    End Sub
+
+
+    Private Sub EditLoadFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _fillLoads.ShowDialog()
+        _mainBoxes(5).Valore = _fillLoads.Carico
+    End Sub
+
+    Private Sub EditSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        _municipalSeismic.ShowDialog()
+
+    End Sub
+
+    Private Sub EditPairValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        _endLoadCalc.ShowDialog()
+        _valueBoxes(1).Valore = _endLoadCalc.Carico
+
+        _valueBoxes(2).Valore = _endLoadCalc.Coppia
+
+    End Sub
+
+    Private Sub Calculate()
+        Dim con1, con2, gammaparal As Double
+        'Integer for ciclo for.
+        Dim i As Short
+        ' The box value is divided by 100, so 150 becomes 1.5.
+        Dim luce As Double = GetLengthBox().Valore / 100
+
+        ' Warnings are hidden first, so only this run's checks can show them, and the note at the
+        ' end depends on that.
+        For i = 1 To 2
+
+            _resultLabels(i).Visible = False
+
+        Next
+
+        Dim momento, x As Double
+        ' Each load is scaled by the block factor divided by 100; 200 with a factor of 50 gives
+        ' 100.
+        Dim perc As Double = _mainBoxes(1).Valore * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
+        Dim perc2 As Double = (_mainBoxes(2).Valore + _mainBoxes(3).Valore + _mainBoxes(4).Valore + _mainBoxes(5).Valore + _mainBoxes(6).Valore) * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
+        Dim gamm, gammacon, distribv, gammaconcused, wequi, fattore As Double
+        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+            ' In VB a True Boolean becomes -1 in arithmetic, so the negated sum gives 1.4, 1.2 or
+            ' 1 for the checked option, and 0 if none is checked.
+            x = -1.4 * DirectCast(_municipalSeismic.C1(), RadioButton).Checked - 1.2 * DirectCast(_municipalSeismic.C2(), RadioButton).Checked - 1 * DirectCast(_municipalSeismic.C3(), RadioButton).Checked
+
+            ' This uses the same Boolean trick and gives 0.33, 0.5 or 1.
+            fattore = -0.33 * DirectCast(_municipalSeismic.C4(), RadioButton).Checked - 0.5 * DirectCast(_municipalSeismic.C5(), RadioButton).Checked - 1 * DirectCast(_municipalSeismic.C6(), RadioButton).Checked
+            ' With x = 1.2, fattore = 0.33, perc2 = 500 and perc = 200, this gives 0.4 * 1.2 * 566
+            ' = 271.68.
+            gamm = 0.4 * x * (perc2 + perc * fattore)
+        Else
+            gamm = 0
+        End If
+
+        wequi = perc2 + perc + gamm
+
+        ' Box 1 is the profile weight set when the profile changes; both values are added to the
+        ' distributed load, so they scale with the span.
+        gammaconcused = _endBoxes(1).Valore + _endBoxes(2).Valore
+
+
+        'componente gamma per concentrati paralleli..
+        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+            ' This must use the sum from before the next line adds the seismic term to it.
+            gammacon = 0.4 * x * gammaconcused
+        Else
+            gammacon = 0
+        End If
+
+        gammaconcused = gammaconcused + gammacon
+
+        'SOMMA CARICHI paralleli...
+
+        distribv = gammaconcused + wequi
+
+
+        ' End values are scaled by the same block factor as the distributed loads.
+        If _valueBoxes(1).Valore <> 0 Then
+            con1 = _valueBoxes(1).Valore * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
+        Else
+            con1 = 0
+        End If
+
+        If _valueBoxes(2).Valore <> 0 Then
+            con2 = _valueBoxes(2).Valore * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
+        Else
+            con2 = 0
+        End If
+        ' Only con1 gets a seismic term; the couple con2 enters the moment unchanged.
+        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+            gammaparal = 0.4 * x * con1
+        Else
+            gammaparal = 0
+        End If
+
+        Dim decompint As Double
+        ' This is the shear at the fixed end. With distribv = 10, luce = 1.5, con1 = 2 and
+        ' gammaparal = 0, it is 17.
+        Dim concunico As Double = distribv * luce + con1 + gammaparal
+        Dim decomp As Double
+
+        _spanBoxes(1).Valore = Formatting.NumberFormatter.cFormat(concunico, 2, "")
+        ' With the same numbers and con2 = 1, the moment is 0.5 * 10 * 2.25 + 3 + 1 = 15.25.
+        momento = 0.5 * distribv * luce ^ 2 + (con1 + gammaparal) * luce + con2
+        _spanBoxes(2).Valore = Formatting.NumberFormatter.cFormat(momento, 2, "")
+
+        ' Shear times 100 is divided by IX times (Y - 2 * X) of the chosen profile, then compared
+        ' with the second steel limit.
+        decomp = concunico * 100 / (Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).IX * (Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).Y - 2 * Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).X))
+        decomp = Formatting.NumberFormatter.cFormat(decomp, 2, "")
+
+        If decomp > _directBoxes(2).Valore Then
+
+            _resultLabels(2).Visible = True
+
+        End If
+
+        _spanBoxes(4).Valore = decomp
+        ' The moment times 100 is divided by Z of the profile, then compared with the first steel
+        ' limit.
+        decompint = momento * 100 / Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).Z
+        decompint = Formatting.NumberFormatter.cFormat(decompint, 2, "")
+        If decompint > _directBoxes(1).Valore Then
+            _resultLabels(1).Visible = True
+        End If
+
+        _spanBoxes(3).Valore = decompint
+
+        ' The note text depends on the warning visibility set just above.
+        If _resultLabels(1).Visible = False AndAlso _resultLabels(2).Visible = False Then
+            GetNoteLabel().Text = StringTable.StringTable.GetString(253104)
+        Else
+            GetNoteLabel().Text = StringTable.StringTable.GetString(253142)
+        End If
+
+    End Sub
+
+    'Area di programma che crea il file di testo
+    Private Sub PrintReport()
+
+        ' The counter numbers the reports. The first report overwrites the file and writes the
+        ' header; later ones append.
+        _selectedIndex = _selectedIndex + 1
+        Dim i As Short
+        If _selectedIndex = 1 Then
+
+            ' FreeFile gives the next unused file number.
+            _stateCode = FreeFile()
+            FileOpen(_stateCode, StringTable.StringTable.GetString(253192), OpenMode.Output)
+            PrintLine(_stateCode, StringTable.StringTable.GetString(253218))
+            PrintLine(_stateCode, "")
+        Else
+            _stateCode = FreeFile()
+            FileOpen(_stateCode, StringTable.StringTable.GetString(253318), OpenMode.Append)
+        End If
+
+
+        PrintLine(_stateCode, "")
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253344) & _selectedIndex)
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253370) & GetLengthBox().Valore / 100)
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253456) & GetDefaultNumericBox().Valore)
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253542) & cboPutrella.Text)
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253628) & cboTipoDiFerro.Text)
+
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253714) & cboTavellone.Text)
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253800))
+
+        ' Zero values are skipped; TAB(45) aligns the values in one column.
+        For i = 1 To 6
+            'purifica la stampa
+            If _mainBoxes(i).Valore <> 0 Then
+                PrintLine(_stateCode, _loadLabels(i).Text, TAB(45), _mainBoxes(i).Valore)
+            End If
+
+        Next 'write to file
+
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253864))
+
+        For i = 1 To 2
+            'purifica la stampa
+            If _endBoxes(i).Valore <> 0 Then
+                PrintLine(_stateCode, _pointLabels(i).Text, TAB(45), _endBoxes(i).Valore)
+            End If
+        Next
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253958))
+
+        For i = 1 To 2
+            'purifica la stampa
+            If _valueBoxes(i).Valore <> 0 Then
+                PrintLine(_stateCode, _sectionLabels(i).Text, TAB(45), _valueBoxes(i).Valore)
+            End If
+        Next 'write to file
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(254018))
+
+        PrintLine(_stateCode, _reactionLabels(1).Text, TAB(45), _spanBoxes(1).Valore)
+        PrintLine(_stateCode, _reactionLabels(2).Text, TAB(45), _spanBoxes(2).Valore)
+        PrintLine(_stateCode, StringTable.StringTable.GetString(254050))
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(254070), TAB(45), _spanBoxes(3).Valore, TAB(60), StringTable.StringTable.GetString(254118) & _directBoxes(1).Valore, TAB(80), StringTable.StringTable.GetString(254142))
+
+
+        PrintLine(_stateCode, StringTable.StringTable.GetString(254158), TAB(45), _spanBoxes(4).Valore, TAB(60), StringTable.StringTable.GetString(254210) & _directBoxes(2).Valore, TAB(80), StringTable.StringTable.GetString(254234))
+
+        ' The file is closed before Shell, so every line is written when the command runs.
+        FileClose(_stateCode)
+
+        Shell(Formatting.NumberFormatter.Percorso & StringTable.StringTable.GetString(254250) & Formatting.NumberFormatter.LetteraUnita & StringTable.StringTable.GetString(254256), AppWinStyle.NormalFocus)
+
+    End Sub
+    Private Sub UpdateButtonStates()
+        If GetLengthBox() Is Nothing Then
+            Exit Sub
+        End If
+        ' A zero length disables calculate and print, which matches the zero checks in the click
+        ' handlers.
+        If (GetLengthBox().Valore = 0) Then
+
+            GetNoteLabel().Text = StringTable.StringTable.GetString(254694)
+
+            cmdCalcola.BackColor = Color.WhiteSmoke
+            cmdCalcola.Enabled = False
+
+            cmdSTAMPA.BackColor = Color.WhiteSmoke
+            cmdSTAMPA.Enabled = False
+        Else
+            GetNoteLabel().Text = ""
+            cmdCalcola.BackColor = Color.LemonChiffon
+            cmdCalcola.Enabled = True
+
+            cmdSTAMPA.BackColor = Color.PaleTurquoise
+            cmdSTAMPA.Enabled = True
+        End If
+    End Sub
+
+    Private Sub ResetResults()
+        Dim i As Integer = 1
+        ' This stops at the first missing box, because the change handlers can run before the
+        ' arrays are filled.
+        Do While i <= 4
+
+            If (_spanBoxes(i) Is Nothing) Then
+                Exit Sub
+            End If
+
+            _spanBoxes(i).Valore = 0
+
+            i = i + 1
+        Loop
+
+    End Sub
+
+End Class

@@ -1,0 +1,49 @@
+Partial Public NotInheritable Class Sbalzo_Putrelle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents loadBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents loadBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents loadBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents directBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents directBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents auxButtonOne As System.Windows.Forms.Button
+    Friend WithEvents auxButtonTwo As System.Windows.Forms.Button
+    Friend WithEvents auxButtonThree As System.Windows.Forms.Button
+    Public WithEvents ResultLabel6 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel5 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel4 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel3 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel2 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel1 As System.Windows.Forms.Label
+    Public WithEvents PanelLabel1 As System.Windows.Forms.Label
+    Public WithEvents PanelLabel2 As System.Windows.Forms.Label
+    Public WithEvents ReactionLabel1 As System.Windows.Forms.Label
+    Public WithEvents ReactionLabel2 As System.Windows.Forms.Label
+    Friend WithEvents auxButtonFour As System.Windows.Forms.Button
+    Friend WithEvents noZoneOption As Opzione.opzione
+    Friend WithEvents yesZoneOption As Opzione.opzione
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents endLoadsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents auxButtonFive As System.Windows.Forms.Button
+    Friend WithEvents endBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents endBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents EccentricLabel2 As System.Windows.Forms.Label
+    Public WithEvents EccentricLabel1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents summaryGroup As System.Windows.Forms.GroupBox
+    Public WithEvents lblDATIBALCONE7 As System.Windows.Forms.Label
+    Public WithEvents lblDATIBALCONE8 As System.Windows.Forms.Label
+    Friend WithEvents valueBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents valueBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents resultBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents resultBox3 As BoxNumerico.BoxNumerico
+    Public WithEvents Attenzione2 As System.Windows.Forms.Label
+    Public WithEvents Attenzione1 As System.Windows.Forms.Label
+    Public WithEvents lblVALORIAMMESSI As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Lavagna As System.Windows.Forms.PictureBox
+    Public WithEvents StatusLabel4 As System.Windows.Forms.Label
+    Public WithEvents StatusLabel1 As System.Windows.Forms.Label
+    Friend WithEvents slabThicknessBox As BoxNumerico.BoxNumerico
+End Class

@@ -1,0 +1,196 @@
+Imports BoxNumerico.BoxNumerico
+Partial Public Class SolaiUNIC_SLU
+    Inherits System.Windows.Forms.Form
+
+    Private Sub InitializeDefaults(ByVal e As System.Object, ByVal o As System.EventArgs)
+        PrimaryBoxes(1) = GetPrimaryBox1()
+        PrimaryBoxes(2) = GetPrimaryBox2()
+        PrimaryBoxes(3) = GetPrimaryBox3()
+        PrimaryBoxes(4) = GetPrimaryBox4()
+        PrimaryBoxes(5) = GetPrimaryBox5()
+        PrimaryBoxes(6) = GetPrimaryBox6()
+
+        SecondaryBoxes(1) = GetSecondaryBox1()
+        SecondaryBoxes(2) = GetSecondaryBox2()
+        SecondaryBoxes(3) = GetSecondaryBox3()
+        SecondaryBoxes(4) = GetSecondaryBox4()
+        SecondaryBoxes(5) = GetSecondaryBox5()
+        SecondaryBoxes(6) = GetSecondaryBox6()
+        SecondaryBoxes(7) = GetSecondaryBox7()
+
+        _ncLabels(1) = NcLabel1
+        _ncLabels(2) = NcLabel2
+        _ncLabels(3) = NcLabel3
+        _ncLabels(4) = NcLabel4
+        _ncLabels(5) = NcLabel5
+        _ncLabels(6) = NcLabel6
+
+        _supportBoxes(1) = GetResultBox1()
+        _supportBoxes(2) = GetResultBox2()
+        _supportBoxes(3) = GetResultBox3()
+        _supportBoxes(4) = GetResultBox4()
+
+        _tileBoxes(1) = GetStepBox1()
+        _tileBoxes(2) = GetStepBox2()
+        _tileBoxes(3) = GetStepBox3()
+        _tileBoxes(4) = GetStepBox4()
+
+        _beamBoxes(1) = GetDecimalBox1()
+        _beamBoxes(2) = GetDecimalBox2()
+        _beamBoxes(3) = GetDecimalBox3()
+        _beamBoxes(4) = GetDecimalBox4()
+
+        '#### INIZIALIZZAZIONE
+        cboTipoDiCls.SelectedIndex = 1
+        cboTipoDiFerro.SelectedIndex = 3
+        cboTavellone.SelectedIndex = 2
+        cboSolettina.SelectedIndex = 1
+        cboSolettina_Sbalzo_D.SelectedIndex = 4
+        cboSolettina_Sbalzo_S.SelectedIndex = 4
+        cboTavellone_Sbalzo_D.SelectedIndex = 2
+        cboTavellone_Sbalzo_S.SelectedIndex = 2
+
+        GetOptionRadio().Checked = True
+        ' Same section-weight computation as RecalculateValue. Keep the two calls in step so the
+        ' default matches later recalculations.
+        _supportBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
+
+        ' _deadLoadsB is a second instance of the permanent-loads dialog. It keeps only the third
+        ' tab and load box 5, while _deadLoadsA hides exactly those, so the two split the load
+        ' items between them.
+        _deadLoadsB.GetTabA().Enabled = False
+        _deadLoadsB.GetTabB().Enabled = False
+        _deadLoadsB.GetFirstTab().Enabled = False
+        _deadLoadsB.GetSecondTab().Enabled = False
+        _deadLoadsB.GetFourthTab().Enabled = False
+        _deadLoadsB.GetFifthTab().Enabled = False
+
+        _deadLoadsB.ValueLabel1.Visible = False
+        _deadLoadsB.ValueLabel2.Visible = False
+        _deadLoadsB.ValueLabel3.Visible = False
+        _deadLoadsB.ValueLabel4.Visible = False
+        _deadLoadsB.ValueLabel6.Visible = False
+        _deadLoadsB.ValueLabel7.Visible = False
+
+        _deadLoadsB.GetLoad1Box().Visible = False
+        _deadLoadsB.GetLoad2Box().Visible = False
+        _deadLoadsB.GetLoad3Box().Visible = False
+        _deadLoadsB.GetLoad4Box().Visible = False
+        _deadLoadsB.GetLoad6Box().Visible = False
+        _deadLoadsB.GetLoad7Box().Visible = False
+
+        _deadLoadsA.GetThirdTab().Enabled = False
+        _deadLoadsA.ValueLabel5.Visible = False
+        _deadLoadsA.GetLoad5Box().Visible = False
+        _deadLoadsA.GetLoad8Box().Valore = 100
+        _accidentalLoads.GetLoadOption1().Checked = True
+
+        ' Read the dialog totals only after their defaults above are set, so the boxes show the
+        ' configured values.
+        _supportBoxes(2).Valore = _deadLoadsA.carico
+        _supportBoxes(3).Valore = _deadLoadsB.carico
+        _supportBoxes(4).Valore = _accidentalLoads.carico
+        GetSpanCountBox().Valore = 1
+
+        ValidateInputs()
+    End Sub
+    Private Sub UpdateBoxVisibility(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ' Event handlers can run before InitializeDefaults fills the arrays; skip until then.
+        If PrimaryBoxes(1) Is Nothing Then Exit Sub
+
+        Dim I As Short
+        For I = 1 To 6
+            PrimaryBoxes(I).Visible = True
+            SecondaryBoxes(I + 1).Visible = True
+            _ncLabels(I).Visible = True
+        Next
+        SecondaryBoxes(1).Visible = True
+
+        ' Hides spans above the count. With a count of 3 it hides spans 6, 5 and 4; with 6 or more
+        ' the loop does not run.
+        For I = 6 To GetSpanCountBox().Valore + 1 Step -1
+            _ncLabels(I).Visible = False
+            PrimaryBoxes(I).Visible = False
+            SecondaryBoxes(I + 1).Visible = False
+        Next
+
+        ' With no spans, the first secondary box goes as well, since it is not tied to any span.
+        If GetSpanCountBox().Valore = 0 Then SecondaryBoxes(1).Visible = False
+
+        ValidateInputs()
+    End Sub
+
+    Private Sub RecalculateValue(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboTavellone.SelectedIndexChanged, cboSolettina.SelectedIndexChanged
+        ' SelectedIndexChanged also fires while controls are created and when defaults are
+        ' assigned, before the boxes exist.
+        If cboSolettina Is Nothing Then Exit Sub
+        If _supportBoxes(1) Is Nothing Then Exit Sub
+
+        _supportBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
+        ValidateInputs()
+    End Sub
+
+    Private Sub ToggleRadioVisibility(ByVal e As System.Object, ByVal o As System.EventArgs)
+        If GetOptionRadio().Checked Then
+            GetOptionalBox().Visible = True
+        Else
+            GetOptionalBox().Visible = False
+        End If
+        ValidateInputs()
+    End Sub
+    Private Sub RefreshOnChange(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ValidateInputs()
+    End Sub
+
+    Private Sub ValidateInputField(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ' The If guards the Substring below, which needs at least one character.
+        If GetNoteLabel().Text = "" Then
+            GetNoteLabel().BackColor = Color.Moccasin
+            GetNoteLabel().ForeColor = Color.Crimson
+        Else
+            ' Mid returns "E" here, so notes ending in "E" get the coral/white style.
+            If GetNoteLabel().Text.Substring(GetNoteLabel().Text.Length - 1, 1) = Mid("ELLIEFFESCI", 8, 1) Then
+                GetNoteLabel().BackColor = Color.Coral
+                GetNoteLabel().ForeColor = Color.White
+            Else
+                GetNoteLabel().BackColor = Color.Moccasin
+                GetNoteLabel().ForeColor = Color.Crimson
+            End If
+        End If
+    End Sub
+
+    Private Sub OpenDeadLoadsADialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ' The dialog is modal, so the load is read back only after it closes. The same instance is
+        ' reused, so its values carry over between openings.
+        _deadLoadsA.ShowDialog()
+        _supportBoxes(2).Valore = _deadLoadsA.carico
+    End Sub
+    Private Sub OpenDeadLoadsBDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+        _deadLoadsB.ShowDialog()
+        _supportBoxes(3).Valore = _deadLoadsB.carico
+    End Sub
+    Private Sub OpenLiveLoadsDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+        _accidentalLoads.ShowDialog()
+        _supportBoxes(4).Valore = _accidentalLoads.carico
+    End Sub
+    Private Sub OpenSeismicDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ' The seismic load has no summary box to refresh.
+        _seismicLoad.ShowDialog()
+    End Sub
+
+    Private Sub RefreshSettings(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdCalcola.Click
+
+        CalculateDesign()
+
+    End Sub
+    Private Sub CloseForm(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdEsci.Click
+        ' Dialogs live as long as this form and are released only on Exit.
+        _accidentalLoads.Dispose()
+        _deadLoadsA.Dispose()
+        _seismicLoad.Dispose()
+        _deadLoadsB.Dispose()
+        Me.Close()
+    End Sub
+
+
+End Class

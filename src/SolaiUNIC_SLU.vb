@@ -1,0 +1,123 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class SolaiUNIC_SLU
+	Inherits System.Windows.Forms.Form
+
+    'Richiesto da Progettazione Windows Form
+    Private _components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' WithEvents lets Handles clauses attach when InitializeComponent assigns the control.
+    ''' Assigning a new control to the field moves the handlers to it and detaches them from the old
+    ''' one.
+    ''' </summary>
+    Public WithEvents cmdEsci As System.Windows.Forms.Button
+    Public WithEvents cmdCalcola As System.Windows.Forms.Button
+    Public WithEvents fraSBALZI As System.Windows.Forms.GroupBox
+    Public WithEvents cboSolettina_Sbalzo_D As System.Windows.Forms.ComboBox
+    Public WithEvents cboTavellone_Sbalzo_D As System.Windows.Forms.ComboBox
+    Public WithEvents cboSolettina_Sbalzo_S As System.Windows.Forms.ComboBox
+    Public WithEvents cboTavellone_Sbalzo_S As System.Windows.Forms.ComboBox
+    Public WithEvents lblSbalzi_11 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_10 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_9 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_8 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_7 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_6 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_5 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_4 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_3 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_2 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_1 As System.Windows.Forms.Label
+    Public WithEvents lblSbalzi_0 As System.Windows.Forms.Label
+    Public WithEvents lblADESTRA As System.Windows.Forms.Label
+    Public WithEvents lblASINISTRA As System.Windows.Forms.Label
+    Public WithEvents fraGEOMETRIA As System.Windows.Forms.GroupBox
+    Public WithEvents lblCampata As System.Windows.Forms.Label
+    Public WithEvents lblAPPOGGI As System.Windows.Forms.Label
+    Public WithEvents lblLUCI As System.Windows.Forms.Label
+    Public WithEvents fraCARICHI As System.Windows.Forms.GroupBox
+    Public WithEvents fraDISLOCAZIONE As System.Windows.Forms.GroupBox
+    Public WithEvents fraCARICHIRIPARTITI As System.Windows.Forms.GroupBox
+    Public WithEvents fraMATERIALI As System.Windows.Forms.GroupBox
+    Friend WithEvents ZonaNo As Opzione.opzione
+    Friend WithEvents ZonaSi As Opzione.opzione
+    Friend WithEvents BoxNCampate As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxL1 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxL3 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxL5 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxL6 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxL2 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxL4 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB1 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB2 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB3 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB4 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB5 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB6 As BoxNumerico.BoxNumerico
+    Friend WithEvents BoxB7 As BoxNumerico.BoxNumerico
+    Friend WithEvents CR2 As BoxNumerico.BoxNumerico
+    Friend WithEvents CR1 As BoxNumerico.BoxNumerico
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+
+    Private _shortSetting1 As Short
+    Private _doubleValue1 As Double
+    Private _doubleValue2 As Double
+    Private _doubleValue3 As Double
+    Private LeftRowCount As Short
+    Private RightRowCount As Short
+    Private DisplayMode As Short
+    Private ApplyReduction As Boolean
+    Private ColumnWidthC As Short
+    Private ColumnWidthB As Short
+    Private BaseX As Short
+    Private MarginLeft As Short
+    Private ColumnOffsetA As Short
+    Private ColumnOffsetB As Short
+    Private ColumnOffsetC As Short
+    Private ColumnWidthA As Short
+    Private LineSpacing As Short
+    Private OutputFileNumber As Integer
+    ''' <summary>
+    ''' In Visual Basic the bound is the upper index, not the count, so this array has seven slots,
+    ''' 0 to 6. The same rule applies to the arrays below: SecondaryBoxes has eight slots, and the
+    ''' others have five or seven.
+    ''' </summary>
+    Private PrimaryBoxes(6) As BoxNumerico.BoxNumerico
+    Private SecondaryBoxes(7) As BoxNumerico.BoxNumerico
+    Private _tileBoxes(4) As BoxNumerico.BoxNumerico
+    Private _beamBoxes(4) As BoxNumerico.BoxNumerico
+    Private _ncLabels(6) As System.Windows.Forms.Label
+    Private _supportBoxes(4) As BoxNumerico.BoxNumerico
+    ''' <summary>
+    ''' These load objects are created once for each form instance, so their values last as long as
+    ''' the window is open. _deadLoadsA and _deadLoadsB are separate instances of one type, so
+    ''' changing one leaves the other unchanged.
+    ''' </summary>
+    Private _accidentalLoads As New CarichiAccidentali()
+    Private _deadLoadsA As New CarichiPermanenti_TA()
+    Private _deadLoadsB As New CarichiPermanenti_TA()
+    Private _seismicLoad As New CaricoSismico()
+
+    ''' <summary>
+    ''' InitializeComponent must run first, because every control field stays Nothing until it is
+    ''' assigned there. Any setup added here has to follow that call.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Managed components are released only when disposing is True. AndAlso skips the call when
+        ' the designer created no container. On the finalizer path only the base cleanup runs.
+        If disposing AndAlso _components IsNot Nothing Then
+            _components.Dispose()
+        End If
+        ' The base Dispose runs on both paths, so the window handle and child controls are
+        ' released even when _components is Nothing.
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdEsci As System.Windows.Forms.Button
+    Public WithEvents cmdCalcola As System.Windows.Forms.Button
+    Public WithEvents fraGEOMETRIA As System.Windows.Forms.GroupBox
+    Public WithEvents lblCampata As System.Windows.Forms.Label
+    Public WithEvents lblLUCI As System.Windows.Forms.Label
+    Public WithEvents fraCARICHI As System.Windows.Forms.GroupBox
+    Public WithEvents fraDISLOCAZIONE As System.Windows.Forms.GroupBox
+    Public WithEvents fraCARICHIRIPARTITI As System.Windows.Forms.GroupBox
+    Public WithEvents gb_tp1_Materiali As System.Windows.Forms.GroupBox
+    Public WithEvents cboTipoDiCls As System.Windows.Forms.ComboBox
+    Public WithEvents cboTipoDiFerro As System.Windows.Forms.ComboBox
+    Public WithEvents gp_tp0_Sezioni_1 As System.Windows.Forms.GroupBox
+    Public WithEvents cboSolettina As System.Windows.Forms.ComboBox
+    Public WithEvents lblNumeroCampate As System.Windows.Forms.Label
+    Public WithEvents fraPOSIZIONE As System.Windows.Forms.GroupBox
+    Friend WithEvents noZoneOption As Opzione.opzione
+    Friend WithEvents yesZoneOption As Opzione.opzione
+    Friend WithEvents lengthBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthBox4 As BoxNumerico.BoxNumerico
+    Public WithEvents ConcreteLabel6 As System.Windows.Forms.Label
+    Public WithEvents ConcreteLabel5 As System.Windows.Forms.Label
+    Public WithEvents ConcreteLabel4 As System.Windows.Forms.Label
+    Public WithEvents ConcreteLabel3 As System.Windows.Forms.Label
+    Public WithEvents ConcreteLabel2 As System.Windows.Forms.Label
+    Public WithEvents ConcreteLabel1 As System.Windows.Forms.Label
+    Friend WithEvents reactionBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents button2 As System.Windows.Forms.Button
+    Public WithEvents sCR3 As System.Windows.Forms.Label
+    Public WithEvents sCR1 As System.Windows.Forms.Label
+    Public WithEvents sCR2 As System.Windows.Forms.Label
+    Public WithEvents sCR4 As System.Windows.Forms.Label
+    Public WithEvents sM1 As System.Windows.Forms.Label
+    Public WithEvents sM2 As System.Windows.Forms.Label
+    Public WithEvents lblAltezzaSolettina As System.Windows.Forms.Label
+    Friend WithEvents button0 As System.Windows.Forms.Button
+    Friend WithEvents button3 As System.Windows.Forms.Button
+    Friend WithEvents button4 As System.Windows.Forms.Button
+    Friend WithEvents reactionBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents cboTavellone As System.Windows.Forms.ComboBox
+    Public WithEvents sM3 As System.Windows.Forms.Label
+    Friend WithEvents tabControl As System.Windows.Forms.TabControl
+    Friend WithEvents tabPage2 As System.Windows.Forms.TabPage
+End Class

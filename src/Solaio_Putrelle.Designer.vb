@@ -1,0 +1,51 @@
+Partial Public NotInheritable Class Solaio_Putrelle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents reactionBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents reactionBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents depthBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents depthBox1 As BoxNumerico.BoxNumerico
+    Public WithEvents Attenzione4 As System.Windows.Forms.Label
+    Public WithEvents Attenzione3 As System.Windows.Forms.Label
+    Public WithEvents Attenzione2 As System.Windows.Forms.Label
+    Public WithEvents Attenzione1 As System.Windows.Forms.Label
+    Friend WithEvents actionButton1 As System.Windows.Forms.Button
+    Friend WithEvents actionButton2 As System.Windows.Forms.Button
+    Friend WithEvents actionButton3 As System.Windows.Forms.Button
+    Public WithEvents CoefficientLabel6 As System.Windows.Forms.Label
+    Public WithEvents CoefficientLabel5 As System.Windows.Forms.Label
+    Public WithEvents CoefficientLabel4 As System.Windows.Forms.Label
+    Public WithEvents CoefficientLabel3 As System.Windows.Forms.Label
+    Public WithEvents CoefficientLabel2 As System.Windows.Forms.Label
+    Public WithEvents CoefficientLabel1 As System.Windows.Forms.Label
+    Public WithEvents PositionLabel1 As System.Windows.Forms.Label
+    Public WithEvents PositionLabel2 As System.Windows.Forms.Label
+    Public WithEvents RatioLabel6 As System.Windows.Forms.Label
+    Public WithEvents RatioLabel5 As System.Windows.Forms.Label
+    Public WithEvents RatioLabel3 As System.Windows.Forms.Label
+    Public WithEvents RatioLabel1 As System.Windows.Forms.Label
+    Public WithEvents RatioLabel2 As System.Windows.Forms.Label
+    Public WithEvents RatioLabel4 As System.Windows.Forms.Label
+    Public WithEvents GuideLabel2 As System.Windows.Forms.Label
+    Public WithEvents GuideLabel1 As System.Windows.Forms.Label
+    Friend WithEvents spanBox As BoxNumerico.BoxNumerico
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents statusLabel As System.Windows.Forms.Label
+    Public WithEvents CoefPropostoI As System.Windows.Forms.Label
+    Friend WithEvents resultBox5 As BoxN.BoxN
+    Friend WithEvents allowedBox4 As BoxN.BoxN
+    Friend WithEvents allowedBox3 As BoxN.BoxN
+    Friend WithEvents resultBox6 As BoxN.BoxN
+    Friend WithEvents resultBox4 As BoxN.BoxN
+    Friend WithEvents resultBox3 As BoxN.BoxN
+    Friend WithEvents resultBox2 As BoxN.BoxN
+    Friend WithEvents resultBox1 As BoxN.BoxN
+    Friend WithEvents allowedBox1 As BoxN.BoxN
+    Friend WithEvents allowedBox2 As BoxN.BoxN
+End Class

@@ -1,0 +1,53 @@
+Partial Public NotInheritable Class Solaio_Traliccio
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents depthBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents spanBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents spanBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents spanBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents spanBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents cutBox As BoxNumerico.BoxNumerico
+    Public WithEvents ReadingLabel8 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel5 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel2 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel1 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel3 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel4 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel6 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel7 As System.Windows.Forms.Label
+    Public WithEvents ReadingLabel9 As System.Windows.Forms.Label
+    Friend WithEvents tcCutBox As BoxNumerico.BoxNumerico
+    Friend WithEvents tcm2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcm1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcd4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcd3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcd2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcd1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcs4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcs3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcs2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents tcs1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l7Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l5Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l9Box As BoxNumerico.BoxNumerico
+    Friend WithEvents l8Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d7Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d6Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d5Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents d1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents s4Box As BoxNumerico.BoxNumerico
+    Friend WithEvents s3Box As BoxNumerico.BoxNumerico
+    Friend WithEvents s1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents s2Box As BoxNumerico.BoxNumerico
+    Public WithEvents ConsumptionLabel3 As System.Windows.Forms.Label
+    Public WithEvents ConsumptionLabel1 As System.Windows.Forms.Label
+
+End Class

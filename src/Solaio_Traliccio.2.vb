@@ -1,0 +1,495 @@
+Option Strict Off
+Option Explicit On
+Partial Public NotInheritable Class Solaio_Traliccio
+    Inherits System.Windows.Forms.Form
+#Region "Procedure e funzioni comuni a verifica=False e verifica=True"
+    Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        ' The arrays are 1-based and must be filled before any SelectedIndex is set below, because
+        ' those assignments raise the SelectedIndexChanged handlers, which write through
+        ' _rateBoxes and _crBoxes.
+        _crBoxes(1) = GetCR1()
+        _crBoxes(2) = GetCR2()
+        _crBoxes(3) = GetCR3()
+
+        _sideLabels(1) = ConsumptionLabel1
+        _sideLabels(2) = sCR2
+        _sideLabels(3) = ConsumptionLabel3
+
+        _comboBoxes(1) = DimensionSelector1
+        _comboBoxes(2) = BottomBarSize
+        _comboBoxes(3) = DimensionSelector3
+        _comboBoxes(4) = DimensionSelector4
+        _comboBoxes(5) = DimensionSelector5
+
+
+        ' Odd slots take concrete stresses and even slots take steel strength. Slot 1 takes the
+        ' tangential stress.
+        _rateBoxes(3) = GetNumericBox04()
+        _rateBoxes(5) = GetNumericBox02()
+        _rateBoxes(7) = GetFactorBox()
+        _rateBoxes(9) = GetHeightBox()
+        _rateBoxes(11) = GetLengthBox()
+        _rateBoxes(2) = GetNumericBox05()
+        _rateBoxes(4) = GetNumericBox03()
+        _rateBoxes(6) = GetRateBox6()
+        _rateBoxes(8) = GetLoadBox()
+        _rateBoxes(10) = GetWidthBox()
+        _rateBoxes(1) = GetNumericBox06()
+
+
+        _depthBoxes(1) = GetNumericBox36()
+        _depthBoxes(2) = GetNumericBox37()
+        _depthBoxes(3) = GetNumericBox35()
+        _depthBoxes(4) = GetNumericBox34()
+        _depthBoxes(5) = GetNumericBox07()
+        _depthBoxes(6) = GetNumericBox17()
+        _depthBoxes(7) = GetNumericBox16()
+        _depthBoxes(8) = GetNumericBox15()
+        _depthBoxes(9) = GetDepthBox9()
+        _depthBoxes(10) = GetNumericBox13()
+        _depthBoxes(11) = GetNumericBox12()
+        _depthBoxes(12) = GetNumericBox11()
+        _depthBoxes(13) = GetNumericBox10()
+        _depthBoxes(14) = GetDepthBox14()
+        _depthBoxes(15) = GetNumericBox08()
+        _depthBoxes(16) = GetNumericBox33()
+        _depthBoxes(17) = GetDepthBox17()
+        _depthBoxes(18) = GetNumericBox31()
+        _depthBoxes(19) = GetNumericBox30()
+        _depthBoxes(20) = GetNumericBox29()
+        _depthBoxes(21) = GetNumericBox28()
+        _depthBoxes(22) = GetDepthBox22()
+        _depthBoxes(23) = GetNumericBox24()
+        _depthBoxes(24) = GetNumericBox23()
+        _depthBoxes(25) = GetNumericBox22()
+        _depthBoxes(26) = GetNumericBox21()
+        _depthBoxes(27) = GetNumericBox20()
+        _depthBoxes(28) = GetNumericBox19()
+        _depthBoxes(29) = GetNumericBox18()
+        _depthBoxes(30) = GetNumericBox26()
+        _depthBoxes(31) = GetNumericBox25()
+        ' Slots 23 to 29 of _depthLabels are never assigned here, so code indexing them must allow
+        ' for Nothing.
+        _depthLabels(1) = sS1
+        _depthLabels(2) = sS2
+        _depthLabels(3) = sS3
+        _depthLabels(4) = sS4
+        _depthLabels(5) = sT1
+        _depthLabels(6) = sT2
+        _depthLabels(7) = sT3
+        _depthLabels(8) = sT4
+        _depthLabels(9) = sT5
+        _depthLabels(10) = sT6
+        _depthLabels(11) = sT7
+        _depthLabels(12) = sT8
+        _depthLabels(13) = sT9
+        _depthLabels(14) = sT10
+        _depthLabels(15) = sT11
+        _depthLabels(16) = ReadingLabel1
+        _depthLabels(17) = ReadingLabel2
+        _depthLabels(18) = ReadingLabel3
+        _depthLabels(19) = ReadingLabel4
+        _depthLabels(20) = ReadingLabel5
+        _depthLabels(21) = ReadingLabel6
+        _depthLabels(22) = ReadingLabel7
+        _depthLabels(30) = ReadingLabel8
+        _depthLabels(31) = ReadingLabel9
+        _tensionLabels(1) = sS5
+        _tensionLabels(2) = sS6
+        _tensionLabels(3) = sS7
+        _tensionLabels(4) = sS8
+        Me.Size = New System.Drawing.Size(640, 760)
+        Formatting.NumberFormatter.ApplyStandardFont(Me)
+        _drawingGraphics = Lavagna.CreateGraphics()
+        Lavagna.Size = New System.Drawing.Size(610, 240)
+        _drawingGraphics.Clear(System.Drawing.Color.Gainsboro)
+        GetPosition1Option().Checked = True
+        GetRadioOption5().Checked = True
+        GradeCombo.SelectedIndex = 1
+        GradeSelector.SelectedIndex = 1
+        ClassCombo.SelectedIndex = 1
+        CableSectionSelector.SelectedIndex = 4
+        CableDiameterSelector.SelectedIndex = 4
+        CableTypeSelector.SelectedIndex = 2
+        _comboBoxes(1).SelectedIndex = 0
+        _comboBoxes(2).SelectedIndex = 0
+        _comboBoxes(3).SelectedIndex = 0
+        _comboBoxes(4).SelectedIndex = 0
+        _comboBoxes(5).SelectedIndex = 0
+        HeightCombo.SelectedIndex = 1
+        GetOption1().Checked = True
+        _accidentalLoads.GetOption1().Checked = True
+        _permanentLoads.GetPercentBox().Valore = 100
+        _rateBoxes(2).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(4).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(6).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(8).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(10).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(1).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).TangentialStress
+        If HeightCombo.Text = StringTable.StringTable.GetString(323074) Then
+            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+        Else
+            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+
+        End If
+
+
+        If GetOption1().Checked = True Then
+            ' Adds three terms. The last two are HeightCombo times 25 and the class's last two
+            ' characters times 12 times 0.5. For height "4" and a class ending "20", they give 100
+            ' + 120 = 220. The class text needs at least two characters, or Substring throws.
+            _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(GetCodeCoefficient(ClassCombo.Text) * 0.76 * Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) + CDbl(HeightCombo.Text) * 25 + 2 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2, 2)) * 12 * 0.25, 5, 0, 1)
+        Else
+            ' Same sum with 0.52 in place of 0.76 and 30 in place of 12. For a class ending "20",
+            ' the last term becomes 2*20*30*0.25 = 300.
+            _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(GetCodeCoefficient(ClassCombo.Text) * 0.52 * Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) + CDbl(HeightCombo.Text) * 25 + 2 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2, 2)) * 30 * 0.25, 5, 0, 1)
+        End If
+        ' These boxes take the dialogs' current values before either dialog has been opened.
+        _crBoxes(2).Valore = _permanentLoads.carico
+        _crBoxes(3).Valore = _accidentalLoads.carico
+        ' At start only the drawing board is visible. The other panels appear through ShowSection.
+        fraSOLLECITAZIONI.Visible = False
+        fraTENSIONI.Visible = False
+        fraFERRI.Visible = False
+
+        GetLabelDiametri().Text = StringTable.StringTable.GetString(323080)
+        UpdateButtonStates()
+
+    End Sub
+
+    Private Sub OnExitClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEsci.Click
+        ' The dialogs are disposed before closing. After this they must not be shown again.
+        _accidentalLoads.Dispose()
+        _permanentLoads.Dispose()
+        Me.Close()
+    End Sub
+
+    Private Sub OnVerifyClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSTAMPA.Click
+        Dim isValid As Boolean
+        '4/09/2013, messaggio errore
+        If GetLnetta().Valore <> 0 Then
+            RunDesignCalculation(isValid)
+            If isValid Then
+                ' The report is written only when the design check passes.
+                WriteReport()
+            End If
+        Else
+            Dialogs.MessageDialogs.ShowOptionMessage(1, 1)
+        End If
+
+    End Sub
+    Private Sub OnVerifyAndSelectClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcola.Click
+        Dim isValid As Boolean
+
+        '4/09/2013, messaggio errore
+        If GetLnetta().Valore <> 0 Then
+
+            RunDesignCalculation(isValid)
+            If isValid Then
+                ' A passing check opens section 1. A failing one opens the verification view.
+                GetRadioOption1().PerformClick()
+            Else
+                GetRadioOption5().PerformClick()
+            End If
+        Else
+            Dialogs.MessageDialogs.ShowOptionMessage(1, 1)
+        End If
+
+    End Sub
+    Private Sub OnPickSecondLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        _accidentalLoads.ShowDialog()
+        ' The load is copied back however the dialog was closed.
+        _crBoxes(3).Valore = _accidentalLoads.carico
+    End Sub
+    Private Sub OnPickFirstLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+
+        _permanentLoads.ShowDialog()
+        ' The load is copied back however the dialog was closed.
+        _crBoxes(2).Valore = _permanentLoads.carico
+
+    End Sub
+    Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        ResetValues()
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+
+
+    End Sub
+#End Region
+
+    Private Sub OnCanvasPaint(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
+        Dim LavagnaCtrl As System.Drawing.Graphics = eventArgs.Graphics
+        ' The board is chosen from the RadioOption5 state at paint time, not from the last section
+        ' shown.
+        If GetRadioOption5().Checked = True Then
+            DrawCalculationBoard(LavagnaCtrl)
+        Else
+            DrawVerificationBoard(LavagnaCtrl)
+        End If
+    End Sub
+#Region "Variazioni sui controlli (tipo di acciaio e analogo sulle immagini, combo con le scelte)"
+
+
+    Private Sub OnSpanTextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GradeSelector.SelectedIndexChanged
+
+        ' The event also fires when the selection is cleared, leaving Text empty. Returning early
+        ' avoids looking up steel data for an empty grade.
+        If GradeSelector.Text = "" Then Exit Sub
+        _rateBoxes(2).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(4).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(6).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(8).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _rateBoxes(10).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        ' Any input change discards results and goes back to the verification view, so earlier
+        ' results are not shown against new inputs.
+        ResetValues()
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+    End Sub
+    Private Sub OnSectionTextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GradeCombo.SelectedIndexChanged
+        ' Returning early skips the concrete lookup when the selection is cleared.
+        If GradeCombo.Text = "" Then Exit Sub
+
+        _rateBoxes(1).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).TangentialStress
+
+        If HeightCombo.Text = StringTable.StringTable.GetString(323360) Then
+            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+        Else
+            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+        End If
+        ResetValues()
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+    End Sub
+    Private Sub OnWidthCheckChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClassCombo.SelectedIndexChanged
+        If HeightCombo.Text <> "" Then
+            If ClassCombo.Text <> "" Then
+
+
+                ' The limit is net span * 100 * 1.05 / 25. For a span of 5 this gives 21, so
+                ' height plus class height under 21 warns. The warning only shows when Position1
+                ' is checked, and it does not block the change: the load is still recomputed
+                ' below.
+                If CDbl(HeightCombo.Text) + Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) < GetLnetta().Valore * 100 * 1.05 / 25 Then
+                    If GetPosition1Option().Checked = True Then
+                        Dialogs.MessageDialogs.ShowErrorDetail(4, 0)
+                        ClassCombo.Focus()
+                    End If
+                End If
+            End If
+        End If
+        ' This runs whether or not the height warning was shown.
+        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        ResetValues()
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+
+    End Sub
+
+    Private Sub OnRecalculateDisplay(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+
+
+        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        ResetValues()
+
+        GetRadioOption5().PerformClick()
+    End Sub
+    Private Sub OnDepthLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HeightCombo.SelectedIndexChanged
+        If HeightCombo.Text <> "" Then
+            If ClassCombo.Text <> "" Then
+
+                ' Same limit as in the class handler. Here focus goes back to the height selector.
+                If CDbl(HeightCombo.Text) + Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) < GetLnetta().Valore * 100 * 1.05 / 25 Then
+                    If GetPosition1Option().Checked = True Then
+                        Dialogs.MessageDialogs.ShowErrorDetail(4, 0)
+                        HeightCombo.Focus()
+                    End If
+                End If
+            End If
+        End If
+        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        ResetValues()
+
+        GetRadioOption5().PerformClick()
+    End Sub
+    Private Sub OnHeightLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        If HeightCombo.Text = "" Then Exit Sub
+        If ClassCombo.Text = "" Then Exit Sub
+
+        ' Same limit again. This handler does not recompute _crBoxes(1).
+        If CDbl(HeightCombo.Text) + Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) < GetLnetta().Valore * 100 * 1.05 / 25 Then
+            If GetPosition1Option().Checked = True Then
+                Dialogs.MessageDialogs.ShowErrorDetail(4, 0)
+                GetLnetta().Focus()
+            End If
+        End If
+        ResetValues()
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+
+    End Sub
+    Private Sub OnTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CableTypeSelector.SelectedIndexChanged, CableDiameterSelector.SelectedIndexChanged, CableSectionSelector.SelectedIndexChanged
+        ResetValues()
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+    End Sub
+    Private Sub OnOptionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DimensionSelector5.SelectedIndexChanged, DimensionSelector4.SelectedIndexChanged, DimensionSelector3.SelectedIndexChanged, BottomBarSize.SelectedIndexChanged, DimensionSelector1.SelectedIndexChanged
+        ResetValues()
+
+        UpdateButtonStates()
+        GetRadioOption5().PerformClick()
+    End Sub
+    Private Sub OnHighlightEntry(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        If GetNota().Text = "" Then
+            GetNota().BackColor = System.Drawing.Color.Moccasin
+            GetNota().ForeColor = System.Drawing.Color.Crimson
+            Exit Sub
+
+        End If
+        ' The empty case is handled above because Substring(Length - 1, 1) throws on an empty
+        ' string.
+        If GetNota().Text.Substring(GetNota().Text.Length - 1, 1) = StringTable.StringTable.GetString(323366) Then
+            GetNota().BackColor = System.Drawing.Color.Coral
+            GetNota().ForeColor = System.Drawing.Color.White
+        Else
+            GetNota().BackColor = System.Drawing.Color.Moccasin
+            GetNota().ForeColor = System.Drawing.Color.Crimson
+        End If
+    End Sub
+
+#End Region
+#Region "Gestione head verifica=False"
+    Private Sub OnPanelRadioChecked(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim controlName As String 'riconosce la selezione delle voci alto-sx e setta opportunamente le visibilità e le coordinate degli oggetti
+        Dim sectionIndex As Int16
+        controlName = CType(eventSender, Opzione.opzione).Name
+        ' Takes the section from the last character of the control name. Names must end in a digit
+        ' 1 to 5. A non-digit makes CShort throw, and only the final digit of a multi-digit suffix
+        ' is read.
+        sectionIndex = CShort(controlName.Substring(controlName.Length - 1, 1))
+        ShowSection(sectionIndex)
+    End Sub
+    Private Sub ShowSection(ByVal sectionIndex As Int16)
+        ' Every panel is placed at (8, 420), so exactly one is made visible in each case. Values
+        ' outside 1 to 5 change nothing.
+        Select Case sectionIndex
+            Case 1 'calcolo
+                Lavagna.Visible = True
+                fraSOLLECITAZIONI.Visible = False
+                fraTENSIONI.Visible = False
+                fraFERRI.Visible = False
+                Lavagna.Location = New System.Drawing.Point(8, 420)
+
+                ' Drawing through a Graphics from CreateGraphics is lost when the control
+                ' repaints. The Paint handler redraws it then.
+                DrawCalculationBoard(_drawingGraphics) 'visualizzo la lavagna
+            Case 2 'Sollecitazioni
+                Lavagna.Visible = False
+                fraSOLLECITAZIONI.Visible = True
+                fraTENSIONI.Visible = False
+                fraFERRI.Visible = False
+                fraSOLLECITAZIONI.Location = New System.Drawing.Point(8, 420)
+            Case 3 'Tensioni
+                Lavagna.Visible = False
+                fraSOLLECITAZIONI.Visible = False
+                fraTENSIONI.Visible = True
+                fraFERRI.Visible = False
+                fraTENSIONI.Location = New System.Drawing.Point(8, 420)
+
+            Case 4 'Ferri longitudinali
+                Lavagna.Visible = False
+                fraSOLLECITAZIONI.Visible = False
+                fraTENSIONI.Visible = False
+                fraFERRI.Visible = True
+                fraFERRI.Location = New System.Drawing.Point(8, 420)
+
+            Case 5 'Verifiche
+                Lavagna.Visible = True
+                fraSOLLECITAZIONI.Visible = False
+                fraTENSIONI.Visible = False
+                fraFERRI.Visible = False
+                Lavagna.Location = New System.Drawing.Point(8, 420)
+
+                DrawVerificationBoard(_drawingGraphics) 'visualizzo la lavagna
+        End Select
+    End Sub
+#End Region
+#Region "Delimitatori"
+    Private Function ParseSecondValue(ByVal text As String) As Double
+        Dim parts As String()
+        parts = Split(text, StringTable.StringTable.GetString(324416))
+        ' Returns the item after the second delimiter. Text with fewer than two delimiters makes
+        ' parts(2) throw IndexOutOfRangeException.
+        ParseSecondValue = CDbl(parts(2))
+    End Function
+
+    Private Sub CalculateStress()
+
+        Dim spacing, countPerMeter, unitFactor, tileLoad, supportLoad As Double
+        Dim totalLoad As Double
+        If HeightCombo.Text = "" Then Exit Sub
+        If ClassCombo.Text = "" Then Exit Sub
+        ' With neither option checked, nothing is computed and _crBoxes(1) keeps its previous
+        ' value.
+        If GetOption1().Checked = False AndAlso GetOption2().Checked = False Then Exit Sub
+
+        ' totalLoad starts as the height term and later has the support and tile terms added.
+        totalLoad = CDbl(HeightCombo.Text) * 25
+
+        If GetOption1().Checked = True Then
+            ' Substring(2, 2) reads the 3rd and 4th characters, so ClassCombo.Text must be at
+            ' least four characters long. For digits "16" with Option1: (16+2+10)/100 = 0.28, so
+            ' countPerMeter is about 3.571.
+            spacing = (CDbl(ClassCombo.Text.Substring(2, 2)) + 2 + 10) / 100
+        Else
+            spacing = (CDbl(ClassCombo.Text.Substring(2, 2)) + 2 + 20) / 100
+        End If
+
+        countPerMeter = 1 / spacing
+        If GetOption1().Checked = True Then
+
+            ' With digits "16": (1 - 0.357) / (0.25*18/100) = 0.643 / 0.045, about 14.29.
+            unitFactor = (1 - 0.1 * countPerMeter) / (0.25 * (CDbl(ClassCombo.Text.Substring(2, 2)) + 2) / 100)
+        Else
+
+            unitFactor = (1 - 0.2 * countPerMeter) / (0.25 * (CDbl(ClassCombo.Text.Substring(2, 2)) + 2) / 100)
+        End If
+
+        ' The tile term is added into the total below.
+        tileLoad = unitFactor * ComputeCopperLosses(ClassCombo.Text)  'resiste a interasse 25
+
+        '******  in N, sotto appoggio solaio
+        If GetOption1().Checked = True Then
+            ' For last two digits "20" and countPerMeter 3.571: 1000*20*0.0025*3.571, about 178.6.
+            supportLoad = 1000 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2)) * 0.0025 * countPerMeter
+        Else
+
+            supportLoad = 2000 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2)) * 0.0025 * countPerMeter
+        End If
+
+
+        '****** complessivo in N,
+        totalLoad = supportLoad + totalLoad + tileLoad 'aggiunto peso tegola
+
+        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(totalLoad, 5, 0, 1)
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,49 @@
+Partial Public NotInheritable Class Solaio_Traliccio
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents fraDIAMETRIFERRI As System.Windows.Forms.GroupBox
+    Public WithEvents fraCARICHI As System.Windows.Forms.GroupBox
+    Public WithEvents fraCOEFFICENTI As System.Windows.Forms.GroupBox
+    Public WithEvents Lavagna As System.Windows.Forms.PictureBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents GradeCombo As System.Windows.Forms.ComboBox
+    Public WithEvents ClassCombo As System.Windows.Forms.ComboBox
+    Public WithEvents GradeSelector As System.Windows.Forms.ComboBox
+    Public WithEvents CableTypeSelector As System.Windows.Forms.ComboBox
+    Public WithEvents CableDiameterSelector As System.Windows.Forms.ComboBox
+    Public WithEvents CableSectionSelector As System.Windows.Forms.ComboBox
+    Public WithEvents DimensionSelector5 As System.Windows.Forms.ComboBox
+    Public WithEvents DimensionSelector4 As System.Windows.Forms.ComboBox
+    Public WithEvents DimensionSelector3 As System.Windows.Forms.ComboBox
+    Public WithEvents BottomBarSize As System.Windows.Forms.ComboBox
+    Public WithEvents DimensionSelector1 As System.Windows.Forms.ComboBox
+    Friend WithEvents display5Option As Opzione.opzione
+    Friend WithEvents display4Option As Opzione.opzione
+    Friend WithEvents display3Option As Opzione.opzione
+    Friend WithEvents display2Option As Opzione.opzione
+    Friend WithEvents display1Option As Opzione.opzione
+    Public WithEvents HeightCombo As System.Windows.Forms.ComboBox
+    Public WithEvents fraTENSIONI As System.Windows.Forms.GroupBox
+    Friend WithEvents app1GroupBox As System.Windows.Forms.GroupBox
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents thirdGroupBox As System.Windows.Forms.GroupBox
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents fraFERRI As System.Windows.Forms.GroupBox
+    Public WithEvents lblLUNGHEZZA As System.Windows.Forms.Label
+    Public WithEvents fraSOLLECITAZIONI As System.Windows.Forms.GroupBox
+    Public WithEvents fraVisualizzazione As System.Windows.Forms.GroupBox
+    Friend WithEvents size2Box As BoxNumerico.BoxNumerico
+    Friend WithEvents size1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents depthBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents depthBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents factorBox As BoxNumerico.BoxNumerico
+End Class
