@@ -1,0 +1,8 @@
+' Stand-in for the Scelta control library (choice button), which cannot be had here.
+Namespace Scelta
+
+    Public Class Scelta
+        Inherits Button
+    End Class
+
+End Namespace
