@@ -1,0 +1,40 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the modal windows that the code under test opens: each message box is answered with
+''' risposta and its text kept; each other modal window is handed to gestisci (which may type into
+''' it and press its buttons) and then closed if still open.
+''' </summary>
+Friend Module Modali
+
+    Public Function Esegui(ByVal azione As Action, Optional ByVal gestisci As Action(Of Form) = Nothing,
+                           Optional ByVal risposta As DialogResult = DialogResult.OK) As List(Of String)
+        Dim messaggi As New List(Of String)
+        Dim gestiti As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If gestiti.Contains(f) OrElse Not f.Visible Then Continue For
+                    If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
+                        gestiti.Add(f)
+                        messaggi.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                        f.DialogResult = risposta
+                    ElseIf f.Modal Then
+                        gestiti.Add(f)
+                        If gestisci IsNot Nothing Then gestisci(f)
+                        If f.Visible Then f.Close()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            azione()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return messaggi
+    End Function
+
+End Module
