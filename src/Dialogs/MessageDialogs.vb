@@ -47,6 +47,11 @@ Module MessageDialogs
         MessageBox.Show(msgErrore, titolo, Buttons, icona, MessageBoxDefaultButton.Button1)
     End Sub
 
+    ' Altro nome di ShowMessage usato dalla finestra principale (il messaggio non chiude il programma)
+    Public Sub MostraMessaggiBox(ByVal ErrNo As Integer, Optional ByVal icona As MessageBoxIcon = MessageBoxIcon.Exclamation, Optional ByVal Buttons As MessageBoxButtons = MessageBoxButtons.OK)
+        ShowMessage(ErrNo, icona, Buttons)
+    End Sub
+
     ''' <param name="CodErr">numero dell errore da visualizzare</param>
     ''' <param name="sub_errore">sottoerrore, numero aggiuntivo per dettagliare errore</param>
     Public Sub ShowOptionMessage(ByVal CodErr As Integer, Optional ByVal sub_errore As Byte = 0)

@@ -253,6 +253,15 @@ Module ReportPrinter
         Next Index
     End Sub
 
+    ' Altri nomi di PrintBlankLines usati dalle finestre
+    Sub scriviRigaVuota(ByVal FileNumb As Integer, Optional ByVal Col As Byte = 1)
+        PrintBlankLines(FileNumb, Col)
+    End Sub
+
+    Sub PrintParagraph(ByVal FileNumb As Integer, Optional ByVal Col As Byte = 1)
+        PrintBlankLines(FileNumb, Col)
+    End Sub
+
     ''' <summary>
     ''' Print adds no line end, so the next output continues on the same line.
     ''' </summary>
