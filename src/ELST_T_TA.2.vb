@@ -793,7 +793,7 @@ Partial Public Class ELST_T_TA
         Me.OptionD.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OptionD.ForeColor = System.Drawing.Color.Blue
         Me.OptionD.Location = New System.Drawing.Point(8, 22)
-        Me.OptionD.Name = "opt3"
+        Me.OptionD.Name = "RadioButton5"
         Me.OptionD.Size = New System.Drawing.Size(110, 20)
         Me.OptionD.TabIndex = 79
         Me.OptionD.Text = "2"
@@ -804,7 +804,7 @@ Partial Public Class ELST_T_TA
         Me.OptionC.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OptionC.ForeColor = System.Drawing.Color.Blue
         Me.OptionC.Location = New System.Drawing.Point(8, 82)
-        Me.OptionC.Name = "opt2"
+        Me.OptionC.Name = "rtnG_SoloDef"
         Me.OptionC.Size = New System.Drawing.Size(110, 20)
         Me.OptionC.TabIndex = 77
         Me.OptionC.Text = "4"
@@ -815,7 +815,7 @@ Partial Public Class ELST_T_TA
         Me.OptionB.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OptionB.ForeColor = System.Drawing.Color.Blue
         Me.OptionB.Location = New System.Drawing.Point(8, 62)
-        Me.OptionB.Name = "opt1"
+        Me.OptionB.Name = "rtnG_SoloTensioni"
         Me.OptionB.Size = New System.Drawing.Size(110, 20)
         Me.OptionB.TabIndex = 76
         Me.OptionB.Text = "1"
@@ -826,7 +826,7 @@ Partial Public Class ELST_T_TA
         Me.OptionA.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OptionA.ForeColor = System.Drawing.Color.Blue
         Me.OptionA.Location = New System.Drawing.Point(8, 42)
-        Me.OptionA.Name = "opt0"
+        Me.OptionA.Name = "rtnG_Comune"
         Me.OptionA.Size = New System.Drawing.Size(110, 20)
         Me.OptionA.TabIndex = 75
         Me.OptionA.Text = "0"
@@ -1650,7 +1650,7 @@ Partial Public Class ELST_T_TA
         Me.InputBox13.Location = New System.Drawing.Point(120, 60)
         Me.InputBox13.MantieniColore = False
         Me.InputBox13.Multiline = True
-        Me.InputBox13.Name = "txtsLastU"
+        Me.InputBox13.Name = "BoxNumerico12"
         Me.InputBox13.NumeroCifreDecimali = 2
         Me.InputBox13.ReadOnly = True
         Me.InputBox13.SempreDecimali = False
@@ -1672,7 +1672,7 @@ Partial Public Class ELST_T_TA
         Me.InputBox12.Location = New System.Drawing.Point(120, 38)
         Me.InputBox12.MantieniColore = False
         Me.InputBox12.Multiline = True
-        Me.InputBox12.Name = "txtsLastD"
+        Me.InputBox12.Name = "BoxNumerico11"
         Me.InputBox12.NumeroCifreDecimali = 2
         Me.InputBox12.ReadOnly = True
         Me.InputBox12.SempreDecimali = False
@@ -1739,7 +1739,7 @@ Partial Public Class ELST_T_TA
         Me.InputBox11.Location = New System.Drawing.Point(120, 16)
         Me.InputBox11.MantieniColore = False
         Me.InputBox11.Multiline = True
-        Me.InputBox11.Name = "txtd"
+        Me.InputBox11.Name = "BoxNumerico10"
         Me.InputBox11.NumeroCifreDecimali = 2
         Me.InputBox11.ReadOnly = True
         Me.InputBox11.SempreDecimali = False

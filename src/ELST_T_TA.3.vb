@@ -8,13 +8,13 @@ Partial Public Class ELST_T_TA
     Public WithEvents FieldLabel2 As Label
     Public WithEvents FieldLabel1 As Label
 
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' sigma symbol
         _separator = Convert.ToChar(963)
-        GetTitleLabel().Text = _separator.ToString
-        GetHeaderLabel().Text = _separator.ToString
-        GetFooterLabel().Text = _separator.ToString
+        TitleLabel.Text = _separator.ToString
+        HeaderLabel.Text = _separator.ToString
+        FooterLabel.Text = _separator.ToString
 
         'Create the graphics object.
         _boardGraphics = Lavagna.CreateGraphics()
@@ -23,35 +23,35 @@ Partial Public Class ELST_T_TA
 
         ' Fill the arrays before the option click below. If that click reaches OnTypeChanged,
         ' ClearValues and LoadDefaultValues will index these slots.
-        _ferriBoxes(1) = GetSlotPanel1()
-        _ferriBoxes(2) = GetSlotPanel2()
-        _ferriBoxes(3) = GetSlotPanel3()
-        _ferriBoxes(4) = GetSlotPanel4()
-        _ferriBoxes(5) = GetFerribox5()
-        _ferriBoxes(6) = GetFerribox6()
-        _ferriBoxes(7) = GetFerribox7()
-        _ferriBoxes(8) = GetFerribox8()
+        _ferriBoxes(1) = SlotPanel1
+        _ferriBoxes(2) = SlotPanel2
+        _ferriBoxes(3) = SlotPanel3
+        _ferriBoxes(4) = SlotPanel4
+        _ferriBoxes(5) = Ferribox5
+        _ferriBoxes(6) = Ferribox6
+        _ferriBoxes(7) = Ferribox7
+        _ferriBoxes(8) = Ferribox8
 
-        _valueBoxes(1) = GetAD1()
-        _valueBoxes(2) = GetAD2()
-        _valueBoxes(3) = GetAD3()
-        _valueBoxes(4) = GetAD4()
-        _valueBoxes(5) = GetAD5()
-        _valueBoxes(6) = GetAD6()
-        _valueBoxes(7) = GetAD7()
-        _valueBoxes(8) = GetAD8()
+        _valueBoxes(1) = AD1
+        _valueBoxes(2) = AD2
+        _valueBoxes(3) = AD3
+        _valueBoxes(4) = AD4
+        _valueBoxes(5) = AD5
+        _valueBoxes(6) = AD6
+        _valueBoxes(7) = AD7
+        _valueBoxes(8) = AD8
 
-        _forceBoxes(1) = GetInputBox1()
-        _forceBoxes(2) = GetInputBox2()
-        _forceBoxes(3) = GetInputBox3()
+        _forceBoxes(1) = InputBox1
+        _forceBoxes(2) = InputBox2
+        _forceBoxes(3) = InputBox3
 
-        _resultBoxes(1) = GetInputBox4()
-        _resultBoxes(2) = GetInputBox7()
-        _resultBoxes(3) = GetInputBox8()
-        _resultBoxes(4) = GetInputBox9()
-        _resultBoxes(5) = GetInputBox10()
-        _resultBoxes(6) = GetInputBox5()
-        _resultBoxes(7) = GetInputBox6()
+        _resultBoxes(1) = InputBox4
+        _resultBoxes(2) = InputBox7
+        _resultBoxes(3) = InputBox8
+        _resultBoxes(4) = InputBox9
+        _resultBoxes(5) = InputBox10
+        _resultBoxes(6) = InputBox5
+        _resultBoxes(7) = InputBox6
 
         ' default condition
         cboTipoDiCls.SelectedIndex = 1
@@ -59,13 +59,13 @@ Partial Public Class ELST_T_TA
         ' ArgumentOutOfRangeException.
         cboTipoDiFerro.SelectedIndex = 3
 
-        GetYesZoneOption().Checked = True
-        GetOptionD().PerformClick()
+        YesZoneOption.Checked = True
+        OptionD.PerformClick()
         ' azzera le note
-        GetSubtitleLabel().Text = ""
+        SubtitleLabel.Text = ""
 
     End Sub
-    Private Sub OnTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionA.Click, OptionB.Click, OptionC.Click, OptionD.Click
 
         ' A name not listed below leaves _calcMode unchanged. The rest of this handler then still
         ' runs with the previous mode.
@@ -81,7 +81,7 @@ Partial Public Class ELST_T_TA
                 Me.Text = "ELST: SEZIONI IN C.A., C.A.P. E ACCIAIO IN SOLO TAGLIO"
 
             Case "RadioButton5"
-                _calcMode = "SoloDeformazioni"
+                _calcMode = SEZIONE_GENERICA_PREDEFINITA
                 Me.Text = "ELST: SEZIONI IN C.A., C.A.P. E ACCIAIO IN SOLO TAGLIO"
 
             Case "rtnG_SoloDef"
@@ -112,7 +112,7 @@ Partial Public Class ELST_T_TA
         End If
 
     End Sub
-    Private Sub OnValueBoxClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnValueBoxClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox11.Click, InputBox12.Click, InputBox13.Click
 
         Dim nome As String = CType(sender, BoxNumerico.BoxNumerico).Name
 
@@ -127,12 +127,12 @@ Partial Public Class ELST_T_TA
         End Select
 
     End Sub
-    Private Sub OnNoteReset(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNoteReset(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox11.Leave, InputBox12.Leave, InputBox13.Leave
 
         NotaS.Text = "MODIFICABILE ED UTILIZZATA IN TUTTE LE TEMATICHE"
 
     End Sub
-    Private Sub OnResetClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnResetClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles YesZoneOption.Click, NoZoneOption.Click
 
         _isDirty = False
         ShowResultFields()
@@ -167,46 +167,46 @@ Partial Public Class ELST_T_TA
         ' back. Comune keeps boxes 2 and 4, SoloTensioni keeps 1, 2, 4 and 5, and SoloDeformazioni
         ' keeps 2, 3, 4 and 6.
         FieldLabel1.Visible = True
-        GetGeometryBox1().Visible = True
+        GeometryBox1.Visible = True
         FieldLabel2.Visible = True
-        GetGeometryBox2().Visible = True
+        GeometryBox2.Visible = True
         FieldLabel3.Visible = True
-        GetGeometryBox3().Visible = True
+        GeometryBox3.Visible = True
         FieldLabel4.Visible = True
-        GetGeometryBox4().Visible = True
+        GeometryBox4.Visible = True
         FieldLabel5.Visible = True
-        GetGeometryBox5().Visible = True
+        GeometryBox5.Visible = True
         FieldLabel6.Visible = True
-        GetFirstNumeric().Visible = True
+        FirstNumeric.Visible = True
 
         Select Case _calcMode
             Case "Comune"
                 FieldLabel1.Visible = False
-                GetGeometryBox1().Visible = False
+                GeometryBox1.Visible = False
                 FieldLabel3.Visible = False
-                GetGeometryBox3().Visible = False
+                GeometryBox3.Visible = False
                 FieldLabel5.Visible = False
-                GetGeometryBox5().Visible = False
+                GeometryBox5.Visible = False
                 FieldLabel6.Visible = False
-                GetFirstNumeric().Visible = False
+                FirstNumeric.Visible = False
 
                 FieldLabel2.Text = "(mm)"
                 FieldLabel4.Text = "(cmq)"
 
             Case "SoloTensioni"
                 FieldLabel3.Visible = False
-                GetGeometryBox3().Visible = False
+                GeometryBox3.Visible = False
                 FieldLabel6.Visible = False
-                GetFirstNumeric().Visible = False
+                FirstNumeric.Visible = False
 
                 FieldLabel2.Text = "(mm)"
                 FieldLabel4.Text = "(cmq)"
 
             Case "SoloDeformazioni"
                 FieldLabel1.Visible = False
-                GetGeometryBox1().Visible = False
+                GeometryBox1.Visible = False
                 FieldLabel5.Visible = False
-                GetGeometryBox5().Visible = False
+                GeometryBox5.Visible = False
 
                 FieldLabel2.Text = "(mm)"
                 FieldLabel4.Text = "(cmq)"
@@ -233,19 +233,19 @@ Partial Public Class ELST_T_TA
         ' box keeps them. For example, SoloDeformazioni leaves box 5 at 80 while hiding it, and
         ' SoloTensioni leaves box 3 at 30.
         _ferriBoxes(1).Text = "A"
-        GetGeometryBox3().Valore = 30
-        GetGeometryBox5().Valore = 80
+        GeometryBox3.Valore = 30
+        GeometryBox5.Valore = 80
         _valueBoxes(1).Valore = 3
 
         Select Case _calcMode
             Case "Comune"
                 _forceBoxes(1).Valore = 6000
                 _forceBoxes(2).Valore = -155000
-                GetGeometryBox2().Valore = 30
-                GetGeometryBox3().Valore = 0
-                GetGeometryBox4().Valore = 60
-                GetGeometryBox5().Valore = 60
-                GetFirstNumeric().Valore = 0
+                GeometryBox2.Valore = 30
+                GeometryBox3.Valore = 0
+                GeometryBox4.Valore = 60
+                GeometryBox5.Valore = 60
+                FirstNumeric.Valore = 0
                 _ferriBoxes(1).Testo = "A"
                 _valueBoxes(1).Valore = 3
                 _ferriBoxes(2).Testo = Nothing
@@ -257,11 +257,11 @@ Partial Public Class ELST_T_TA
             Case "SoloTensioni"
                 _forceBoxes(1).Valore = 2856
                 _forceBoxes(2).Valore = 20000
-                GetGeometryBox1().Valore = 50
-                GetGeometryBox2().Valore = 20
-                GetGeometryBox4().Valore = 60
-                GetGeometryBox5().Valore = 16
-                GetFirstNumeric().Valore = 0
+                GeometryBox1.Valore = 50
+                GeometryBox2.Valore = 20
+                GeometryBox4.Valore = 60
+                GeometryBox5.Valore = 16
+                FirstNumeric.Valore = 0
                 _ferriBoxes(1).Testo = "A"
                 _valueBoxes(1).Valore = 3
                 _ferriBoxes(2).Testo = ""
@@ -273,10 +273,10 @@ Partial Public Class ELST_T_TA
             Case "SoloDeformazioni"
                 _forceBoxes(1).Valore = 3000
                 _forceBoxes(2).Valore = -5000
-                GetGeometryBox2().Valore = 30
-                GetGeometryBox3().Valore = 90
-                GetGeometryBox4().Valore = 80
-                GetFirstNumeric().Valore = 15
+                GeometryBox2.Valore = 30
+                GeometryBox3.Valore = 90
+                GeometryBox4.Valore = 80
+                FirstNumeric.Valore = 15
                 _ferriBoxes(1).Testo = "A"
                 _valueBoxes(1).Valore = 3
                 _ferriBoxes(2).Testo = Nothing
@@ -290,12 +290,12 @@ Partial Public Class ELST_T_TA
             Case Else
                 _forceBoxes(1).Valore = 40000
                 _forceBoxes(2).Valore = -100000
-                GetGeometryBox1().Valore = 70
-                GetGeometryBox2().Valore = 20
-                GetGeometryBox3().Valore = 45
-                GetGeometryBox4().Valore = 100
-                GetGeometryBox5().Valore = 20
-                GetFirstNumeric().Valore = 20
+                GeometryBox1.Valore = 70
+                GeometryBox2.Valore = 20
+                GeometryBox3.Valore = 45
+                GeometryBox4.Valore = 100
+                GeometryBox5.Valore = 20
+                FirstNumeric.Valore = 20
                 _ferriBoxes(1).Testo = Nothing
                 _valueBoxes(1).Valore = 0
                 _ferriBoxes(2).Testo = Nothing
@@ -328,12 +328,12 @@ Partial Public Class ELST_T_TA
         For i = 1 To 7
             _resultBoxes(i).Valore = 0
         Next
-        GetInputBox11().Visible = True
-        GetInputBox12().Visible = True
-        GetInputBox13().Visible = True
-        GetInputBox11().Valore = 0
-        GetInputBox12().Valore = 0
-        GetInputBox13().Valore = 0
+        InputBox11.Visible = True
+        InputBox12.Visible = True
+        InputBox13.Visible = True
+        InputBox11.Valore = 0
+        InputBox12.Valore = 0
+        InputBox13.Valore = 0
 
     End Sub
 

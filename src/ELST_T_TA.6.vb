@@ -65,41 +65,41 @@ Partial Public Class ELST_T_TA
             Case SEZIONE_RETTANGOLARE
                 ' All three widths take the same box, so the section is a rectangle of that
                 ' width. Indices 5 and 6 are zeroed so no flange enters bTEff or the outline.
-                _reinforcementValues(1) = GetGeometryBox2().Valore
-                _reinforcementValues(2) = GetGeometryBox2().Valore
-                _reinforcementValues(3) = GetGeometryBox2().Valore
-                _reinforcementValues(4) = GetGeometryBox4().Valore
+                _reinforcementValues(1) = GeometryBox2.Valore
+                _reinforcementValues(2) = GeometryBox2.Valore
+                _reinforcementValues(3) = GeometryBox2.Valore
+                _reinforcementValues(4) = GeometryBox4.Valore
                 _reinforcementValues(5) = 0
                 _reinforcementValues(6) = 0
                 bTEff = _reinforcementValues(1) * _reinforcementValues(4)
                 ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
             Case SEZIONE_T_SEMPLICE
-                _reinforcementValues(1) = GetGeometryBox1().Valore
-                _reinforcementValues(2) = GetGeometryBox2().Valore
-                _reinforcementValues(3) = GetGeometryBox3().Valore
-                _reinforcementValues(4) = GetGeometryBox4().Valore
-                _reinforcementValues(5) = GetGeometryBox5().Valore
+                _reinforcementValues(1) = GeometryBox1.Valore
+                _reinforcementValues(2) = GeometryBox2.Valore
+                _reinforcementValues(3) = GeometryBox3.Valore
+                _reinforcementValues(4) = GeometryBox4.Valore
+                _reinforcementValues(5) = GeometryBox5.Valore
                 _reinforcementValues(6) = 0
                 ' Web width over the full height plus the flange overhang. Example: web 30,
                 ' height 60, flange 80 by 12 gives 1800 + 50*12 = 2400.
                 bTEff = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(1) - _reinforcementValues(2)) * _reinforcementValues(5)
                 ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
             Case SEZIONE_TRAPEZIA_IN_BASSO
-                _reinforcementValues(1) = GetGeometryBox2().Valore
-                _reinforcementValues(2) = GetGeometryBox2().Valore
-                _reinforcementValues(3) = GetGeometryBox3().Valore
-                _reinforcementValues(4) = GetGeometryBox4().Valore
+                _reinforcementValues(1) = GeometryBox2.Valore
+                _reinforcementValues(2) = GeometryBox2.Valore
+                _reinforcementValues(3) = GeometryBox3.Valore
+                _reinforcementValues(4) = GeometryBox4.Valore
                 _reinforcementValues(5) = 0
-                _reinforcementValues(6) = GetFirstNumeric().Valore
+                _reinforcementValues(6) = FirstNumeric.Valore
                 bTEff = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(3) - _reinforcementValues(2)) * _reinforcementValues(6)
                 ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
             Case SEZIONE_GENERICA_PREDEFINITA
-                _reinforcementValues(1) = GetGeometryBox1().Valore
-                _reinforcementValues(2) = GetGeometryBox2().Valore
-                _reinforcementValues(3) = GetGeometryBox3().Valore
-                _reinforcementValues(4) = GetGeometryBox4().Valore
-                _reinforcementValues(5) = GetGeometryBox5().Valore
-                _reinforcementValues(6) = GetFirstNumeric().Valore
+                _reinforcementValues(1) = GeometryBox1.Valore
+                _reinforcementValues(2) = GeometryBox2.Valore
+                _reinforcementValues(3) = GeometryBox3.Valore
+                _reinforcementValues(4) = GeometryBox4.Valore
+                _reinforcementValues(5) = GeometryBox5.Valore
+                _reinforcementValues(6) = FirstNumeric.Valore
                 bTEff = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(1) - _reinforcementValues(2)) * _reinforcementValues(5) + (_reinforcementValues(3) - _reinforcementValues(2)) * _reinforcementValues(6)
                 ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
         End Select
@@ -150,7 +150,7 @@ Partial Public Class ELST_T_TA
             ' With the no-zone option checked the total area must lie between 0.3% and 6% of
             ' bTEff, otherwise between 1% and 4%. Each bound only warns, and No abandons the
             ' check.
-            If CType(GetNoZoneOption(), RadioButton).Checked = True Then
+            If CType(NoZoneOption, RadioButton).Checked = True Then
                 If bdoc < 0.003 * bTEff Then
                     If MessageDialogs.AskYesNo(6) = DialogResult.No Then
                         Exit Sub
@@ -186,7 +186,7 @@ Partial Public Class ELST_T_TA
             End If
         End If
 
-        GetInputBox13().Valore = NumberFormatter.RoundValue(_markerTolerance, 0, "")
+        InputBox13.Valore = NumberFormatter.RoundValue(_markerTolerance, 0, "")
 
         ' When index 24 is 1, Fcd is cut to 0.7 where the flange thickness that applies is
         ' under 5, and to 0.9 otherwise. Rectangular and any other mode fall to Case Else,
@@ -232,9 +232,9 @@ Partial Public Class ELST_T_TA
 
         End Select
 
-        GetInputBox11().Valore = NumberFormatter.RoundValue(_limitStress, 2, "")
+        InputBox11.Valore = NumberFormatter.RoundValue(_limitStress, 2, "")
 
-        GetInputBox12().Valore = NumberFormatter.RoundValue(dcVal, 2, "")
+        InputBox12.Valore = NumberFormatter.RoundValue(dcVal, 2, "")
 
         'PARAMETRI CALCOLATI
         Call BeamSectionSolver.SolveCompositeSection(_reinforcementValues, _resultValues)
@@ -304,7 +304,7 @@ Partial Public Class ELST_T_TA
         If Math.Abs(_axialValue) > _markerTolerance Then NumErr = 3
 
         If NumErr = 4 Then
-            GetInputBox12().Valore = NumberFormatter.RoundValue(dcVal, 2, "")
+            InputBox12.Valore = NumberFormatter.RoundValue(dcVal, 2, "")
         End If
 
         If _reinforcementValues(24) = 1 Then
@@ -335,13 +335,13 @@ Partial Public Class ELST_T_TA
         End If
         Select Case NumErr
             Case 1, 2
-                GetSubtitleLabel().Text = T(156222)
+                SubtitleLabel.Text = T(156222)
             Case 3
-                GetSubtitleLabel().Text = T(156224)
+                SubtitleLabel.Text = T(156224)
             Case 4
-                GetSubtitleLabel().Text = T(156225)
+                SubtitleLabel.Text = T(156225)
             Case Else
-                GetSubtitleLabel().Text = T(156226)
+                SubtitleLabel.Text = T(156226)
         End Select
 
     End Sub

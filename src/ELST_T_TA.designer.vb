@@ -41,8 +41,8 @@ Partial Class ELST_T_TA
     Friend WithEvents taBox1 As BoxNumerico.BoxNumerico
     Friend WithEvents taBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents taBox3 As BoxNumerico.BoxNumerico
-    Friend WithEvents ferriBox1 As FerriBox.ferribox
-    Friend WithEvents ferriBox2 As FerriBox.ferribox
-    Friend WithEvents ferriBox3 As FerriBox.ferribox
-    Friend WithEvents ferriBox4 As FerriBox.ferribox
+    Friend WithEvents SlotPanel1 As FerriBox.ferribox
+    Friend WithEvents SlotPanel2 As FerriBox.ferribox
+    Friend WithEvents SlotPanel3 As FerriBox.ferribox
+    Friend WithEvents SlotPanel4 As FerriBox.ferribox
 End Class

@@ -15,8 +15,8 @@ Partial Public Class ELST_T_TA
     ''' <summary>
     ''' Friend limits access to this assembly, unlike the Public buttons and frames above.
     ''' </summary>
-    Friend WithEvents ZonaNo As Opzione.opzione
-    Friend WithEvents ZonaSi As Opzione.opzione
+    Friend WithEvents NoZoneOption As Opzione.opzione
+    Friend WithEvents YesZoneOption As Opzione.opzione
     Public WithEvents fraRisultati As System.Windows.Forms.GroupBox
     Public WithEvents fraGeometria As System.Windows.Forms.GroupBox
     Public WithEvents fraTipoDiSezione As System.Windows.Forms.GroupBox
@@ -39,17 +39,17 @@ Partial Public Class ELST_T_TA
     Public WithEvents sG3 As System.Windows.Forms.Label
     Public WithEvents sG2 As System.Windows.Forms.Label
     Public WithEvents sG1 As System.Windows.Forms.Label
-    Friend WithEvents G1 As BoxNumerico.BoxNumerico
-    Friend WithEvents G2 As BoxNumerico.BoxNumerico
-    Friend WithEvents G3 As BoxNumerico.BoxNumerico
-    Friend WithEvents G4 As BoxNumerico.BoxNumerico
-    Friend WithEvents G5 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents GeometryBox5 As BoxNumerico.BoxNumerico
     Friend WithEvents G6 As BoxNumerico.BoxNumerico
-    Friend WithEvents Opzione2 As Opzione.opzione
-    Friend WithEvents Opzione3 As Opzione.opzione
-    Friend WithEvents Opzione4 As Opzione.opzione
-    Friend WithEvents Opzione1 As Opzione.opzione
-    Friend WithEvents Nota As System.Windows.Forms.Label
+    Friend WithEvents OptionB As Opzione.opzione
+    Friend WithEvents OptionC As Opzione.opzione
+    Friend WithEvents OptionD As Opzione.opzione
+    Friend WithEvents OptionA As Opzione.opzione
+    Friend WithEvents SubtitleLabel As System.Windows.Forms.Label
     Friend WithEvents sR7 As System.Windows.Forms.Label
     Friend WithEvents sR6 As System.Windows.Forms.Label
     Friend WithEvents sR3 As System.Windows.Forms.Label
@@ -60,22 +60,22 @@ Partial Public Class ELST_T_TA
     Friend WithEvents sS3 As System.Windows.Forms.Label
     Friend WithEvents sS2 As System.Windows.Forms.Label
     Friend WithEvents sS1 As System.Windows.Forms.Label
-    Friend WithEvents S1 As BoxNumerico.BoxNumerico
-    Friend WithEvents S2 As BoxNumerico.BoxNumerico
-    Friend WithEvents S3 As BoxNumerico.BoxNumerico
-    Friend WithEvents R1 As BoxNumerico.BoxNumerico
-    Friend WithEvents R6 As BoxNumerico.BoxNumerico
-    Friend WithEvents R7 As BoxNumerico.BoxNumerico
-    Friend WithEvents R2 As BoxNumerico.BoxNumerico
-    Friend WithEvents R3 As BoxNumerico.BoxNumerico
-    Friend WithEvents R4 As BoxNumerico.BoxNumerico
-    Friend WithEvents R5 As BoxNumerico.BoxNumerico
-    Friend WithEvents sTc As Label
-    Friend WithEvents sTm As Label
-    Friend WithEvents sTa As Label
-    Friend WithEvents TA1 As BoxNumerico.BoxNumerico
-    Friend WithEvents TA2 As BoxNumerico.BoxNumerico
-    Friend WithEvents TA3 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox7 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox8 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox9 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox10 As BoxNumerico.BoxNumerico
+    Friend WithEvents TitleLabel As Label
+    Friend WithEvents HeaderLabel As Label
+    Friend WithEvents FooterLabel As Label
+    Friend WithEvents InputBox11 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox12 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox13 As BoxNumerico.BoxNumerico
 
     ''' <summary>
     ''' Stays Nothing until assigned, so any use before then throws.
@@ -145,4 +145,19 @@ Partial Public Class ELST_T_TA
         ' and resources are released even when nothing else was disposed.
         MyBase.Dispose(disposing)
     End Sub
+
+    Public Sub New()
+        MyBase.New()
+        BuildControls()
+        ReDim _ferriBoxes(8)
+        ReDim _valueBoxes(8)
+        ReDim _forceBoxes(3)
+        ReDim _resultBoxes(7)
+        ReDim _reinforcementValues(25)
+        ReDim _resultValues(15)
+        ' dopo BuildControls, che imposta il testo di cboTipoDiCls prima che i vettori siano pieni
+        AddHandler cboTipoDiCls.SelectedIndexChanged, AddressOf OnCalcTypeChanged
+        AddHandler cboTipoDiFerro.SelectedIndexChanged, AddressOf OnCalcTypeChanged
+    End Sub
+
 End Class

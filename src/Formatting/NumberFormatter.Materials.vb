@@ -107,7 +107,7 @@ Namespace Global.Formatting
 
         Private Shared Function ChiaveAcciaio(Tipo As String) As String
             For Each grado As String In GradiAcciaio
-                If String.Compare(grado.Replace(" ", ""), Tipo.Replace(" ", ""), True) = 0 Then Return grado
+                If String.Compare(grado.Replace(" ", ""), Tipo.Replace(" ", "").Replace("-", ""), True) = 0 Then Return grado
             Next
             Return Tipo
         End Function
