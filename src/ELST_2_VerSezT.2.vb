@@ -8,12 +8,12 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     Public WithEvents lblArmature02 As System.Windows.Forms.Label
     Public WithEvents lblArmature01 As System.Windows.Forms.Label
     Public WithEvents fraGeometria As System.Windows.Forms.GroupBox
-    Friend WithEvents GetInputBox1 As BoxNumerico.BoxNumerico
-    Friend WithEvents GetInputBox2 As BoxNumerico.BoxNumerico
-    Friend WithEvents GetInputBox3 As BoxNumerico.BoxNumerico
-    Friend WithEvents GetInputBox4 As BoxNumerico.BoxNumerico
-    Friend WithEvents GetInputBox5 As BoxNumerico.BoxNumerico
-    Friend WithEvents GetInputBox6 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox3 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox5 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox6 As BoxNumerico.BoxNumerico
     Public WithEvents Group6Label As System.Windows.Forms.Label
     Public WithEvents Group5Label As System.Windows.Forms.Label
     Public WithEvents Group4Label As System.Windows.Forms.Label
@@ -21,20 +21,52 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     Public WithEvents Group2Label As System.Windows.Forms.Label
     Public WithEvents Group1Label As System.Windows.Forms.Label
     Public WithEvents fraSollecitazioni As System.Windows.Forms.GroupBox
-    Friend WithEvents GetNoteInputBox1 As BoxNumerico.BoxNumerico
-    Friend WithEvents GetNoteInputBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents NoteInputBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents NoteInputBox2 As BoxNumerico.BoxNumerico
     Public WithEvents ShearLabel2 As System.Windows.Forms.Label
     Public WithEvents ShearLabel1 As System.Windows.Forms.Label
-    Friend WithEvents GetResultsTab As System.Windows.Forms.TabPage
+    Friend WithEvents ResultsTab As System.Windows.Forms.TabPage
     Public WithEvents BoxDisegno_Dominio As System.Windows.Forms.PictureBox
     Public WithEvents fraRisultati As System.Windows.Forms.GroupBox
-    Friend WithEvents GetInputBox7 As BoxNumerico.BoxNumerico
+    Friend WithEvents InputBox7 As BoxNumerico.BoxNumerico
     Public WithEvents MessageLabel As System.Windows.Forms.Label
     Public WithEvents cmdEsci As System.Windows.Forms.Button
     Public WithEvents cmdCalcola As System.Windows.Forms.Button
-    Friend WithEvents GetNoteLabel2 As System.Windows.Forms.Label
+    Friend WithEvents NoteLabel2 As System.Windows.Forms.Label
 
-    Private Sub InitializeForm(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    ' Accessors of the controls that InitializeComponent creates.
+    Private Function GetInputBox1() As BoxNumerico.BoxNumerico
+        Return InputBox1
+    End Function
+    Private Function GetInputBox2() As BoxNumerico.BoxNumerico
+        Return InputBox2
+    End Function
+    Private Function GetInputBox3() As BoxNumerico.BoxNumerico
+        Return InputBox3
+    End Function
+    Private Function GetInputBox4() As BoxNumerico.BoxNumerico
+        Return InputBox4
+    End Function
+    Private Function GetInputBox5() As BoxNumerico.BoxNumerico
+        Return InputBox5
+    End Function
+    Private Function GetInputBox6() As BoxNumerico.BoxNumerico
+        Return InputBox6
+    End Function
+    Private Function GetInputBox7() As BoxNumerico.BoxNumerico
+        Return InputBox7
+    End Function
+    Private Function GetNoteInputBox1() As BoxNumerico.BoxNumerico
+        Return NoteInputBox1
+    End Function
+    Private Function GetNoteInputBox2() As BoxNumerico.BoxNumerico
+        Return NoteInputBox2
+    End Function
+    Private Function GetNoteLabel2() As System.Windows.Forms.Label
+        Return NoteLabel2
+    End Function
+
+    Private Sub InitializeForm(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         ' These Graphics draw straight onto the controls and are not kept by them, so anything
         ' drawn through them is lost when the control repaints.
@@ -74,7 +106,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         GetNoteLabel2.BackColor = Color.Transparent
         GetNoteLabel2.Text = ""
 
-        MessageLabel.Text = DivisioneIntera.Text
+        MessageLabel.Text = MessageLabel.Text
         Dim grCP_M0, grCP_MN, grCR_M0, grCR_MN As Graphics
         Call Printing.ReportPrinter.CenterTitle(Me, 5.8)
 
@@ -107,17 +139,17 @@ Partial Public NotInheritable Class ELST_2_VerSezT
 
     End Sub
 
-    Private Sub RefreshControls(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RefreshControls(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
-        CType(objForm, ELST_0_Main).StatusLabel.Refresh()
-        CType(objForm, ELST_0_Main).MainMenuStrip.Refresh()
+        CType(objForm, Form).Refresh()
+        CType(objForm, Form).MainMenuStrip.Refresh()
         cmdCalcola.Refresh()
         cmdEsci.Refresh()
         fraRisultati.Refresh()
 
     End Sub
 
-    Private Sub OnOptionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnOptionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShapeOptionA.Click, ShapeOptionB.Click, ShapeOptionC.Click, ShapeOptionD.Click
 
         Dim nomeOpzione As String
 
@@ -125,20 +157,20 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         nomeOpzione = CType(eventSender, Opzione.opzione).Name
         Select Case nomeOpzione
 
-            Case "OpzioneYLimiteCP_MN"
-                _selectedType = "OpzioneYLimiteCP_MN"
+            Case "optConBarra"
+                _selectedType = LIT_CP_MN
                 Me.Text = LIT_CP_MN
 
-            Case "OpzioneYLimiteCP_M0"
-                _selectedType = "OpzioneYLimiteCP_MN"
+            Case "optRettang"
+                _selectedType = LIT_CP_M0
                 Me.Text = LIT_CP_M0
 
-            Case "OpzioneYLimiteCR_MN"
-                _selectedType = "OpzioneYLimiteCR_MN"
+            Case "optSoloPiatto"
+                _selectedType = LIT_CR_MN
                 Me.Text = LIT_CR_MN
 
-            Case "OpzioneYLimiteCR_M0"
-                _selectedType = "OpzioneYLimiteCR_M0"
+            Case "optSenzaFerro"
+                _selectedType = LIT_CR_M0
                 Me.Text = LIT_CR_M0
 
         End Select
@@ -159,7 +191,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
 
     End Sub
 
-    Private Sub ShowNote(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GetNoteInputBox1.Enter, GetNoteInputBox2.Enter
+    Private Sub ShowNote(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NoteInputBox1.Enter, NoteInputBox2.Enter
         NotaS.BackColor = Color.LightGreen
         ' This matches the control's Name property, not its field name. For any other name the
         ' note turns green but its text stays as it was.
@@ -174,18 +206,24 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         Call ClearResults()
     End Sub
 
-    Private Sub ClearNote(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GetNoteInputBox1.Leave, GetNoteInputBox2.Leave
+    Private Sub ClearNote(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NoteInputBox1.Leave, NoteInputBox2.Leave
         NotaS.BackColor = Color.Transparent
         NotaS.Text = ""
     End Sub
 
-    Private Sub RecalculateOnInputChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RecalculateOnInputChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _
+        InputBox1.TextChanged, InputBox2.TextChanged, InputBox3.TextChanged, InputBox4.TextChanged, InputBox5.TextChanged, InputBox6.TextChanged, _
+        NumericBoxA.TextChanged, NumericBoxB.TextChanged, NumericBoxC.TextChanged, NumericBoxD.TextChanged, _
+        NumericBoxE.TextChanged, NumericBoxF.TextChanged, NumericBoxG.TextChanged, NumericBoxH.TextChanged, _
+        NoteInputBox1.TextChanged, NoteInputBox2.TextChanged
         _isCalculated = False
         Call ClearResults()
 
     End Sub
 
-    Private Sub RecalculateOnTextChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub RecalculateOnTextChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _
+        SteelBoxA.TextChanged, SteelBoxB.TextChanged, SteelBoxC.TextChanged, SteelBoxD.TextChanged, _
+        SteelBoxE.TextChanged, SteelBoxF.TextChanged, SteelBoxG.TextChanged, SteelBoxH.TextChanged
         _isCalculated = False
         Call ClearResults()
     End Sub

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     ''' Runs the calculation first so that the result box read further down holds values for the
     ''' current inputs, not for the previous run.
     ''' </summary>
-    Private Sub PrintReport(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub PrintReport(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ConfirmButton.Click
         Call RunCalculation()
         Dim reportBox As System.Windows.Forms.RichTextBox
         Dim textLength, fileNumber As Integer
@@ -70,29 +70,29 @@ Partial Public NotInheritable Class ELST_2_VerSezT
 
         ' Only layers with a nonzero area are printed, from H down to A. A layer that is cleared
         ' or left empty drops out of the report.
-        If get_SteelBoxH().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157562) & get_SteelBoxH().Testo, get_NumericBoxH().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxH.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157562) & SteelBoxH.Testo, NumericBoxH.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxG().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157594) & get_SteelBoxG().Testo, get_NumericBoxG().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxG.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157594) & SteelBoxG.Testo, NumericBoxG.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxF().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157626) & get_SteelBoxF().Testo, get_NumericBoxF().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxF.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157626) & SteelBoxF.Testo, NumericBoxF.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxE().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157658) & get_SteelBoxE().Testo, get_NumericBoxE().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxE.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157658) & SteelBoxE.Testo, NumericBoxE.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxD().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157690) & get_SteelBoxD().Testo, get_NumericBoxD().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxD.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157690) & SteelBoxD.Testo, NumericBoxD.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxC().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157722) & get_SteelBoxC().Testo, get_NumericBoxC().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxC.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157722) & SteelBoxC.Testo, NumericBoxC.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxB().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157754) & get_SteelBoxB().Testo, get_NumericBoxB().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxB.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157754) & SteelBoxB.Testo, NumericBoxB.Valore, -1, 40, 40, " "c, False, " "c)
         End If
-        If get_SteelBoxA().Area <> 0.0 Then
-            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157786) & get_SteelBoxA().Testo, get_NumericBoxA().Valore, -1, 40, 40, " "c, False, " "c)
+        If SteelBoxA.Area <> 0.0 Then
+            Printing.ReportPrinter.PrintAlignedField(fileNumber, 0, StringTable.StringTable.GetString(157786) & SteelBoxA.Testo, NumericBoxA.Valore, -1, 40, 40, " "c, False, " "c)
         End If
 
         Printing.ReportPrinter.PrintBlankLines(fileNumber, 1)
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         ' designer text.
         Select Case _selectedType
 
-            Case "S"
+            Case LIT_CP_M0
 
                 Group1Label.Visible = False : GetInputBox6().Visible = False
                 Group3Label.Visible = False : GetInputBox4().Visible = False
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
                 Group2Label.Text = "SIGMA"
                 Group4Label.Text = "EPSILON"
 
-            Case "I"
+            Case LIT_CP_MN
 
                 Group3Label.Visible = False : GetInputBox4().Visible = False
                 Group6Label.Visible = False : GetInputBox1().Visible = False
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
                 Group2Label.Text = "EPS. C."
                 Group4Label.Text = "EPS. T."
 
-            Case "T"
+            Case LIT_CR_M0
 
                 Group1Label.Visible = False : GetInputBox6().Visible = False
                 Group5Label.Visible = False : GetInputBox2().Visible = False

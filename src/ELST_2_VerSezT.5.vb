@@ -27,7 +27,7 @@ Partial Public Class ELST_2_VerSezT
         g.Clear(Color.Gainsboro)
         ' Row 1 holds the largest abscissa and the last row the smallest, so the range is
         ' positive; equal ends give a zero range and an infinite scale.
-        rangeX = Max(curve1(1, 0) - curve1(lastIndex, 0), curve2(1, 0) - curve2(lastIndex, 0))
+        rangeX = Math.Max(curve1(1, 0) - curve1(lastIndex, 0), curve2(1, 0) - curve2(lastIndex, 0))
         Dim numTicks, tickValue, y, y2, y1 As Integer
         Dim axisPen, curvePen, linePen, dashPen, tickPen As Pen
         ' Example: a box 600 px wide gives drawWidth 550 and 450 usable px; rangeX 3000 then gives
@@ -132,7 +132,7 @@ Partial Public Class ELST_2_VerSezT
         Loop
 
         '=== Tacche sull'asse verticale
-        stepValue = Max(maxY, -minY) / numTicks
+        stepValue = Math.Max(maxY, -minY) / numTicks
         Select Case stepValue
             Case Is <= 10
                 stepValue = 10
@@ -455,21 +455,21 @@ Partial Public Class ELST_2_VerSezT
         '=== Sollecitazioni
         M_a = GetNoteInputBox2().Valore
         N_a = GetNoteInputBox1().Valore
+        '== Calcolo Resistenza di progetto
+        A = CDbl(cboTipoDiCls.Text.Substring(4, 2))
+        ' Example: A = 25 gives fcd = 0.7055 * 25 / 1.6 ≈ 11.02, stored divided by 1000 as
+        ' about 0.0110.
+        fcd = 0.7054999999999999 * A / 1.6
+        UnitWeight = fcd / 1000
+        fyk = LookupFactor(cboTipoDiFerro.Text)
+        ' Example: fyk = 450 gives fyd ≈ 391.3 and Cohesion ≈ 0.3913.
+        fyd = fyk / 1.15
+        Cohesion = fyd / 1000
         ' With both actions zero, the error is shown and 0 is returned. cds is left as the caller
         ' passed it, so RunCalculation reports a failed check.
         If M_a = 0 AndAlso N_a = 0 Then
             Dialogs.MessageDialogs.ShowErrorDetail(5, 1)
         Else
-            '== Calcolo Resistenza di progetto
-            A = CDbl(cboTipoDiCls.Text.Substring(4, 2))
-            ' Example: A = 25 gives fcd = 0.7055 * 25 / 1.6 ≈ 11.02, stored divided by 1000 as
-            ' about 0.0110.
-            fcd = 0.7054999999999999 * A / 1.6
-            UnitWeight = fcd / 1000
-            fyk = LookupFactor(cboTipoDiFerro.Text)
-            ' Example: fyk = 450 gives fyd ≈ 391.3 and Cohesion ≈ 0.3913.
-            fyd = fyk / 1.15
-            Cohesion = fyd / 1000
             '
             dummy = 0
             Eu_max = 0.01

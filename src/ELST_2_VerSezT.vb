@@ -97,6 +97,12 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     Private _resultTable2(6, 1) As Double
     Private TargetValue As Double
 
+    ' Section types: the titles of the four options and the names the drawings and the calculation read.
+    Private ReadOnly LIT_CP_M0 As String = Localization.getString("ST_Dis1")
+    Private ReadOnly LIT_CP_MN As String = Localization.getString("ST_Dis6")
+    Private ReadOnly LIT_CR_M0 As String = Localization.getString("ST_Dis7")
+    Private ReadOnly LIT_CR_MN As String = Localization.getString("ST_Dis9")
+
 #End Region
 
     ''' <summary>
