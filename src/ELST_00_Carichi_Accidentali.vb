@@ -601,14 +601,14 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
                 Sov += "kN/mq Categoria ambiente: " + Me.CATEGORIA_Interpiano.Text + vbCrLf
                 Select Case Me.CATEGORIA_Interpiano.Text.Trim
                     Case "1A - Ambienti ad uso residenziale" ' 1A - Ambienti ad uso residenziale
-                        Sov += Me.lbAmbiente.Text.Substring(0, 63) + vbCrLf
-                        Sov += Me.lbAmbiente.Text.Substring(64)
+                        Sov += Microsoft.VisualBasic.Left(Me.lbAmbiente.Text, 63) + vbCrLf
+                        Sov += Mid(Me.lbAmbiente.Text, 65)
                     Case "1B - Uffici aperti al pubblico" '1B - Uffici aperti al pubblico
-                        Sov += Me.lbAmbiente.Text.Substring(0, 48) + vbCrLf
-                        Sov += Me.lbAmbiente.Text.Substring(49)
+                        Sov += Microsoft.VisualBasic.Left(Me.lbAmbiente.Text, 48) + vbCrLf
+                        Sov += Mid(Me.lbAmbiente.Text, 50)
                     Case "1C - Ambienti suscettibili di affollamento" '1C - Ambienti suscettibili di affollamento
-                        Sov += Me.lbAmbiente.Text.Substring(0, 48) + vbCrLf
-                        Sov += Me.lbAmbiente.Text.Substring(49)
+                        Sov += Microsoft.VisualBasic.Left(Me.lbAmbiente.Text, 48) + vbCrLf
+                        Sov += Mid(Me.lbAmbiente.Text, 50)
                     Case Else
                         Sov += Me.lbAmbiente.Text
                 End Select
@@ -625,14 +625,14 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
                     Sov += Me.Categoria_Sottotetto.Text + vbCrLf
                     Select Case Me.Categoria_Sottotetto.Text.Trim
                         Case "1A - Ambienti ad uso residenziale" ' 1A - Ambienti ad uso residenziale
-                            Sov += Me.lblAmbiente_Sottotetto.Text.Substring(0, 63) + vbCrLf
-                            Sov += Me.lblAmbiente_Sottotetto.Text.Substring(64)
+                            Sov += Microsoft.VisualBasic.Left(Me.lblAmbiente_Sottotetto.Text, 63) + vbCrLf
+                            Sov += Mid(Me.lblAmbiente_Sottotetto.Text, 65)
                         Case "1B - Uffici aperti al pubblico" '1B - Uffici aperti al pubblico
-                            Sov += Me.lblAmbiente_Sottotetto.Text.Substring(0, 48) + vbCrLf
-                            Sov += Me.lblAmbiente_Sottotetto.Text.Substring(49)
+                            Sov += Microsoft.VisualBasic.Left(Me.lblAmbiente_Sottotetto.Text, 48) + vbCrLf
+                            Sov += Mid(Me.lblAmbiente_Sottotetto.Text, 50)
                         Case "1C - Ambienti suscettibili di affollamento" '1C - Ambienti suscettibili di affollamento
-                            Sov += Me.lblAmbiente_Sottotetto.Text.Substring(0, 48) + vbCrLf
-                            Sov += Me.lblAmbiente_Sottotetto.Text.Substring(49)
+                            Sov += Microsoft.VisualBasic.Left(Me.lblAmbiente_Sottotetto.Text, 48) + vbCrLf
+                            Sov += Mid(Me.lblAmbiente_Sottotetto.Text, 50)
                         Case Else
                             Sov += Me.lblAmbiente_Sottotetto.Text
                     End Select
@@ -651,14 +651,14 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
                     Sov += "kN/mq Categoria ambiente: " + Me.CATEGORIA_COPERTURA.Text + vbCrLf
                     Select Case Me.CATEGORIA_COPERTURA.Text.Trim
                         Case "1A - Ambienti ad uso residenziale" ' 1A - Ambienti ad uso residenziale
-                            Sov += Me.lblAmbiente_Copertura.Text.Substring(0, 64) + vbCrLf
-                            Sov += Me.lblAmbiente_Copertura.Text.Substring(65)
+                            Sov += Microsoft.VisualBasic.Left(Me.lblAmbiente_Copertura.Text, 64) + vbCrLf
+                            Sov += Mid(Me.lblAmbiente_Copertura.Text, 66)
                         Case "1B - Uffici aperti al pubblico" '1B - Uffici aperti al pubblico
-                            Sov += Me.lblAmbiente_Copertura.Text.Substring(0, 48) + vbCrLf
-                            Sov += Me.lblAmbiente_Copertura.Text.Substring(49)
+                            Sov += Microsoft.VisualBasic.Left(Me.lblAmbiente_Copertura.Text, 48) + vbCrLf
+                            Sov += Mid(Me.lblAmbiente_Copertura.Text, 50)
                         Case "1C - Ambienti suscettibili di affollamento" '1C - Ambienti suscettibili di affollamento
-                            Sov += Me.lblAmbiente_Copertura.Text.Substring(0, 48) + vbCrLf
-                            Sov += Me.lblAmbiente_Copertura.Text.Substring(49)
+                            Sov += Microsoft.VisualBasic.Left(Me.lblAmbiente_Copertura.Text, 48) + vbCrLf
+                            Sov += Mid(Me.lblAmbiente_Copertura.Text, 50)
                         Case Else
                             Sov += Me.lblAmbiente_Copertura.Text
                     End Select
