@@ -2,49 +2,49 @@ Partial Class ELST_00_Carichi_Finiture
     Inherits System.Windows.Forms.Form
 
     Public WithEvents fraRIPARTITI As System.Windows.Forms.GroupBox
-    Public WithEvents TypeLabel5 As System.Windows.Forms.Label
-    Public WithEvents TypeLabel2 As System.Windows.Forms.Label
-    Public WithEvents TypeLabel4 As System.Windows.Forms.Label
-    Public WithEvents TypeLabel3 As System.Windows.Forms.Label
-    Public WithEvents TypeLabel1 As System.Windows.Forms.Label
-    Public WithEvents TypeLabel0 As System.Windows.Forms.Label
-    Friend WithEvents loadTabs As System.Windows.Forms.TabControl
+    Public WithEvents TypeLabel52 As System.Windows.Forms.Label
+    Public WithEvents TypeLabel22 As System.Windows.Forms.Label
+    Public WithEvents TypeLabel42 As System.Windows.Forms.Label
+    Public WithEvents TypeLabel32 As System.Windows.Forms.Label
+    Public WithEvents TypeLabel12 As System.Windows.Forms.Label
+    Public WithEvents TypeLabel02 As System.Windows.Forms.Label
+    Friend WithEvents mainTabControl As System.Windows.Forms.TabControl
     Friend WithEvents tabPageA As System.Windows.Forms.TabPage
     Public WithEvents SpecificationGroup2 As System.Windows.Forms.GroupBox
-    Friend WithEvents optionB9 As Opzione.opzione
-    Friend WithEvents optionB8 As Opzione.opzione
-    Friend WithEvents optionB7 As Opzione.opzione
-    Friend WithEvents optionB6 As Opzione.opzione
-    Friend WithEvents optionB5 As Opzione.opzione
-    Friend WithEvents optionB4 As Opzione.opzione
-    Friend WithEvents optionB3 As Opzione.opzione
-    Friend WithEvents optionB2 As Opzione.opzione
-    Friend WithEvents optionB1 As Opzione.opzione
+    Friend WithEvents option1 As Opzione.opzione
+    Friend WithEvents option2 As Opzione.opzione
+    Friend WithEvents option3 As Opzione.opzione
+    Friend WithEvents option4 As Opzione.opzione
+    Friend WithEvents option5 As Opzione.opzione
+    Friend WithEvents option6 As Opzione.opzione
+    Friend WithEvents option7 As Opzione.opzione
+    Friend WithEvents option8 As Opzione.opzione
+    Friend WithEvents option9 As Opzione.opzione
     Friend WithEvents tabPageB As System.Windows.Forms.TabPage
     Public WithEvents SpecificationGroup7 As System.Windows.Forms.GroupBox
-    Friend WithEvents optionG17 As Opzione.opzione
-    Friend WithEvents optionG16 As Opzione.opzione
-    Friend WithEvents optionG15 As Opzione.opzione
-    Friend WithEvents optionG14 As Opzione.opzione
-    Friend WithEvents optionG13 As Opzione.opzione
-    Friend WithEvents optionG12 As Opzione.opzione
-    Friend WithEvents optionG11 As Opzione.opzione
-    Friend WithEvents optionG10 As Opzione.opzione
-    Friend WithEvents optionG9 As Opzione.opzione
-    Friend WithEvents optionG6 As Opzione.opzione
-    Friend WithEvents optionG5 As Opzione.opzione
-    Friend WithEvents optionG4 As Opzione.opzione
-    Friend WithEvents optionG3 As Opzione.opzione
-    Friend WithEvents optionG2 As Opzione.opzione
-    Friend WithEvents optionG1 As Opzione.opzione
-    Friend WithEvents optionG8 As Opzione.opzione
-    Friend WithEvents optionG7 As Opzione.opzione
+    Friend WithEvents option10 As Opzione.opzione
+    Friend WithEvents option11 As Opzione.opzione
+    Friend WithEvents option12 As Opzione.opzione
+    Friend WithEvents option13 As Opzione.opzione
+    Friend WithEvents option14 As Opzione.opzione
+    Friend WithEvents option15 As Opzione.opzione
+    Friend WithEvents option16 As Opzione.opzione
+    Friend WithEvents option17 As Opzione.opzione
+    Friend WithEvents option18 As Opzione.opzione
+    Friend WithEvents option19 As Opzione.opzione
+    Friend WithEvents option20 As Opzione.opzione
+    Friend WithEvents option21 As Opzione.opzione
+    Friend WithEvents option22 As Opzione.opzione
+    Friend WithEvents option23 As Opzione.opzione
+    Friend WithEvents option24 As Opzione.opzione
+    Friend WithEvents option25 As Opzione.opzione
+    Friend WithEvents option26 As Opzione.opzione
     Friend WithEvents tabPageC As System.Windows.Forms.TabPage
     Public WithEvents SpecificationGroup6 As System.Windows.Forms.GroupBox
-    Friend WithEvents optionF3 As Opzione.opzione
-    Friend WithEvents optionF2 As Opzione.opzione
-    Friend WithEvents optionF1 As Opzione.opzione
+    Friend WithEvents option27 As Opzione.opzione
+    Friend WithEvents option28 As Opzione.opzione
+    Friend WithEvents option29 As Opzione.opzione
     Friend WithEvents tabPageD As System.Windows.Forms.TabPage
-    Friend WithEvents panel As System.Windows.Forms.Panel
-    Public WithEvents lblMassetto0 As System.Windows.Forms.Label
+    Friend WithEvents sidePanel As System.Windows.Forms.Panel
+    Public WithEvents massettoLabel As System.Windows.Forms.Label
 End Class
