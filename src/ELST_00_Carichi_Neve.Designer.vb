@@ -125,7 +125,7 @@ Partial Class ELST_00_Carichi_Neve
         Me.cbEsposizione.BackColor = System.Drawing.Color.LightSkyBlue
         Me.cbEsposizione.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbEsposizione.FormattingEnabled = True
-        Me.cbEsposizione.Items.AddRange(New Object() {"BASSO", "MEDIO", "ALTO"})
+        Me.cbEsposizione.Items.AddRange(New Object() {"1,10 BASSO", "1,00 MEDIO", "0,90 ALTO"})
         Me.cbEsposizione.Location = New System.Drawing.Point(137, 22)
         Me.cbEsposizione.Name = "cbEsposizione"
         Me.cbEsposizione.Size = New System.Drawing.Size(231, 22)

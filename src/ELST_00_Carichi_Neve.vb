@@ -145,4 +145,9 @@ Public NotInheritable Class ELST_00_Carichi_Neve
         Return risultato
     End Function
 
+    ' Accessor of the windows that open this dialog: the option of the zone without snow load.
+    Public Function GetZone0Option() As Opzione.opzione
+        Return Zona0
+    End Function
+
 End Class
