@@ -5,7 +5,7 @@ Imports GraphAnnotations
 Partial Public Class ELST_C
 	Inherits System.Windows.Forms.Form
 
-	Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		' 963 is the Unicode code point of the Greek small letter sigma (σ), so the three labels
 		' show a bare σ.
 		_sigma = System.Convert.ToChar(963)
@@ -62,7 +62,7 @@ Partial Public Class ELST_C
 		CType(GetStartOption(), Windows.Forms.RadioButton).PerformClick()
 		GetHeaderLabel().Text = ""
 	End Sub
-	Private Sub OnModeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OnModeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles [Option].Click, Option2.Click
 
 		Dim Indice As String = CType(eventSender, Opzione.opzione).Name
 
@@ -95,7 +95,7 @@ Partial Public Class ELST_C
 
 
 	End Sub
-	Private Sub OnSelectionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OnSelectionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumericBoxEleventh.Enter, NumericBoxTwelfth.Enter, NumericBoxThirteenth.Enter
 		Dim Indice As String = CType(eventSender, BoxNumerico.BoxNumerico).Name
 
 		Select Case Indice
@@ -110,16 +110,16 @@ Partial Public Class ELST_C
 
 	End Sub
 
-	Private Sub OnNoteReset(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OnNoteReset(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumericBoxEleventh.Leave, NumericBoxTwelfth.Leave, NumericBoxThirteenth.Leave
 		NotaS.Text = CreandoNLamiere
 	End Sub
 
 
-	Private Sub OnFerroTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OnFerroTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged
 		_resultDrawn = False
 		ResetResults()
 	End Sub
-	Private Sub OnClsTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub OnClsTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboTipoDiCls.SelectedIndexChanged
 		_resultDrawn = False
 		ResetResults()
 	End Sub
@@ -287,4 +287,47 @@ Partial Public Class ELST_C
 
 		DrawChart(oG, Ix)
 	End Sub
+
+	' nomi dei due tipi di sezione (fraTipoDiSezione), come li dà InitializeComponent
+	Private Function CreoOpzSx() As String
+		Return "Option"
+	End Function
+	Private Function CreoOpzDx() As String
+		Return "Option2"
+	End Function
+
+	' tipo di sezione: "A-A" piena, "L-T" anulare (il calcolo legge il diametro interno solo per "L-T")
+	Private Function CreoTipoCo() As String
+		Return "A-A"
+	End Function
+	Private Function CreoTipoCo11() As String
+		Return "L-T"
+	End Function
+
+	Private Function CreoTextSx() As String
+		Return "ELST: SEZIONE CIRCOLARE PIENA IN C.A."
+	End Function
+	Private Function CreoText11() As String
+		Return "ELST: SEZIONE CIRCOLARE ANULARE IN C.A."
+	End Function
+	Private Function CreoSG111() As String
+		Return "Diametro (cm)"
+	End Function
+	Private Function CreoSG11() As String
+		Return "Diametro esterno (cm)"
+	End Function
+
+	' note delle tre tensioni ammissibili (GroupBox1), come in ELST_T_TA
+	Private Function CreoDtaToS() As String
+		Return "PROVENIENTI DA GEN-PRE"
+	End Function
+	Private Function CreoDtaD2S() As String
+		Return "PROVENIENTI DA GEN-PRE"
+	End Function
+	Private Function CreoDtaP1S() As String
+		Return "PROVENIENTE DA GEN-PRE"
+	End Function
+	Private Function CreandoNLamiere() As String
+		Return "MODIFICABILE ED UTILIZZATA IN TUTTE LE TEMATICHE"
+	End Function
 End Class

@@ -215,7 +215,7 @@ Partial Public NotInheritable Class ELST_C
         'VISUALIZZAZIONE Area e Delta A-------------------------
         If Results(1) >= 0.0# Then
             Dim areaPoints(12) As Double
-            For i = i To 8
+            For i = 1 To 8
                 areaPoints(i) = Samples(6 + 2 * i)
             Next
             ' These are the edge x positions of the width Samples(4) centred in Samples(1). For
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class ELST_C
             DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(17).ToString("0.000"), "0.000", 11, True, "")
         ElseIf Samples(24) >= 0.0# Then
             Dim areaPoints(12) As Double
-            For i = i To 8
+            For i = 1 To 8
                 areaPoints(i) = Samples(6 + 2 * i)
             Next
             areaPoints(9) = (Samples(1) - Samples(4)) / 2

@@ -167,6 +167,7 @@ Partial Public NotInheritable Class ELST_C
                     u = 0.7 * _concreteLimit
                 End If
         End Select
+        ValueThreshold = _concreteLimit
         GetNumericBoxEleventh().Valore = NumberFormatter.RoundValue(_concreteLimit, 2, "")
         GetShearStressBox().Valore = NumberFormatter.RoundValue(u, 2, "")
 

@@ -1,6 +1,14 @@
 Partial NotInheritable Class ELST_C
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        ' gli indici partono da 1, come in OnFormLoad e nel calcolo; Results e _results sono lo stesso vettore
+        ReDim _ferroBoxes(8), _numericBoxesSetA(8), _numericBoxesSetB(2), _numericBoxesSetC(3), _fluxBoxes(7), _ferroTextBoxes(2)
+        ReDim Samples(25), _savedInputs(25), _results(19)
+        Results = _results
+        InitializeComponent()
+    End Sub
+
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

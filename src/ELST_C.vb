@@ -509,7 +509,7 @@ Partial Public Class ELST_C
         Me.[Option].Font = New System.Drawing.Font("", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.[Option].ForeColor = System.Drawing.Color.Blue
         Me.[Option].Location = New System.Drawing.Point(8, 22)
-        Me.[Option].Name = ""
+        Me.[Option].Name = "Option"
         Me.[Option].Size = New System.Drawing.Size(110, 20)
         Me.[Option].TabIndex = 79
         Me.[Option].Text = ""
@@ -517,7 +517,7 @@ Partial Public Class ELST_C
         Me.Option2.Font = New System.Drawing.Font("", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Option2.ForeColor = System.Drawing.Color.Blue
         Me.Option2.Location = New System.Drawing.Point(8, 42)
-        Me.Option2.Name = ""
+        Me.Option2.Name = "Option2"
         Me.Option2.Size = New System.Drawing.Size(110, 20)
         Me.Option2.TabIndex = 75
         Me.Option2.Text = ""
@@ -1135,7 +1135,7 @@ Partial Public Class ELST_C
         Me.cboTipoDiFerro.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTipoDiFerro.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTipoDiFerro.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTipoDiFerro.Items.AddRange(New Object() {"", "", "", ""})
+        Me.cboTipoDiFerro.Items.AddRange(New Object() {"FeB22k", "FeB32k", "FeB38k", "FeB44k"})
         Me.cboTipoDiFerro.Location = New System.Drawing.Point(90, 45)
         Me.cboTipoDiFerro.Name = ""
         Me.cboTipoDiFerro.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1145,7 +1145,7 @@ Partial Public Class ELST_C
         Me.cboTipoDiCls.Cursor = System.Windows.Forms.Cursors.Default
         Me.cboTipoDiCls.Font = New System.Drawing.Font("", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTipoDiCls.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTipoDiCls.Items.AddRange(New Object() {"", "", "", ""})
+        Me.cboTipoDiCls.Items.AddRange(New Object() {"250", "300", "350", "400"})
         Me.cboTipoDiCls.Location = New System.Drawing.Point(90, 15)
         Me.cboTipoDiCls.Name = ""
         Me.cboTipoDiCls.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1218,7 +1218,7 @@ Partial Public Class ELST_C
         Me.NumericBoxThirteenth.Location = New System.Drawing.Point(349, 14)
         Me.NumericBoxThirteenth.MantieniColore = False
         Me.NumericBoxThirteenth.Multiline = True
-        Me.NumericBoxThirteenth.Name = ""
+        Me.NumericBoxThirteenth.Name = "NumericBoxThirteenth"
         Me.NumericBoxThirteenth.NumeroCifreDecimali = 2
         Me.NumericBoxThirteenth.ReadOnly = True
         Me.NumericBoxThirteenth.SempreDecimali = False
@@ -1237,7 +1237,7 @@ Partial Public Class ELST_C
         Me.NumericBoxTwelfth.Location = New System.Drawing.Point(221, 14)
         Me.NumericBoxTwelfth.MantieniColore = False
         Me.NumericBoxTwelfth.Multiline = True
-        Me.NumericBoxTwelfth.Name = ""
+        Me.NumericBoxTwelfth.Name = "NumericBoxTwelfth"
         Me.NumericBoxTwelfth.NumeroCifreDecimali = 2
         Me.NumericBoxTwelfth.ReadOnly = True
         Me.NumericBoxTwelfth.SempreDecimali = False
@@ -1286,7 +1286,7 @@ Partial Public Class ELST_C
         Me.NumericBoxEleventh.Location = New System.Drawing.Point(32, 16)
         Me.NumericBoxEleventh.MantieniColore = False
         Me.NumericBoxEleventh.Multiline = True
-        Me.NumericBoxEleventh.Name = ""
+        Me.NumericBoxEleventh.Name = "NumericBoxEleventh"
         Me.NumericBoxEleventh.NumeroCifreDecimali = 2
         Me.NumericBoxEleventh.ReadOnly = True
         Me.NumericBoxEleventh.SempreDecimali = False

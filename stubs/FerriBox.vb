@@ -26,7 +26,7 @@ Namespace FerriBox
         Public ReadOnly Property Area As Double
             Get
                 Dim somma As Double = 0
-                For Each gruppo As Match In Regex.Matches(If(Text, ""), "(\d*)\s*[FfØø]\s*(\d+(?:[.,]\d+)?)")
+                For Each gruppo As Match In Regex.Matches(If(Text, ""), "(\d*)\s*[xX]?\s*[FfØø]\s*(\d+(?:[.,]\d+)?)")
                     Dim numero As Integer = If(gruppo.Groups(1).Value = "", 1, CInt(gruppo.Groups(1).Value))
                     Dim diametro As Double = Double.Parse(gruppo.Groups(2).Value.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                     somma += numero * Math.PI * diametro * diametro / 400.0

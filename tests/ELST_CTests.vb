@@ -1,0 +1,108 @@
+''' <summary>ELST_C: sezione circolare in c.a. (piena o anulare) a tensioni ammissibili.</summary>
+Public Class ELST_CTests
+
+    ' sezione piena D 40, 3ø20 a 4 cm e 3ø20 a 36 cm, calcestruzzo 300 e FeB44k come all'avvio
+    Private Shared Function Finestra(ByVal momento As Double, ByVal sforzo As Double) As ELST_C
+        Dim f As New ELST_C()
+        f.Show()
+        f.GeometryBox1.Valore = 40
+        f.Ferribox9.Testo = ""
+        f.AD9.Valore = 0
+        f.FerriBoxFirst.Testo = "3ø20"
+        f.AD1.Valore = 4
+        f.FerriBoxSecond.Testo = "3ø20"
+        f.AD2.Valore = 36
+        f.NumericBoxFirst.Valore = momento
+        f.NumericBoxSecond.Valore = sforzo
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SezionePienaTuttaCompressa()
+        ' M = 100 daNm (10000 daNcm), N = -100000: Ah = 1256.64 + 15·18.85 = 1539.38,
+        ' Ih = π·40⁴/64 + 15·2·9.42·16² = 198046, σc = N/Ah ∓ M·20/Ih
+        Dim f As ELST_C = Finestra(100, -100000)
+        Try
+            Dim messaggi As List(Of String) = Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Empty(messaggi)
+            Assert.False(f.NumericBoxFourth.Visible)
+            Assert.Equal(-65.97, f.NumericBoxSeventh.Valore, 2)
+            Assert.Equal(-63.95, f.NumericBoxEighth.Valore, 2)
+            Assert.Equal(-986.54, f.NumericBoxNinth.Valore, 2)
+            Assert.Equal(-962.3, f.NumericBoxTenth.Valore, 2)
+            Assert.Equal(97.5, f.NumericBoxEleventh.Valore)
+            Assert.Equal(68.25, f.NumericBoxTwelfth.Valore)
+            Assert.Equal(2600.0, f.NumericBoxThirteenth.Valore)
+            Assert.Equal("Verfica soddisfatta", f.HeaderLabel.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SezioneAnulareLeggeIlDiametroInterno()
+        ' valori proposti dal tipo anulare (D 210, Di 190, 4ø24 su 200, N -200000) con M = 0:
+        ' σc = N / (π·(210² - 190²)/4 + 15·18.10) = -30.51; le due domande (barre concentrate,
+        ' armatura sotto l'1%) hanno risposta Sì
+        Dim f As New ELST_C()
+        f.Show()
+        Try
+            f.Option2.PerformClick()
+            Assert.False(f.GeometryBox2.Visible)
+            f.NumericBoxFirst.Valore = 0
+            Dim messaggi As List(Of String) = Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Equal(2, messaggi.Count)
+            Assert.Equal(-30.51, f.NumericBoxSeventh.Valore, 2)
+            Assert.Equal(-30.51, f.NumericBoxEighth.Valore, 2)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EsitoSecondoLaTensioneSuperata()
+        ' valori proposti: la sezione piena supera σc (97,5), quella anulare σf (2600)
+        Dim f As New ELST_C()
+        f.Show()
+        Try
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.True(Math.Abs(f.NumericBoxSeventh.Valore) > 97.5)
+            Assert.Equal("Verfica non soddisfatta per sezione parzializzata a momento positivo", f.HeaderLabel.Text)
+            f.Option2.PerformClick()
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.True(f.NumericBoxTenth.Valore > 2600)
+            Assert.Equal("Verfica non soddisfatta per sezione parzializzata a momento negativo", f.HeaderLabel.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AzioniNulleEArmaturaScarsaFermanoIlCalcolo()
+        Dim f As ELST_C = Finestra(0, 0)
+        Try
+            ' M e N nulli: errore 5.1, nessun risultato
+            Dim messaggi As List(Of String) = Modali.Esegui(Sub() f.cmdCalcola.PerformClick())
+            Assert.Single(messaggi)
+            Assert.Contains("[415904]", messaggi(0))
+            Assert.Equal("", f.HeaderLabel.Text)
+
+            ' 4ø16 = 8,04 cm² su 1256,6 cm²: sotto l'1% chiesto fuori dai pilastri (No ferma il calcolo),
+            ' sopra lo 0,3% dei pilastri
+            f.FerriBoxFirst.Testo = "2ø16"
+            f.FerriBoxSecond.Testo = "2ø16"
+            f.NumericBoxFirst.Valore = 100
+            f.NumericBoxSecond.Valore = -100000
+            messaggi = Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.No)
+            Assert.Single(messaggi)
+            Assert.Contains("[425880]", messaggi(0))
+            Assert.Equal(0.0, f.NumericBoxSeventh.Valore)
+            f.Zona_Inferiore.Checked = True
+            Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.No))
+            Assert.Equal("Verfica soddisfatta", f.HeaderLabel.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+End Class
