@@ -135,8 +135,7 @@ Public Class ELST_2_VerSezTTests
             Rettangolare(f)
             f.NoteInputBox2.Valore = 10
             f.NoteInputBox1.Valore = -400
-            ' The editor and the file are joined by a hidden string, so Shell finds no program.
-            Assert.Throws(Of FileNotFoundException)(Sub() Modali.Esegui(Sub() f.ConfirmButton.PerformClick()))
+            Modali.Esegui(Sub() f.ConfirmButton.PerformClick())
             Dim relazione As String = File.ReadAllText(cartella & "[156608]")
             Assert.Contains("[156822]Rettangolare", relazione)
             Assert.Matches("\[157562\]2F12 +4,0", relazione)

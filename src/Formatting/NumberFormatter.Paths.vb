@@ -194,10 +194,12 @@ Namespace Global.Formatting
 #Region "Editor"
 
         ' Le relazioni RTF vanno al word processor, quelle di solo testo all'editor di testo.
+        ' EditorPath, ViewerPath e Percorso sono il comando a cui i chiamanti accodano subito
+        ' l'argomento della relazione: terminano con lo spazio che separa i due.
 
         Public Shared ReadOnly Property EditorPath As String
             Get
-                Return EditorWP
+                Return EditorWP & " "
             End Get
         End Property
 
@@ -215,13 +217,13 @@ Namespace Global.Formatting
 
         Public Shared ReadOnly Property ViewerPath As String
             Get
-                Return EditorASCII
+                Return EditorASCII & " "
             End Get
         End Property
 
         Public Shared ReadOnly Property Percorso As String
             Get
-                Return EditorASCII
+                Return EditorASCII & " "
             End Get
         End Property
 
