@@ -10,8 +10,6 @@ Partial Public Class ELST_2_VerSezQ
     ''' different instance unhooks those handlers from the old control and hooks them to the new
     ''' one. Friend lets any code in the assembly make that assignment.
     ''' </summary>
-    Friend WithEvents _barY29 As BoxNumerico.BoxNumerico
-
     Friend WithEvents _barX29 As BoxNumerico.BoxNumerico
 
     Friend WithEvents _barY28 As BoxNumerico.BoxNumerico
@@ -105,5 +103,4 @@ Partial Public Class ELST_2_VerSezQ
 
     Friend WithEvents _barX13 As BoxNumerico.BoxNumerico
 
-    Friend WithEvents _barY12 As BoxNumerico.BoxNumerico
 End Class

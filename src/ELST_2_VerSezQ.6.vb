@@ -1,11 +1,11 @@
 Partial Public Class ELST_2_VerSezQ
     Inherits System.Windows.Forms.Form
 
-    Dim Ci() As Double
+    Dim Ci(0 To 2) As Double
 
 #Region " SUB AGGIORNAMENTO GUI"
 
-    Private Sub ResetInputs(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetInputs(ByVal sender As Object, ByVal e As EventArgs) Handles newCaseButton.Click
 
         ' The vertex and bar counts are zeroed before UpdateVertexRows and UpdateRowVisibility.
         ' With zero counts, every row is hidden and the layout options are disabled.
@@ -40,7 +40,7 @@ Partial Public Class ELST_2_VerSezQ
     ' ###########################
     '     GESTIONE DEL FOCUS
     ' ###########################
-    Private Sub ShowControlHelp(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowControlHelp(ByVal sender As Object, ByVal e As EventArgs) Handles stressBox1.Enter, stressBox2.Enter, stressBox3.Enter
         GetLabel1().BackColor = Color.LightGreen
         ' CType throws InvalidCastException if this handler is attached to a control that is not a
         ' BoxNumerico.
@@ -54,7 +54,7 @@ Partial Public Class ELST_2_VerSezQ
         End Select
     End Sub
 
-    Private Sub ClearControlHelp(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearControlHelp(ByVal sender As Object, ByVal e As EventArgs) Handles stressBox1.Leave, stressBox2.Leave, stressBox3.Leave
         GetLabel1().BackColor = Color.Transparent
         GetLabel1().Text = ""
         ' Leaving an input clears the results and the calculated flag, so a report is never built
@@ -68,7 +68,7 @@ Partial Public Class ELST_2_VerSezQ
     '  ############################
     ' GESTIONE DISEGNI SCELTE 
     ' ############################
-    Private Sub OnSizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles vertexCountBox.Leave
 
         ' A size change makes the current results stale, so they are cleared before the rows are
         ' rebuilt.
@@ -79,7 +79,7 @@ Partial Public Class ELST_2_VerSezQ
         UpdateCalculateState()
     End Sub
 
-    Private Sub UpdateGroupEnabled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateGroupEnabled(ByVal sender As Object, ByVal e As EventArgs) Handles vertexCountBox.Leave, barCountBox.Leave, TabsControl.SelectedIndexChanged
         UpdateVertexRows()
         UpdateRowVisibility()
         ' A group with a zero count is disabled, so no rows are edited for it.
@@ -104,7 +104,7 @@ Partial Public Class ELST_2_VerSezQ
         UpdateCalculateState()
     End Sub
 
-    Private Sub optFerro_click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub optFerro_click(ByVal sender As Object, ByVal e As EventArgs) Handles option1.Click, option2.Click, option3.Click, option4.Click
 
         Dim FC As String = ""
         Select Case CType(sender, Opzione.opzione).Name
@@ -120,7 +120,7 @@ Partial Public Class ELST_2_VerSezQ
         ShowLayoutLabels(FC)
     End Sub
 
-    Private Sub ApplyLayout(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ApplyLayout(ByVal sender As Object, ByVal e As EventArgs) Handles coordinateCalcButton.Click
 
         Dim sez As String = ""
         ' If more than one option is checked, the later test overwrites sez, so the order of these
@@ -134,107 +134,107 @@ Partial Public Class ELST_2_VerSezQ
         ' Temperature copies Width, so moving a copy above its source would copy the old value.
         Select Case sez
             Case StringTable.StringTable.rString(144038)
-                get_WidthBox().Valore = 0
-                get_PressureBox().Valore = 0
-                get_TemperatureBox().Valore = 0
-                get_WeightBox().Valore = GetRateBox().Valore
-                get_DensityBox().Valore = GetMinBox().Valore
-                get_MassBox().Valore = GetRateBox().Valore
-                get_ApexBox().Valore = GetMinBox().Valore
-                get_SlantBox().Valore = 0
+                WidthBox.Valore = 0
+                PressureBox.Valore = 0
+                TemperatureBox.Valore = 0
+                WeightBox.Valore = GetRateBox().Valore
+                DensityBox.Valore = GetMinBox().Valore
+                MassBox.Valore = GetRateBox().Valore
+                ApexBox.Valore = GetMinBox().Valore
+                SlantBox.Valore = 0
             Case StringTable.StringTable.rString(144066)
                 ' Half-difference and half-sum of the two dimensions. With Max 60 and Min 30,
                 ' Width is 15 and Angle is 45.
-                get_WidthBox().Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
-                get_PressureBox().Valore = 0
-                get_TemperatureBox().Valore = get_WidthBox().Valore
-                get_WeightBox().Valore = GetRateBox().Valore - GetUnitBox().Valore
-                get_DensityBox().Valore = 0
-                get_MassBox().Valore = get_WeightBox().Valore
-                get_ApexBox().Valore = 0
-                get_SlantBox().Valore = GetRateBox().Valore
-                get_ChordBox().Valore = GetMaxBox().Valore
-                get_ApothemBox().Valore = GetRateBox().Valore
-                get_SurfaceBox().Valore = GetMaxBox().Valore
-                get_VolumeBox().Valore = get_WeightBox().Valore
-                get_AngleBox().Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
-                get_CircumferenceBox().Valore = get_WeightBox().Valore
-                get_DiameterBox().Valore = get_AngleBox().Valore
-                get_SideBox().Valore = 0
+                WidthBox.Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
+                PressureBox.Valore = 0
+                TemperatureBox.Valore = WidthBox.Valore
+                WeightBox.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                DensityBox.Valore = 0
+                MassBox.Valore = WeightBox.Valore
+                ApexBox.Valore = 0
+                SlantBox.Valore = GetRateBox().Valore
+                ChordBox.Valore = GetMaxBox().Valore
+                ApothemBox.Valore = GetRateBox().Valore
+                SurfaceBox.Valore = GetMaxBox().Valore
+                VolumeBox.Valore = WeightBox.Valore
+                AngleBox.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                CircumferenceBox.Valore = WeightBox.Valore
+                DiameterBox.Valore = AngleBox.Valore
+                SideBox.Valore = 0
             Case StringTable.StringTable.rString(144074)
-                get_WidthBox().Valore = 0
-                get_PressureBox().Valore = 0
-                get_TemperatureBox().Valore = 0
-                get_WeightBox().Valore = GetTotalBox().Valore
-                get_DensityBox().Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
-                get_MassBox().Valore = get_WeightBox().Valore
-                get_ApexBox().Valore = get_DensityBox().Valore
-                get_SlantBox().Valore = GetRateBox().Valore
-                get_ChordBox().Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
-                get_ApothemBox().Valore = get_SlantBox().Valore
-                get_SurfaceBox().Valore = get_ChordBox().Valore
-                get_VolumeBox().Valore = get_WeightBox().Valore
-                get_AngleBox().Valore = GetDiscountBox().Valore
-                get_CircumferenceBox().Valore = get_WeightBox().Valore
-                get_DiameterBox().Valore = get_AngleBox().Valore
-                get_SideBox().Valore = 0
+                WidthBox.Valore = 0
+                PressureBox.Valore = 0
+                TemperatureBox.Valore = 0
+                WeightBox.Valore = GetTotalBox().Valore
+                DensityBox.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                MassBox.Valore = WeightBox.Valore
+                ApexBox.Valore = DensityBox.Valore
+                SlantBox.Valore = GetRateBox().Valore
+                ChordBox.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                ApothemBox.Valore = SlantBox.Valore
+                SurfaceBox.Valore = ChordBox.Valore
+                VolumeBox.Valore = WeightBox.Valore
+                AngleBox.Valore = GetDiscountBox().Valore
+                CircumferenceBox.Valore = WeightBox.Valore
+                DiameterBox.Valore = AngleBox.Valore
+                SideBox.Valore = 0
 
             Case StringTable.StringTable.rString(144098)
                 ' The branch is chosen so that the half-difference of Max and Discount is never
                 ' negative. With Max 40 and Discount 30, Base is 5. With Max 30 and Discount 40,
                 ' Chord is 5.
                 If GetMaxBox().Valore >= GetDiscountBox().Valore Then
-                    get_WidthBox().Valore = 0
-                    get_PressureBox().Valore = GetRateBox().Valore - GetUnitBox().Valore
-                    get_TemperatureBox().Valore = 0
-                    get_WeightBox().Valore = GetRateBox().Valore
-                    get_DensityBox().Valore = GetMaxBox().Valore
-                    get_MassBox().Valore = get_WeightBox().Valore
-                    get_ApexBox().Valore = get_DensityBox().Valore
-                    get_SlantBox().Valore = get_PressureBox().Valore
-                    get_ChordBox().Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
-                    get_ApothemBox().Valore = get_SlantBox().Valore
-                    get_SurfaceBox().Valore = get_ChordBox().Valore
-                    get_VolumeBox().Valore = GetTotalBox().Valore
-                    get_AngleBox().Valore = GetMaxBox().Valore / 2 + GetDiscountBox().Valore / 2
-                    get_CircumferenceBox().Valore = get_VolumeBox().Valore
-                    get_DiameterBox().Valore = get_AngleBox().Valore
-                    get_SideBox().Valore = 0
+                    WidthBox.Valore = 0
+                    PressureBox.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    TemperatureBox.Valore = 0
+                    WeightBox.Valore = GetRateBox().Valore
+                    DensityBox.Valore = GetMaxBox().Valore
+                    MassBox.Valore = WeightBox.Valore
+                    ApexBox.Valore = DensityBox.Valore
+                    SlantBox.Valore = PressureBox.Valore
+                    ChordBox.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                    ApothemBox.Valore = SlantBox.Valore
+                    SurfaceBox.Valore = ChordBox.Valore
+                    VolumeBox.Valore = GetTotalBox().Valore
+                    AngleBox.Valore = GetMaxBox().Valore / 2 + GetDiscountBox().Valore / 2
+                    CircumferenceBox.Valore = VolumeBox.Valore
+                    DiameterBox.Valore = AngleBox.Valore
+                    SideBox.Valore = 0
 
-                    get_BaseBox().Valore = GetMaxBox().Valore / 2 - GetDiscountBox().Valore / 2
+                    BaseBox.Valore = GetMaxBox().Valore / 2 - GetDiscountBox().Valore / 2
                     GetOffsetBox().Valore = 0
-                    get_PerimeterBox().Valore = get_BaseBox().Valore
+                    PerimeterBox.Valore = BaseBox.Valore
 
-                    get_AreaBox().Valore = get_VolumeBox().Valore
+                    AreaBox.Valore = VolumeBox.Valore
                     GetNumericBox4().Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
-                    GetNumericBox3().Valore = get_VolumeBox().Valore
+                    GetNumericBox3().Valore = VolumeBox.Valore
                     GetNumericBox2().Valore = GetNumericBox4().Valore
-                    GetNumericBox15().Valore = get_PressureBox().Valore
+                    GetNumericBox15().Valore = PressureBox.Valore
                 Else
-                    get_WidthBox().Valore = 0
-                    get_PressureBox().Valore = 0
-                    get_TemperatureBox().Valore = 0
-                    get_WeightBox().Valore = GetTotalBox().Valore
-                    get_DensityBox().Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
-                    get_MassBox().Valore = get_WeightBox().Valore
-                    get_ApexBox().Valore = get_DensityBox().Valore
-                    get_SlantBox().Valore = GetRateBox().Valore - GetUnitBox().Valore
-                    get_ChordBox().Valore = GetDiscountBox().Valore / 2 - GetMaxBox().Valore / 2
-                    get_ApothemBox().Valore = get_SlantBox().Valore
-                    get_SurfaceBox().Valore = get_ChordBox().Valore
-                    get_VolumeBox().Valore = GetRateBox().Valore
-                    get_AngleBox().Valore = GetDiscountBox().Valore / 2 + GetMaxBox().Valore / 2
-                    get_CircumferenceBox().Valore = get_VolumeBox().Valore
-                    get_DiameterBox().Valore = get_AngleBox().Valore
-                    get_SideBox().Valore = get_SlantBox().Valore
+                    WidthBox.Valore = 0
+                    PressureBox.Valore = 0
+                    TemperatureBox.Valore = 0
+                    WeightBox.Valore = GetTotalBox().Valore
+                    DensityBox.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                    MassBox.Valore = WeightBox.Valore
+                    ApexBox.Valore = DensityBox.Valore
+                    SlantBox.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    ChordBox.Valore = GetDiscountBox().Valore / 2 - GetMaxBox().Valore / 2
+                    ApothemBox.Valore = SlantBox.Valore
+                    SurfaceBox.Valore = ChordBox.Valore
+                    VolumeBox.Valore = GetRateBox().Valore
+                    AngleBox.Valore = GetDiscountBox().Valore / 2 + GetMaxBox().Valore / 2
+                    CircumferenceBox.Valore = VolumeBox.Valore
+                    DiameterBox.Valore = AngleBox.Valore
+                    SideBox.Valore = SlantBox.Valore
 
-                    get_BaseBox().Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
-                    GetOffsetBox().Valore = get_SlantBox().Valore
-                    get_PerimeterBox().Valore = get_BaseBox().Valore
+                    BaseBox.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                    GetOffsetBox().Valore = SlantBox.Valore
+                    PerimeterBox.Valore = BaseBox.Valore
 
-                    get_AreaBox().Valore = get_WeightBox().Valore
+                    AreaBox.Valore = WeightBox.Valore
                     GetNumericBox4().Valore = GetDiscountBox().Valore
-                    GetNumericBox3().Valore = get_WeightBox().Valore
+                    GetNumericBox3().Valore = WeightBox.Valore
                     GetNumericBox2().Valore = GetNumericBox4().Valore
                     GetNumericBox15().Valore = 0
                 End If
@@ -293,7 +293,7 @@ Partial Public Class ELST_2_VerSezQ
     'Utilizzo delle routine
     Private Sub ClearResults()
         Label1.Text = ""
-        get_HeightBox().Valore = 0
+        HeightBox.Valore = 0
         GetNumericBox72().Valore = 0
         GetNumericBox70().Valore = 0
     End Sub
@@ -365,13 +365,13 @@ Partial Public Class ELST_2_VerSezQ
         If (GetNumericBox9().ValoreIntero < 3) OrElse (GetNumericBox6().Valore = 0 And GetNumericBox5().Valore = 0 And GetNumericBox7().Valore = 0) Then
             cmdCalcola.BackColor = Color.WhiteSmoke
             cmdCalcola.Enabled = False
-            get_ActionButton().BackColor = Color.WhiteSmoke
-            get_ActionButton().Enabled = False
+            ActionButton.BackColor = Color.WhiteSmoke
+            ActionButton.Enabled = False
         Else
             cmdCalcola.BackColor = Color.LightYellow
             cmdCalcola.Enabled = True
-            get_ActionButton().BackColor = Color.BlanchedAlmond
-            get_ActionButton().Enabled = True
+            ActionButton.BackColor = Color.BlanchedAlmond
+            ActionButton.Enabled = True
         End If
     End Sub
 
@@ -393,7 +393,7 @@ Partial Public Class ELST_2_VerSezQ
         End If
     End Sub
 
-    Private Sub CalculateOrValidate(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CalculateOrValidate(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton.Click
         ' A result already computed is reused for the report without running the verification
         ' again.
         If _isCalculated = True Then
@@ -441,6 +441,8 @@ Partial Public Class ELST_2_VerSezQ
         Ci(0) = GetNumericBox6().Valore
         Ci(1) = GetNumericBox5().Valore
         Ci(2) = GetNumericBox7().Valore
+        ' la verifica e il disegno leggono le stesse sollecitazioni
+        _targetForces = Ci : _stressResultants = Ci : _momentValues = Ci
 
         ' CDbl uses the current culture and throws InvalidCastException if the combo text is not
         ' numeric.

@@ -28,7 +28,7 @@ Partial Public Class ELST_2_VerSezQ
         Dim gf As Drawing.Graphics
         Dim BmpStampa As Drawing.Bitmap
 
-        get_TabsControl().SelectedIndex = 3
+        TabsControl.SelectedIndex = 3
 
         ' Assegna le coordinate del baricentro della sezione in fase I
         _centroidX = _boundaryPolygon.Baricentro.X
@@ -267,7 +267,7 @@ Partial Public Class ELST_2_VerSezQ
         If _constraintC = 0 And _constraintB = 0 Then
             If _targetForces(0) < 0 Then
                 _sectionWidth = PlaneValue(_constraintA, _constraintB, _constraintC, _centroidX, _centroidY)
-                get_HeightBox().Valore = _sectionWidth
+                HeightBox.Valore = _sectionWidth
                 AcciaioTeso = 0
                 _drawMode = 1
             Else
@@ -300,7 +300,7 @@ Partial Public Class ELST_2_VerSezQ
                 _sectionWidth = 0
             End If
 
-            get_HeightBox().Valore = _sectionWidth
+            HeightBox.Valore = _sectionWidth
 
             ' Calcola la distanza massima dell'asse neutro dai vertici
             Select Case _targetForces(0)

@@ -34,7 +34,7 @@ Partial Public Class ELST_2_VerSezQ
         Dim xpM As Double
         Dim ypM As Double
         MY_Orig = Lavagna.Height - MargineGeneraleBordi - MargineGeneraleBase - 20
-        Ymax = Max(Global.Formatting.NumberFormatter.MaxAbsValue(_contourX), Global.Formatting.NumberFormatter.MaxAbsValue(_contourY))
+        Ymax = Math.Max(Global.Formatting.NumberFormatter.MaxAbsValue(_contourX), Global.Formatting.NumberFormatter.MaxAbsValue(_contourY))
         'Rapporto dimensione max disegno su massima dimensione geometria
         ZoomFactor = Min(LarghezzaDisegno, AltezzaDisegno) - 2 * MargineGeneraleBase
         ' For example, a 400x300 canvas gives 360 and 240, so min is 240 and less 40 is 200. With
@@ -216,8 +216,8 @@ Partial Public Class ELST_2_VerSezQ
     ''' </summary>
     Private Sub DrawPolygon(ByVal e As System.Drawing.Graphics, ByVal polygon As geoPolygon, ByVal scale As Double, ByVal pen As Pen)
         For idx = 0 To polygon.PointCount() - 2
-            e.DrawLine(pen, polygon.GetPoint(idx).X * scale, polygon.GetPoint(idx).Y * scale, polygon.GetPoint(idx + 1).X * scale, polygon.GetPoint(idx + 1).Y * scale)
+            e.DrawLine(pen, CSng(polygon.GetPoint(idx).X * scale), CSng(polygon.GetPoint(idx).Y * scale), CSng(polygon.GetPoint(idx + 1).X * scale), CSng(polygon.GetPoint(idx + 1).Y * scale))
         Next
-        e.DrawLine(pen, polygon.GetPoint(polygon.PointCount() - 1).X * scale, polygon.GetPoint(polygon.PointCount() - 1).Y * scale, polygon.GetPoint(0).X * scale, polygon.GetPoint(0).Y * scale)
+        e.DrawLine(pen, CSng(polygon.GetPoint(polygon.PointCount() - 1).X * scale), CSng(polygon.GetPoint(polygon.PointCount() - 1).Y * scale), CSng(polygon.GetPoint(0).X * scale), CSng(polygon.GetPoint(0).Y * scale))
     End Sub
 End Class

@@ -4,6 +4,8 @@ Imports Printing
 Partial Public Class ELST_2_VerSezQ
     Inherits Form
 
+    Private _momentValues() As Double
+
     ''' <summary>
     ''' Writes the report with the VB file-number API, then reloads it into a hidden RichTextBox
     ''' to append the clipboard content, saves it, and opens it in the external editor. The file

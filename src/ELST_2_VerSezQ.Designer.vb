@@ -40,7 +40,7 @@ Partial Class ELST_2_VerSezQ
     Friend WithEvents ForceBox As BoxNumerico.BoxNumerico
     Friend WithEvents EnergyBox As BoxNumerico.BoxNumerico
     Friend WithEvents PowerBox As BoxNumerico.BoxNumerico
-    Friend WithEvents ResistanceBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FrequencyBox As BoxNumerico.BoxNumerico
     Friend WithEvents VoltageBox As BoxNumerico.BoxNumerico
     Friend WithEvents CurrentBox As BoxNumerico.BoxNumerico
     Friend WithEvents MassRatioBox As BoxNumerico.BoxNumerico

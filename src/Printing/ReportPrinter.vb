@@ -476,10 +476,10 @@ Module ReportPrinter
                 ' Each pad is measured from the column's own start, so NextEndTitle is a spacing,
                 ' not an absolute column. For example, 12 - 3 gives 9 spaces. The whole string is
                 ' also placed after TAB(StartFirstCol), so the first column is shifted twice. A
-                ' PosPoint larger than the pad throws.
-                StrFormat = New String(" ", StartFirstCol - PosPoint) + StrFormat
+                ' PosPoint larger than the pad gets no padding.
+                StrFormat = New String(" ", Math.Max(0, StartFirstCol - PosPoint)) + StrFormat
             Else
-                StrFormat = New String(" ", NextEndTitle - PosPoint) + StrFormat
+                StrFormat = New String(" ", Math.Max(0, NextEndTitle - PosPoint)) + StrFormat
             End If
             StrPrint += StrFormat
         Next Ptr
