@@ -14,15 +14,26 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     ''' <summary>
     ''' The status label always shows the same string-table entry, whatever the sender.
     ''' </summary>
-    Private Sub SetCaptionText(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SetCaptionText(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         GetStatusLabel().Text = StringTable.StringTable.GetString(61906)
     End Sub
 
-    Private Sub OnRecalculateClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRecalculateClick(ByVal sender As Object, ByVal e As EventArgs) Handles _
+OpA1.Click, OpA2.Click, OpB1.Click, OpB2.Click, OpB3.Click, OpB4.Click, _
+OpB5.Click, OpB6.Click, OpB7.Click, OpB8.Click, OpB9.Click, OpC1.Click, _
+OpC2.Click, OpC3.Click, OpC4.Click, OpC5.Click, OpD1.Click, OpD2.Click, _
+OpD3.Click, OpD4.Click, OpD5.Click, OpD6.Click, OpE1.Click, OpE2.Click, _
+OpF1.Click, OpF2.Click, OpF3.Click, OpG1.Click, OpG2.Click, OpG3.Click, _
+OpG4.Click, OpG5.Click, OpG6.Click, OpG7.Click, OpG8.Click, OpG9.Click, _
+OpG10.Click, OpG11.Click, OpG12.Click, OpG13.Click, OpG14.Click, OpG15.Click, _
+OpG16.Click, OpG17.Click
         Recalculate()
     End Sub
 
-    Private Sub OnRecalculateChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRecalculateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
+Altezzaslm.TextChanged, Inclinazione.TextChanged, cdManto.TextChanged, cdHMassetto.TextChanged, CaricoMassetto.TextChanged, cdIntonaco1.TextChanged, _
+CdIntonaco2.TextChanged, cdIntonaco3.TextChanged, cdTramezzi1.TextChanged, cdTramezzi2.TextChanged, cdTramezzi3.TextChanged, cdTramezzi4.TextChanged, _
+cdCaricoTramezzi.TextChanged, cdImper.TextChanged, cdPavimento.TextChanged
         Recalculate()
     End Sub
 

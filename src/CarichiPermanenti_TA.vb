@@ -9,7 +9,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     ''' the field currently holds. Assigning a new control to a field moves those handlers to it.
     ''' The Public fields can be read and replaced by any code that holds the form.
     ''' </summary>
-    Public WithEvents fraSpecificaCarichi_7 As System.Windows.Forms.GroupBox
+    Public WithEvents LoadGroup7 As System.Windows.Forms.GroupBox
     Public WithEvents LoadGroup5 As System.Windows.Forms.GroupBox
     Public WithEvents PartitionLabel4 As System.Windows.Forms.Label
     Public WithEvents PartitionLabel3 As System.Windows.Forms.Label
@@ -125,6 +125,9 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' ValueLabel1..8 are the labels of Load1Box..Load8Box, created as DistributionLabel1..8.
+        ValueLabel1 = DistributionLabel1 : ValueLabel2 = DistributionLabel2 : ValueLabel3 = DistributionLabel3 : ValueLabel4 = DistributionLabel4
+        ValueLabel5 = DistributionLabel5 : ValueLabel6 = DistributionLabel6 : ValueLabel7 = DistributionLabel7 : ValueLabel8 = DistributionLabel8
 
     End Sub
 
@@ -140,5 +143,250 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
         ' controls unreleased.
         MyBase.Dispose(disposing)
     End Sub
+
+
+    ' Accessors of the designer and of the windows that open this dialog, for the controls declared above.
+    Public Function GetLoad1Box() As BoxNumerico.BoxNumerico
+        Return Load1Box
+    End Function
+    Public Function GetLoad2Box() As BoxNumerico.BoxNumerico
+        Return Load2Box
+    End Function
+    Public Function GetLoad3Box() As BoxNumerico.BoxNumerico
+        Return Load3Box
+    End Function
+    Public Function GetLoad4Box() As BoxNumerico.BoxNumerico
+        Return Load4Box
+    End Function
+    Public Function GetLoad5Box() As BoxNumerico.BoxNumerico
+        Return Load5Box
+    End Function
+    Public Function GetLoad6Box() As BoxNumerico.BoxNumerico
+        Return Load6Box
+    End Function
+    Public Function GetLoad7Box() As BoxNumerico.BoxNumerico
+        Return Load7Box
+    End Function
+    Public Function GetLoad8Box() As BoxNumerico.BoxNumerico
+        Return Load8Box
+    End Function
+    Public Function GetFloorLoadBox() As BoxNumerico.BoxNumerico
+        Return cdPavimento
+    End Function
+    Public Function GetOptionG1() As Opzione.opzione
+        Return OpG1
+    End Function
+    Public Function GetOptionG2() As Opzione.opzione
+        Return OpG2
+    End Function
+    Public Function GetOptionG3() As Opzione.opzione
+        Return OpG3
+    End Function
+    Public Function GetOptionG4() As Opzione.opzione
+        Return OpG4
+    End Function
+    Public Function GetOptionG5() As Opzione.opzione
+        Return OpG5
+    End Function
+    Public Function GetOptionG6() As Opzione.opzione
+        Return OpG6
+    End Function
+    Public Function GetOptionG7() As Opzione.opzione
+        Return OpG7
+    End Function
+    Public Function GetOptionG8() As Opzione.opzione
+        Return OpG8
+    End Function
+    Public Function GetOptionG9() As Opzione.opzione
+        Return OpG9
+    End Function
+    Public Function GetOptionG10() As Opzione.opzione
+        Return OpG10
+    End Function
+    Public Function GetOptionG11() As Opzione.opzione
+        Return OpG11
+    End Function
+    Public Function GetOptionG12() As Opzione.opzione
+        Return OpG12
+    End Function
+    Public Function GetOptionG13() As Opzione.opzione
+        Return OpG13
+    End Function
+    Public Function GetOptionG14() As Opzione.opzione
+        Return OpG14
+    End Function
+    Public Function GetOptionG15() As Opzione.opzione
+        Return OpG15
+    End Function
+    Public Function GetOptionG16() As Opzione.opzione
+        Return OpG16
+    End Function
+    Public Function GetOptionG17() As Opzione.opzione
+        Return OpG17
+    End Function
+    Public Function GetOptionOne() As Opzione.opzione
+        Return OpA2
+    End Function
+    Public Function GetOptionTwo() As Opzione.opzione
+        Return OpA1
+    End Function
+    Public Function GetNumeric1() As BoxNumerico.BoxNumerico
+        Return Altezzaslm
+    End Function
+    Public Function GetNumeric2() As BoxNumerico.BoxNumerico
+        Return Inclinazione
+    End Function
+    Public Function GetChoice3() As Opzione.opzione
+        Return OpB1
+    End Function
+    Public Function GetChoice4() As Opzione.opzione
+        Return OpB2
+    End Function
+    Public Function GetChoice5() As Opzione.opzione
+        Return OpB3
+    End Function
+    Public Function GetChoice6() As Opzione.opzione
+        Return OpB4
+    End Function
+    Public Function GetChoice7() As Opzione.opzione
+        Return OpB5
+    End Function
+    Public Function GetChoice8() As Opzione.opzione
+        Return OpB6
+    End Function
+    Public Function GetChoice9() As Opzione.opzione
+        Return OpB7
+    End Function
+    Public Function GetChoice10() As Opzione.opzione
+        Return OpB8
+    End Function
+    Public Function GetChoice11() As Opzione.opzione
+        Return OpB9
+    End Function
+    Public Function GetNumeric3() As BoxNumerico.BoxNumerico
+        Return cdManto
+    End Function
+    Public Function GetChoice12() As Opzione.opzione
+        Return OpC1
+    End Function
+    Public Function GetChoice13() As Opzione.opzione
+        Return OpC2
+    End Function
+    Public Function GetChoice14() As Opzione.opzione
+        Return OpC3
+    End Function
+    Public Function GetChoice15() As Opzione.opzione
+        Return OpC4
+    End Function
+    Public Function GetChoice16() As Opzione.opzione
+        Return OpC5
+    End Function
+    Public Function GetNumeric4() As BoxNumerico.BoxNumerico
+        Return cdHMassetto
+    End Function
+    Public Function GetNumeric5() As BoxNumerico.BoxNumerico
+        Return CaricoMassetto
+    End Function
+    Public Function GetChoice17() As Opzione.opzione
+        Return OpD1
+    End Function
+    Public Function GetChoice18() As Opzione.opzione
+        Return OpD2
+    End Function
+    Public Function GetChoice19() As Opzione.opzione
+        Return OpD3
+    End Function
+    Public Function GetChoice20() As Opzione.opzione
+        Return OpD4
+    End Function
+    Public Function GetChoice21() As Opzione.opzione
+        Return OpD5
+    End Function
+    Public Function GetChoice22() As Opzione.opzione
+        Return OpD6
+    End Function
+    Public Function GetNumeric6() As BoxNumerico.BoxNumerico
+        Return cdIntonaco1
+    End Function
+    Public Function GetNumeric7() As BoxNumerico.BoxNumerico
+        Return CdIntonaco2
+    End Function
+    Public Function GetNumeric8() As BoxNumerico.BoxNumerico
+        Return cdIntonaco3
+    End Function
+    Public Function GetChoice23() As Opzione.opzione
+        Return OpE1
+    End Function
+    Public Function GetChoice24() As Opzione.opzione
+        Return OpE2
+    End Function
+    Public Function GetStatusLabel() As System.Windows.Forms.Label
+        Return Nota_E
+    End Function
+    Public Function GetNumeric10() As BoxNumerico.BoxNumerico
+        Return cdTramezzi1
+    End Function
+    Public Function GetNumeric9() As BoxNumerico.BoxNumerico
+        Return cdTramezzi2
+    End Function
+    Public Function GetNumeric11() As BoxNumerico.BoxNumerico
+        Return cdTramezzi3
+    End Function
+    Public Function GetNumeric12() As BoxNumerico.BoxNumerico
+        Return cdTramezzi4
+    End Function
+    Public Function GetNumeric13() As BoxNumerico.BoxNumerico
+        Return cdCaricoTramezzi
+    End Function
+    Public Function GetOptionF1() As Opzione.opzione
+        Return OpF1
+    End Function
+    Public Function GetOptionF2() As Opzione.opzione
+        Return OpF2
+    End Function
+    Public Function GetOptionF3() As Opzione.opzione
+        Return OpF3
+    End Function
+    Public Function GetImpermanentLoadBox() As BoxNumerico.BoxNumerico
+        Return cdImper
+    End Function
+    Public Function GetMainTabControl() As System.Windows.Forms.TabControl
+        Return SchedeSovraccarichi
+    End Function
+    Public Function GetTabA() As System.Windows.Forms.TabPage
+        Return TabA
+    End Function
+    Public Function GetTabB() As System.Windows.Forms.TabPage
+        Return TabB
+    End Function
+    Public Function GetFirstTab() As System.Windows.Forms.TabPage
+        Return tabC
+    End Function
+    Public Function GetSecondTab() As System.Windows.Forms.TabPage
+        Return tabD
+    End Function
+    Public Function GetThirdTab() As System.Windows.Forms.TabPage
+        Return tabE
+    End Function
+    Public Function GetFourthTab() As System.Windows.Forms.TabPage
+        Return tabF
+    End Function
+    Public Function GetFifthTab() As System.Windows.Forms.TabPage
+        Return tabG
+    End Function
+    Public Function GetNoteLabel() As System.Windows.Forms.Label
+        Return NOTA
+    End Function
+    ' Choice25 is the first option of group F (OptionF1).
+    Public Function GetChoice25() As Opzione.opzione
+        Return OpF1
+    End Function
+    ' The box that the windows preset (100) and carico adds: Load8Box.
+    Public Function txtF() As BoxNumerico.BoxNumerico
+        Return Load8Box
+    End Function
+    Public Function GetPercentBox() As BoxNumerico.BoxNumerico
+        Return Load8Box
+    End Function
 
 End Class

@@ -38,7 +38,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali_OLD
         Me.Visible = False
     End Sub
 
-    Private Sub Opzione7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Opzione7.CheckedChanged
+    Private Sub Opzione7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Opzione1.CheckedChanged, Opzione2.CheckedChanged, Opzione3.CheckedChanged, Opzione4.CheckedChanged, Opzione5.CheckedChanged, Opzione6.CheckedChanged, Opzione7.CheckedChanged, Opzione8.CheckedChanged, Opzione9.CheckedChanged
         Me.Label101.ForeColor = Color.Blue
         Me.Label102.ForeColor = Color.Blue
         Me.Label103.ForeColor = Color.Blue
@@ -88,5 +88,14 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali_OLD
         End Select
     End Sub
 
+
+    ' The options that the windows preset: C3 is Opzione3, GetOption1 is Opzione1.
+    Public Function C3() As Opzione.opzione
+        Return Opzione3
+    End Function
+
+    Public Function GetOption1() As Opzione.opzione
+        Return Opzione1
+    End Function
 
 End Class
