@@ -26,12 +26,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ' These two values become the limits for CHK(3) and CHK(4), which are checked only for
         ' BalconyType 2.
         GetNumericInput2().Valore = LoadCases(i + 1).GetDepth() / LoadCases(i + 1).GetRadius()
-        GetNumericInput7().Valore = LoadCases(i + 1).GetHeight() / LoadCases(i + 1).GetPerimeter() / LoadCases(i + 1).GetRatio()
+        GetNumericInput1().Valore = LoadCases(i + 1).GetHeight() / LoadCases(i + 1).GetPerimeter() / LoadCases(i + 1).GetRatio()
         Call ClearResults()
         Call UpdateValidationState()
     End Sub
 
-    Private Sub OnSupportToggled(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnSupportToggled(ByVal e As Object, ByVal o As EventArgs) Handles RadioOption4.CheckedChanged, RadioOption5.CheckedChanged
         If GetRadioOption5().Checked = True Then
             GetGroupCriteria().Visible = True
             GetPanelReduction().Visible = True
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Call ClearResults()
     End Sub
 
-    Private Sub OnCodeTextChanged(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnCodeTextChanged(ByVal e As Object, ByVal o As EventArgs) Handles StatusLabel.TextChanged
         ' An empty status gets neutral colours. Otherwise the last character picks the colours,
         ' and a final "1" defers to the character before it.
         If GetStatusLabel().Text = "" Then
@@ -73,7 +73,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         End If
     End Sub
 
-    Private Sub ValidateInputs(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub ValidateInputs(ByVal e As Object, ByVal o As EventArgs) Handles FirstValueBox.Leave, LeaveNumericInput8.Leave, LeaveNumericInput7.Leave, LeaveNumericInput6.Leave, ThetaBox.Leave, LeaveNumericInput5.Leave,
+            LeaveNumericInput4.Leave, LeaveNumericInput3.Leave, LeaveNumericInput2.Leave, LeaveNumericInput1.Leave, KappaBox.Leave, IotaBox.Leave
         Call ClearResults()
         ' Checks run in order and stop at the first failure. That failure reports, focuses the
         ' smaller field and skips UpdateValidationState. Equal values pass, and other types have
@@ -113,11 +114,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Call UpdateValidationState()
     End Sub
 
-    Private Sub OnCloseClicked(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnCloseClicked(ByVal e As Object, ByVal o As EventArgs) Handles CalculateButton.Click
         Me.Close()
     End Sub
 
-    Private Sub OnCalculateClicked(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnCalculateClicked(ByVal e As Object, ByVal o As EventArgs) Handles ButtonCalculate.Click
         Dim CHK() As Double
         ' This holds 16 slots, CHK(0) to CHK(15).
         ReDim CHK(15)
@@ -139,7 +140,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                     FST = False
                 End If
             Case 2
-                If (Math.Abs(CHK(1)) <= GetNumericInput4().Valore AndAlso Math.Abs(CHK(2)) <= GetNumericInput3().Valore AndAlso Math.Abs(CHK(3)) <= GetNumericInput2().Valore AndAlso Math.Abs(CHK(4)) <= GetNumericInput7().Valore) Then
+                If (Math.Abs(CHK(1)) <= GetNumericInput4().Valore AndAlso Math.Abs(CHK(2)) <= GetNumericInput3().Valore AndAlso Math.Abs(CHK(3)) <= GetNumericInput2().Valore AndAlso Math.Abs(CHK(4)) <= GetNumericInput1().Valore) Then
                     FST = True
                 Else
                     FST = False

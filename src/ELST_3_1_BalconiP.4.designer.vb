@@ -38,4 +38,160 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Friend WithEvents cmdSTAMPA As System.Windows.Forms.Button
     Friend WithEvents HelpButton As System.Windows.Forms.Button
 
+    ' i controlli della finestra sotto i nomi con cui il codice li legge
+    Private Function GetStatusLabel() As Label
+        Return StatusLabel
+    End Function
+    Private Function GetButtonCalculate() As Button
+        Return ButtonCalculate
+    End Function
+    Private Function GetCalculateButton() As Button
+        Return CalculateButton
+    End Function
+    Private Function GetButtonHelp() As Button
+        Return ButtonHelp
+    End Function
+    Private Function GetNumericInput1() As BoxNumerico.BoxNumerico
+        Return NumericInput1
+    End Function
+    Private Function GetNumericInput2() As BoxNumerico.BoxNumerico
+        Return NumericInput2
+    End Function
+    Private Function GetNumericInput3() As BoxNumerico.BoxNumerico
+        Return NumericInput3
+    End Function
+    Private Function GetNumericInput4() As BoxNumerico.BoxNumerico
+        Return NumericInput4
+    End Function
+    Private Function GetNumericInput5() As BoxNumerico.BoxNumerico
+        Return NumericInput5
+    End Function
+    Private Function GetNumericInput6() As BoxNumerico.BoxNumerico
+        Return NumericInput6
+    End Function
+    Private Function GetNumericInput7() As BoxNumerico.BoxNumerico
+        Return NumericInput7
+    End Function
+    Private Function GetNumericInput8() As BoxNumerico.BoxNumerico
+        Return NumericInput8
+    End Function
+    Private Function GetRadioOption3() As Opzione.opzione
+        Return RadioOption3
+    End Function
+    Private Function GetRadioOption5() As Opzione.opzione
+        Return RadioOption5
+    End Function
+    Private Function GetModeOptionA() As Opzione.opzione
+        Return ModeOptionA
+    End Function
+    Private Function GetGroupCriteria() As GroupBox
+        Return GroupCriteria
+    End Function
+    Private Function GetPanelReduction() As Panel
+        Return PanelReduction
+    End Function
+    Private Function GetComboDelta() As ComboBox
+        Return ComboDelta
+    End Function
+    Private Function GetLabelEta1() As Label
+        Return LabelEta1
+    End Function
+    Private Function GetLabelEta2() As Label
+        Return LabelEta2
+    End Function
+    Private Function GetLeaveNumericInput1() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput1
+    End Function
+    Private Function GetLeaveNumericInput2() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput2
+    End Function
+    Private Function GetLeaveNumericInput3() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput3
+    End Function
+    Private Function GetLeaveNumericInput4() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput4
+    End Function
+    Private Function GetLeaveNumericInput5() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput5
+    End Function
+    Private Function GetLeaveNumericInput6() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput6
+    End Function
+    Private Function GetLeaveNumericInput7() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput7
+    End Function
+    Private Function GetLeaveNumericInput8() As BoxNumerico.BoxNumerico
+        Return LeaveNumericInput8
+    End Function
+    ' Inputs(1), accanto a GridLabel01
+    Private Function GetLeaveNumericInput9() As BoxNumerico.BoxNumerico
+        Return FirstValueBox
+    End Function
+    Private Function GetThetaBox() As BoxNumerico.BoxNumerico
+        Return ThetaBox
+    End Function
+    Private Function GetKappaBox() As BoxNumerico.BoxNumerico
+        Return KappaBox
+    End Function
+    Private Function GetIotaBox() As BoxNumerico.BoxNumerico
+        Return IotaBox
+    End Function
+    Private Function GetEtaBox() As BoxNumerico.BoxNumerico
+        Return EtaBox
+    End Function
+    Private Function GetBetaBox() As BoxNumerico.BoxNumerico
+        Return SigmaBox
+    End Function
+    Private Function GetTriangleCapBox() As BoxNumerico.BoxNumerico
+        Return SigmaBox
+    End Function
+    Private Function GetZetaBox() As BoxNumerico.BoxNumerico
+        Return ZetaBox
+    End Function
+    Private Function GetTauBox() As BoxNumerico.BoxNumerico
+        Return TauBox
+    End Function
+    Private Function GetEpsilonBox() As BoxNumerico.BoxNumerico
+        Return EpsilonBox
+    End Function
+    Private Function GetGammaBox() As BoxNumerico.BoxNumerico
+        Return GammaBox
+    End Function
+    Private Function GetDeltaBox() As BoxNumerico.BoxNumerico
+        Return DeltaBox
+    End Function
+    Private Function GetBoxR08() As BoxNumerico.BoxNumerico
+        Return BoxR08
+    End Function
+    Private Function GetRailingBlockBox() As BoxNumerico.BoxNumerico
+        Return BoxR08
+    End Function
+    Private Function GetBoxR09() As BoxNumerico.BoxNumerico
+        Return BoxR09
+    End Function
+    Private Function GetOutputBox() As BoxNumerico.BoxNumerico
+        Return OutputBox
+    End Function
+    Private Function GetInputBox() As BoxNumerico.BoxNumerico
+        Return InputBox
+    End Function
+    Private Function GetBoxR12() As BoxNumerico.BoxNumerico
+        Return BoxR12
+    End Function
+    Private Function GetBoxR13() As BoxNumerico.BoxNumerico
+        Return BoxR13
+    End Function
+    Private Function GetCorbelRosetteBox() As BoxNumerico.BoxNumerico
+        Return NumericInput1
+    End Function
+    Private Function GetActionsGroupBox() As GroupBox
+        Return ActionsGroupBox
+    End Function
+    Private Function GetGroupEquilibrium() As GroupBox
+        Return GroupEquilibrium
+    End Function
+    ' il riquadro della seconda serie di dimensioni (Inputs 7-12): nascosto per il tipo 1, titolo per i tipi 2 e 3
+    Private Function GetLabelO1() As GroupBox
+        Return SigmaGroupBox
+    End Function
 End Class

@@ -623,7 +623,7 @@ Partial Class ELST_3_1_BalconiP
         Me.RadioOption1.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RadioOption1.ForeColor = System.Drawing.Color.Blue
         Me.RadioOption1.Location = New System.Drawing.Point(8, 55)
-        Me.RadioOption1.Name = "RadioOption1"
+        Me.RadioOption1.Name = "RadioButtonCTT"
         Me.RadioOption1.Size = New System.Drawing.Size(180, 20)
         Me.RadioOption1.TabIndex = 87
         Me.RadioOption1.Text = "Zona Sismica="
@@ -634,7 +634,7 @@ Partial Class ELST_3_1_BalconiP
         Me.RadioOption2.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RadioOption2.ForeColor = System.Drawing.Color.Blue
         Me.RadioOption2.Location = New System.Drawing.Point(8, 35)
-        Me.RadioOption2.Name = "RadioOption2"
+        Me.RadioOption2.Name = "RadioButtonBAL"
         Me.RadioOption2.Size = New System.Drawing.Size(180, 20)
         Me.RadioOption2.TabIndex = 86
         Me.RadioOption2.Text = "Tipo accelerogramma"
@@ -645,7 +645,7 @@ Partial Class ELST_3_1_BalconiP
         Me.RadioOption3.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RadioOption3.ForeColor = System.Drawing.Color.Blue
         Me.RadioOption3.Location = New System.Drawing.Point(8, 15)
-        Me.RadioOption3.Name = "RadioOption3"
+        Me.RadioOption3.Name = "RadioButtonSBAL"
         Me.RadioOption3.Size = New System.Drawing.Size(180, 20)
         Me.RadioOption3.TabIndex = 85
         Me.RadioOption3.Text = "Modalità"

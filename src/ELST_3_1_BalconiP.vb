@@ -90,6 +90,37 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private AllLabels(24) As Label
     Private CorbelBitmap As Bitmap
 
+    ' carattere della riga di stato (UpdateValidationState)
+    Private Const FONTE_TESTO As String = "Arial"
+    ' file della relazione, scritto in Dir_di_Riferimento e cancellato alla chiusura dell'editor
+    Private Const NomePreventivo As String = "ELST_3_1_BalconiP.rtf"
+    ' nome (al massimo 26 caratteri) e descrizione dei tre tipi nella relazione
+    Private Const SINGOLA As String = "LASTRA A SBALZO"
+    Private Const SINGOLAD As String = "lastra in pietra incastrata nel muro"
+    Private Const DOPPIA As String = "LASTRA SU MENSOLE"
+    Private Const DOPPIAD As String = "lastra in pietra su mensole in pietra"
+    Private Const TRIPLA As String = "LASTRA SU PUTRELLE"
+    Private Const TRIPLAD As String = "lastra in pietra su putrelle in acciaio"
+    ' voci della relazione (al massimo 32 caratteri): pietre e risultati che stampano
+    Private Const Dett_Zoccolino_Lastra As String = "Peso specifico [kg/m3]"
+    Private Const Dett_Gocciolatoio_Lastra As String = "Sigma ammissibile [kg/cm2]"
+    Private Const Dett_Zoccolino_Pedata As String = "Tau ammissibile [kg/cm2]"
+    Private Const Dett_Pedata_Mensola As String = "Peso specifico [kg/m3]"
+    Private Const Dett_Zoccolino_Mensola As String = "Sigma ammissibile [kg/cm2]"
+    Private Const Dett_Rosone_Mensola As String = "Tau ammissibile [kg/cm2]"
+    Private Const Dett_GringhieraBloccoN As String = "Taglio lastra [kg]"
+    Private Const Dett_GringhieraAngolo As String = "Momento lastra [kgm]"
+    Private Const Dett_GringhieraBloccoN_PROT As String = "Taglio mensola [kg]"
+    Private Const Dett_GringhieraAngolo_PROT As String = "Momento mensola [kgm]"
+    Private Const Dett_GringhieraPREDISPOSTA As String = "Taglio e momento putrella"
+    Private Const Dett_BloccoN As String = "Sigma lastra [kg/cm2]"
+    Private Const Dett_Angolo As String = "Tau lastra [kg/cm2]"
+    Private Const Dett_BloccoN_PROT As String = "Sigma mensola [kg/cm2]"
+    Private Const Dett_Angolo_PROT As String = "Tau mensola [kg/cm2]"
+    Private Const Dett_RingHieraPREDISPOSTA As String = "Sigma putrella [kg/cm2]"
+    Private Const Dett_Cesta As String = "Tau putrella [kg/cm2]"
+    Private Const Dett_BorchiaTappoTriangolo As String = "Pressione sul muro [kg/cm2]"
+
     ''' <summary>
     ''' Every WithEvents control field is Nothing until it is assigned, so no code that reads the
     ''' controls may run before InitializeComponent returns.

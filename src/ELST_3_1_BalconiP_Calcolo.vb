@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class ELST_3_1_BalconiP
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnFormLoad(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         Dim fileNum As Integer
         Dim nPietre As Integer
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
     End Sub
 
-    Private Sub OnOptionChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnOptionChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RadioOption1.Click, RadioOption2.Click, RadioOption3.Click
 
         Dim i As Short
 
@@ -478,7 +478,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Dim GrLav As Graphics
         GrLav = Graphics.FromImage(pic)
 
-        Call disegna_auto(BalconyType, GrLav)
+        Call DrawBalconySketches(BalconyType, GrLav)
 
         pbLavagna.Image = pic
         ' pbLavagna and CorbelBitmap hold the same Bitmap instance, so drawing on one changes the
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
     End Sub
 
-    Private Sub OnSelectionChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnSelectionChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboPutrella.SelectedIndexChanged, ComboDelta.SelectedIndexChanged, ModeOptionA.CheckedChanged
         Call ClearResults()
         Call UpdateValidationState()
     End Sub
@@ -502,7 +502,10 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Call UpdateValidationState()
     End Sub
 
-    Private Sub OnRefreshRequested(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnRefreshRequested(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FirstValueBox.TextChanged, LeaveNumericInput8.TextChanged, LeaveNumericInput7.TextChanged,
+            LeaveNumericInput6.TextChanged, ThetaBox.TextChanged, LeaveNumericInput5.TextChanged, LeaveNumericInput4.TextChanged, LeaveNumericInput3.TextChanged, LeaveNumericInput2.TextChanged,
+            LeaveNumericInput1.TextChanged, KappaBox.TextChanged, IotaBox.TextChanged, NumericInput1.TextChanged, NumericInput2.TextChanged, NumericInput3.TextChanged, NumericInput4.TextChanged,
+            NumericInput5.TextChanged, NumericInput6.TextChanged, NumericInput7.TextChanged, NumericInput8.TextChanged
         Call ClearResults()
         Call UpdateValidationState()
     End Sub
