@@ -313,7 +313,7 @@ Partial Public Class ELST_3_2_GradiniP
                 Dim Msd As Double 'Msd
                 ' The design moment is the largest of Msdp, Trazione and Ic2, and IcC is the
                 ' largest of Ic3a, Ic2a and Ic1.
-                Msd = Max(Msdp, Trazione)
+                Msd = Math.Max(Msdp, Trazione)
                 Dim Ic3 As Double = 0.0#
                 If Cf > 0.0# Then Ic3 = 0.5 * (A7 + A8 + A9 + Ack) * A1 ^ 2.0# + (A12 + A13) * A1
                 Dim Ic2 As Double 'Verificare compressione su trapezio
@@ -321,7 +321,7 @@ Partial Public Class ELST_3_2_GradiniP
                 Dim Tr2 As Double = A8 * Lb * (5.0# - 6.0# * A1 ^ 2.0# / Lb ^ 2.0#) / 8.0#
                 Dim Tr3 As Double = A9 * Lb * 5.0# / 8.0#
                 Ic2 = Tr1 + Tr2 + Tr3
-                Msd = Max(Msd, Ic2)
+                Msd = Math.Max(Msd, Ic2)
                 Dim Ic1 As Double 'Verificare compressione su rettangolo
                 Dim Rt1 As Double = A7 * Lb ^ 2.0# * (1.0# - 2.0# * A1 ^ 2.0# / Lb ^ 2.0#) / 8.0#
                 Dim Rt2 As Double = A8 * Lb ^ 2.0# * (1.0# - 2.0# * A1 ^ 2.0# / Lb ^ 2.0#) / 8.0#
@@ -347,8 +347,8 @@ Partial Public Class ELST_3_2_GradiniP
                 Ic23 = 0.625 * A9 * Lb * x2 - 0.125 * A9 * Lb ^ 2.0# - 0.5 * A9 * x2 ^ 2.0#
                 Dim Ic2a As Double = Ic21 + Ic22 + Ic23
                 Dim IcC As Double
-                IcC = Max(Ic3a, Ic2a)
-                IcC = Max(IcC, Ic1)
+                IcC = Math.Max(Ic3a, Ic2a)
+                IcC = Math.Max(IcC, Ic1)
                 M(1) = 6.0# * IcC * 0.0001 / (K2 * K1 ^ 2.0#)
                 M(9) = IcC
                 M(2) = 9.0# * Msd * 0.0001 / (2.0# * K2 * K1)

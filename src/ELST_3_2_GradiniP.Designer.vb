@@ -453,7 +453,7 @@ Partial Class ELST_3_2_GradiniP
         GetSlabComboBox().BackColor = System.Drawing.Color.Lavender
         GetSlabComboBox().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         GetSlabComboBox().FormattingEnabled = True
-        GetSlabComboBox().Items.AddRange(New Object() {"A", "B", "C"})
+        GetSlabComboBox().Items.AddRange(New Object() {"0,1", "0,2", "0,3"})
         GetSlabComboBox().Location = New System.Drawing.Point(90, 13)
         GetSlabComboBox().Name = "cbFascia"
         GetSlabComboBox().Size = New System.Drawing.Size(60, 23)
