@@ -6,14 +6,9 @@ Partial Public NotInheritable Class ELST_3_test
     Inherits System.Windows.Forms.Form
 
     Private _resultBoxes As BoxNumerico.BoxNumerico()
-#Region " Properties "
-    Public Property InfoLabelOne As Label
-    Public Property InfoLabelTwo As Label
-    Public Property InfoLabelFour As Label
-#End Region
 
 #Region " Helper "
-    Private Sub PrintReport(sender As Object, e As System.EventArgs)
+    Private Sub PrintReport(sender As Object, e As System.EventArgs) Handles cmdSTAMPA.Click
         Dim FileNum As Integer
         Dim TRow, CheckRow As Integer
         ' Inserisce il testo in membro RichText non visibile dal form
@@ -26,7 +21,7 @@ Partial Public NotInheritable Class ELST_3_test
         FileOpen(FileNum, NumberFormatter.d_Path + "TESTO.txt", OpenMode.Output)
 
         ReportPrinter.PrintHeader(FileNum, "")
-        ReportPrinter.PrintLabeledLine(FileNum, "", 0, True, False, 20, 20)
+        ReportPrinter.PrintLabeledLine(FileNum, "GRAFICO PERCENTUALE...NON PREVISTO", 0, True, False, 20, 20)
         ReportPrinter.PrintLabeledLine(FileNum, "", 0, True, False, 20, 20)
         ReportPrinter.PrintBlankLines(FileNum, 1)
         ReportPrinter.PrintText(FileNum, "")
@@ -115,7 +110,7 @@ Partial Public NotInheritable Class ELST_3_test
         Shell(NumberFormatter.PrintProgram + " /T /C " + NumberFormatter.d_Path + "TESTO.txt", AppWinStyle.NormalFocus, True)
         My.Computer.FileSystem.DeleteFile(NumberFormatter.d_Path + "TESTO.txt")
     End Sub
-    Private Sub NavigateByMode(sender As Object, e As System.EventArgs)
+    Private Sub NavigateByMode(sender As Object, e As System.EventArgs) Handles cmdAzione2.Click
 
         Select Case [Step]
             Case 1

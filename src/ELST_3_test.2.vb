@@ -18,11 +18,11 @@ Partial Public NotInheritable Class ELST_3_test
     Dim BoxN() As BoxNumerico.BoxNumerico
     Dim DatiMat() As SteelCatalog.SectionCatalog.SectionRecord
 
-    Private Sub OnFormLoad(sender As Object, e As System.EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         ' The image is loaded outside the Try below, so a missing file stops the load before the
         ' material catalogue is read.
-        ProfileImage = New Bitmap(Formatting.NumberFormatter.DirGen & "bmpELST\ELST.BMP")
+        ProfileImage = New Bitmap(IO.File.OpenRead(Formatting.NumberFormatter.DirGen & "bmpELST\ELST.BMP"))
         lblSigma2.Text = ChrW(&H3C3)
         lblTau2.Text = ChrW(&H3C4)
         lblSigma1.Text = ChrW(&H3C3)
@@ -41,48 +41,56 @@ Partial Public NotInheritable Class ELST_3_test
         _groundLabels(1) = lblG01
         _groundLabels(2) = lblG02
         _groundLabels(3) = lblG02a
+        _groundLabels(4) = lblG01a
+        _groundLabels(5) = lblG03
+        _groundLabels(6) = lblG03a
+        _groundLabels(7) = lblR01
+        _groundLabels(8) = lblR05
+        BoxN(4) = Inputs(1)
+        BoxN(5) = Inputs(2)
+        BoxN(6) = Inputs(3)
 
-        PointXInputs(1) = BoxX_1
-        PointXInputs(2) = BoxX_2
-        PointXInputs(3) = BoxX_3
-        PointXInputs(4) = BoxX_4
-        PointXInputs(5) = BoxX_5
-        PointXInputs(6) = BoxX_6
-        PointXInputs(7) = BoxX_7
-        PointXInputs(8) = BoxX_8
-        PointXInputs(9) = BoxX_9
-        PointXInputs(10) = BoxX_10
-        PointXInputs(11) = BoxX_11
-        PointXInputs(12) = BoxX_12
-        PointXInputs(13) = BoxX_13
-        PointXInputs(14) = BoxX_14
-        PointXInputs(15) = BoxX_15
-        PointXInputs(16) = BoxX_16
-        PointXInputs(17) = BoxX_17
-        PointXInputs(18) = BoxX_18
-        PointXInputs(19) = BoxX_19
-        PointXInputs(20) = BoxX_20
+        PointXInputs(1) = TxtTampA1a
+        PointXInputs(2) = TxtTampA2a
+        PointXInputs(3) = TxtTampA3a
+        PointXInputs(4) = TxtTampA4a
+        PointXInputs(5) = TxtTampA5a
+        PointXInputs(6) = TxtTampB1a
+        PointXInputs(7) = TxtTampB2a
+        PointXInputs(8) = TxtTampB3a
+        PointXInputs(9) = TxtTampB4a
+        PointXInputs(10) = TxtTampB5a
+        PointXInputs(11) = TxtTampC1a
+        PointXInputs(12) = TxtTampC2a
+        PointXInputs(13) = TxtTampC3a
+        PointXInputs(14) = TxtTampC4a
+        PointXInputs(15) = TxtTampC5a
+        PointXInputs(16) = TxtTampD1a
+        PointXInputs(17) = TxtTampD2a
+        PointXInputs(18) = TxtTampD3a
+        PointXInputs(19) = TxtTampD4a
+        PointXInputs(20) = TxtTampD5a
 
-        PointYInputs(1) = BoxY_1
-        PointYInputs(2) = BoxY_2
-        PointYInputs(3) = BoxY_3
-        PointYInputs(4) = BoxY_4
-        PointYInputs(5) = BoxY_5
-        PointYInputs(6) = BoxY_6
-        PointYInputs(7) = BoxY_7
-        PointYInputs(8) = BoxY_8
-        PointYInputs(9) = BoxY_9
-        PointYInputs(10) = BoxY_10
-        PointYInputs(11) = BoxY_11
-        PointYInputs(12) = BoxY_12
-        PointYInputs(13) = BoxY_13
-        PointYInputs(14) = BoxY_14
-        PointYInputs(15) = BoxY_15
-        PointYInputs(16) = BoxY_16
-        PointYInputs(17) = BoxY_17
-        PointYInputs(18) = BoxY_18
-        PointYInputs(19) = BoxY_19
-        PointYInputs(20) = BoxY_20
+        PointYInputs(1) = TxtTampA1b
+        PointYInputs(2) = TxtTampA2b
+        PointYInputs(3) = TxtTampA3b
+        PointYInputs(4) = TxtTampA4b
+        PointYInputs(5) = TxtTampA5b
+        PointYInputs(6) = TxtTampB1b
+        PointYInputs(7) = TxtTampB2b
+        PointYInputs(8) = TxtTampB3b
+        PointYInputs(9) = TxtTampB4b
+        PointYInputs(10) = TxtTampB5b
+        PointYInputs(11) = TxtTampC1b
+        PointYInputs(12) = TxtTampC2b
+        PointYInputs(13) = TxtTampC3b
+        PointYInputs(14) = TxtTampC4b
+        PointYInputs(15) = TxtTampC5b
+        PointYInputs(16) = TxtTampD1b
+        PointYInputs(17) = TxtTampD2b
+        PointYInputs(18) = TxtTampD3b
+        PointYInputs(19) = TxtTampD4b
+        PointYInputs(20) = TxtTampD5b
 
         ' The catalogue file is read as 10 skipped header lines, then the record count, then one
         ' more discarded value, then seven fields per record in the order label, width, height,
@@ -164,7 +172,7 @@ Partial Public NotInheritable Class ELST_3_test
         optTagliOTT.PerformClick()
     End Sub
 
-    Private Sub OnZoneOptionChanged(sender As Object, e As EventArgs)
+    Private Sub OnZoneOptionChanged(sender As Object, e As EventArgs) Handles optSecondaria.Click, optPrincipale.Click
         Dim LBox As System.Drawing.Graphics
         ' Clearing the three boxes and disabling print means values and a passing result from the
         ' previous fixing type never carry over.
@@ -174,7 +182,7 @@ Partial Public NotInheritable Class ELST_3_test
         cmdSTAMPA.Enabled = False
 
         Select Case DirectCast(sender, Opzione.opzione).Name
-            Case "optTagliOTT"
+            Case "optSecondaria"
                 [Step] = 1
                 lblG01.Text = "G01, G02 Peso proprio"
                 ' The minimum is set before the default of 30 is assigned, so the default lies
@@ -217,7 +225,7 @@ Partial Public NotInheritable Class ELST_3_test
                 PointXInputs(7).Valore = 0
                 PointYInputs(7).Valore = 15
 
-            Case "optTAgliOTT2"
+            Case "optPrincipale"
                 [Step] = 2
                 lblG01.Text = "G01, G02 Peso proprio"
                 BoxN(2).ValoreMinimo = 20
@@ -271,7 +279,7 @@ Partial Public NotInheritable Class ELST_3_test
 
     End Sub
 
-    Private Sub OnRadioToggled(sender As Object, e As EventArgs)
+    Private Sub OnRadioToggled(sender As Object, e As EventArgs) Handles optSisStr.CheckedChanged
 
         If optPlC.Checked Then
             lblCoeffC.Visible = True
@@ -285,28 +293,28 @@ Partial Public NotInheritable Class ELST_3_test
 
     End Sub
 
-    Private Sub OnFirstInputChanged(sender As Object, e As EventArgs)
+    Private Sub OnFirstInputChanged(sender As Object, e As EventArgs) Handles Txt1a.TextChanged
 
         FormulePredefinite()
         UpdateButtonState()
 
     End Sub
 
-    Private Sub OnSecondInputChanged(sender As Object, e As EventArgs)
+    Private Sub OnSecondInputChanged(sender As Object, e As EventArgs) Handles Txt1c.TextChanged
 
         FormulePredefinite()
         UpdateButtonState()
 
     End Sub
 
-    Private Sub OnThirdInputChanged(sender As Object, e As EventArgs)
+    Private Sub OnThirdInputChanged(sender As Object, e As EventArgs) Handles Txt1b.TextChanged
 
         FormulePredefinite()
         UpdateButtonState()
 
     End Sub
 
-    Private Sub OnSlabSelected(sender As Object, e As EventArgs)
+    Private Sub OnSlabSelected(sender As Object, e As EventArgs) Handles cboPietra_Lastra.SelectedIndexChanged
         Dim i As Integer
         i = cboPietra_Lastra.SelectedIndex
 
@@ -323,7 +331,7 @@ Partial Public NotInheritable Class ELST_3_test
 
     End Sub
 
-    Private Sub OnResultTextChanged(sender As Object, e As EventArgs)
+    Private Sub OnResultTextChanged(sender As Object, e As EventArgs) Handles Label1.TextChanged
 
         ' Colour and the print button are driven only by the trailing characters of the result
         ' text. Print is enabled here and is disabled again only when the fixing type changes.
@@ -361,7 +369,7 @@ Partial Public NotInheritable Class ELST_3_test
 
     End Sub
 
-    Private Sub OnModeChanged(sender As Object, e As System.EventArgs)
+    Private Sub OnModeChanged(sender As Object, e As System.EventArgs) Handles PSismica.SelectedIndexChanged
 
         FormulePredefinite()
 
@@ -374,13 +382,13 @@ Partial Public NotInheritable Class ELST_3_test
 
     End Sub
 
-    Private Sub OnExitClicked(sender As Object, e As EventArgs)
+    Private Sub OnExitClicked(sender As Object, e As EventArgs) Handles cmdAzione3.Click
 
         Close()
 
     End Sub
 
-    Private Sub OnCalculateClicked(sender As Object, e As EventArgs)
+    Private Sub OnCalculateClicked(sender As Object, e As EventArgs) Handles cmdAzione1.Click
 
 
         ' VetResult(0) carries a status code. Indices 1 and 2 are the values checked against the

@@ -87,6 +87,11 @@ Partial Public Class ELST_3_test
 
 #Region "Reset spessori"
 
+    ' Dopo ogni cambio dei dati i risultati mostrati non valgono più: si azzerano.
+    Private Sub FormulePredefinite()
+        ResetInputs()
+    End Sub
+
     Private Sub ResetInputs()
         Dim index As Integer
         For index = 1 To 5
@@ -144,9 +149,9 @@ Partial Public Class ELST_3_test
     Private Function FormatColumn(ByVal text As String, ByVal width As Integer, ByVal suffix As String) As String
         Dim result As String = ""
         ' Pads so the text and suffix fill exactly width characters. For "M", width 10 and " kNm":
-        ' 1 + 5 spaces + 4. If text and suffix are longer than width, Space gets a negative count
-        ' and throws.
-        result = text & Space(width - text.Length - suffix.Length) & suffix
+        ' 1 + 5 spaces + 4. If text and suffix are longer than width, they are joined with no
+        ' padding.
+        result = text & Space(Math.Max(0, width - text.Length - suffix.Length)) & suffix
         Return result
     End Function
 

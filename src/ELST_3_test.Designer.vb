@@ -460,7 +460,7 @@ Partial Class ELST_3_test
         Me.PSismica.BackColor = System.Drawing.Color.Lavender
         Me.PSismica.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PSismica.FormattingEnabled = True
-        Me.PSismica.Items.AddRange(New Object() {"I Z.S.", "II Z.S.", "III Z.S."})
+        Me.PSismica.Items.AddRange(New Object() {"0,1", "0,2", "0,3"})
         Me.PSismica.Location = New System.Drawing.Point(90, 13)
         Me.PSismica.Name = "PSismica"
         Me.PSismica.Size = New System.Drawing.Size(60, 23)

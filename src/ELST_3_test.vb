@@ -25,125 +25,264 @@ Partial Public Class ELST_3_test
     ''' WithEvents fields rewire any Handles-clause handlers each time a different control is
     ''' assigned to them.
     ''' </summary>
-    Friend WithEvents lblNota As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents gbMateriali As System.Windows.Forms.GroupBox
-    Friend WithEvents bnM2 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnM1 As BoxNumerico.BoxNumerico
+    Friend WithEvents Tt As BoxNumerico.BoxNumerico
+    Friend WithEvents Ts As BoxNumerico.BoxNumerico
     Friend WithEvents gbTipo As System.Windows.Forms.GroupBox
-    Friend WithEvents opTipo1 As Opzione.opzione
-    Friend WithEvents lblZS2 As System.Windows.Forms.Label
-    Friend WithEvents opZonaNo As Opzione.opzione
-    Friend WithEvents opZonaSi As Opzione.opzione
+    Friend WithEvents optSecondaria As Opzione.opzione
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents optSisStrF As Opzione.opzione
+    Friend WithEvents optSisStr As Opzione.opzione
     Friend WithEvents gbCarichi As System.Windows.Forms.GroupBox
-    Friend WithEvents bnC3 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnC2 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnC1 As BoxNumerico.BoxNumerico
+    Friend WithEvents Txt2f As BoxNumerico.BoxNumerico
+    Friend WithEvents Txt2h As BoxNumerico.BoxNumerico
+    Friend WithEvents Txt2e As BoxNumerico.BoxNumerico
     Friend WithEvents InfoLabelTwo As System.Windows.Forms.Label
     Friend WithEvents gbGeometria As System.Windows.Forms.GroupBox
-    Friend WithEvents bnI02 As BoxNumerico.BoxNumerico
+    Friend WithEvents Txt1c As BoxNumerico.BoxNumerico
     Friend WithEvents lblG01a As System.Windows.Forms.Label
     Friend WithEvents gbTensioni As System.Windows.Forms.GroupBox
-    Friend WithEvents bnR02 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnR03 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnR01 As BoxNumerico.BoxNumerico
+    Friend WithEvents Sasd As BoxNumerico.BoxNumerico
+    Friend WithEvents Sa As BoxNumerico.BoxNumerico
+    Friend WithEvents Tasd As BoxNumerico.BoxNumerico
     Friend WithEvents lblR01 As System.Windows.Forms.Label
-    Friend WithEvents cmdESCI As System.Windows.Forms.Button
-    Friend WithEvents opQaccidentalemax As Opzione.opzione
-    Friend WithEvents opQaccidentaleridotto As Opzione.opzione
-    Friend WithEvents gbSollecitazioni As System.Windows.Forms.GroupBox
-    Friend WithEvents gbSolLastra As System.Windows.Forms.GroupBox
-    Friend WithEvents bnR05 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnR04 As BoxNumerico.BoxNumerico
+    Friend WithEvents cmdAzione3 As System.Windows.Forms.Button
+    Friend WithEvents optSisStrU As Opzione.opzione
+    Friend WithEvents optSisStrA As Opzione.opzione
+    Friend WithEvents gbTentativo1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents sR6c As BoxNumerico.BoxNumerico
+    Friend WithEvents sR5c As BoxNumerico.BoxNumerico
     Friend WithEvents lblR09 As System.Windows.Forms.Label
     Friend WithEvents lblR08 As System.Windows.Forms.Label
     Friend WithEvents lblR09a As System.Windows.Forms.Label
     Friend WithEvents lblR08a As System.Windows.Forms.Label
-    Friend WithEvents gbCriteri As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents pnlPulsanti As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents lblMa As System.Windows.Forms.Label
     Friend WithEvents lblMc As System.Windows.Forms.Label
     Friend WithEvents lblMb As System.Windows.Forms.Label
     Friend WithEvents lblSigma1amm As System.Windows.Forms.Label
     Friend WithEvents lblTau1amm As System.Windows.Forms.Label
-    Friend WithEvents cboDelta As System.Windows.Forms.ComboBox
-    Friend WithEvents pnlRiduzione As System.Windows.Forms.Panel
-    Friend WithEvents lblZS1 As System.Windows.Forms.Label
-    Friend WithEvents pnlOutput As System.Windows.Forms.Panel
-    Friend WithEvents pnlInput As System.Windows.Forms.Panel
-    Friend WithEvents cmdCALCOLA As System.Windows.Forms.Button
+    Friend WithEvents PSismica As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents cmdAzione1 As System.Windows.Forms.Button
     Friend WithEvents cmdSTAMPA As System.Windows.Forms.Button
-    Friend WithEvents cmdHELP As System.Windows.Forms.Button
-    Friend WithEvents opTipo2 As Opzione.opzione
-    Friend WithEvents pnlTipo As System.Windows.Forms.Panel
-    Friend WithEvents bnC4 As BoxNumerico.BoxNumerico
+    Friend WithEvents cmdAzione2 As System.Windows.Forms.Button
+    Friend WithEvents optPrincipale As Opzione.opzione
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Txt2g As BoxNumerico.BoxNumerico
     Friend WithEvents InfoLabelFour As System.Windows.Forms.Label
-    Friend WithEvents gbVertici As System.Windows.Forms.GroupBox
-    Friend WithEvents bnY5 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX5 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV05 As System.Windows.Forms.Label
-    Friend WithEvents bnY4 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX4 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV04 As System.Windows.Forms.Label
-    Friend WithEvents bnY3 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX3 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV03 As System.Windows.Forms.Label
-    Friend WithEvents bnY2 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX2 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV02 As System.Windows.Forms.Label
-    Friend WithEvents bnY1 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX1 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV01 As System.Windows.Forms.Label
-    Friend WithEvents bnY20 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX20 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV20 As System.Windows.Forms.Label
-    Friend WithEvents bnY19 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX19 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV19 As System.Windows.Forms.Label
-    Friend WithEvents bnY18 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX18 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV18 As System.Windows.Forms.Label
-    Friend WithEvents bnY17 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX17 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV17 As System.Windows.Forms.Label
-    Friend WithEvents bnY16 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX16 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV16 As System.Windows.Forms.Label
-    Friend WithEvents bnY15 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX15 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV15 As System.Windows.Forms.Label
-    Friend WithEvents bnY14 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX14 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV14 As System.Windows.Forms.Label
-    Friend WithEvents bnY13 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX13 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV13 As System.Windows.Forms.Label
-    Friend WithEvents bnY12 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX12 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV12 As System.Windows.Forms.Label
-    Friend WithEvents bnY11 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX11 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV11 As System.Windows.Forms.Label
-    Friend WithEvents bnY10 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX10 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV10 As System.Windows.Forms.Label
-    Friend WithEvents bnY9 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX9 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV09 As System.Windows.Forms.Label
-    Friend WithEvents bnY8 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX8 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV08 As System.Windows.Forms.Label
-    Friend WithEvents bnY7 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX7 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV07 As System.Windows.Forms.Label
-    Friend WithEvents bnY6 As BoxNumerico.BoxNumerico
-    Friend WithEvents bnX6 As BoxNumerico.BoxNumerico
-    Friend WithEvents lblV06 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TxtTampA5b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampA5a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampA5 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampA4b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampA4a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampA4 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampA3b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampA3a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampA3 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampA2b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampA2a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampA2 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampA1b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampA1a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampA1 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampD5b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampD5a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampD5 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampD4b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampD4a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampD4 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampD3b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampD3a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampD3 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampD2b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampD2a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampD2 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampD1b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampD1a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampD1 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampC5b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampC5a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampC5 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampC4b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampC4a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampC4 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampC3b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampC3a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampC3 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampC2b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampC2a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampC2 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampC1b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampC1a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampC1 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampB5b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampB5a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampB5 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampB4b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampB4a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampB4 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampB3b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampB3a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampB3 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampB2b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampB2a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampB2 As System.Windows.Forms.Label
+    Friend WithEvents TxtTampB1b As BoxNumerico.BoxNumerico
+    Friend WithEvents TxtTampB1a As BoxNumerico.BoxNumerico
+    Friend WithEvents lblTampB1 As System.Windows.Forms.Label
     Friend WithEvents lblG03 As System.Windows.Forms.Label
-    Friend WithEvents bnI03 As BoxNumerico.BoxNumerico
+    Friend WithEvents Txt1b As BoxNumerico.BoxNumerico
     Friend WithEvents lblG03a As System.Windows.Forms.Label
-    Friend WithEvents bnI01 As BoxNumerico.BoxNumerico
+    Friend WithEvents Txt1a As BoxNumerico.BoxNumerico
     Friend WithEvents Label9 As System.Windows.Forms.Label
+
+#Region " CONTROLLI CHIAMATI CON ALTRI NOMI"
+    ' Il codice chiama alcuni controlli della finestra con altri nomi: ognuno rende il suo controllo.
+    Private Function BoxN_1_1() As BoxNumerico.BoxNumerico
+        Return Txt1a
+    End Function
+    Private Function BoxN_1_2() As BoxNumerico.BoxNumerico
+        Return Txt1c
+    End Function
+    Private Function BoxN_1_3() As BoxNumerico.BoxNumerico
+        Return Txt1b
+    End Function
+    Private Function BoxFormula_1() As BoxNumerico.BoxNumerico
+        Return Tasd
+    End Function
+    Private Function BoxFormula_2() As BoxNumerico.BoxNumerico
+        Return Sasd
+    End Function
+    Private Function BoxFormula_3() As BoxNumerico.BoxNumerico
+        Return Sa
+    End Function
+    Private Function BoxFormula_4() As BoxNumerico.BoxNumerico
+        Return sR5c
+    End Function
+    Private Function BoxFormula_5() As BoxNumerico.BoxNumerico
+        Return sR6c
+    End Function
+    Private Function BoxFormula_12() As BoxNumerico.BoxNumerico
+        Return Txt2g
+    End Function
+    Private Function BoxFormula_13() As BoxNumerico.BoxNumerico
+        Return Txt2h
+    End Function
+    Private Function BoxFormula_14() As BoxNumerico.BoxNumerico
+        Return Txt2f
+    End Function
+    Private Function BoxFormula_17() As BoxNumerico.BoxNumerico
+        Return Tt
+    End Function
+    Private Function BoxFormula_18() As BoxNumerico.BoxNumerico
+        Return Ts
+    End Function
+    Private Function BoxFormula_19() As BoxNumerico.BoxNumerico
+        Return Txt2e
+    End Function
+    Private Function nbUnitWeight() As BoxNumerico.BoxNumerico
+        Return Txt2g
+    End Function
+    Private Function nbCheckValue1() As BoxNumerico.BoxNumerico
+        Return Ts
+    End Function
+    Private Function nbCheckValue2() As BoxNumerico.BoxNumerico
+        Return Tt
+    End Function
+    Private Function nbEdgeLoad() As BoxNumerico.BoxNumerico
+        Return Txt2e
+    End Function
+    Private Function nbFinishLoad() As BoxNumerico.BoxNumerico
+        Return Txt2h
+    End Function
+    Private Function nbLiveLoad() As BoxNumerico.BoxNumerico
+        Return Txt2f
+    End Function
+    Private Function NewPairBox() As BoxNumerico.BoxNumerico
+        Return Txt2e
+    End Function
+    Private Function SamePairBox() As BoxNumerico.BoxNumerico
+        Return Txt2h
+    End Function
+    Private Function UnknownNewBox() As BoxNumerico.BoxNumerico
+        Return Txt2f
+    End Function
+    Private Function ReactionTimeBox1() As BoxNumerico.BoxNumerico
+        Return Txt2g
+    End Function
+    Private Function ReactionTimeBox2() As BoxNumerico.BoxNumerico
+        Return Ts
+    End Function
+    Private Function ReactionTimeBox3() As BoxNumerico.BoxNumerico
+        Return Tt
+    End Function
+    Private Function ReactionTimeBox4() As BoxNumerico.BoxNumerico
+        Return Tasd
+    End Function
+    Private Function ReactionTimeBox5() As BoxNumerico.BoxNumerico
+        Return Sasd
+    End Function
+    Private Function ReactionTimeBox6() As BoxNumerico.BoxNumerico
+        Return Sa
+    End Function
+    Private Function ReactionTimeBox7() As BoxNumerico.BoxNumerico
+        Return sR5c
+    End Function
+    Private Function ReactionTimeBox8() As BoxNumerico.BoxNumerico
+        Return sR6c
+    End Function
+    Private Function optTagliOTT() As Opzione.opzione
+        Return optSecondaria
+    End Function
+    Private Function optPlC() As Opzione.opzione
+        Return optSisStr
+    End Function
+    Private Function rbApplyFactor() As Opzione.opzione
+        Return optSisStr
+    End Function
+    Private Function optTagliSemplici() As Opzione.opzione
+        Return optSisStrU
+    End Function
+    Private Function rbFullLiveLoad() As Opzione.opzione
+        Return optSisStrU
+    End Function
+    Private Function optMETODO() As System.Windows.Forms.ComboBox
+        Return PSismica
+    End Function
+    Private Function txtFactor() As System.Windows.Forms.ComboBox
+        Return PSismica
+    End Function
+    Private Function lblCoeffC() As System.Windows.Forms.GroupBox
+        Return GroupBox2
+    End Function
+    Private Function BoxCoeffC() As System.Windows.Forms.Panel
+        Return Panel10
+    End Function
+    Private Function VStampa() As System.Windows.Forms.Label
+        Return Label1
+    End Function
+    Private Function lblMessage() As System.Windows.Forms.Label
+        Return Label1
+    End Function
+    Private Function btnCalculate() As System.Windows.Forms.Button
+        Return cmdAzione1
+    End Function
+    Private Function cmdRITORNO() As System.Windows.Forms.Button
+        Return cmdAzione3
+    End Function
+    Private Function panInserimenti() As System.Windows.Forms.GroupBox
+        Return GroupBox3
+    End Function
+#End Region
 
 #Region " PROPRIETA' PRIVATE"
     ''' <summary>
@@ -151,10 +290,10 @@ Partial Public Class ELST_3_test
     ''' </summary>
     Private [Step] As Integer
     ''' <summary>
-    ''' The declared bounds give 5, 4, 6 and 2 slots respectively, because index 0 counts.
+    ''' The declared bounds give 9, 7, 6 and 2 slots respectively, because index 0 counts.
     ''' </summary>
-    Private _groundLabels(4) As System.Windows.Forms.Label
-    Private _extraInputs(3) As BoxNumerico.BoxNumerico
+    Private _groundLabels(8) As System.Windows.Forms.Label
+    Private _extraInputs(6) As BoxNumerico.BoxNumerico
     Private Inputs(5) As BoxNumerico.BoxNumerico
     Private _sectionRecords(1) As SteelCatalog.SectionCatalog.SectionRecord
     Private ProfileImage As System.Drawing.Bitmap
@@ -162,7 +301,7 @@ Partial Public Class ELST_3_test
     ''' <summary>
     ''' Arrays sized with this constant get _maxRows + 1 slots, 0 to 20, because a Visual Basic
     ''' array declaration gives the upper bound, not the length. The twenty pairs of vertex boxes,
-    ''' bnX1 to bnX20 and bnY1 to bnY20, match this value. Changing it therefore means adding or
+    ''' TxtTampA1a to TxtTampD5b, match this value. Changing it therefore means adding or
     ''' removing those controls as well.
     ''' </summary>
     Private Const _maxRows As Byte = 20
@@ -221,5 +360,10 @@ Partial Public Class ELST_3_test
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Un solo vettore dei dati geometrici e uno dei carichi, sotto i nomi con cui il codice li usa.
+        BoxN = _extraInputs
+        DimensionInputs = _extraInputs
+        _resultBoxes = _extraInputs
+        LoadVector = _coefficients
     End Sub
 End Class
