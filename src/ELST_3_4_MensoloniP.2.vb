@@ -12,7 +12,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     ''' Writes the corbel sheet to a temporary rich-text file, pastes the drawing into it, shows it
     ''' in the viewer and then deletes the file.
     ''' </summary>
-    Private Sub PrintShelfLabels(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintShelfLabels(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
         'stampa mensolone
         Dim N As Integer
         Dim W As New RichTextBox
@@ -97,6 +97,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Clipboard.SetImage(_boardBitmap)
         ' The drawing goes where this placeholder text appears in the file.
         I = W.Find("PRN_PICT")
+        If I < 0 Then I = W.TextLength
         W.Select(I, 5)
         W.Paste()
         ' Saves before the viewer starts so that the viewer shows the pasted drawing.
@@ -106,7 +107,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         My.Computer.FileSystem.DeleteFile(NumberFormatter.drnPC & "Elab.erd")
     End Sub
 
-    Private Sub HandleOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dialogs.MessageDialogs.ShowHelpTopic(Me, 9)
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     Public WithEvents cboPietra_Mensole As System.Windows.Forms.ComboBox
     Public WithEvents lblGamma As System.Windows.Forms.Label
 
-    Private Sub InitializeShelves(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub InitializeShelves(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
         _backgroundBitmap = New Bitmap(Formatting.NumberFormatter.PERCORSO_RISORSE & casc)
 
         lblSigma2.Text = "σ"
@@ -157,22 +157,22 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Call Esegui_Verifica()
     End Sub
 
-    Private Sub OnResizeRedraw(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnResizeRedraw(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.ResizeEnd
         Call Aggiorna_Lavagna()
         Call Esegui_Verifica()
     End Sub
 
-    Private Sub OnSettingChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnSettingChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles nAlfa.SelectedIndexChanged, optSismaZ3.CheckedChanged
         Call Aggiorna_Lavagna()
         Call Esegui_Verifica()
     End Sub
 
-    Private Sub OnInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles BoxNumericoG06a.Leave, BoxNumericoG03.Leave, BoxNumericoG04.Leave, BoxNumericoG03a.Leave, BoxNumerico_D1.Leave, BoxNumerico_D2.Leave, BoxNumerico_C1.Leave, BoxNumerico_C2.Leave, boxPietra_M_x.Leave, BoxNumerico_A.Leave, BoxNumerico_B.Leave
         Call Aggiorna_Lavagna()
         Call Esegui_Verifica()
     End Sub
 
-    Private Sub OnStoneSelected(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnStoneSelected(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboPietra_Mensole.SelectedIndexChanged
         Dim indice As Integer = cboPietra_Mensole.SelectedIndex
         ' The combo index starts at 0, but the catalogue starts at 1, hence the +1.
         PBox1.Valore = _loadCases(indice + 1).GetWidth()
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Call Esegui_Verifica()
     End Sub
 
-    Private Sub OnViewToggled(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnViewToggled(ByVal e As System.Object, ByVal o As System.EventArgs) Handles optSismaZ4.CheckedChanged
         If rb06.Checked Then
             Seg_lx.Visible = True : lblSeg_lx.Visible = True
         Else
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Call Aggiorna_Lavagna()
     End Sub
 
-    Private Sub HighlightStatus(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HighlightStatus(ByVal e As System.Object, ByVal o As System.EventArgs) Handles lblEsito_Sfilamento.TextChanged
         If Nomme.Text = "" Then Nomme.BackColor = Color.Linen : Nomme.ForeColor = Color.Blue : Exit Sub
         ' The colour depends on the last one or two characters of the verdict text.
         Dim vio As String = Nomme.Text.Substring(Nomme.Text.Length - 1, 1)
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     End Sub
 
 
-    Private Sub OnCalculateClicked(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnCalculateClicked(ByVal e As System.Object, ByVal o As System.EventArgs) Handles BoxNumericoG01a.Leave, BoxNumericoG02.Leave
         Call Aggiorna_Lavagna()
         ' Input 2 must not be smaller than input 3, and input 5 must not be smaller than input 6.
         ' Otherwise the check is skipped and focus returns to the offending box. The defaults
@@ -232,11 +232,11 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Call Esegui_Verifica()
     End Sub
 
-    Private Sub OnCloseClicked(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnCloseClicked(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdUscita.Click
         Me.Close()
     End Sub
 
-    Private Sub OnComputeClicked(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnComputeClicked(ByVal e As System.Object, ByVal o As System.EventArgs) Handles btnCalcolo_Teta.Click
         Dim verifica(5) As Double
         Call Check_P(verifica)
         ' A status of 1 or 2 in element 0 stops the method with a message, and the verdict and
