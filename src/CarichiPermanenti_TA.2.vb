@@ -43,7 +43,7 @@ cmdOK.Click
         ' Recalculating before hiding means carico, read after the window closes, reflects the
         ' current inputs.
         Recalculate()
-        Me.Visible = False
+        Me.Close()
 
     End Sub
 

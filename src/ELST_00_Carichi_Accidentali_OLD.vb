@@ -35,7 +35,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali_OLD
     Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
         ' Hiding keeps the instance and its choices, so carico stays readable after the dialog
         ' closes.
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub Opzione7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Opzione1.CheckedChanged, Opzione2.CheckedChanged, Opzione3.CheckedChanged, Opzione4.CheckedChanged, Opzione5.CheckedChanged, Opzione6.CheckedChanged, Opzione7.CheckedChanged, Opzione8.CheckedChanged, Opzione9.CheckedChanged

@@ -332,7 +332,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboSolettina_Sbalzo_D.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSolettina_Sbalzo_D.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboSolettina_Sbalzo_D.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboSolettina_Sbalzo_D.Items.AddRange(New Object() {"c+012", "c+015", "c+020", "c+024", "c+028", "c+032"})
+        Me.cboSolettina_Sbalzo_D.Items.AddRange(New Object() {"12", "15", "20", "24", "28", "32"})
         Me.cboSolettina_Sbalzo_D.Location = New System.Drawing.Point(464, 147)
         Me.cboSolettina_Sbalzo_D.Name = "VVwVN2kK6NO7s382Y"
         Me.cboSolettina_Sbalzo_D.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboTavellone_Sbalzo_D.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone_Sbalzo_D.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone_Sbalzo_D.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone_Sbalzo_D.Items.AddRange(New Object() {"PARATIA", "ROMA", "VOLTO", "ATTICO", "TRAV.ACC"})
+        Me.cboTavellone_Sbalzo_D.Items.AddRange(New Object() {"40x12", "40x16", "40x20", "40x24", "40x28"})
         Me.cboTavellone_Sbalzo_D.Location = New System.Drawing.Point(464, 124)
         Me.cboTavellone_Sbalzo_D.Name = "yBM2D3perWFSv67YVv"
         Me.cboTavellone_Sbalzo_D.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboSolettina_Sbalzo_S.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSolettina_Sbalzo_S.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboSolettina_Sbalzo_S.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboSolettina_Sbalzo_S.Items.AddRange(New Object() {"c+012", "c+015", "c+020", "c+024", "c+028", "c+032"})
+        Me.cboSolettina_Sbalzo_S.Items.AddRange(New Object() {"12", "15", "20", "24", "28", "32"})
         Me.cboSolettina_Sbalzo_S.Location = New System.Drawing.Point(184, 147)
         Me.cboSolettina_Sbalzo_S.Name = "ehD1J6tDtoHjEc1bH"
         Me.cboSolettina_Sbalzo_S.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -374,7 +374,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboTavellone_Sbalzo_S.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone_Sbalzo_S.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone_Sbalzo_S.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone_Sbalzo_S.Items.AddRange(New Object() {"PARATIA", "ROMA", "VOLTO", "ATTICO", "TRAV.ACC"})
+        Me.cboTavellone_Sbalzo_S.Items.AddRange(New Object() {"40x12", "40x16", "40x20", "40x24", "40x28"})
         Me.cboTavellone_Sbalzo_S.Location = New System.Drawing.Point(184, 124)
         Me.cboTavellone_Sbalzo_S.Name = "USoaGi8MkEXPeQXjOg"
         Me.cboTavellone_Sbalzo_S.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1299,7 +1299,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboTipoDiCls.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTipoDiCls.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTipoDiCls.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTipoDiCls.Items.AddRange(New Object() {"Rck20.0", "Rck25.0", "Rck30.0", "Rck35.0"})
+        Me.cboTipoDiCls.Items.AddRange(New Object() {"250", "300", "350", "400"})
         Me.cboTipoDiCls.Location = New System.Drawing.Point(128, 16)
         Me.cboTipoDiCls.Name = "QxoGeQATbYdmGRQAF0I1"
         Me.cboTipoDiCls.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1313,7 +1313,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboTavellone.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone.Items.AddRange(New Object() {"PARATIA", "ROMA", "VOLTO", "ATTICO", "TRAV.ACC"})
+        Me.cboTavellone.Items.AddRange(New Object() {"40x12", "40x16", "40x20", "40x24", "40x28"})
         Me.cboTavellone.Location = New System.Drawing.Point(128, 62)
         Me.cboTavellone.Name = "MK5lwsIWVmGDXR"
         Me.cboTavellone.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1327,7 +1327,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboTipoDiFerro.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTipoDiFerro.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTipoDiFerro.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTipoDiFerro.Items.AddRange(New Object() {"B450", "B450A", "B450B", "B450C"})
+        Me.cboTipoDiFerro.Items.AddRange(New Object() {"FeB22k", "FeB32k", "FeB38k", "FeB44k"})
         Me.cboTipoDiFerro.Location = New System.Drawing.Point(128, 39)
         Me.cboTipoDiFerro.Name = "dFl6OZM86jpXMG"
         Me.cboTipoDiFerro.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -242,7 +242,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         End If
     End Sub
 
-    Private Function IsZeroVector(ByVal N As Short, ByRef V As Double()) As Boolean
+    Private Function AllZero(ByVal N As Short, ByRef V As Double()) As Boolean
         ' DESCRIZIONE:
         '   Controlla se il vettore e' nullo o no
         ' PARAMETRI:
