@@ -60,7 +60,16 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
     Private Const LimiteMinimo As Double = 5.8
 #End Region
 #Region " Carichi "
-
+    ' Controls that Sbalzo_Putrelle presets: a parapet weight, the parapet height and an area type.
+    Public Function O17() As Opzione.opzione
+        Return ParapetWeightOption1
+    End Function
+    Public Function gamma() As BoxN.BoxN
+        Return ParapetHeightBox
+    End Function
+    Public Function C18() As Opzione.opzione
+        Return SpintaOption10
+    End Function
 
 #End Region
 #Region " EVENTI FORM "
