@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' Application.OpenForms is shared by every test, so tests that open windows run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Drives the modal windows that the code under test opens: each message box is answered with
 ''' risposta and its text kept; each other modal window is handed to gestisci (which may type into
