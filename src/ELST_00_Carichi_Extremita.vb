@@ -171,7 +171,7 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
                     Stringa = Stringa + .ParapetWeightOption3.Text.Substring(0, 60) + " e " + .ParapetWeightOption3.Text.Substring(61)
                 End If
                 If .ParapetWeightOption4.Checked Then
-                    Stringa = Stringa + .ParapetWeightOption4.Text.Substring(0, 61) + " e " + .ParapetWeightOption4.Text.Substring(62)
+                    Stringa = Stringa + Microsoft.VisualBasic.Left(.ParapetWeightOption4.Text, 61) + " e " + Mid(.ParapetWeightOption4.Text, 63)
                 End If
                 If .ParapetWeightOption5.Checked Then
                     Stringa = Stringa + .ParapetWeightOption5.Text.Substring(0, 64) + " e " + .ParapetWeightOption5.Text.Substring(65)
