@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public NotInheritable Class Solaio_Traliccio
     Inherits System.Windows.Forms.Form
 #Region "Procedure e funzioni comuni a verifica=False e verifica=True"
-    Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' The arrays are 1-based and must be filled before any SelectedIndex is set below, because
         ' those assignments raise the SelectedIndexChanged handlers, which write through
         ' _rateBoxes and _crBoxes.
@@ -204,12 +204,12 @@ Partial Public NotInheritable Class Solaio_Traliccio
         End If
 
     End Sub
-    Private Sub OnPickSecondLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnPickSecondLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
         _accidentalLoads.ShowDialog()
         ' The load is copied back however the dialog was closed.
         _crBoxes(3).Valore = _accidentalLoads.carico
     End Sub
-    Private Sub OnPickFirstLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnPickFirstLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
 
 
         _permanentLoads.ShowDialog()
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         _crBoxes(2).Valore = _permanentLoads.carico
 
     End Sub
-    Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Posizione1.Click, Posizione2.Click
         ResetValues()
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
 
     End Sub
 
-    Private Sub OnRecalculateDisplay(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnRecalculateDisplay(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opzione1.Click, Opzione2.Click
 
 
         _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
 
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnHeightLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnHeightLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Lnetta.Leave
         If HeightCombo.Text = "" Then Exit Sub
         If ClassCombo.Text = "" Then Exit Sub
 
@@ -356,7 +356,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnHighlightEntry(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnHighlightEntry(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Nota.TextChanged
         If GetNota().Text = "" Then
             GetNota().BackColor = System.Drawing.Color.Moccasin
             GetNota().ForeColor = System.Drawing.Color.Crimson
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
 
 #End Region
 #Region "Gestione head verifica=False"
-    Private Sub OnPanelRadioChecked(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub OnPanelRadioChecked(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Visualizza1.Click, Visualizza2.Click, Visualizza3.Click, Visualizza4.Click, Visualizza5.Click
         Dim controlName As String 'riconosce la selezione delle voci alto-sx e setta opportunamente le visibilità e le coordinate degli oggetti
         Dim sectionIndex As Int16
         controlName = CType(eventSender, Opzione.opzione).Name
