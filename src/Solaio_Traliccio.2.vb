@@ -206,6 +206,9 @@ Partial Public NotInheritable Class Solaio_Traliccio
     End Sub
     Private Sub OnPickSecondLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
         _accidentalLoads.ShowDialog()
+        ' Mono re-enables the forms a modal dialog disabled only when the dialog is closed, and
+        ' these dialogs hide themselves: the window enables itself again.
+        Me.Enabled = True
         ' The load is copied back however the dialog was closed.
         _crBoxes(3).Valore = _accidentalLoads.carico
     End Sub
@@ -213,6 +216,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
 
 
         _permanentLoads.ShowDialog()
+        Me.Enabled = True
         ' The load is copied back however the dialog was closed.
         _crBoxes(2).Valore = _permanentLoads.carico
 
@@ -228,9 +232,9 @@ Partial Public NotInheritable Class Solaio_Traliccio
 
     Private Sub OnCanvasPaint(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
         Dim LavagnaCtrl As System.Drawing.Graphics = eventArgs.Graphics
-        ' The board is chosen from the RadioOption5 state at paint time, not from the last section
+        ' The board is chosen from the RadioOption1 state at paint time, not from the last section
         ' shown.
-        If GetRadioOption5().Checked = True Then
+        If GetRadioOption1().Checked = True Then
             DrawCalculationBoard(LavagnaCtrl)
         Else
             DrawVerificationBoard(LavagnaCtrl)

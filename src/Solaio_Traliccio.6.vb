@@ -192,7 +192,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Dim nervatura As Double = If(GetOption1().Checked, 12, 24)
         Dim interasse As Double = If(GetOption1().Checked, 50, 62)
         Dim larghezza As Double = 2 * interasse + nervatura
-        Dim s As Double = Math.Min(540 / larghezza, 140 / (soletta + pignatta))
+        Dim s As Double = Math.Min(460 / larghezza, 140 / (soletta + pignatta))
         Dim x0 As Integer = CInt(305 - larghezza * s / 2)
         Dim y0 As Integer = 40
         Dim ySotto As Integer = y0 + CInt((soletta + pignatta) * s)
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Dim xc As Integer = x0 + CInt(nervatura * s / 2)
         DrawHorizontalDimension(g, New Point(xc, ySotto + 24), New Point(xc + CInt(interasse * s), ySotto + 24), "i = " & interasse & " cm", "sopra")
         DrawVerticalDimension(g, New Point(x0 + CInt(larghezza * s) + 12, y0), New Point(x0 + CInt(larghezza * s) + 12, ySotto), "h = " & (soletta + pignatta) & " cm")
-        DrawVerticalDimension(g, New Point(x0 - 12, y0), New Point(x0 - 12, y0 + CInt(soletta * s)), "s = " & soletta, "sinistra")
+        DrawVerticalDimension(g, New Point(x0 - 44, y0), New Point(x0 - 44, y0 + CInt(soletta * s)), "s = " & soletta)
         g.DrawString("L = " & GetLnetta().Text & " m", New Font("Arial", 9), Brushes.Black, 8, 210)
         bordo.Dispose()
     End Sub
