@@ -206,9 +206,6 @@ Partial Public NotInheritable Class Solaio_Traliccio
     End Sub
     Private Sub OnPickSecondLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
         _accidentalLoads.ShowDialog()
-        ' Mono re-enables the forms a modal dialog disabled only when the dialog is closed, and
-        ' these dialogs hide themselves: the window enables itself again.
-        Me.Enabled = True
         ' The load is copied back however the dialog was closed.
         _crBoxes(3).Valore = _accidentalLoads.carico
     End Sub
@@ -216,7 +213,6 @@ Partial Public NotInheritable Class Solaio_Traliccio
 
 
         _permanentLoads.ShowDialog()
-        Me.Enabled = True
         ' The load is copied back however the dialog was closed.
         _crBoxes(2).Valore = _permanentLoads.carico
 
