@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class ELST_T_TA1
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnFormLoad(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
         ' ATTENZIONE: NON mettere pippe come Ridim() qui, perchè ad ogni modifica manuale
         ' del dimensionamento in IDE la prima volta che si ricompila,
         ' qui dentro vengono qualche volta cancellate
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class ELST_T_TA1
     End Sub
 
 
-    Private Sub OnTypeChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnTypeChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles FirstOptionButton.Click, SecondOptionButton.Click, ThirdOptionButton.Click, FourthOptionButton.Click
 
         ' The sender must be an Opzione.opzione, or CType throws InvalidCastException.
         Dim w As String = CType(e, Opzione.opzione).Name
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
     End Sub
 
-    Private Sub OnClassChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnClassChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ValueBox.Click, TotalBox.Click, ResultBox.Click
 
         ' The sender must be a BoxNumerico.BoxNumerico. A name matching no case leaves NotaS
         ' unchanged.
@@ -119,13 +119,13 @@ Partial Public NotInheritable Class ELST_T_TA1
         End Select
 
     End Sub
-    Private Sub ShowDefaultNote(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ShowDefaultNote(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ValueBox.Leave, TotalBox.Leave, ResultBox.Leave
 
         NotaS.Text = StringTable.StringTable.GetString(168568)
 
     End Sub
 
-    Private Sub OnFirstInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnFirstInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ZonaSi.Click, ZonaNo.Click
 
         ' Any input edit drops the previous result, so stale values are never shown beside changed
         ' inputs. The next Paint can then draw the shape again.
@@ -328,11 +328,11 @@ Partial Public NotInheritable Class ELST_T_TA1
 
 
         ValueBox.Visible = True
-        SecondResultBox.Visible = True
+        TotalBox.Visible = True
         ResultBox.Visible = True
 
         ValueBox.Valore = 0
-        SecondResultBox.Valore = 0
+        TotalBox.Valore = 0
         ResultBox.Valore = 0
 
     End Sub

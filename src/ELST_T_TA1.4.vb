@@ -50,7 +50,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
         ' This centres the bars on half the larger of TA(1) and TA(3). The Integer target rounds
         ' the result, so the labels start at 2 * n + 10, 10 px past that width.
-        n = Max(TA(1), TA(3)) / 2 * _currentIndex
+        n = Math.Max(TA(1), TA(3)) / 2 * _currentIndex
         kk = 0
         ' Layer i takes its area from TA(2i+5) and its depth from TA(2i+6). That gives 8 layers
         ' from TA(7)/TA(8) to TA(21)/TA(22), and index 0 of both arrays stays unused.
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
         ' The larger edge stress is drawn 150 px long. For example, with edge stresses 12 and -4
         ' the factor is 12.5, and -4 becomes 50 px.
-        Dim ScalFx As Double = 150 / Max(Abs(_readings(2)), Abs(_readings(3)))
+        Dim ScalFx As Double = 150 / Math.Max(Abs(_readings(2)), Abs(_readings(3)))
         Dim ScalMy As Double = 150 / Abs(_readings(13))
         Select Case _readings(1)
             Case Is >= 0 'piano rigido

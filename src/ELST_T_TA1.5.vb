@@ -73,7 +73,7 @@ Partial Public NotInheritable Class ELST_T_TA1
                 _sectionData(2) = GetValueBox2().Valore      'bw
                 _sectionData(3) = GetValueBox3().Valore      'b1
                 _sectionData(4) = GetValueBox4().Valore      'h
-                _sectionData(5) = get_FirstNumericBox().Valore      'd1
+                _sectionData(5) = FirstNumericBox.Valore      'd1
                 _sectionData(6) = 0                           'd2
                 ' Example: bw 30, h 60, b 80, d1 10 gives 30*60 + 50*10 = 2300.
                 concreteArea = _sectionData(2) * _sectionData(4) + (_sectionData(1) - _sectionData(2)) * _sectionData(5)      'Ac
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class ELST_T_TA1
                 _sectionData(3) = GetValueBox3().Valore      'b1
                 _sectionData(4) = GetValueBox4().Valore      'h
                 _sectionData(5) = 0                           'd1
-                _sectionData(6) = get_SecondNumericBox().Valore      'd2
+                _sectionData(6) = SecondNumericBox.Valore      'd2
                 concreteArea = _sectionData(2) * _sectionData(4) + (_sectionData(3) - _sectionData(2)) * _sectionData(6) 'Ac
                 minDimension = Formatting.NumberFormatter.MinNonZero(_sectionData, 1, 6)
             Case "MIJ sx"                                 'MIJ
@@ -92,8 +92,8 @@ Partial Public NotInheritable Class ELST_T_TA1
                 _sectionData(2) = GetValueBox2().Valore      'bw
                 _sectionData(3) = GetValueBox3().Valore      'b1
                 _sectionData(4) = GetValueBox4().Valore      'h
-                _sectionData(5) = get_FirstNumericBox().Valore      'd1
-                _sectionData(6) = get_SecondNumericBox().Valore      'd2
+                _sectionData(5) = FirstNumericBox.Valore      'd1
+                _sectionData(6) = SecondNumericBox.Valore      'd2
                 concreteArea = _sectionData(2) * _sectionData(4) + (_sectionData(1) - _sectionData(2)) * _sectionData(5) _
                   + (_sectionData(3) - _sectionData(2)) * _sectionData(6)       'Ac
                 minDimension = Formatting.NumberFormatter.MinNonZero(_sectionData, 1, 6)
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             End If
         End If
         ' riporta
-        get_ResultBox().Valore = Formatting.NumberFormatter.RoundValue(_boundTolerance, 0, "")
+        ResultBox.Valore = Formatting.NumberFormatter.RoundValue(_boundTolerance, 0, "")
         ' When the value is 1, reducedStrength keeps the table value read above. Otherwise it is
         ' recomputed from the already-scaled _classStressLimit.
         Select Case _sectionData(24)
@@ -191,8 +191,8 @@ Partial Public NotInheritable Class ELST_T_TA1
                     reducedStrength = 0.7 * _classStressLimit
                 End If
         End Select
-        get_ValueBox().Valore = Formatting.NumberFormatter.RoundValue(_classStressLimit, 2, "")
-        get_LimitStressBox().Valore = Formatting.NumberFormatter.RoundValue(reducedStrength, 2, "")
+        ValueBox.Valore = Formatting.NumberFormatter.RoundValue(_classStressLimit, 2, "")
+        TotalBox.Valore = Formatting.NumberFormatter.RoundValue(reducedStrength, 2, "")
         ' CHIAMATA SUBROUTINE SOLUZIONE
         SectionAnalysis.BeamSectionSolver.SolveCompositeSection(_sectionData, _readings)
         ' Errori nella soluzione
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class ELST_T_TA1
         If Math.Abs(_readings(3)) > _classStressLimit Then failureCode = 2  'compressione semplice
         If Math.Abs(_effectiveDepth) > _boundTolerance Then failureCode = 3     'sn con normale
         If failureCode = 4 Then
-            get_LimitStressBox().Valore = Formatting.NumberFormatter.RoundValue(reducedStrength, 2, "")
+            TotalBox.Valore = Formatting.NumberFormatter.RoundValue(reducedStrength, 2, "")
         End If
         ' Verifica Trazione calcestruzzo
         If _sectionData(24) = 1 Then
@@ -269,13 +269,13 @@ Partial Public NotInheritable Class ELST_T_TA1
         End If
         Select Case failureCode
             Case 1, 2
-                get_TitleLabel().Text = " DA INCREMENTARE LE BARRE LONGITUDINALI IN MASSA O DIFFUSE"
+                TitleLabel.Text = " DA INCREMENTARE LE BARRE LONGITUDINALI IN MASSA O DIFFUSE"
             Case 3
-                get_TitleLabel().Text = "%%c TROPPA POCA LA RESISTENZA DEL FERRO O TROPPO POCHE LE BARRE LONGITUDINALI"
+                TitleLabel.Text = "%%c TROPPA POCA LA RESISTENZA DEL FERRO O TROPPO POCHE LE BARRE LONGITUDINALI"
             Case 4
-                get_TitleLabel().Text = "%%c RIDONDANTE LA VERIFICA: PILASTRO A COMPRESSIONE SEMPLICE"
+                TitleLabel.Text = "%%c RIDONDANTE LA VERIFICA: PILASTRO A COMPRESSIONE SEMPLICE"
             Case Else
-                get_TitleLabel().Text = ""
+                TitleLabel.Text = ""
         End Select
     End Sub
 

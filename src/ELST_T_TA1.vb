@@ -115,4 +115,135 @@ Partial Public NotInheritable Class ELST_T_TA1
     Private _hasResult As Boolean
     Private _anchorPoint As System.Drawing.Point
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        ReDim _areaBoxes(8)
+        ReDim _valueBoxes(8)
+        ReDim _inputBoxes(3)
+        ReDim _outputBoxes(7)
+        ReDim _sectionData(25)
+        ReDim _readings(15)
+        ' DrawChart legge il vettore della sezione come TA
+        TA = _sectionData
+        ' dopo InitializeComponent, che imposta il testo di cboTipoDiCls prima che i vettori siano pieni
+        AddHandler cboTipoDiCls.SelectedIndexChanged, AddressOf OnComboSelectionChanged
+        AddHandler cboTipoDiFerro.SelectedIndexChanged, AddressOf OnComboSelectionChanged
+    End Sub
+
+    ' Gli accessori del designer stanno per i controlli dichiarati; ValueBox4 e' ThirdNumericBox,
+    ' il box creato accanto agli altri della geometria e aggiunto al loro riquadro.
+    Private Sub SetZonaNo(ByVal c As Opzione.opzione)
+        ZonaNo = c
+    End Sub
+    Private Sub SetZonaSi(ByVal c As Opzione.opzione)
+        ZonaSi = c
+    End Sub
+    Private Sub SetValueBox1(ByVal c As BoxNumerico.BoxNumerico)
+        G1 = c
+    End Sub
+    Private Sub SetValueBox2(ByVal c As BoxNumerico.BoxNumerico)
+        G2 = c
+    End Sub
+    Private Sub SetValueBox3(ByVal c As BoxNumerico.BoxNumerico)
+        G3 = c
+    End Sub
+    Private Sub SetAD1(ByVal c As BoxNumerico.BoxNumerico)
+        AD1 = c
+    End Sub
+    Private Sub SetAD2(ByVal c As BoxNumerico.BoxNumerico)
+        AD2 = c
+    End Sub
+    Private Sub SetAD3(ByVal c As BoxNumerico.BoxNumerico)
+        AD3 = c
+    End Sub
+    Private Sub SetAD4(ByVal c As BoxNumerico.BoxNumerico)
+        AD4 = c
+    End Sub
+    Private Sub SetAD5(ByVal c As BoxNumerico.BoxNumerico)
+        AD5 = c
+    End Sub
+    Private Sub SetAD6(ByVal c As BoxNumerico.BoxNumerico)
+        AD6 = c
+    End Sub
+    Private Sub SetAD7(ByVal c As BoxNumerico.BoxNumerico)
+        AD7 = c
+    End Sub
+    Private Sub SetAD8(ByVal c As BoxNumerico.BoxNumerico)
+        AD8 = c
+    End Sub
+    Private Sub SetFerribox4(ByVal c As FerriBox.ferribox)
+        Ferribox4 = c
+    End Sub
+    Private Sub SetFerribox5(ByVal c As FerriBox.ferribox)
+        Ferribox5 = c
+    End Sub
+    Private Sub SetFerribox6(ByVal c As FerriBox.ferribox)
+        Ferribox6 = c
+    End Sub
+    Private Sub SetFerribox7(ByVal c As FerriBox.ferribox)
+        Ferribox7 = c
+    End Sub
+    Private Sub SetFerribox8(ByVal c As FerriBox.ferribox)
+        Ferribox8 = c
+    End Sub
+
+    Private Function GetZonaNo() As Opzione.opzione
+        Return ZonaNo
+    End Function
+    Private Function GetZonaSi() As Opzione.opzione
+        Return ZonaSi
+    End Function
+    Private Function GetValueBox1() As BoxNumerico.BoxNumerico
+        Return G1
+    End Function
+    Private Function GetValueBox2() As BoxNumerico.BoxNumerico
+        Return G2
+    End Function
+    Private Function GetValueBox3() As BoxNumerico.BoxNumerico
+        Return G3
+    End Function
+    Private Function GetValueBox4() As BoxNumerico.BoxNumerico
+        Return ThirdNumericBox
+    End Function
+    Private Function GetAD1() As BoxNumerico.BoxNumerico
+        Return AD1
+    End Function
+    Private Function GetAD2() As BoxNumerico.BoxNumerico
+        Return AD2
+    End Function
+    Private Function GetAD3() As BoxNumerico.BoxNumerico
+        Return AD3
+    End Function
+    Private Function GetAD4() As BoxNumerico.BoxNumerico
+        Return AD4
+    End Function
+    Private Function GetAD5() As BoxNumerico.BoxNumerico
+        Return AD5
+    End Function
+    Private Function GetAD6() As BoxNumerico.BoxNumerico
+        Return AD6
+    End Function
+    Private Function GetAD7() As BoxNumerico.BoxNumerico
+        Return AD7
+    End Function
+    Private Function GetAD8() As BoxNumerico.BoxNumerico
+        Return AD8
+    End Function
+    Private Function GetFerribox4() As FerriBox.ferribox
+        Return Ferribox4
+    End Function
+    Private Function GetFerribox5() As FerriBox.ferribox
+        Return Ferribox5
+    End Function
+    Private Function GetFerribox6() As FerriBox.ferribox
+        Return Ferribox6
+    End Function
+    Private Function GetFerribox7() As FerriBox.ferribox
+        Return Ferribox7
+    End Function
+    Private Function GetFerribox8() As FerriBox.ferribox
+        Return Ferribox8
+    End Function
+
 End Class
