@@ -2,7 +2,7 @@ Imports BoxNumerico.BoxNumerico
 Partial Public Class SolaiUNIC_SLU
     Inherits System.Windows.Forms.Form
 
-    Private Sub InitializeDefaults(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub InitializeDefaults(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
         PrimaryBoxes(1) = GetPrimaryBox1()
         PrimaryBoxes(2) = GetPrimaryBox2()
         PrimaryBoxes(3) = GetPrimaryBox3()
@@ -83,7 +83,7 @@ Partial Public Class SolaiUNIC_SLU
         _deadLoadsA.ValueLabel5.Visible = False
         _deadLoadsA.GetLoad5Box().Visible = False
         _deadLoadsA.GetLoad8Box().Valore = 100
-        _accidentalLoads.GetLoadOption1().Checked = True
+        _accidentalLoads.Opzione1.Checked = True
 
         ' Read the dialog totals only after their defaults above are set, so the boxes show the
         ' configured values.
@@ -94,7 +94,7 @@ Partial Public Class SolaiUNIC_SLU
 
         ValidateInputs()
     End Sub
-    Private Sub UpdateBoxVisibility(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateBoxVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NumericField1.TextChanged
         ' Event handlers can run before InitializeDefaults fills the arrays; skip until then.
         If PrimaryBoxes(1) Is Nothing Then Exit Sub
 
@@ -130,7 +130,7 @@ Partial Public Class SolaiUNIC_SLU
         ValidateInputs()
     End Sub
 
-    Private Sub ToggleRadioVisibility(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ToggleRadioVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RadioOptionA.CheckedChanged, RadioOptionB.CheckedChanged
         If GetOptionRadio().Checked Then
             GetOptionalBox().Visible = True
         Else
@@ -138,11 +138,11 @@ Partial Public Class SolaiUNIC_SLU
         End If
         ValidateInputs()
     End Sub
-    Private Sub RefreshOnChange(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RefreshOnChange(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NumericField2.TextChanged, NumericField3.TextChanged, NumericField4.TextChanged, NumericField5.TextChanged, NumericField6.TextChanged, NumericField7.TextChanged, NumericField8.TextChanged, NumericField9.TextChanged, NumericField10.TextChanged, NumericField11.TextChanged, NumericField12.TextChanged, NumericField13.TextChanged, NumericField14.TextChanged
         ValidateInputs()
     End Sub
 
-    Private Sub ValidateInputField(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ValidateInputField(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NoteLabel.TextChanged
         ' The If guards the Substring below, which needs at least one character.
         If GetNoteLabel().Text = "" Then
             GetNoteLabel().BackColor = Color.Moccasin
@@ -159,21 +159,21 @@ Partial Public Class SolaiUNIC_SLU
         End If
     End Sub
 
-    Private Sub OpenDeadLoadsADialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenDeadLoadsADialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SecondButton.Click
         ' The dialog is modal, so the load is read back only after it closes. The same instance is
         ' reused, so its values carry over between openings.
         _deadLoadsA.ShowDialog()
         _supportBoxes(2).Valore = _deadLoadsA.carico
     End Sub
-    Private Sub OpenDeadLoadsBDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenDeadLoadsBDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ThirdButton.Click
         _deadLoadsB.ShowDialog()
         _supportBoxes(3).Valore = _deadLoadsB.carico
     End Sub
-    Private Sub OpenLiveLoadsDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenLiveLoadsDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FourthButton.Click
         _accidentalLoads.ShowDialog()
         _supportBoxes(4).Valore = _accidentalLoads.carico
     End Sub
-    Private Sub OpenSeismicDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenSeismicDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FirstButton.Click
         ' The seismic load has no summary box to refresh.
         _seismicLoad.ShowDialog()
     End Sub

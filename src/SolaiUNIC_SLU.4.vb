@@ -162,7 +162,7 @@ Partial Public Class SolaiUNIC_SLU
         Next
 
         If e Then
-            GetNoteLabel().Text = ConstantsN.EiCCA4gUhX1
+            GetNoteLabel().Text = My.Resources.CALCOLABILE
             cmdCalcola.BackColor = Color.LemonChiffon
             cmdCalcola.Enabled = True
 
@@ -221,7 +221,7 @@ Partial Public Class SolaiUNIC_SLU
         If ag = 0 Then PrintLine(OutputFileNumber, "")
     End Sub
 
-    Private Sub PrintColumnValues(ByRef e() As Double, ByVal o As Short)
+    Private Sub PrintNodeValues(ByRef e() As Double, ByVal o As Short)
         Dim ah As String
         Dim ag As Short
         For ag = 1 To RightRowCount
@@ -341,7 +341,7 @@ Partial Public Class SolaiUNIC_SLU
 
     End Sub
 
-    Private Sub PrintPercentPairs(ByRef e(,) As Double, ByVal o As Short)
+    Private Sub PrintPairTable(ByRef e(,) As Double, ByVal o As Short)
         Dim ag As Short
         Dim ah, ai, aj, ak As String
 

@@ -298,7 +298,7 @@ Partial Public Class SolaiUNIC_SLU
     ''' <summary>
     ''' Indices run from 1, and numeroElementi = 0 returns True.
     ''' </summary>
-    Private Function IsZeroVector(ByVal numeroElementi As Short, ByRef vettore() As Double) As Boolean
+    Private Function AllZero(ByVal numeroElementi As Short, ByRef vettore() As Double) As Boolean
         Dim indice As Short
         Dim nullo As Boolean = True
         For indice = 1 To numeroElementi

@@ -41,25 +41,25 @@ Partial Public Class SolaiUNIC_SLU
     Public WithEvents fraDISLOCAZIONE As System.Windows.Forms.GroupBox
     Public WithEvents fraCARICHIRIPARTITI As System.Windows.Forms.GroupBox
     Public WithEvents fraMATERIALI As System.Windows.Forms.GroupBox
-    Friend WithEvents ZonaNo As Opzione.opzione
-    Friend WithEvents ZonaSi As Opzione.opzione
-    Friend WithEvents BoxNCampate As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxL1 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxL3 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxL5 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxL6 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxL2 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxL4 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB1 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB2 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB3 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB4 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB5 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB6 As BoxNumerico.BoxNumerico
-    Friend WithEvents BoxB7 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR2 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR1 As BoxNumerico.BoxNumerico
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents RadioOptionA As Opzione.opzione
+    Friend WithEvents RadioOptionB As Opzione.opzione
+    Friend WithEvents NumericField1 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField2 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField3 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField4 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField5 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField6 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField7 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField8 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField9 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField10 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField11 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField12 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField13 As BoxNumerico.BoxNumerico
+    Friend WithEvents NumericField14 As BoxNumerico.BoxNumerico
+    Friend WithEvents ResultBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents ResultBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents SecondButton As System.Windows.Forms.Button
 
     Private _shortSetting1 As Short
     Private _doubleValue1 As Double
@@ -98,7 +98,7 @@ Partial Public Class SolaiUNIC_SLU
     Private _accidentalLoads As New CarichiAccidentali()
     Private _deadLoadsA As New CarichiPermanenti_TA()
     Private _deadLoadsB As New CarichiPermanenti_TA()
-    Private _seismicLoad As New CaricoSismico()
+    Private _seismicLoad As New ELST_00_Carichi_Sisma()
 
     ''' <summary>
     ''' InitializeComponent must run first, because every control field stays Nothing until it is
@@ -120,4 +120,98 @@ Partial Public Class SolaiUNIC_SLU
         ' released even when _components is Nothing.
         MyBase.Dispose(disposing)
     End Sub
+
+    ' Gli accessori stanno per i controlli del designer: le luci 1..6 (da sinistra) sono
+    ' NumericField2, 6, 3, 7, 4, 5, gli appoggi 1..7 NumericField8..14; IN (RadioOptionB) e' la
+    ' zona sismica, che applica la riduzione e mostra accanto a se' il pulsante del carico sismico.
+    Private Function GetPrimaryBox1() As BoxNumerico.BoxNumerico
+        Return NumericField2
+    End Function
+    Private Function GetPrimaryBox2() As BoxNumerico.BoxNumerico
+        Return NumericField6
+    End Function
+    Private Function GetPrimaryBox3() As BoxNumerico.BoxNumerico
+        Return NumericField3
+    End Function
+    Private Function GetPrimaryBox4() As BoxNumerico.BoxNumerico
+        Return NumericField7
+    End Function
+    Private Function GetPrimaryBox5() As BoxNumerico.BoxNumerico
+        Return NumericField4
+    End Function
+    Private Function GetPrimaryBox6() As BoxNumerico.BoxNumerico
+        Return NumericField5
+    End Function
+    Private Function GetSecondaryBox1() As BoxNumerico.BoxNumerico
+        Return NumericField8
+    End Function
+    Private Function GetSecondaryBox2() As BoxNumerico.BoxNumerico
+        Return NumericField9
+    End Function
+    Private Function GetSecondaryBox3() As BoxNumerico.BoxNumerico
+        Return NumericField10
+    End Function
+    Private Function GetSecondaryBox4() As BoxNumerico.BoxNumerico
+        Return NumericField11
+    End Function
+    Private Function GetSecondaryBox5() As BoxNumerico.BoxNumerico
+        Return NumericField12
+    End Function
+    Private Function GetSecondaryBox6() As BoxNumerico.BoxNumerico
+        Return NumericField13
+    End Function
+    Private Function GetSecondaryBox7() As BoxNumerico.BoxNumerico
+        Return NumericField14
+    End Function
+    Private Function GetResultBox1() As BoxNumerico.BoxNumerico
+        Return ResultBox1
+    End Function
+    Private Function GetResultBox2() As BoxNumerico.BoxNumerico
+        Return ResultBox2
+    End Function
+    Private Function GetResultBox3() As BoxNumerico.BoxNumerico
+        Return ResultBox3
+    End Function
+    Private Function GetResultBox4() As BoxNumerico.BoxNumerico
+        Return ResultBox4
+    End Function
+    Private Function GetStepBox1() As BoxNumerico.BoxNumerico
+        Return StepBox1
+    End Function
+    Private Function GetStepBox2() As BoxNumerico.BoxNumerico
+        Return StepBox2
+    End Function
+    Private Function GetStepBox3() As BoxNumerico.BoxNumerico
+        Return StepBox3
+    End Function
+    Private Function GetStepBox4() As BoxNumerico.BoxNumerico
+        Return StepBox4
+    End Function
+    Private Function GetDecimalBox1() As BoxNumerico.BoxNumerico
+        Return DecimalBox1
+    End Function
+    Private Function GetDecimalBox2() As BoxNumerico.BoxNumerico
+        Return DecimalBox2
+    End Function
+    Private Function GetDecimalBox3() As BoxNumerico.BoxNumerico
+        Return DecimalBox3
+    End Function
+    Private Function GetDecimalBox4() As BoxNumerico.BoxNumerico
+        Return DecimalBox4
+    End Function
+    Private Function GetSpanCountBox() As BoxNumerico.BoxNumerico
+        Return NumericField1
+    End Function
+    Private Function GetOptionRadio() As Opzione.opzione
+        Return RadioOptionB
+    End Function
+    Private Function GetReductionOption() As Opzione.opzione
+        Return RadioOptionB
+    End Function
+    Private Function GetOptionalBox() As System.Windows.Forms.Button
+        Return FirstButton
+    End Function
+    Private Function GetNoteLabel() As System.Windows.Forms.Label
+        Return NoteLabel
+    End Function
 End Class
