@@ -67,7 +67,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' Maps the designer controls into index-addressed arrays so each span row can be handled by
     ''' one index. Every array must be filled before any handler that indexes it runs.
     ''' </summary>
-    Private Sub LoadDefaults(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub LoadDefaults(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
         _sectionLabels(0) = Me.ResultLabel1
         _sectionLabels(1) = Me.ResultLabel2
         _sectionLabels(2) = Me.ResultLabel3
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Global.Printing.ReportPrinter.CenterTitle(Me, 5.9)
     End Sub
 
-    Private Sub FillComboBoxes(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub FillComboBoxes(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FourthOption.CheckedChanged
         Dim i As Integer
         ' Clear resets SelectedIndex to -1. Each SelectedIndex assignment below therefore raises a
         ' change and recomputes the main slab weight. Because the later lists are assigned last,
@@ -254,8 +254,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         cboLarghezzaTravetto.SelectedIndex = 0
         cboInterasseTravetti.Items.Clear()
         If FourthOption.Checked Then
-            For i = 0 To UBound(_spacingNames)
-                cboInterasseTravetti.Items.Add(_spacingNames(i))
+            For i = 0 To UBound(_lengthKinds)
+                cboInterasseTravetti.Items.Add(_lengthKinds(i))
             Next
         Else
             For i = 0 To UBound(_loadNames)
@@ -302,7 +302,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                                                            5, 2, 1)
         UpdateCalculateButtonState()
     End Sub
-    Private Sub OnOptionToggled(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnOptionToggled(ByVal e As System.Object, ByVal o As System.EventArgs) Handles secondaryOption.CheckedChanged
         ' The calculate button is shown only while GetSecondaryOption is checked.
         If GetSecondaryOption.Checked = True Then
             GetCalculateButton.Visible = True
@@ -312,11 +312,15 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         UpdateCalculateButtonState()
     End Sub
 
-    Private Sub OnInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles _
+        WidthNumeric.TextChanged, HeightNumeric.TextChanged, LengthNumeric.TextChanged, secondNumericBox.TextChanged, _
+        fourthNumericBox.TextChanged, thirdNumericBox.TextChanged, primaryNumericBox.TextChanged, fifthNumericBox.TextChanged, _
+        ninthNumericBox.TextChanged, sixthNumericBox.TextChanged, seventhNumericBox.TextChanged, eighthNumericBox.TextChanged, _
+        tenthNumericBox.TextChanged
         UpdateCalculateButtonState()
     End Sub
 
-    Private Sub ValidateInputColor(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ValidateInputColor(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StatusLabel.TextChanged
         ' The empty case is tested first. Without it, Substring would be called with start index
         ' -1 and throw.
         If Me.StatusLabel.Text = "" Then
@@ -334,19 +338,23 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         End If
     End Sub
 
-    Private Sub OnOpenLoadDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnOpenLoadDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles saveButton.Click
         ' ShowDialog blocks until the dialog closes. The total is copied back however it was
         ' closed, because the result is not checked.
         _finishLoads.ShowDialog()
+        ' Mono riabilita le finestre che un dialogo modale ha disabilitato solo se il dialogo si
+        ' chiude, e questi dialoghi si nascondono: la finestra si riabilita da se'.
+        Me.Enabled = True
         GetThirteenthNumericBox.Valore = _finishLoads.Carico
     End Sub
 
-    Private Sub OnOpenSecondDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnOpenSecondDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles resetButton.Click
         _permanentLoads.ShowDialog()
+        Me.Enabled = True
         GetEleventhNumericBox.Valore = _permanentLoads.carico
     End Sub
 
-    Private Sub UpdateRowVisibility(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateRowVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MaterialNumeric.TextChanged
         Dim i As Integer
         ' Skips work until LoadDefaults has filled the arrays, which guards against calls that
         ' arrive earlier.

@@ -181,7 +181,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             PrintLoads(_firstVector, -2, False)
             Print(_fileNumber, "")
 
-            PrintLoads(_secondVector, -2, False)
+            PrintLoads(_cantileverExtraLoadsA, -2, False)
             PrintLine(_fileNumber, "")
             Print(_fileNumber, "")
 

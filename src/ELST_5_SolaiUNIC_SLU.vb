@@ -102,7 +102,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
     'CONTATORI 
 
     'dimensionamento delle schiere di comandi sfondo
-    Private _constraintOptions() As Opzione.opzione
+    Private _constraintOptions(0 To 3) As Opzione.opzione
 
     Private _steelNames() As String
 
