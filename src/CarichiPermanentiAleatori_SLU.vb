@@ -40,7 +40,7 @@ Public NotInheritable Class CarichiPermanentiAleatori_SLU
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Call calcola()
         ' Hidden rather than closed, so the caller can still read carico.
-        Me.Visible = False
+        Me.Close()
 
     End Sub
 

@@ -102,7 +102,7 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
         ' the totals read afterwards could miss them. The form is hidden, not closed, so the
         ' caller can still read its properties.
         Me.EseguiCalcolo()
-        Me.Visible = False
+        Me.Close()
     End Sub
     Private Sub OPZIONI_SelezioneMODIFICATA(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles ParapetWeightOption1.CheckedChanged, ParapetWeightOption2.CheckedChanged, ParapetWeightOption3.CheckedChanged, SpintaOption10.CheckedChanged, _

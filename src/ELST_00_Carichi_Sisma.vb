@@ -42,7 +42,7 @@ Public NotInheritable Class ELST_00_Carichi_Sisma
     End Sub
     Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
         ' Hidden, not closed, so the caller can still set the period and read the acceleration.
-        Me.Visible = False
+        Me.Close()
     End Sub
     Private Sub Aggiorna(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles AccelerazioneSuolo.TextChanged, FattoreF0.TextChanged, FattoreStruttura.TextChanged,

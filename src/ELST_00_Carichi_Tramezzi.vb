@@ -100,7 +100,7 @@ Public NotInheritable Class ELST_00_Carichi_Tramezzi
     Private Sub ESCI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ESCI.Click
         ' Hiding instead of closing keeps the form and its controls alive, so the caller can still
         ' read carico and DescrizioneCarichi.
-        Me.Visible = False
+        Me.Close()
     End Sub
     '/*********************************************************************************/
     '/*                      FOMULA IL PESO COMPLESSIVO.                              */

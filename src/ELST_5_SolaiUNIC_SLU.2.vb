@@ -342,15 +342,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         ' ShowDialog blocks until the dialog closes. The total is copied back however it was
         ' closed, because the result is not checked.
         _finishLoads.ShowDialog()
-        ' Mono riabilita le finestre che un dialogo modale ha disabilitato solo se il dialogo si
-        ' chiude, e questi dialoghi si nascondono: la finestra si riabilita da se'.
-        Me.Enabled = True
         GetThirteenthNumericBox.Valore = _finishLoads.Carico
     End Sub
 
     Private Sub OnOpenSecondDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles resetButton.Click
         _permanentLoads.ShowDialog()
-        Me.Enabled = True
         GetEleventhNumericBox.Valore = _permanentLoads.carico
     End Sub
 

@@ -232,13 +232,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 #Region "CARICHI E USCITA"
     Private Sub OnOpenLiveLoadDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printButton.Click
         _accidentalLoads.ShowDialog()
-        Me.Enabled = True
         GetTwelfthNumericBox.Valore = _accidentalLoads.carico
     End Sub
 
     Private Sub OnOpenSeismicDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calculateButton2.Click
         _commonLoads.ShowDialog()
-        Me.Enabled = True
     End Sub
 
     Private Sub OnExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetActionButton.Click
