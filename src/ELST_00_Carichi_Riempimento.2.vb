@@ -28,6 +28,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
     Public WriteOnly Property NuoveNorme() As Boolean
         Set(ByVal value As Boolean)
             _initialized = value
+            blnAutoCalcolaPortata = value
         End Set
     End Property
 
@@ -47,6 +48,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
             ' SetDesignation must run first, so that Altezza and GetSectionArea read the new
             ' section when the thickness below is computed.
             _profile.SetDesignation(value)
+            objPannello = _profile
             ' Worked example: Altezza 120 and section area 15 give 120/10 - 2*15/10 = 12 - 3 = 9.
             _thicknessValue = _profile.Altezza / 10 - 2 * _profile.GetSectionArea() / 10
             ' Throws if value is Nothing or shorter than 3 characters. By then the profile and
@@ -69,6 +71,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
     Public WriteOnly Property PutrellaUsataOLD()
         Set(ByVal value)
             _oldJoist = value
+            objCampata = _oldJoist
         End Set
     End Property
 

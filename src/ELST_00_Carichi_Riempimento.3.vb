@@ -44,7 +44,7 @@ Partial Public Class ELST_00_Carichi_Riempimento
                 End If
                 ' Booleans add as -1 when True, so the sum is nonzero exactly when at least one of
                 ' the three options is checked. The free height must also exceed one thousandth.
-                If GetNinthOption().Checked + GetSeventhOption().Checked + GetEighthOption().Checked <> 0 AndAlso _freeHeight * 1000 > 1 Then
+                If GetNinthOption().Checked + GetSeventhOption().Checked + GetEighthOption().Checked <> 0 AndAlso dbl_h_stesa * 1000 > 1 Then
                     miastringa = miastringa & ""
                     miastringa = miastringa & ""
                     If GetNinthOption().Checked Then
@@ -56,7 +56,7 @@ Partial Public Class ELST_00_Carichi_Riempimento
                     If GetEighthOption().Checked Then
                         miastringa = miastringa & GetEighthOption().Text.ToLower & "" & ChrW(947).ToString & "" & GetFifthTextBox().Valore.ToString("") & ""
                     End If
-                    miastringa = miastringa & "" & (_freeHeight * 100).ToString("") & ""
+                    miastringa = miastringa & "" & (dbl_h_stesa * 100).ToString("") & ""
                 End If
             End If
             If GetEleventhOption().Checked Then
@@ -69,7 +69,7 @@ Partial Public Class ELST_00_Carichi_Riempimento
         End Get
     End Property
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim spessoreAla As Double
         ' The first load, while uninitialized, only strips the pages and sets defaults. Later
         ' loads rebuild the block lists from the current profile and spacing.
@@ -103,7 +103,7 @@ Partial Public Class ELST_00_Carichi_Riempimento
                     ' multiplied by ten to match _joistSpacing * 1000. For example, an entry
                     ' ending "060" gives 600. Every one of the 45 entries must have at least three
                     ' characters.
-                    larghezza = Val(_resourceStrings(conta).Substring(_resourceStrings(conta).Length - 3, 3)) * 10
+                    larghezza = Val(Strings.Right(_resourceStrings(conta), 3)) * 10
                     Select Case _rowPrefix
                         Case ""
                             ' A block is listed only if its width lies in a window. Example:
@@ -173,26 +173,27 @@ Partial Public Class ELST_00_Carichi_Riempimento
         End Select
     End Sub
 
-    Private Sub OnOpenTileDialogClick(sender As Object, e As EventArgs)
+    Private Sub OnOpenTileDialogClick(sender As Object, e As EventArgs) Handles MyBase.Load
         Printing.ReportPrinter.CenterTitle(Me, 5.5)
     End Sub
 
-    Private Sub OnOptionTabSelected(sender As Object, e As System.EventArgs)
+    Private Sub OnOptionTabSelected(sender As Object, e As System.EventArgs) _
+Handles Opzione1.CheckedChanged, Opzione2.CheckedChanged, Opzione3.CheckedChanged, Opzione0.CheckedChanged
         ' Only the page of the selected option is shown. The case strings must match the control
         ' Names exactly, or no page appears.
         GetMainTabControl().TabPages.Clear()
         Select Case CType(sender, Opzione.opzione).Name
 
-            Case "rdbAutoPorteante"
+            Case GetTwelfthOption().Name
                 GetMainTabControl().TabPages.Add(GetFourthTabPage())
 
-            Case "rdbTavelloni"
+            Case GetFifthOption().Name
                 GetMainTabControl().TabPages.Add(GetFirstTabPage())
 
-            Case "rdbSecondoFM"
+            Case GetFourthOption().Name
                 GetMainTabControl().TabPages.Add(GetSecondTabPage())
 
-            Case "rdbRiemp"
+            Case GetEleventhOption().Name
                 GetMainTabControl().TabPages.Add(GetThirdTabPage())
 
         End Select
@@ -205,11 +206,14 @@ Handles cbTavelloneUnico.SelectedIndexChanged
     End Sub
 
 
-    Private Sub OnLoadRecalculateSecond(sender As Object, e As EventArgs)
+    Private Sub OnLoadRecalculateSecond(sender As Object, e As EventArgs) _
+Handles R1.CheckedChanged, R2.CheckedChanged, R3.CheckedChanged, Cls1.Leave, cls2.Leave, Cls3.Leave
         GetBoxTotalLoad().Valore = ComputeLoad()
     End Sub
 
-    Private Sub OnLoadRecalculateThird(sender As Object, e As EventArgs)
+    Private Sub OnLoadRecalculateThird(sender As Object, e As EventArgs) _
+Handles R1c.CheckedChanged, R2c.CheckedChanged, R3c.CheckedChanged, Opzione5.CheckedChanged, Opzione6.CheckedChanged, _
+Cls_c1.Leave, Cls_c2.Leave, Cls_c3.Leave, SpessoreLastra.Leave, PesoUnitarioLastra.Leave, SpessoreIntercapedine.Leave, CaricoStratoQualsiasi.Leave
 
 
         GetBoxTotalLoad().Valore = ComputeLoad()
@@ -271,7 +275,7 @@ Handles cbTavellone1.SelectedIndexChanged
         GetBoxTotalLoad().Valore = ComputeLoad()
     End Sub
 
-    Private Sub OnTileSpanRecalculated(sender As Object, e As EventArgs)
+    Private Sub OnTileSpanRecalculated(sender As Object, e As EventArgs) Handles cbTavellone2.TextChanged
 
         Dim tav1, tav2 As SteelCatalog.SectionCatalog.ProfileSeries
         Dim alt As Double
@@ -319,7 +323,7 @@ Handles cbTavellone1.SelectedIndexChanged
 
     End Sub
 
-    Private Sub OnFirstTileTextChanged(sender As Object, e As EventArgs)
+    Private Sub OnFirstTileTextChanged(sender As Object, e As EventArgs) Handles cbTavellone1.TextChanged
         Dim tav1 As SteelCatalog.SectionCatalog.ProfileSeries
         Dim alt As Double
 
@@ -341,7 +345,8 @@ Handles cbTavellone1.SelectedIndexChanged
     End Sub
 
 
-    Private Sub OnFillingTypeChanged(sender As Object, e As EventArgs)
+    Private Sub OnFillingTypeChanged(sender As Object, e As EventArgs) _
+Handles R1_OLD.CheckedChanged, R2_OLD.CheckedChanged, R3_OLD.CheckedChanged
 
         ' All three frames are hidden first, so a sender name not listed leaves none visible.
         fraNormale.Visible = False
@@ -349,19 +354,19 @@ Handles cbTavellone1.SelectedIndexChanged
         fraMISTO.Visible = False
 
         Select Case CType(sender, Opzione.opzione).Name
-            Case "itm0Fraz5"
+            Case GetRadioOldOne().Name
                 fraNormale.Visible = True
 
-            Case "itm0Fraz7"
+            Case GetRadioOldTwo().Name
                 fraAllegerito.Visible = True
 
-            Case "itm1Fraz5"
+            Case GetRadioOldThree().Name
                 fraMISTO.Visible = True
 
         End Select
     End Sub
 
-    Private Sub OnSingleTileModeChanged(sender As Object, e As EventArgs)
+    Private Sub OnSingleTileModeChanged(sender As Object, e As EventArgs) Handles Opzione5.CheckedChanged
         ' The slab thickness and the second tile are alternatives, so exactly one of the two
         ' inputs is enabled. The cavity is reset in both cases.
         If GetTenthOption().Checked Then

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
 
     Private dbl_h_stesa As Double
 
-    Private Sub rb2TavelloniDoppiI_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rb2TavelloniDoppiI_CheckedChanged(sender As Object, e As EventArgs) Handles Opzione6.CheckedChanged
 
         ' Turning on the second layer disables the third box. Either way the cavity spacing is
         ' reset to 0.
@@ -34,12 +34,12 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
 
     End Sub
 
-    Private Sub cmdConferma_Click(sender As Object, e As EventArgs)
+    Private Sub cmdConferma_Click(sender As Object, e As EventArgs) Handles ESCI.Click
 
         ' In auto mode the fit checks are skipped and the value is written straight back.
         If blnAutoCalcolaPortata Then
 
-            GetBoxTotalLoad().Valore = Me.getPortata
+            GetBoxTotalLoad().Valore = Me.ComputeLoad
 
             Me.Visible = False
 
@@ -90,14 +90,14 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
 
                 '---------------------------------------------------
             End If
-            GetBoxTotalLoad().Valore = Me.getPortata
+            GetBoxTotalLoad().Valore = Me.ComputeLoad
             Me.Visible = False
 
         End If
 
     End Sub
 
-    Private Function getPortata() As Double
+    Private Function ComputeLoad() As Double
         ' calcolo della portata (massimo carico sopportabile)
         '
         Dim Portata As Double = 0
