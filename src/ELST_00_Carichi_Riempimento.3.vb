@@ -84,6 +84,8 @@ Partial Public Class ELST_00_Carichi_Riempimento
                 GetMainTabControl().TabPages.Remove(GetSecondTabPage())
 
                 GetMainTabControl().TabPages.Remove(GetThirdTabPage())
+                ' Mono lascia nascosta la pagina rimasta dopo Remove della pagina selezionata
+                GetTabPageFour().Show()
                 ' If none of the three topping options is set, the second one becomes the default.
                 If GetSecondOption().Checked = False AndAlso GetFirstOption().Checked = False AndAlso GetThirdOption().Checked = False Then
                     GetSecondOption().Checked = True
