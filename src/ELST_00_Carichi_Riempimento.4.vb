@@ -41,7 +41,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
 
             GetBoxTotalLoad().Valore = Me.ComputeLoad
 
-            Me.Visible = False
+            Me.Close()
 
         Else
 
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
                 '---------------------------------------------------
             End If
             GetBoxTotalLoad().Valore = Me.ComputeLoad
-            Me.Visible = False
+            Me.Close()
 
         End If
 
