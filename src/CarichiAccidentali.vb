@@ -35,10 +35,15 @@ Public Class CarichiAccidentali
 
     End Sub
 
+    ' Accessor of the window that opens this dialog (SolaiUNIC_SLU checks the first load option).
+    Public Function GetLoadOption1() As Opzione.opzione
+        Return Opzione1
+    End Function
+
     Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        ' Hiding rather than closing keeps the controls alive, so carico can still be read after
-        ' OK.
-        Me.Visible = False
+        ' Closing a modal dialog hides it without disposing it, so carico can still be read after
+        ' OK (hiding alone left the calling window disabled under Mono).
+        Me.Close()
     End Sub
 
     Private Sub GetOpzione(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _

@@ -102,8 +102,8 @@ Public NotInheritable Class CarichiAccidentali_SLU
         End Get
     End Property
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        ' The form is hidden rather than closed, because carico reads these controls.
-        Me.Visible = False
+        ' Closing a modal dialog hides it without disposing it, because carico reads these controls.
+        Me.Close()
     End Sub
     ''' <summary>
     ''' Every change clears all sub-options and typed values first. Coming back to option 7

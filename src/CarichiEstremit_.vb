@@ -39,8 +39,8 @@ Public NotInheritable Class CarichiEstremità
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
         CalcolaCarichi()
-        ' Hiding rather than closing keeps Carico and Coppia readable afterwards.
-        Me.Visible = False
+        ' Closing a modal dialog does not dispose it, so Carico and Coppia stay readable afterwards.
+        Me.Close()
     End Sub
 
     Private Sub CalcolaCarichi()

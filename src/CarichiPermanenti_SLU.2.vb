@@ -11,11 +11,17 @@ Partial Public NotInheritable Class CarichiPermanenti_SLU
         End Get
     End Property
 
-    Private Sub OnInputChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnInputChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
+OpB1.CheckedChanged, OpB2.CheckedChanged, OpB3.CheckedChanged, OpB4.CheckedChanged, OpB5.CheckedChanged, OpB6.CheckedChanged, OpB7.CheckedChanged, OpB8.CheckedChanged, _
+OpB9.CheckedChanged, OpC1.CheckedChanged, OpC2.CheckedChanged, OpC3.CheckedChanged, OpC4.CheckedChanged, OpC5.CheckedChanged, OpD1.CheckedChanged, OpD2.CheckedChanged, _
+OpD3.CheckedChanged, OpD4.CheckedChanged, OpD5.CheckedChanged, OpD6.CheckedChanged, OpF1.CheckedChanged, OpF2.CheckedChanged, OpF3.CheckedChanged, OpG1.CheckedChanged, _
+OpG2.CheckedChanged, OpG3.CheckedChanged, OpG4.CheckedChanged, OpG5.CheckedChanged, OpG6.CheckedChanged, OpG7.CheckedChanged, OpG8.CheckedChanged, OpG9.CheckedChanged, _
+OpG10.CheckedChanged, OpG11.CheckedChanged, OpG12.CheckedChanged, OpG13.CheckedChanged, OpG14.CheckedChanged, OpG15.CheckedChanged, OpG16.CheckedChanged, OpG17.CheckedChanged
         RecalculateLoads()
     End Sub
 
-    Private Sub OnValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
+cdManto.TextChanged, cdHMassetto.TextChanged, caricoMassetto.TextChanged, cdIntonaco1.TextChanged, cdIntonaco2.TextChanged, cdIntonaco3.TextChanged, cdImper.TextChanged, cdPavimento.TextChanged
         RecalculateLoads()
     End Sub
 
@@ -59,10 +65,10 @@ Partial Public NotInheritable Class CarichiPermanenti_SLU
 
     End Sub
 
-    Private Sub OnCloseClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCloseClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles ESCI.Click
         RecalculateLoads()
-        ' The form is hidden rather than closed, so carico can still be read afterwards.
-        Me.Visible = False
+        ' Closing a modal dialog does not dispose it, so carico can still be read afterwards.
+        Me.Close()
     End Sub
 
 End Class

@@ -63,9 +63,9 @@ Public NotInheritable Class ELST_0CaratteristichePietre
 
 
     Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOK.Click
-        ' Hiding instead of closing ends ShowDialog without disposing the form, so Sigma and Tau
-        ' stay readable afterwards.
-        Me.Visible = False
+        ' Closing ends ShowDialog without disposing the form, so Sigma and Tau stay readable
+        ' afterwards.
+        Me.Close()
     End Sub
 
     Public Sub New()
