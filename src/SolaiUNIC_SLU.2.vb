@@ -83,7 +83,7 @@ Partial Public Class SolaiUNIC_SLU
         _deadLoadsA.ValueLabel5.Visible = False
         _deadLoadsA.GetLoad5Box().Visible = False
         _deadLoadsA.GetLoad8Box().Valore = 100
-        _accidentalLoads.Opzione1.Checked = True
+        _accidentalLoads.GetLoadOption1().Checked = True
 
         ' Read the dialog totals only after their defaults above are set, so the boxes show the
         ' configured values.

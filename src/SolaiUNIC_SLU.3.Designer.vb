@@ -325,7 +325,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboSolettina_Sbalzo_D.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSolettina_Sbalzo_D.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboSolettina_Sbalzo_D.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboSolettina_Sbalzo_D.Items.AddRange(New Object() {"", "3", "4", "5", "6", "8"})
+        Me.cboSolettina_Sbalzo_D.Items.AddRange(New Object() {"12", "15", "20", "24", "28", "32"})
         Me.cboSolettina_Sbalzo_D.Location = New System.Drawing.Point(464, 147)
         Me.cboSolettina_Sbalzo_D.Name = "cboSolettina_Sbalzo_D"
         Me.cboSolettina_Sbalzo_D.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -339,7 +339,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboTavellone_Sbalzo_D.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone_Sbalzo_D.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone_Sbalzo_D.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone_Sbalzo_D.Items.AddRange(New Object() {"", "4+4", "6+4", "8+4", "12+4"})
+        Me.cboTavellone_Sbalzo_D.Items.AddRange(New Object() {"40x12", "40x16", "40x20", "40x24", "40x28"})
         Me.cboTavellone_Sbalzo_D.Location = New System.Drawing.Point(464, 124)
         Me.cboTavellone_Sbalzo_D.Name = "cboTavellone_Sbalzo_D"
         Me.cboTavellone_Sbalzo_D.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -353,7 +353,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboSolettina_Sbalzo_S.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSolettina_Sbalzo_S.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboSolettina_Sbalzo_S.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboSolettina_Sbalzo_S.Items.AddRange(New Object() {"", "3", "4", "5", "6", "8"})
+        Me.cboSolettina_Sbalzo_S.Items.AddRange(New Object() {"12", "15", "20", "24", "28", "32"})
         Me.cboSolettina_Sbalzo_S.Location = New System.Drawing.Point(184, 147)
         Me.cboSolettina_Sbalzo_S.Name = "cboSolettina_Sbalzo_S"
         Me.cboSolettina_Sbalzo_S.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -367,7 +367,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboTavellone_Sbalzo_S.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone_Sbalzo_S.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone_Sbalzo_S.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone_Sbalzo_S.Items.AddRange(New Object() {"", "4+4", "6+4", "8+4", "12+4"})
+        Me.cboTavellone_Sbalzo_S.Items.AddRange(New Object() {"40x12", "40x16", "40x20", "40x24", "40x28"})
         Me.cboTavellone_Sbalzo_S.Location = New System.Drawing.Point(184, 124)
         Me.cboTavellone_Sbalzo_S.Name = "cboTavellone_Sbalzo_S"
         Me.cboTavellone_Sbalzo_S.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1274,7 +1274,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboTipoDiCls.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTipoDiCls.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTipoDiCls.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTipoDiCls.Items.AddRange(New Object() {"Getto", "Quadro", "Prestampo", "Misto"})
+        Me.cboTipoDiCls.Items.AddRange(New Object() {"250", "300", "350", "400"})
         Me.cboTipoDiCls.Location = New System.Drawing.Point(128, 16)
         Me.cboTipoDiCls.Name = "cboTipoDiCls"
         Me.cboTipoDiCls.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1288,7 +1288,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboTavellone.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone.Items.AddRange(New Object() {"Nessuno", "Piastra 1ottesca h cm 4", "Piastra 1ottesca h cm 8", "Piastra 2ottesche h cm 8", ""})
+        Me.cboTavellone.Items.AddRange(New Object() {"40x12", "40x16", "40x20", "40x24", "40x28"})
         Me.cboTavellone.Location = New System.Drawing.Point(128, 62)
         Me.cboTavellone.Name = "cboTavellone"
         Me.cboTavellone.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1302,7 +1302,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboTipoDiFerro.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTipoDiFerro.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTipoDiFerro.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTipoDiFerro.Items.AddRange(New Object() {"B450C in FeB38k", "B450C in FeB44k", "B450C in FeB44k Saldato", "B450A in FeB32k"})
+        Me.cboTipoDiFerro.Items.AddRange(New Object() {"FeB22k", "FeB32k", "FeB38k", "FeB44k"})
         Me.cboTipoDiFerro.Location = New System.Drawing.Point(128, 39)
         Me.cboTipoDiFerro.Name = "cboTipoDiFerro"
         Me.cboTipoDiFerro.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -1376,7 +1376,7 @@ Partial Class SolaiUNIC_SLU
         Me.cboSolettina.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSolettina.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboSolettina.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboSolettina.Items.AddRange(New Object() {"da 3cm", "da 4cm"})
+        Me.cboSolettina.Items.AddRange(New Object() {"12", "16"})
         Me.cboSolettina.Location = New System.Drawing.Point(144, 24)
         Me.cboSolettina.Name = "cboSolettina"
         Me.cboSolettina.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -57,8 +57,8 @@ Partial Public Class SolaiUNIC_SLU
     Friend WithEvents NumericField12 As BoxNumerico.BoxNumerico
     Friend WithEvents NumericField13 As BoxNumerico.BoxNumerico
     Friend WithEvents NumericField14 As BoxNumerico.BoxNumerico
-    Friend WithEvents ResultBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents ResultBox1 As BoxNumerico.BoxNumerico
+    Friend WithEvents ResultBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents SecondButton As System.Windows.Forms.Button
 
     Private _shortSetting1 As Short
@@ -122,7 +122,8 @@ Partial Public Class SolaiUNIC_SLU
     End Sub
 
     ' Gli accessori stanno per i controlli del designer: le luci 1..6 (da sinistra) sono
-    ' NumericField2, 6, 3, 7, 4, 5, gli appoggi 1..7 NumericField8..14; IN (RadioOptionB) e' la
+    ' NumericField2, 6, 3, 7, 4, 5, gli appoggi 1..7 NumericField8..14; il peso proprio calcolato
+    ' e' ResultBox2 (senza pulsante), i permanenti ResultBox1, accanto al loro pulsante; IN (RadioOptionB) e' la
     ' zona sismica, che applica la riduzione e mostra accanto a se' il pulsante del carico sismico.
     Private Function GetPrimaryBox1() As BoxNumerico.BoxNumerico
         Return NumericField2
@@ -164,10 +165,10 @@ Partial Public Class SolaiUNIC_SLU
         Return NumericField14
     End Function
     Private Function GetResultBox1() As BoxNumerico.BoxNumerico
-        Return ResultBox1
+        Return ResultBox2
     End Function
     Private Function GetResultBox2() As BoxNumerico.BoxNumerico
-        Return ResultBox2
+        Return ResultBox1
     End Function
     Private Function GetResultBox3() As BoxNumerico.BoxNumerico
         Return ResultBox3
