@@ -1,6 +1,6 @@
 Partial Public NotInheritable Class Solaio_Putrelle
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents VA2 As BoxN.BoxN
+    Friend WithEvents TenthNumericInput As BoxN.BoxN
     Public WithEvents CoefPropostoM As System.Windows.Forms.Label
 End Class

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class Solaio_Putrelle
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFormLoad(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The arrays are used from index 1, and the getters are assigned in reverse order. Index 1
         ' is the live load, 2 dead, 3 slab, 4 block, 5 fill and 6 other. RunStructuralCheck relies
         ' on this order.
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
 
 
     End Sub
-    Private Sub UpdateBoxThreeFromSpan(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateBoxThreeFromSpan(sender As System.Object, e As System.EventArgs) Handles NinthNumericBox.TextChanged
 
         ' Events can fire before OnFormLoad fills the array, so the handler exits while the slot
         ' is still empty.
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
         ' The slab load is 25 × thickness, so a thickness of 4 gives 100.
         _loadBoxes(3).Valore = 25 * GetNinthNumericBox().Valore
     End Sub
-    Private Sub CALCOLO_P1(sender As System.Object, e As System.EventArgs)
+    Private Sub CALCOLO_P1(sender As System.Object, e As System.EventArgs) Handles LengthBox.TextChanged
         If _beamDetailValues(3) Is Nothing Then Exit Sub
         If _beamDetailValues(4) Is Nothing Then Exit Sub
         ' This must stay equal to the formulas used on load (Valore/100/5 and /100/10).
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
 
 
     End Sub
-    Private Sub UpdateProposalCoefficients(sender As Object, e As EventArgs)
+    Private Sub UpdateProposalCoefficients(sender As Object, e As EventArgs) Handles Position1Radio.CheckedChanged, Position2Radio.CheckedChanged
         If sender Is GetPosition1Radio() Then
 
             If CType(sender, Opzione.opzione).Checked = True Then
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
             End If
         End If
     End Sub
-    Private Sub UpdateWarningVisibility(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateWarningVisibility(sender As System.Object, e As System.EventArgs) Handles SixthNumericInput.TextChanged, FifthNumericInput.TextChanged, FirstNumericInput.TextChanged, FourthNumericInput.TextChanged
         If _captionLabels(1) Is Nothing Then Exit Sub
         ' A value equal to its limit passes; only a strictly greater value shows the warning.
         If GetSixthNumericInput().Valore <= GetNinthNumericInput().Valore Then
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
         End If
 
     End Sub
-    Private Sub Recolor_txtFreccia(sender As System.Object, e As System.EventArgs)
+    Private Sub Recolor_txtFreccia(sender As System.Object, e As System.EventArgs) Handles StatusLabel.TextChanged
         ' The empty case is tested first because Substring(Length − 1) would throw on an empty
         ' string.
         If GetStatusLabel().Text = "" Then
@@ -202,13 +202,15 @@ Partial Public NotInheritable Class Solaio_Putrelle
         End If
     End Sub
 
-    Private Sub HandleSettingsChangeOne(sender As System.Object, e As System.EventArgs)
+    Private Sub HandleSettingsChangeOne(sender As System.Object, e As System.EventArgs) Handles LengthBox.TextChanged, NinthNumericBox.TextChanged
         ClearBeamInputs()
 
         UpdateButtonStates()
 
     End Sub
-    Private Sub HandleSettingsChangeTwo(sender As System.Object, e As System.EventArgs)
+    Private Sub HandleSettingsChangeTwo(sender As System.Object, e As System.EventArgs) Handles FixedEndBox.TextChanged, MidspanBox.TextChanged, _
+FirstNumericBox.TextChanged, SecondNumericBox.TextChanged, ThirdNumericBox.TextChanged, FourthNumericBox.TextChanged, _
+FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.TextChanged, EighthNumericBox.TextChanged
         ClearBeamInputs()
 
         UpdateButtonStates()
@@ -228,12 +230,12 @@ Partial Public NotInheritable Class Solaio_Putrelle
     ''' <summary>
     ''' The load is copied back however the dialog was closed.
     ''' </summary>
-    Private Sub EditDeadLoads(sender As System.Object, e As System.EventArgs)
+    Private Sub EditDeadLoads(sender As System.Object, e As System.EventArgs) Handles SecondButton.Click
         _deadLoadDialog.ShowDialog()
         _loadBoxes(2).Valore = _deadLoadDialog.carico
 
     End Sub
-    Private Sub EditFillLoads(sender As System.Object, e As System.EventArgs)
+    Private Sub EditFillLoads(sender As System.Object, e As System.EventArgs) Handles ThirdButton.Click
         _fillLoadDialog.ShowDialog()
         _loadBoxes(5).Valore = _fillLoadDialog.Carico
 
@@ -281,7 +283,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
 
     End Sub
 
-    Private Sub EditLiveLoads(sender As System.Object, e As System.EventArgs)
+    Private Sub EditLiveLoads(sender As System.Object, e As System.EventArgs) Handles FirstButton.Click
         _accidentalLoads.ShowDialog()
         _loadBoxes(1).Valore = _accidentalLoads.carico
     End Sub

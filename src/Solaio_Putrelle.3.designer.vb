@@ -239,7 +239,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.cboTavellone.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone.Items.AddRange(New Object() {"I (no ammet.)", "II_16", "II_18", "II_20", "II_22", "II_24", "II_26", "II_30", "II_36P6F", "II_36LDP", "II_40", "II_50", "III_16", "III_18", "III_20", "III_22", "III_24", "III_26", "III_30", "III_36P6F", "III_36LDP", "III_50", "IV_16", "IV_18", "IV_20", "IV_22", "IV_24", "IV_26", "IV_30", "IV_36P6F", "IV_36LDP", "IV_50", "V_concio", "V_wiera", "V_comina", "", ""})
+        Me.cboTavellone.Items.AddRange(New Object() {"50 x 25 x 3", "60 x 25 x 3", "50 x 25 x 6", "60 x 25 x 6", "70 x 25 x 6", "80 x 25 x 6", "90 x 25 x 6", "100 x 25 x 6", "110 x 25 x 6", "120 x 25 x 6", "130 x 25 x 6", "140 x 25 x 6", "150 x 25 x 6", "160 x 25 x 6", "180 x 25 x 6", "200 x 25 x 6", "220 x 25 x 6", "50 x 25 x 8", "60 x 25 x 8", "80 x 25 x 8", "90 x 25 x 8", "100 x 25 x 8", "110 x 25 x 8", "120 x 25 x 8", "130 x 25 x 8", "140 x 25 x 8", "150 x 25 x 8", "160 x 25 x 8", "180 x 25 x 8", "200 x 25 x 8", "220 x 25 x 8", "50 x 25 x 10", "60 x 25 x 10", "80 x 25 x 10", "90 x 25 x 10", "100 x 25 x 10", "110 x 25 x 10", "120 x 25 x 10", "130 x 25 x 10", "140 x 25 x 10", "150 x 25 x 10", "160 x 25 x 10", "180 x 25 x 10", "200 x 25 x 10", "220 x 25 x 10"})
         Me.cboTavellone.Location = New System.Drawing.Point(160, 68)
         Me.cboTavellone.Name = "cboTavellone"
         Me.cboTavellone.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -267,7 +267,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.cboPutrella.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboPutrella.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboPutrella.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboPutrella.Items.AddRange(New Object() {"80", "100", "120", "140", "160", "180", "200", "220", "240", "270", "300", "330", "360", "400", "450", "500", "550", "600"})
+        Me.cboPutrella.Items.AddRange(New Object() {"80", "100", "120", "140", "160", "180", "200", "220", "240", "250", "260", "280", "300", "320", "340", "360", "380", "400"})
         Me.cboPutrella.Location = New System.Drawing.Point(160, 20)
         Me.cboPutrella.Name = "cboPutrella"
         Me.cboPutrella.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -51,33 +51,33 @@ Partial Public NotInheritable Class Solaio_Putrelle
     Public WithEvents cmdCalcola As System.Windows.Forms.Button
     Public WithEvents fraCARICHIDIRETTI As System.Windows.Forms.GroupBox
     Public WithEvents fraCARICHIRIPARTITI As System.Windows.Forms.GroupBox
-    Friend WithEvents Posizione2 As Opzione.opzione
-    Friend WithEvents Posizione1 As Opzione.opzione
-    Friend WithEvents Lunghezza As BoxNumerico.BoxNumerico
-    Friend WithEvents cdIncastro As BoxNumerico.BoxNumerico
-    Friend WithEvents cdMezzeria As BoxNumerico.BoxNumerico
-    Friend WithEvents CR6 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR5 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR4 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR3 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR2 As BoxNumerico.BoxNumerico
-    Friend WithEvents CR1 As BoxNumerico.BoxNumerico
-    Friend WithEvents CD2 As BoxNumerico.BoxNumerico
-    Friend WithEvents CD1 As BoxNumerico.BoxNumerico
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents SpessoreSolettina As BoxNumerico.BoxNumerico
+    Friend WithEvents Position2Radio As Opzione.opzione
+    Friend WithEvents Position1Radio As Opzione.opzione
+    Friend WithEvents LengthBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FixedEndBox As BoxNumerico.BoxNumerico
+    Friend WithEvents MidspanBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FirstNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SecondNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents ThirdNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FourthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FifthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SixthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SeventhNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents EighthNumericBox As BoxNumerico.BoxNumerico
+    Friend WithEvents FirstButton As System.Windows.Forms.Button
+    Friend WithEvents SecondButton As System.Windows.Forms.Button
+    Friend WithEvents ThirdButton As System.Windows.Forms.Button
+    Friend WithEvents NinthNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents Nota As System.Windows.Forms.Label
-    Friend WithEvents cdRisultati5 As BoxN.BoxN
-    Friend WithEvents VA4 As BoxN.BoxN
-    Friend WithEvents VA3 As BoxN.BoxN
-    Friend WithEvents cdRisultati6 As BoxN.BoxN
-    Friend WithEvents Cdrisultati4 As BoxN.BoxN
-    Friend WithEvents cdRisultati3 As BoxN.BoxN
-    Friend WithEvents cdRisultati2 As BoxN.BoxN
-    Friend WithEvents cdRisultati1 As BoxN.BoxN
-    Friend WithEvents VA1 As BoxN.BoxN
+    Friend WithEvents FirstNumericInput As BoxN.BoxN
+    Friend WithEvents SecondNumericInput As BoxN.BoxN
+    Friend WithEvents ThirdNumericInput As BoxN.BoxN
+    Friend WithEvents FourthNumericInput As BoxN.BoxN
+    Friend WithEvents FifthNumericInput As BoxN.BoxN
+    Friend WithEvents SixthNumericInput As BoxN.BoxN
+    Friend WithEvents SeventhNumericInput As BoxN.BoxN
+    Friend WithEvents EighthNumericInput As BoxN.BoxN
+    Friend WithEvents NinthNumericInput As BoxN.BoxN
 
     ' ***************************************************
     ' ******** DICHIARAZIONI DI VARIABILI GLOBALI *******
@@ -112,4 +112,78 @@ Partial Public NotInheritable Class Solaio_Putrelle
     Private _beamInputLabels(6) As Windows.Forms.Label
 
     Private _currentStep As Integer
+
+    ' Controlli della finestra sotto i nomi con cui il codice li chiama
+    Private Function GetLengthBox() As BoxNumerico.BoxNumerico
+        Return LengthBox
+    End Function
+    Private Function GetNinthNumericBox() As BoxNumerico.BoxNumerico
+        Return NinthNumericBox
+    End Function
+    Private Function GetFixedEndBox() As BoxNumerico.BoxNumerico
+        Return FixedEndBox
+    End Function
+    Private Function GetMidspanBox() As BoxNumerico.BoxNumerico
+        Return MidspanBox
+    End Function
+    Private Function GetPosition1Radio() As Opzione.opzione
+        Return Position1Radio
+    End Function
+    Private Function GetStatusLabel() As System.Windows.Forms.Label
+        Return StatusLabel
+    End Function
+    Private Function GetFirstNumericBox() As BoxNumerico.BoxNumerico
+        Return FirstNumericBox
+    End Function
+    Private Function GetSecondNumericBox() As BoxNumerico.BoxNumerico
+        Return SecondNumericBox
+    End Function
+    Private Function GetThirdNumericBox() As BoxNumerico.BoxNumerico
+        Return ThirdNumericBox
+    End Function
+    Private Function GetFourthNumericBox() As BoxNumerico.BoxNumerico
+        Return FourthNumericBox
+    End Function
+    Private Function GetFifthNumericBox() As BoxNumerico.BoxNumerico
+        Return FifthNumericBox
+    End Function
+    Private Function GetSixthNumericBox() As BoxNumerico.BoxNumerico
+        Return SixthNumericBox
+    End Function
+    Private Function GetSeventhNumericBox() As BoxNumerico.BoxNumerico
+        Return SeventhNumericBox
+    End Function
+    Private Function GetEighthNumericBox() As BoxNumerico.BoxNumerico
+        Return EighthNumericBox
+    End Function
+    Private Function GetFirstNumericInput() As BoxN.BoxN
+        Return FirstNumericInput
+    End Function
+    Private Function GetSecondNumericInput() As BoxN.BoxN
+        Return SecondNumericInput
+    End Function
+    Private Function GetThirdNumericInput() As BoxN.BoxN
+        Return ThirdNumericInput
+    End Function
+    Private Function GetFourthNumericInput() As BoxN.BoxN
+        Return FourthNumericInput
+    End Function
+    Private Function GetFifthNumericInput() As BoxN.BoxN
+        Return FifthNumericInput
+    End Function
+    Private Function GetSixthNumericInput() As BoxN.BoxN
+        Return SixthNumericInput
+    End Function
+    Private Function GetSeventhNumericInput() As BoxN.BoxN
+        Return SeventhNumericInput
+    End Function
+    Private Function GetEighthNumericInput() As BoxN.BoxN
+        Return EighthNumericInput
+    End Function
+    Private Function GetNinthNumericInput() As BoxN.BoxN
+        Return NinthNumericInput
+    End Function
+    Private Function GetTenthNumericInput() As BoxN.BoxN
+        Return TenthNumericInput
+    End Function
 End Class
