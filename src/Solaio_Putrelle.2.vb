@@ -400,6 +400,8 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
         Freccia2 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(DiffX * ((Carico + PesoPutrelle) / 100) / InerziaTotale, 4, "")
         _resultBoxes(5).Valore = Freccia1
         _resultBoxes(6).Valore = Freccia2
+        ' Results equal to the last ones raise no TextChanged: the warnings are set again here.
+        UpdateWarningVisibility(Nothing, EventArgs.Empty)
 
     End Sub
 

@@ -23,7 +23,7 @@ Public Class Solaio_PutrelleTests
     Public Sub VerificaDellaPutrellaDaiDatiDigitati()
         ' carico (150 + 25·6 + 38)·0,9 + 200·0,9 + 14,3 = 498,5; V = 0,5·498,5·5 = 1246,25;
         ' luce di calcolo 5,5: M = 498,5·5,5²/10 = 1507,96; sigma = M·100/81,8 = 1843,47;
-        ' tau = V·100/(5,7·(140 - 17,2)) = 178,04; frecce 1,138 e 0,7271 contro 1 e 0,5
+        ' tau = V·100/(5,7·(140 - 17,2)) = 178,05; frecce 1,138 e 0,7271 contro 1 e 0,5 (arrotondati)
         Dim f = Apri(6)
         Try
             Assert.Equal("90 x 25 x 8", f.cboTavellone.Text)
@@ -38,7 +38,7 @@ Public Class Solaio_PutrelleTests
             Assert.Equal(1246.25, f.EighthNumericInput.Valore, 2)
             Assert.Equal(1507.96, f.SeventhNumericInput.Valore, 2)
             Assert.Equal(1843.47, f.SixthNumericInput.Valore, 2)
-            Assert.Equal(178.04, f.FifthNumericInput.Valore, 2)
+            Assert.Equal(178.05, f.FifthNumericInput.Valore, 2)
             Assert.Equal(1.138, f.FirstNumericInput.Valore, 4)
             Assert.Equal(0.7271, f.FourthNumericInput.Valore, 4)
             Assert.False(f.Attenzione1.Visible)
@@ -46,6 +46,9 @@ Public Class Solaio_PutrelleTests
             Assert.True(f.Attenzione3.Visible)
             Assert.True(f.Attenzione4.Visible)
             Assert.Equal("[312712]", f.StatusLabel.Text)
+            ' lo stesso calcolo ripetuto lascia gli avvisi
+            f.cmdCalcola.PerformClick()
+            Assert.True(f.Attenzione4.Visible)
             ' un dato cambiato azzera i risultati; con FeB44k (sigma 2600) e incastro 12 il momento è 1/12
             f.cboTipoDiFerro.SelectedIndex = 0
             Assert.Equal(0, f.SeventhNumericInput.Valore)
@@ -53,7 +56,7 @@ Public Class Solaio_PutrelleTests
             f.MidspanBox.Valore = 16
             f.FixedEndBox.Valore = 12
             f.cmdCalcola.PerformClick()
-            Assert.Equal(1256.63, f.SeventhNumericInput.Valore, 2)
+            Assert.Equal(1256.64, f.SeventhNumericInput.Valore, 2)
         Finally
             f.Close()
         End Try
@@ -117,7 +120,7 @@ Public Class Solaio_PutrelleTests
                     a.ESCI.PerformClick()
                 End Sub)
             Assert.Equal(350, f.SixthNumericBox.Valore)
-            ' il permanente parte dai 100 che la finestra mette nell'ottava casella
+            ' ai 100 che la finestra mette nell'ottava casella del permanente si aggiunge il massetto 24·5
             Modali.Esegui(Sub() f.SecondButton.PerformClick(),
                 Sub(d)
                     Dim p As CarichiPermanenti_TA = DirectCast(d, CarichiPermanenti_TA)
@@ -126,7 +129,7 @@ Public Class Solaio_PutrelleTests
                     p.cdHMassetto.Text = "5"
                     p.cmdOK.PerformClick()
                 End Sub)
-            Assert.True(f.FifthNumericBox.Valore >= 220)
+            Assert.Equal(220, f.FifthNumericBox.Valore)
             Dim aperto As Form = Nothing
             Modali.Esegui(Sub() f.ThirdButton.PerformClick(), Sub(d) aperto = d)
             Assert.IsType(Of ELST_00_Carichi_Riempimento)(aperto)
