@@ -60,7 +60,16 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
     Private Const LimiteMinimo As Double = 5.8
 #End Region
 #Region " Carichi "
-
+    ' Controls that Sbalzo_Putrelle presets: a parapet weight, the parapet height and an area type.
+    Public Function O17() As Opzione.opzione
+        Return ParapetWeightOption1
+    End Function
+    Public Function gamma() As BoxN.BoxN
+        Return ParapetHeightBox
+    End Function
+    Public Function C18() As Opzione.opzione
+        Return SpintaOption10
+    End Function
 
 #End Region
 #Region " EVENTI FORM "
@@ -93,7 +102,7 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
         ' the totals read afterwards could miss them. The form is hidden, not closed, so the
         ' caller can still read its properties.
         Me.EseguiCalcolo()
-        Me.Visible = False
+        Me.Close()
     End Sub
     Private Sub OPZIONI_SelezioneMODIFICATA(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles ParapetWeightOption1.CheckedChanged, ParapetWeightOption2.CheckedChanged, ParapetWeightOption3.CheckedChanged, SpintaOption10.CheckedChanged, _
@@ -162,7 +171,7 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
                     Stringa = Stringa + .ParapetWeightOption3.Text.Substring(0, 60) + " e " + .ParapetWeightOption3.Text.Substring(61)
                 End If
                 If .ParapetWeightOption4.Checked Then
-                    Stringa = Stringa + .ParapetWeightOption4.Text.Substring(0, 61) + " e " + .ParapetWeightOption4.Text.Substring(62)
+                    Stringa = Stringa + Microsoft.VisualBasic.Left(.ParapetWeightOption4.Text, 61) + " e " + Mid(.ParapetWeightOption4.Text, 63)
                 End If
                 If .ParapetWeightOption5.Checked Then
                     Stringa = Stringa + .ParapetWeightOption5.Text.Substring(0, 64) + " e " + .ParapetWeightOption5.Text.Substring(65)
