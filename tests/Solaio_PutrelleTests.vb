@@ -130,9 +130,11 @@ Public Class Solaio_PutrelleTests
                     p.cmdOK.PerformClick()
                 End Sub)
             Assert.Equal(220, f.FifthNumericBox.Valore)
-            Dim aperto As Form = Nothing
-            Modali.Esegui(Sub() f.ThirdButton.PerformClick(), Sub(d) aperto = d)
-            Assert.IsType(Of ELST_00_Carichi_Riempimento)(aperto)
+            ' il riempimento, confermato col suo pulsante, lascia la finestra di nuovo attiva
+            Modali.Esegui(Sub() f.ThirdButton.PerformClick(),
+                Sub(d) DirectCast(d, ELST_00_Carichi_Riempimento).GetActionButton().PerformClick())
+            Assert.Equal(0, f.SecondNumericBox.Valore)
+            Assert.True(f.Enabled)
         Finally
             f.Close()
         End Try
