@@ -62,6 +62,8 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
             ' example, 9.806 with an acceleration of 2 gives 2.
             UpperOffset = UpperOffset / 9.806 * SeismicAccelerationBox().Valore
             _tipLoad = _tipLoad / 9.806 * SeismicAccelerationBox().Valore
+            ' la relazione legge la forza sismica in punta come LowerOffset e PuntSx
+            LowerOffset = _tipLoad : PuntSx = _tipLoad
 
             ' DetailLevel is reset on each run and counts the variable actions that are nonzero.
             DetailLevel = 0
@@ -194,7 +196,9 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
             QuasiPermanentDeflectionBox().Valore = deflectionPermanent + quasiPermanentVariable
             FrequentDeflectionBox().Valore = frequentDeflection
 
-            If QuasiPermanentDeflectionBox().Valore = 0 Then
+            ' un profilato che il catalogo delle sezioni non conosce da' freccia NaN (GetRelativeRatio,
+            ' GetSectionModulus nulli): come per la freccia nulla non c'e' rapporto luce/freccia (qui e sotto)
+            If QuasiPermanentDeflectionBox().Valore = 0 OrElse Double.IsNaN(QuasiPermanentDeflectionBox().Valore) Then
                 FirstResultLabel.Text = ""
             Else
                 ' The ratio is overhang times 100 over deflection. An overhang of 1.5 with a
@@ -202,7 +206,7 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
                 ' division by zero.
                 FirstResultLabel.Text = StringTable.StringTable.GetString(234188) & CInt(OverhangBox().Valore * 100 / QuasiPermanentDeflectionBox().Valore).ToString
             End If
-            If FrequentDeflectionBox().Valore = 0 Then
+            If FrequentDeflectionBox().Valore = 0 OrElse Double.IsNaN(FrequentDeflectionBox().Valore) Then
                 SecondResultLabel.Text = ""
             Else
                 SecondResultLabel.Text = StringTable.StringTable.GetString(234200) & CInt(OverhangBox().Valore * 100 / FrequentDeflectionBox().Valore).ToString

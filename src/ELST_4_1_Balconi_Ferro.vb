@@ -23,109 +23,109 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
     'Richiesto da Progettazione Windows Form
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents USCIRE As System.Windows.Forms.Button
-    Friend WithEvents Schede_SolaioInFerro As System.Windows.Forms.TabControl
-    Friend WithEvents TabPage0 As System.Windows.Forms.TabPage
+    Friend WithEvents UscirButton As System.Windows.Forms.Button
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents DescrizioneSolaio As System.Windows.Forms.RichTextBox
+    Friend WithEvents InfoRichTextBox As System.Windows.Forms.RichTextBox
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents fraMATERIALI As System.Windows.Forms.GroupBox
     Friend WithEvents lblFR_02_2 As System.Windows.Forms.Label
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents gb_geosezioneretta As System.Windows.Forms.GroupBox
-    Friend WithEvents InterasseProfilati As BoxN.BoxN
+    Friend WithEvents fraPUTRELLA As System.Windows.Forms.GroupBox
+    Friend WithEvents BoxPutrella As BoxN.BoxN
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents lblFR_02_1 As System.Windows.Forms.Label
     Friend WithEvents fraGEOMETRIA As System.Windows.Forms.GroupBox
-    Friend WithEvents Luce As BoxN.BoxN
+    Friend WithEvents BoxGeometria As BoxN.BoxN
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents gb_deformabilità As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
-    Friend WithEvents FrecciaCarichiVariabili_ammessa As BoxN.BoxN
-    Friend WithEvents FrecciaCarichiTotali_ammessa As BoxN.BoxN
-    Friend WithEvents LabelDeformabilità As System.Windows.Forms.Label
-    Friend WithEvents FrecciaCarichiTotali_calcolata As BoxN.BoxN
-    Friend WithEvents FrecciaCarichiVariabili_calcolata As BoxN.BoxN
-    Friend WithEvents gb_resistenza As System.Windows.Forms.GroupBox
+    Friend WithEvents BoxAmmessoD2 As BoxN.BoxN
+    Friend WithEvents BoxAmmessoD1 As BoxN.BoxN
+    Friend WithEvents LabelNota1 As System.Windows.Forms.Label
+    Friend WithEvents BoxCalcolatoD1 As BoxN.BoxN
+    Friend WithEvents BoxCalcolatoD2 As BoxN.BoxN
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents lblCALCOLATI As System.Windows.Forms.Label
     Friend WithEvents sR2 As System.Windows.Forms.Label
     Friend WithEvents sR1 As System.Windows.Forms.Label
-    Friend WithEvents MomentoMax_Sollecitante As BoxN.BoxN
+    Friend WithEvents BoxCalcolato1 As BoxN.BoxN
     Friend WithEvents lblVALORIAMMESSI As System.Windows.Forms.Label
-    Friend WithEvents MomentoMax_resistente As BoxN.BoxN
-    Friend WithEvents TaglioMax_resistente As BoxN.BoxN
-    Friend WithEvents TaglioMax_sollecitante As BoxN.BoxN
-    Friend WithEvents LabelResistenza As System.Windows.Forms.Label
-    Friend WithEvents Nota As System.Windows.Forms.Label
+    Friend WithEvents BoxAmmesso1 As BoxN.BoxN
+    Friend WithEvents BoxAmmesso2 As BoxN.BoxN
+    Friend WithEvents BoxCalcolato2 As BoxN.BoxN
+    Friend WithEvents LabelNota2 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents Lb_VA_D2 As System.Windows.Forms.Label
     Friend WithEvents Lb_VA_D1 As System.Windows.Forms.Label
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents TabControl_Carichi As System.Windows.Forms.TabControl
-    Friend WithEvents Azioni_strutturali As System.Windows.Forms.TabPage
-    Friend WithEvents Azioni_Ambiente1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents gb_tp3_CarichiCampate_1 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button_G2_3 As System.Windows.Forms.Button
-    Friend WithEvents G2_6 As BoxN.BoxN
-    Friend WithEvents G2_5 As BoxN.BoxN
-    Friend WithEvents G2_4 As BoxN.BoxN
-    Friend WithEvents G2_3 As BoxN.BoxN
+    Friend WithEvents btnScelta04 As System.Windows.Forms.Button
+    Friend WithEvents Box07 As BoxN.BoxN
+    Friend WithEvents Box06 As BoxN.BoxN
+    Friend WithEvents Box05 As BoxN.BoxN
+    Friend WithEvents Box04 As BoxN.BoxN
     Friend WithEvents Label07 As System.Windows.Forms.Label
     Friend WithEvents Label05 As System.Windows.Forms.Label
-    Friend WithEvents Button_G2_4 As System.Windows.Forms.Button
+    Friend WithEvents btnScelta05 As System.Windows.Forms.Button
     Friend WithEvents Label06 As System.Windows.Forms.Label
-    Friend WithEvents Button_G2_5 As System.Windows.Forms.Button
+    Friend WithEvents btnScelta06 As System.Windows.Forms.Button
     Friend WithEvents Label04 As System.Windows.Forms.Label
-    Friend WithEvents gb_carichilungoprofilato As System.Windows.Forms.GroupBox
-    Friend WithEvents G1 As BoxN.BoxN
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Box01 As BoxN.BoxN
     Friend WithEvents Label01 As System.Windows.Forms.Label
-    Friend WithEvents G2_1 As BoxN.BoxN
+    Friend WithEvents Box02 As BoxN.BoxN
     Friend WithEvents Label02 As System.Windows.Forms.Label
-    Friend WithEvents Azioni_Ambiente2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
     Friend WithEvents gb_Carichitrasversali As System.Windows.Forms.GroupBox
-    Friend WithEvents Q_02b As BoxN.BoxN
-    Friend WithEvents Q_02a As BoxN.BoxN
+    Friend WithEvents BoxCE2 As BoxN.BoxN
+    Friend WithEvents BoxCE1 As BoxN.BoxN
     Friend WithEvents sCE2 As System.Windows.Forms.Label
     Friend WithEvents sCE1 As System.Windows.Forms.Label
-    Friend WithEvents Button_Q_02 As System.Windows.Forms.Button
+    Friend WithEvents btnSceltaCE As System.Windows.Forms.Button
     Friend WithEvents gb_tp3_CarichiCampate_2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Q_04 As BoxN.BoxN
+    Friend WithEvents Box6 As BoxN.BoxN
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Button_Q_03 As System.Windows.Forms.Button
+    Friend WithEvents btnScelta10 As System.Windows.Forms.Button
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents gb_pesoproprio As System.Windows.Forms.GroupBox
-    Friend WithEvents gb_pesoSovrastuttura As System.Windows.Forms.GroupBox
-    Friend WithEvents Q_01 As BoxN.BoxN
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Box18 As BoxN.BoxN
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents gb_permlungoprofilato As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents TabControl_CarichiAmbientali As System.Windows.Forms.TabControl
-    Friend WithEvents TabPage_Sisma As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage_Neve As System.Windows.Forms.TabPage
-    Friend WithEvents gb_carichiortogonali As System.Windows.Forms.GroupBox
-    Friend WithEvents G2_2 As BoxN.BoxN
+    Friend WithEvents TabControl3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Box03 As BoxN.BoxN
     Friend WithEvents Label03 As System.Windows.Forms.Label
-    Friend WithEvents Button_G2_2 As System.Windows.Forms.Button
-    Friend WithEvents CPS_G2 As BoxN.BoxN
+    Friend WithEvents btnScelta03 As System.Windows.Forms.Button
+    Friend WithEvents BoxCoeffSicurezza As BoxN.BoxN
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Q_03 As BoxN.BoxN
-    Friend WithEvents CaricoNeve As BoxN.BoxN
+    Friend WithEvents Box10 As BoxN.BoxN
+    Friend WithEvents Box1 As BoxN.BoxN
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Pulsante_NEVE As System.Windows.Forms.Button
-    Friend WithEvents PSI0_Q_01 As BoxN.BoxN
-    Friend WithEvents PSI0_Q_02 As BoxN.BoxN
+    Friend WithEvents btnOpzione2 As System.Windows.Forms.Button
+    Friend WithEvents BoxCoeffA1 As BoxN.BoxN
+    Friend WithEvents BoxCoeffB1 As BoxN.BoxN
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents PSI0_Q_04 As BoxN.BoxN
-    Friend WithEvents PSI2_Q_01 As BoxN.BoxN
-    Friend WithEvents PSI1_Q_01 As BoxN.BoxN
-    Friend WithEvents PSI2_Q_02 As BoxN.BoxN
-    Friend WithEvents PSI1_Q_02 As BoxN.BoxN
-    Friend WithEvents PSI2_Q_04 As BoxN.BoxN
-    Friend WithEvents PSI1_Q_04 As BoxN.BoxN
+    Friend WithEvents BoxCoeffC1 As BoxN.BoxN
+    Friend WithEvents BoxCoeffA3 As BoxN.BoxN
+    Friend WithEvents BoxCoeffA2 As BoxN.BoxN
+    Friend WithEvents BoxCoeffB3 As BoxN.BoxN
+    Friend WithEvents BoxCoeffB2 As BoxN.BoxN
+    Friend WithEvents BoxCoeffC3 As BoxN.BoxN
+    Friend WithEvents BoxCoeffC2 As BoxN.BoxN
     Friend WithEvents Label31 As System.Windows.Forms.Label
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
@@ -144,11 +144,12 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label23 As System.Windows.Forms.Label
-    Friend WithEvents Pulsante_Sisma As System.Windows.Forms.Button
-    Friend WithEvents Accelerazione_Sismica_Verticale As BoxN.BoxN
+    Friend WithEvents btnOpzione1 As System.Windows.Forms.Button
+    Friend WithEvents Box12 As BoxN.BoxN
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
 
 #Region "Dichiarazione Variabili"
 
