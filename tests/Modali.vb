@@ -18,7 +18,7 @@ Friend Module Modali
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If gestiti.Contains(f) OrElse Not f.Visible Then Continue For
+                    If gestiti.Contains(f) OrElse Not f.Visible OrElse Not f.Enabled Then Continue For
                     If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
                         gestiti.Add(f)
                         messaggi.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
