@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class Sbalzo_Putrelle
     Inherits Form
 
-    Private Sub InitializeForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InitializeForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Attenzione1.Visible = False
         Attenzione2.Visible = False
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     End Sub
 
 
-    Private Sub UpdateLoadThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLoadThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpessoreSoletta.TextChanged
 
         If (_mainBoxes(3) IsNot Nothing) Then
             If (GetDefaultNumericBox() Is Nothing) Then
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     End Sub
 
-    Private Sub UpdateWarningVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateWarningVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdRisultati3.TextChanged, cdRisultati4.TextChanged, VA1.TextChanged, VA2.TextChanged
         ' This exits only when both labels are missing.
         If (_resultLabels(1) Is Nothing AndAlso _resultLabels(2) Is Nothing) Then
             Exit Sub
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     End Sub
 
-    Private Sub OnLoadModeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnLoadModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ZonaSi.Click, ZonaNo.Click
         If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
 
             GetExitButton().Visible = True
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     End Sub
 
-    Private Sub ValidateResultText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateResultText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nota.TextChanged
 
         ' An empty text must exit here, because Substring at Length - 1 would throw on it.
         If GetNoteLabel().Text = "" Then
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         End If
     End Sub
 
-    Private Sub RefreshOnPutrellaInput(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshOnPutrellaInput(ByVal sender As Object, ByVal e As EventArgs) Handles Lunghezza.TextChanged
         ResetResults()
         UpdateButtonStates()
         If (_drawingGraphics Is Nothing) Then
@@ -218,7 +218,8 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         Disegna(_drawingGraphics)
     End Sub
 
-    Private Sub RefreshOnIronInput(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshOnIronInput(ByVal sender As Object, ByVal e As EventArgs) Handles CR1.TextChanged, CR2.TextChanged, CR3.TextChanged, CR4.TextChanged, CR5.TextChanged, CR6.TextChanged,
+            CD1.TextChanged, CD2.TextChanged, cdCE1.TextChanged, cdCE2.TextChanged
         ResetResults()
         UpdateButtonStates()
         If (_drawingGraphics Is Nothing) Then
@@ -282,7 +283,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     End Sub
 
-    Private Sub EditLoadOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditLoadOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         'APRE MENU CARICHI E PASSA CARICO DEFINITO ALLA VARIABILE PRECEDENTE
 
@@ -292,7 +293,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     End Sub
 
-    Private Sub EditLoadTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditLoadTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         'APRE MENU CARICHI E PASSA CARICO DEFINITO ALLA VARIABILE PRECEDENTE
 
@@ -302,18 +303,18 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     End Sub
 
 
-    Private Sub EditLoadFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditLoadFive(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         _fillLoads.ShowDialog()
         _mainBoxes(5).Valore = _fillLoads.Carico
     End Sub
 
-    Private Sub EditSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         _municipalSeismic.ShowDialog()
 
     End Sub
 
-    Private Sub EditPairValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditPairValues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         _endLoadCalc.ShowDialog()
         _valueBoxes(1).Valore = _endLoadCalc.Carico
@@ -558,6 +559,38 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
             i = i + 1
         Loop
 
+    End Sub
+
+    ' Schizzo dello sbalzo: muro d'incastro, putrella, carico ripartito, carico in punta (se c'è) e
+    ' quota della luce in [m].
+    Private Sub Disegna(ByVal g As Graphics)
+        g.Clear(Color.Gainsboro)
+        If (GetLengthBox() Is Nothing OrElse _valueBoxes(1) Is Nothing) Then
+            Exit Sub
+        End If
+
+        Dim x0 As Integer = 60
+        Dim x1 As Integer = 360
+        Dim y0 As Integer = 110
+        g.FillRectangle(Brushes.Silver, x0 - 40, y0 - 90, 40, 180)
+        g.DrawRectangle(Pens.Black, x0 - 40, y0 - 90, 40, 180)
+        g.FillRectangle(Brushes.SteelBlue, x0, y0 - 5, x1 - x0, 10)
+        g.DrawString(cboPutrella.Text, Me.Font, Brushes.Black, x0 + 5, y0 + 8)
+
+        Dim freccia As New Pen(Color.Blue, 1)
+        freccia.EndCap = Drawing2D.LineCap.ArrowAnchor
+        g.DrawLine(Pens.Blue, x0, y0 - 40, x1, y0 - 40)
+        For x As Integer = x0 + 10 To x1 - 10 Step 20
+            g.DrawLine(freccia, x, y0 - 40, x, y0 - 7)
+        Next
+        g.DrawString("q", Me.Font, Brushes.Blue, x0 + 2, y0 - 56)
+        freccia.Dispose()
+
+        If _valueBoxes(1).Valore <> 0 Then
+            INDICA(g, New Point(x1, y0 - 80), New Point(x1, y0 - 7), "P= " & _valueBoxes(1).Valore)
+        End If
+
+        QUOTAORIZZONTALE(g, New Point(x0, y0 + 50), New Point(x1, y0 + 50), "L= " & GetLengthBox().Valore / 100 & " m")
     End Sub
 
 End Class

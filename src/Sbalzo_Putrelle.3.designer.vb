@@ -265,7 +265,7 @@ Partial Class Sbalzo_Putrelle
         Me.cboTavellone.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboTavellone.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboTavellone.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboTavellone.Items.AddRange(New Object() {"N.0.00*", "N.0.10", "N.0.15", "N.0.20", "N.0.50", "N.1.00", "N.1.40", "M.0.00*", "M.0.25", "M.0.50", "M.0.75", "M.1.00", "M.1.25", "M.1.50", "M.1.75", "M.2.00", "M.2.25", "M.2.40", "M.2.75", "T.0.00*", "T.0.50", "T.1.00", "T.1.50", "T.2.00", "T.2.50", "T.3.00", "T.3.50", "T.4.00", "T.4.50", "T.5.00", "T.5.50", "T.6.00", "T.6.50", "T.7.00", "T.7.50", "T.8.00", "T.8.50"})
+        Me.cboTavellone.Items.AddRange(New Object() {"50 x 25 x 3", "60 x 25 x 3", "50 x 25 x 6", "60 x 25 x 6", "70 x 25 x 6", "80 x 25 x 6", "90 x 25 x 6", "100 x 25 x 6", "110 x 25 x 6", "120 x 25 x 6", "130 x 25 x 6", "140 x 25 x 6", "150 x 25 x 6", "160 x 25 x 6", "180 x 25 x 6", "200 x 25 x 6", "220 x 25 x 6", "50 x 25 x 8", "60 x 25 x 8", "80 x 25 x 8", "90 x 25 x 8", "100 x 25 x 8", "110 x 25 x 8", "120 x 25 x 8", "130 x 25 x 8", "140 x 25 x 8", "150 x 25 x 8", "160 x 25 x 8", "180 x 25 x 8", "200 x 25 x 8", "220 x 25 x 8", "50 x 25 x 10", "60 x 25 x 10", "80 x 25 x 10", "90 x 25 x 10", "100 x 25 x 10", "110 x 25 x 10", "120 x 25 x 10", "130 x 25 x 10", "140 x 25 x 10", "150 x 25 x 10", "160 x 25 x 10", "180 x 25 x 10", "200 x 25 x 10", "220 x 25 x 10"})
         Me.cboTavellone.Location = New System.Drawing.Point(160, 68)
         Me.cboTavellone.Name = "cboTavellone"
         Me.cboTavellone.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -394,7 +394,7 @@ Partial Class Sbalzo_Putrelle
         Me.ReactionLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ReactionLabel1.Size = New System.Drawing.Size(128, 22)
         Me.ReactionLabel1.TabIndex = 45
-        Me.ReactionLabel1.Text = "M max (kNm)="
+        Me.ReactionLabel1.Text = "V max (kN)="
         Me.ReactionLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'ReactionLabel2
         Me.ReactionLabel2.BackColor = System.Drawing.Color.Transparent
@@ -406,7 +406,7 @@ Partial Class Sbalzo_Putrelle
         Me.ReactionLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ReactionLabel2.Size = New System.Drawing.Size(128, 22)
         Me.ReactionLabel2.TabIndex = 47
-        Me.ReactionLabel2.Text = "V max (kN)="
+        Me.ReactionLabel2.Text = "M max (kNm)="
         Me.ReactionLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'cmdEsci
         Me.cmdEsci.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))

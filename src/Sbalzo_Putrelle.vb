@@ -85,6 +85,176 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     Private _stateCode As Integer
 
+    ' i controlli della finestra sotto i nomi con cui il designer e il codice li chiamano
+    Private Function GetExitButton() As System.Windows.Forms.Button
+        Return Button4
+    End Function
+    Private Sub SetExitButton(ByVal value As System.Windows.Forms.Button)
+        Button4 = value
+    End Sub
+    Private Function GetSelectedOption() As Opzione.opzione
+        Return ZonaNo
+    End Function
+    Private Sub SetSelectedOption(ByVal value As Opzione.opzione)
+        ZonaNo = value
+    End Sub
+    Private Function GetOptionRadioButton() As Opzione.opzione
+        Return ZonaSi
+    End Function
+    Private Sub SetOptionRadioButton(ByVal value As Opzione.opzione)
+        ZonaSi = value
+    End Sub
+    Private Sub SetThicknessInput(ByVal value As BoxNumerico.BoxNumerico)
+        SpessoreSoletta = value
+    End Sub
+    Private Function GetDefaultNumericBox() As BoxNumerico.BoxNumerico
+        Return SpessoreSoletta
+    End Function
+    Private Function GetLengthBox() As BoxNumerico.BoxNumerico
+        Return Lunghezza
+    End Function
+    Private Sub SetLengthBox(ByVal value As BoxNumerico.BoxNumerico)
+        Lunghezza = value
+    End Sub
+    Private Function GetResultBox1() As BoxNumerico.BoxNumerico
+        Return cdRisultati1
+    End Function
+    Private Sub SetResultBox1(ByVal value As BoxNumerico.BoxNumerico)
+        cdRisultati1 = value
+    End Sub
+    Private Function GetResultBox2() As BoxNumerico.BoxNumerico
+        Return cdRisultati2
+    End Function
+    Private Sub SetResultBox2(ByVal value As BoxNumerico.BoxNumerico)
+        cdRisultati2 = value
+    End Sub
+    Private Function GetFourthNumericBox() As BoxNumerico.BoxNumerico
+        Return CD1
+    End Function
+    Private Sub SetFourthNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        CD1 = value
+    End Sub
+    Private Function GetThirdNumericBox() As BoxNumerico.BoxNumerico
+        Return CD2
+    End Function
+    Private Sub SetThirdNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        CD2 = value
+    End Sub
+    Private Function GetCalculateButton() As System.Windows.Forms.Button
+        Return Button1
+    End Function
+    Private Sub SetCalculateButton(ByVal value As System.Windows.Forms.Button)
+        Button1 = value
+    End Sub
+    Private Function GetResetButton() As System.Windows.Forms.Button
+        Return Button2
+    End Function
+    Private Sub SetResetButton(ByVal value As System.Windows.Forms.Button)
+        Button2 = value
+    End Sub
+    Private Function GetPrintButton() As System.Windows.Forms.Button
+        Return Button3
+    End Function
+    Private Sub SetPrintButton(ByVal value As System.Windows.Forms.Button)
+        Button3 = value
+    End Sub
+    Private Function GetSecondNumericBox() As BoxNumerico.BoxNumerico
+        Return CR1
+    End Function
+    Private Sub SetSecondNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        CR1 = value
+    End Sub
+    Private Function GetFirstNumericBox() As BoxNumerico.BoxNumerico
+        Return CR2
+    End Function
+    Private Sub SetFirstNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        CR2 = value
+    End Sub
+    Private Sub SetReferenceNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        CR3 = value
+    End Sub
+    Private Function GetLoadBox3() As BoxNumerico.BoxNumerico
+        Return CR3
+    End Function
+    Private Function GetLoadBox4() As BoxNumerico.BoxNumerico
+        Return CR4
+    End Function
+    Private Sub SetLoadBox4(ByVal value As BoxNumerico.BoxNumerico)
+        CR4 = value
+    End Sub
+    Private Function GetLoadBox5() As BoxNumerico.BoxNumerico
+        Return CR5
+    End Function
+    Private Sub SetLoadBox5(ByVal value As BoxNumerico.BoxNumerico)
+        CR5 = value
+    End Sub
+    Private Function GetLoadBox6() As BoxNumerico.BoxNumerico
+        Return CR6
+    End Function
+    Private Sub SetLoadBox6(ByVal value As BoxNumerico.BoxNumerico)
+        CR6 = value
+    End Sub
+    Private Function GetOptionsGroup() As System.Windows.Forms.GroupBox
+        Return FraCARICHIESTREMITA
+    End Function
+    Private Sub SetOptionsGroup(ByVal value As System.Windows.Forms.GroupBox)
+        FraCARICHIESTREMITA = value
+    End Sub
+    Private Function GetHelpButton() As System.Windows.Forms.Button
+        Return Button5
+    End Function
+    Private Sub SetHelpButton(ByVal value As System.Windows.Forms.Button)
+        Button5 = value
+    End Sub
+    Private Function GetReactionNumericBox() As BoxNumerico.BoxNumerico
+        Return cdCE1
+    End Function
+    Private Sub SetReactionNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        cdCE1 = value
+    End Sub
+    Private Function GetLengthNumericBox() As BoxNumerico.BoxNumerico
+        Return cdCE2
+    End Function
+    Private Sub SetLengthNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        cdCE2 = value
+    End Sub
+    Private Function GetSummaryGroup() As System.Windows.Forms.GroupBox
+        Return GroupBox3
+    End Function
+    Private Sub SetSummaryGroup(ByVal value As System.Windows.Forms.GroupBox)
+        GroupBox3 = value
+    End Sub
+    Private Function GetSpanNumericBox() As BoxNumerico.BoxNumerico
+        Return VA1
+    End Function
+    Private Sub SetSpanNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        VA1 = value
+    End Sub
+    Private Function GetLoadNumericBox() As BoxNumerico.BoxNumerico
+        Return VA2
+    End Function
+    Private Sub SetLoadNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        VA2 = value
+    End Sub
+    Private Function GetHeightNumericBox() As BoxNumerico.BoxNumerico
+        Return cdRisultati3
+    End Function
+    Private Sub SetHeightNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        cdRisultati3 = value
+    End Sub
+    Private Function GetWidthNumericBox() As BoxNumerico.BoxNumerico
+        Return cdRisultati4
+    End Function
+    Private Sub SetWidthNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+        cdRisultati4 = value
+    End Sub
+    Private Function GetNoteLabel() As System.Windows.Forms.Label
+        Return Nota
+    End Function
+    Private Sub SetNoteLabel(ByVal value As System.Windows.Forms.Label)
+        Nota = value
+    End Sub
+
 #Region " Codice generato da Progettazione Windows Form "
 
     ''' <summary>
