@@ -199,7 +199,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
         End If
         ' The form is hidden, not closed, so the instance and its selections stay readable through
         ' the public properties.
-        Me.Visible = False
+        Me.Close()
     End Sub
 
 

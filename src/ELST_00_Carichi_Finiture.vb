@@ -86,7 +86,7 @@ TileInput1.TextChanged, TileInput2.TextChanged, TileInput3.TextChanged
 
         ' The form is hidden rather than closed, so its controls and entered values stay
         ' available.
-        Visible = False
+        Close()
     End Sub
 
     ' Accessors of CalculateValues, BuildSummary and the windows that open this dialog, for the controls declared above.

@@ -53,7 +53,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
     End Sub
     Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
         ' Hidden, not closed, so the properties can still read the controls.
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     ''' <summary>

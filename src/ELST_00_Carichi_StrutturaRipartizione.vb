@@ -160,6 +160,6 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
             If Dialogs.MessageDialogs.AskYesNo(14) = System.Windows.Forms.DialogResult.No Then Return
         End If
         ' The form is hidden, not closed, so the form and its values stay alive.
-        Me.Visible = False
+        Me.Close()
     End Sub
 End Class

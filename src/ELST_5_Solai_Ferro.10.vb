@@ -1,9 +1,6 @@
 Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Inherits System.Windows.Forms.Form
 
-    Public Property NameLabel As System.Windows.Forms.Label
-    Public Property ValueLabel As System.Windows.Forms.Label
-
     ''' <summary>
     ''' Builds the tabulated floor-load section. The first floor type is always printed, and the
     ''' second and third are added only when their boxes hold a positive value. NameLabel and
@@ -194,16 +191,16 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' </summary>
     Private Sub UpdateVisibility()
         If GetDepthBox().Valore = 0.0# Then
-            get_ValueBox09().Visible = False
-            get_ValueBox08().Visible = False
-            get_ValueBox13().Visible = False
-            get_ValueBox12().Visible = False
-            get_ValueBox11().Visible = False
-            get_ValueBox10().Visible = False
-            get_ActionButton01().Visible = False
-            get_ActionButton02().Visible = False
-            get_ActionButton03().Visible = False
-            get_ActionButton04().Visible = False
+            ValueBox09.Visible = False
+            ValueBox08.Visible = False
+            ValueBox13.Visible = False
+            ValueBox12.Visible = False
+            ValueBox11.Visible = False
+            ValueBox10.Visible = False
+            ActionButton01.Visible = False
+            ActionButton02.Visible = False
+            ActionButton03.Visible = False
+            ActionButton04.Visible = False
             GetRemarkBox().Visible = False
             GetSpacingBox().Visible = False
             GetLengthBox().Visible = False
@@ -216,16 +213,16 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             GetChoice3().Checked = False
             GetChoice3().Visible = False
         Else
-            get_ValueBox09().Visible = True
-            get_ValueBox08().Visible = True
-            get_ValueBox13().Visible = True
-            get_ValueBox12().Visible = True
-            get_ValueBox11().Visible = True
-            get_ValueBox10().Visible = True
-            get_ActionButton01().Visible = True
-            get_ActionButton02().Visible = True
-            get_ActionButton03().Visible = True
-            get_ActionButton04().Visible = True
+            ValueBox09.Visible = True
+            ValueBox08.Visible = True
+            ValueBox13.Visible = True
+            ValueBox12.Visible = True
+            ValueBox11.Visible = True
+            ValueBox10.Visible = True
+            ActionButton01.Visible = True
+            ActionButton02.Visible = True
+            ActionButton03.Visible = True
+            ActionButton04.Visible = True
             GetRemarkBox().Visible = True
             GetSpacingBox().Visible = True
             GetLengthBox().Visible = True
@@ -250,15 +247,15 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             GetClearButton().Visible = False
             GetDetailBox().Visible = False
             GetAuxBox().Visible = False
-            GetNoteBox().Visible = False
+            GetExtraBox().Visible = False
             GetMemoBox().Visible = False
             GetRefBox().Visible = False
             GetPrintButton2().Visible = False
             GetSearchButton().Visible = False
             ' The same unchecking applies to the third floor type's option when the width box is
             ' zero.
-            GetChoice1().Checked = False
-            GetChoice1().Visible = False
+            GetChoice2().Checked = False
+            GetChoice2().Visible = False
         Else
             GetOffsetBox().Visible = True
             GetScaleBox().Visible = True
@@ -272,12 +269,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             GetClearButton().Visible = True
             GetDetailBox().Visible = True
             GetAuxBox().Visible = True
-            GetNoteBox().Visible = True
+            GetExtraBox().Visible = True
             GetMemoBox().Visible = True
             GetRefBox().Visible = True
             GetPrintButton2().Visible = True
             GetSearchButton().Visible = True
-            GetChoice1().Visible = True
+            GetChoice2().Visible = True
         End If
     End Sub
 

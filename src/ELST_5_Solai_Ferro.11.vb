@@ -3,16 +3,16 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub UpdateIndicators()
         ' FLESSIONE RETTA S.L.E.
-        If get_ValueBox03().Valore = 0 AndAlso GetMomentoMaxBox().Valore = 0 Then
+        If ValueBox03.Valore = 0 AndAlso GetMomentoMaxBox().Valore = 0 Then
             GetResultLabel().BackColor = Color.Blue
             GetResultLabel().ForeColor = Color.White
             GetResultLabel().Text = "SEZIONE NON REAGENTE"
-        ElseIf (GetFourthMeasureBox().Valore <= GetFourthLimitBox().Valore) _
-            AndAlso (get_ValueBox03().Valore <= get_ValueBox02().Valore) _
-            AndAlso (GetFifthMeasureBox().Valore <= get_ValueBox06().Valore) _
+        ElseIf (Math.Abs(GetFourthMeasureBox().Valore) <= Math.Abs(GetFourthLimitBox().Valore)) _
+            AndAlso (ValueBox03.Valore <= ValueBox02.Valore) _
+            AndAlso (GetFifthMeasureBox().Valore <= ValueBox06.Valore) _
             AndAlso (Math.Abs(GetThirdMeasureBox().Valore) <= Math.Abs(GetSecondMeasureBox().Valore)) _
             AndAlso (Math.Abs(GetMomentoMaxBox().Valore) <= Math.Abs(GetMomentoLimitBox().Valore)) _
-            AndAlso (Math.Abs(get_ValueBox04().Valore) <= Math.Abs(get_ValueBox05().Valore)) Then
+            AndAlso (Math.Abs(ValueBox04.Valore) <= Math.Abs(ValueBox05.Valore)) Then
             GetResultLabel().BackColor = Color.PaleGreen
             GetResultLabel().ForeColor = Color.Black
             GetResultLabel().Text = "VERIFICATO"

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' A zero primary span clears the two main outputs and leaves every flag and array as it
         ' was from the previous run.
         If Me.GetHeightBox().Valore = 0 Then
-            Me.get_ValueBox03().Valore = 0
+            Me.ValueBox03.Valore = 0
             Me.GetMomentoMaxBox().Valore = 0
             Return False
         End If
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' The two accelerations read here are those stored by the previous run, because they are
         ' rewritten only further down.
-        If ItemCount > 0 AndAlso Me.get_ValueBox15().Valore + Me.GetBoxN13().Valore > 0 Then
+        If ItemCount > 0 AndAlso Me.ValueBox15.Valore + Me.GetBoxN13().Valore > 0 Then
             Me.FlagStates(0) = True
         Else
             Me.FlagStates(0) = False
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Me.FlagStates(4) = True
         End If
 
-        If Me.get_ValueBox16().Valore > 0 AndAlso System.Convert.ToDouble(Me.GetChoice3().Checked) + System.Convert.ToDouble(Me.GetChoice2().Checked) + System.Convert.ToDouble(Me.GetChoice1().Checked) > 0 Then
+        If Me.ValueBox16.Valore > 0 AndAlso System.Convert.ToDouble(Me.GetChoice3().Checked) + System.Convert.ToDouble(Me.GetChoice2().Checked) + System.Convert.ToDouble(Me.GetChoice1().Checked) > 0 Then
             Me.FlagStates(5) = True
         Else
             Me.FlagStates(5) = False
@@ -135,14 +135,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
                 ' Permanent line load is the fixed part plus area loads times the tributary width,
                 ' e.g. 0.2 + (1.5 + 1.0) * 0.8 = 2.2.
-                SecondHeaderAmount = Me.get_ValueBox17().Valore + (Me.get_ValueBox13().Valore + Me.get_ValueBox12().Valore) * _calcValue01
+                SecondHeaderAmount = Me.ValueBox17.Valore + (Me.ValueBox13.Valore + Me.ValueBox12.Valore) * _calcValue01
 
-                SecondaryValue = Me.get_ValueBox09().Valore + (Me.get_ValueBox11().Valore + Me.get_ValueBox10().Valore) * _calcValue01
+                SecondaryValue = Me.ValueBox09.Valore + (Me.ValueBox11.Valore + Me.ValueBox10.Valore) * _calcValue01
 
                 'Calcolo della Qs
-                _calcValue13 = SecondHeaderAmount + SecondaryValue + _snowLoad2.PSI_2 * Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.GetLoadBox().Valore * Me.GetRemarkBox().Valore + Me.GetWidthBox2().Valore * Me.GetSpacingBox().Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.GetFactorBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRateBox().Valore * _calcValue01
+                _calcValue13 = SecondHeaderAmount + SecondaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.GetLoadBox().Valore * Me.GetRemarkBox().Valore + Me.GetWidthBox2().Valore * Me.GetSpacingBox().Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.GetFactorBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRateBox().Valore * _calcValue01
 
-                SecondaryExtra = Me.get_ValueBox08().Valore * _calcValue01
+                SecondaryExtra = Me.ValueBox08.Valore * _calcValue01
 
                 _calcValue17 = SecondaryExtra + Me.GetWidthBox2().Valore * Me.GetLengthBox().Valore * _calcValue01
 
@@ -153,12 +153,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 ' belongs to this joist's period.
                 _seismicLoad.PeriodoProprio = _calcValue19
 
-                Me.get_ValueBox15().Valore = _seismicLoad.AccelerazioneSismicaV
+                Me.ValueBox15.Valore = _seismicLoad.AccelerazioneSismicaV
 
                 ' Load / 9.806 gives mass per length, and times the vertical acceleration gives
                 ' the inertial load, e.g. 3.0 / 9.806 * 1.5 ≈ 0.459.
-                QuaternaryValue = _calcValue13 / 9.806 * Me.get_ValueBox15().Valore
-                QuaternaryExtra = _calcValue17 / 9.806 * Me.get_ValueBox15().Valore
+                QuaternaryValue = _calcValue13 / 9.806 * Me.ValueBox15.Valore
+                QuaternaryExtra = _calcValue17 / 9.806 * Me.ValueBox15.Valore
 
                 ' Row and column 0 end up all zero, so slot 0 of each vector adds nothing. In rows
                 ' 1 to 6 the diagonal stays 1 and each off-diagonal entry in row j holds the
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 SecondaryAmounts(2) = 0
                 SecondaryAmounts(3) = Me.GetFactorBox().Valore * _calcValue01
                 SecondaryAmounts(4) = Me.GetRateBox().Valore * _calcValue01
-                SecondaryAmounts(5) = Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked)
+                SecondaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked)
                 SecondaryAmounts(6) = 0
 
                 ' Only slot 2 carries a variable load for this vector. The other slots stay zero
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 For i As Integer = 1 To 5
                     ' The factored permanent loads are added equally to combinations 1 to 5. Slot
                     ' 6 is set below to the unfactored permanent loads.
-                    _lineLoads(i) += (1.3 * SecondHeaderAmount + Me.get_ValueBox14().Valore * SecondaryValue)
+                    _lineLoads(i) += (1.3 * SecondHeaderAmount + Me.ValueBox14.Valore * SecondaryValue)
                     _areaLoads(i) += 1.3 * SecondaryExtra
                 Next
 
@@ -243,8 +243,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Next
 
                 For i As Integer = 1 To 1 + 5
-                    _calcArray01(i) = LinearTerm(_calcScalar, _lineLoads(_calcCount2), _areaLoads(i))
-                    _calcArray02(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _lineLoads(i), _calcArray20(i))
+                    _calcArray01(i) = LinearTerm(_calcScalar, _lineLoads(i), _areaLoads(i))
+                    _calcArray02(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
                 Next
 
                 ' Slots 0 and 7 are the quasi-permanent load with the vertical inertial load added
@@ -281,12 +281,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 MatrixMath.MatrixOps.ClearVector(_lineLoads)
                 MatrixMath.MatrixOps.ClearVector(_areaLoads)
 
-                ThirdHeaderAmount = Me.get_ValueBox17().Valore + (Me.GetVelocityBox().Valore + Me.GetWeightBox().Valore) * _calcValue01
+                ThirdHeaderAmount = Me.ValueBox17.Valore + (Me.GetVelocityBox().Valore + Me.GetFillLoadBox3().Valore) * _calcValue01
 
                 TertiaryValue = Me.GetOffsetBox().Valore + (Me.GetTemperatureBox().Valore + Me.GetDensityBox().Valore) * _calcValue01
 
                 'Calcolo della Qs
-                _calcValue14 = ThirdHeaderAmount + TertiaryValue + _snowLoad2.PSI_2 * Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.GetLoadBox().Valore * Me.GetDetailBox().Valore + Me.GetWidthBox2().Valore * Me.GetAuxBox().Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.GetMemoBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRefBox().Valore * _calcValue01
+                _calcValue14 = ThirdHeaderAmount + TertiaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.GetLoadBox().Valore * Me.GetDetailBox().Valore + Me.GetWidthBox2().Valore * Me.GetAuxBox().Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.GetMemoBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRefBox().Valore * _calcValue01
 
                 TertiaryExtra = Me.GetScaleBox().Valore * _calcValue01
 
@@ -334,7 +334,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 TertiaryAmounts(2) = 0
                 TertiaryAmounts(3) = Me.GetMemoBox().Valore * _calcValue01
                 TertiaryAmounts(4) = Me.GetRefBox().Valore * _calcValue01
-                TertiaryAmounts(5) = Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked)
+                TertiaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked)
                 TertiaryAmounts(6) = 0
 
                 TertiaryLimits(0) = 1
@@ -359,7 +359,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
                 'Creazione delle combinazioni ELU
                 For i As Integer = 1 To 5
-                    _lineLoads(i) += (1.3 * ThirdHeaderAmount + Me.get_ValueBox14().Valore * TertiaryValue)
+                    _lineLoads(i) += (1.3 * ThirdHeaderAmount + Me.ValueBox14.Valore * TertiaryValue)
                     _areaLoads(i) += 1.3 * TertiaryExtra
                 Next
 
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
                 For i As Integer = 1 To 1 + 5
                     _calcArray03(i) = LinearTerm(_calcScalar, _lineLoads(i), _areaLoads(i))
-                    _calcArray04(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _lineLoads(i), _calcArray20(i))
+                    _calcArray04(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
                 Next
 
                 _calcArray03(0) = LinearTerm(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra)
@@ -392,7 +392,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Next
 
                 Me.GetFifthMeasureBox().Valore = ValoreMax
-                Me.get_ValueBox04().Valore = -ValoreMin
+                Me.ValueBox04.Valore = -ValoreMin
             End If
         End If
 
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         MatrixMath.MatrixOps.ClearVector(_lineLoads)
         MatrixMath.MatrixOps.ClearVector(_areaLoads)
 
-        HeaderAmount = Me.get_ValueBox17().Valore + (Me.GetSummaryBox().Valore + Me.GetFooterBox().Valore) * _calcValue01
+        HeaderAmount = Me.ValueBox17.Valore + (Me.GetSummaryBox().Valore + Me.GetFooterBox().Valore) * _calcValue01
 
         PrimaryValue = Me.GetLimitBox().Valore + (Me.GetHeaderBox().Valore + Me.GetSectionBox().Valore) * _calcValue01
 
@@ -442,7 +442,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         PrimaryAmounts(2) = 0
         PrimaryAmounts(3) = Me.GetCodeBox().Valore * _calcValue01
         PrimaryAmounts(4) = Me.GetStampBox().Valore * _calcValue01
-        PrimaryAmounts(5) = Me.get_ValueBox16().Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice1().Checked)
+        PrimaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice1().Checked)
 
         PrimaryLimits(0) = 1
         PrimaryLimits(1) = 0
@@ -457,7 +457,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         'Creazione delle combinazioni ELU
         For i As Integer = 1 To 5
-            _lineLoads(i) += (1.3 * HeaderAmount + Me.get_ValueBox14().Valore * PrimaryValue)
+            _lineLoads(i) += (1.3 * HeaderAmount + Me.ValueBox14.Valore * PrimaryValue)
             _areaLoads(i) += 1.3 * PrimaryExtra
         Next
 
@@ -500,14 +500,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 For i As Integer = 0 To 7
 
                     _calcArray06(i) = _calcArray02(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(_calcCount2), Me.GetQuantityBox().Valore / 100, _calcArray06(i), _calcArray08(i), 1)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), Me.GetQuantityBox().Valore / 100, _calcArray06(i), _calcArray08(i), 1)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
 
                 Next
 
             Case 2
                 For i As Integer = 0 To 7
-                    _calcArray08(i) = _calcArray04(_calcCount2)
+                    _calcArray08(i) = _calcArray04(i)
                     Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.GetRateBox2().Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
@@ -524,13 +524,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         End Select
 
         ' The larger of the two results of ComputeSlabStresses is the reported value.
-        Me.get_ValueBox03().Valore = Max(Formatting.NumberFormatter.GetMaximum(_calcArray05), Formatting.NumberFormatter.GetPeak(_calcArray07))
+        Me.ValueBox03.Valore = Math.Max(Formatting.NumberFormatter.GetMaximum(_calcArray05), Formatting.NumberFormatter.GetPeak(_calcArray07))
 
         Call Formatting.NumberFormatter.FindExtremes(_calcArray09, ValoreMin, 0, 0, 0, False)
         Call Formatting.NumberFormatter.FindExtremes(_calcArray06, 0, Dir_X_Max, 0, 0, False)
         Call Formatting.NumberFormatter.FindExtremes(_calcArray08, 0, Dir_Y_Max, 0, 0, False)
 
-        MaxSisma = Max(Dir_X_Max, Dir_Y_Max)
+        MaxSisma = Math.Max(Dir_X_Max, Dir_Y_Max)
 
         ' The larger magnitude wins. When the seismic value wins, the sign of the sixth measure is
         ' flipped to match.

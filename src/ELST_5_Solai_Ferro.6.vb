@@ -40,15 +40,15 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' numbering.
         _calcLabel += BuildLoadSection(flag)
 
-        _calcLabel += BuildNormSection(flag)
+        _calcLabel += RelazioneCarichi(flag)
 
-        _calcLabel += BuildStructuralSection(flag)
+        _calcLabel += BuildQuantityReport(flag)
 
         _calcLabel += BuildSummaryText(flag)
 
         _calcLabel += BuildFlagNotes(flag)
 
-        _calcLabel += BuildTableSection(flag)
+        _calcLabel += BuildSummaryText1(flag)
 
         _calcLabel += BuildSummaryText2(flag)
 

@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     ' Group descriptions are indented by 18 through IndentText. The _partitionB
                     ' description at 223 uses 13, and the others use manual padding of 14 or 16,
                     ' so moving a description to another block means changing its number too.
-                    s &= Formatting.NumberFormatter.IndentText(_load1Dialog.DescrizioneCarichi, 18) &
+                    s &= Formatting.NumberFormatter.IndentText(_partitionA.DescrizioneCarichi, 18) &
                         StringTable.StringTable.GetString(278878)
                 End If
                 If GetBoxN14().Valore <> 0.0R Then

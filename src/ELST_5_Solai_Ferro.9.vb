@@ -150,10 +150,10 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' Comparisons use magnitudes only, so the sign never picks the branch, but the signed
         ' values are printed. For example, -12.5 against 10 takes the else text, and -10 against
         ' 10 ties, which the <= sends to the first text.
-        If Math.Abs(get_ValueBox03().Valore) <= Math.Abs(get_ValueBox02().Valore) Then
-            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301610), get_ValueBox03().Valore, get_ValueBox02().Valore)
+        If Math.Abs(ValueBox03.Valore) <= Math.Abs(ValueBox02.Valore) Then
+            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301610), ValueBox03.Valore, ValueBox02.Valore)
         Else
-            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301726), get_ValueBox03().Valore, get_ValueBox02().Valore)
+            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301726), ValueBox03.Valore, ValueBox02.Valore)
         End If
         t &= StringTable.StringTable.GetString(301844)
 
@@ -169,10 +169,10 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' A depth of zero or below drops this whole pair of checks, including its closing line.
         If GetDepthBox().Valore > 0 Then
             t &= StringTable.StringTable.GetString(302108)
-            If Math.Abs(GetFourthMeasureBox().Valore) <= Math.Abs(GetFifthMeasureBox().Valore) Then
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302264), GetFourthMeasureBox().Valore, GetFifthMeasureBox().Valore)
+            If Math.Abs(GetFourthMeasureBox().Valore) <= Math.Abs(GetFourthLimitBox().Valore) Then
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302264), GetFourthMeasureBox().Valore, GetFourthLimitBox().Valore)
             Else
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302380), GetFourthMeasureBox().Valore, GetFifthMeasureBox().Valore)
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302380), GetFourthMeasureBox().Valore, GetFourthLimitBox().Valore)
             End If
             t &= StringTable.StringTable.GetString(302498)
             If Math.Abs(GetThirdMeasureBox().Valore) <= Math.Abs(GetSecondMeasureBox().Valore) Then
@@ -186,16 +186,16 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' As with depth, a width of zero or below omits this block entirely.
         If GetWidthBox().Valore > 0 Then
             t &= StringTable.StringTable.GetString(302762)
-            If Math.Abs(GetSixthMeasureBox().Valore) <= Math.Abs(get_ValueBox06().Valore) Then
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302918), GetSixthMeasureBox().Valore, get_ValueBox06().Valore)
+            If Math.Abs(GetFifthMeasureBox().Valore) <= Math.Abs(ValueBox06.Valore) Then
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302918), GetFifthMeasureBox().Valore, ValueBox06.Valore)
             Else
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303034), GetSixthMeasureBox().Valore, get_ValueBox06().Valore)
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303034), GetFifthMeasureBox().Valore, ValueBox06.Valore)
             End If
             t &= StringTable.StringTable.GetString(303152)
-            If Math.Abs(get_ValueBox04().Valore) <= Math.Abs(get_ValueBox05().Valore) Then
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303160), get_ValueBox04().Valore, get_ValueBox05().Valore) & StringTable.StringTable.GetString(303276)
+            If Math.Abs(ValueBox04.Valore) <= Math.Abs(ValueBox05.Valore) Then
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303160), ValueBox04.Valore, ValueBox05.Valore) & StringTable.StringTable.GetString(303276)
             Else
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303284), get_ValueBox04().Valore, get_ValueBox05().Valore) & StringTable.StringTable.GetString(303400)
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303284), ValueBox04.Valore, ValueBox05.Valore) & StringTable.StringTable.GetString(303400)
             End If
             t &= StringTable.StringTable.GetString(303408)
         End If

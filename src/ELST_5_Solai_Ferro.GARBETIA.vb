@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Public WithEvents ValueLabel As System.Windows.Forms.Label
 
     Private Sub OnFormLoad(sender As Object,
-                                 e As System.EventArgs)
+                                 e As System.EventArgs) Handles MyBase.Load
 
 
         Printing.ReportPrinter.CenterTitle(Me, 5.9)
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnPageIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub OnPageIndexChanged(sender As Object, e As System.EventArgs) Handles FloorTabs.SelectedIndexChanged
 
         ' Tab 3 refreshes visibility and tab 4 refreshes the indicators, each only when that tab
         ' is selected.
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnRecalcStresses(sender As Object, e As System.EventArgs)
+    Private Sub OnRecalcStresses(sender As Object, e As System.EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
 
         ' A depth of 2 gives 2 * 2 * 100 / 250 = 1.6 here and 2 * 2 * 100 / 300 = 1.333 on the
         ' next line.
@@ -91,12 +91,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         profile.SetDesignation(cboPutrella.Text)
 
         GetValueBox01().Valore = rk
-        get_ValueBox02().Valore = rk
-        get_ValueBox06().Valore = rk
+        ValueBox02.Valore = rk
+        ValueBox06.Valore = rk
         GetSecondMeasureBox().Valore = -Ig
         GetValueBox04().Valore = Ig
-        get_ValueBox05().Valore = -Ig
-        get_ValueBox17().Valore = profile.Peso
+        ValueBox05.Valore = -Ig
+        ValueBox17.Valore = profile.Peso
 
     End Sub
 
@@ -109,36 +109,36 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         GetLimitBox().Valore = _partitionA.carico * GetLengthBox2().Valore
     End Sub
 
-    Private Sub OnEndLoad1Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnEndLoad1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton01.Click
         _endLoad1Dialog.Permanente = True
         _endLoad1Dialog.NuoveNorme = True
         _endLoad1Dialog.ShowDialog()
-        get_ValueBox08().Valore = _endLoad1Dialog.Carico
+        ValueBox08.Valore = _endLoad1Dialog.Carico
     End Sub
 
-    Private Sub OnEndLoad2Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnEndLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonG22D.Click
         _endLoad2Dialog.Permanente = True
         _endLoad2Dialog.NuoveNorme = True
         _endLoad2Dialog.ShowDialog()
         GetScaleBox().Valore = _endLoad2Dialog.Carico
     End Sub
 
-    Private Sub OnStructureLoad1Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnStructureLoad1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton02.Click
         _distributionA.ShowDialog()
-        get_ValueBox13().Valore = _distributionA.Carico
+        ValueBox13.Valore = _distributionA.Carico
     End Sub
 
-    Private Sub OnStructureLoad2Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnStructureLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonG11C.Click
         _distributionB.ShowDialog()
         GetSummaryBox().Valore = _distributionB.Carico
     End Sub
 
-    Private Sub OnStructureLoad3Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnStructureLoad3Click(sender As System.Object, e As System.EventArgs) Handles buttonG11D.Click
         _distributionC.ShowDialog()
         GetVelocityBox().Valore = _distributionC.Carico
     End Sub
 
-    Private Sub OnFillLoad1Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFillLoad1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton03.Click
 
         ' Interasse is passed to the fill dialog, so a zero spacing stops here with a message. The
         ' dialog does not open and the box keeps its old value.
@@ -150,11 +150,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         _fillLoad1Dialog.Interasse = GetLengthBox2().Valore
         _fillLoad1Dialog.PutrellaUsata = cboPutrella.Text
         _fillLoad1Dialog.ShowDialog()
-        get_ValueBox12().Valore = _fillLoad1Dialog.Carico
+        ValueBox12.Valore = _fillLoad1Dialog.Carico
 
     End Sub
 
-    Private Sub OnFillLoad2Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFillLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonG12C.Click
 
         If GetLengthBox2().Valore = 0 Then
             Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnFillLoad3Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFillLoad3Click(sender As System.Object, e As System.EventArgs) Handles buttonG12D.Click
 
         If GetLengthBox2().Valore = 0 Then
             Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
@@ -182,27 +182,27 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnFinish1Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFinish1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton04.Click
         _finish1Dialog.ShowDialog()
-        get_ValueBox11().Valore = _finish1Dialog.Carico
+        ValueBox11.Valore = _finish1Dialog.Carico
     End Sub
 
-    Private Sub OnFinish2Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFinish2Click(sender As System.Object, e As System.EventArgs) Handles buttonG23C.Click
         _finish2Dialog.ShowDialog()
         GetHeaderBox().Valore = _finish2Dialog.Carico
     End Sub
 
-    Private Sub OnFinish3Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnFinish3Click(sender As System.Object, e As System.EventArgs) Handles buttonG23D.Click
         _finish3Dialog.ShowDialog()
         GetTemperatureBox().Valore = _finish3Dialog.Carico
     End Sub
 
-    Private Sub OnPartitionClick(sender As System.Object, e As System.EventArgs)
+    Private Sub OnPartitionClick(sender As System.Object, e As System.EventArgs) Handles buttonQ01C.Click
         _partitionB.ShowDialog()
         GetNoteBox().Valore = _partitionB.carico * GetLengthBox2().Valore
     End Sub
 
-    Private Sub OnEdgeLoad1Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnEdgeLoad1Click(sender As System.Object, e As System.EventArgs) Handles buttonQ02S.Click
         _edgeLoad1Dialog.Permanente = False
         _edgeLoad1Dialog.NuoveNorme = True
         _edgeLoad1Dialog.ShowDialog()
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         GetLengthBox().Valore = _edgeLoad1Dialog.Coppia
     End Sub
 
-    Private Sub OnEdgeLoad2Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnEdgeLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonQ02D.Click
         _edgeLoad2Dialog.Permanente = False
         _edgeLoad2Dialog.NuoveNorme = True
         _edgeLoad2Dialog.ShowDialog()
@@ -218,48 +218,48 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         GetEdgeCoupleBox2().Valore = _edgeLoad2Dialog.Coppia
     End Sub
 
-    Private Sub OnAccidentalLoad1Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnAccidentalLoad1Click(sender As System.Object, e As System.EventArgs) Handles buttonQ03S.Click
         _liveLoadA.ShowDialog()
         GetFactorBox().Valore = _liveLoadA.carico
     End Sub
 
-    Private Sub OnAccidentalLoad2Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnAccidentalLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonQ03C.Click
         _liveLoadB.ShowDialog()
         GetCodeBox().Valore = _liveLoadB.carico
     End Sub
 
-    Private Sub OnAccidentalLoad3Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OnAccidentalLoad3Click(sender As System.Object, e As System.EventArgs) Handles buttonQ03D.Click
         _liveLoadC.ShowDialog()
         GetMemoBox().Valore = _liveLoadC.carico
     End Sub
 
-    Private Sub OnSnowLoadClick(sender As System.Object, e As System.EventArgs)
+    Private Sub OnSnowLoadClick(sender As System.Object, e As System.EventArgs) Handles ActionButton06.Click
         _snowLoad2.ShowDialog()
-        get_ValueBox16().Valore = _snowLoad2.Carico
+        ValueBox16.Valore = _snowLoad2.Carico
     End Sub
 
-    Private Sub OnSeismicCalcClick(sender As System.Object, e As System.EventArgs)
+    Private Sub OnSeismicCalcClick(sender As System.Object, e As System.EventArgs) Handles ActionButton05.Click
 
         _calcValue01 = GetLengthBox2().Valore
 
         ' Each amount is the profile weight plus per-area loads times the spacing. With spacing
         ' 0.93 and loads of 2 and 1, that adds 3 * 0.93 = 2.79.
-        SecondHeaderAmount = get_ValueBox17().Valore + (get_ValueBox13().Valore + get_ValueBox12().Valore) * _calcValue01
-        ThirdHeaderAmount = get_ValueBox17().Valore + (GetVelocityBox().Valore + GetFillLoadBox3().Valore) * _calcValue01
-        SecondaryValue = get_ValueBox09().Valore + (get_ValueBox11().Valore + get_ValueBox10().Valore) * _calcValue01
+        SecondHeaderAmount = ValueBox17.Valore + (ValueBox13.Valore + ValueBox12.Valore) * _calcValue01
+        ThirdHeaderAmount = ValueBox17.Valore + (GetVelocityBox().Valore + GetFillLoadBox3().Valore) * _calcValue01
+        SecondaryValue = ValueBox09.Valore + (ValueBox11.Valore + ValueBox10.Valore) * _calcValue01
         TertiaryValue = GetOffsetBox().Valore + (GetTemperatureBox().Valore + GetDensityBox().Valore) * _calcValue01
 
         ' Snow and live loads enter through their PSI_2 factors. Every per-area load is multiplied
         ' by the spacing in _calcValue01 to become a load per unit length.
-        QuaternaryValue = SecondHeaderAmount + SecondaryValue + (_snowLoad2.PSI_2 * get_ValueBox16().Valore * _calcValue01) + _
+        QuaternaryValue = SecondHeaderAmount + SecondaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
             GetLoadBox().Valore * GetRemarkBox().Valore + GetWidthBox2().Valore * GetSpacingBox().Valore * _calcValue01 + _
             _liveLoadA.PSI_2 * GetFactorBox().Valore * _calcValue01 + GetAreaBox().Valore * GetRateBox().Valore * _calcValue01
 
-        QuinaryValue = ThirdHeaderAmount + TertiaryValue + (_snowLoad2.PSI_2 * get_ValueBox16().Valore * _calcValue01) + _
+        QuinaryValue = ThirdHeaderAmount + TertiaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
              GetLoadBox().Valore * GetDetailBox().Valore + GetWidthBox2().Valore * GetAuxBox().Valore * _calcValue01 + _
              _liveLoadC.PSI_2 * GetMemoBox().Valore * _calcValue01 + GetAreaBox().Valore * GetRefBox().Valore * _calcValue01
 
-        SecondaryExtra = get_ValueBox08().Valore * _calcValue01
+        SecondaryExtra = ValueBox08.Valore * _calcValue01
         TertiaryExtra = GetScaleBox().Valore * _calcValue01
 
         QuaternaryExtra = SecondaryExtra + GetWidthBox2().Valore * GetLengthBox().Valore * _calcValue01
@@ -276,7 +276,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' BoxN13 with Tmaxsis2, so keep each read right after its own PeriodoProprio assignment.
         _seismicLoad.ShowDialog()
         _seismicLoad.PeriodoProprio = Tmaxsis1
-        get_ValueBox15().Valore = _seismicLoad.AccelerazioneSismicaV
+        ValueBox15.Valore = _seismicLoad.AccelerazioneSismicaV
         _seismicLoad.PeriodoProprio = Tmaxsis2
         GetBoxN13().Valore = _seismicLoad.AccelerazioneSismicaV
 
@@ -292,11 +292,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' Printing happens only when ComputeSeismicForces returns True, so a failed calculation
         ' never reaches the report.
         If Not ComputeSeismicForces() Then Exit Sub
-        PrintReport()
+        WriteRelazione()
     End Sub
 
     Private Sub OnExitClick(sender As Object,
-                                    e As System.EventArgs)
+                                    e As System.EventArgs) Handles ExitButton.Click
         ' The load dialogs are fields reused across clicks, which keeps their entries between
         ' openings. They are released here just before the form closes.
         _distributionA.Dispose()
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles SpanCenterC.TextChanged, ProfileSpacing.TextChanged
         UpdateCalculateButtons()
     End Sub
 
@@ -336,17 +336,17 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         rk = CalculateSecondLoss(cboPutrella.Text, cboTipoDiFerro.Text)
 
         GetValueBox01().Valore = -rk
-        get_ValueBox02().Valore = rk
-        get_ValueBox06().Valore = rk
+        ValueBox02.Valore = rk
+        ValueBox06.Valore = rk
         GetSecondMeasureBox().Valore = Ig
         GetValueBox04().Valore = Ig
-        get_ValueBox05().Valore = Ig
+        ValueBox05.Valore = Ig
 
     End Sub
 
 #Region "CARICHI MORTI"
 
-    Private Sub UpdateControlVisibility(sender As Object, e As EventArgs)
+    Private Sub UpdateControlVisibility(sender As Object, e As EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
 
         ' A zero depth keeps RateBox2 editable and hides GroupBox3. A nonzero depth does the
         ' reverse, and width drives QuantityBox and GroupBox4 the same way.
@@ -368,9 +368,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' ActionButton05 stays disabled only while depth and width are both zero.
         If GetDepthBox().Valore + GetWidthBox().Valore = 0 Then
-            get_ActionButton05().Enabled = False
+            ActionButton05.Enabled = False
         Else
-            get_ActionButton05().Enabled = True
+            ActionButton05.Enabled = True
         End If
 
     End Sub
@@ -453,7 +453,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Function
 
-    Private Sub ComputeBeamReactions(ByVal span As Double,
+    Private Sub ComputeSlabStresses(ByVal span As Double,
                            ByVal distributedLoad As Double,
                            ByVal pointLoad As Double,
                            ByVal leftMoment As Double,

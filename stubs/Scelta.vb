@@ -2,7 +2,7 @@
 Namespace Scelta
 
     Public Class Scelta
-        Inherits Button
+        Inherits CheckBox
     End Class
 
 End Namespace
