@@ -259,7 +259,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
     End Sub
 
     Private Sub UscirButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UscirButton.Click
-        ' le finestre dei carichi restano nascoste tra un'apertura e l'altra: si chiudono con questa
+        ' le finestre dei carichi restano vive tra un'apertura e l'altra (tengono le scelte): si liberano con questa
         _structuralDistributionLoad.Dispose()
         _finishLoad.Dispose()
         _fillLoad.Dispose()
