@@ -73,13 +73,13 @@ Public NotInheritable Class ELST_0_Main
     '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
     '*** Sezione Generale Messa a Disposizione
     '
-    Private Sub ELST_0_Main_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub ELST_0_Main_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         ' Activated fires every time the window regains focus, including after each modal module
         ' closes. So this flag is set True again and then rechecked on every return.
         NumberFormatter.caricamentoOk = True
         ELST_Inizializza_Main()
 
-        If Not System.IO.File.Exists(NumberFormatter.directoryPgm & "") Then
+        If Not System.IO.File.Exists(NumberFormatter.directoryPgm & "ELST_File_Degli_Editor_ELST_Gen.csv") Then
             ProgramInterfaceItem.Enabled = False
         End If
 

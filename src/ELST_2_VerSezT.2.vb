@@ -141,8 +141,8 @@ Partial Public NotInheritable Class ELST_2_VerSezT
 
     Private Sub RefreshControls(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
-        CType(objForm, Form).Refresh()
-        CType(objForm, Form).MainMenuStrip.Refresh()
+        CType(objForm, ELST_0_Main).StatusLabel.Refresh()
+        CType(objForm, ELST_0_Main).MainMenuStrip.Refresh()
         cmdCalcola.Refresh()
         cmdEsci.Refresh()
         fraRisultati.Refresh()
