@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Dim messaggio2 As String
         Dim valore As Double
 
-        SlabBitmap = New Bitmap(Formatting.NumberFormatter.PathAuxF & StringTable.StringTable.GetString(188936))
+        SlabBitmap = New Bitmap(IO.File.OpenRead(Formatting.NumberFormatter.PathAuxF & StringTable.StringTable.GetString(188936)))
 
         lblSigma2.Text = ChrW(&H3C3) 'sigma
         TauLabel2.Text = ChrW(&H3C4) 'tau

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     Public WithEvents lblGamma As System.Windows.Forms.Label
 
     Private Sub InitializeShelves(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
-        _backgroundBitmap = New Bitmap(Formatting.NumberFormatter.PERCORSO_RISORSE & casc)
+        _backgroundBitmap = New Bitmap(IO.File.OpenRead(Formatting.NumberFormatter.PERCORSO_RISORSE & casc))
 
         lblSigma2.Text = "σ"
         LabelTau2.Text = "τ"
