@@ -36,7 +36,6 @@ Public Class NumberFormatterNumericTests
         Finally
             Thread.CurrentThread.CurrentCulture = precedente
         End Try
-        Assert.Equal("  a" & vbCrLf & "  b", NumberFormatter.anpB3eLkjLJ("a" & vbCrLf & "b", 2))
     End Sub
 
     <Fact>

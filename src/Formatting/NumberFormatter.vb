@@ -87,15 +87,9 @@ Namespace Global.Formatting
             Return StruttureModuloRutine.sTronca(Numero, Decimali)
         End Function
 
-        'rientra di Rientro spazi ogni riga del testo
+        'testo della relazione rientrato come IndentText
         Public Shared Function anpB3eLkjLJ(ByVal Testo As String, ByVal Rientro As Integer) As String
-            If Rientro <= 0 Then Return Testo
-            Dim Margine As New String(" "c, Rientro)
-            Dim Righe() As String = Testo.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
-            For i As Integer = 0 To UBound(Righe)
-                If Righe(i) <> "" Then Righe(i) = Margine & Righe(i)
-            Next
-            Return String.Join(vbCrLf, Righe)
+            Return IndentText(Testo, Rientro)
         End Function
 
 #End Region
