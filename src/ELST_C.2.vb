@@ -150,13 +150,13 @@ Partial Public Class ELST_C
 		' shown.
 		Select Case _currentMode
 			Case CreoTipoCo11()
-				SecondaryLabel.Visible = False
-				GetInnerSizeBox().Visible = False
+				SecondaryLabel.Visible = True
+				GetInnerSizeBox().Visible = True
 
 				PrimaryLabel.Text = CreoSG11()
 			Case CreoTipoCo()
-				SecondaryLabel.Visible = True
-				GetInnerSizeBox().Visible = True
+				SecondaryLabel.Visible = False
+				GetInnerSizeBox().Visible = False
 
 				PrimaryLabel.Text = CreoSG111()
 

@@ -69,7 +69,7 @@ Partial Public NotInheritable Class ELST_C
 
         ' With no inner diameter, e.g. Samples(1) = 40 gives π·20² ≈ 1256.6; the steel ratio
         ' limits below scale from this value.
-        concreteArea = Math.PI * ((Samples(1) / 2 - Samples(2) / 2) ^ 2)
+        concreteArea = Math.PI * (Samples(1) ^ 2 - Samples(2) ^ 2) / 4
         ' Smaller of Samples(1) and Samples(2); for a solid section Samples(2) is still 0 at this
         ' point.
         minDimension = NumberFormatter.MinValue(Samples, 1, 2)

@@ -25,6 +25,7 @@ Public Class ELST_CTests
         Try
             Dim messaggi As List(Of String) = Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
             Assert.Empty(messaggi)
+            Assert.False(f.GeometryBox2.Visible)
             Assert.False(f.NumericBoxFourth.Visible)
             Assert.Equal(-65.97, f.NumericBoxSeventh.Valore, 2)
             Assert.Equal(-63.95, f.NumericBoxEighth.Valore, 2)
@@ -41,19 +42,24 @@ Public Class ELST_CTests
 
     <Fact>
     Public Sub SezioneAnulareLeggeIlDiametroInterno()
-        ' valori proposti dal tipo anulare (D 210, Di 190, 4ø24 su 200, N -200000) con M = 0:
-        ' σc = N / (π·(210² - 190²)/4 + 15·18.10) = -30.51; le due domande (barre concentrate,
-        ' armatura sotto l'1%) hanno risposta Sì
+        ' D 60, Di 40 scritto nella casella, 12ø12 (13,57 cm²) su 50, N -100000, M 0:
+        ' σc = N / (π·(60² - 40²)/4 + 15·13.57) = -100000 / (1570.80 + 203.58) = -56.36;
+        ' 13,57 è lo 0,86% dell'anello: si chiede l'armatura sotto l'1%
         Dim f As New ELST_C()
         f.Show()
         Try
             f.Option2.PerformClick()
-            Assert.False(f.GeometryBox2.Visible)
+            Assert.True(f.GeometryBox2.Visible)
+            f.GeometryBox1.Valore = 60
+            f.GeometryBox2.Valore = 40
+            f.Ferribox9.Testo = "12ø12"
+            f.AD9.Valore = 50
             f.NumericBoxFirst.Valore = 0
+            f.NumericBoxSecond.Valore = -100000
             Dim messaggi As List(Of String) = Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
-            Assert.Equal(2, messaggi.Count)
-            Assert.Equal(-30.51, f.NumericBoxSeventh.Valore, 2)
-            Assert.Equal(-30.51, f.NumericBoxEighth.Valore, 2)
+            Assert.Contains(messaggi, Function(m) m.Contains("[425880]"))
+            Assert.Equal(-56.36, f.NumericBoxSeventh.Valore, 2)
+            Assert.Equal(-56.36, f.NumericBoxEighth.Valore, 2)
         Finally
             f.Close()
         End Try
