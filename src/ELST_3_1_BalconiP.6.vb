@@ -499,7 +499,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                     supportShear = supportReaction - slabForce * leverArm
                     spanMoment = supportReaction * innerSpan / 2 - 0.5 * slabForce * (innerSpan / 2 +
                                  leverArm) ^ 2 - 0.5 * edgeForce * (innerSpan / 2) ^ 2 -
-                                 liveForce * (innerSpan / 2) ^ 2
+                                 0.5 * liveForce * (innerSpan / 2) ^ 2
                     innerMomentMax = innerMoment
 
                     ' 1000 is shown when there is no inner cantilever, because freeLength was
@@ -812,7 +812,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                     supportShear = supportReaction - slabForce * leverArm
                     spanMoment = supportReaction * innerSpan / 2 - 0.5 * slabForce * (innerSpan / 2 +
                                  leverArm) ^ 2 - 0.5 * edgeForce * (innerSpan / 2) ^ 2 -
-                                 liveForce * (innerSpan / 2) ^ 2
+                                 0.5 * liveForce * (innerSpan / 2) ^ 2
                     innerMomentMax = innerMoment
 
                     GetBoxR12().Valore = 1000

@@ -84,12 +84,12 @@ Public Class ELST_3_1_BalconiPTests
             Assert.Equal({2650.0, 20.0, 8.0, 400.0}, {f.NumericInput5.Valore, f.NumericInput2.Valore, f.NumericInput1.Valore, f.NumericInput7.Valore})
             Assert.Empty(Calcola(f))
             ' nessuno sbalzo interno né esterno: R = 0,5·(216·1,2 + 35·1,2 + 400·1,2) = 390,6,
-            ' M campata = 390,6·0,6 - 0,5·216·0,36 - 0,5·35·0,36 - 400·0,36 = 45,18
+            ' M campata = 390,6·0,6 - 0,5·216·0,36 - 0,5·35·0,36 - 0,5·400·0,36 = 117,18 = 651·1,2²/8
             Assert.Equal(1000.0, f.BoxR12.Valore)
             Assert.Equal(1000.0, f.BoxR13.Valore)
             Assert.Equal(390.6, f.BoxR08.Valore, 6)
-            Assert.Equal(45.18, f.BoxR09.Valore, 6)
-            Assert.Equal(6 * 45.18 * 0.0001 / 0.0064, f.EtaBox.Valore, 6)
+            Assert.Equal(117.18, f.BoxR09.Valore, 6)
+            Assert.Equal(6 * 117.18 * 0.0001 / 0.0064, f.EtaBox.Valore, 6)
             ' mensola: peso 0,0945·2650 + 509,44 di taglio, 0,05355·2650 + 275,3 di momento
             Assert.Equal(759.865, f.OutputBox.Valore, 6)
             Assert.Equal(417.2075, f.InputBox.Valore, 6)
