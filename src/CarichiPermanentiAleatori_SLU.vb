@@ -27,19 +27,13 @@ Public NotInheritable Class CarichiPermanentiAleatori_SLU
     Public Function GetDefaultOption() As Opzione.opzione
         Return CaricoA
     End Function
-    Public Function GetRadioLoadA() As Opzione.opzione
-        Return CaricoA
-    End Function
     Public Function GetCoefficientBox() As BoxNumerico.BoxNumerico
-        Return Carico_a
-    End Function
-    Public Function GetLoadABox() As BoxNumerico.BoxNumerico
         Return Carico_a
     End Function
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Call calcola()
-        ' Hidden rather than closed, so the caller can still read carico.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
 
     End Sub

@@ -40,7 +40,7 @@ cdCaricoTramezzi.TextChanged, cdImper.TextChanged, cdPavimento.TextChanged
     Private Sub OnCloseClick(ByVal sender As Object, ByVal e As EventArgs) Handles _
 cmdOK.Click
 
-        ' Recalculating before hiding means carico, read after the window closes, reflects the
+        ' Recalculating before closing means carico, read after the window closes, reflects the
         ' current inputs.
         Recalculate()
         Me.Close()

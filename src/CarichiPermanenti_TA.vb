@@ -338,9 +338,6 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     Public Function GetNumeric13() As BoxNumerico.BoxNumerico
         Return cdCaricoTramezzi
     End Function
-    Public Function GetOptionF1() As Opzione.opzione
-        Return OpF1
-    End Function
     Public Function GetOptionF2() As Opzione.opzione
         Return OpF2
     End Function

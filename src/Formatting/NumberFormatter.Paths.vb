@@ -227,12 +227,6 @@ Namespace Global.Formatting
             End Get
         End Property
 
-        Public Shared ReadOnly Property CPYB3cGafjB As String
-            Get
-                Return EditorASCII
-            End Get
-        End Property
-
         Public Shared ReadOnly Property foglioStampa As String
             Get
                 Return EditorASCII

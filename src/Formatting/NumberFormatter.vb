@@ -32,11 +32,6 @@ Namespace Global.Formatting
             Return StruttureModuloRutine.dblArrotonda(dblNumero, dblArrotondamento, bytPosizione, bytMetodo)
         End Function
 
-        Public Shared Function RoundTo(ByVal dblNumero As Double, ByVal dblArrotondamento As Double,
-                                       Optional ByVal bytPosizione As Byte = 0, Optional ByVal bytMetodo As Byte = 1) As Double
-            Return StruttureModuloRutine.dblArrotonda(dblNumero, dblArrotondamento, bytPosizione, bytMetodo)
-        End Function
-
         'es. (97.74, 5, GDL_Tronca, 1) = 100: per eccesso ai 5 cm successivi
         Public Shared Function GDLB3tkJa9I(ByVal dblNumero As Double, ByVal dblArrotondamento As Double,
                                            Optional ByVal bytPosizione As Byte = 0, Optional ByVal bytMetodo As Byte = 1) As Double
@@ -68,10 +63,6 @@ Namespace Global.Formatting
         End Function
 
         Public Shared Function FormatDouble(ByVal Numero As Double, Optional ByVal Decimali As Integer = -2) As String
-            Return StruttureModuloRutine.sTronca(Numero, Decimali)
-        End Function
-
-        Public Shared Function ConversioneStr(ByVal Numero As Double, Optional ByVal Decimali As Integer = -2) As String
             Return StruttureModuloRutine.sTronca(Numero, Decimali)
         End Function
 
