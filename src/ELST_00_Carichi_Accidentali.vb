@@ -197,8 +197,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
         If Me.CaricoTotale.Valore = 0 Then
             If Dialogs.MessageDialogs.AskYesNo(14) = DialogResult.No Then Return
         End If
-        ' The form is hidden, not closed, so the instance and its selections stay readable through
-        ' the public properties.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
     End Sub
 

@@ -33,8 +33,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali_OLD
     End Sub
 
     Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
-        ' Hiding keeps the instance and its choices, so carico stays readable after the dialog
-        ' closes.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
     End Sub
 

@@ -98,9 +98,8 @@ Public NotInheritable Class ELST_00_Carichi_Estremità
         End If
     End Sub
     Private Sub CMD_ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
-        ' Recalculate before hiding. Height and thrust edits raise no event here, so without this
-        ' the totals read afterwards could miss them. The form is hidden, not closed, so the
-        ' caller can still read its properties.
+        ' Recalculate first: height and thrust edits raise no event here, so the totals could miss them.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.EseguiCalcolo()
         Me.Close()
     End Sub

@@ -80,12 +80,11 @@ TileInput1.TextChanged, TileInput2.TextChanged, TileInput3.TextChanged
 
     Private Sub OnExitClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExitButton.Click
 
-        ' Recalculate before hiding so that callers reading Carico or DescrizioneCarichi
+        ' Recalculate before closing so that callers reading Carico or DescrizioneCarichi
         ' afterwards get current values.
         CalculateValues()
 
-        ' The form is hidden rather than closed, so its controls and entered values stay
-        ' available.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Close()
     End Sub
 

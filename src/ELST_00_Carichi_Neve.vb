@@ -52,7 +52,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
         End If
     End Sub
     Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
-        ' Hidden, not closed, so the properties can still read the controls.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
     End Sub
 

@@ -41,7 +41,7 @@ Public NotInheritable Class ELST_00_Carichi_Sisma
         Aggiorna(sender, e)
     End Sub
     Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
-        ' Hidden, not closed, so the caller can still set the period and read the acceleration.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
     End Sub
     Private Sub Aggiorna(ByVal sender As Object, ByVal e As System.EventArgs) _

@@ -159,7 +159,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
         If Spessore.Valore * Peso.Valore = 0 Then
             If Dialogs.MessageDialogs.AskYesNo(14) = System.Windows.Forms.DialogResult.No Then Return
         End If
-        ' The form is hidden, not closed, so the form and its values stay alive.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
     End Sub
 End Class

@@ -98,8 +98,7 @@ Public NotInheritable Class ELST_00_Carichi_Tramezzi
     ''' The box has no control box, so this button is the only way out.
     ''' </summary>
     Private Sub ESCI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ESCI.Click
-        ' Hiding instead of closing keeps the form and its controls alive, so the caller can still
-        ' read carico and DescrizioneCarichi.
+        ' Close: a dialog shown with ShowDialog keeps its instance and values after Close
         Me.Close()
     End Sub
     '/*********************************************************************************/

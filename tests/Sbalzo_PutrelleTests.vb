@@ -128,7 +128,7 @@ Public Class Sbalzo_PutrelleTests
                               a.ESCI.PerformClick()
                           End Sub)
             Assert.Equal(200.0, f.CR1.Valore, 6)
-            ' the dialogs hide themselves: the window takes input again
+            ' the dialogs close themselves: the window takes input again
             Assert.True(f.Enabled)
             Modali.Esegui(Sub() f.Button5.PerformClick(),
                           Sub(d)
