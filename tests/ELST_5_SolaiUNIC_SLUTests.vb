@@ -165,10 +165,14 @@ Public Class ELST_5_SolaiUNIC_SLUTests
         Dim f = Apri()
         Try
             Dim aperti As New List(Of String)
-            Dim totale As Double
             f.TabHost.SelectedTab = f.ThirdTab
-            Modali.Esegui(Sub() f.saveButton.PerformClick(), Sub(d) totale = DirectCast(d, ELST_00_Carichi_Finiture).Carico)
-            Assert.Equal(totale, f.thirteenthNumericBox.Valore, 9)
+            Modali.Esegui(Sub() f.saveButton.PerformClick(),
+                          Sub(d)
+                              Dim c = DirectCast(d, ELST_00_Carichi_Finiture)
+                              c.LoadInputF.Text = "0,9"
+                              c.ExitButton.PerformClick()
+                          End Sub)
+            Assert.Equal(0.9, f.thirteenthNumericBox.Valore, 9)
             Modali.Esegui(Sub() f.resetButton.PerformClick(),
                           Sub(d)
                               Dim c = DirectCast(d, CarichiPermanentiAleatori_SLU)
@@ -178,8 +182,14 @@ Public Class ELST_5_SolaiUNIC_SLUTests
                           End Sub)
             ' Qk tra 1 e 2: 0,8
             Assert.Equal(0.8, f.eleventhNumericBox.Valore, 9)
-            Modali.Esegui(Sub() f.printButton.PerformClick(), Sub(d) totale = DirectCast(d, ELST_00_Carichi_Accidentali).carico)
-            Assert.Equal(totale, f.twelfthNumericBox.Valore, 9)
+            Modali.Esegui(Sub() f.printButton.PerformClick(),
+                          Sub(d)
+                              Dim c = DirectCast(d, ELST_00_Carichi_Accidentali)
+                              c.AltriSovraccarichi.Text = "1,5"
+                              c.ESCI.PerformClick()
+                          End Sub)
+            ' 1A su interpiano 0, piu' gli altri 1,5
+            Assert.Equal(1.5, f.twelfthNumericBox.Valore, 9)
             Assert.True(f.calculateButton2.Visible)
             Modali.Esegui(Sub() f.calculateButton2.PerformClick(), Sub(d) aperti.Add(d.GetType().Name))
             Assert.Equal({"ELST_00_Comuni_CarSis_TA"}, aperti)

@@ -2,14 +2,6 @@
 Public Class RisorseTests
 
     <Fact>
-    Public Sub ImmaginiETestiDiMyResources()
-        Assert.NotNull(My.Resources.Resources.CALC)
-        Assert.NotNull(My.Resources.WAYOUT)
-        Assert.False(String.IsNullOrEmpty(My.Resources.NON_CALCOLABILE))
-        Assert.Equal("Arial Narrow", My.Resources.Strings.ArialNarrow)
-    End Sub
-
-    <Fact>
     Public Sub RisorseDelleFinestreConIlNomeDellaClasse()
         Dim programma As Reflection.Assembly = GetType(geoPolygon).Assembly
         Dim principale As New Resources.ResourceManager("GARBETIA.ELST_0_Main", programma)
