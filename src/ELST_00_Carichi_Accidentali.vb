@@ -1,5 +1,5 @@
 ''' <summary>
-''' Dialog for the variable load of one floor. After it is hidden, the caller reads the results
+''' Dialog for the variable load of one floor. After it is closed, the caller reads the results
 ''' through carico, DescrizioneCarichi and PSI_0, PSI_1 and PSI_2.
 ''' </summary>
 Public NotInheritable Class ELST_00_Carichi_Accidentali
@@ -176,7 +176,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
 
     Private Sub ELST_00_Carichi_Accidentali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Printing.ReportPrinter.CenterTitle(Me, 5.8)
-        ' Defaults are applied only on the first Load. The dialog is hidden rather than closed, so
+        ' Defaults are applied only on the first Load. Close after ShowDialog keeps the instance, so
         ' the same instance is shown again and must keep the user's choices.
         Tentativi += 1
         If Tentativi = 1 Then

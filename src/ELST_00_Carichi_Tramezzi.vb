@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Dialog that picks the partition-wall distributed load; read carico and DescrizioneCarichi after
-''' it is hidden.
+''' it is closed.
 ''' </summary>
 Public NotInheritable Class ELST_00_Carichi_Tramezzi
 
