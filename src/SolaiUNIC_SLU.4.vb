@@ -3,7 +3,7 @@ Imports System.Math
 Partial Public Class SolaiUNIC_SLU
     Inherits System.Windows.Forms.Form
 
-    Private Function ComputeSectionLoad(ByVal e As String, ByVal o As String) As Double
+    Friend Shared Function ComputeSectionLoad(ByVal e As String, ByVal o As String) As Double
         Dim ag As Double
         Dim ah As Double
         Dim ai As Double
@@ -46,7 +46,7 @@ Partial Public Class SolaiUNIC_SLU
 
     End Function
 
-    Private Function ComputeBendingLoss(ByVal e As Double) As Double
+    Private Shared Function ComputeBendingLoss(ByVal e As Double) As Double
         Dim o As Double
         Dim ag As Double
         ' A value between 12 and 24 that is not listed, such as 13, matches no case and leaves o
@@ -113,7 +113,7 @@ Partial Public Class SolaiUNIC_SLU
     ''' Above 3, a value equal to a band limit falls into the next band. So 3 gives 14, 4 gives 11,
     ''' and 8 and above give 9.
     ''' </summary>
-    Private Function GetTableValue(ByVal e As Double) As Double
+    Friend Shared Function GetTableValue(ByVal e As Double) As Double
         Dim o As Double
 
         Select Case e

@@ -258,7 +258,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Peso proprio del solaio (CR1) dal tavellone e dalla soletta scelti.
     Private Sub RecalculateValue(ByVal sender As Object, ByVal e As EventArgs) Handles cboTavellone.SelectedIndexChanged, cboSolettina.SelectedIndexChanged
         If _crossBoxes(1) Is Nothing Then Exit Sub
-        _crossBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
+        _crossBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(SolaiUNIC_SLU.ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
     End Sub
 
     Private Sub OpenDeadLoadsADialog(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
@@ -291,50 +291,6 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 #End Region
 
 #Region "Funzioni"
-    ' Carico per m² di soletta, nervature e blocchi: tavellone "IIxHH" (interasse e altezza in
-    ' cm), soletta in cm; 0.08 m di nervatura per interasse, calcestruzzo 2500 daN/m³.
-    Private Function ComputeSectionLoad(ByVal tavellone As String, ByVal soletta As String) As Double
-        Dim nervatura, interasse, altezza, spessore, pesoSoletta, pesoNervature, quotaNervature As Double
-
-        If tavellone = "" OrElse soletta = "" Then Return 0
-
-        nervatura = 0.08
-        interasse = CDbl(tavellone.Substring(0, 2)) / 100
-        altezza = CDbl(tavellone.Substring(tavellone.Length - 2)) / 100
-        spessore = CDbl(soletta) / 100
-
-        pesoSoletta = spessore * 2500
-        quotaNervature = nervatura / interasse
-        pesoNervature = quotaNervature * altezza * 2500
-
-        'carico dovuto ai blocchi
-        Return pesoSoletta + pesoNervature + (1 - quotaNervature) * altezza * ComputeBendingLoss(altezza)
-    End Function
-
-    ' Peso per m³ della zona dei blocchi: 1800 per il pieno meno i vuoti del blocco.
-    Private Function ComputeBendingLoss(ByVal altezza As Double) As Double
-        Dim vuoti As Double
-        Select Case altezza
-            Case Is <= 12
-                vuoti = 0.675
-            Case 14
-                vuoti = 0.687
-            Case 16
-                vuoti = 0.7
-            Case 18
-                vuoti = 0.712
-            Case 20
-                vuoti = 0.725
-            Case 22
-                vuoti = 0.737
-            Case 24
-                vuoti = 0.75
-            Case Is > 24
-                vuoti = 0.75
-        End Select
-        Return 1800 * (1 - vuoti)
-    End Function
-
     ' Momento (negativo) e taglio all'incastro di uno sbalzo di luce L con carico permanente g,
     ' accidentale q e carico d'estremità P; Mv e Mh sono il momento con e senza l'accidentale.
     ' In zona sismica si aggiungono 0.4 dei carichi verticali (l'accidentale per un terzo).
@@ -354,14 +310,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 
     ' Divisore di q·L² del momento minimo di campata secondo la luce.
     Private Function MomentCoefficient(ByVal L As Double) As Double
-        Select Case L
-            Case Is <= 3 : Return 14
-            Case Is < 4 : Return 12
-            Case Is < 5 : Return 11
-            Case Is < 6 : Return 10
-            Case Is < 7 : Return 9.5
-            Case Else : Return 9
-        End Select
+        Return SolaiUNIC_SLU.GetTableValue(L)
     End Function
 #End Region
 
