@@ -93,7 +93,6 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
     Private _joistRecord As Formatting.NumberFormatter.JoistRecord
     Private _baseWallText As String
     Private _thicknessValue As Double
-    Private _freeHeight As Double
     Private _rowPrefix As String
 
     ''' <summary>

@@ -106,7 +106,6 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         GetNoteLabel2.BackColor = Color.Transparent
         GetNoteLabel2.Text = ""
 
-        MessageLabel.Text = MessageLabel.Text
         Dim grCP_M0, grCP_MN, grCR_M0, grCR_MN As Graphics
         Call Printing.ReportPrinter.CenterTitle(Me, 5.8)
 

@@ -4,7 +4,6 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
 #Region "Campi"
 
-    Private _secondVector As Double()
 
 #End Region
 

@@ -32,9 +32,6 @@ Namespace Global.Formatting
         Public Shared EditorWP As String = ""
         Public Shared EditorASCII As String = ""
 
-        ''' <summary>Argomenti aggiunti dopo il nome del file nella riga di comando dell'editor.</summary>
-        Public Shared qXDB38f64gT As String = ""
-
         ''' <summary>
         ''' Il main lo pone Falso quando manca PRO_PGM_Info.inf, insieme al menu del manuale: è lo
         ''' stato della guida letto da MessageDialogs.ShowHelpTopic e dai pulsanti di guida.
