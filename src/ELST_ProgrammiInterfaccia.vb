@@ -30,14 +30,8 @@ Public Class ELST_ProgrammiInterfaccia
                     System.IO.File.WriteAllLines(_fileEditor, {VOCE_WP & ";" & WordProcessor, VOCE_ASCII & ";" & EditorASCII})
                 End If
             ElseIf System.IO.File.Exists(_fileEditor) Then
-                For Each riga As String In System.IO.File.ReadAllLines(_fileEditor)
-                    Dim campi() As String = riga.Split(";"c)
-                    If campi.Length < 2 Then Continue For
-                    Select Case campi(0).Trim()
-                        Case VOCE_WP : WordProcessor = PercorsoEditor(campi(1))
-                        Case VOCE_ASCII : EditorASCII = PercorsoEditor(campi(1))
-                    End Select
-                Next
+                WordProcessor = PercorsoEditor(Formatting.NumberFormatter.LoadSelezioniDefault(_fileEditor, VOCE_WP, WordProcessor))
+                EditorASCII = PercorsoEditor(Formatting.NumberFormatter.LoadSelezioniDefault(_fileEditor, VOCE_ASCII, EditorASCII))
             End If
         End Set
     End Property
