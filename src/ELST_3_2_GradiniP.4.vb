@@ -128,13 +128,11 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         Next
         ' solo lo schema 2 calcola il rapporto di equilibrio
         gbEquilibrio.Visible = (_activeIndex = 2)
-        cmdSTAMPA.Enabled = False
 
         _outputBitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
         Call DrawScene(_activeIndex, Graphics.FromImage(_outputBitmap))
         pbLavagna.Image = _outputBitmap
-        Call ClearResults()
-        Call UpdateValidityStatus()
+        Call OnDataChanged(sender, e)
     End Sub
 
     Private Sub OnDataChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -162,8 +160,7 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         ' taglio / due coefficienti
         GetNumericBox2().Valore = _loadCases(i + 1).GetDepth() / _loadCases(i + 1).GetRadius()
         GetNumericBox1().Valore = _loadCases(i + 1).GetHeight() / _loadCases(i + 1).GetPerimeter() / _loadCases(i + 1).GetRatio()
-        Call ClearResults()
-        Call UpdateValidityStatus()
+        Call OnDataChanged(sender, e)
     End Sub
 
     ''' <summary>
