@@ -1,6 +1,4 @@
-' Modal dialogs are driven through Application.OpenForms, so these tests do not run in parallel.
 ''' <summary>Permanent loads dialog of the T.A. floors: each group's load from the chosen options and typed values, and their total.</summary>
-<Collection("Finestre modali")>
 Public Class CarichiPermanenti_TATests
 
     <Fact>

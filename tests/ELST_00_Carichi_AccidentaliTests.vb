@@ -1,5 +1,4 @@
 ''' <summary>Live-load dialog: the load of the chosen floor position, its combination factors and report text.</summary>
-<Collection("Finestre")>
 Public Class ELST_00_Carichi_AccidentaliTests
 
     <Fact>

@@ -1,7 +1,6 @@
 Imports System.Reflection
 
 ''' <summary>Finishes dialog: the loads of the chosen layers, their total and report text.</summary>
-<Collection("Finestre")>
 Public Class ELST_00_Carichi_FinitureTests
 
     Private Shared Function Valore(ByVal numero As Double) As String

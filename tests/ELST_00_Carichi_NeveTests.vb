@@ -1,5 +1,4 @@
 ''' <summary>Snow dialog: ground load of the zone and altitude, roof load and combination factors.</summary>
-<Collection("Finestre")>
 Public Class ELST_00_Carichi_NeveTests
 
     <Fact>

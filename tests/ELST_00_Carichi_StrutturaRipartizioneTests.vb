@@ -1,7 +1,6 @@
 Imports System.Reflection
 
 ''' <summary>Distribution-layer dialog: the layer load from thickness and unit weight, and its report text.</summary>
-<Collection("Finestre")>
 Public Class ELST_00_Carichi_StrutturaRipartizioneTests
 
     <Fact>

@@ -5,7 +5,6 @@ Imports System.Reflection
 ''' ELST_2_VerSezQ (Solo 1 Campata > Balconi > In C.A. Tipo Sandwich): a polygonal section with bars
 ''' under N, Mx, My, checked with no tension in the concrete and n = 15 times the stress in the bars.
 ''' </summary>
-<Collection("Finestre")>
 Public Class ELST_2_VerSezQTests
 
     Private Shared Function Apri() As ELST_2_VerSezQ

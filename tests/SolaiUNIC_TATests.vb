@@ -1,8 +1,6 @@
 Imports System.IO
 
-' Modal dialogs are driven through Application.OpenForms, so these tests do not run in parallel.
 ''' <summary>SolaiUNIC_TA (Solai > Ferro Solaio Unidirezionale > Solaio di P.C.A. T.A.): continuous one-way floor, report.</summary>
-<Collection("Finestre modali")>
 Public Class SolaiUNIC_TATests
 
     Private Shared Function Apri() As SolaiUNIC_TA

@@ -5,7 +5,6 @@ Imports System.IO
 ''' A 18,2, W 81,8, J 572, peso 14,3), tavellone 90 x 25 x 8 (interasse 90, peso 38), FeB38k
 ''' (sigma 2200, tau 1).
 ''' </summary>
-<Collection("Finestre modali")>
 Public Class Solaio_PutrelleTests
 
     ' luce 500, solettina s, accidentale 200, permanente 150

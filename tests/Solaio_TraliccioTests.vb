@@ -6,7 +6,6 @@ Imports System.Reflection
 ''' its own weight and by the two load dialogs; shear and moments q l² / k, then the bars of the span
 ''' and of the supports tried in turn until the stresses are within the allowable ones.
 ''' </summary>
-<Collection("Finestre")>
 Public Class Solaio_TraliccioTests
 
     Private Shared Function Apri() As Solaio_Traliccio
