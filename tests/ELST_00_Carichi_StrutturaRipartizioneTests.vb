@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Distribution-layer dialog: the layer load from thickness and unit weight, and its report text.</summary>
 Public Class ELST_00_Carichi_StrutturaRipartizioneTests
 
@@ -24,12 +22,11 @@ Public Class ELST_00_Carichi_StrutturaRipartizioneTests
     Public Sub OgniStratoTieneIPropriValori()
         Using d As New ELST_00_Carichi_StrutturaRipartizione
             d.Show()
-            Dim lascia As MethodInfo = GetType(BoxNumerico.BoxNumerico).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance)
             ' The first layer has a fixed weight of 25.
             d.Opzione1.Checked = True
             Assert.True(d.Peso.ReadOnly)
             d.Spessore.Text = "3"
-            lascia.Invoke(d.Spessore, {EventArgs.Empty})
+            Lascia(d.Spessore)
             Assert.Equal(0.75, d.Carico, 6)
             ' The ceramic floor divides by 1000: 2 cm at 78.5 kN/mc.
             d.Opzione4.Checked = True

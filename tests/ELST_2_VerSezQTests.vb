@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' ELST_2_VerSezQ (Solo 1 Campata > Balconi > In C.A. Tipo Sandwich): a polygonal section with bars
@@ -13,11 +12,6 @@ Public Class ELST_2_VerSezQTests
         Application.DoEvents()
         Return f
     End Function
-
-    ' Leaves a box as the user would: the box rounds its value and raises Leave.
-    Private Shared Sub Lascia(ByVal c As Control)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
 
     ' The window's own starting example (120 x 70 with two 40 x 50 openings, 16 bars) with 1F16 bars.
     Private Shared Sub FerriDiPartenza(ByVal f As ELST_2_VerSezQ)

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>ELST_3_4_MensoloniP: mensolone in pietra a sbalzo ammorsato nel muro.</summary>
 Public Class ELST_3_4_MensoloniPTests
@@ -10,11 +9,6 @@ Public Class ELST_3_4_MensoloniPTests
         Dim f As New ELST_3_4_MensoloniP()
         f.Show()
         Return f
-    End Function
-
-    ' l'utente lascia la casella (Leave), come quando passa alla successiva
-    Private Shared Function Lascia(ByVal casella As Control) As List(Of String)
-        Return Modali.Esegui(Sub() GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(casella, {EventArgs.Empty}))
     End Function
 
     <Fact>
@@ -68,7 +62,7 @@ Public Class ELST_3_4_MensoloniPTests
             Assert.False(f.cmdSTAMPA.Enabled)
             ' cambiare un dato azzera i risultati
             f.BoxNumerico_D2.Valore = 100
-            Lascia(f.BoxNumerico_D2)
+            Modali.Esegui(Sub() Lascia(f.BoxNumerico_D2))
             Assert.Equal(0.0, f.BoxNumericoS2.Valore)
             Assert.Equal("DATI COMPLETI: ESEGUIRE IL CALCOLO - 00", f.lblEsito_Sfilamento.Text)
         Finally
@@ -82,7 +76,7 @@ Public Class ELST_3_4_MensoloniPTests
         Try
             ' altezza all'incastro minore di quella in punta: messaggio 1.1, calcolo spento
             f.BoxNumericoG03.Valore = 30
-            Dim messaggi As List(Of String) = Lascia(f.BoxNumericoG01a)
+            Dim messaggi As List(Of String) = Modali.Esegui(Sub() Lascia(f.BoxNumericoG01a))
             Assert.Contains("[413708]", Assert.Single(messaggi))
             Assert.Equal("GEOMETRIA NON AMMISSIBILE - 20", f.lblEsito_Sfilamento.Text)
             Assert.Equal(Color.Red, f.lblEsito_Sfilamento.BackColor)
@@ -90,7 +84,7 @@ Public Class ELST_3_4_MensoloniPTests
             ' sbalzo minore del tratto rastremato: messaggio 1.9
             f.BoxNumericoG03.Valore = 60
             f.BoxNumericoG03a.Valore = 10
-            Assert.Contains("[414444]", Assert.Single(Lascia(f.BoxNumericoG02)))
+            Assert.Contains("[414444]", Assert.Single(Modali.Esegui(Sub() Lascia(f.BoxNumericoG02))))
             ' premuto senza lasciare la casella, il calcolo dà il suo messaggio e non scrive risultati
             f.btnCalcolo_Teta.Enabled = True
             Assert.Contains("[417050]", Assert.Single(Modali.Esegui(Sub() f.btnCalcolo_Teta.PerformClick())))
@@ -105,14 +99,14 @@ Public Class ELST_3_4_MensoloniPTests
         Dim f As ELST_3_4_MensoloniP = Apri()
         Try
             f.BoxNumericoG06a.Valore = 0
-            Assert.Empty(Lascia(f.BoxNumericoG06a))
+            Assert.Empty(Modali.Esegui(Sub() Lascia(f.BoxNumericoG06a)))
             Assert.Equal("DATI INCOMPLETI - 40", f.lblEsito_Sfilamento.Text)
             Assert.Equal(Color.Yellow, f.lblEsito_Sfilamento.BackColor)
             Assert.False(f.btnCalcolo_Teta.Enabled)
             ' il tratto rastremato può mancare
             f.BoxNumericoG06a.Valore = 40
             f.BoxNumericoG02.Valore = 0
-            Lascia(f.BoxNumericoG02)
+            Modali.Esegui(Sub() Lascia(f.BoxNumericoG02))
             Assert.True(f.btnCalcolo_Teta.Enabled)
         Finally
             f.Close()

@@ -40,4 +40,9 @@ Friend Module Modali
         Return messaggi
     End Function
 
+    ' Leaves a box as the user would: the box rounds its value and raises Leave.
+    Public Sub Lascia(ByVal c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
 End Module

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Solaio_Traliccio (Solai > Ferro Traliccio): a floor of lattice-girder joists and blocks, loaded by
@@ -18,7 +17,7 @@ Public Class Solaio_TraliccioTests
     ' Types the net span and leaves the box, as the user does.
     Private Shared Sub Luce(ByVal f As Solaio_Traliccio, ByVal metri As Double)
         f.Lnetta.Valore = metri
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Lnetta, New Object() {EventArgs.Empty})
+        Lascia(f.Lnetta)
     End Sub
 
     <Fact>
