@@ -188,31 +188,24 @@ Public Class ELST_2_VerSezQTests
 
     <Fact>
     Public Sub LaRelazioneVieneScrittaEPassataAllEditor()
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), "versezq_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
-        Directory.CreateDirectory(cartella)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "[150426]"), cartella & "[150426]")
-        Dim vecchiaCartella As String = Formatting.NumberFormatter.directoryPgm
-        Dim vecchioEditor As String = Formatting.NumberFormatter.EditorWP
-        Formatting.NumberFormatter.directoryPgm = cartella
-        Formatting.NumberFormatter.EditorWP = "/bin/true"
-        Dim f = Apri()
-        Try
-            FerriDiPartenza(f)
-            ' The report button computes first, then writes the report and starts the editor.
-            Modali.Esegui(Sub() f.ActionButton.PerformClick())
-            Dim relazione As String = File.ReadAllText(cartella & "[145310]")
-            Assert.Contains("[145890]FeB 44k", relazione)
-            Assert.Contains("      [144600]", relazione)
-            ' Vertex 1 (120, 70) and bar 1 (2.01 cm2 at 116, 66), numbers printed through hidden formats.
-            Assert.Contains("[43415120][434156][4341570]", relazione)
-            Assert.Contains("[434152][434156][43415116][434156][4341566]", relazione)
-            Assert.StartsWith("{\rtf", File.ReadAllText(cartella & "[150482]"))
-        Finally
-            f.Close()
-            Formatting.NumberFormatter.directoryPgm = vecchiaCartella
-            Formatting.NumberFormatter.EditorWP = vecchioEditor
-            Directory.Delete(cartella, True)
-        End Try
+        Modali.NellaCartellaDiProva(Sub(cartella)
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "[150426]"), cartella & "[150426]")
+            Dim f = Apri()
+            Try
+                FerriDiPartenza(f)
+                ' The report button computes first, then writes the report and starts the editor.
+                Modali.Esegui(Sub() f.ActionButton.PerformClick())
+                Dim relazione As String = File.ReadAllText(cartella & "[145310]")
+                Assert.Contains("[145890]FeB 44k", relazione)
+                Assert.Contains("      [144600]", relazione)
+                ' Vertex 1 (120, 70) and bar 1 (2.01 cm2 at 116, 66), numbers printed through hidden formats.
+                Assert.Contains("[43415120][434156][4341570]", relazione)
+                Assert.Contains("[434152][434156][43415116][434156][4341566]", relazione)
+                Assert.StartsWith("{\rtf", File.ReadAllText(cartella & "[150482]"))
+            Finally
+                f.Close()
+            End Try
+        End Sub)
     End Sub
 
 End Class

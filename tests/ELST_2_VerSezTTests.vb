@@ -123,31 +123,24 @@ Public Class ELST_2_VerSezTTests
 
     <Fact>
     Public Sub LaStampaScriveLaRelazione()
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), "versezt_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
-        Directory.CreateDirectory(cartella)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "[158206]"), cartella & "[158206]")
-        Dim vecchiaCartella As String = Formatting.NumberFormatter.directoryPgm
-        Dim vecchioEditor As String = Formatting.NumberFormatter.EditorWP
-        Formatting.NumberFormatter.directoryPgm = cartella
-        Formatting.NumberFormatter.EditorWP = "/bin/true"
-        Dim f = Apri()
-        Try
-            Rettangolare(f)
-            f.NoteInputBox2.Valore = 10
-            f.NoteInputBox1.Valore = -400
-            Modali.Esegui(Sub() f.ConfirmButton.PerformClick())
-            Dim relazione As String = File.ReadAllText(cartella & "[156608]")
-            Assert.Contains("[156822]Rettangolare", relazione)
-            Assert.Matches("\[157562\]2F12 +4,0", relazione)
-            Assert.Matches("\[157658\]2F12 +46,0", relazione)
-            Assert.Contains("Calcestr.      C30/37", relazione)
-            Assert.StartsWith("{\rtf", File.ReadAllText(cartella & "[158250]"))
-        Finally
-            f.Close()
-            Formatting.NumberFormatter.directoryPgm = vecchiaCartella
-            Formatting.NumberFormatter.EditorWP = vecchioEditor
-            Directory.Delete(cartella, True)
-        End Try
+        Modali.NellaCartellaDiProva(Sub(cartella)
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "[158206]"), cartella & "[158206]")
+            Dim f = Apri()
+            Try
+                Rettangolare(f)
+                f.NoteInputBox2.Valore = 10
+                f.NoteInputBox1.Valore = -400
+                Modali.Esegui(Sub() f.ConfirmButton.PerformClick())
+                Dim relazione As String = File.ReadAllText(cartella & "[156608]")
+                Assert.Contains("[156822]Rettangolare", relazione)
+                Assert.Matches("\[157562\]2F12 +4,0", relazione)
+                Assert.Matches("\[157658\]2F12 +46,0", relazione)
+                Assert.Contains("Calcestr.      C30/37", relazione)
+                Assert.StartsWith("{\rtf", File.ReadAllText(cartella & "[158250]"))
+            Finally
+                f.Close()
+            End Try
+        End Sub)
     End Sub
 
 End Class

@@ -129,35 +129,28 @@ Public Class ELST_3_2_GradiniPTests
 
     <Fact>
     Public Sub LaStampaScriveLaRelazione()
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), "gradinip_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
-        Directory.CreateDirectory(cartella)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "[188978]"), cartella & "[188978]")
-        Dim vecchiaCartella As String = Formatting.NumberFormatter.directoryPgm
-        Dim vecchioEditor As String = Formatting.NumberFormatter.EditorWP
-        Formatting.NumberFormatter.directoryPgm = cartella
-        Formatting.NumberFormatter.EditorWP = "/bin/true"
-        Dim f = Apri(200)
-        Try
-            ' schema 4, incastrato ai due estremi: w = 81 + 30 + 60, taglio w·2,2/2 = 188,1,
-            ' momento w·2,2²/12 = 68,97, sigma 13,79
-            f.opTipo4.PerformClick()
-            Dati(f, 10, 30, 220, 40)
-            f.cmdCALCOLA.PerformClick()
-            Assert.Equal(13.79, f.bnR01.Valore, 2)
-            Assert.Equal(1.65, f.bnR03.Valore, 2)
-            f.cmdSTAMPA.PerformClick()
-            Dim relazione As String = File.ReadAllText(cartella & "Elab.erd")
-            Assert.Contains("Materiali: Granito", relazione)
-            Assert.Matches("Spess\. Pedana \(cm\) +cm +40,00", relazione)
-            Assert.Matches("Momento +68,97", relazione)
-            Assert.Contains("VERIFICA SODDISFATTA", relazione)
-            Assert.DoesNotContain("H Parapetto", relazione)
-        Finally
-            f.Close()
-            Formatting.NumberFormatter.directoryPgm = vecchiaCartella
-            Formatting.NumberFormatter.EditorWP = vecchioEditor
-            Directory.Delete(cartella, True)
-        End Try
+        Modali.NellaCartellaDiProva(Sub(cartella)
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "[188978]"), cartella & "[188978]")
+            Dim f = Apri(200)
+            Try
+                ' schema 4, incastrato ai due estremi: w = 81 + 30 + 60, taglio w·2,2/2 = 188,1,
+                ' momento w·2,2²/12 = 68,97, sigma 13,79
+                f.opTipo4.PerformClick()
+                Dati(f, 10, 30, 220, 40)
+                f.cmdCALCOLA.PerformClick()
+                Assert.Equal(13.79, f.bnR01.Valore, 2)
+                Assert.Equal(1.65, f.bnR03.Valore, 2)
+                f.cmdSTAMPA.PerformClick()
+                Dim relazione As String = File.ReadAllText(cartella & "Elab.erd")
+                Assert.Contains("Materiali: Granito", relazione)
+                Assert.Matches("Spess\. Pedana \(cm\) +cm +40,00", relazione)
+                Assert.Matches("Momento +68,97", relazione)
+                Assert.Contains("VERIFICA SODDISFATTA", relazione)
+                Assert.DoesNotContain("H Parapetto", relazione)
+            Finally
+                f.Close()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>

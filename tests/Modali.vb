@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 
 ' The tests drive windows and message boxes of one program: they run one at a time.
@@ -43,6 +44,24 @@ Friend Module Modali
     ' Leaves a box as the user would: the box rounds its value and raises Leave.
     Public Sub Lascia(ByVal c As Control)
         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' Runs azione with a new temporary folder (ending with the separator) as the program folder and
+    ' /bin/true as the word processor; then puts both back and deletes the folder.
+    Public Sub NellaCartellaDiProva(ByVal azione As Action(Of String))
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "prova_" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(cartella)
+        Dim vecchiaCartella As String = Formatting.NumberFormatter.directoryPgm
+        Dim vecchioEditor As String = Formatting.NumberFormatter.EditorWP
+        Formatting.NumberFormatter.directoryPgm = cartella
+        Formatting.NumberFormatter.EditorWP = "/bin/true"
+        Try
+            azione(cartella)
+        Finally
+            Formatting.NumberFormatter.directoryPgm = vecchiaCartella
+            Formatting.NumberFormatter.EditorWP = vecchioEditor
+            Directory.Delete(cartella, True)
+        End Try
     End Sub
 
 End Module
