@@ -1,12 +1,10 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' Solaio_Traliccio (Solai > Ferro Traliccio): a floor of lattice-girder joists and blocks, loaded by
 ''' its own weight and by the two load dialogs; shear and moments q l² / k, then the bars of the span
 ''' and of the supports tried in turn until the stresses are within the allowable ones.
 ''' </summary>
-<Collection("Finestre")>
 Public Class Solaio_TraliccioTests
 
     Private Shared Function Apri() As Solaio_Traliccio
@@ -19,7 +17,7 @@ Public Class Solaio_TraliccioTests
     ' Types the net span and leaves the box, as the user does.
     Private Shared Sub Luce(ByVal f As Solaio_Traliccio, ByVal metri As Double)
         f.Lnetta.Valore = metri
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Lnetta, New Object() {EventArgs.Empty})
+        Lascia(f.Lnetta)
     End Sub
 
     <Fact>
