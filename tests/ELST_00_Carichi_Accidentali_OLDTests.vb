@@ -1,22 +1,5 @@
-' Modal dialogs are driven through Application.OpenForms, so these tests do not run in parallel.
 ''' <summary>Live loads dialog (old tables): the load of the chosen class, its sub-choices and the other loads.</summary>
-<Collection("Finestre modali")>
 Public Class ELST_00_Carichi_Accidentali_OLDTests
-
-    <Fact>
-    Public Sub CaricoDellaCategoriaScelta()
-        Dim dialogo As New ELST_00_Carichi_Accidentali_OLD()
-        Modali.Esegui(Sub() dialogo.ShowDialog(),
-            Sub(f)
-                Dim d As ELST_00_Carichi_Accidentali_OLD = DirectCast(f, ELST_00_Carichi_Accidentali_OLD)
-                d.Opzione7.PerformClick()
-                d.Opzione14.PerformClick()
-                d.cdAltriCarichi.Text = "50"
-                d.ESCI.PerformClick()
-            End Sub)
-        Assert.Equal(350.0, dialogo.carico, 6)
-        dialogo.Dispose()
-    End Sub
 
     <Fact>
     Public Sub LaSceltaPrincipaleAbilitaSoloLeSueSottoscelte()

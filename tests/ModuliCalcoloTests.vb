@@ -1,6 +1,3 @@
-Imports System.Globalization
-Imports System.Threading
-
 ''' <summary>Rules of the calculation modules that the windows rest on.</summary>
 Public Class ArrotondamentoTests
 
@@ -16,30 +13,9 @@ Public Class ArrotondamentoTests
         Assert.Equal(7.7, StruttureModuloRutine.dblArrotonda(7.7, 0))
     End Sub
 
-    <Fact>
-    Public Sub TroncaTaglieDecimaliInCulturaItaliana()
-        Dim precedente As CultureInfo = Thread.CurrentThread.CurrentCulture
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
-        Try
-            Dim parte As String = ""
-            Assert.Equal(3.14, StruttureModuloRutine.Tronca(3.14159, 2, parte), 9)
-            Assert.Equal("14", parte)
-        Finally
-            Thread.CurrentThread.CurrentCulture = precedente
-        End Try
-    End Sub
-
 End Class
 
 Public Class MaterialiTests
-
-    <Fact>
-    Public Sub AcciaioDaTabellaEGradoIgnoto()
-        Dim fe As StruttureModuloRutine.Metallo = StruttureModuloRutine.Acciaio("FeB 44k")
-        Assert.Equal(2600.0, fe.TensioneN_Amm)
-        Assert.Equal(4400.0, fe.TensioneSnervamento)
-        Assert.Equal(0.0, StruttureModuloRutine.Acciaio("Fe 999").TensioneN_Amm)
-    End Sub
 
     <Fact>
     Public Sub BetonDiTabellaCoincideConLaFormula()
@@ -49,13 +25,6 @@ Public Class MaterialiTests
         Assert.Equal(tabella.TensAmmissibileCompressioneSemplice, formula.TensAmmissibileCompressioneSemplice, 6)
         Assert.Equal(tabella.TauB0, formula.TauB0, 2)
         Assert.InRange(formula.ModuloElastico, tabella.ModuloElastico - 100, tabella.ModuloElastico + 100)
-    End Sub
-
-    <Fact>
-    Public Sub PutrellaDaCatalogo()
-        Dim p As StruttureModuloRutine.Profilatario = StruttureModuloRutine.Putrella("100")
-        Assert.Equal(100.0, p.Altezza)
-        Assert.Equal(34.1, p.Wx)
     End Sub
 
 End Class

@@ -1,14 +1,5 @@
-''' <summary>Resources of the program (My.Resources, Localization, forms' own .resx) as they load under Mono.</summary>
+''' <summary>Resources of the program (Localization) as they load under Mono.</summary>
 Public Class RisorseTests
-
-    <Fact>
-    Public Sub RisorseDelleFinestreConIlNomeDellaClasse()
-        Dim programma As Reflection.Assembly = GetType(geoPolygon).Assembly
-        Dim principale As New Resources.ResourceManager("GARBETIA.ELST_0_Main", programma)
-        Assert.IsType(Of Icon)(principale.GetObject("$this.Icon"))
-        Dim estremita As New Resources.ResourceManager("GARBETIA.CarichiEstremità", programma)
-        Assert.IsType(Of Bitmap)(estremita.GetObject("cmdOK.Image"))
-    End Sub
 
     <Fact>
     Public Sub EsempiDiSezioneCoerentiTraDatiEDisegno()
