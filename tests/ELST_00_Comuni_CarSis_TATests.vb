@@ -1,6 +1,4 @@
-' Modal dialogs are driven through Application.OpenForms, so these tests do not run in parallel.
 ''' <summary>Seismic and combination factors dialog: two groups of three options, read back after OK.</summary>
-<Collection("Finestre modali")>
 Public Class ELST_00_Comuni_CarSis_TATests
 
     <Fact>
