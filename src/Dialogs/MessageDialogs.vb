@@ -375,7 +375,7 @@ Module MessageDialogs
         ' The title is built from StringaPagina in upper case, so StringaPagina must not be
         ' Nothing for any ErrNo. Its default of "" is fine.
         titolo = StringTable.StringTable.GetString(421354) & StringaPagina.ToUpper()
-        msgErrore = msgErrore & StringTable.StringTable.GetString(421430) & separatore
+        msgErrore = StringTable.StringTable.GetString(421430) & separatore
         msgErrore = msgErrore & StringaFunzione & separatore
         msgErrore = msgErrore & StringTable.StringTable.GetString(421466) & separatore
 
