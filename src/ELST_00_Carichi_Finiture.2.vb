@@ -177,7 +177,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Finiture
                 summary = summary & GetOptionC4().Text & StringTable.StringTable.GetString(27728) & Formatting.NumberFormatter.FormatValue(GetScreedSlabInput().Valore, -2)
             End If
             If GetOptionC5().Checked Then
-                summary = summary & StringTable.StringTable.GetString(27758) & Formatting.NumberFormatter.FormatValue(GetScreedSlabInput().Valore, -2)
+                summary = summary & StringTable.StringTable.GetString(27758) & Formatting.NumberFormatter.FormatValue(GetScreedLoadInput().Valore, -2)
             End If
         End If
 
