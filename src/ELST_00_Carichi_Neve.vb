@@ -118,7 +118,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
             stringa += "Esposizione                    - zona:  " & cbEsposizione.Text & vbCrLf
             stringa += "Fattore termico da tabella 5  m:   " & Printing.ReportPrinter.FitString(cTermico.Valore.ToString("0.00"), 6, 0) & vbCrLf
             stringa += "Angolo falda                  °:  " & Printing.ReportPrinter.FitString(AngoloFalda.Valore.ToString("0.00"), 6, 0) & vbCrLf
-            stringa += "Carico NEVE sul suolo qk [kN/mq]:" & Printing.ReportPrinter.FitString(carico_neve(AngoloFalda.Valore).ToString("0.00"), 6, 0) & vbCrLf
+            stringa += "Carico NEVE sul suolo qk [kN/mq]:" & Printing.ReportPrinter.FitString(azzeraNeve(True).ToString("0.00"), 6, 0) & vbCrLf
             stringa += "Coeff. per periodo di ritorno T  :" & Printing.ReportPrinter.FitString(PeriodoRitorno.Valore.ToString("0.00"), 6, 0)
         End If
         Return stringa
