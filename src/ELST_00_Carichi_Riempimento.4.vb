@@ -77,9 +77,9 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
                 MaxSpessore = CDbl(NometipoTavellone(0))
 
                 NometipoTavellone = Split(Me.strElemento, "; ")
-                PannelloSpessore = CDbl(NometipoTavellone(0))
+                If Me.strElemento <> "" Then PannelloSpessore = CDbl(NometipoTavellone(0))
 
-                If MaxSpessore > PannelloSpessore Then
+                If Me.strElemento <> "" AndAlso MaxSpessore > PannelloSpessore Then
 
                     Dialogs.MessageDialogs.ShowOptionMessage(2, 2)    ' spessore tavellone sottile
                     Me.cboTavellone.Focus()
