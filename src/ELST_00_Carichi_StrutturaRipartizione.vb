@@ -58,7 +58,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
                 CaratteristicheStrutturaRipartizione += "Cartongesso in casa e" & vbCrLf
                 CaratteristicheStrutturaRipartizione += "cartongesso in ricerca CNR" & vbCrLf
             End If
-            CaratteristicheStrutturaRipartizione += "Spessore =   " & Me.Spessore.Valore.ToString("#0.00") & " cm" & vbCrLf & Label21.Text.Substring(10, 2)
+            CaratteristicheStrutturaRipartizione += "Spessore =   " & Me.Spessore.Valore.ToString("#0.00") & " cm" & vbCrLf & Label21.Text.Substring(10, 1)
             CaratteristicheStrutturaRipartizione += "Peso specifico = " & ChrW(947) & " = " & Me.Peso.Valore.ToString("#0.00") & " kN/mc)" & vbCrLf
         End Get
     End Property
