@@ -152,19 +152,19 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "ELST --> Variabili Comuni -  Input:"
         ' Shell starts the editor and returns without waiting, so the status reset below runs
         ' immediately, not when the editor closes.
-        Shell(NumberFormatter.EditorASCII & " " & NumberFormatter.directoryPgm & "", AppWinStyle.NormalFocus)
+        Shell(Chr(34) & NumberFormatter.EditorASCII & Chr(34) & " " & Chr(34) & NumberFormatter.directoryPgm & "\" & Chr(34), AppWinStyle.NormalFocus)
         ELST_Inizializza_Main()
     End Sub
 
     Private Sub OpenWordProcessorItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenWordProcessorItem.Click
         StatusLabel.Text = "ELST --> Calcolo del Numero Valida:"
-        Shell(NumberFormatter.EditorWP & " " & NumberFormatter.directoryPgm & "", AppWinStyle.NormalFocus)
+        Shell(Chr(34) & NumberFormatter.EditorWP & Chr(34) & " " & Chr(34) & NumberFormatter.directoryPgm & "\" & Chr(34), AppWinStyle.NormalFocus)
         ELST_Inizializza_Main()
     End Sub
 
     Private Sub OpenEditorItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenEditorItem.Click
         StatusLabel.Text = "ELST --> File degli Editor Utilizzati:"
-        Shell(NumberFormatter.EditorASCII & " " & NumberFormatter.directoryPgm & "", AppWinStyle.NormalFocus)
+        Shell(Chr(34) & NumberFormatter.EditorASCII & Chr(34) & " " & Chr(34) & NumberFormatter.directoryPgm & "\" & Chr(34), AppWinStyle.NormalFocus)
         ELST_Inizializza_Main()
     End Sub
 
@@ -210,6 +210,7 @@ Public NotInheritable Class ELST_0_Main
 
         Dim balconi As ELST_T_TA = New ELST_T_TA()
         balconi.ShowDialog()
+        balconi.Dispose()
 
         'pulisce la presentazione
         ELST_Inizializza_Main()
@@ -221,6 +222,7 @@ Public NotInheritable Class ELST_0_Main
 
         Dim balconi As ELST_C = New ELST_C()
         balconi.ShowDialog()
+        balconi.Dispose()
 
         'pulisce la presentazione
         ELST_Inizializza_Main()
@@ -279,6 +281,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Balconi"
         Dim balconi As ELST_3_1_BalconiP = New ELST_3_1_BalconiP()
         balconi.ShowDialog()
+        balconi.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -286,6 +289,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Gradini"
         Dim balconi As ELST_3_2_GradiniP = New ELST_3_2_GradiniP()
         balconi.ShowDialog()
+        balconi.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -305,6 +309,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> Comando per Bridge in Java"
         Dim mensoloni As ELST_3_4_MensoloniP = New ELST_3_4_MensoloniP()
         mensoloni.ShowDialog()
+        mensoloni.Dispose()
         'pulisce la presentazione
         ELST_Inizializza_Main()
 
@@ -328,6 +333,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Balconi"
         Dim balconi As ELST_3_test = New ELST_3_test()
         balconi.ShowDialog()
+        balconi.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -350,6 +356,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Sbalzo Putrelle"
         Dim balconi As Sbalzo_Putrelle = New Sbalzo_Putrelle()
         balconi.ShowDialog()
+        balconi.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -357,6 +364,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Balconi Ferro"
         Dim balconi As ELST_4_1_Balconi_Ferro = New ELST_4_1_Balconi_Ferro()
         balconi.ShowDialog()
+        balconi.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -383,6 +391,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Putrelle"
         Dim solaio As Solaio_Putrelle = New Solaio_Putrelle()
         solaio.ShowDialog()
+        solaio.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -390,6 +399,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Traliccio"
         Dim solaio As Solaio_Traliccio = New Solaio_Traliccio()
         solaio.ShowDialog()
+        solaio.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -397,6 +407,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Solaio Unidirezionale T.A."
         Dim solaio As SolaiUNIC_TA = New SolaiUNIC_TA()
         solaio.ShowDialog()
+        solaio.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -404,6 +415,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Bridge In Java "
         Dim solaio As ELST_5_SolaiUNIC_SLU = New ELST_5_SolaiUNIC_SLU()
         solaio.ShowDialog()
+        solaio.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
@@ -411,6 +423,7 @@ Public NotInheritable Class ELST_0_Main
         StatusLabel.Text = "RUN -> ELST Solai Soletta c.a."
         Dim solaio As ELST_5_Solai_Ferro = New ELST_5_Solai_Ferro()
         solaio.ShowDialog()
+        solaio.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
