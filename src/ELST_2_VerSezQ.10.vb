@@ -133,8 +133,8 @@ Partial Public Class ELST_2_VerSezQ
                     If closed(partIndex) = False Then
                         parts(partIndex).AddPoint(remainder.GetPoint(i))
                     End If
-                    partIndex += 1
                     partCount += 1
+                    partIndex = partCount
                     closed(partIndex) = False
                     i += 1
                     parts(partIndex) = New geoPolygon
@@ -142,6 +142,9 @@ Partial Public Class ELST_2_VerSezQ
                 Else
                     closed(partIndex) = True
                     partIndex -= 1
+                    Do While closed(partIndex)
+                        partIndex -= 1
+                    Loop
                     i += 1
                 End If
             End If
