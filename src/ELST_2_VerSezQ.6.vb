@@ -399,7 +399,8 @@ Partial Public Class ELST_2_VerSezQ
         If _isCalculated = True Then
             GenerateReport()
         Else
-            If ValidateGeometry() = True AndAlso RunVerification() = False Then
+            If ValidateGeometry() = False Then Exit Sub
+            If RunVerification() = False Then
                 Dialogs.MessageDialogs.ShowOptionMessage(1, 8)
                 Exit Sub
             End If
