@@ -245,16 +245,18 @@ Partial Public Class ELST_2_VerSezQ
                 _constraintB = SegnoG(1)
                 _constraintC = SegnoG(2)
 
-                For ii = 0 To 2
-                    If Abs(SegnoG(ii)) < 0.00001 Then SegnoG(ii) = 0
-                Next ii
-
             Catch ex As Exception
                 _isCalculated = False
                 Dialogs.MessageDialogs.ShowOptionMessage(1, 10)
                 Return False
             End Try
         Loop
+
+        ' Coefficients under 0.00001 are zeroed only once the plane has converged: zeroing them
+        ' inside the loop would keep a small moment on a large section from ever converging.
+        If Abs(_constraintA) < 0.00001 Then _constraintA = 0
+        If Abs(_constraintB) < 0.00001 Then _constraintB = 0
+        If Abs(_constraintC) < 0.00001 Then _constraintC = 0
 
         ' Calcola il momento resist. trasf. secondo il sistema di riferim iniziale
         _axialLoad = _constraintA + _constraintC * _centroidX - _constraintB * _centroidY
@@ -408,7 +410,10 @@ Partial Public Class ELST_2_VerSezQ
         BmpStampa = New Drawing.Bitmap(Lavagna.Width, Lavagna.Height, Drawing.Imaging.PixelFormat.Format32bppPArgb)
         gf = Drawing.Graphics.FromImage(BmpStampa)
         DrawDiagram(gf)
+        gf.Dispose()
+        Dim oldImage As Drawing.Image = Lavagna.Image
         Lavagna.Image = BmpStampa '<-- Adesso visualizzo il grafico
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         My.Computer.Clipboard.SetImage(BmpStampa)
 
         Return True
