@@ -84,7 +84,7 @@ Partial Public Class ELST_2_VerSezQ
             Dim PercorsoCorda As Drawing.Drawing2D.GraphicsPath = New Drawing.Drawing2D.GraphicsPath()
             'Disegna profilo sezione attenuato
             For i = 1 To _clipVertexCount
-                If Not ContainsEdge(_clipX(i), _clipY(i), _clipX(i + 1), _clipY(i + 1), _barCount, _clipX, _clipY) Then
+                If Not ContainsEdge(_clipX(i), _clipY(i), _clipX(i + 1), _clipY(i + 1), _clipVertexCount, _clipX, _clipY) Then
                     PercorsoCorda.AddLine(CSng(_clipX(i) * ZoomFactor), CSng(_clipY(i) * ZoomFactor), CSng(_clipX(i + 1) * ZoomFactor), CSng(_clipY(i + 1) * ZoomFactor))
                 End If
             Next
@@ -92,6 +92,8 @@ Partial Public Class ELST_2_VerSezQ
             e.FillPath(Tratteggio, PercorsoCorda)
             e.DrawPath(PenLinea2, PercorsoCorda)
             PenLinea2.Dispose()
+            Tratteggio.Dispose()
+            PercorsoCorda.Dispose()
             e.Restore(StatoGrafico)
         End If
         'Disegna momento della sollecitazione agente nel sistema di riferimento globale
@@ -107,36 +109,39 @@ Partial Public Class ELST_2_VerSezQ
         'ech,resid = ech*Atot/(Aresid)
         'we = Ain/(Ain+Aout) e sommando si ottiene Aresid
         'Per il momento mantiene area intera
-        Dim DisegnaMomento As Boolean = True
+        Dim DisegnaMomento As Boolean = Abs(_stressResultants(0)) > 1
         ' The point is drawn only when its pixel position lies in 0..LarghezzaDisegno horizontally
         ' and 0..AltezzaDisegno vertically.
-        If (CInt(xpM * ZoomFactor) + MX_Orig) < 0 Then DisegnaMomento = False
-        If (CInt(xpM * ZoomFactor) + MX_Orig) > LarghezzaDisegno Then DisegnaMomento = False
-        If (MY_Orig - CInt(ypM * ZoomFactor)) < 0 Then DisegnaMomento = False
-        If (MY_Orig - CInt(ypM * ZoomFactor)) > AltezzaDisegno Then DisegnaMomento = False
+        If DisegnaMomento AndAlso (CInt(xpM * ZoomFactor) + MX_Orig) < 0 Then DisegnaMomento = False
+        If DisegnaMomento AndAlso (CInt(xpM * ZoomFactor) + MX_Orig) > LarghezzaDisegno Then DisegnaMomento = False
+        If DisegnaMomento AndAlso (MY_Orig - CInt(ypM * ZoomFactor)) < 0 Then DisegnaMomento = False
+        If DisegnaMomento AndAlso (MY_Orig - CInt(ypM * ZoomFactor)) > AltezzaDisegno Then DisegnaMomento = False
         ' An axial value with magnitude up to 1 is treated as none. A negative value gets a blue
         ' circle with "+", and a positive one a red circle with "-".
+        Dim FontSegno As New Font("Arial", 20, FontStyle.Bold, GraphicsUnit.Pixel)
+        Dim FontMessaggio As New Font("Arial", 8)
         If Abs(_stressResultants(0)) > 1 Then
             If _stressResultants(0) < 0 Then
                 If DisegnaMomento Then
                     e.DrawEllipse(PenLinea3, CInt(xpM * ZoomFactor) - 2, CInt(ypM * ZoomFactor) - 2, 4, 4)
-                    e.DrawEllipse(New Pen(Color.Blue, 1), CInt(xpM * ZoomFactor) - 5, CInt(ypM * ZoomFactor) - 5, 10, 10)
-                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "+", New Font("Arial", 20, FontStyle.Bold, GraphicsUnit.Pixel), New SolidBrush(Color.Blue), xpM * ZoomFactor + 2, ypM * ZoomFactor, MX_Orig, MY_Orig)
+                    e.DrawEllipse(Pens.Blue, CInt(xpM * ZoomFactor) - 5, CInt(ypM * ZoomFactor) - 5, 10, 10)
+                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "+", FontSegno, Brushes.Blue, xpM * ZoomFactor + 2, ypM * ZoomFactor, MX_Orig, MY_Orig)
                 Else
-                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Momento fuori campo", New Font("Arial", 8), New SolidBrush(Color.Red), 0, -40, MX_Orig, MY_Orig)
+                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Momento fuori campo", FontMessaggio, Brushes.Red, 0, -40, MX_Orig, MY_Orig)
                 End If
             Else
                 If DisegnaMomento Then
                     e.DrawEllipse(PenLinea4, CInt(xpM * ZoomFactor) - 2, CInt(ypM * ZoomFactor) - 2, 4, 4)
-                    e.DrawEllipse(New Pen(Color.Red, 1), CInt(xpM * ZoomFactor) - 5, CInt(ypM * ZoomFactor) - 5, 10, 10)
-                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "-", New Font("Arial", 20, FontStyle.Bold, GraphicsUnit.Pixel), New SolidBrush(Color.Blue), xpM * ZoomFactor + 2, ypM * ZoomFactor, MX_Orig, MY_Orig)
+                    e.DrawEllipse(Pens.Red, CInt(xpM * ZoomFactor) - 5, CInt(ypM * ZoomFactor) - 5, 10, 10)
+                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "-", FontSegno, Brushes.Blue, xpM * ZoomFactor + 2, ypM * ZoomFactor, MX_Orig, MY_Orig)
                 Else
-                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Momento fuori campo", New Font("Arial", 8), New SolidBrush(Color.Red), 0, -40, MX_Orig, MY_Orig)
+                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Momento fuori campo", FontMessaggio, Brushes.Red, 0, -40, MX_Orig, MY_Orig)
                 End If
             End If
         Else
-            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Azione parallela al piano", New Font("Arial", 8), New SolidBrush(Color.Red), 0, -40, MX_Orig, MY_Orig)
+            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Azione parallela al piano", FontMessaggio, Brushes.Red, 0, -40, MX_Orig, MY_Orig)
         End If
+        FontSegno.Dispose()
         PenLinea3.Dispose()
         PenLinea4.Dispose()
         PenLinea5 = New Pen(Color.Black, 3)
@@ -190,11 +195,14 @@ Partial Public Class ELST_2_VerSezQ
                 Next i
                 ' The background-coloured solid line goes underneath first, so the gaps in the
                 ' dashed line show Gainsboro rather than the hatching or outline below it.
-                e.DrawLine(New Pen(Color.Gainsboro, 2), CSng(MQ(1) * ZoomFactor), CSng(MQY(1) * ZoomFactor), CSng(MQ(2) * ZoomFactor), CSng(MQY(2) * ZoomFactor))
+                Dim PenSfondo As New Pen(Color.Gainsboro, 2)
+                e.DrawLine(PenSfondo, CSng(MQ(1) * ZoomFactor), CSng(MQY(1) * ZoomFactor), CSng(MQ(2) * ZoomFactor), CSng(MQY(2) * ZoomFactor))
+                PenSfondo.Dispose()
                 e.DrawLine(PenLinea7, CSng(MQ(1) * ZoomFactor), CSng(MQY(1) * ZoomFactor), CSng(MQ(2) * ZoomFactor), CSng(MQY(2) * ZoomFactor))
             Case Else
-                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Grafico della funzione non disponibile", New Font("Arial", 8), New SolidBrush(Color.Red), 0, -40, MX_Orig, MY_Orig)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, "Grafico della funzione non disponibile", FontMessaggio, Brushes.Red, 0, -40, MX_Orig, MY_Orig)
         End Select
+        FontMessaggio.Dispose()
         PenLinea7.Dispose()
         a = New geoPolygon
         ' SplitAtRepeatedVertex fills indices 1..NumPoligoni, so at most 10 sub-polygons fit.
