@@ -30,9 +30,10 @@ Partial Public Class ELST_2_VerSezQ
         End If
 
         ' Every print call below writes through this file number. It stays open until
-        ' FileClose, so an exception before that leaves the file open.
+        ' FileClose, which runs in the Finally block even when an exception is thrown.
         t = FreeFile()
         FileOpen(t, NumberFormatter.ReportFolder & StringTable.StringTable.GetString(145310), OpenMode.Output)
+        Try
 
         ReportPrinter.PrintHeader(t, StringTable.StringTable.GetString(145366))
         ReportPrinter.PrintLabeledLine(t, StringTable.StringTable.GetString(145372), 0, True, False, 20, 20)
@@ -227,8 +228,10 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintBlankLines(t, 3)
 
         ReportPrinter.PrintSeparator(t)
+        Finally
         ' Closing flushes the output and releases the file so LoadFile can read it.
         FileClose(t)
+        End Try
 
         ' The control is never shown. It is only used to load, append to and save the RTF.
         wTxt = New RichTextBox
