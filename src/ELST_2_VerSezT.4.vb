@@ -152,6 +152,7 @@ Partial Public Class ELST_2_VerSezT
 
         Dim pointCount As Integer
         Dim outlinePen As New System.Drawing.Pen(Color.Black, 2)
+        Dim axisPen As New System.Drawing.Pen(Color.Black, 5)
 
         Dim rectangleShape As Point()
         Dim tShape As Point()
@@ -178,7 +179,7 @@ Partial Public Class ELST_2_VerSezT
                                                                     rectangleShape, Color.White, 0, False)
 
                 'disegna l'asse neutro
-                e.DrawLine(New System.Drawing.Pen(Color.Black, 5), 80, 100, 100, 100)
+                e.DrawLine(axisPen, 80, 100, 100, 100)
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 15), New Point(150, 15), Localization.getString("ST_Dis2a"), Localization.getString("ST_Dis2b"), 11, True, Localization.getString("ST_Dis2c"))
                 GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point(170, 30), New Point(170, 170), Localization.getString("ST_Dis3a"), Localization.getString("ST_Dis3b"), 11, True, Localization.getString("ST_Dis3c"))
                 ' The arrow ends at (90,100), the middle of the neutral-axis mark.
@@ -205,7 +206,7 @@ Partial Public Class ELST_2_VerSezT
                 e.DrawLines(outlinePen, tShape)
 
                 'disegna l'asse neutro
-                e.DrawLine(New System.Drawing.Pen(Color.Black, 5), 80, 100, 100, 100)
+                e.DrawLine(axisPen, 80, 100, 100, 100)
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), Localization.getString("ST_Dis5a"), Localization.getString("ST_Dis5b"), 11, True, Localization.getString("ST_Dis5c"))
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), Localization.getString("ST_Dis5d"), Localization.getString("ST_Dis5e"), 11, True, Localization.getString("ST_Dis5f"))
                 ' Runs from bottom (200) to top (60), covering the full 140 height.
@@ -234,7 +235,7 @@ Partial Public Class ELST_2_VerSezT
                                                                     invertedTShape, Color.White, 0, False)
 
                 'disegna l'asse neutro
-                e.DrawLine(New System.Drawing.Pen(Color.Black, 5), 80, 100, 100, 100)
+                e.DrawLine(axisPen, 80, 100, 100, 100)
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 190), New Point(150, 190), Localization.getString("ST_Dis8a"), Localization.getString("ST_Dis8b"), 11, True, Localization.getString("ST_Dis8c"))
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 120), New Point(105, 120), Localization.getString("ST_Dis8d"), Localization.getString("ST_Dis8e"), 11, True, Localization.getString("ST_Dis8f"))
                 GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point(170, 170), New Point(170, 30), Localization.getString("ST_Dis8g"), Localization.getString("ST_Dis8h"), 11, True, Localization.getString("ST_Dis8i"))
@@ -265,7 +266,7 @@ Partial Public Class ELST_2_VerSezT
                                                                     doubleTShape, Color.White, 0, False)
 
                 'disegna l'asse neutro
-                e.DrawLine(New System.Drawing.Pen(Color.Black, 5), 80, 100, 100, 100)
+                e.DrawLine(axisPen, 80, 100, 100, 100)
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 20), New Point(150, 20), Localization.getString("ST_Dis10a"), Localization.getString("ST_Dis10b"), 11, True, Localization.getString("ST_Dis10c"))
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 190), New Point(150, 190), Localization.getString("ST_Dis10d"), Localization.getString("ST_Dis10e"), 11, True, Localization.getString("ST_Dis10f"))
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 130), New Point(105, 130), Localization.getString("ST_Dis10g"), Localization.getString("ST_Dis10h"), 11, True, Localization.getString("ST_Dis10i"))
@@ -275,6 +276,8 @@ Partial Public Class ELST_2_VerSezT
                 GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 110), New Point(90, 100), Localization.getString("ST_Dis10u"), Localization.getString("ST_Dis10v"), 10, Localization.getString("ST_Dis10z"))
 
         End Select
+        axisPen.Dispose()
+        outlinePen.Dispose()
     End Sub
 
     ''' <summary>
