@@ -59,16 +59,16 @@ Partial Public Class ELST_2_VerSezT
         originX = boxWidth - CInt(curve1(1, 0) * scaleX) - margin - padding
         ' Pixel row of the zero value; screen rows grow downward, so values are subtracted from it
         ' below.
-        originY = boxHeight - CInt(maxY * scaleY) - margin - padding
+        originY = margin + padding + CInt(maxY * scaleY)
 
         '=== Assi
         axisPen = New Pen(Color.Black, 3)
         axisPen.EndCap = Drawing2D.LineCap.ArrowAnchor
         axisFont = New Font(StringTable.StringTable.GetString(160404), 12, GraphicsUnit.Pixel)
         g.DrawLine(axisPen, margin, originY, margin + drawWidth, originY)
-        g.DrawString(StringTable.StringTable.GetString(160420), axisFont, New SolidBrush(Color.Red), margin + drawWidth - 25, originY - 35)
+        g.DrawString(StringTable.StringTable.GetString(160420), axisFont, Brushes.Red, margin + drawWidth - 25, originY - 35)
         g.DrawLine(axisPen, originX, drawHeight, originX, margin)
-        g.DrawString(StringTable.StringTable.GetString(160436), axisFont, New SolidBrush(Color.Red), originX + 5, margin - 10)
+        g.DrawString(StringTable.StringTable.GetString(160436), axisFont, Brushes.Red, originX + 5, margin - 10)
         axisPen.Dispose()
         axisFont.Dispose()
 
@@ -102,6 +102,10 @@ Partial Public Class ELST_2_VerSezT
             Case Else
                 stepValue = 10000
         End Select
+        ' Coarser steps until the pixel step is at least 1.
+        Do While CInt(stepValue * scaleX) < 1
+            stepValue = stepValue * 10
+        Loop
         x = originX
         Dim textSize As SizeF
         Do While x < boxWidth - margin
@@ -110,7 +114,7 @@ Partial Public Class ELST_2_VerSezT
                 caption = tickValue.ToString()
                 textSize = g.MeasureString(caption, tickFont)
                 textWidth = CInt(textSize.Width)
-                g.DrawString(caption, tickFont, New SolidBrush(Color.Red), CInt(x - textWidth / 2), originY + 5)
+                g.DrawString(caption, tickFont, Brushes.Red, CInt(x - textWidth / 2), originY + 5)
             End If
             tickValue = tickValue + CInt(stepValue)
             ' The pixel step must be at least 1; if CInt rounds stepValue * scaleX to 0, this loop
@@ -125,7 +129,7 @@ Partial Public Class ELST_2_VerSezT
                 caption = tickValue.ToString()
                 textSize = g.MeasureString(caption, tickFont)
                 textWidth = CInt(textSize.Width)
-                g.DrawString(caption, tickFont, New SolidBrush(Color.Red), CInt(x - textWidth / 2), originY + 5)
+                g.DrawString(caption, tickFont, Brushes.Red, CInt(x - textWidth / 2), originY + 5)
             End If
             tickValue = tickValue - CInt(stepValue)
             x = x - CInt(stepValue * scaleX)
@@ -163,7 +167,7 @@ Partial Public Class ELST_2_VerSezT
             If y <> originY Then
                 g.DrawLine(tickPen, originX - 5, y, originX + 5, y)
                 caption = tickValue.ToString()
-                g.DrawString(caption, tickFont, New SolidBrush(Color.Red), originX + 5, y)
+                g.DrawString(caption, tickFont, Brushes.Red, originX + 5, y)
             End If
             y = y - CInt(stepValue * scaleY)
             tickValue = tickValue + CInt(stepValue)
@@ -175,7 +179,7 @@ Partial Public Class ELST_2_VerSezT
             If y <> originY Then
                 g.DrawLine(tickPen, originX - 5, y, originX + 5, y)
                 caption = tickValue.ToString()
-                g.DrawString(caption, tickFont, New SolidBrush(Color.Red), originX + 5, y)
+                g.DrawString(caption, tickFont, Brushes.Red, originX + 5, y)
             End If
             tickValue = tickValue - CInt(stepValue)
             y = y + CInt(stepValue * scaleY)
@@ -238,7 +242,7 @@ Partial Public Class ELST_2_VerSezT
         caption = planes1(6, 0).ToString(StringTable.StringTable.GetString(160488))
         textSize = g.MeasureString(caption, labelFont)
         textWidth = CInt(textSize.Width)
-        g.DrawString(caption, labelFont, New SolidBrush(Color.Blue), CInt(x - textWidth / 2), margin - 15)
+        g.DrawString(caption, labelFont, Brushes.Blue, CInt(x - textWidth / 2), margin - 15)
 
         '=== Limiti inferiori
         linePen.Color = Color.Black
@@ -260,7 +264,7 @@ Partial Public Class ELST_2_VerSezT
         caption = planes2(6, 0).ToString(StringTable.StringTable.GetString(160494))
         textSize = g.MeasureString(caption, labelFont)
         textWidth = CInt(textSize.Width)
-        g.DrawString(caption, labelFont, New SolidBrush(Color.Blue), CInt(x - textWidth / 2), margin - 15)
+        g.DrawString(caption, labelFont, Brushes.Blue, CInt(x - textWidth / 2), margin - 15)
 
         '=== Frecce e legenda
         linePen.Width = 2
@@ -277,7 +281,7 @@ Partial Public Class ELST_2_VerSezT
         x1 = CInt(originX + planes2(2, 0) * scaleX)
         g.DrawLine(linePen, x1, drawHeight, x2, drawHeight)
         g.DrawLine(linePen, margin, boxHeight - 10, margin + 100, boxHeight - 10)
-        g.DrawString(StringTable.StringTable.GetString(160500), labelFont, New SolidBrush(Color.Black), margin + 110, boxHeight - 25)
+        g.DrawString(StringTable.StringTable.GetString(160500), labelFont, Brushes.Black, margin + 110, boxHeight - 15)
         linePen.Color = Color.Yellow
         x1 = CInt(originX + planes1(5, 0) * scaleX)
         x2 = CInt(originX + planes1(2, 0) * scaleX)
@@ -286,30 +290,30 @@ Partial Public Class ELST_2_VerSezT
         x2 = CInt(originX + planes2(2, 0) * scaleX)
         g.DrawLine(linePen, x1, drawHeight, x2, drawHeight)
         g.DrawLine(linePen, margin, boxHeight - 20, margin + 100, boxHeight - 20)
-        g.DrawString(StringTable.StringTable.GetString(160554), labelFont, New SolidBrush(Color.Black), margin + 110, boxHeight - 15)
+        g.DrawString(StringTable.StringTable.GetString(160554), labelFont, Brushes.Black, margin + 110, boxHeight - 25)
 
         '=== Valori estremi
         linePen.Color = Color.Blue
         x = CInt(originX + curve1(1, 0) * scaleX)
         g.DrawLine(linePen, x, originY - 5, x, originY + 5)
         caption = curve1(1, 0).ToString(StringTable.StringTable.GetString(160598))
-        g.DrawString(caption, labelFont, New SolidBrush(Color.Blue), x, originY - 15)
+        g.DrawString(caption, labelFont, Brushes.Blue, x, originY - 15)
         x = CInt(originX + curve1(lastIndex, 0) * scaleX)
         g.DrawLine(linePen, x, originY - 5, x, originY + 5)
         caption = curve1(lastIndex, 0).ToString(StringTable.StringTable.GetString(160604))
         textSize = g.MeasureString(caption, labelFont)
         textWidth = CInt(textSize.Width)
         ' Right-aligned so the label of the leftmost point ends at its tick.
-        g.DrawString(caption, labelFont, New SolidBrush(Color.Blue), x - textWidth, originY - 15)
+        g.DrawString(caption, labelFont, Brushes.Blue, x - textWidth, originY - 15)
         linePen.Color = Color.Red
         x = CInt(originX + xAtMaxY * scaleX)
         y = CInt(originY - maxY * scaleY)
         caption = maxY.ToString(StringTable.StringTable.GetString(160610))
-        g.DrawString(caption, labelFont, New SolidBrush(Color.Blue), x, y - 15)
+        g.DrawString(caption, labelFont, Brushes.Blue, x, y - 15)
         x = CInt(originX + xAtMinY * scaleX)
         y = CInt(originY - minY * scaleY)
         caption = minY.ToString(StringTable.StringTable.GetString(160616))
-        g.DrawString(caption, labelFont, New SolidBrush(Color.Blue), x, y + 5)
+        g.DrawString(caption, labelFont, Brushes.Blue, x, y + 5)
         linePen.Dispose()
         labelFont.Dispose()
 
@@ -378,10 +382,13 @@ Partial Public Class ELST_2_VerSezT
         ComputeSectionGrids(_curveTable3, _curveTable4, _resultTable1, _resultTable2, True)
         ' A new bitmap of the current box size is made on each run, so the drawing follows a
         ' resized box.
+        Dim previousBitmap As Image = _diagramBitmap5
         _diagramBitmap5 = New Bitmap(BoxDisegno_Dominio.Width, BoxDisegno_Dominio.Height, Imaging.PixelFormat.Format32bppPArgb)
         g = Graphics.FromImage(_diagramBitmap5)
         DrawCurves(g, _curveTable1, _curveTable2, _resultTable1, _resultTable2, _curveTable3, _curveTable4)
+        g.Dispose()
         BoxDisegno_Dominio.Image = _diagramBitmap5            'strumento stampa su Picturebox
+        If previousBitmap IsNot Nothing Then previousBitmap.Dispose()
         '------------
         My.Computer.Clipboard.SetImage(_diagramBitmap5)        'Copio l'immagine negli appunti
         MainTabs.SelectedIndex = 1
