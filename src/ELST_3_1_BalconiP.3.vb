@@ -139,13 +139,14 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ' The marker is found only because the header line for "<<BALCONI1>>" was written
         ' above. If Find returns -1, Select throws on a negative start.
         i = TxB.Find("<<BALCONI1>>")
-        TxB.Select(i, 5)
+        TxB.Select(i, "<<BALCONI1>>".Length)
         TxB.Paste()
         TxB.SaveFile(NumberFormatter.Dir_di_Riferimento & NomePreventivo)
+        TxB.Dispose()
         ' Wait is True, so this call blocks until the editor exits. The delete below therefore
-        ' cannot remove the file while it is still open. The path is passed unquoted, so it
-        ' reaches the editor as one argument only if it contains no spaces.
-        Shell(NumberFormatter.EditorDiTesto & " " & NumberFormatter.Dir_di_Riferimento & NomePreventivo, AppWinStyle.NormalFocus, True)
+        ' cannot remove the file while it is still open. The path is passed in quotes, so it
+        ' reaches the editor as one argument even if it contains spaces.
+        Shell(Chr(34) & NumberFormatter.EditorDiTesto & Chr(34) & " " & Chr(34) & NumberFormatter.Dir_di_Riferimento & NomePreventivo & Chr(34), AppWinStyle.NormalFocus, True)
         ' The file is temporary; it is removed once the editor closes, so its contents are not
         ' kept.
         My.Computer.FileSystem.DeleteFile(NumberFormatter.Dir_di_Riferimento & NomePreventivo)
