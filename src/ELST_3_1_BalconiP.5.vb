@@ -12,8 +12,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         o.DrawImage(SlabBitmap, 0, 0)
         ' No transform is set yet, so the titles use surface coordinates. Size 14 in
         ' GraphicsUnit.Pixel keeps the text 14 px whatever the display DPI.
-        o.DrawString(StringTable.StringTable.GetString(192462), New Font(StringTable.StringTable.GetString(192484), 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 100, 10)
-        o.DrawString(StringTable.StringTable.GetString(192500), New Font(StringTable.StringTable.GetString(192518), 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 400, 10)
+        Using f1 As New Font(StringTable.StringTable.GetString(192484), 14, FontStyle.Bold, GraphicsUnit.Pixel)
+            o.DrawString(StringTable.StringTable.GetString(192462), f1, Brushes.Blue, 100, 10)
+        End Using
+        Using f2 As New Font(StringTable.StringTable.GetString(192518), 14, FontStyle.Bold, GraphicsUnit.Pixel)
+            o.DrawString(StringTable.StringTable.GetString(192500), f2, Brushes.Blue, 400, 10)
+        End Using
 
         Dim p As Pen
         ' These brushes are shared by the cases: hBrush1 fills the case 1 floor and the cornice of
@@ -262,6 +266,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 Dim hBrush As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.SmallConfetti, Color.Green, Color.White) '-COLORAZIONE PIANO
 
                 o.FillPolygon(hBrush, punti4)
+                hBrush.Dispose()
                 o.DrawLines(p, punti4)
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(o, New Point(0, 60), New Point(40, 60), StringTable.StringTable.GetString(193326), StringTable.StringTable.GetString(193334), 11, True, StringTable.StringTable.GetString(193348))
 
@@ -404,6 +409,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 o.FillPolygon(Brushes.Gainsboro, punti4)
                 o.DrawLine(blackPen, 0, 0, 180, 0)
                 o.DrawLine(blackPen, 0, 40, 180, 40)
+                blackPen.Dispose()
                 o.DrawLine(p, 0, 0, 0, 40)
                 o.DrawLine(p, 180, 0, 180, 40)
 
@@ -418,6 +424,9 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                 o.ResetTransform()
         End Select
+        hBrush1.Dispose()
+        hBrush2.Dispose()
+        p.Dispose()
 
     End Sub
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
