@@ -1026,7 +1026,7 @@ Partial Class ELST_3_1_BalconiP
         Me.cboPutrella.Cursor = System.Windows.Forms.Cursors.Default
         Me.cboPutrella.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboPutrella.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboPutrella.Items.AddRange(New Object() {"70x100", "200x100", "200x150", "200x200", "250x100", "250x125", "300x100", "400x Piccolo", "400x Medio", "400x Max", "500x Piccolo", "500x Piccolo", "500x Max", "600x Piccolo", "600x Medio", "600x Max", "700x Piccolo", "700x Medio"})
+        Me.cboPutrella.Items.AddRange(New Object() {"70x100", "200x100", "200x150", "200x200", "250x100", "250x125", "300x100", "400x Piccolo", "400x Medio", "400x Max", "500x Piccolo", "500x Medio", "500x Max", "600x Piccolo", "600x Medio", "600x Max", "700x Piccolo", "700x Medio"})
         Me.cboPutrella.Location = New System.Drawing.Point(160, 138)
         Me.cboPutrella.Name = "cboPutrella"
         Me.cboPutrella.RightToLeft = System.Windows.Forms.RightToLeft.No
