@@ -19,6 +19,7 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         Dim brh As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.White)
         Dim brhA As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.HorizontalBrick, Color.BurlyWood, Color.White)
         ptr = New Drawing.Pen(Color.Black, 1)
+        Dim titleFont As New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel)
         Dim ptf1, ptf3, ptf4, ptf6, ptf7 As Point()
 
         ' Every case ends with ResetTransform, so the Graphics leaves this method with no
@@ -28,8 +29,8 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
             Case 1
                 ' GraphicsUnit.Pixel gives the font an em size of 14 pixels whatever the display
                 ' DPI, so the text keeps its place among the pixel-based shapes.
-                g.DrawString("A SBALZO", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 100, 10)
-                g.DrawString("SU DUE APPOGDI", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 400, 10)
+                g.DrawString("A SBALZO", titleFont, Brushes.Blue, 100, 10)
+                g.DrawString("SU DUE APPOGDI", titleFont, Brushes.Blue, 400, 10)
                 g.TranslateTransform(20, 60)
 
                 'vano 1
@@ -98,8 +99,8 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
                 g.ResetTransform()
 
             Case 2
-                g.DrawString("SBALZO E APPOGGIO", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 70, 10)
-                g.DrawString("SU DUE APPOGDI", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 400, 10)
+                g.DrawString("SBALZO E APPOGGIO", titleFont, Brushes.Blue, 70, 10)
+                g.DrawString("SU DUE APPOGDI", titleFont, Brushes.Blue, 400, 10)
                 g.TranslateTransform(60, 40)
 
                 'vano 1
@@ -169,8 +170,8 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
 
             Case 3
 
-                g.DrawString("A SBALZO", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 50, 10)
-                g.DrawString("DOPPIO A SBALZO", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 360, 10)
+                g.DrawString("A SBALZO", titleFont, Brushes.Blue, 50, 10)
+                g.DrawString("DOPPIO A SBALZO", titleFont, Brushes.Blue, 360, 10)
                 g.TranslateTransform(50, 60)
 
                 'vano 1
@@ -236,8 +237,8 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
 
             Case 4
 
-                g.DrawString("A SBALZO", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 50, 10)
-                g.DrawString("DOPPIO A SBALZO", New Font("Arial", 14, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Blue, 360, 10)
+                g.DrawString("A SBALZO", titleFont, Brushes.Blue, 50, 10)
+                g.DrawString("DOPPIO A SBALZO", titleFont, Brushes.Blue, 360, 10)
                 g.TranslateTransform(50, 60)
 
                 'vano 1
@@ -311,6 +312,11 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
                 g.ResetTransform()
 
         End Select
+
+        titleFont.Dispose()
+        ptr.Dispose()
+        brh.Dispose()
+        brhA.Dispose()
 
     End Sub
 
