@@ -98,12 +98,13 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         ' The drawing goes where this placeholder text appears in the file.
         I = W.Find("PRN_PICT")
         If I < 0 Then I = W.TextLength
-        W.Select(I, 5)
+        W.Select(I, 8)
         W.Paste()
         ' Saves before the viewer starts so that the viewer shows the pasted drawing.
         W.SaveFile(NumberFormatter.drnPC & "Elab.erd")
+        W.Dispose()
         ' Wait is True, so the file is deleted only after the viewer is closed.
-        Shell(NumberFormatter.attendi & "RICH.EXE " & NumberFormatter.drnPC & "Elab.erd", vbNormalFocus, True)
+        Shell(Chr(34) & NumberFormatter.attendi & "RICH.EXE" & Chr(34) & " " & Chr(34) & NumberFormatter.drnPC & "Elab.erd" & Chr(34), vbNormalFocus, True)
         My.Computer.FileSystem.DeleteFile(NumberFormatter.drnPC & "Elab.erd")
     End Sub
 
