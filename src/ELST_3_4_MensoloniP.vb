@@ -149,6 +149,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Dim lavagna As Bitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
         Dim grafica As Graphics = Graphics.FromImage(lavagna)
         DisegnaSchema_Ferri(2, grafica)
+        grafica.Dispose()
         pbLavagna.Image = lavagna
         _boardBitmap = lavagna
 
