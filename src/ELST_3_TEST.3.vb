@@ -104,10 +104,11 @@ Partial Public NotInheritable Class ELST_3_test
         RText.Select(CheckRow, 5)
         RText.Paste()
         RText.SaveFile(NumberFormatter.d_Path + "TESTO.txt")
+        RText.Dispose()
 
         ' Wait is True, so the print utility has finished with the file before it is deleted
         ' below.
-        Shell(NumberFormatter.PrintProgram + " /T /C " + NumberFormatter.d_Path + "TESTO.txt", AppWinStyle.NormalFocus, True)
+        Shell(Chr(34) + NumberFormatter.PrintProgram + Chr(34) + " /T /C " + Chr(34) + NumberFormatter.d_Path + "TESTO.txt" + Chr(34), AppWinStyle.NormalFocus, True)
         My.Computer.FileSystem.DeleteFile(NumberFormatter.d_Path + "TESTO.txt")
     End Sub
     Private Sub NavigateByMode(sender As Object, e As System.EventArgs) Handles cmdAzione2.Click
