@@ -141,6 +141,7 @@ Partial Public NotInheritable Class ELST_3_test
             FileClose(NumeroEX)
             Dialogs.MessageDialogs.ShowFormattedMessage(2, "Database\Materiali.mat", ex.Message)
             cmdRITORNO.PerformClick()
+            Return
         End Try
 
         ' Names are cut before they are added to the combo, so the combo holds exactly one entry
@@ -268,7 +269,10 @@ Partial Public NotInheritable Class ELST_3_test
         BPic = New Bitmap(pbLavagnaSchema.Width - 10, pbLavagnaSchema.Height - 10)
         LBox = Graphics.FromImage(BPic)
         DrawProfileDiagram([Step], LBox)
+        LBox.Dispose()
+        Dim OldPic As System.Drawing.Image = pbLavagnaSchema.Image
         pbLavagnaSchema.Image = BPic
+        If OldPic IsNot Nothing AndAlso OldPic Is _logoImage Then OldPic.Dispose()
         ' The same bitmap object is kept in both places, not a copy.
         _logoImage = BPic
 
