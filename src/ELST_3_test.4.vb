@@ -16,7 +16,13 @@ Partial Public Class ELST_3_test
         g.DrawImage(ProfileImage, 0, 0)
         Dim mirror As Drawing2D.Matrix
         Dim linePen As New Pen(Color.Black, 1)
-        g.DrawString(My.Resources.ELST_3_StringDisegnoModuloSoletta, New Font(My.Resources.Strings.ArialNarrow, 12, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Blue, 10, 5)
+        Dim thickPen As New Pen(Color.Black, 3)
+        Dim titleFont As New Font(My.Resources.Strings.ArialNarrow, 12, FontStyle.Regular, GraphicsUnit.Pixel)
+        Dim labelFont As New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Regular, GraphicsUnit.Pixel)
+        Dim pointFont As New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Bold, GraphicsUnit.Pixel)
+        Dim redBrush As New SolidBrush(Color.Red)
+        Dim blueBrush As New SolidBrush(Color.Blue)
+        g.DrawString(My.Resources.ELST_3_StringDisegnoModuloSoletta, titleFont, Brushes.Blue, 10, 5)
         Select Case diagramType
             Case 1
                 g.TranslateTransform(20, 20)
@@ -27,7 +33,7 @@ Partial Public Class ELST_3_test
                 g.DrawLine(linePen, New Point(0, 15), New Point(-5, 20))
                 g.DrawLine(linePen, New Point(0, 20), New Point(-5, 25))
                 g.DrawLine(linePen, New Point(0, 25), New Point(-5, 30))
-                g.DrawLine(New Pen(Color.Black, 3), New Point(0, 15), New Point(120, 15))
+                g.DrawLine(thickPen, New Point(0, 15), New Point(120, 15))
                 g.ResetTransform()
                 g.TranslateTransform(20, 60)
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(g, New Point(0, 0), New Point(120, 0), My.Resources.Misure.ELST_3_MisuraSoletta, My.Resources.Misure.ELST_3_MisuraSezioneSoletta, 11, True, My.Resources.Misure.ELST_3_FontMisureSoletta)
@@ -41,7 +47,7 @@ Partial Public Class ELST_3_test
                 g.DrawLine(linePen, New Point(0, 15), New Point(-5, 20))
                 g.DrawLine(linePen, New Point(0, 20), New Point(-5, 25))
                 g.DrawLine(linePen, New Point(0, 25), New Point(-5, 30))
-                g.DrawLine(New Pen(Color.Black, 3), New Point(0, 15), New Point(120, 15))
+                g.DrawLine(thickPen, New Point(0, 15), New Point(120, 15))
                 g.DrawLine(linePen, New Point(120, 0), New Point(120, 30))
                 g.DrawLine(linePen, New Point(120, 0), New Point(125, 5))
                 g.DrawLine(linePen, New Point(120, 5), New Point(125, 10))
@@ -54,7 +60,7 @@ Partial Public Class ELST_3_test
                 GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(g, New Point(0, 0), New Point(120, 0), My.Resources.Misure.ELST_3_MisuraSoletta, My.Resources.Misure.ELST_3_MisuraSezioneSoletta, 11, True, My.Resources.Misure.ELST_3_FontMisureSoletta)
                 g.ResetTransform()
         End Select
-        g.DrawString(My.Resources.ELST_3_StringaSezioneTrasversale, New Font(My.Resources.Strings.ArialNarrow, 12, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Blue, 10, 80)
+        g.DrawString(My.Resources.ELST_3_StringaSezioneTrasversale, titleFont, Brushes.Blue, 10, 80)
         ' The Y flip makes section coordinates point up. The appended translation then moves the
         ' origin to (20, 180) on the page.
         mirror = New Drawing2D.Matrix(1, 0, 0, -1, 0, 0)
@@ -67,19 +73,27 @@ Partial Public Class ELST_3_test
         g.DrawLine(linePen, New Point(70, 10), New Point(30, 10))
         g.DrawLine(linePen, New Point(30, 10), New Point(20, 50))
 
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLb, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Regular, GraphicsUnit.Pixel), New SolidBrush(Color.Red), 10, 62, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLt, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Regular, GraphicsUnit.Pixel), New SolidBrush(Color.Red), 80, 62, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSp, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Regular, GraphicsUnit.Pixel), New SolidBrush(Color.Red), 72, 18, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSs, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Regular, GraphicsUnit.Pixel), New SolidBrush(Color.Red), 18, 18, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLb, labelFont, redBrush, 10, 62, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLt, labelFont, redBrush, 80, 62, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSp, labelFont, redBrush, 72, 18, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSs, labelFont, redBrush, 18, 18, 20, 180)
 
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoC, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Bold, GraphicsUnit.Pixel), New SolidBrush(Color.Blue), -10, 12, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoB, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Bold, GraphicsUnit.Pixel), New SolidBrush(Color.Blue), 2, 83, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoA, New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Bold, GraphicsUnit.Pixel), New SolidBrush(Color.Blue), 90, 12, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoC, pointFont, blueBrush, -10, 12, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoB, pointFont, blueBrush, 2, 83, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoA, pointFont, blueBrush, 90, 12, 20, 180)
         g.ResetTransform()
 
         g.DrawArc(linePen, New Rectangle(55, 135, 30, 30), 0, 305)
         g.DrawLine(linePen, New Point(78, 138), New Point(75, 131))
         g.DrawLine(linePen, New Point(78, 138), New Point(73, 142))
+        linePen.Dispose()
+        thickPen.Dispose()
+        titleFont.Dispose()
+        labelFont.Dispose()
+        pointFont.Dispose()
+        redBrush.Dispose()
+        blueBrush.Dispose()
+        mirror.Dispose()
 
 
     End Sub
@@ -348,8 +362,11 @@ Partial Public Class ELST_3_test
         sectionGraphics = Graphics.FromImage(sectionImage)
 
         DrawSection(sectionGraphics)
+        sectionGraphics.Dispose()
 
+        Dim previousImage As Image = pbLavagnaSezione.Image
         pbLavagnaSezione.Image = sectionImage
+        If previousImage IsNot Nothing Then previousImage.Dispose()
 
 
         '07_04_2017 Copia su memoria x altri programmi
