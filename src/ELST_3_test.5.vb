@@ -210,9 +210,9 @@ Partial Public NotInheritable Class ELST_3_test
 
                 a += 1
                 V += 1
-                ' The piece at the end with k >= 0 goes to sezione and the other piece to Disegno,
-                ' so each zone stays closed.
-                If k >= 0 Then
+                ' The piece at the end with the higher sign goes to sezione and the other piece to
+                ' Disegno, so each zone stays closed.
+                If k > W Then
                     sezione.AddLine(CType(Math.Round(Me.RelativeX(b) * Scala), Integer), CType(Math.Round(Me.RelativeY(b) * Scala), Integer), CType(Math.Round(XInt * Scala), Integer), CType(Math.Round(ZInt * Scala), Integer))
                     Disegno.AddLine(CType(Math.Round(XInt * Scala), Integer), CType(Math.Round(ZInt * Scala), Integer), CType(Math.Round(Me.RelativeX(b + 1) * Scala), Integer), CType(Math.Round(Me.RelativeY(b + 1) * Scala), Integer))
                 Else
@@ -243,9 +243,15 @@ Partial Public NotInheritable Class ELST_3_test
         e.FillPath(MainY, etichetta)
         e.DrawPath(pu, etichetta)
 
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223004), New Font(StringTable.StringTable.GetString(223038), 8), New SolidBrush(Color.Red), UU + 35, VV + 20, X, Y)
+        Using fnt As New Font(StringTable.StringTable.GetString(223038), 8), br As New SolidBrush(Color.Red)
+            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223004), fnt, br, UU + 35, VV + 20, X, Y)
+        End Using
 
         pu.Dispose()
+        MainY.Dispose()
+        etichetta.Dispose()
+        Disegno.Dispose()
+        sezione.Dispose()
 
         pt = New Pen(Color.Maroon, 1)
 
@@ -302,7 +308,9 @@ Partial Public NotInheritable Class ELST_3_test
                 Next
                 e.DrawLine(pt, CType(Math.Round(RipX(1) * Scala), Integer), CType(Math.Round((RipY(1) * Scala)), Integer), CType(Math.Round((RipX(2) * Scala)), Integer), CType(Math.Round(RipY(2) * Scala), Integer))
             Case Else
-                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223052), New Font(StringTable.StringTable.GetString(223122), 8), New SolidBrush(Color.Red), 0, -40, X, Y)
+                Using fnt As New Font(StringTable.StringTable.GetString(223122), 8), br As New SolidBrush(Color.Red)
+                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223052), fnt, br, 0, -40, X, Y)
+                End Using
         End Select
 
         pt.Dispose()
@@ -314,16 +322,26 @@ Partial Public NotInheritable Class ELST_3_test
         y1 = CType(Math.Round(Me.Section.Baricentro.Y * Scala), Integer)
         e.DrawLine(pp, x1 - 6, y1, x1 + 6, y1)
         e.DrawLine(pp, x1, y1 - 6, x1, y1 + 6)
-        e.FillEllipse(New SolidBrush(Color.Red), x1 - 2, y1 - 2, 4, 4)
+        Using br As New SolidBrush(Color.Red)
+            e.FillEllipse(br, x1 - 2, y1 - 2, 4, 4)
+        End Using
 
         ' Places the two labels on opposite sides of the centroid, swapped when IsNonNegative is
         ' False.
         If IsNonNegative Then
-            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223136), New Font(StringTable.StringTable.GetString(223142), 8), New SolidBrush(Color.Red), x1 + 3, y1 - 3, X, Y)
-            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223156), New Font(StringTable.StringTable.GetString(223182), 8), New SolidBrush(Color.Red), x1 + 6, y1 + 12, X, Y)
+            Using fnt As New Font(StringTable.StringTable.GetString(223142), 8), br As New SolidBrush(Color.Red)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223136), fnt, br, x1 + 3, y1 - 3, X, Y)
+            End Using
+            Using fnt As New Font(StringTable.StringTable.GetString(223182), 8), br As New SolidBrush(Color.Red)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223156), fnt, br, x1 + 6, y1 + 12, X, Y)
+            End Using
         Else
-            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223196), New Font(StringTable.StringTable.GetString(223202), 8), New SolidBrush(Color.Red), x1 + 3, y1 + 3, X, Y)
-            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223216), New Font(StringTable.StringTable.GetString(223242), 8), New SolidBrush(Color.Red), x1 + 6, y1 - 12, X, Y)
+            Using fnt As New Font(StringTable.StringTable.GetString(223202), 8), br As New SolidBrush(Color.Red)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223196), fnt, br, x1 + 3, y1 + 3, X, Y)
+            End Using
+            Using fnt As New Font(StringTable.StringTable.GetString(223242), 8), br As New SolidBrush(Color.Red)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223216), fnt, br, x1 + 6, y1 - 12, X, Y)
+            End Using
         End If
 
         pp.Dispose()
