@@ -50,9 +50,9 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
             ' permanent loads, plus each variable action times its psi2. Area loads are multiplied
             ' by _joistSpan to become line loads. LineLoadBox and VariableLineLoadBox are already
             ' per length, so they are not multiplied.
-            UpperOffset = _deflectionLimit + _additionalLoad + _snowLoads.PSI_2 * SnowLoadBox().Valore * _joistSpan + LineLoadPsi2Box().Valore * VariableLineLoadBox().Valore + ParapetPsi2Box().Valore * ParapetLoadBox().Valore * _joistSpan + _accidentalLoad.PSI_2 * LiveLoadBox().Valore * _joistSpan + OtherPsi2Box().Valore * OtherVariableLoadBox().Valore * _joistSpan
+            UpperOffset = _deflectionLimit + _additionalLoad + _snowLoads.PSI_2 * SnowLoadBox().Valore * _joistSpan + LineLoadPsi2Box().Valore * VariableLineLoadBox().Valore + _accidentalLoad.PSI_2 * LiveLoadBox().Valore * _joistSpan + OtherPsi2Box().Valore * OtherVariableLoadBox().Valore * _joistSpan
             _permanentLoadBottom = TipPermanentLoadBox().Valore * _joistSpan
-            _tipLoad = _permanentLoadBottom + ParapetPsi2Box().Valore * ParapetMomentBox().Valore * _joistSpan
+            _tipLoad = _permanentLoadBottom + ParapetPsi2Box().Valore * ParapetLoadBox().Valore * _joistSpan
 
             'Calcolo sisma
             _naturalPeriod = CalculateAngularFrequency(UpperOffset, _tipLoad)
@@ -252,7 +252,7 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
         Sp = Fl * section.GetSectionModulus()
         ' The bending part adds the terms for the end moment Fe, the end load Qpar over 3 and the
         ' uniform load Q over 8, all divided by the stiffness Sp.
-        Fb = Fe * 100 * (B * 100) / (2 * Sp) + Qpar * (B * 100) ^ 3 / (3 * Sp) + (Q / 100 * (B * 100) ^ 4) / (8 * Sp)
+        Fb = Fe * 100 * (B * 100) ^ 2 / (2 * Sp) + Qpar * (B * 100) ^ 3 / (3 * Sp) + (Q / 100 * (B * 100) ^ 4) / (8 * Sp)
         ' The shear part grows with the end shear times length plus half the uniform load times
         ' length squared. It is scaled by the section's ratio over its perimeter.
         Fst = section.GetRelativeRatio() / (Mfi * section.GetSectionPerimeter()) * (0.5 * (Q / 100) * ((B * 100) ^ 2) + Qpar * (B * 100))
