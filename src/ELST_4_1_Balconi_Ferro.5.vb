@@ -108,21 +108,21 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
         If delta_kwdata = 0 Then Return 3.516
 
         i = 1
-        ' Stops at the first i whose tabulated ratio is not below the computed one, or at 15.
+        ' Stops at the first i whose tabulated ratio is not below the computed one, or at 16.
         Do
             If Not (delta_kwdata > delta_kw_data(i)) Then
                 Exit Do
             End If
             i = i + 1
-        Loop While i < 15
+        Loop While i < 16
 
-        ' A negative ratio gives K_W(1), and any ratio above 10 gives K_W(15) without
+        ' A negative ratio gives K_W(1), and any ratio above 20 gives K_W(15) without
         ' interpolating.
         Select Case i
 
             Case 1
                 Return K_W(1)
-            Case 15
+            Case 16
                 Return K_W(15)
         End Select
 
