@@ -35,11 +35,12 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
 #Region "DICHIARAZIONI"
     ''' <summary>
-    ''' Left cantilever self-weight into GetNumericBox34. Runs only when one of the two
-    ''' left-cantilever lists changes; joist width and spacing are read as they currently stand.
+    ''' Left cantilever self-weight into GetNumericBox34. Runs when one of the two
+    ''' left-cantilever lists, the joist width list or the joist spacing list changes.
     ''' </summary>
     Private Sub OnCantileverSChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles cboAltezzaLaterizio_Sbalzo_S.SelectedIndexChanged, cboSolettina_Sbalzo_S.SelectedIndexChanged
+        Handles cboAltezzaLaterizio_Sbalzo_S.SelectedIndexChanged, cboSolettina_Sbalzo_S.SelectedIndexChanged, _
+        cboLarghezzaTravetto.SelectedIndexChanged, cboInterasseTravetti.SelectedIndexChanged
         GetNumericBox34.Valore = Global.Formatting.NumberFormatter.DBricercaSAPOLA( _
                                     ComputeMasonryWeight(Me.cboAltezzaLaterizio_Sbalzo_S.Text, _
                                                            Me.cboSolettina_Sbalzo_S.Text, _
@@ -52,7 +53,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' Same lookup as the left side, for the right cantilever into GetNumericBox33.
     ''' </summary>
     Private Sub OnCantileverDChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles cboAltezzaLaterizio_Sbalzo_D.SelectedIndexChanged, cboSolettina_Sbalzo_D.SelectedIndexChanged
+        Handles cboAltezzaLaterizio_Sbalzo_D.SelectedIndexChanged, cboSolettina_Sbalzo_D.SelectedIndexChanged, _
+        cboLarghezzaTravetto.SelectedIndexChanged, cboInterasseTravetti.SelectedIndexChanged
         GetNumericBox33.Valore = Global.Formatting.NumberFormatter.DBricercaSAPOLA( _
                                                         ComputeMasonryWeight(Me.cboAltezzaLaterizio_Sbalzo_D.Text, _
                                                            Me.cboSolettina_Sbalzo_D.Text, _
@@ -363,8 +365,13 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 _sectionLabels(i).Visible = True
                 _loadLabels(i + 1).Visible = True
                 _resultLabels(i).Visible = True
+                _extraPermanentBoxes(i).Visible = True
+                _extraLiveBoxes(i).Visible = True
+                _fixedLoadBoxes(i).Visible = True
+                _deflectionBoxes(i).Visible = True
             Next
             _resultBoxes(0).Visible = True
+            _loadLabels(0).Visible = True
             ' Counts down from the last row to MaterialNumeric.Valore. With 6 rows and a value of
             ' 4, rows 5 and 4 are hidden. If the value is at least _leftBoxCount, the loop does
             ' not run.
