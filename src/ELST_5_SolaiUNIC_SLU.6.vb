@@ -140,9 +140,9 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
             num = matrice(GG, 2) * 100
             testo = NumberFormatter.ConvNumDinG(num, formato)
             If testo = "-0.0000" Then testo = "0.0000"
+            ' A second value equal to zero is printed as a failure label instead.
+            If testo = "0.0000" Then testo = "NO VERIFICA"
             testo = Trim(testo_riga) & StringTable.StringTable.GetString(349558) & Trim(testo)
-            ' A combined text equal to this is printed as a failure label instead.
-            If testo = " wext= 0.0000" Then testo = " wext= NO VERIFICA "
             ' Aligned on the first value's length plus one, so the combined text runs past the
             ' column end.
             Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent - 2 + (_columnStep * (GG - 1)) - (testo_riga.Length + 1)), testo)
