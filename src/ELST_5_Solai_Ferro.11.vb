@@ -148,7 +148,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' stops at index 4 and gives 2.969 - 0.61 * 0.1 / 0.2 = 2.664.
         Select Case index
             Case 1 : Return coefficients(1)
-            Case Is >= 15 : Return coefficients(15)
+            Case Is > 15 : Return coefficients(15)
             Case Else
                 Return coefficients(index - 1) - (coefficients(index - 1) _
                        - coefficients(index)) * (ratio - ratios(index - 1)) _
