@@ -67,8 +67,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                         StringTable.StringTable.GetString(279108)
                 End If
                 ' Only a positive GetHeaderBox value prints this entry, although the totals at 22
-                ' and 39 count any value. ValueBox11 at 105 is tested the same way. The other
-                ' entries print on any nonzero value.
+                ' and 39 count any value. ValueBox11 at 105 and GetTemperatureBox at 180 are tested
+                ' the same way. The other entries print on any nonzero value.
                 If GetHeaderBox().Valore > 0.0R Then
                     s &= StringTable.StringTable.GetString(279128)
                     s &= StringTable.StringTable.GetString(279252) &
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     s &= Formatting.NumberFormatter.IndentText(_endLoad2Dialog.DescrizioneCarichi, 18) &
                         StringTable.StringTable.GetString(282380)
                 End If
-                If GetTemperatureBox().Valore <> 0.0R Then
+                If GetTemperatureBox().Valore > 0.0R Then
                     s &= StringTable.StringTable.GetString(282388)
                     s &= StringTable.StringTable.GetString(282512) &
                         Printing.ReportPrinter.FitString(GetTemperatureBox().Valore.ToString(StringTable.StringTable.GetString(282626)), 6, 0) &
