@@ -617,7 +617,7 @@ Module ELST_MaterialiElementiStrutture
                     Case "IPE 240"
                         AreaAnimaATaglio = 19.14
                     Case "IPE 270"
-                        AreaAnimaATaglio = 12.14
+                        AreaAnimaATaglio = 22.14
                     Case "IPE 300"
                         AreaAnimaATaglio = 25.68
                     Case "IPE 330"
