@@ -111,10 +111,10 @@ Module ELST_Matrici
         Col_M1_Righe_M2 = Matrice1.GetUpperBound(1)
         Col_M2 = Matrice2.GetUpperBound(1)
 
-        ' Only the row bound of Matrice1 is compared with the column bound of Matrice2. The inner
-        ' loop takes its length from the columns of Matrice1, so Matrice2 needs at least that many
+        ' The column bound of Matrice1 is compared with the row bound of Matrice2. The inner
+        ' loop takes its length from the columns of Matrice1, so Matrice2 needs that many
         ' rows.
-        If Righe_M1 <> Col_M2 Then ' Se la moltiplicazione non è possibile restituisce FALSE
+        If Col_M1_Righe_M2 <> Matrice2.GetUpperBound(0) Then ' Se la moltiplicazione non è possibile restituisce FALSE
             Return False
         Else
             For r = 0 To Righe_M1
@@ -160,7 +160,7 @@ Module ELST_Matrici
 
     End Function
     ''' <summary>
-    ''' This is Gauss-Jordan elimination without row swaps. Matrice is read as square from its
+    ''' This is Gauss-Jordan elimination, swapping rows when a diagonal element is zero. Matrice is read as square from its
     ''' column bound and is overwritten only when the function returns True.
     ''' </summary>
     Public Function MatriceInversa(ByRef Matrice(,) As Double) As Boolean
@@ -196,6 +196,22 @@ Module ELST_Matrici
         ' The pivot row r is subtracted from every other row, which clears column r above and
         ' below the diagonal. The left half ends up diagonal rather than the identity.
         For r = 0 To Dimensione
+            If P(r, r) = 0.0 Then
+                For c = r + 1 To Dimensione
+                    If P(c, r) <> 0.0 Then
+                        For j = 0 To 2 * Dimensione + 1
+                            K = P(r, j)
+                            P(r, j) = P(c, j)
+                            P(c, j) = K
+                        Next
+                        Exit For
+                    End If
+                Next
+                If P(r, r) = 0.0 Then
+                    MsgBox("NON E' POSSIBILE INVERTIRE LA MATRICE !", vbInformation, "  ATTENZIONE !! ")
+                    Return False
+                End If
+            End If
             For c = 0 To Dimensione
                 If c <> r Then
                     K = P(c, r) / P(r, r)
