@@ -22,8 +22,8 @@ Module ELST_Modulo_Rutine_Grafiche
             g.DrawLine(Penna, M1.X - 4, M1.Y, M2.X + 4, M2.Y)
             g.DrawLine(Penna, M1.X, M1.Y - 4, M1.X, M1.Y + 4)
             g.DrawLine(Penna, M2.X, M2.Y - 4, M2.X, M2.Y + 4)
-            g.FillEllipse(New SolidBrush(Color.Red), M1.X - 2, M1.Y - 2, 4, 4)
-            g.FillEllipse(New SolidBrush(Color.Red), M2.X - 2, M2.Y - 2, 4, 4)
+            g.FillEllipse(Brushes.Red, M1.X - 2, M1.Y - 2, 4, 4)
+            g.FillEllipse(Brushes.Red, M2.X - 2, M2.Y - 2, 4, 4)
         End If
 
         ' Any value other than "sotto" places the text above. It is raised by the font's pixel
@@ -35,7 +35,9 @@ Module ELST_Modulo_Rutine_Grafiche
         ' StartX = 100 + 100 - 20 = 180.
         StartX = CInt(M1.X + (M2.X - M1.X) / 2 - Dimensione.Width / 2)
         Colore = System.Drawing.Color.FromName(ColoreTesto)
-        g.DrawString(Testo, Carattere, New SolidBrush(Colore), StartX, StartY)
+        Using Pennello As New SolidBrush(Colore)
+            g.DrawString(Testo, Carattere, Pennello, StartX, StartY)
+        End Using
 
         Penna.Dispose()
         Carattere.Dispose()
@@ -58,19 +60,21 @@ Module ELST_Modulo_Rutine_Grafiche
             g.DrawLine(Penna, M1.X, M1.Y - 4, M2.X, M2.Y + 4)
             g.DrawLine(Penna, M1.X - 4, M1.Y, M1.X + 4, M1.Y)
             g.DrawLine(Penna, M2.X - 4, M2.Y, M2.X + 4, M2.Y)
-            g.FillEllipse(New SolidBrush(Color.Red), M1.X - 2, M1.Y - 2, 4, 4)
-            g.FillEllipse(New SolidBrush(Color.Red), M2.X - 2, M2.Y - 2, 4, 4)
+            g.FillEllipse(Brushes.Red, M1.X - 2, M1.Y - 2, 4, 4)
+            g.FillEllipse(Brushes.Red, M2.X - 2, M2.Y - 2, 4, 4)
         End If
 
-        ' Any value other than "destra" starts the text 5 px left of M1.X.
-        If Dove = "destra" Then StartX = M1.X + 5 Else StartX = M1.X - 5
+        ' Any value other than "destra" ends the text 5 px left of M1.X.
+        If Dove = "destra" Then StartX = M1.X + 5 Else StartX = M1.X - 5 - g.MeasureString(Stringa, Carattere).Width
 
         Dimensione = g.MeasureString(Stringa, Carattere)
         ' This centres the text vertically on the span. For Y from 100 to 200 and a 14 px text
         ' height, StartY = 143.
         StartY = M1.Y + (M2.Y - M1.Y) / 2 - Dimensione.Height / 2
         Colore = System.Drawing.Color.FromName(ColoreTesto)
-        g.DrawString(Stringa, Carattere, New SolidBrush(Colore), StartX, StartY)
+        Using Pennello As New SolidBrush(Colore)
+            g.DrawString(Stringa, Carattere, Pennello, StartX, StartY)
+        End Using
 
         Penna.Dispose()
         Carattere.Dispose()
@@ -166,11 +170,11 @@ Module ELST_Modulo_Rutine_Grafiche
 
         Dim CarattereOrigine As New Font("Courier new", 16, FontStyle.Bold, GraphicsUnit.Pixel)
         Dim CarattereUnitàdiMisura As New Font("Courier new", 12, FontStyle.Italic, GraphicsUnit.Pixel)
-        Disegno.DrawString("O", CarattereOrigine, New SolidBrush(Color.Blue), -20, 0)
-        Disegno.DrawString("x", CarattereOrigine, New SolidBrush(Color.Blue), LMassima, -20)
-        Disegno.DrawString("y", CarattereOrigine, New SolidBrush(Color.Blue), 5, 0 - HMassima - 10)
-        Disegno.DrawString("cm", CarattereUnitàdiMisura, New SolidBrush(Color.Blue), LMassima, 0)
-        Disegno.DrawString("cm", CarattereUnitàdiMisura, New SolidBrush(Color.Blue), -20, 0 - HMassima - 10)
+        Disegno.DrawString("O", CarattereOrigine, Brushes.Blue, -20, 0)
+        Disegno.DrawString("x", CarattereOrigine, Brushes.Blue, LMassima, -20)
+        Disegno.DrawString("y", CarattereOrigine, Brushes.Blue, 5, 0 - HMassima - 10)
+        Disegno.DrawString("cm", CarattereUnitàdiMisura, Brushes.Blue, LMassima, 0)
+        Disegno.DrawString("cm", CarattereUnitàdiMisura, Brushes.Blue, -20, 0 - HMassima - 10)
 
         Dim FontReferenze As New Font("Tahoma", 9, GraphicsUnit.Pixel)
 
@@ -182,7 +186,7 @@ Module ELST_Modulo_Rutine_Grafiche
             If (x <> 0) Then
                 Stringa = y.ToString
                 LTesto = Disegno.MeasureString(Stringa, FontReferenze).Width
-                Disegno.DrawString(Stringa, FontReferenze, New SolidBrush(Color.Red), CInt(x - LTesto / 2), 15)
+                Disegno.DrawString(Stringa, FontReferenze, Brushes.Red, CInt(x - LTesto / 2), 15)
             End If
             Passo += 1
             y = Passo * Incremento
@@ -197,7 +201,7 @@ Module ELST_Modulo_Rutine_Grafiche
                 LTesto = Disegno.MeasureString(Stringa, FontReferenze).Width
                 ' Labels are right-aligned 15 px left of the axis and raised by half the 9 px
                 ' font. For Quota = 50, the top is at CInt(-54.5) = -54.
-                Disegno.DrawString(Stringa, FontReferenze, New SolidBrush(Color.Red), -15 - LTesto, CInt(0 - Quota - 9 / 2))
+                Disegno.DrawString(Stringa, FontReferenze, Brushes.Red, -15 - LTesto, CInt(0 - Quota - 9 / 2))
             End If
             Passo += 1
             y = Passo * Incremento
@@ -208,6 +212,10 @@ Module ELST_Modulo_Rutine_Grafiche
         FontReferenze.Dispose()
         Penna.Dispose()
         CarattereOrigine.Dispose()
+        CarattereUnitàdiMisura.Dispose()
+        Puntafreccia.Dispose()
+        Frecciainizio.Dispose()
+        Trasformazione.Dispose()
 
     End Sub
     Public Sub DisegnaTesto(ByVal RiquadroDisegno As System.Drawing.Graphics, ByVal Testo As String, ByVal Carattere As System.Drawing.Font, ByVal Colore As System.Drawing.SolidBrush, ByVal X As Integer, ByVal Y As Integer, ByVal Xterna As Integer, ByVal Yterna As Integer)
