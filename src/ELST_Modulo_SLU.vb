@@ -793,7 +793,7 @@ Module ELST_Modulo_SLU
 
             ' The moment is taken at the last Delta tried, which is the one that met the
             ' tolerance.
-            Return Calcolo_M(Ndato, MatriceTrapezi, MatriceArmature, sigmaC_max, sigmaS_max, formaC, formaS, deltaB, nStriscie, ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif)
+            Return Calcolo_M(Ndato, MatriceTrapezi, MatriceArmature, sigmaC_max, sigmaS_max, formaC, formaS, deltaB, nStriscie, ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif, Errore)
 
         End If
 
