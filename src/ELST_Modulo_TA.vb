@@ -631,7 +631,7 @@ Module ELST_Modulo_TA
         ElseIf Y >= Has And Y <= H - Hai Then  ' (secondo caso) corda all'interno dell'anima
             aa = -Lc * dCorda * (dAsse - dCorda / 2) - (Las - Lc) * Has * (dAsse - Has / 2)
         Else
-            aa = -Lc * dCorda * (dAsse - dCorda / 2) - (Las - Lc) * Has * (dAsse - Has / 2) - (Lai - Lc) * (dCorda - (H - Hai)) * (dCorda - (dCorda - (H - Hai)) / 2)
+            aa = -Lc * dCorda * (dAsse - dCorda / 2) - (Las - Lc) * Has * (dAsse - Has / 2) - (Lai - Lc) * (dCorda - (H - Hai)) * (dAsse - (dCorda - (dCorda - (H - Hai)) / 2))
         End If
         cc = 0
         For i = 1 To 8
@@ -670,18 +670,18 @@ Module ELST_Modulo_TA
             ElseIf Y >= Has And Y <= H - Hai Then  ' (secondo caso) corda all'interno dell'anima
                 aa = -Lc * dCorda * (dAsse - dCorda / 2) - (Las - Lc) * Has * (dAsse - Has / 2)
             Else
-                aa = -Lc * dCorda * (dAsse - dCorda / 2) - (Las - Lc) * Has * (dAsse - Has / 2) - (Lai - Lc) * (dCorda - (H - Hai)) * (dCorda - (dCorda - (H - Hai)) / 2)
+                aa = -Lc * dCorda * (dAsse - dCorda / 2) - (Las - Lc) * Has * (dAsse - Has / 2) - (Lai - Lc) * (dCorda - (H - Hai)) * (dAsse - (dCorda - (dCorda - (H - Hai)) / 2))
             End If
         Else
             ' When the chord is below the neutral axis, the concrete part stops at dAsseNeutro
             ' while bars down to the chord still count.
-            Y = dCorda
+            Y = dAsseNeutro
             If Y >= 0 And Y <= Has Then        ' (primo caso) corda all'interno dell'ala
                 aa = -Las * dAsseNeutro * (dAsse - dAsseNeutro / 2)
             ElseIf Y >= Has And Y <= H - Hai Then  ' (secondo caso) corda all'interno dell'anima
                 aa = -Lc * dAsseNeutro * (dAsse - dAsseNeutro / 2) - (Las - Lc) * Has * (dAsse - Has / 2)
             Else
-                aa = -Lc * dAsseNeutro * (dAsse - dAsseNeutro / 2) - (Las - Lc) * Has * (dAsse - Has / 2) - (Lai - Lc) * (dAsseNeutro - (H - Hai)) * (dAsseNeutro - (dAsseNeutro - (H - Hai)) / 2)
+                aa = -Lc * dAsseNeutro * (dAsse - dAsseNeutro / 2) - (Las - Lc) * Has * (dAsse - Has / 2) - (Lai - Lc) * (dAsseNeutro - (H - Hai)) * (dAsse - (dAsseNeutro - (dAsseNeutro - (H - Hai)) / 2))
             End If
         End If
 
@@ -1119,8 +1119,8 @@ Module ELST_Modulo_TA
             aa = 0 : bb = Math.PI
             ' The unknown is the half-angle Teta of the compressed circular segment, and its
             ' depth is D*(1 - cos Teta)/2. With D = 40, Teta = π/3 gives depth 10. When MSd is
-            ' exactly 1, only the zero of the first moment is sought.
-            If MSd <> 1 Then
+            ' exactly +1 or -1, only the zero of the first moment is sought.
+            If Math.Abs(MSd) <> 1 Then
                 Do
                     c = (aa + bb) / 2
                     If (NSd / MSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi) = 0 Then
@@ -1204,9 +1204,14 @@ Module ELST_Modulo_TA
             If swap Then
                 For i = 1 To 4 Step 1
                     Swappa(Risultati(7 + i), Risultati(7 + 8 - i + 1))
+                    Swappa(SigmaArm(i), SigmaArm(8 - i + 1))
                     fd = ArmYi(i)
                     ArmYi(i) = DiametroEsterno - ArmYi(8 - i + 1)
                     ArmYi(8 - i + 1) = DiametroEsterno - fd
+                Next i
+                For i = 1 To 2 Step 1
+                    Swappa(Risultati(2 + 2 * i), Risultati(2 + 2 * i + 1))
+                    Swappa(SigmaArm(7 + 2 * i), SigmaArm(7 + 2 * i + 1))
                 Next i
             End If
             For i = 1 To 8 Step 1
@@ -1300,7 +1305,7 @@ Module ELST_Modulo_TA
                     TetaLimiteRaffinato = ArcCos(DiametroSezioneEsterna * Math.Cos(Teta) / DiametroSezioneInterna)
                     aa = aa - (TetaLimiteRaffinato * (1 + 4 * Math.Cos(TetaLimiteRaffinato) ^ 2) / 64 - Math.Sin(TetaLimiteRaffinato) * Math.Cos(TetaLimiteRaffinato) * (15 - 2 * Math.Sin(TetaLimiteRaffinato) ^ 2) / 192) * DiametroSezioneInterna ^ 4
                 Case Is > TetaLim2
-                    aa = aa - 0.7853981633974483 * DiametroSezioneInterna ^ 2 * (DiametroSezioneInterna ^ 2 / 16 + DiametroSezioneEsterna ^ 2 * Math.Cos(Teta) ^ 2)
+                    aa = aa - 0.7853981633974483 * DiametroSezioneInterna ^ 2 * (DiametroSezioneInterna ^ 2 / 16 + DiametroSezioneEsterna ^ 2 * Math.Cos(Teta) ^ 2 / 4)
             End Select
         End If
         'contributo delle armature distribuite
