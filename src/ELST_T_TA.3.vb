@@ -7,6 +7,7 @@ Partial Public Class ELST_T_TA
     Public WithEvents FieldLabel3 As Label
     Public WithEvents FieldLabel2 As Label
     Public WithEvents FieldLabel1 As Label
+    Private _diagramMode As Short
 
     Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -105,10 +106,12 @@ Partial Public Class ELST_T_TA
     Private Sub OnCanvasPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
 
         Dim GRAFICO As Drawing.Graphics = e.Graphics
-        ' _isDirty True means a result diagram is on the board. The shape is then not redrawn over
-        ' it.
+        ' _isDirty True means a result diagram is on the board. The diagram is then redrawn
+        ' instead of the shape.
         If _isDirty = False Then
             DrawSelectedShape(GRAFICO)
+        Else
+            PaintDiagram(GRAFICO, _diagramMode)
         End If
 
     End Sub
@@ -154,6 +157,7 @@ Partial Public Class ELST_T_TA
         RunCheck(retval, modalita)
         If retval = True Then
             _isDirty = True
+            _diagramMode = modalita
             PaintDiagram(_boardGraphics, modalita)
         End If
 
