@@ -22,6 +22,7 @@ Partial Public Class ELST_T_TA
         Dim NPuntiPiastra As Integer
 
         Dim blu As New Pen(Color.Black, 2)
+        Dim spessa As New Pen(Color.Black, 5)
 
         Select Case _calcMode
 
@@ -47,7 +48,7 @@ Partial Public Class ELST_T_TA
 
                 NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiPiastra, Color.White, 0, False)
 
-                e.DrawLine(New Pen(Color.Black, 5), 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
+                e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
                 DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, VTP_T(VP2_T(16)))  ' distanza pasta 1
                 DrawingHelpers.DrawVerticalDimension(e, New Point(170, 60), New Point(170, 200), "wpt", True, 11, True, VTP_T(VP2_T(13))) ' lato piastra meoo
@@ -78,7 +79,7 @@ Partial Public Class ELST_T_TA
 
                 e.DrawLines(blu, puntiMezzaPiastra)
 
-                e.DrawLine(New Pen(Color.Black, 5), 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
+                e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
                 DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, VTP_T(VP2_T(16)))  ' distanza pasta 1
                 ' The "d" dimension spans 75..105, which is the stem's x 45..75 plus the 30
@@ -113,7 +114,7 @@ Partial Public Class ELST_T_TA
 
                 NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
 
-                e.DrawLine(New Pen(Color.Black, 5), 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
+                e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
                 DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 210), New Point(150, 210), "b", VTP_T(VP2_T(15)), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
                 DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", VTP_T(VP2_T(14)), 11, True, NOME_VARIABILE_K)  ' larghezza dente
@@ -153,11 +154,12 @@ Partial Public Class ELST_T_TA
 
                 NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
 
-                e.DrawLine(New Pen(Color.Black, 5), 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
+                e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
                 DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, VTP_T(VP2_T(16)))  ' distanza pasta 1
 
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 210), New Point(150, 210), "b", VTP_T(VP2_T(15)), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
+                ' The bottom flange spans x 20..100; shifted by 30 that gives 50..130.
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(50, 210), New Point(130, 210), "b", VTP_T(VP2_T(15)), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
                 DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", VTP_T(VP2_T(14)), 11, True, NOME_VARIABILE_K)  ' larghezza dente
                 DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, VTP_T(VP2_T(13))) ' lato piastra meoo
                 DrawingHelpers.DrawVerticalDimension(e, New Point(120, 180), New Point(120, 200), "i**", True, 11, True, VTP_T(VP2_T(16)))
@@ -166,6 +168,9 @@ Partial Public Class ELST_T_TA
                 DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, VTP_T(VP2_T(17)))
 
         End Select
+
+        blu.Dispose()
+        spessa.Dispose()
 
     End Sub
 
