@@ -46,7 +46,9 @@ Partial Public Class ELST_T_TA
         Dim ordCar As Integer = 1
         Do While ordCar <= 8
             If Carichi(ordCar) <> 0 Then
-                e.DrawLine(New System.Drawing.Pen(Color.Black, 5.0F), TopForcePictureY - 10, Quota(ordCar), TopForcePictureY + 10, Quota(ordCar))
+                Using LoadPen As New System.Drawing.Pen(Color.Black, 5.0F)
+                    e.DrawLine(LoadPen, TopForcePictureY - 10, Quota(ordCar), TopForcePictureY + 10, Quota(ordCar))
+                End Using
                 GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point(2 * TopForcePictureY + 10, Quota(ordCar)), New Point(TopForcePictureY, Quota(ordCar)), Carichi(ordCar).ToString(StringTable.StringTable.GetString(180132)), True, 10, True)
             End If
             ordCar += 1
@@ -58,11 +60,13 @@ Partial Public Class ELST_T_TA
             Recall.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
             e.DrawLine(Recall, -15, CInt(_resultValues(1) * _pixelScale), 650, CInt(_resultValues(1) * _pixelScale))
             GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point(620, CInt(_resultValues(1) * _pixelScale) - 20), New Point(620, CInt(_resultValues(1) * _pixelScale)), StringTable.StringTable.GetString(180138), True, 9, StringTable.StringTable.GetString(180164))
+            Recall.Dispose()
         End If
         '------------------------------------------------------------------------------
 
         'N verticali
-        Dim scalaN As Double = 150.0 / (Math.Max(Math.Abs(_resultValues(2)), Math.Abs(_resultValues(3))))
+        Dim maxN As Double = Math.Max(Math.Abs(_resultValues(2)), Math.Abs(_resultValues(3)))
+        Dim scalaN As Double = If(maxN > 0, 150.0 / maxN, 0.0)
         'carico verticale di mistura
         Dim scalaBT As Double = 150.0 / (Math.Abs(_resultValues(13)))
 
@@ -144,6 +148,8 @@ Partial Public Class ELST_T_TA
                     End If
                 Next i
         End Select
+
+        PenAsta.Dispose()
 
         ' Undoes the offset applied at the start, so later drawing on the same Graphics is not
         ' shifted.
