@@ -312,16 +312,16 @@ Partial Public Class ELST_T_TA
             If _reinforcementValues(23) >= 0 Then
                 ' Even indices 8 to 22 hold layer depths and the index just below each holds
                 ' that layer's area. With a non-negative value at index 23 the areas at depths
-                ' not less than the value in result box 1 are summed; otherwise the areas
+                ' not less than result 1 are summed; otherwise the areas
                 ' above it.
                 For innari = 8 To 22 Step 2
-                    If _reinforcementValues(innari) >= _resultBoxes(1).Valore Then
+                    If _reinforcementValues(innari) >= _resultValues(1) Then
                         FMerd = FMerd + _reinforcementValues(innari - 1)
                     End If
                 Next
             Else
                 For innari = 8 To 22 Step 2
-                    If _reinforcementValues(innari) < _resultBoxes(1).Valore Then
+                    If _reinforcementValues(innari) < _resultValues(1) Then
                         FMerd = FMerd + _reinforcementValues(innari - 1)
                     End If
                 Next
