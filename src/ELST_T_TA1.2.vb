@@ -96,11 +96,15 @@ Partial Public NotInheritable Class ELST_T_TA1
 
     End Sub
 
+    Private _resultMode As Short
+
     Private Sub OnCanvasPaint(ByVal e As System.Object, ByVal o As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
 
         Dim g As Graphics = o.Graphics
         If Not _hasResult Then
             PaintShape(g)
+        Else
+            RenderFrame(g, _resultMode)
         End If
 
     End Sub
@@ -151,6 +155,7 @@ Partial Public NotInheritable Class ELST_T_TA1
         RunSectionCheck(ErrLieve, personalizzato)
         If ErrLieve Then
             _hasResult = True
+            _resultMode = personalizzato
             RenderFrame(_canvasGraphics, personalizzato)
         End If
 
