@@ -18,6 +18,7 @@ Partial Public NotInheritable Class ELST_T_TA1
         End If
         e.Clear(Color.Gainsboro)
         Dim Pen1 As New Pen(Color.Black, 2), Y() As Point
+        Dim Pen2 As New Pen(Color.Black, 5)
         Dim PointArray1() As Point
         ' The branches compare against table strings; a code that matches none still clears the
         ' background but draws no outline.
@@ -38,7 +39,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             ' This short thick segment is the same in every branch. Relative to the outline it
             ' runs x 50..70 at y 40, inside the 45..75 web, and the arrow ends on it at (90,100).
             e.DrawLine( _
-                New Pen(Color.Black, 5), _
+                Pen2, _
                 80, 100, _
                 100, 100)
 
@@ -92,7 +93,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 8, Y, Color.White, 0, False)
             e.DrawLines(Pen1, Y)
             e.DrawLine( _
-                New Pen(Color.Black, 5), _
+                Pen2, _
                 80, 100, _
                 100, 100)
 
@@ -156,7 +157,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             Y = PointArray1
             Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 8, Y, Color.White, 0, False)
             e.DrawLine( _
-                New Pen(Color.Black, 5), _
+                Pen2, _
                 80, 100, _
                 100, 100)
 
@@ -228,7 +229,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 12, Y, Color.White, 0, False)
 
             e.DrawLine( _
-                New Pen(Color.Black, 5), _
+                Pen2, _
                 80, 100, _
                 100, 100)
 
@@ -240,12 +241,11 @@ Partial Public NotInheritable Class ELST_T_TA1
                 True, StringTable.StringTable.hg0BOgyZJF3(170116) _
                 )
 
-            ' This is drawn at x 30..150 like the top width, although the bottom flange spans
-            ' 50..130 after the offset.
+            ' The bottom flange spans x 20..100; shifted by 30 that gives 50..130.
             GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point( _
-                30, _
+                50, _
                 210), New Point( _
-                150, _
+                130, _
                 210), StringTable.StringTable.hg0BOgyZJF3(170126), StringTable.StringTable.hg0BOgyZJF3(170176), 11, _
                 True, StringTable.StringTable.hg0BOgyZJF3(170190) _
                 )
@@ -291,6 +291,8 @@ Partial Public NotInheritable Class ELST_T_TA1
                 )
 
         End If
+        Pen1.Dispose()
+        Pen2.Dispose()
 
     End Sub
     ''' <summary>
