@@ -62,12 +62,14 @@ Partial Public NotInheritable Class ELST_T_TA1
         For j = 1 To 8
             ' Layers with zero area are skipped, here and in both layer loops.
             If Apppz(j) <> 0 Then
-                e.DrawLine(New Pen(Color.Black, 5.0), n - 10, Appmz(j), n + 10, Appmz(j))
+                Using pnLayer As New Pen(Color.Black, 5.0)
+                    e.DrawLine(pnLayer, n - 10, Appmz(j), n + 10, Appmz(j))
+                End Using
                 GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point(2 * n + 10, Appmz(j)), New Point(n, Appmz(j)), Apppz(j).ToString(StringTable.StringTable.GetString(170524)), StringTable.StringTable.GetString(170530), 10, StringTable.StringTable.GetString(170544))
             End If
         Next j
 
-        Dim penRed As Pen
+        Dim penRed As Pen = Nothing
         If _readings(1) >= 0 Then
             penRed = New Pen(Color.Red, 2.0)
             penRed.DashStyle = DashStyle.Dash
@@ -77,7 +79,8 @@ Partial Public NotInheritable Class ELST_T_TA1
 
         ' The larger edge stress is drawn 150 px long. For example, with edge stresses 12 and -4
         ' the factor is 12.5, and -4 becomes 50 px.
-        Dim ScalFx As Double = 150 / Math.Max(Abs(_readings(2)), Abs(_readings(3)))
+        Dim maxFx As Double = Math.Max(Abs(_readings(2)), Abs(_readings(3)))
+        Dim ScalFx As Double = If(maxFx > 0, 150 / maxFx, 0.0)
         Dim ScalMy As Double = 150 / Abs(_readings(13))
         Select Case _readings(1)
             Case Is >= 0 'piano rigido
@@ -184,6 +187,8 @@ Partial Public NotInheritable Class ELST_T_TA1
 
         End Select
         e.ResetTransform()
+        pn.Dispose()
+        If penRed IsNot Nothing Then penRed.Dispose()
 
     End Sub
 
