@@ -250,15 +250,15 @@ Partial Public NotInheritable Class ELST_T_TA1
         If _sectionData(24) = 1 Then
             tensionSteel = 0
             If _sectionData(23) >= 0 Then
-                ' Each even slot is compared with the value shown in the first output box, and the
-                ' area in the odd slot before it is summed. This loop must stay after that box is
-                ' written. The sign of _sectionData(23) decides which side of that value counts.
+                ' Each even slot is compared with the first reading, and the area in the odd slot
+                ' before it is summed. The sign of _sectionData(23) decides which side of that value
+                ' counts.
                 For i = 8 To 22 Step 2     'Nt SLE
-                    If _sectionData(i) >= _outputBoxes(1).Valore Then tensionSteel = tensionSteel + _sectionData(i - 1)
+                    If _sectionData(i) >= _readings(1) Then tensionSteel = tensionSteel + _sectionData(i - 1)
                 Next
             Else
                 For i = 8 To 22 Step 2     'Nt SLE
-                    If _sectionData(i) < _outputBoxes(1).Valore Then tensionSteel = tensionSteel + _sectionData(i - 1)
+                    If _sectionData(i) < _readings(1) Then tensionSteel = tensionSteel + _sectionData(i - 1)
                 Next
             End If
             ' CShort(True) is -1 and CShort(False) is 0, so the threshold is 0.0025*Ac when
