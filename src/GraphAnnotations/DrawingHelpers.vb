@@ -38,8 +38,8 @@ Module DrawingHelpers
             Gra.DrawLine(Pe1, pI.X, pI.Y - 4, pI.X, pI.Y + 4)
             Gra.DrawLine(Pe1, pF.X, pF.Y - 4, pF.X, pF.Y + 4)
 
-            Gra.FillEllipse(New SolidBrush(Color.Red), pI.X - 2, pI.Y - 2, 4, 4)
-            Gra.FillEllipse(New SolidBrush(Color.Red), pF.X - 2, pF.Y - 2, 4, 4)
+            Gra.FillEllipse(Brushes.Red, pI.X - 2, pI.Y - 2, 4, 4)
+            Gra.FillEllipse(Brushes.Red, pF.X - 2, pF.Y - 2, 4, 4)
 
         End If
 
@@ -58,10 +58,12 @@ Module DrawingHelpers
 
         ' Colore is looked up by colour name, as in the default "red".
         Dim aCol As Color = Color.FromName(Colore)
+        Dim Br As New SolidBrush(aCol)
 
-        Gra.DrawString(Testo, Fo1, New SolidBrush(aCol), X, Y)
+        Gra.DrawString(Testo, Fo1, Br, X, Y)
 
 
+        Br.Dispose()
         Pe1.Dispose()
         Fo1.Dispose()
 
@@ -100,17 +102,17 @@ Module DrawingHelpers
             Gra.DrawLine(Pe1, pI.X - 4, pI.Y, pI.X + 4, pI.Y)
             Gra.DrawLine(Pe1, pF.X - 4, pF.Y, pF.X + 4, pF.Y)
 
-            Gra.FillEllipse(New SolidBrush(Color.Red), pI.X - 2, pI.Y - 2, 4, 4)
-            Gra.FillEllipse(New SolidBrush(Color.Red), pF.X - 2, pF.Y - 2, 4, 4)
+            Gra.FillEllipse(Brushes.Red, pI.X - 2, pI.Y - 2, 4, 4)
+            Gra.FillEllipse(Brushes.Red, pF.X - 2, pF.Y - 2, 4, 4)
 
         End If
 
-        ' Only the exact string "destra" offsets the text 5 pixels right; any other value uses 5
-        ' pixels left. X is always the left edge of the text.
+        ' Only the exact string "destra" starts the text 5 pixels right; any other value ends it
+        ' 5 pixels left.
         If Pos = "destra" Then
             X = pI.X + 5
         Else
-            X = pI.X - 5
+            X = pI.X - 5 - Gra.MeasureString(Testo, Fo1).Width
         End If
 
         Dim MisStringa As SizeF = Gra.MeasureString(Testo, Fo1)
@@ -118,10 +120,12 @@ Module DrawingHelpers
         Y = pI.Y + (pF.Y - pI.Y) / 2 - MisStringa.Height / 2
 
         Dim aCol As Color = Color.FromName(Colore)
+        Dim Br As New SolidBrush(aCol)
 
-        Gra.DrawString(Testo, Fo1, New SolidBrush(aCol), X, Y)
+        Gra.DrawString(Testo, Fo1, Br, X, Y)
 
 
+        Br.Dispose()
         Pe1.Dispose()
         Fo1.Dispose()
 
@@ -253,13 +257,13 @@ Module DrawingHelpers
 
         ' una simbologia CSYS
 
-        Gra.DrawString("Y", F2, New SolidBrush(Color.Blue), -20, 0)
-        Gra.DrawString("X", F2, New SolidBrush(Color.Blue), XDim, -20)
-        Gra.DrawString("O", F2, New SolidBrush(Color.Blue), 5, -YDim - 10)
+        Gra.DrawString("Y", F2, Brushes.Blue, -20, 0)
+        Gra.DrawString("X", F2, Brushes.Blue, XDim, -20)
+        Gra.DrawString("O", F2, Brushes.Blue, 5, -YDim - 10)
 
 
-        Gra.DrawString("y", F3, New SolidBrush(Color.Blue), XDim, 0)
-        Gra.DrawString("x", F3, New SolidBrush(Color.Blue), -20, -YDim - 10)
+        Gra.DrawString("y", F3, Brushes.Blue, XDim, 0)
+        Gra.DrawString("x", F3, Brushes.Blue, -20, -YDim - 10)
 
 
         Dim F1 As New Font("Arial", 9, GraphicsUnit.Pixel)
@@ -276,7 +280,7 @@ Module DrawingHelpers
             If Freccia <> 0 Then
                 Str = Maglia.ToString
                 StrSiz = Gra.MeasureString(Str, F1).Width
-                Gra.DrawString(Str, F1, New SolidBrush(Color.Red), CInt(Freccia - StrSiz / 2), 15)
+                Gra.DrawString(Str, F1, Brushes.Red, CInt(Freccia - StrSiz / 2), 15)
             End If
             NumMaglia += 1
             Maglia = NumMaglia * Maglie
@@ -292,7 +296,7 @@ Module DrawingHelpers
                 Str = Maglia.ToString
                 StrSiz = Gra.MeasureString(Str, F1).Width
                 ' Subtracting half the 9-pixel font height centres the number on the tick.
-                Gra.DrawString(Str, F1, New SolidBrush(Color.Red), -15 - StrSiz, CInt(-FrecciaY - 9 / 2))
+                Gra.DrawString(Str, F1, Brushes.Red, -15 - StrSiz, CInt(-FrecciaY - 9 / 2))
             End If
             NumMaglia += 1
             Maglia = NumMaglia * Maglie
@@ -303,6 +307,10 @@ Module DrawingHelpers
         F1.Dispose()
         Pe1.Dispose()
         F2.Dispose()
+        F3.Dispose()
+        CustomCap.Dispose()
+        myPath.Dispose()
+        sistema.Dispose()
 
     End Sub
 
