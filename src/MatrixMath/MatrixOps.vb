@@ -123,7 +123,7 @@ Module MatrixOps
         R2 = M2.GetUpperBound(1)
 
 
-        If C1 <> R2 Then
+        If R1 <> M2.GetUpperBound(0) Then
             ' On False, M3 is left untouched.
             Return False
         End If
@@ -174,7 +174,7 @@ Module MatrixOps
     Public Function InvertMatrix(ByRef M(,) As Double) As Boolean
         ' Inverte la Matrice
         ' Trova matrice inversa jordan-gauss (inserito ReDim presever
-        'Attenzione: Jordan Gauss funziona solo con la diag principale NON nulla
+        'un elemento nullo della diagonale principale viene scambiato con una riga sottostante
         Dim Mo(,) As Double, Pivot As Double, Nr As Integer, R, R1 As Integer, C As Integer
         ' M is taken as square with size Nr + 1.
         Nr = M.GetUpperBound(1)
@@ -195,6 +195,19 @@ Module MatrixOps
         'Loop through all the columns
         For R = 0 To Nr
             '   R is the pivot row
+            '   A zero pivot is swapped with the first row below that is nonzero in column R;
+            '   with none the matrix is singular and the division loop below reports it
+            If Mo(R, R) = 0 Then
+                For R1 = R + 1 To Nr
+                    If Mo(R1, R) <> 0 Then
+                        For C = 0 To 2 * Nr + 1
+                            Pivot = Mo(R, C) : Mo(R, C) = Mo(R1, C) : Mo(R1, C) = Pivot
+                        Next C
+                        Exit For
+                    End If
+                Next R1
+                If Mo(R, R) = 0 Then Exit For
+            End If
             '   For all rows except the pivot row
             For R1 = 0 To Nr
                 If R1 <> R Then
