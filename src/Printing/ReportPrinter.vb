@@ -45,14 +45,14 @@ Module ReportPrinter
     ''' <summary>
     ''' Nr is taken as pixels per character. For example, width 600 and a 20-character title give
     ''' (600 / 5.8 - 20) / 2, about 41.7, so CInt adds 42 spaces. A title longer than about width /
-    ''' Nr makes the count negative, and New String throws.
+    ''' Nr gets no spaces.
     ''' </summary>
     Sub CenterTitle(ByRef frm As Form, Optional ByVal Nr As Double = 5.8)
         '
         ' Centra il testo nella barra del titolo
         '
 
-        frm.Text = New String(" ", CInt((frm.Width / Nr - frm.Text.Length) / 2)) + frm.Text
+        frm.Text = New String(" ", Max(0, CInt((frm.Width / Nr - frm.Text.Length) / 2))) + frm.Text
     End Sub
 
 
@@ -96,7 +96,7 @@ Module ReportPrinter
         StartIn = (frm.Width - 2 * OffSetLeftRight - WidthTutto) / 2
 
         ' The reference string's width stands for one padding space.
-        NrChar = CInt(StartIn / Width2)
+        NrChar = Max(0, CInt(StartIn / Width2))
 
         ' The padded title never exceeds 254 characters. Below the limit it gets NrChar + 12
         ' spaces. Otherwise it gets 254 - length spaces, e.g. 20 characters and NrChar 240 give
@@ -284,6 +284,7 @@ Module ReportPrinter
             StartIn = 0
             EndIn = 80
         End If
+        If EndIn = -1 Then EndIn = 80
         PrintLine(FileNumb, TAB(CShort(StartIn)), New String(Strings.Chr(151), EndIn - StartIn) + StringTable.StringTable.GetString(433998))
 
     End Sub
@@ -329,9 +330,9 @@ Module ReportPrinter
         LenDec = If(Ptr = -1, StringDouble.Length, Ptr)
 
         ' TestoRTF must not be Nothing despite its default, since its Length is read here. With a
-        ' separator the text is cut to end at EndInFirst, e.g. 40 - 5 + 1 = 36 characters.
+        ' separator the text is cut to end before EndInFirst, e.g. 40 - 5 = 35 characters.
         If Separator <> " "c AndAlso (TestoRTF.Length + StartInFirst) > EndInFirst Then
-            TestoRTF = TestoRTF.Substring(0, EndInFirst - StartInFirst + 1)
+            TestoRTF = TestoRTF.Substring(0, EndInFirst - StartInFirst)
         End If
 
         ' With a blank separator, text and number must end before EndIn - 1. The text keeps EndIn
@@ -474,9 +475,8 @@ Module ReportPrinter
             If PosPoint = -1 Then PosPoint = StrFormat.Length
             If Ptr = 1 Then
                 ' Each pad is measured from the column's own start, so NextEndTitle is a spacing,
-                ' not an absolute column. For example, 12 - 3 gives 9 spaces. The whole string is
-                ' also placed after TAB(StartFirstCol), so the first column is shifted twice. A
-                ' PosPoint larger than the pad gets no padding.
+                ' not an absolute column. For example, 12 - 3 gives 9 spaces. A PosPoint larger
+                ' than the pad gets no padding.
                 StrFormat = New String(" ", Math.Max(0, StartFirstCol - PosPoint)) + StrFormat
             Else
                 StrFormat = New String(" ", Math.Max(0, NextEndTitle - PosPoint)) + StrFormat
@@ -484,7 +484,7 @@ Module ReportPrinter
             StrPrint += StrFormat
         Next Ptr
 
-        PrintLine(FileNumb, TAB(CShort(StartFirstCol)), StrPrint + StringTable.StringTable.GetString(434170))
+        PrintLine(FileNumb, StrPrint + StringTable.StringTable.GetString(434170))
 
     End Sub
 
@@ -531,14 +531,10 @@ Module ReportPrinter
     Function MeasureTextWidth(ByVal textstring As String, ByVal fontnamestring As String, ByVal fontsizefloat As Single) As Single
 
         ' The width is measured on a 1×1 bitmap, so it is in pixels at that bitmap's resolution.
-        Dim Font As New System.Drawing.Font(fontnamestring, fontsizefloat)
-        Dim bm As New Bitmap(1, 1, Imaging.PixelFormat.Format32bppArgb)
-        Dim g As Graphics = Graphics.FromImage(bm)
-        Dim SizeF As SizeF = g.MeasureString(textstring, Font)
-
-        bm.Dispose()
-        g.Dispose()
-        Return SizeF.Width
+        Using Font As New System.Drawing.Font(fontnamestring, fontsizefloat), bm As New Bitmap(1, 1, Imaging.PixelFormat.Format32bppArgb), g As Graphics = Graphics.FromImage(bm)
+            Dim SizeF As SizeF = g.MeasureString(textstring, Font)
+            Return SizeF.Width
+        End Using
 
     End Function
 
