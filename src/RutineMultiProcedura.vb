@@ -26,7 +26,7 @@ Module RutineMultiProcedura
     End Function
     Public Sub CentraTitolo(ByRef pForm As Form, Optional ByVal LarghezzaCarattere As Double = 5.8)
         'centra il testo del titolo della finestra
-        pForm.Text = New String(" ", (pForm.Width / LarghezzaCarattere - pForm.Text.Length) / 2) & pForm.Text
+        pForm.Text = New String(" ", Math.Max(0, CInt((pForm.Width / LarghezzaCarattere - pForm.Text.Length) / 2))) & pForm.Text
     End Sub
     Public Sub CentraTitoloForm(ByRef pForm As Form, Optional ByVal SchermataIniziale As Boolean = False)
         'centra il titolo del form
@@ -36,7 +36,7 @@ Module RutineMultiProcedura
         Dim AltezzaFont As Single
         '
         StringaBianca = " " 'carattere singolo per spazio all'inizio riga
-        NomeFont = "SegoeUI"
+        NomeFont = "Segoe UI"
         AltezzaFont = 9
         '
         LarghezzaStringa = RutineMultiProcedura.LunghezzaStringa(pForm.Text, NomeFont, AltezzaFont)
@@ -45,7 +45,7 @@ Module RutineMultiProcedura
         ' Assigning Single to Integer rounds to the nearest value, with halves going to the even
         ' one.
         SpazioLibero = (pForm.Width - 2 * LarghezzaBordo - LarghezzaStringa) / 2
-        NumeroCaratteriSpazio = SpazioLibero / LarghezzaCarattere
+        NumeroCaratteriSpazio = Math.Max(0, CInt(SpazioLibero / LarghezzaCarattere))
         ' The padded title never exceeds 254 characters. Below the limit 12 extra spaces are
         ' added; otherwise the padding is 254 minus the title length.
         If NumeroCaratteriSpazio + pForm.Text.Length < 255 - 12 Then
@@ -180,6 +180,7 @@ Module RutineMultiProcedura
             Inizio = 0
             Fine = 80
         End If
+        If Fine = -1 Then Fine = 80
         NumeroTrattini = Fine - Inizio
         ' Fine-Inizio characters are written, so the default gives 80.
         Stringa = New String(Chr(151), NumeroTrattini) & "\par"
@@ -211,7 +212,7 @@ Module RutineMultiProcedura
         End Select
         If Simbolo <> " "c Then
             If Stringa.Length + ColonnaIniziale > ColonnaSimbolo Then
-                Stringa = Stringa.Substring(0, ColonnaSimbolo - ColonnaIniziale + 1)
+                Stringa = Stringa.Substring(0, ColonnaSimbolo - ColonnaIniziale)
             End If
         Else
             ' With ColonnaVirgola 50, ColonnaIniziale 5 and integer part "1234" (4 characters),
@@ -301,7 +302,7 @@ Module RutineMultiProcedura
             End If
             Riga = Riga & NumeroStr
         Next i
-        PrintLine(nFile, TAB(ColonnaIniziale), Riga & "\par")
+        PrintLine(nFile, Riga & "\par")
         '
     End Sub
     Public Function Padstrings(ByVal Stringa As String, ByVal LunghezzaFissa As Integer, ByVal AllineamentoaDestra As Integer) As String
@@ -344,6 +345,7 @@ Module RutineMultiProcedura
         Dimensioni = Grf.MeasureString(TestoDellaStringa, Fnt)
         Bmap.Dispose()
         Grf.Dispose()
+        Fnt.Dispose()
         '
         Return Dimensioni.Width
         '
