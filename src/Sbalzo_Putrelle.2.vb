@@ -257,6 +257,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         _permanentLoads.Dispose()
         _fillLoads.Dispose()
         _municipalSeismic.Dispose()
+        _endLoadCalc.Dispose()
 
         Me.Close()
 
