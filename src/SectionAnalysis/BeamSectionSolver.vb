@@ -1139,7 +1139,7 @@ Namespace Global.SectionAnalysis
             upperBound = Math.PI
 
             'calcolo delle coordinate angolari x1 e x2'
-            If (axisY <> 1) Then
+            If (Math.Abs(axisY) <> 1) Then
                 'calcolo della y (zeta poi divisa dallo 0 al 3.14) e quindi della inerzia (Gi') e area (X) reagenti
                 'si procede per tentativi in modo da determinare la y1 per la quale y1-Mi(y1)=0
                 Do
@@ -1162,7 +1162,7 @@ Namespace Global.SectionAnalysis
                     End If
                 Loop
             Else
-                ' Taken only when axisY is exactly 1, not -1; then the root of
+                ' Taken only when axisY is exactly 1 or -1; then the root of
                 ' CircularStaticMoment alone is sought.
                 Do
                     midAngle = (lowerBound + upperBound) / 2
@@ -1240,9 +1240,14 @@ Namespace Global.SectionAnalysis
                     ' Undoes the flip for results slots 8..15 pairwise (8 with 15 down to 11 with
                     ' 12) and mirrors the ordinates back.
                     Call NumberFormatter.Swap(results(7 + i), results(15 - i + 1))
+                    Call NumberFormatter.Swap(stresses(i), stresses(8 - i + 1))
                     temp = barPos(i)
                     barPos(i) = diameter - barPos(8 - i + 1)
                     barPos(8 - i + 1) = diameter - temp
+                Next i
+                For i = 1 To 2
+                    Call NumberFormatter.Swap(results(2 + 2 * i), results(2 + 2 * i + 1))
+                    Call NumberFormatter.Swap(stresses(7 + 2 * i), stresses(7 + 2 * i + 1))
                 Next i
             End If
 
@@ -1399,7 +1404,7 @@ Namespace Global.SectionAnalysis
                     concretePart = -webWidth * ordinate * (centroid - ordinate / 2) - (bottomWidth - webWidth) * bottomThickness * (centroid - bottomThickness / 2)
                 Case Else
                     concretePart = -webWidth * ordinate * (centroid - ordinate / 2) - (bottomWidth - webWidth) * bottomThickness * (centroid - bottomThickness / 2) - (topWidth - webWidth) * (ordinate - (height - topThickness)) *
-                        (ordinate - (ordinate - (height - topThickness)) / 2)
+                        (centroid - (ordinate - (ordinate - (height - topThickness)) / 2))
             End Select
 
             barPart = 0
@@ -1455,19 +1460,19 @@ Namespace Global.SectionAnalysis
                         concretePart = -webWidth * ordinate * (centroid - ordinate / 2) - (bottomWidth - webWidth) * bottomThickness * (centroid - bottomThickness / 2)      'caso 3
                     Case Else
                         concretePart = -webWidth * ordinate * (centroid - ordinate / 2) - (bottomWidth - webWidth) * bottomThickness * (centroid - bottomThickness / 2) - (topWidth - webWidth) *
-                            (ordinate - (height - topThickness)) * (ordinate - (ordinate - (height - topThickness)) / 2) 'caso 4
+                            (ordinate - (height - topThickness)) * (centroid - (ordinate - (ordinate - (height - topThickness)) / 2)) 'caso 4
                 End Select
 
             Else
                 'Funzione dall'intersezione hg e limite del rettangolo di effe
-                Select Case ordinate
+                Select Case neutralAxis
                     Case 0 To bottomThickness
                         concretePart = -bottomWidth * neutralAxis * (centroid - neutralAxis / 2)  'caso 1/2
                     Case bottomThickness To height - topThickness
                         concretePart = -webWidth * neutralAxis * (centroid - neutralAxis / 2) - (bottomWidth - webWidth) * bottomThickness * (centroid - bottomThickness / 2)      'caso 3
                     Case Else
                         concretePart = -webWidth * neutralAxis * (centroid - neutralAxis / 2) - (bottomWidth - webWidth) * bottomThickness * (centroid - bottomThickness / 2) - (topWidth - webWidth) *
-                            (neutralAxis - (height - topThickness)) * (neutralAxis - (neutralAxis - (height - topThickness)) / 2)
+                            (neutralAxis - (height - topThickness)) * (centroid - (neutralAxis - (neutralAxis - (height - topThickness)) / 2))
                 End Select
             End If
 
@@ -1555,7 +1560,7 @@ PLACCA1:
                         innerAngle = ArcCos(diameter * Math.Cos(angle) / innerDiameter)
                         result = result - (innerAngle * (1 + 4 * Math.Cos(innerAngle) ^ 2) / 64 - Math.Sin(innerAngle) * Math.Cos(innerAngle) * (15 - 2 * Math.Sin(innerAngle) ^ 2) / 192) * innerDiameter ^ 4
                     Case Is > complementAngle
-                        result = result - (Math.PI / 4) * innerDiameter ^ 2 * (innerDiameter ^ 2 / 16 + diameter ^ 2 * Math.Cos(angle) ^ 2)
+                        result = result - (Math.PI / 4) * innerDiameter ^ 2 * (innerDiameter ^ 2 / 16 + diameter ^ 2 * Math.Cos(angle) ^ 2 / 4)
                 End Select
             End If
 
