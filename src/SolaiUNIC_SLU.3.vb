@@ -10,7 +10,7 @@ Partial Public Class SolaiUNIC_SLU
     ''' </summary>
     Private Sub CalculateDesign()
         Dim topRequiredArea, requiredArea, barArea, leftSecondaryArea, rightSecondaryArea, secondaryArea, topSecondaryArea, value, dummy, rightMomentMax, rightMomentMin, leftMomentMax, leftMomentMin, moment As Double
-        Dim runCount As Short
+        Static runCount As Short
         Dim maxShear, minShear, neutralAxis, maxMomentPosition As Double
         Dim calcMode As String
         Dim bottomArea, ribWidth, bandWidth, widenedWidth, effectiveWidth, cover, rightReduction, leftReduction, barSize, totalHeight, toppingThickness, cantileverHeight, ribSpacing As Double
@@ -140,6 +140,7 @@ Partial Public Class SolaiUNIC_SLU
             OutputFileNumber = FreeFile()
             FileOpen(OutputFileNumber, StringTable.StringTable.GetString(392062), OpenMode.Append)
         End If
+        Try
         PrintLine(OutputFileNumber, "")
         PrintLine(OutputFileNumber, TAB(10), StringTable.StringTable.GetString(392092))
         PrintLine(OutputFileNumber, "")
@@ -687,7 +688,7 @@ checkBands:
                     Formatting.NumberFormatter.GetEnvelope(shearRow, loadCaseCount, maxShear, minShear, _shortSetting1, _shortSetting1)
                     rightMaxShear(span) = maxShear * ribSpacing
                     ComputeCubicSection(widenedWidth, ribSpacing * 100, totalHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, steelStress, allowableConcrete, moment * 100, requiredArea, secondaryArea)
-                    ComputeSectionResponse(effectiveWidth, ribSpacing * 100, totalHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, barArea, secondaryArea, moment * 100, _doubleValue3, _doubleValue2, neutralAxis)
+                    ComputeSectionResponse(widenedWidth, ribSpacing * 100, totalHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, barArea, secondaryArea, moment * 100, _doubleValue3, _doubleValue2, neutralAxis)
                     rightShearStress(span) = rightMaxShear(span) / (widenedWidth * (2 * totalHeight / 3 - cover + neutralAxis / 3))
                     If rightShearStress(span) < shearLimit Then Exit Do
                     If rightHalfBand(span) = 0 Then
@@ -1084,6 +1085,8 @@ checkRightBar:
         Next
         For side = 1 To 2
             If cantileverLength(side) <> 0 Then
+                cantileverHeight = cantileverTileHeight(side) + cantileverTopping(side)
+                requiredArea = Area(cantileverBarDiameter(side))
                 ' The final root area is the end span's second and top bars, plus the
                 ' cantilever bar, plus the end support bar.
                 secondaryArea = ((-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2 + (-topBarDiameter(1) * (side = 1)) ^ 2 + (-topBarDiameter(LeftRowCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 + cantileverBarDiameter(side) ^ 2 * 3.141592653589793 / 400 + supportBarDiameter(-1 * (side = 1) - RightRowCount * (side = 2)) ^ 2 * 3.141592653589793 / 400
@@ -1138,8 +1141,8 @@ checkRightBar:
                         SolveQuadratic(cantileverDeadLoad(side) + cantileverLiveLoad(side), cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2 + cantileverExtraDiameter(side) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
                     End If
                     topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverLength(side) - value
-                    If topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) < cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - LeftRowCount * (side = 2)) / 200 Then
-                        topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - LeftRowCount * (side = 2)) / 200
+                    If topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) < cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - RightRowCount * (side = 2)) / 200 Then
+                        topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - RightRowCount * (side = 2)) / 200
                     End If
                 End If
             End If
@@ -1275,9 +1278,7 @@ checkRightBar:
             For loadCase = 1 To loadCaseCount
                 SolveQuadratic(-load(RightRowCount - 1, loadCase) / 2, leftShear(RightRowCount - 1, loadCase), supportMoment(RightRowCount - 1, loadCase) + topBarResistance(RightRowCount - 1), leftZeros(RightRowCount - 1, loadCase), rightZeros(RightRowCount - 1, loadCase))
                 If rightZeros(RightRowCount - 1, loadCase) > spanLength(RightRowCount - 1) Then rightZeros(RightRowCount - 1, loadCase) = spanLength(RightRowCount - 1)
-                ' On this side a root at or below 0 becomes the full span, which gives 0 after
-                ' the subtraction below.
-                If rightZeros(RightRowCount - 1, loadCase) <= 0 Then rightZeros(RightRowCount - 1, loadCase) = spanLength(RightRowCount - 1)
+                If rightZeros(RightRowCount - 1, loadCase) <= 0 Then rightZeros(RightRowCount - 1, loadCase) = 0
             Next
             For loadCase = 1 To loadCaseCount
                 row(loadCase) = spanLength(RightRowCount - 1) - rightZeros(RightRowCount - 1, loadCase)
@@ -1659,7 +1660,7 @@ checkRightBar:
             PrintLoadValues(barLength, -2)
             PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
         End If
-        If Not AllZero(DisplayMode, cantileverBarDiameter) Then
+        If Not AllZero(2, cantileverBarDiameter) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(398974))
             PrintSupportValues(cantileverBarDiameter, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(399024))
@@ -1708,10 +1709,12 @@ checkRightBar:
             Print(OutputFileNumber, StringTable.StringTable.GetString(400096))
             PrintModeValues(sectionShearStress, -2)
         End If
+        Finally
         ' The file is closed before the editor starts, so the report is complete on disk.
         ' Shell is called with Wait set to False, so it returns without waiting for the editor
         ' to close.
         FileClose(OutputFileNumber)
+        End Try
         Shell(Formatting.NumberFormatter.EditorPath & StringTable.StringTable.GetString(400166) & Formatting.NumberFormatter.ReportPath & StringTable.StringTable.GetString(400172), AppWinStyle.NormalFocus, False)
     End Sub
 End Class
