@@ -39,7 +39,7 @@ Partial Public Class SolaiUNIC_SLU
         ag = 1 - ah
 
         'carico dovuto al massetto:
-        ah = ag * aj * ComputeBendingLoss(aj)
+        ah = ag * aj * ComputeBendingLoss(Round(aj * 100))
 
         'carichi totali
         ComputeSectionLoad = an + al + ah
