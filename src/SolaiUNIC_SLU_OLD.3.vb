@@ -144,6 +144,10 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             _concreteLabels(i).Visible = True
             _axisLabels(i + 1).Visible = True
             _altConcreteLabels(i).Visible = True
+            _loadBoxes(i).Visible = True
+            _bottomBarInputs(i).Visible = True
+            _fifthInputBoxes(i).Visible = True
+            _heightBoxes(i).Visible = True
         Next i
 
         _secondInputBoxes(0).Visible = True
