@@ -50,8 +50,8 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         ' With one span only B is filled, at indices 1..3, and BB is left as passed in.
         If n = 1 Then
             ReDim B(2, M)
-            B(1, 1) = -(_spanLengths(1) ^ 2) / 16
-            B(2, 1) = -(_spanLengths(1) ^ 2) / 16
+            B(1, 1) = -(_spanLengths(0) ^ 2) / 16
+            B(2, 1) = -(_spanLengths(0) ^ 2) / 16
             B(1, 2) = -1
             B(2, 2) = 0
             B(1, 3) = 0
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
                     ' BB(i,ok,1) is the rest, so the two ends always sum to the span's own load: L
                     ' for a unit distributed load, 1 for a unit point load, 0 for the end-moment
                     ' columns 2n and 2n+1.
-                    BB(i, ok, 0) = alfa * _spanLengths(i) / 2 + (P(i, ok, 0) + P(i, ok, 1)) / _spanLengths(i)
+                    BB(i, ok, 0) = alfa * _spanLengths(i) / 2 + (P(i, ok, 1) - P(i, ok, 0)) / _spanLengths(i)
                     BB(i, ok, 1) = alfa * _spanLengths(i) - BB(i, ok, 0)
                 Next
             Next
@@ -144,13 +144,13 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
                 For ok = n To 2 * n - 1
                     alfa = 0
                     If i = ok - n Then alfa = 1
-                    BB(i, ok, 0) = alfa + (P(i, ok, 0) + P(i, ok, 1)) / _spanLengths(i)
+                    BB(i, ok, 0) = alfa + (P(i, ok, 1) - P(i, ok, 0)) / _spanLengths(i)
                     BB(i, ok, 1) = alfa - BB(i, ok, 0)
                 Next
             Next
             For i = 0 To n - 1
                 For ok = 2 * n To 2 * n + 1
-                    BB(i, ok, 0) = (P(i, ok, 0) + P(i, ok, 1)) / _spanLengths(i)
+                    BB(i, ok, 0) = (P(i, ok, 1) - P(i, ok, 0)) / _spanLengths(i)
                     BB(i, ok, 1) = -BB(i, ok, 0)
                 Next
             Next
@@ -368,16 +368,16 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         Dim Spessore As Double
         Dim V As Double
 
-        ' Besides <=12 and >24, only the exact even values 14..24 match. Any other value leaves V
-        ' at 0, giving 18.
-        Select Case percento
+        ' The value is rounded to six decimals; a value between two even steps takes the factor
+        ' of the next even step.
+        Select Case Round(percento, 6)
             Case Is <= 12 : V = 0.675
-            Case 14 : V = 0.687
-            Case 16 : V = 0.7
-            Case 18 : V = 0.712
-            Case 20 : V = 0.725
-            Case 22 : V = 0.737
-            Case 24 : V = 0.75
+            Case Is <= 14 : V = 0.687
+            Case Is <= 16 : V = 0.7
+            Case Is <= 18 : V = 0.712
+            Case Is <= 20 : V = 0.725
+            Case Is <= 22 : V = 0.737
+            Case Is <= 24 : V = 0.75
             Case Is > 24 : V = 0.75
         End Select
         Spessore = 18 * (1 - V)
