@@ -11,7 +11,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ''' </summary>
     Private Sub GenerateReport()
         Dim areaA0, areaA, areaBase, areaSx, areaDx, areaB, areaB0, tmp, dummy, kv_c, kh_c, kv_t, kh_t, mFlett As Double
-        Dim runCount As Short
+        Static runCount As Short
         Dim tMax, tMin, xCls, Xx_AN As Double
         Dim V4C(7), Rbal_TA(7), V8(7), V9(7), areaNodo(7), areaFerro(6), areaTot(7), areaInf(6), areaMancante(7) As Double
         Dim k As Short
@@ -217,6 +217,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             OutputFile = FreeFile()
             FileOpen(OutputFile, StringTable.StringTable.GetString(377250), OpenMode.Append)
         End If
+        Try
         PrintLine(OutputFile, "")
         PrintLine(OutputFile, TAB(10), StringTable.StringTable.GetString(377280))
         PrintLine(OutputFile, "")
@@ -795,7 +796,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 If WDT5(j) = 0 Then
                     sigLim = x6
                 Else
-                    sigLim = (x0 - x6) / 2 + x6
+                    sigLim = (x0 * 100 - x6) / 2 + x6
                 End If
                 mFlett *= x0
                 ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaSx, mFlett * 100, _loadValueB, _loadValueA, xCls)
@@ -811,7 +812,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 If W5BW(j) = 0 Then
                     sigLim = x6
                 Else
-                    sigLim = (x0 - x6) / 2 + x6
+                    sigLim = (x0 * 100 - x6) / 2 + x6
                 End If
                 mFlett *= x0
                 ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaDx, mFlett * 100, _loadValueB, _loadValueA, xCls)
@@ -913,7 +914,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     NumberFormatter.FindExtremes(Kx_Max, n3, tMax, tMin, _zoneCode, _zoneCode)
                     vDx(j) = tMax * x0
                     ComputeLoadCurve(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaB)
-                    ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                    ComputeSectionForces(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
                     tauDx(j) = vDx(j) / (t1 * (2 * t_Tot / 3 - eta + xCls / 3))
                     If tauDx(j) < tauAdm Then
                         Exit Do
@@ -1360,6 +1361,8 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 
         For idxS = 1 To 2
             If pE(idxS) <> 0 Then
+                hSbalzo = snE(idxS) + ssE(idxS)
+                areaA = Area(diamSbalzo1(idxS))
                 areaB = ((-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + (-diamInf(1) * CShort(idxS = 1)) ^ 2 + (-diamInf(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 + diamSbalzo1(idxS) ^ 2 * Math.PI / 400 + diamNodoFin(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) ^ 2 * Math.PI / 400
                 ComputeSectionForces(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, PmE(idxS) * 100, sigFSbalzo(idxS), sigCSbalzo(idxS), xCls)
                 areaSbalzo(idxS) = areaB
@@ -1392,9 +1395,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     lungSbalzo2(idxS) = 0
                 Else
                     If _isCalculated Then
-                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + -diam2(1) * CShort(idxS = 1) + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     Else
-                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + -diam2(1) * CShort(idxS = 1) + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     End If
                     lungSbalzo2(idxS) = pE(idxS) - tmp
                     If lungSbalzo2(idxS) < resSbalzo(idxS) + incrSbalzo(idxS) Then
@@ -1405,13 +1408,13 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), idxS) = 0
                 Else
                     If _isCalculated Then
-                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + -diam2(1) * CShort(idxS = 1) + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     Else
-                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + -diam2(1) * CShort(idxS = 1) + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     End If
                     lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = pE(idxS) - tmp
-                    If lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) < resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2)) / 200 Then
-                        lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2)) / 200
+                    If lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) < resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200 Then
+                        lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200
                     End If
                 End If
             End If
@@ -1607,7 +1610,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     xDx(RowCount - 1, i) = lng(RowCount - 1)
                 End If
                 If xDx(RowCount - 1, i) <= 0 Then
-                    xDx(RowCount - 1, i) = lng(RowCount - 1)
+                    xDx(RowCount - 1, i) = 0
                 End If
             Next
             For i = 1 To n3
@@ -2049,7 +2052,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             PrintSpanLengths(luceCalcolo, -2)
             PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
         End If
-        If Not AllZero(_cantileverIndexC, diamSbalzo1) Then
+        If Not AllZero(2, diamSbalzo1) Then
             Print(OutputFile, StringTable.StringTable.GetString(384162))
             PrintCantileverValues(diamSbalzo1, 0)
             Print(OutputFile, StringTable.StringTable.GetString(384212))
@@ -2100,9 +2103,11 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             PrintCantileverRow(tauSbalzo2, -2)
         End If
 
+        Finally
         ' The file is closed before the editor is launched, so the editor sees the complete
         ' report.
         FileClose(OutputFile)
+        End Try
         Shell(NumberFormatter.EditorPath & StringTable.StringTable.GetString(385354) & NumberFormatter.ReportPath & StringTable.StringTable.GetString(385360), AppWinStyle.NormalFocus)
     End Sub
 
