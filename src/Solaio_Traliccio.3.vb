@@ -68,7 +68,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Dim peso_soletta_nervature As Double = percento_m2_nervature * spessore_soletta * 2500 'kg/m^3
         ' The ribs and the block zone together make up the whole square metre.
         Dim percento_m2_soletta As Double = 1 - percento_m2_nervature
-        Dim peso_solo_pignatte As Double = percento_m2_soletta * spessore_soletta * Me.ComputeResidualCapacity(spessore_soletta)
+        Dim peso_solo_pignatte As Double = percento_m2_soletta * spessore_soletta * Me.ComputeResidualCapacity(CDbl(e.Substring(e.Length - 2)))
         Return peso_soletta + peso_soletta_nervature + peso_solo_pignatte
 
     End Function
