@@ -586,6 +586,8 @@ RipasseVerticale1:
         _depthBoxes(26).Valore = NumberFormatter.PUJB3Qh7Asj(DistInf, 2)
         E12Z = (E17Z - Sqrt(E17Z ^ 2 - 2 * G2 * Bw11)) / G2
         E12Z = NumberFormatter.GDLB3tkJa9I(E12Z, 5, 2, 1)
+        DistSup = 0
+        DistInf = 0
         Select Case -1 * CShort(E13Z22 <> 0) - 2 * CShort(E15Z22 <> 0)
             Case 1
                 _cachedValue3 = 0
