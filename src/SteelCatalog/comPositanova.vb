@@ -349,7 +349,7 @@ Public Class ProfileSection
             Case "518" : Hf = 14.0
             Case "520" : Hf = 15.88
             Case "522" : Hf = 19.14
-            Case "524" : Hf = 12.14
+            Case "524" : Hf = 22.14
             Case "526" : Hf = 25.68
             Case "528" : Hf = 30.81
             Case "530" : Hf = 35.14
