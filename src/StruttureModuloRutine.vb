@@ -126,8 +126,8 @@ Module StruttureModuloRutine
         Select Case bytPosizione
             ' The fraction is dropped first and is only remembered in bNonNull, so methods 0 and 2
             ' ignore it. Example: 24.9 with step 10 and method 2 gives 20, since the remainder is
-            ' 4 < 5. The integer part and the step go through CInt for the integer division, so
-            ' the integer part must fit in the Integer range.
+            ' 4 < 5. The quotient of the integer part by the step goes through CInt, so it must
+            ' fit in the Integer range.
             Case 0
                 'per prima cosa verifichiamo se vi sono numeri decimali
                 If dblNumero - Fix(dblNumero) > 0 Then
@@ -138,7 +138,7 @@ Module StruttureModuloRutine
                 'isoliamo la parte intera del numero
                 dblNumero = Fix(dblNumero)
                 'verifichiamo quante volte sta l'arrotondamento nella parte intera del numero
-                MultipliDiUnNumero = CInt(dblNumero) \ CInt(dblArrotondamento)
+                MultipliDiUnNumero = CInt(Fix(dblNumero / dblArrotondamento))
                 dblArrotondatoRelativo = MultipliDiUnNumero
                 'determiniamo il resto della divisione
                 Resto = dblNumero - dblArrotondatoRelativo * dblArrotondamento
@@ -207,11 +207,11 @@ Module StruttureModuloRutine
         strNumero = Numero.ToString("N" & Decimali.ToString)
 
         ParteDecimale = ""
-        ' With Decimali 0 the N0 text has no comma, so the number is returned unchanged with its
-        ' fraction, and ParteDecimale stays empty.
+        ' With Decimali 0 the N0 text has no comma, so the number is returned rounded to a whole
+        ' number, as N0 shows it, and ParteDecimale stays empty.
         If strNumero.IndexOf(","c) = -1 Then
             'numero senza parte decimale
-            Tronca = Numero
+            Tronca = Math.Round(Numero, MidpointRounding.AwayFromZero)
             Exit Function
         Else
             'ricerchiamo la posizione della virgola
@@ -234,6 +234,17 @@ Module StruttureModuloRutine
             Return Numero
         End If
 
+    End Function
+
+    '-------------------------------------------------------
+    'tronca il numero alle cifre decimali richieste senza arrotondare
+    Private Function TroncaDecimali(ByVal Numero As Double, ByVal Decimali As Integer) As Double
+        'NaN, infiniti e numeri oltre il campo del Decimal restano come sono
+        If Double.IsNaN(Numero) OrElse Math.Abs(Numero) >= 1.0E+28 Then Return Numero
+        Dim Valore As Decimal = CDec(Numero)
+        Dim Fattore As Decimal = CDec(10 ^ Math.Min(Decimali, 28))
+        Dim Intero As Decimal = Decimal.Truncate(Valore)
+        Return CDbl(Intero + Decimal.Truncate((Valore - Intero) * Fattore) / Fattore)
     End Function
 
     '-------------------------------------------------------
@@ -296,8 +307,8 @@ Module StruttureModuloRutine
         If nDecimali > MAX_DECIMALI Then nDecimali = MAX_DECIMALI
 
         ' One extra decimal is formatted and its last character is cut off: 1.2345 with 2 gives
-        ' "1,235" and then "1,23". Double.Parse reads the result with the current culture.
-        sNumero = Numero.ToString("N" & (nDecimali + 1).ToString)
+        ' "1,234" and then "1,23". Double.Parse reads the result with the current culture.
+        sNumero = TroncaDecimali(Numero, nDecimali + 1).ToString("N" & (nDecimali + 1).ToString)
         sNumero = sNumero.Substring(0, CInt(sNumero.Length - 1))
 
         Return Double.Parse(sNumero)
@@ -595,7 +606,7 @@ Module StruttureModuloRutine
         TestoX = CInt(Punto.X - SizeStampata.Width / 2)
 
         '*** STAMPA DEL TESTO AL CENTRO È A PUNTO.Y
-        g.DrawString(Testo, FontDedicato, New SolidBrush(Color.Black), TestoX, Punto.Y)
+        g.DrawString(Testo, FontDedicato, Brushes.Black, TestoX, Punto.Y)
 
         ' disposing of our font object
         FontDedicato.Dispose()
@@ -777,7 +788,7 @@ Module StruttureModuloRutine
         PathSotto.CloseFigure()
 
         If Sopra Then
-            g.FillPath(New HatchBrush(System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.Transparent), PathSopra)
+            g.FillPath(Tratteggio, PathSopra)
             Bordo.DashStyle = Drawing2D.DashStyle.Solid
             g.DrawPath(Bordo, PathSopra)
             Bordo.DashStyle = Drawing2D.DashStyle.Dash
@@ -785,7 +796,7 @@ Module StruttureModuloRutine
         Else
             Bordo.DashStyle = Drawing2D.DashStyle.Dash
             g.DrawPath(Bordo, PathSopra)
-            g.FillPath(New HatchBrush(System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.Transparent), PathSotto)
+            g.FillPath(Tratteggio, PathSotto)
             Bordo.DashStyle = Drawing2D.DashStyle.Solid
             g.DrawPath(Bordo, PathSotto)
         End If
@@ -834,13 +845,13 @@ Module StruttureModuloRutine
             g.DrawEllipse(Bordo, 0, 0, 2 * rDe, 2 * rDe)
             ' The core is painted over the outer fill in Gainsboro, which is how the hollow is
             ' shown.
-            g.FillEllipse(New SolidBrush(Color.Gainsboro), rDe - rDi, rDe - rDi, 2 * rDi, 2 * rDi)
+            g.FillEllipse(Brushes.Gainsboro, rDe - rDi, rDe - rDi, 2 * rDi, 2 * rDi)
             g.DrawEllipse(Bordo, rDe - rDi, rDe - rDi, 2 * rDi, 2 * rDi)
         Else
             'disegna a tinta piena
             g.FillEllipse(Normale, 0, 0, 2 * rDe, 2 * rDe)
             g.DrawEllipse(Bordo, 0, 0, 2 * rDe, 2 * rDe)
-            g.FillEllipse(New SolidBrush(Color.Gainsboro), rDe - rDi, rDe - rDi, 2 * rDi, 2 * rDi)
+            g.FillEllipse(Brushes.Gainsboro, rDe - rDi, rDe - rDi, 2 * rDi, 2 * rDi)
             g.DrawEllipse(Bordo, rDe - rDi, rDe - rDi, 2 * rDi, 2 * rDi)
         End If
 
@@ -906,13 +917,15 @@ Module StruttureModuloRutine
             rect01 = New Rectangle(0, CInt(asse), rP * 2, 2 * rP - CInt(asse))
             rectangle02 = New Region(rect01)
             rRegion.Exclude(rectangle02)
+            rectangle02.Dispose()
         Else
             rect01 = New Rectangle(0, 0, rP * 2, 2 * rP - CInt(asse))
             rectangle03 = New Region(rect01)
             rRegion.Exclude(rectangle03)
+            rectangle03.Dispose()
         End If
 
-        g.FillRegion(New HatchBrush(System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.Transparent), rRegion)
+        g.FillRegion(Tratteggio, rRegion)
 
         g.DrawEllipse(Bordo, 0, 0, 2 * rP, 2 * rP)    'bordo esterno
         ' With DI 0 the inner circle is skipped and the section is drawn solid.
@@ -925,6 +938,7 @@ Module StruttureModuloRutine
         Tratteggio.Dispose()
         Normale.Dispose()
         rPath.Dispose()
+        rRegion.Dispose()
 
     End Sub
 
@@ -943,7 +957,9 @@ Module StruttureModuloRutine
 
         ' The matrix flips Y so that positive ordinates go up. The appended translation then puts
         ' the origin at (Xterna, Yterna).
-        RiquadroDisegno.Transform = New Matrix(1, 0, 0, -1, 0, 0)
+        Dim Ribaltamento As New Matrix(1, 0, 0, -1, 0, 0)
+        RiquadroDisegno.Transform = Ribaltamento
+        Ribaltamento.Dispose()
         RiquadroDisegno.TranslateTransform(Xterna, Yterna, MatrixOrder.Append)
 
         ' The cap path is in pen-width units, so the arrow head grows with the 3-pixel pen.
@@ -996,9 +1012,9 @@ Module StruttureModuloRutine
         ' drawing on it starts from the axes origin.
         RiquadroDisegno.TranslateTransform(Xterna, Yterna, MatrixOrder.Append)
         Dim StaffLetterario As New Font("Courier new", 16, FontStyle.Bold, GraphicsUnit.Pixel)
-        RiquadroDisegno.DrawString("O", StaffLetterario, New SolidBrush(Color.Blue), -20, 0)
-        RiquadroDisegno.DrawString("x", StaffLetterario, New SolidBrush(Color.Blue), Lterna - Bordo - 10, -20)
-        RiquadroDisegno.DrawString("y", StaffLetterario, New SolidBrush(Color.Blue), 5, -Hterna + Bordo)
+        RiquadroDisegno.DrawString("O", StaffLetterario, Brushes.Blue, -20, 0)
+        RiquadroDisegno.DrawString("x", StaffLetterario, Brushes.Blue, Lterna - Bordo - 10, -20)
+        RiquadroDisegno.DrawString("y", StaffLetterario, Brushes.Blue, 5, -Hterna + Bordo)
 
         'inserimento delle coordinate di X e Y
         Dim staff As New Font("Tahoma", 9, GraphicsUnit.Pixel)    'bisogna impostare la scala a pixel!!!!!!!!!!
@@ -1012,7 +1028,7 @@ Module StruttureModuloRutine
             If y <> 0 Then
                 Stringa = coordy.ToString
                 PunteggioDiStampa = CInt(RiquadroDisegno.MeasureString(Stringa, staff).Width)
-                RiquadroDisegno.DrawString(Stringa, staff, New SolidBrush(Color.Red), CInt(y - PunteggioDiStampa / 2), 15)
+                RiquadroDisegno.DrawString(Stringa, staff, Brushes.Red, CInt(y - PunteggioDiStampa / 2), 15)
             End If
             NumLinee += 1
             ' coordy uses the same NumLinee as y, so each label shows the model coordinate of its
@@ -1028,7 +1044,7 @@ Module StruttureModuloRutine
             If yOrdinata <> 0 Then
                 Stringa = coordy.ToString
                 PunteggioDiStampa = CInt(RiquadroDisegno.MeasureString(Stringa, staff).Width)
-                RiquadroDisegno.DrawString(Stringa, staff, New SolidBrush(Color.Red), -15 - PunteggioDiStampa, CInt(-yOrdinata - 9 / 2))
+                RiquadroDisegno.DrawString(Stringa, staff, Brushes.Red, -15 - PunteggioDiStampa, CInt(-yOrdinata - 9 / 2))
             End If
             NumLinee += 1
             coordy = CInt(NumLinee * nDim)
@@ -1039,6 +1055,9 @@ Module StruttureModuloRutine
         altrapenna.Dispose()
         staff.Dispose()
         penne.Dispose()
+        Punta.Dispose()
+        SistemaCartesiano.Dispose()
+        StaffLetterario.Dispose()
 
     End Sub
 
