@@ -372,7 +372,7 @@ Public Class geoPolygon
                     If x >= pt.X Then
                         'CASI PARTICOLARI DI INTERSEZIONE CON UN ESTREMO DELLE RETTE.-
                         'Case 1-. Intersection in A
-                        If GetPoint(i).X = x Then
+                        If GetPoint(i).X = x AndAlso Not (GetPoint(B).X = x AndAlso GetPoint(B).Y = pt.Y) Then
                             If GetPoint(B).X = x Then 'Lato verticale
                                 Intersections += 1
                             End If
@@ -484,10 +484,11 @@ Public Class geoPolygon
         ' X comes from the moment about Y, and Y from the moment about X. Example: the unit square
         ' listed clockwise as (0,0),(0,1),(1,1),(0,1)... listed as (0,0),(0,1),(1,1),(1,0) gives
         ' both moments 0.5 and area 1, so the centroid is (0.5, 0.5). Listed counterclockwise,
-        ' both moments become -0.5 while Area stays positive. A polygon with Area 0 makes these
-        ' divisions yield NaN or infinity instead of throwing.
-        RetVal.X = MomentoStaticoY() / Area()
-        RetVal.Y = MomentoStaticoX() / Area()
+        ' both moments become -0.5 while Area stays positive. AreaConSegno always has the sign
+        ' opposite to the moments, so the negated moments are divided by it. A polygon with Area 0
+        ' makes these divisions yield NaN or infinity instead of throwing.
+        RetVal.X = -MomentoStaticoY() / AreaConSegno()
+        RetVal.Y = -MomentoStaticoX() / AreaConSegno()
         Return RetVal
     End Function
     'Interfaccia ICloneable
