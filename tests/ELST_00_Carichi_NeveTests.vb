@@ -18,7 +18,7 @@ Public Class ELST_00_Carichi_NeveTests
             Assert.Equal(0.4 * suolo, d.Carico, 4)
             Assert.Equal({0.5, 0.2, 0.0}, {d.PSI_0, d.PSI_1, d.PSI_2})
             Assert.Contains("- zona:  1,00 MEDIO" & vbCrLf, d.DescrizioneCarichi)
-            Assert.Contains("Carico NEVE sul suolo qk [kN/mq]:" & Printing.ReportPrinter.FitString("0,40", 6, 0), d.DescrizioneCarichi)
+            Assert.Contains("Carico NEVE sul suolo qk [kN/mq]:" & Printing.ReportPrinter.FitString(suolo.ToString("0.00"), 6, 0), d.DescrizioneCarichi)
         End Using
     End Sub
 

@@ -13,7 +13,7 @@ Public Class ELST_00_Carichi_StrutturaRipartizioneTests
             ' 4 cm at 20 kN/mc.
             Assert.Equal(0.8, d.Carico, 6)
             Assert.Equal("Struttura di ripartizione: " & vbCrLf & "Parquet su cartongesso" & vbCrLf &
-                         "Spessore =   4,00 cm" & vbCrLf & "(c" & "Peso specifico = " & ChrW(947) & " = 20,00 kN/mc)" & vbCrLf,
+                         "Spessore =   4,00 cm" & vbCrLf & "(" & "Peso specifico = " & ChrW(947) & " = 20,00 kN/mc)" & vbCrLf,
                          d.CaratteristicheStrutturaRipartizione)
         End Using
     End Sub
