@@ -49,6 +49,10 @@ Public Class ELST_00_Carichi_FinitureTests
             d.GetCoefficientBox().Valore = 1.0
             d.OptionC1.Checked = True
             Assert.Equal(0.24, d.LoadInputD.Valore, 6)
+            ' The screed typed as a load is reported with that load, not with the thickness.
+            d.OptionC5.Checked = True
+            d.ScreedLoadInput.Text = "0,6"
+            Assert.Contains("[27758]" & Formatting.NumberFormatter.FormatValue(0.6, -2), d.DescrizioneCarichi)
             ' A group whose total is zero is left out; the sixth load is typed and reported alone.
             d.CoatingInput.Text = "0"
             d.FloorInput.Text = "0"

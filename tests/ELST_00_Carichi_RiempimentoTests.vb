@@ -107,6 +107,11 @@ Public Class ELST_00_Carichi_RiempimentoTests
         Dim messaggi As List(Of String) = Modali.Esegui(Sub() d.GetActionButton().PerformClick())
         Assert.Single(messaggi)
         Assert.True(d.Visible)
+        ' A tile that fits is taken, with no element thickness to compare it with.
+        d.cboTavellone.Items.Add("8; 25; 90")
+        d.cboTavellone.SelectedIndex = d.cboTavellone.Items.Count - 1
+        Assert.Empty(Modali.Esegui(Sub() d.GetActionButton().PerformClick()))
+        Assert.False(d.Visible)
         d.Dispose()
     End Sub
 
