@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 ''' <summary>
 ''' ELST_2_VerSezQ (Solo 1 Campata > Balconi > In C.A. Tipo Sandwich): a polygonal section with bars
@@ -146,6 +147,30 @@ Public Class ELST_2_VerSezQTests
     End Sub
 
     <Fact>
+    Public Sub DueAperturePerLaStessaAperturaVengonoDisegnate()
+        ' 120 x 120 with three 40-wide openings: the tall right one (x 70..110) is reached from the
+        ' corner, the top-left and bottom-left ones both from the right one, one after the other.
+        Dim contorno As Double() = {120, 120, 120, 0, 0, 0, 0, 120, 120, 120, 110, 110, 70, 110, 50, 110,
+                                    10, 110, 10, 70, 50, 70, 50, 110, 70, 110, 70, 30, 50, 30, 50, 50,
+                                    10, 50, 10, 10, 50, 10, 50, 30, 70, 30, 70, 10, 110, 10, 110, 110}
+        Dim f = Apri()
+        Try
+            FerriDiPartenza(f)
+            f.barCountBox.Valore = 4
+            Dim x = CType(GetType(ELST_2_VerSezQ).GetField("_upperNumericBoxes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BoxNumerico.BoxNumerico())
+            Dim y = CType(GetType(ELST_2_VerSezQ).GetField("_barBoxes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BoxNumerico.BoxNumerico())
+            f.vertexCountBox.Valore = 24
+            For i = 1 To 24
+                x(i).Valore = contorno(2 * i - 2) : y(i).Valore = contorno(2 * i - 1)
+            Next
+            Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
+            Assert.NotNull(f.Lavagna.Image)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub IlCalcoloChiedeTreVerticiEUnaSollecitazioneEOgniModificaLoAnnulla()
         Dim f = Apri()
         Try
@@ -184,6 +209,23 @@ Public Class ELST_2_VerSezQTests
         Finally
             f.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnaSezioneScartataNonVaInRelazione()
+        Modali.NellaCartellaDiProva(Sub(cartella)
+            Dim f = Apri()
+            Try
+                ' The rectangle listed counterclockwise, as in the case "antiorario" above.
+                Rettangolo(f)
+                f.TemperatureBox.Valore = 30 : f.WeightBox.Valore = 0
+                f.ApexBox.Valore = 0 : f.SlantBox.Valore = 50
+                Assert.Contains("[412340]", Assert.Single(Modali.Esegui(Sub() f.ActionButton.PerformClick())))
+                Assert.False(File.Exists(cartella & "[145310]"))
+            Finally
+                f.Close()
+            End Try
+        End Sub)
     End Sub
 
     <Fact>
