@@ -40,6 +40,19 @@ Public Class GeometriaTests
         Assert.False(quadrato.PtInPolygon(New geoPoint(3, 1)))
         Assert.True(quadrato.PtInPolygon(New geoPoint(2, 1), True))
         Assert.False(quadrato.PtInPolygon(New geoPoint(2, 1), False))
+
+        ' Il raggio da (1, 2) tocca la punta (4, 2) del lato verticale e attraversa un solo lato.
+        Dim punta As geoPolygon = Poligono(0, 0, 4, 0, 4, 2, 3, 1, 2, 4, 0, 4)
+        Assert.True(punta.PtInPolygon(New geoPoint(1, 2)))
+    End Sub
+
+    <Fact>
+    Public Sub BaricentroInEntrambiIVersi()
+        ' Rettangolo 1x2 con baricentro (0.5, 1) più quadrato con (1.5, 0.5): G = (5/6, 5/6).
+        For Each s In {SezioneL(), Poligono(2, 0, 2, 1, 1, 1, 1, 2, 0, 2, 0, 0)}
+            Assert.Equal(5 / 6, s.Baricentro.X, 9)
+            Assert.Equal(5 / 6, s.Baricentro.Y, 9)
+        Next
     End Sub
 
 End Class
