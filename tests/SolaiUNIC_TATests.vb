@@ -11,7 +11,8 @@ Public Class SolaiUNIC_TATests
     End Function
 
     ' The report goes to the working folder under its hidden name; the editor is /bin/true.
-    Private Shared Function Calcola(ByVal f As SolaiUNIC_TA, ByRef relazione As String()) As List(Of String)
+    ' The form's first report is written afresh, the later ones are appended under the other name.
+    Private Shared Function Calcola(ByVal f As SolaiUNIC_TA, ByRef relazione As String(), Optional ByVal nome As String = "[377166]") As List(Of String)
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "solaiunic_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
         Dim vecchiaCartella As String = Environment.CurrentDirectory
@@ -20,7 +21,7 @@ Public Class SolaiUNIC_TATests
         Formatting.NumberFormatter.EditorWP = "/bin/true"
         Try
             Dim messaggi As List(Of String) = Modali.Esegui(Sub() f.cmdCalcola.PerformClick())
-            Dim file As String = Path.Combine(cartella, "[377166]")
+            Dim file As String = Path.Combine(cartella, nome)
             relazione = If(IO.File.Exists(file), IO.File.ReadAllLines(file), Nothing)
             Return messaggi
         Finally
@@ -38,19 +39,19 @@ Public Class SolaiUNIC_TATests
     Public Sub DueCampateUgualiDannoIMomentiDiTreMomentiNellaRelazione()
         Dim f = Apri()
         Try
-            ' 40x20 + 16: 0.16·2500 + 0.2·0.2·2500 + 0.8·0.2·585 = 593.6, rounded to 595
-            Assert.Equal(595.0, f.CR1.Valore)
+            ' 40x20 + 16: 0.16·2500 + 0.2·0.2·2500 + 0.8·0.2·495 = 579.2, rounded to 580
+            Assert.Equal(580.0, f.CR1.Valore)
             f.BoxNCampate.Valore = 2
             f.BoxL1.Valore = 4 : f.BoxL2.Valore = 4
             f.BoxB1.Valore = 30 : f.BoxB2.Valore = 30 : f.BoxB3.Valore = 30
             f.CR2.Valore = 200 : f.CR3.Valore = 100 : f.CR4.Valore = 200
             Dim relazione As String() = Nothing
             Assert.Empty(Calcola(f, relazione))
-            ' case 1, every span at 1095: M_B = -qL²/8 = -2190; case 2, 1095 and 795: -(1095 + 795)·16/16
-            Assert.EndsWith("0,0            -2.190,0                 0,0", Riga(relazione, "[379416] 1[379474]"))
-            Assert.EndsWith("0,0            -1.890,0                 0,0", Riga(relazione, "[379416] 2[379474]"))
-            ' shears of case 1: qL/2 ± M_B/L = 2190 - 547.5 and 2190 + 547.5
-            Assert.EndsWith("1.642,5             2.737,5", Riga(relazione, "[379606] 1[379664]"))
+            ' case 1, every span at 1080: M_B = -qL²/8 = -2160; case 2, 1080 and 780: -(1080 + 780)·16/16
+            Assert.EndsWith("0,0            -2.160,0                 0,0", Riga(relazione, "[379416] 1[379474]"))
+            Assert.EndsWith("0,0            -1.860,0                 0,0", Riga(relazione, "[379416] 2[379474]"))
+            ' shears of case 1: qL/2 ± M_B/L = 2160 - 540 and 2160 + 540
+            Assert.EndsWith("1.620,0             2.700,0", Riga(relazione, "[379606] 1[379664]"))
             ' net span 4 - 0.15 - 0.15
             Assert.EndsWith("3,70                3,70", Riga(relazione, "[377600]"))
         Finally
@@ -65,19 +66,19 @@ Public Class SolaiUNIC_TATests
             f.BoxL1.Valore = 4
             f.BoxB1.Valore = 30 : f.BoxB2.Valore = 30
             Dim relazione As String() = Nothing
-            ' no cantilever: both ends -qL²/16 = -595·16/16
+            ' no cantilever: both ends -qL²/16 = -580·16/16
             Calcola(f, relazione)
-            Assert.EndsWith("-595,0              -595,0", Riga(relazione, "[379416] 1[379474]"))
+            Assert.EndsWith("-580,0              -580,0", Riga(relazione, "[379416] 1[379474]"))
             ' cantilever 1.2 m, 500 + 400 and 100 at its end: -(900·1.44/2 + 120) loaded, -(500·1.44/2 + 120) not
             f.BoxSD1.Valore = 1.2 : f.BoxSD2.Valore = 500 : f.BoxSD3.Valore = 400 : f.BoxSD4.Valore = 100
-            Calcola(f, relazione)
-            Assert.EndsWith("-768,0              -595,0", Riga(relazione, "[379416] 1[379474]"))
-            Assert.EndsWith("-480,0              -595,0", Riga(relazione, "[379416] 2[379474]"))
+            Calcola(f, relazione, "[377250]")
+            Assert.EndsWith("-768,0              -580,0", Riga(relazione, "[379416] 1[379474]"))
+            Assert.EndsWith("-480,0              -580,0", Riga(relazione, "[379416] 2[379474]"))
             ' seismic zone: 0.4 of the vertical loads added (the live one by a third), 0.4 taken off the unloaded one
             f.ZonaSi.PerformClick()
-            Calcola(f, relazione)
-            Assert.EndsWith("-998,4              -595,0", Riga(relazione, "[379416] 1[379474]"))
-            Assert.EndsWith("-288,0              -595,0", Riga(relazione, "[379416] 2[379474]"))
+            Calcola(f, relazione, "[377250]")
+            Assert.EndsWith("-998,4              -580,0", Riga(relazione, "[379416] 1[379474]"))
+            Assert.EndsWith("-288,0              -580,0", Riga(relazione, "[379416] 2[379474]"))
         Finally
             f.Close()
         End Try
