@@ -54,6 +54,9 @@ Public Class SolaiUNIC_TATests
             Assert.EndsWith("1.620,0             2.700,0", Riga(relazione, "[379606] 1[379664]"))
             ' net span 4 - 0.15 - 0.15
             Assert.EndsWith("3,70                3,70", Riga(relazione, "[377600]"))
+            ' equal spans: the shear stresses at the right ends mirror those at the left ends
+            Assert.EndsWith("2,53                3,38", Riga(relazione, "[381014]"))
+            Assert.EndsWith("3,38                2,53", Riga(relazione, "[381254]"))
         Finally
             f.Close()
         End Try
@@ -79,6 +82,28 @@ Public Class SolaiUNIC_TATests
             Calcola(f, relazione, "[377250]")
             Assert.EndsWith("-998,4              -580,0", Riga(relazione, "[379416] 1[379474]"))
             Assert.EndsWith("-288,0              -580,0", Riga(relazione, "[379416] 2[379474]"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LoStessoSbalzoDaSoloAUnoOAllAltroEstremoHaLeStesseVerifiche()
+        Dim f = Apri()
+        Try
+            f.BoxL1.Valore = 4
+            f.BoxB1.Valore = 30 : f.BoxB2.Valore = 30
+            Dim primo As String() = Nothing, secondo As String() = Nothing
+            f.BoxSS1.Valore = 1.2 : f.BoxSS2.Valore = 500 : f.BoxSS3.Valore = 400 : f.BoxSS4.Valore = 100
+            Calcola(f, primo)
+            f.BoxSS1.Valore = 0
+            f.BoxSD1.Valore = 1.2 : f.BoxSD2.Valore = 500 : f.BoxSD3.Valore = 400 : f.BoxSD4.Valore = 100
+            Calcola(f, secondo, "[377250]")
+            ' the cantilever's stresses, at its root and at the checked section, in either column
+            For Each voce As String In {"[384654]", "[384724]", "[385074]", "[385144]"}
+                Assert.Equal(Riga(primo, voce).Replace("[400418]", "").Split(" "c).Last(Function(t) t <> ""),
+                             Riga(secondo, voce).Replace("[400418]", "").Split(" "c).Last(Function(t) t <> ""))
+            Next
         Finally
             f.Close()
         End Try
