@@ -135,6 +135,11 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             Assert.False(f.fifthNumericBox.Visible)
             Assert.False(f.WidthNumeric.Visible)
             Assert.Equal({"Solai insufficienti per il modello prescelto."}, Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
+            ' rialzandolo tornano anche i carichi aggiuntivi delle righe
+            f.TabHost.SelectedTab = f.ThirdTab
+            f.MaterialNumeric.Valore = 1
+            Assert.True(f.carF1Box.Visible)
+            Assert.True(f.cacV1Box.Visible)
         Finally
             f.Close()
         End Try
@@ -151,10 +156,13 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             Assert.Equal(10, f.cboInterasseTravetti.Items.Count)
             Assert.Equal(10, f.cboAltezzaLaterizio.Items.Count)
             ' laterizio 16, travetto 8, interasse 50: 1 + 0,64 + 0,84·0,16·5,4 = 2,366, a 0,05 per eccesso
+            f.cboAltezzaLaterizio_Sbalzo_S.SelectedIndex = f.cboAltezzaLaterizio_Sbalzo_S.Items.Add("16")
             f.cboLarghezzaTravetto.SelectedIndex = f.cboLarghezzaTravetto.Items.Add("8")
             f.cboInterasseTravetti.SelectedIndex = f.cboInterasseTravetti.Items.Add("50")
             f.cboAltezzaLaterizio.SelectedIndex = f.cboAltezzaLaterizio.Items.Add("16")
             Assert.Equal(2.4, f.fourteenthNumericBox.Valore, 9)
+            ' lo sbalzo sinistro, 16 + 4 anch'esso, segue travetto e interasse
+            Assert.Equal(2.4, f.ppSsBox.Valore, 9)
         Finally
             f.Close()
         End Try
