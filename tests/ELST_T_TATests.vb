@@ -24,6 +24,14 @@ Public Class ELST_T_TATests
         Return Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), Nothing, risposta)
     End Function
 
+    ' colore di fondo della lavagna ridisegnata: grigio senza errori, giallo con un errore
+    Private Shared Function Fondo(ByVal f As ELST_T_TA) As Integer
+        Using b As New Bitmap(f.Lavagna.Width, f.Lavagna.Height)
+            f.Lavagna.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+            Return b.GetPixel(690, 230).ToArgb()
+        End Using
+    End Function
+
     <Fact>
     Public Sub CompressioneSempliceSuSezioneRettangolare()
         Dim f As ELST_T_TA = Apri()
@@ -130,6 +138,25 @@ Public Class ELST_T_TATests
             Assert.Equal(2, messaggi.Count)
             Assert.Contains(StringTable.StringTable.GetString(419146), messaggi(1))
             Assert.Equal(0.0, f.InputBox9.Valore)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaLavagnaRidisegnataMostraIlVerdettoDellArmaturaTesa()
+        Dim f As ELST_T_TA = Apri()
+        Try
+            ' sforzo normale 1: conta l'armatura tesa sotto l'asse neutro, 2ø12 = 2.26 < 0.0015 * 1800
+            Rettangolo(f, 1000, 1)
+            f.SlotPanel4.Testo = "2ø12"
+            f.cboTipoDiFerro.SelectedItem = "Fe-430"
+            Calcola(f, DialogResult.Yes)
+            Assert.Equal(Color.LightGoldenrodYellow.ToArgb(), Fondo(f))
+            ' senza momento la sezione è tutta tesa: contano anche i 2ø20 in alto
+            f.InputBox1.Valore = 0
+            Calcola(f, DialogResult.Yes)
+            Assert.Equal(Color.Gainsboro.ToArgb(), Fondo(f))
         Finally
             f.Close()
         End Try
