@@ -62,14 +62,14 @@ Public Class Solaio_TraliccioTests
                               f.GradeSelector.SelectedItem = "FeB 44k"
                           End Sub)
             Luce(f, 5.2)
-            ' Ribs 0.22 every 0.62 m: 100 + 0.3548 * 0.2 * 2500 + 0.6452 * 0.2 * 585 = 352.9, to 355.
-            Assert.Equal(355.0, f.CR1.Valore)
+            ' Ribs 0.22 every 0.62 m: 100 + 0.3548 * 0.2 * 2500 + 0.6452 * 0.2 * 495 = 341.3, to 345.
+            Assert.Equal(345.0, f.CR1.Valore)
             Assert.Equal(2600.0, f.Tas1.Valore)
             Assert.Equal(99.0, f.Tas2.Valore)
             Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
-            ' q = 655 * 0.62 = 406.1 daN/m on 5.46 m.
-            Assert.Equal(1108.65, f.S1.Valore, 6)
-            Assert.Equal(1210.65, f.S4.Valore, 6)
+            ' q = 645 * 0.62 = 399.9 daN/m on 5.46 m.
+            Assert.Equal(1091.73, f.S1.Valore, 6)
+            Assert.Equal(1192.17, f.S4.Valore, 6)
             Assert.Equal(10.0, f.D1.Valore)
             Assert.Equal(5.4, f.L1.Valore, 6)
             Assert.Equal(0.1, f.L8.Valore, 6)
