@@ -151,4 +151,29 @@ Public Class ELST_5_Solai_FerroTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SbalzoConCaricoInPuntaQuattordiciVolteIlDistribuito_PeriodoInterpolato()
+        Dim f = Apri()
+        Try
+            f.SpanLeftS.Valore = 1.5
+            f.ValueBox13.Valore = 2
+            f.ValueBox08.Valore = 30
+            f.FloorTabs.SelectedIndex = 3
+            f.MainTabs.SelectedIndex = 2
+            f.DetailTabs.SelectedIndex = 1
+            Modali.Esegui(Sub() f.ActionButton05.PerformClick(),
+                          Sub(d)
+                              CType(d, ELST_00_Carichi_Sisma).AccelerazioneSuolo.Text = "0,25"
+                              CType(d, ELST_00_Carichi_Sisma).FattoreF0.Text = "2,5"
+                              CType(d, ELST_00_Carichi_Sisma).ESCI.PerformClick()
+                          End Sub)
+            ' P / q = 27,9 / 2,003 = 13,93: the coefficient lies between 0,542 (10) and 0,386 (20),
+            ' 0,4807, so T = 2 pi / 0,4807 x 150^2 x sqrt(2,003e-2 / 980,6 / (21000 x 573)) = 0,3832 s
+            ' and a = 0,28125 x 0,15 / T x 9,806 m/s2.
+            Assert.Equal(1.0797, f.ValueBox15.Valore, 4)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class
