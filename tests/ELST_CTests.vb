@@ -66,6 +66,59 @@ Public Class ELST_CTests
     End Sub
 
     <Fact>
+    Public Sub IlMomentoNegativoCapovolgeLaSezione()
+        ' M -5000 daNm, N -10000: le tensioni di M +5000 capovolte. Sezione parzializzata con
+        ' x = 16,42 dal lembo compresso, σf -800,13 e 1261,12
+        Dim f As ELST_C = Finestra(-5000, -10000)
+        Try
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Equal(40 - 16.42, f.NumericBoxFourth.Valore, 1)
+            Assert.Equal(-800.13, f.NumericBoxNinth.Valore, 1)
+            Assert.Equal(1261.12, f.NumericBoxTenth.Valore, 1)
+            ' solo l'armatura diffusa 12ø12 su 30, M -3000: σf -760,02 a 35 e 1376,39 a 5
+            f.FerriBoxFirst.Testo = ""
+            f.FerriBoxSecond.Testo = ""
+            f.Ferribox9.Testo = "12ø12"
+            f.AD9.Valore = 30
+            f.NumericBoxFirst.Valore = -3000
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Equal(-760.02, f.NumericBoxNinth.Valore, 1)
+            Assert.Equal(1376.39, f.NumericBoxTenth.Valore, 1)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnulareConIlForoTuttoNellaZonaCompressa()
+        ' D 60, Di 20, 3ø20 a 5 e a 55, M 15000 daNm, N -100000: l'asse neutro a 46,89 lascia il
+        ' foro (da 20 a 40) tutto compresso; l'equilibrio della sezione parzializzata dà
+        ' σc -94,39, σf -1264,90 e 244,74
+        Dim f As New ELST_C()
+        f.Show()
+        Try
+            f.Option2.PerformClick()
+            f.GeometryBox1.Valore = 60
+            f.GeometryBox2.Valore = 20
+            f.Ferribox9.Testo = ""
+            f.AD9.Valore = 0
+            f.FerriBoxFirst.Testo = "3ø20"
+            f.AD1.Valore = 5
+            f.FerriBoxSecond.Testo = "3ø20"
+            f.AD2.Valore = 55
+            f.NumericBoxFirst.Valore = 15000
+            f.NumericBoxSecond.Valore = -100000
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Equal(46.89, f.NumericBoxFourth.Valore, 1)
+            Assert.Equal(-94.39, f.NumericBoxSeventh.Valore, 1)
+            Assert.Equal(-1264.9, f.NumericBoxNinth.Valore, 1)
+            Assert.Equal(244.74, f.NumericBoxTenth.Valore, 1)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EsitoSecondoLaTensioneSuperata()
         ' valori proposti: la sezione piena supera σc (97,5), quella anulare σf (2600)
         Dim f As New ELST_C()
