@@ -95,6 +95,20 @@ Public Class SezioniTests
     End Sub
 
     <Fact>
+    Public Sub TaglioNellaNervaturaTesaPiuStretta()
+        ' 30 wide up to 40, then a rib 10 wide down to 50 holding 4 cm2 at 46; bending only (N = 1):
+        ' 15 x^2 = 60 (46 - x) gives x = 11.711 in the web, and the rib carries tau = V / (10 z)
+        ' with z = 46 - x / 3 = 42.096.
+        Dim dati(25) As Double, risultati(15) As Double
+        dati(1) = 30 : dati(2) = 30 : dati(3) = 10 : dati(4) = 50 : dati(6) = 10
+        dati(7) = 4 : dati(8) = 46
+        dati(23) = 1000000 : dati(24) = 1 : dati(25) = 1000
+        SectionAnalysis.BeamSectionSolver.SolveCompositeSection(dati, risultati)
+        Assert.Equal(11.711, risultati(1), 3)
+        Assert.Equal(1000 / (10 * 42.096), risultati(14), 3)
+    End Sub
+
+    <Fact>
     Public Sub SezioneDoppioTRifiutaDatiErrati()
         Dim dati(25) As Double, risultati(15) As Double
         dati(1) = 30 : dati(2) = 30 : dati(3) = 30 : dati(4) = 50 : dati(5) = 30 : dati(6) = 20
