@@ -145,7 +145,9 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Next
         cmdSTAMPA.Enabled = False
         Dim lavagna As Bitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
-        DisegnaSchema_Ferri(If(rb06.Checked, 2, 1), Graphics.FromImage(lavagna))
+        Dim grafica As Graphics = Graphics.FromImage(lavagna)
+        DisegnaSchema_Ferri(If(rb06.Checked, 2, 1), grafica)
+        grafica.Dispose()
         pbLavagna.Image = lavagna
         _boardBitmap = lavagna
     End Sub
@@ -221,12 +223,15 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Dim yBase As Integer = CInt(y0 + H * scala), yPunta As Integer = CInt(y0 + hp * scala)
         Dim tratto As New Pen(Color.Black, 1)
         ' muro
-        g.FillRectangle(New Drawing2D.HatchBrush(Drawing2D.HatchStyle.HorizontalBrick, Color.BurlyWood, Color.White), 40, 15, x0 - 40, 170)
+        Dim mattoni As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.HorizontalBrick, Color.BurlyWood, Color.White)
+        g.FillRectangle(mattoni, 40, 15, x0 - 40, 170)
+        mattoni.Dispose()
         g.DrawRectangle(tratto, 40, 15, x0 - 40, 170)
         ' mensolone
         Dim sagoma As Point() = {New Point(xL, y0), New Point(xa, y0), New Point(xa, yPunta), New Point(xt, yBase), New Point(xL, yBase), New Point(xL, y0)}
         g.FillPolygon(Brushes.LightGray, sagoma)
         g.DrawLines(tratto, sagoma)
+        tratto.Dispose()
         GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(g, New Point(xL, y0 - 20), New Point(x0, y0 - 20), L.ToString(), "sotto", 11, True, "red")
         GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(g, New Point(x0, y0 - 20), New Point(xa, y0 - 20), a.ToString(), "sotto", 11, True, "red")
         GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(g, New Point(xt, yBase + 12), New Point(xa, yBase + 12), t.ToString(), "sopra", 11, True, "red")
