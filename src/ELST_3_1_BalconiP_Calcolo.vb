@@ -479,6 +479,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         GrLav = Graphics.FromImage(pic)
 
         Call DrawBalconySketches(BalconyType, GrLav)
+        GrLav.Dispose()
 
         pbLavagna.Image = pic
         ' pbLavagna and CorbelBitmap hold the same Bitmap instance, so drawing on one changes the
