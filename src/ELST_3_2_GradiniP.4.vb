@@ -130,7 +130,9 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         gbEquilibrio.Visible = (_activeIndex = 2)
 
         _outputBitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
-        Call DrawScene(_activeIndex, Graphics.FromImage(_outputBitmap))
+        Dim g As Graphics = Graphics.FromImage(_outputBitmap)
+        Call DrawScene(_activeIndex, g)
+        g.Dispose()
         pbLavagna.Image = _outputBitmap
         Call OnDataChanged(sender, e)
     End Sub
