@@ -130,6 +130,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
             FileClose(fileNum)
             Dialogs.MessageDialogs.ShowFormattedMessage(2, StringTable.StringTable.GetString(189004), errore.Message)
             GetCalculateButton().PerformClick()
+            Return
         End Try
 
         ' If reading fails before the count is read, nPietre is still 0 and no names are added.
