@@ -164,7 +164,9 @@ Public Class ELST_3_1_BalconiPTests
             Calcola(f)
             Formatting.NumberFormatter.directoryPgm = cartella
             ' l'"editor" copia la relazione, che la finestra cancella quando l'editor termina
-            Formatting.NumberFormatter.EditorWP = "/bin/cp -t " & cartella & "copia"
+            File.WriteAllText(cartella & "copia.sh", "#!/bin/sh" & vbLf & "cp -t """ & cartella & "copia"" ""$@""" & vbLf)
+            Process.Start("chmod", "+x " & cartella & "copia.sh").WaitForExit()
+            Formatting.NumberFormatter.EditorWP = cartella & "copia.sh"
             Assert.Empty(Modali.Esegui(Sub() f.cmdSTAMPA.PerformClick()))
             Assert.False(File.Exists(cartella & "ELST_3_1_BalconiP.rtf"))
             Dim relazione As String = File.ReadAllText(cartella & "copia/ELST_3_1_BalconiP.rtf")

@@ -155,9 +155,10 @@ Public Class ELST_3_testTests
         File.Copy(dati & "bmpELST/ELST.BMP", cartella & "bmpELST/ELST.BMP")
         File.Copy(dati & "Database/Materiali.mat", cartella & "Database/Materiali.mat")
         ' The print program keeps a copy of the file it is given, which the window deletes after.
-        File.WriteAllText(cartella & "stampa.sh", "for a; do f=$a; done; echo ""$@"" > """ & cartella & "argomenti""; cp ""$f"" """ & cartella & "copia.txt""")
+        File.WriteAllText(cartella & "stampa.sh", "#!/bin/sh" & vbLf & "for a; do f=$a; done; echo ""$@"" > """ & cartella & "argomenti""; cp ""$f"" """ & cartella & "copia.txt""")
         Dim vecchioEditor As String = Formatting.NumberFormatter.EditorWP
-        Formatting.NumberFormatter.EditorWP = "/bin/sh " & cartella & "stampa.sh"
+        Process.Start("chmod", "+x " & cartella & "stampa.sh").WaitForExit()
+        Formatting.NumberFormatter.EditorWP = cartella & "stampa.sh"
         Formatting.NumberFormatter.directoryPgm = cartella
         Dim f As New ELST_3_test()
         f.Show()
