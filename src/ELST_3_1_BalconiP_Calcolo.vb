@@ -130,6 +130,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
             FileClose(fileNum)
             Dialogs.MessageDialogs.ShowFormattedMessage(2, StringTable.StringTable.GetString(189004), errore.Message)
             GetCalculateButton().PerformClick()
+            Return
         End Try
 
         ' If reading fails before the count is read, nPietre is still 0 and no names are added.
@@ -479,6 +480,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         GrLav = Graphics.FromImage(pic)
 
         Call DrawBalconySketches(BalconyType, GrLav)
+        GrLav.Dispose()
 
         pbLavagna.Image = pic
         ' pbLavagna and CorbelBitmap hold the same Bitmap instance, so drawing on one changes the
