@@ -82,14 +82,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' Eight labels, one per index 0 to 7 of the arrays above.
     ''' </summary>
     Private _calcLabels() As String = {
-        StringTable.hg0BOgyZJF3(254800),
-        StringTable.hg0BOgyZJF3(254808),
-        StringTable.hg0BOgyZJF3(254816),
-        StringTable.hg0BOgyZJF3(254824),
-        StringTable.hg0BOgyZJF3(254832),
-        StringTable.hg0BOgyZJF3(254840),
-        StringTable.hg0BOgyZJF3(254848),
-        StringTable.hg0BOgyZJF3(254856)
+        StringTable.GetString(254800),
+        StringTable.GetString(254808),
+        StringTable.GetString(254816),
+        StringTable.GetString(254824),
+        StringTable.GetString(254832),
+        StringTable.GetString(254840),
+        StringTable.GetString(254848),
+        StringTable.GetString(254856)
     }
 
 End Class

@@ -15,42 +15,42 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' </summary>
     Private Function BuildQuantityReport(ByRef e As Integer) As String
 
-        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.hg0BOgyZJF3(288640))
-        Dim b3$ = StringTable.StringTable.hg0BOgyZJF3(288788)
-        b3 &= StringTable.StringTable.hg0BOgyZJF3(288980)
-        b3 &= StringTable.StringTable.hg0BOgyZJF3(289050)
+        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.GetString(288640))
+        Dim b3$ = StringTable.StringTable.GetString(288788)
+        b3 &= StringTable.StringTable.GetString(288980)
+        b3 &= StringTable.StringTable.GetString(289050)
         ' The group heading is added only when one of its flags is set, so no heading appears with
         ' nothing under it.
         If FlagStates(1) OrElse FlagStates(2) OrElse FlagStates(3) OrElse FlagStates(4) Then
-            b3 &= StringTable.StringTable.hg0BOgyZJF3(289114)
-            If FlagStates(1) Then b3 &= StringTable.StringTable.hg0BOgyZJF3(289320)
-            If FlagStates(2) Then b3 &= StringTable.StringTable.hg0BOgyZJF3(289438)
-            If FlagStates(3) Then b3 &= StringTable.StringTable.hg0BOgyZJF3(289614)
-            If FlagStates(4) Then b3 &= StringTable.StringTable.hg0BOgyZJF3(289772)
+            b3 &= StringTable.StringTable.GetString(289114)
+            If FlagStates(1) Then b3 &= StringTable.StringTable.GetString(289320)
+            If FlagStates(2) Then b3 &= StringTable.StringTable.GetString(289438)
+            If FlagStates(3) Then b3 &= StringTable.StringTable.GetString(289614)
+            If FlagStates(4) Then b3 &= StringTable.StringTable.GetString(289772)
         End If
         ' Flags 0 and 5 share a second heading, kept apart from flags 1 to 4.
         If FlagStates(0) OrElse FlagStates(5) Then
-            b3 &= StringTable.StringTable.hg0BOgyZJF3(289904)
-            If FlagStates(0) Then b3 &= StringTable.StringTable.hg0BOgyZJF3(289960)
-            If FlagStates(5) Then b3 &= StringTable.StringTable.hg0BOgyZJF3(290010)
+            b3 &= StringTable.StringTable.GetString(289904)
+            If FlagStates(0) Then b3 &= StringTable.StringTable.GetString(289960)
+            If FlagStates(5) Then b3 &= StringTable.StringTable.GetString(290010)
         End If
-        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b3, 3) & StringTable.StringTable.hg0BOgyZJF3(290062)
+        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b3, 3) & StringTable.StringTable.GetString(290062)
 
-        s &= StringTable.StringTable.hg0BOgyZJF3(290070)
-        s &= StringTable.StringTable.hg0BOgyZJF3(290094)
-        s &= StringTable.StringTable.hg0BOgyZJF3(290192)
+        s &= StringTable.StringTable.GetString(290070)
+        s &= StringTable.StringTable.GetString(290094)
+        s &= StringTable.StringTable.GetString(290192)
         If ItemCount > 0 Then
-            s &= StringTable.StringTable.hg0BOgyZJF3(290308)
-            s &= StringTable.StringTable.hg0BOgyZJF3(290440)
+            s &= StringTable.StringTable.GetString(290308)
+            s &= StringTable.StringTable.GetString(290440)
         End If
-        s &= StringTable.StringTable.hg0BOgyZJF3(290562)
-        s &= StringTable.StringTable.hg0BOgyZJF3(290570)
+        s &= StringTable.StringTable.GetString(290562)
+        s &= StringTable.StringTable.GetString(290570)
 
-        s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(290620), HeaderAmount, 0, 0, True) & StringTable.StringTable.hg0BOgyZJF3(290646)
+        s &= FormatLine(StringTable.StringTable.GetString(290620), HeaderAmount, 0, 0, True) & StringTable.StringTable.GetString(290646)
         ' A row is skipped when its values add up to zero or less, so a group with amount 0 and
         ' limit 2.5 still prints, while 0 and 0 is left out.
         If PrimaryValue + PrimaryExtra > 0 Then
-            s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(290654), PrimaryValue, PrimaryExtra, 0, True) & StringTable.StringTable.hg0BOgyZJF3(290680)
+            s &= FormatLine(StringTable.StringTable.GetString(290654), PrimaryValue, PrimaryExtra, 0, True) & StringTable.StringTable.GetString(290680)
         End If
         ' The loop runs from 1 to 5 to match the description cases below; any other index would
         ' leave the description empty.
@@ -59,80 +59,80 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Dim des$ = ""
                 Select Case i
                     Case 1
-                        des = StringTable.StringTable.hg0BOgyZJF3(290688)
+                        des = StringTable.StringTable.GetString(290688)
                     Case 2
-                        des = StringTable.StringTable.hg0BOgyZJF3(290714)
+                        des = StringTable.StringTable.GetString(290714)
                     Case 3
-                        des = StringTable.StringTable.hg0BOgyZJF3(290740)
+                        des = StringTable.StringTable.GetString(290740)
                     Case 4
-                        des = StringTable.StringTable.hg0BOgyZJF3(290766)
+                        des = StringTable.StringTable.GetString(290766)
                     Case 5
-                        des = StringTable.StringTable.hg0BOgyZJF3(290792)
+                        des = StringTable.StringTable.GetString(290792)
                 End Select
-                s &= FormatLine(des, PrimaryAmounts(i), PrimaryLimits(i), 0, True) & StringTable.StringTable.hg0BOgyZJF3(290818)
+                s &= FormatLine(des, PrimaryAmounts(i), PrimaryLimits(i), 0, True) & StringTable.StringTable.GetString(290818)
             End If
         Next
         ' The whole second-direction block depends on this box; a zero or negative value drops its
         ' header row, its group rows and the value below.
         If GetDepthBox.Valore > 0 Then
-            s &= StringTable.StringTable.hg0BOgyZJF3(290826)
-            s &= StringTable.StringTable.hg0BOgyZJF3(290834)
-            s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(290906), SecondHeaderAmount, 0, 0, False) & StringTable.StringTable.hg0BOgyZJF3(290932)
+            s &= StringTable.StringTable.GetString(290826)
+            s &= StringTable.StringTable.GetString(290834)
+            s &= FormatLine(StringTable.StringTable.GetString(290906), SecondHeaderAmount, 0, 0, False) & StringTable.StringTable.GetString(290932)
             If SecondaryValue + SecondaryExtra > 0 Then
-                s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(290940), SecondaryValue, SecondaryExtra, 0, False) & StringTable.StringTable.hg0BOgyZJF3(290966)
+                s &= FormatLine(StringTable.StringTable.GetString(290940), SecondaryValue, SecondaryExtra, 0, False) & StringTable.StringTable.GetString(290966)
             End If
             For i As Integer = 1 To 5
                 If SecondaryAmounts(i) + SecondaryLimits(i) + SecondaryExtras(i) > 0 Then
                     Dim des$ = ""
                     Select Case i
                         Case 1
-                            des = StringTable.StringTable.hg0BOgyZJF3(290974)
+                            des = StringTable.StringTable.GetString(290974)
                         Case 2
-                            des = StringTable.StringTable.hg0BOgyZJF3(291000)
+                            des = StringTable.StringTable.GetString(291000)
                         Case 3
-                            des = StringTable.StringTable.hg0BOgyZJF3(291026)
+                            des = StringTable.StringTable.GetString(291026)
                         Case 4
-                            des = StringTable.StringTable.hg0BOgyZJF3(291052)
+                            des = StringTable.StringTable.GetString(291052)
                         Case 5
-                            des = StringTable.StringTable.hg0BOgyZJF3(291078)
+                            des = StringTable.StringTable.GetString(291078)
                     End Select
-                    s &= FormatLine(des, SecondaryAmounts(i), SecondaryLimits(i), SecondaryExtras(i), False) & StringTable.StringTable.hg0BOgyZJF3(291104)
+                    s &= FormatLine(des, SecondaryAmounts(i), SecondaryLimits(i), SecondaryExtras(i), False) & StringTable.StringTable.GetString(291104)
                 End If
             Next
             ' This check is reached only when the depth box is positive.
             If ValueBox15.Valore > 0 Then
-                s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(291112), QuaternaryValue, QuaternaryExtra, 0, False) & StringTable.StringTable.hg0BOgyZJF3(291138)
+                s &= FormatLine(StringTable.StringTable.GetString(291112), QuaternaryValue, QuaternaryExtra, 0, False) & StringTable.StringTable.GetString(291138)
             End If
         End If
         ' The third-direction block follows the same rule, gated by the width box.
         If GetWidthBox.Valore > 0 Then
-            s &= StringTable.StringTable.hg0BOgyZJF3(291146)
-            s &= StringTable.StringTable.hg0BOgyZJF3(291154)
-            s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(291222), ThirdHeaderAmount, 0, 0, False) & StringTable.StringTable.hg0BOgyZJF3(291248)
+            s &= StringTable.StringTable.GetString(291146)
+            s &= StringTable.StringTable.GetString(291154)
+            s &= FormatLine(StringTable.StringTable.GetString(291222), ThirdHeaderAmount, 0, 0, False) & StringTable.StringTable.GetString(291248)
             If TertiaryValue + TertiaryExtra > 0 Then
-                s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(291256), TertiaryValue, TertiaryExtra, 0, False) & StringTable.StringTable.hg0BOgyZJF3(291282)
+                s &= FormatLine(StringTable.StringTable.GetString(291256), TertiaryValue, TertiaryExtra, 0, False) & StringTable.StringTable.GetString(291282)
             End If
             For i As Integer = 1 To 5
                 If TertiaryAmounts(i) + TertiaryLimits(i) + TertiaryExtras(i) > 0 Then
                     Dim des$ = ""
                     Select Case i
                         Case 1
-                            des = StringTable.StringTable.hg0BOgyZJF3(291290)
+                            des = StringTable.StringTable.GetString(291290)
                         Case 2
-                            des = StringTable.StringTable.hg0BOgyZJF3(291316)
+                            des = StringTable.StringTable.GetString(291316)
                         Case 3
-                            des = StringTable.StringTable.hg0BOgyZJF3(291342)
+                            des = StringTable.StringTable.GetString(291342)
                         Case 4
-                            des = StringTable.StringTable.hg0BOgyZJF3(291368)
+                            des = StringTable.StringTable.GetString(291368)
                         Case 5
-                            des = StringTable.StringTable.hg0BOgyZJF3(291394)
+                            des = StringTable.StringTable.GetString(291394)
                     End Select
-                    s &= FormatLine(des, TertiaryAmounts(i), TertiaryLimits(i), TertiaryExtras(i), False) & StringTable.StringTable.hg0BOgyZJF3(291420)
+                    s &= FormatLine(des, TertiaryAmounts(i), TertiaryLimits(i), TertiaryExtras(i), False) & StringTable.StringTable.GetString(291420)
                 End If
             Next
             ' This check is reached only when the width box is positive.
             If GetBoxN13.Valore > 0 Then
-                s &= FormatLine(StringTable.StringTable.hg0BOgyZJF3(291428), QuinaryValue, QuinaryExtra, 0, False) & StringTable.StringTable.hg0BOgyZJF3(291454)
+                s &= FormatLine(StringTable.StringTable.GetString(291428), QuinaryValue, QuinaryExtra, 0, False) & StringTable.StringTable.GetString(291454)
             End If
         End If
         Return s
@@ -148,59 +148,59 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' </summary>
     Private Function BuildSummaryText(ByRef e As Integer) As String
 
-        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.hg0BOgyZJF3(291462))
-        Dim b1$ = StringTable.StringTable.hg0BOgyZJF3(291560)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(291786)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(291982)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(292174)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(292206)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(292240)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(292432)
-        b1 &= StringTable.StringTable.hg0BOgyZJF3(292556)
-        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b1, 0) & StringTable.StringTable.hg0BOgyZJF3(292658)
+        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.GetString(291462))
+        Dim b1$ = StringTable.StringTable.GetString(291560)
+        b1 &= StringTable.StringTable.GetString(291786)
+        b1 &= StringTable.StringTable.GetString(291982)
+        b1 &= StringTable.StringTable.GetString(292174)
+        b1 &= StringTable.StringTable.GetString(292206)
+        b1 &= StringTable.StringTable.GetString(292240)
+        b1 &= StringTable.StringTable.GetString(292432)
+        b1 &= StringTable.StringTable.GetString(292556)
+        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b1, 0) & StringTable.StringTable.GetString(292658)
 
         Return s
     End Function
 
     Private Function BuildFlagNotes(ByRef e As Integer) As String
 
-        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.hg0BOgyZJF3(292666))
+        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.GetString(292666))
         Dim b As String = ""
-        b &= StringTable.StringTable.hg0BOgyZJF3(292718)
-        b &= StringTable.StringTable.hg0BOgyZJF3(292914)
+        b &= StringTable.StringTable.GetString(292718)
+        b &= StringTable.StringTable.GetString(292914)
         ' This note is added only when none of flags 1 to 5 is set; flag 0 does not count toward
         ' this test.
-        If Not (FlagStates(1) OrElse FlagStates(2) OrElse FlagStates(3) OrElse FlagStates(4) OrElse FlagStates(5)) Then b &= StringTable.StringTable.hg0BOgyZJF3(293040)
-        b &= StringTable.StringTable.hg0BOgyZJF3(293168)
+        If Not (FlagStates(1) OrElse FlagStates(2) OrElse FlagStates(3) OrElse FlagStates(4) OrElse FlagStates(5)) Then b &= StringTable.StringTable.GetString(293040)
+        b &= StringTable.StringTable.GetString(293168)
         ' ChrW(936) is the Greek capital letter Psi (U+03A8), placed by code point between two
         ' table strings.
-        b &= StringTable.StringTable.hg0BOgyZJF3(293450) & ChrW(936).ToString & StringTable.StringTable.hg0BOgyZJF3(293592)
-        b &= StringTable.StringTable.hg0BOgyZJF3(293634)
-        b &= StringTable.StringTable.hg0BOgyZJF3(293910)
+        b &= StringTable.StringTable.GetString(293450) & ChrW(936).ToString & StringTable.StringTable.GetString(293592)
+        b &= StringTable.StringTable.GetString(293634)
+        b &= StringTable.StringTable.GetString(293910)
         ' These extra notes follow the same count rule as the extra table headings in the
         ' quantities section.
         If ItemCount > 0 Then
-            b &= StringTable.StringTable.hg0BOgyZJF3(293918)
-            b &= StringTable.StringTable.hg0BOgyZJF3(294234)
-            b &= StringTable.StringTable.hg0BOgyZJF3(294466)
-            b &= StringTable.StringTable.hg0BOgyZJF3(294588)
-            b &= StringTable.StringTable.hg0BOgyZJF3(294836)
-            b &= StringTable.StringTable.hg0BOgyZJF3(295134)
+            b &= StringTable.StringTable.GetString(293918)
+            b &= StringTable.StringTable.GetString(294234)
+            b &= StringTable.StringTable.GetString(294466)
+            b &= StringTable.StringTable.GetString(294588)
+            b &= StringTable.StringTable.GetString(294836)
+            b &= StringTable.StringTable.GetString(295134)
         End If
 
-        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b, 1) & StringTable.StringTable.hg0BOgyZJF3(295306)
+        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b, 1) & StringTable.StringTable.GetString(295306)
 
         ' This heading is always added, even when none of the flags below is set.
-        s &= StringTable.StringTable.hg0BOgyZJF3(295314)
+        s &= StringTable.StringTable.GetString(295314)
         ' Each set flag adds one note, in index order from 0 to 7.
-        If FlagStates(0) Then s &= StringTable.StringTable.hg0BOgyZJF3(295420)
-        If FlagStates(1) Then s &= StringTable.StringTable.hg0BOgyZJF3(295536)
-        If FlagStates(2) Then s &= StringTable.StringTable.hg0BOgyZJF3(295598)
-        If FlagStates(3) Then s &= StringTable.StringTable.hg0BOgyZJF3(295660)
-        If FlagStates(4) Then s &= StringTable.StringTable.hg0BOgyZJF3(295722)
-        If FlagStates(5) Then s &= StringTable.StringTable.hg0BOgyZJF3(295784)
-        If FlagStates(6) Then s &= StringTable.StringTable.hg0BOgyZJF3(295854)
-        If FlagStates(7) Then s &= StringTable.StringTable.hg0BOgyZJF3(295970)
+        If FlagStates(0) Then s &= StringTable.StringTable.GetString(295420)
+        If FlagStates(1) Then s &= StringTable.StringTable.GetString(295536)
+        If FlagStates(2) Then s &= StringTable.StringTable.GetString(295598)
+        If FlagStates(3) Then s &= StringTable.StringTable.GetString(295660)
+        If FlagStates(4) Then s &= StringTable.StringTable.GetString(295722)
+        If FlagStates(5) Then s &= StringTable.StringTable.GetString(295784)
+        If FlagStates(6) Then s &= StringTable.StringTable.GetString(295854)
+        If FlagStates(7) Then s &= StringTable.StringTable.GetString(295970)
         Return s
     End Function
 

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ELST_T_TA1
         Dim PointArray1() As Point
         ' The branches compare against table strings; a code that matches none still clears the
         ' background but draws no outline.
-        If _sectionTypeCode = StringTable.StringTable.hg0BOgyZJF3(169184) Then
+        If _sectionTypeCode = StringTable.StringTable.GetString(169184) Then
             ' Five points, with the last repeating the first, so the rectangle's outline closes.
             ReDim PointArray1(4)
             PointArray1(0) = New Point(0, 0)
@@ -49,8 +49,8 @@ Partial Public NotInheritable Class ELST_T_TA1
             GraphAnnotations.DrawingHelpers.DrawHorizontalDimension( _
                 e, New Point(30, 40), _
                 New Point(150, 40), _
-                StringTable.StringTable.hg0BOgyZJF3(169212), _
-                StringTable.StringTable.hg0BOgyZJF3(169224), 11, True, StringTable.StringTable.hg0BOgyZJF3(169238) _
+                StringTable.StringTable.GetString(169212), _
+                StringTable.StringTable.GetString(169224), 11, True, StringTable.StringTable.GetString(169238) _
             )
 
             ' Placed at x 170, right of the outline's edge at x 150; y 60..200 spans the 140
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class ELST_T_TA1
                 60), New Point( _
                 170, _
                 200), _
-                StringTable.StringTable.hg0BOgyZJF3(169248), StringTable.StringTable.hg0BOgyZJF3(169266), 11, True, StringTable.StringTable.hg0BOgyZJF3(169282) _
+                StringTable.StringTable.GetString(169248), StringTable.StringTable.GetString(169266), 11, True, StringTable.StringTable.GetString(169282) _
                 )
 
 
@@ -69,11 +69,11 @@ Partial Public NotInheritable Class ELST_T_TA1
                 120), New Point( _
                 90, _
                 100), _
-                StringTable.StringTable.hg0BOgyZJF3(169292), StringTable.StringTable.hg0BOgyZJF3(169324), _
-                10, StringTable.StringTable.hg0BOgyZJF3(169338) _
+                StringTable.StringTable.GetString(169292), StringTable.StringTable.GetString(169324), _
+                10, StringTable.StringTable.GetString(169338) _
                 )
 
-        ElseIf _sectionTypeCode = StringTable.StringTable.hg0BOgyZJF3(169354) Then
+        ElseIf _sectionTypeCode = StringTable.StringTable.GetString(169354) Then
 
             ' The T has a 120-wide, 20-deep top flange and a 30-wide web at x 45..75. The ninth
             ' point closes the outline.
@@ -101,24 +101,24 @@ Partial Public NotInheritable Class ELST_T_TA1
             GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point( _
                 30, 40), _
                 New Point(150, 40), _
-                StringTable.StringTable.hg0BOgyZJF3(169362), StringTable.StringTable.hg0BOgyZJF3(169412), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169426) _
+                StringTable.StringTable.GetString(169362), StringTable.StringTable.GetString(169412), 11, True, _
+                StringTable.StringTable.GetString(169426) _
                 )
 
             ' The web spans x 45..75; shifted by 30 that gives 75..105.
             GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point( _
                 75, 150), New Point( _
                 105, 150), _
-                StringTable.StringTable.hg0BOgyZJF3(169436), StringTable.StringTable.hg0BOgyZJF3(169468), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169482) _
+                StringTable.StringTable.GetString(169436), StringTable.StringTable.GetString(169468), 11, True, _
+                StringTable.StringTable.GetString(169482) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point( _
                 170, _
                 200), New Point( _
                 170, _
-                60), StringTable.StringTable.hg0BOgyZJF3(169492), StringTable.StringTable.hg0BOgyZJF3(169524), _
-                11, True, StringTable.StringTable.hg0BOgyZJF3(169540) _
+                60), StringTable.StringTable.GetString(169492), StringTable.StringTable.GetString(169524), _
+                11, True, StringTable.StringTable.GetString(169540) _
                 )
 
             ' Flange depth: outline y 0..20 becomes form y 60..80.
@@ -127,19 +127,19 @@ Partial Public NotInheritable Class ELST_T_TA1
                 60), New Point( _
                 120, _
                 80), _
-                StringTable.StringTable.hg0BOgyZJF3(169550), StringTable.StringTable.hg0BOgyZJF3(169598), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169614) _
+                StringTable.StringTable.GetString(169550), StringTable.StringTable.GetString(169598), 11, True, _
+                StringTable.StringTable.GetString(169614) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point( _
                 60, _
                 120), New Point( _
                 90, _
-                100), StringTable.StringTable.hg0BOgyZJF3(169624), StringTable.StringTable.hg0BOgyZJF3(169656), _
-                10, StringTable.StringTable.hg0BOgyZJF3(169670) _
+                100), StringTable.StringTable.GetString(169624), StringTable.StringTable.GetString(169656), _
+                10, StringTable.StringTable.GetString(169670) _
                 )
 
-        ElseIf _sectionTypeCode = StringTable.StringTable.hg0BOgyZJF3(169686) Then
+        ElseIf _sectionTypeCode = StringTable.StringTable.GetString(169686) Then
             ' The inverted T is the T mirrored vertically: the web runs up from the 20-deep base
             ' flange at y 120..140.
             ReDim PointArray1(8)
@@ -168,24 +168,24 @@ Partial Public NotInheritable Class ELST_T_TA1
                 210), New Point( _
                 150, _
                 210), _
-                StringTable.StringTable.hg0BOgyZJF3(169710), StringTable.StringTable.hg0BOgyZJF3(169760), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169774) _
+                StringTable.StringTable.GetString(169710), StringTable.StringTable.GetString(169760), 11, True, _
+                StringTable.StringTable.GetString(169774) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point( _
                 75, _
                 150), New Point( _
                 105, _
-                150), StringTable.StringTable.hg0BOgyZJF3(169784), StringTable.StringTable.hg0BOgyZJF3(169816), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169830) _
+                150), StringTable.StringTable.GetString(169784), StringTable.StringTable.GetString(169816), 11, True, _
+                StringTable.StringTable.GetString(169830) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point( _
                 170, _
                 200), New Point( _
                 170, _
-                60), StringTable.StringTable.hg0BOgyZJF3(169840), StringTable.StringTable.hg0BOgyZJF3(169872), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169888) _
+                60), StringTable.StringTable.GetString(169840), StringTable.StringTable.GetString(169872), 11, True, _
+                StringTable.StringTable.GetString(169888) _
                 )
 
             ' The base flange's outline y 120..140, shifted by 60, gives 180..200.
@@ -193,8 +193,8 @@ Partial Public NotInheritable Class ELST_T_TA1
                 120, _
                 180), New Point( _
                 120, _
-                200), StringTable.StringTable.hg0BOgyZJF3(169898), StringTable.StringTable.hg0BOgyZJF3(169946), 11, True, _
-                StringTable.StringTable.hg0BOgyZJF3(169962) _
+                200), StringTable.StringTable.GetString(169898), StringTable.StringTable.GetString(169946), 11, True, _
+                StringTable.StringTable.GetString(169962) _
                 )
 
 
@@ -202,11 +202,11 @@ Partial Public NotInheritable Class ELST_T_TA1
                 60, _
                 120), New Point( _
                 90, _
-                100), StringTable.StringTable.hg0BOgyZJF3(169972), StringTable.StringTable.hg0BOgyZJF3(170004), _
-                10, StringTable.StringTable.hg0BOgyZJF3(170018) _
+                100), StringTable.StringTable.GetString(169972), StringTable.StringTable.GetString(170004), _
+                10, StringTable.StringTable.GetString(170018) _
                 )
 
-        ElseIf _sectionTypeCode = StringTable.StringTable.hg0BOgyZJF3(170034) Then
+        ElseIf _sectionTypeCode = StringTable.StringTable.GetString(170034) Then
             ' The double T has a 120-wide top flange and an 80-wide bottom flange (x 20..100),
             ' joined by the same 30-wide web. The thirteenth point closes the outline.
             ReDim PointArray1(12)
@@ -237,8 +237,8 @@ Partial Public NotInheritable Class ELST_T_TA1
                 30, _
                 40), New Point( _
                 150, _
-                40), StringTable.StringTable.hg0BOgyZJF3(170052), StringTable.StringTable.hg0BOgyZJF3(170102), 11, _
-                True, StringTable.StringTable.hg0BOgyZJF3(170116) _
+                40), StringTable.StringTable.GetString(170052), StringTable.StringTable.GetString(170102), 11, _
+                True, StringTable.StringTable.GetString(170116) _
                 )
 
             ' The bottom flange spans x 20..100; shifted by 30 that gives 50..130.
@@ -246,48 +246,48 @@ Partial Public NotInheritable Class ELST_T_TA1
                 50, _
                 210), New Point( _
                 130, _
-                210), StringTable.StringTable.hg0BOgyZJF3(170126), StringTable.StringTable.hg0BOgyZJF3(170176), 11, _
-                True, StringTable.StringTable.hg0BOgyZJF3(170190) _
+                210), StringTable.StringTable.GetString(170126), StringTable.StringTable.GetString(170176), 11, _
+                True, StringTable.StringTable.GetString(170190) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point( _
                 75, _
                 150), New Point( _
                 105, _
-                150), StringTable.StringTable.hg0BOgyZJF3(170200), StringTable.StringTable.hg0BOgyZJF3(170232), 11, _
-                True, StringTable.StringTable.hg0BOgyZJF3(170246) _
+                150), StringTable.StringTable.GetString(170200), StringTable.StringTable.GetString(170232), 11, _
+                True, StringTable.StringTable.GetString(170246) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point( _
                 170, _
                 200), New Point( _
                 170, _
-                60), StringTable.StringTable.hg0BOgyZJF3(170256), StringTable.StringTable.hg0BOgyZJF3(170288), 11, _
-                True, StringTable.StringTable.hg0BOgyZJF3(170304) _
+                60), StringTable.StringTable.GetString(170256), StringTable.StringTable.GetString(170288), 11, _
+                True, StringTable.StringTable.GetString(170304) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point( _
                  120, _
                 180), New Point( _
                 120, _
-                200), StringTable.StringTable.hg0BOgyZJF3(170314), StringTable.StringTable.hg0BOgyZJF3(170362), 11, _
-                True, StringTable.StringTable.hg0BOgyZJF3(170378) _
+                200), StringTable.StringTable.GetString(170314), StringTable.StringTable.GetString(170362), 11, _
+                True, StringTable.StringTable.GetString(170378) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawVerticalDimension(e, New Point( _
                 120, _
                 60), New Point( _
                 120, _
-                80), StringTable.StringTable.hg0BOgyZJF3(170388), StringTable.StringTable.hg0BOgyZJF3(170436), 11, _
-                True, StringTable.StringTable.hg0BOgyZJF3(170452) _
+                80), StringTable.StringTable.GetString(170388), StringTable.StringTable.GetString(170436), 11, _
+                True, StringTable.StringTable.GetString(170452) _
                 )
 
             GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point( _
                 60, _
                 120), New Point( _
                 90, _
-                100), StringTable.StringTable.hg0BOgyZJF3(170462), StringTable.StringTable.hg0BOgyZJF3(170494), _
-                10, StringTable.StringTable.hg0BOgyZJF3(170508) _
+                100), StringTable.StringTable.GetString(170462), StringTable.StringTable.GetString(170494), _
+                10, StringTable.StringTable.GetString(170508) _
                 )
 
         End If

@@ -24,7 +24,7 @@ Partial Public Class SolaiUNIC_SLU
                     Diametro = MatriceFerri(Riga, 1) * 100
                     stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
 
-                    If stringa = StringTable.StringTable.hg0BOgyZJF3(400498) Then stringa = StringTable.StringTable.hg0BOgyZJF3(400504)
+                    If stringa = StringTable.StringTable.GetString(400498) Then stringa = StringTable.StringTable.GetString(400504)
                     ' Subtracting the string length right-aligns the value to end at a fixed
                     ' column of its row slot.
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
@@ -32,7 +32,7 @@ Partial Public Class SolaiUNIC_SLU
                     Diametro = MatriceFerri(Riga, 2) * 100
                     stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
 
-                    If stringa = StringTable.StringTable.hg0BOgyZJF3(400516) Then stringa = StringTable.StringTable.hg0BOgyZJF3(400522)
+                    If stringa = StringTable.StringTable.GetString(400516) Then stringa = StringTable.StringTable.GetString(400522)
                     ' CShort rounds halves to even, so ColumnOffsetC = 5 adds 2 and 7 adds 4.
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + ColumnOffsetB + CShort(ColumnOffsetC / 2) + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
 
@@ -41,13 +41,13 @@ Partial Public Class SolaiUNIC_SLU
                     Diametro = MatriceFerri(Riga, 1) * 100
                     stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
 
-                    If stringa = StringTable.StringTable.hg0BOgyZJF3(400534) Then stringa = StringTable.StringTable.hg0BOgyZJF3(400540)
+                    If stringa = StringTable.StringTable.GetString(400534) Then stringa = StringTable.StringTable.GetString(400540)
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
 
                     Diametro = MatriceFerri(Riga, 2) * 100
                     stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
 
-                    If stringa = StringTable.StringTable.hg0BOgyZJF3(400552) Then stringa = StringTable.StringTable.hg0BOgyZJF3(400558)
+                    If stringa = StringTable.StringTable.GetString(400552) Then stringa = StringTable.StringTable.GetString(400558)
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + ColumnOffsetB + CShort(ColumnOffsetC / 2) + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
 
                 Case Else
@@ -75,27 +75,27 @@ Partial Public Class SolaiUNIC_SLU
             Diametro = MatriceFerri(Riga, 1) * 100
 
             stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
-            If stringa = StringTable.StringTable.hg0BOgyZJF3(400570) Then stringa = StringTable.StringTable.hg0BOgyZJF3(400576)
+            If stringa = StringTable.StringTable.GetString(400570) Then stringa = StringTable.StringTable.GetString(400576)
 
             Diametro = MatriceFerri(Riga, 2) * 100
             stringasup = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
-            If stringasup = StringTable.StringTable.hg0BOgyZJF3(400588) Then stringasup = StringTable.StringTable.hg0BOgyZJF3(400594)
+            If stringasup = StringTable.StringTable.GetString(400588) Then stringasup = StringTable.StringTable.GetString(400594)
 
-            stringa = Trim(stringa) & StringTable.StringTable.hg0BOgyZJF3(400606) & Trim(stringasup)
+            stringa = Trim(stringa) & StringTable.StringTable.GetString(400606) & Trim(stringasup)
 
             Diametro = MatriceFerri(Riga, 3) * 100
             stringainf = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
-            If stringainf = StringTable.StringTable.hg0BOgyZJF3(400612) Then stringainf = StringTable.StringTable.hg0BOgyZJF3(400618)
+            If stringainf = StringTable.StringTable.GetString(400612) Then stringainf = StringTable.StringTable.GetString(400618)
 
             Diametro = MatriceFerri(Riga, 4) * 100
             stringasup = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
-            If stringasup = StringTable.StringTable.hg0BOgyZJF3(400630) Then stringasup = StringTable.StringTable.hg0BOgyZJF3(400636)
+            If stringasup = StringTable.StringTable.GetString(400630) Then stringasup = StringTable.StringTable.GetString(400636)
 
-            stringainf = Trim(stringainf) & StringTable.StringTable.hg0BOgyZJF3(400648) & Trim(stringasup)
-            stringasup = stringa & StringTable.StringTable.hg0BOgyZJF3(400654) & stringainf
+            stringainf = Trim(stringainf) & StringTable.StringTable.GetString(400648) & Trim(stringasup)
+            stringasup = stringa & StringTable.StringTable.GetString(400654) & stringainf
             ' The start column is shifted left by the length of the first pair plus a separator,
             ' so a longer first pair starts further left.
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + (LineSpacing * (Riga - 1)) - (stringa & StringTable.StringTable.hg0BOgyZJF3(400662)).Length), stringasup)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + (LineSpacing * (Riga - 1)) - (stringa & StringTable.StringTable.GetString(400662)).Length), stringasup)
 
         Next Riga
         PrintLine(OutputFileNumber, "")
@@ -112,17 +112,17 @@ Partial Public Class SolaiUNIC_SLU
             Diametro = MatriceFerri(Riga, 1) * 100
             stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
 
-            If stringa = StringTable.StringTable.hg0BOgyZJF3(400670) Then stringa = StringTable.StringTable.hg0BOgyZJF3(400676)
+            If stringa = StringTable.StringTable.GetString(400670) Then stringa = StringTable.StringTable.GetString(400676)
 
             Diametro = MatriceFerri(Riga, 2) * 100
             Stringadisup = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
 
-            If Stringadisup = StringTable.StringTable.hg0BOgyZJF3(400684) Then Stringadisup = StringTable.StringTable.hg0BOgyZJF3(400690)
+            If Stringadisup = StringTable.StringTable.GetString(400684) Then Stringadisup = StringTable.StringTable.GetString(400690)
 
 
-            Stringadisup = Trim(stringa) & StringTable.StringTable.hg0BOgyZJF3(400698) & Trim(Stringadisup)
+            Stringadisup = Trim(stringa) & StringTable.StringTable.GetString(400698) & Trim(Stringadisup)
 
-            If Stringadisup = StringTable.StringTable.hg0BOgyZJF3(400704) Then Stringadisup = StringTable.StringTable.hg0BOgyZJF3(400710)
+            If Stringadisup = StringTable.StringTable.GetString(400704) Then Stringadisup = StringTable.StringTable.GetString(400710)
 
             Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + (LineSpacing * (Riga - 1)) - (stringa.Length + 1)), Stringadisup)
         Next Riga
@@ -197,7 +197,7 @@ Partial Public Class SolaiUNIC_SLU
                     ' No lower row has a nonzero leading entry, so the matrix cannot be inverted.
                     ' The message is shown and End stops the whole application, not just this
                     ' routine.
-                    MsgBox(StringTable.StringTable.hg0BOgyZJF3(400716), MsgBoxStyle.Information, StringTable.StringTable.hg0BOgyZJF3(400798))
+                    MsgBox(StringTable.StringTable.GetString(400716), MsgBoxStyle.Information, StringTable.StringTable.GetString(400798))
                     End
                 Else
                     Exit Do

@@ -106,50 +106,50 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         _reportPass = _reportPass + 1
         If _reportPass = 1 Then
             _fileNumber = FreeFile()
-            FileOpen(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(363664), OpenMode.Output)
+            FileOpen(_fileNumber, StringTable.StringTable.GetString(363664), OpenMode.Output)
             PrintLine(_fileNumber, "VERIFICHE SLU")
             PrintLine(_fileNumber, "")
         Else
             _fileNumber = FreeFile()
-            FileOpen(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(363842), OpenMode.Append)
+            FileOpen(_fileNumber, StringTable.StringTable.GetString(363842), OpenMode.Append)
         End If
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, TAB(10), "TENSIONI :")
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, "")
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(363944))
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364008))
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364072))
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364096))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(363944))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(364008))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(364072))
+        Print(_fileNumber, StringTable.StringTable.GetString(364096))
         ' Right-aligns the value so it ends just before column _leftMargin + 6. For example, with
         ' margin 30, "12.5" gets TAB(32) and fills columns 32–35.
         Print(_fileNumber, TAB(_leftMargin + 6 - (_shearForce - _bendingMoment).ToString.Length), (_shearForce - _bendingMoment).ToString)
         PrintLine(_fileNumber, "")
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364176))
+        Print(_fileNumber, StringTable.StringTable.GetString(364176))
         Print(_fileNumber, TAB(_leftMargin + 6 - _bendingMoment.ToString.Length), _bendingMoment.ToString)
         PrintLine(_fileNumber, "")
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364256))
+        Print(_fileNumber, StringTable.StringTable.GetString(364256))
         ' The joint load is printed scaled by 100, here and in the optional table below.
         Print(_fileNumber, TAB(_leftMargin + 6 - (_jointLoad * 100).ToString.Length), (_jointLoad * 100).ToString)
         PrintLine(_fileNumber, "")
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364336))
+        Print(_fileNumber, StringTable.StringTable.GetString(364336))
         Print(_fileNumber, TAB(_leftMargin + 6 - _effectiveDepth.ToString.Length), _effectiveDepth.ToString)
         PrintLine(_fileNumber, "")
         ' The section tables are written only when _displayMode is nonzero.
         If _displayMode <> 0 Then
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364416), TAB(40), "")
+            Print(_fileNumber, StringTable.StringTable.GetString(364416), TAB(40), "")
             Omogeneizza()
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364484))
+            Print(_fileNumber, StringTable.StringTable.GetString(364484))
             PrintHeaderRow(_coefficientsB, 0)
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364564))
+            Print(_fileNumber, StringTable.StringTable.GetString(364564))
             PrintHeaderRow(_coefficientsC, 0)
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364644))
+            Print(_fileNumber, StringTable.StringTable.GetString(364644))
             ' Only slots 1 and 2 are filled, so slot 0 keeps 0 when the row is printed.
             For i = 1 To 2
                 app(i) = _jointLoad * 100
             Next
             PrintHeaderRow(app, 0)
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364724))
+            Print(_fileNumber, StringTable.StringTable.GetString(364724))
             For i = 1 To 2
                 app(i) = _effectiveDepth
             Next
@@ -159,24 +159,24 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
     End Sub
 
     Private Sub WriteReportHeader()
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364804))
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364868))
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364932), TAB(40), "")
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(364804))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(364868))
+        Print(_fileNumber, StringTable.StringTable.GetString(364932), TAB(40), "")
         PrintRowHeaders(False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(364956))
+        Print(_fileNumber, StringTable.StringTable.GetString(364956))
         PrintValueColumn(_jointPositions, 0)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365036), TAB(40), "")
+        Print(_fileNumber, StringTable.StringTable.GetString(365036), TAB(40), "")
         PrintColumnHeaders(False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365060))
+        Print(_fileNumber, StringTable.StringTable.GetString(365060))
         PrintVector(_spanLengths, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365140))
+        Print(_fileNumber, StringTable.StringTable.GetString(365140))
         PrintVector(_momentValues, -2, False)
         ' The optional coefficient row follows the same _displayMode switch as the other report
         ' sections.
         If _displayMode <> 0 Then
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365220), TAB(40), "")
+            Print(_fileNumber, StringTable.StringTable.GetString(365220), TAB(40), "")
             Omogeneizza()
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365288))
+            Print(_fileNumber, StringTable.StringTable.GetString(365288))
             PrintHeaderRow(_coefficientsA, -2)
         End If
         PrintLine(_fileNumber, "")
@@ -186,52 +186,52 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         ' app is fixed at indices 0–10, so every loop below needs _matrixSize to be 11 or less, or
         ' the indexing throws.
         Dim app(0 To 10) As Double, i As Integer
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365368))
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365444))
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365520), TAB(40), "")
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(365368))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(365444))
+        Print(_fileNumber, StringTable.StringTable.GetString(365520), TAB(40), "")
         PrintColumnHeaders(False)
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365544))
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365584))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(365544))
+        Print(_fileNumber, StringTable.StringTable.GetString(365584))
         ' For each column this reads the same accessor, so that row repeats one value _matrixSize
         ' times.
         For i = 0 To _matrixSize - 1
             app(i) = GetSeventhNumericBox().Valore
         Next
         PrintVector(app, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365664))
+        Print(_fileNumber, StringTable.StringTable.GetString(365664))
         For i = 0 To _matrixSize - 1
             app(i) = GetSixthNumericBox().Valore
         Next
         PrintVector(app, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365744))
+        Print(_fileNumber, StringTable.StringTable.GetString(365744))
         For i = 0 To _matrixSize - 1
             ' Per-column inputs are read from the box arrays, which must hold at least _matrixSize
             ' entries.
             app(i) = _loadBoxes(i).Valore
         Next
         PrintVector(app, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365824))
+        Print(_fileNumber, StringTable.StringTable.GetString(365824))
         For i = 0 To _matrixSize - 1
             app(i) = _bottomBarInputs(i).Valore
         Next
         PrintVector(app, -2, False)
-        PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365904))
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(365952))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(365904))
+        Print(_fileNumber, StringTable.StringTable.GetString(365952))
         For i = 0 To _matrixSize - 1
             app(i) = GetEighthNumericBox().Valore
         Next
         PrintVector(app, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366032))
+        Print(_fileNumber, StringTable.StringTable.GetString(366032))
         For i = 0 To _matrixSize - 1
             app(i) = GetNinthNumericBox().Valore
         Next
         PrintVector(app, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366112))
+        Print(_fileNumber, StringTable.StringTable.GetString(366112))
         For i = 0 To _matrixSize - 1
             app(i) = _fifthInputBoxes(i).Valore
         Next
         PrintVector(app, -2, False)
-        Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366192))
+        Print(_fileNumber, StringTable.StringTable.GetString(366192))
         For i = 0 To _matrixSize - 1
             app(i) = _heightBoxes(i).Valore
         Next
@@ -239,17 +239,17 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         ' The deflection, crack, load and capacity tables are written only when _displayMode is
         ' nonzero.
         If _displayMode <> 0 Then
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366272), TAB(40), "")
+            Print(_fileNumber, StringTable.StringTable.GetString(366272), TAB(40), "")
             Omogeneizza()
-            PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366340))
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366380))
+            PrintLine(_fileNumber, StringTable.StringTable.GetString(366340))
+            Print(_fileNumber, StringTable.StringTable.GetString(366380))
             PrintHeaderRow(_deflectionValues, -2)
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366460))
+            Print(_fileNumber, StringTable.StringTable.GetString(366460))
             PrintHeaderRow(_crackValues, -2)
-            PrintLine(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366540))
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366588))
+            PrintLine(_fileNumber, StringTable.StringTable.GetString(366540))
+            Print(_fileNumber, StringTable.StringTable.GetString(366588))
             PrintHeaderRow(_loadValues, -2)
-            Print(_fileNumber, StringTable.StringTable.hg0BOgyZJF3(366668))
+            Print(_fileNumber, StringTable.StringTable.GetString(366668))
             PrintHeaderRow(_capacityValues, -2)
         End If
         PrintLine(_fileNumber, "")

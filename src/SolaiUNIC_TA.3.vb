@@ -20,21 +20,21 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     ' Values are scaled by 100 before formatting. One formatted result is replaced
                     ' by another table string.
                     Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
-                    If Valore = StringTable.StringTable.hg0BOgyZJF3(385686) Then Valore = StringTable.StringTable.hg0BOgyZJF3(385692)
+                    If Valore = StringTable.StringTable.GetString(385686) Then Valore = StringTable.StringTable.GetString(385692)
                     ' The tab position is the column's right edge minus the text length, so values
                     ' are right-aligned.
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                     Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
-                    If Valore = StringTable.StringTable.hg0BOgyZJF3(385704) Then Valore = StringTable.StringTable.hg0BOgyZJF3(385710)
+                    If Valore = StringTable.StringTable.GetString(385704) Then Valore = StringTable.StringTable.GetString(385710)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + ColumnGap + CShort(CellPadding / 2) + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                 ' Only the first and last rows print values. Middle rows print empty strings,
                 ' which keeps the tab positions.
                 Case RowCount
                     Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
-                    If Valore = StringTable.StringTable.hg0BOgyZJF3(385722) Then Valore = StringTable.StringTable.hg0BOgyZJF3(385728)
+                    If Valore = StringTable.StringTable.GetString(385722) Then Valore = StringTable.StringTable.GetString(385728)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                     Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
-                    If Valore = StringTable.StringTable.hg0BOgyZJF3(385740) Then Valore = StringTable.StringTable.hg0BOgyZJF3(385746)
+                    If Valore = StringTable.StringTable.GetString(385740) Then Valore = StringTable.StringTable.GetString(385746)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + ColumnGap + CShort(CellPadding / 2) + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                 Case Else
                     Valore = ""
@@ -60,20 +60,20 @@ Partial Public NotInheritable Class SolaiUNIC_TA
          Ris4 As String
         For I = 1 To ItemCount
             Ris1 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
-            If Ris1 = StringTable.StringTable.hg0BOgyZJF3(385758) Then Ris1 = StringTable.StringTable.hg0BOgyZJF3(385764)
+            If Ris1 = StringTable.StringTable.GetString(385758) Then Ris1 = StringTable.StringTable.GetString(385764)
             Ris2 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
-            If Ris2 = StringTable.StringTable.hg0BOgyZJF3(385776) Then Ris2 = StringTable.StringTable.hg0BOgyZJF3(385782)
+            If Ris2 = StringTable.StringTable.GetString(385776) Then Ris2 = StringTable.StringTable.GetString(385782)
             ' Each pair of values is joined by a separator, and the two pairs are joined into one
             ' string.
-            Ris1 = Trim(Ris1) + StringTable.StringTable.hg0BOgyZJF3(385794) + Trim(Ris2)
+            Ris1 = Trim(Ris1) + StringTable.StringTable.GetString(385794) + Trim(Ris2)
             Ris3 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 3) * 100, NDec)
-            If Ris3 = StringTable.StringTable.hg0BOgyZJF3(385800) Then Ris3 = StringTable.StringTable.hg0BOgyZJF3(385806)
+            If Ris3 = StringTable.StringTable.GetString(385800) Then Ris3 = StringTable.StringTable.GetString(385806)
             Ris4 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 4) * 100, NDec)
-            If Ris4 = StringTable.StringTable.hg0BOgyZJF3(385818) Then Ris4 = StringTable.StringTable.hg0BOgyZJF3(385824)
-            Ris2 = Trim(Ris3) + StringTable.StringTable.hg0BOgyZJF3(385836) + Trim(Ris4)
-            Ris3 = Ris1 + StringTable.StringTable.hg0BOgyZJF3(385842) + Ris2
+            If Ris4 = StringTable.StringTable.GetString(385818) Then Ris4 = StringTable.StringTable.GetString(385824)
+            Ris2 = Trim(Ris3) + StringTable.StringTable.GetString(385836) + Trim(Ris4)
+            Ris3 = Ris1 + StringTable.StringTable.GetString(385842) + Ris2
             ' The column is aligned on the length of the first pair plus its separator.
-            Print(OutputFile, TAB(MarginLeft + ColumnWidth + ColumnGap + CellPadding + RowOffset - 3 + ColumnStep * (I - 1) - (Ris1 + StringTable.StringTable.hg0BOgyZJF3(385850)).Length), Ris3)
+            Print(OutputFile, TAB(MarginLeft + ColumnWidth + ColumnGap + CellPadding + RowOffset - 3 + ColumnStep * (I - 1) - (Ris1 + StringTable.StringTable.GetString(385850)).Length), Ris3)
         Next I
         PrintLine(OutputFile, "")
     End Sub
@@ -88,12 +88,12 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Dim I As Short, Ris1 As String, Ris2 As String
         For I = 1 To RowCount
             Ris1 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
-            If Ris1 = StringTable.StringTable.hg0BOgyZJF3(385858) Then Ris1 = StringTable.StringTable.hg0BOgyZJF3(385864)
+            If Ris1 = StringTable.StringTable.GetString(385858) Then Ris1 = StringTable.StringTable.GetString(385864)
             Ris2 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
-            If Ris2 = StringTable.StringTable.hg0BOgyZJF3(385872) Then Ris2 = StringTable.StringTable.hg0BOgyZJF3(385878)
+            If Ris2 = StringTable.StringTable.GetString(385872) Then Ris2 = StringTable.StringTable.GetString(385878)
             ' Both values are printed as one joined string, aligned on the first value's length.
-            Ris2 = Trim(Ris1) + StringTable.StringTable.hg0BOgyZJF3(385886) + Trim(Ris2)
-            If Ris2 = StringTable.StringTable.hg0BOgyZJF3(385892) Then Ris2 = StringTable.StringTable.hg0BOgyZJF3(385898)
+            Ris2 = Trim(Ris1) + StringTable.StringTable.GetString(385886) + Trim(Ris2)
+            If Ris2 = StringTable.StringTable.GetString(385892) Then Ris2 = StringTable.StringTable.GetString(385898)
             Print(OutputFile, TAB(MarginLeft + ColumnWidth + ColumnGap - 2 + ColumnStep * (I - 1) - (Ris1.Length + 1)), Ris2)
         Next I
         PrintLine(OutputFile, "")
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Next I
                 ' No non-zero pivot remains, so the matrix is singular. End stops the whole
                 ' application.
-                MsgBox(StringTable.StringTable.hg0BOgyZJF3(385904), MsgBoxStyle.Information, StringTable.StringTable.hg0BOgyZJF3(385986))
+                MsgBox(StringTable.StringTable.GetString(385904), MsgBoxStyle.Information, StringTable.StringTable.GetString(385986))
                 End
             Loop
             ' Risolve la riga

@@ -3,8 +3,8 @@ Imports System.Globalization
 Namespace Global.StringTable
 
     ''' <summary>
-    ''' Text that the program keeps hidden from a reader. GetString, Lookup, hg0BOgyZJF3 and rString
-    ''' are one lookup under four names: each returns a stable marker made from the id alone, so the
+    ''' Text that the program keeps hidden from a reader. GetString, Lookup and rString
+    ''' are one lookup under three names: each returns a stable marker made from the id alone, so the
     ''' same id always gives the same marker. No text stands behind it here.
     ''' </summary>
     Public Module StringTable
@@ -14,10 +14,6 @@ Namespace Global.StringTable
         End Function
 
         Public Function Lookup(ByVal id As Integer) As String
-            Return GetString(id)
-        End Function
-
-        Public Function hg0BOgyZJF3(ByVal id As Integer) As String
             Return GetString(id)
         End Function
 
