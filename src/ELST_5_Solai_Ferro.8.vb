@@ -15,7 +15,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' </summary>
     Private Function BuildQuantityReport(ByRef e As Integer) As String
 
-        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.GetString(288640))
+        Dim s As String = Formatting.NumberFormatter.ChapterTitle(e, StringTable.StringTable.GetString(288640))
         Dim b3$ = StringTable.StringTable.GetString(288788)
         b3 &= StringTable.StringTable.GetString(288980)
         b3 &= StringTable.StringTable.GetString(289050)
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             If FlagStates(0) Then b3 &= StringTable.StringTable.GetString(289960)
             If FlagStates(5) Then b3 &= StringTable.StringTable.GetString(290010)
         End If
-        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b3, 3) & StringTable.StringTable.GetString(290062)
+        s &= Formatting.NumberFormatter.IndentText(b3, 3) & StringTable.StringTable.GetString(290062)
 
         s &= StringTable.StringTable.GetString(290070)
         s &= StringTable.StringTable.GetString(290094)
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' </summary>
     Private Function BuildSummaryText(ByRef e As Integer) As String
 
-        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.GetString(291462))
+        Dim s As String = Formatting.NumberFormatter.ChapterTitle(e, StringTable.StringTable.GetString(291462))
         Dim b1$ = StringTable.StringTable.GetString(291560)
         b1 &= StringTable.StringTable.GetString(291786)
         b1 &= StringTable.StringTable.GetString(291982)
@@ -157,14 +157,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         b1 &= StringTable.StringTable.GetString(292240)
         b1 &= StringTable.StringTable.GetString(292432)
         b1 &= StringTable.StringTable.GetString(292556)
-        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b1, 0) & StringTable.StringTable.GetString(292658)
+        s &= Formatting.NumberFormatter.IndentText(b1, 0) & StringTable.StringTable.GetString(292658)
 
         Return s
     End Function
 
     Private Function BuildFlagNotes(ByRef e As Integer) As String
 
-        Dim s As String = Formatting.NumberFormatter.mAFB3pTUsJm(e, StringTable.StringTable.GetString(292666))
+        Dim s As String = Formatting.NumberFormatter.ChapterTitle(e, StringTable.StringTable.GetString(292666))
         Dim b As String = ""
         b &= StringTable.StringTable.GetString(292718)
         b &= StringTable.StringTable.GetString(292914)
@@ -188,7 +188,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             b &= StringTable.StringTable.GetString(295134)
         End If
 
-        s &= Formatting.NumberFormatter.anpB3eLkjLJ(b, 1) & StringTable.StringTable.GetString(295306)
+        s &= Formatting.NumberFormatter.IndentText(b, 1) & StringTable.StringTable.GetString(295306)
 
         ' This heading is always added, even when none of the flags below is set.
         s &= StringTable.StringTable.GetString(295314)

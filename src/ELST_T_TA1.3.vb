@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             Y = PointArray1
             ' The count argument is the array's upper index (4), and the same rule holds in every
             ' branch: 8, 8 and 12.
-            Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 4, Y, Color.White, 0, False)
+            Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 60), 4, Y, Color.White, 0, False)
             ' This short thick segment is the same in every branch. Relative to the outline it
             ' runs x 50..70 at y 40, inside the 45..75 web, and the arrow ends on it at (90,100).
             e.DrawLine( _
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
 
             Y = PointArray1
-            Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 8, Y, Color.White, 0, False)
+            Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 60), 8, Y, Color.White, 0, False)
             e.DrawLines(Pen1, Y)
             e.DrawLine( _
                 Pen2, _
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
 
             Y = PointArray1
-            Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 8, Y, Color.White, 0, False)
+            Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 60), 8, Y, Color.White, 0, False)
             e.DrawLine( _
                 Pen2, _
                 80, 100, _
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
 
             Y = PointArray1
-            Formatting.NumberFormatter.jgRB3mWbUGV(e, New Point(30, 60), 12, Y, Color.White, 0, False)
+            Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 60), 12, Y, Color.White, 0, False)
 
             e.DrawLine( _
                 Pen2, _

@@ -22,7 +22,7 @@ Partial Public Class SolaiUNIC_SLU
             Select Case CoppiaDiFerri
                 Case 1
                     Diametro = MatriceFerri(Riga, 1) * 100
-                    stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+                    stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
                     If stringa = StringTable.StringTable.GetString(400498) Then stringa = StringTable.StringTable.GetString(400504)
                     ' Subtracting the string length right-aligns the value to end at a fixed
@@ -30,7 +30,7 @@ Partial Public Class SolaiUNIC_SLU
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
 
                     Diametro = MatriceFerri(Riga, 2) * 100
-                    stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+                    stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
                     If stringa = StringTable.StringTable.GetString(400516) Then stringa = StringTable.StringTable.GetString(400522)
                     ' CShort rounds halves to even, so ColumnOffsetC = 5 adds 2 and 7 adds 4.
@@ -39,13 +39,13 @@ Partial Public Class SolaiUNIC_SLU
                 Case RightRowCount
 
                     Diametro = MatriceFerri(Riga, 1) * 100
-                    stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+                    stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
                     If stringa = StringTable.StringTable.GetString(400534) Then stringa = StringTable.StringTable.GetString(400540)
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
 
                     Diametro = MatriceFerri(Riga, 2) * 100
-                    stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+                    stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
                     If stringa = StringTable.StringTable.GetString(400552) Then stringa = StringTable.StringTable.GetString(400558)
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + ColumnOffsetB + CShort(ColumnOffsetC / 2) + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
@@ -74,21 +74,21 @@ Partial Public Class SolaiUNIC_SLU
         For Riga = 1 To LeftRowCount
             Diametro = MatriceFerri(Riga, 1) * 100
 
-            stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+            stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
             If stringa = StringTable.StringTable.GetString(400570) Then stringa = StringTable.StringTable.GetString(400576)
 
             Diametro = MatriceFerri(Riga, 2) * 100
-            stringasup = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+            stringasup = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
             If stringasup = StringTable.StringTable.GetString(400588) Then stringasup = StringTable.StringTable.GetString(400594)
 
             stringa = Trim(stringa) & StringTable.StringTable.GetString(400606) & Trim(stringasup)
 
             Diametro = MatriceFerri(Riga, 3) * 100
-            stringainf = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+            stringainf = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
             If stringainf = StringTable.StringTable.GetString(400612) Then stringainf = StringTable.StringTable.GetString(400618)
 
             Diametro = MatriceFerri(Riga, 4) * 100
-            stringasup = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+            stringasup = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
             If stringasup = StringTable.StringTable.GetString(400630) Then stringasup = StringTable.StringTable.GetString(400636)
 
             stringainf = Trim(stringainf) & StringTable.StringTable.GetString(400648) & Trim(stringasup)
@@ -110,12 +110,12 @@ Partial Public Class SolaiUNIC_SLU
         Dim Diametro As Double
         For Riga = 1 To RightRowCount
             Diametro = MatriceFerri(Riga, 1) * 100
-            stringa = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+            stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
             If stringa = StringTable.StringTable.GetString(400670) Then stringa = StringTable.StringTable.GetString(400676)
 
             Diametro = MatriceFerri(Riga, 2) * 100
-            Stringadisup = Formatting.NumberFormatter.DlSB3yDN6er(Diametro, CoeffCopri)
+            Stringadisup = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
             If Stringadisup = StringTable.StringTable.GetString(400684) Then Stringadisup = StringTable.StringTable.GetString(400690)
 

@@ -89,8 +89,8 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             ' with supports 30 and 40 gives 5 - 0.15 - 0.2 = 4.65.
             _momentValues(i) = _deflections(i) - _momentValues2(i)
         Next
-        _deflectionValues(1) = Formatting.NumberFormatter.GDLB3tkJa9I(ComputeReinforcementRatio(cboTavellone_Sbalzo_S.Text, cboSolettina_Sbalzo_S.Text), 5, 2, 1)
-        _deflectionValues(2) = Formatting.NumberFormatter.GDLB3tkJa9I(ComputeReinforcementRatio(cboTavellone_Sbalzo_D.Text, cboSolettina_Sbalzo_D.Text), 5, 2, 1)
+        _deflectionValues(1) = Formatting.NumberFormatter.RoundUp(ComputeReinforcementRatio(cboTavellone_Sbalzo_S.Text, cboSolettina_Sbalzo_S.Text), 5, 2, 1)
+        _deflectionValues(2) = Formatting.NumberFormatter.RoundUp(ComputeReinforcementRatio(cboTavellone_Sbalzo_D.Text, cboSolettina_Sbalzo_D.Text), 5, 2, 1)
 
         ' In VB a True comparison converts to -1, so this packs bit 1 for a nonzero
         ' _coefficientsA(1) and bit 2 for _coefficientsA(2). Example: both nonzero gives 1 + 2

@@ -13,8 +13,8 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         Dim valueText As String
         Dim secondText As String
         For index = 0 To _matrixSize - 1
-            valueText = Formatting.NumberFormatter.DlSB3yDN6er(firstValues(index), decimals)
-            secondText = Formatting.NumberFormatter.DlSB3yDN6er(secondValues(index), decimals)
+            valueText = Formatting.NumberFormatter.Tronca_S(firstValues(index), decimals)
+            secondText = Formatting.NumberFormatter.Tronca_S(secondValues(index), decimals)
             ' A second value longer than 8 characters makes the Space count negative, which raises
             ' an error.
             valueText = valueText & Space(8 - secondText.Length) & secondText
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         Dim index As Integer
         Dim valueText As String
         For index = 0 To _columnCount - 1
-            valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(index), decimals)
+            valueText = Formatting.NumberFormatter.Tronca_S(values(index), decimals)
             Print(_fileNumber, TAB(_leftMargin + _cellWidth - 1 + (_cellWidth + _cellGap) * index - valueText.Length), valueText)
         Next
 
@@ -88,9 +88,9 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         If _displayMode = 0 Then Return
         For index = 0 To _columnCount - 1
             If index = 0 AndAlso (_displayMode = 1 Or _displayMode = 3) Then
-                valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(1), decimals)
+                valueText = Formatting.NumberFormatter.Tronca_S(values(1), decimals)
             ElseIf index = _columnCount - 1 AndAlso (_displayMode = 2 Or _displayMode = 3) Then
-                valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(2), decimals)
+                valueText = Formatting.NumberFormatter.Tronca_S(values(2), decimals)
             Else
                 valueText = "     n."
             End If
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             If values(index) = 0 Then
                 valueText = ""
             Else
-                valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(index), decimals)
+                valueText = Formatting.NumberFormatter.Tronca_S(values(index), decimals)
             End If
             ' Trimming keeps any formatter padding out of the length used for right alignment.
             valueText = Trim(valueText)
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             If values(index) = 0 Then
                 valueText = ""
             Else
-                valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(index), decimals)
+                valueText = Formatting.NumberFormatter.Tronca_S(values(index), decimals)
             End If
             Print(_fileNumber, TAB(_headerOffset + _firstSpacing + _classIndex + _fourthSpacing + _rowHeight - 3 + _columnStep * (index - 1) - valueText.Length), valueText)
         Next
@@ -158,10 +158,10 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         For index = 1 To _columnCount
             Select Case index
                 Case 1
-                    valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(1), decimals)
+                    valueText = Formatting.NumberFormatter.Tronca_S(values(1), decimals)
                     Print(_fileNumber, TAB(_headerOffset + _firstSpacing + _classIndex - 2 + _columnStep * (index - 1) - valueText.Length), valueText)
                 Case _columnCount
-                    valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(2), decimals)
+                    valueText = Formatting.NumberFormatter.Tronca_S(values(2), decimals)
                     Print(_fileNumber, TAB(_headerOffset + _firstSpacing + _classIndex - 2 + _columnStep * (index - 1) - valueText.Length), valueText)
                 Case Else
                     ' Empty text still moves the print position to this column's tab stop.
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             If values(index) = 0 Then
                 valueText = ""
             Else
-                valueText = Formatting.NumberFormatter.DlSB3yDN6er(values(index), decimals)
+                valueText = Formatting.NumberFormatter.Tronca_S(values(index), decimals)
             End If
             Print(_fileNumber, TAB(_headerOffset + _firstSpacing + _classIndex + _fourthSpacing + _rowHeight - 3 + _columnStep * (index - 1) - valueText.Length), valueText)
         Next
@@ -206,7 +206,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         Dim percent As Double
         For index = 1 To _matrixSize
             percent = values(index, 1) * 100
-            firstText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            firstText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             ' Only the exact text "-0" becomes X, so with decimals above zero a text like "-0.0"
             ' passes through. Trim below drops the padding of "  X".
             If firstText = "-" & "0" Then
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             firstText = Trim(firstText) & "       " & unitText
             lineText = "       "
             percent = values(index, 2) * 100
-            secondText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            secondText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If secondText = "-" & "0" Then
                 secondText = "  X"
             End If
@@ -243,13 +243,13 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
             Select Case index
                 Case 1
                     percent = values(index, 1) * 100
-                    valueText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+                    valueText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
                     If valueText = "-" & "0" Then
                         valueText = "  X"
                     End If
                     Print(_fileNumber, TAB(_headerOffset + _firstSpacing - 1 + (_firstSpacing + _classIndex + _fourthSpacing + _rowHeight) * (index - 1) - valueText.Length), valueText)
                     percent = values(index, 2) * 100
-                    valueText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+                    valueText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
                     If valueText = "-" & "0" Then
                         valueText = "  X"
                     End If
@@ -258,13 +258,13 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
                     Print(_fileNumber, TAB(_headerOffset + _firstSpacing - 1 + _classIndex + CShort(_fourthSpacing / 2) + (_firstSpacing + _classIndex + _fourthSpacing + _rowHeight) * (index - 1) - valueText.Length), valueText)
                 Case _columnCount
                     percent = values(index, 1) * 100
-                    valueText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+                    valueText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
                     If valueText = "-" & "0" Then
                         valueText = "  X"
                     End If
                     Print(_fileNumber, TAB(_headerOffset + _firstSpacing - 1 + (_firstSpacing + _classIndex + _fourthSpacing + _rowHeight) * (index - 1) - valueText.Length), valueText)
                     percent = values(index, 2) * 100
-                    valueText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+                    valueText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
                     If valueText = "-" & "0" Then
                         valueText = "  X"
                     End If
@@ -296,21 +296,21 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         Dim percent As Double
         For index = 1 To _matrixSize
             percent = values(index, 1) * 100
-            firstText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            firstText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If firstText = "-0" Then firstText = "  X"
             percent = values(index, 2) * 100
-            secondText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            secondText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If secondText = "-" & "0" Then
                 secondText = "  X"
             End If
             firstText = Trim(firstText) & "       " & Trim(secondText)
             percent = values(index, 3) * 100
-            thirdText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            thirdText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If thirdText = "-" & "0" Then
                 thirdText = "  X"
             End If
             percent = values(index, 4) * 100
-            fourthText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            fourthText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If fourthText = "-" & "0" Then
                 fourthText = "  X"
             End If
@@ -335,10 +335,10 @@ Partial Public NotInheritable Class SolaiUNIC_SLU_OLD
         Dim percent As Double
         For index = 1 To _columnCount
             percent = values(index, 1) * 100
-            firstText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            firstText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If firstText = "-0" Then firstText = "  X"
             percent = values(index, 2) * 100
-            secondText = Formatting.NumberFormatter.DlSB3yDN6er(percent, decimals)
+            secondText = Formatting.NumberFormatter.Tronca_S(percent, decimals)
             If secondText = "-" & "0" Then
                 secondText = "  X"
             End If

@@ -19,21 +19,21 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Case 1
                     ' Values are scaled by 100 before formatting. One formatted result is replaced
                     ' by another table string.
-                    Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
+                    Valore = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
                     If Valore = StringTable.StringTable.GetString(385686) Then Valore = StringTable.StringTable.GetString(385692)
                     ' The tab position is the column's right edge minus the text length, so values
                     ' are right-aligned.
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
-                    Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
+                    Valore = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
                     If Valore = StringTable.StringTable.GetString(385704) Then Valore = StringTable.StringTable.GetString(385710)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + ColumnGap + CShort(CellPadding / 2) + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                 ' Only the first and last rows print values. Middle rows print empty strings,
                 ' which keeps the tab positions.
                 Case RowCount
-                    Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
+                    Valore = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
                     If Valore = StringTable.StringTable.GetString(385722) Then Valore = StringTable.StringTable.GetString(385728)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
-                    Valore = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
+                    Valore = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
                     If Valore = StringTable.StringTable.GetString(385740) Then Valore = StringTable.StringTable.GetString(385746)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + ColumnGap + CShort(CellPadding / 2) + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                 Case Else
@@ -59,16 +59,16 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Ris3 As String, _
          Ris4 As String
         For I = 1 To ItemCount
-            Ris1 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
+            Ris1 = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
             If Ris1 = StringTable.StringTable.GetString(385758) Then Ris1 = StringTable.StringTable.GetString(385764)
-            Ris2 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
+            Ris2 = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
             If Ris2 = StringTable.StringTable.GetString(385776) Then Ris2 = StringTable.StringTable.GetString(385782)
             ' Each pair of values is joined by a separator, and the two pairs are joined into one
             ' string.
             Ris1 = Trim(Ris1) + StringTable.StringTable.GetString(385794) + Trim(Ris2)
-            Ris3 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 3) * 100, NDec)
+            Ris3 = Formatting.NumberFormatter.Tronca_S(Risul(I, 3) * 100, NDec)
             If Ris3 = StringTable.StringTable.GetString(385800) Then Ris3 = StringTable.StringTable.GetString(385806)
-            Ris4 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 4) * 100, NDec)
+            Ris4 = Formatting.NumberFormatter.Tronca_S(Risul(I, 4) * 100, NDec)
             If Ris4 = StringTable.StringTable.GetString(385818) Then Ris4 = StringTable.StringTable.GetString(385824)
             Ris2 = Trim(Ris3) + StringTable.StringTable.GetString(385836) + Trim(Ris4)
             Ris3 = Ris1 + StringTable.StringTable.GetString(385842) + Ris2
@@ -87,9 +87,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         '   Nothing
         Dim I As Short, Ris1 As String, Ris2 As String
         For I = 1 To RowCount
-            Ris1 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
+            Ris1 = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
             If Ris1 = StringTable.StringTable.GetString(385858) Then Ris1 = StringTable.StringTable.GetString(385864)
-            Ris2 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
+            Ris2 = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
             If Ris2 = StringTable.StringTable.GetString(385872) Then Ris2 = StringTable.StringTable.GetString(385878)
             ' Both values are printed as one joined string, aligned on the first value's length.
             Ris2 = Trim(Ris1) + StringTable.StringTable.GetString(385886) + Trim(Ris2)

@@ -347,7 +347,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Private Sub PrintRow(ByRef Valori() As Double, ByVal NDec As Short, ByVal aCapo As Short)
         Dim I As Short, Valore As String
         For I = 1 To ItemCount
-            Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(I), NDec)
+            Valore = Formatting.NumberFormatter.Tronca_S(Valori(I), NDec)
             Print(OutputFile, TAB(_joistIndex + _tileIndex + _slabIndex - 1 + (_tileIndex + _slabIndex) * (I - 1) - Valore.Length), Valore)
         Next I
         If aCapo = 0 Then PrintLine(OutputFile, "")
@@ -357,7 +357,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Private Sub PrintSupportRow(ByRef Valori() As Double, ByVal NDec As Short)
         Dim I As Short, Valore As String
         For I = 1 To RowCount
-            Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(I), NDec)
+            Valore = Formatting.NumberFormatter.Tronca_S(Valori(I), NDec)
             Print(OutputFile, TAB(_joistIndex + _tileIndex - 1 + (_tileIndex + _slabIndex) * (I - 1) - Valore.Length), Valore)
         Next I
         PrintLine(OutputFile, "")
@@ -386,9 +386,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Dim I As Short, Valore As String
         For I = 1 To RowCount
             If I = 1 And (_cantileverIndexC = 1 Or _cantileverIndexC = 3) Then
-                Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(1), NDec)
+                Valore = Formatting.NumberFormatter.Tronca_S(Valori(1), NDec)
             ElseIf I = RowCount And (_cantileverIndexC = 2 Or _cantileverIndexC = 3) Then
-                Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(2), NDec)
+                Valore = Formatting.NumberFormatter.Tronca_S(Valori(2), NDec)
             Else
                 Valore = StringTable.StringTable.GetString(400418)
             End If
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             If Valori(I) = 0 Then
                 Valore = ""
             Else
-                Valore = Trim(Formatting.NumberFormatter.DlSB3yDN6er(Valori(I), NDec))
+                Valore = Trim(Formatting.NumberFormatter.Tronca_S(Valori(I), NDec))
             End If
             Print(OutputFile, TAB(MarginLeft + ColumnWidth + ColumnGap - 2 + ColumnStep * (I - 1) - Valore.Length), Valore)
         Next I
@@ -418,7 +418,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             If Valori(I) = 0 Then
                 Valore = ""
             Else
-                Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(I), NDec)
+                Valore = Formatting.NumberFormatter.Tronca_S(Valori(I), NDec)
             End If
             Print(OutputFile, TAB(MarginLeft + ColumnWidth + ColumnGap + CellPadding + RowOffset - 3 + ColumnStep * (I - 1) - Valore.Length), Valore)
         Next I
@@ -433,10 +433,10 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Private Sub PrintSpanTwoValueRows(ByRef Risul As Double(,), ByVal NDec As Short)
         Dim I As Short, Ris1, Ris2, Ris3 As String
         For I = 1 To ItemCount
-            Ris1 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 1) * 100, NDec)
+            Ris1 = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
             If Ris1 = StringTable.StringTable.GetString(400424) Then Ris1 = StringTable.StringTable.GetString(400430)
             Ris1 = Trim(Ris1) & StringTable.StringTable.GetString(400446) & StringTable.StringTable.GetString(400438)
-            Ris2 = Formatting.NumberFormatter.DlSB3yDN6er(Risul(I, 2) * 100, NDec)
+            Ris2 = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
             If Ris2 = StringTable.StringTable.GetString(400462) Then Ris2 = StringTable.StringTable.GetString(400468)
             Ris2 = StringTable.StringTable.GetString(400452) & StringTable.StringTable.GetString(400476) & Trim(Ris2)
             Ris3 = Ris1 & StringTable.StringTable.GetString(400482) & Ris2
@@ -451,9 +451,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         For I = 1 To RowCount
             Select Case I
                 Case 1
-                    Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(1), NDec)
+                    Valore = Formatting.NumberFormatter.Tronca_S(Valori(1), NDec)
                 Case RowCount
-                    Valore = Formatting.NumberFormatter.DlSB3yDN6er(Valori(2), NDec)
+                    Valore = Formatting.NumberFormatter.Tronca_S(Valori(2), NDec)
                 Case Else
                     Valore = ""
             End Select

@@ -343,7 +343,7 @@ ur:
         '1 diametro * luce netta / 10 passi = 1 diametro * luce libera / 40
 
         Dim distanza_tondini As Double = md * (areaT / h) / (40 * s)
-        distanza_tondini = GDLB3tkJa9I(distanza_tondini, 5, EnumGDL.GDL_Tronca, 1) / 100
+        distanza_tondini = RoundUp(distanza_tondini, 5, EnumGDL.GDL_Tronca, 1) / 100
         Return distanza_tondini
 
     End Function
@@ -379,7 +379,7 @@ ur:
         End If
 
         'approssimiamo per eccesso ai 5cm successivi
-        vero_passo = GDLB3tkJa9I(vero_passo, 5, EnumGDL.GDL_Tronca, 1) / 100
+        vero_passo = RoundUp(vero_passo, 5, EnumGDL.GDL_Tronca, 1) / 100
 
         Return vero_passo
 
@@ -396,7 +396,7 @@ ur:
             copriferro = 15
         End If
 
-        copriferro = GDLB3tkJa9I(copriferro, 5, EnumGDL.GDL_Tronca, 1) / 100
+        copriferro = RoundUp(copriferro, 5, EnumGDL.GDL_Tronca, 1) / 100
 
         Return copriferro
 
@@ -441,8 +441,8 @@ ur:
         End Select
 
         ' Only nonzero values are passed to the rounding call, so an unused layer stays exactly 0.
-        If dmBaseInf <> 0 Then dmBaseInf = GDLB3tkJa9I(dmBaseInf, 5, EnumGDL.GDL_Arrotonda, 1)
-        If dmBaseSup <> 0 Then dmBaseSup = GDLB3tkJa9I(dmBaseSup, 5, EnumGDL.GDL_Arrotonda, 1)
+        If dmBaseInf <> 0 Then dmBaseInf = RoundUp(dmBaseInf, 5, EnumGDL.GDL_Arrotonda, 1)
+        If dmBaseSup <> 0 Then dmBaseSup = RoundUp(dmBaseSup, 5, EnumGDL.GDL_Arrotonda, 1)
 
     End Sub
     Private Function GetStirrupBarArea(ByVal e As Short) As Double

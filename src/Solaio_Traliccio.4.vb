@@ -35,23 +35,23 @@ Partial Public NotInheritable Class Solaio_Traliccio
         xO = -1 * CInt(CType(GetOption1(), RadioButton).Checked) - 2 * CInt(CType(GetOption2(), RadioButton).Checked)
         E = V0 / 100
         luce = CDbl(HeightCombo.Text)
-        lp = NumberFormatter.h4qB3lmDHyl(ClassCombo.Text)
+        lp = NumberFormatter.GetClassHeight(ClassCombo.Text)
         Lh = lp + luce
         Lh2 = lp + luce - RapP3
         Lh3 = lp + luce - RapP4
-        Dim Bc As NumberFormatter.IronProperties = NumberFormatter.ShoB3ELxb2e(GradeSelector.Text)
+        Dim Bc As NumberFormatter.IronProperties = NumberFormatter.GetIronProperties(GradeSelector.Text)
         Rck = Bc.Q6nBZJUmKdi
         Dim Rck0 As NumberFormatter.ClassProperties
         ' The factor on kfBB3IdrZ0q is 3 when Rck exceeds 1600 and 1.5 otherwise.
         If Rck > 1600 Then
-            Rck0 = NumberFormatter.FiMB321gIPZ(GradeCombo.Text, 0)
+            Rck0 = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
             E8Z2 = 3 * Rck0.kfBB3IdrZ0q
         Else
-            Rck0 = NumberFormatter.FiMB321gIPZ(GradeCombo.Text, 0)
+            Rck0 = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
             E8Z2 = 1.5 * Rck0.kfBB3IdrZ0q
         End If
-        Rck0 = NumberFormatter.FiMB321gIPZ(GradeCombo.Text, 0)
-        Dim Rck1 As NumberFormatter.ClassProperties = NumberFormatter.FiMB321gIPZ(GradeCombo.Text, 0)
+        Rck0 = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
+        Dim Rck1 As NumberFormatter.ClassProperties = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
         ' CShort(True) is -1, so only one term survives. The first property applies up to
         ' HeightCombo 4, and the second above 4.
         E15Z = -Rck0.BE3B3sucFOK * CShort(CDbl(HeightCombo.Text) <= 4) - Rck1.PfZB34llEJy * CShort(CDbl(HeightCombo.Text) > 4)
@@ -59,15 +59,15 @@ Partial Public NotInheritable Class Solaio_Traliccio
         G2 = (_crBoxes(1).Valore + _crBoxes(2).Valore + _crBoxes(3).Valore) * E
         ' For example, G2=6 and G0=4 give 0.5·6·4.2 = 12.6.
         E17Z = 0.5 * G2 * (1.05 * G0)
-        _depthBoxes(1).Valore = NumberFormatter.PUJB3Qh7Asj(E17Z, 2)
+        _depthBoxes(1).Valore = NumberFormatter.RoundValue(E17Z, 2)
         ' The divisor comes from the selector text. For example, G2=6, G0=4 and a divisor of
         ' 12 give 6·17.64/12 = 8.82.
         Bw03 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableSectionSelector.Text)
-        _depthBoxes(2).Valore = NumberFormatter.PUJB3Qh7Asj(Bw03, 2)
+        _depthBoxes(2).Valore = NumberFormatter.RoundValue(Bw03, 2)
         Bw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableDiameterSelector.Text)
-        _depthBoxes(3).Valore = NumberFormatter.PUJB3Qh7Asj(Bw11, 2)
+        _depthBoxes(3).Valore = NumberFormatter.RoundValue(Bw11, 2)
         Gw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableTypeSelector.Text)
-        _depthBoxes(4).Valore = NumberFormatter.PUJB3Qh7Asj(Gw11, 2)
+        _depthBoxes(4).Valore = NumberFormatter.RoundValue(Gw11, 2)
         ju = 1
 VerificaArmatura:
         LoB0 = xO * RapP1 + xO * GetTopBarArea(ju) + xO * GetBottomBarArea(ju)
@@ -120,8 +120,8 @@ VerificaArmatura:
             GoTo VerificaArmatura
         End If
 ArmaturaVerificata:
-        _depthBoxes(15).Valore = NumberFormatter.PUJB3Qh7Asj(Abs(E18(2)), 2)
-        _depthBoxes(14).Valore = NumberFormatter.PUJB3Qh7Asj(E18(12), 2)
+        _depthBoxes(15).Valore = NumberFormatter.RoundValue(Abs(E18(2)), 2)
+        _depthBoxes(14).Valore = NumberFormatter.RoundValue(E18(12), 2)
         L1 = GetTopBarArea(ju)
         L2 = GetBottomBarArea(ju)
         dl = GetShearBarArea(ju)
@@ -161,7 +161,7 @@ ArmaturaVerificata:
                 ' the summed area.
                 If xO * RapP1 + xO * L1 > xO * L2 AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, 0, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(24).Valore = NumberFormatter.PUJB3Qh7Asj(Ta, 2)
+                    _depthBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
                     _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 Else
                     _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
@@ -171,7 +171,7 @@ ArmaturaVerificata:
                 _depthBoxes(24).Valore = 0
                 If xO * RapP1 + xO * L1 > xO * dl AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, 0, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(25).Valore = NumberFormatter.PUJB3Qh7Asj(Tb, 2)
+                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
                     _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 Else
                     _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E5Z2, E8Z2)
@@ -181,7 +181,7 @@ ArmaturaVerificata:
                 _depthBoxes(23).Valore = 0
                 If xO * RapP1 + xO * L2 > xO * dl AndAlso xO * RapP1 + xO * L2 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(25).Valore = NumberFormatter.PUJB3Qh7Asj(Tb, 2)
+                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
                     _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
                 Else
                     _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E7Z2, E8Z2)
@@ -190,12 +190,12 @@ ArmaturaVerificata:
             Case 31
                 If xO * RapP1 + xO * L1 > xO * L2 + xO * dl AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(24).Valore = NumberFormatter.PUJB3Qh7Asj(Ta, 2)
-                    _depthBoxes(25).Valore = NumberFormatter.PUJB3Qh7Asj(Tb, 2)
+                    _depthBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
+                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
                     _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 ElseIf xO * RapP1 + xO * L1 + xO * L2 > xO * dl AndAlso xO * RapP1 + xO * L1 + xO * L2 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(25).Valore = NumberFormatter.PUJB3Qh7Asj(Tb, 2)
+                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
                     _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
                     _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
                 Else
@@ -207,8 +207,8 @@ ArmaturaVerificata:
         ' This is half the remainder of G0 over a multiple of 0.25, so it is always below
         ' 0.125. For example, G0=4.3 gives (4.3 − 4.25)/2 = 0.025.
         D = (G0 - Int(G0 / 0.25) * 0.25) / 2
-        kCls = NumberFormatter.PUJB3Qh7Asj(D, 3)
-        Dalpha = NumberFormatter.PUJB3Qh7Asj(D, 3)
+        kCls = NumberFormatter.RoundValue(D, 3)
+        Dalpha = NumberFormatter.RoundValue(D, 3)
         LoB0 = xO * RapP1 - xO * GetTopBarArea(ju) * CShort(_depthBoxes(23).Valore > G0) - xO * GetBottomBarArea(ju) * CShort(_depthBoxes(24).Valore > G0)
         LiB0 = -xO * GetShearBarArea(ju) * CShort(_depthBoxes(25).Valore > G0)
 RipasseVerticale:
@@ -408,11 +408,11 @@ EsciSottoIlSole2:
         _depthBoxes(22).Valore = E15Z22
         G_2 = (E17Z - G2 * kCls / 2) / (TauO * (G7Z - RapP2 + 2 * (Lh - G7Z) / 3))
         G_3 = (E17Z - G2 * Dalpha / 2) / (TauO * (G8Z - RapP2 + 2 * (Lh - G8Z) / 3))
-        If G_3 > G_2 Then Call NumberFormatter.zN4B3MbECml(G_2, G_3)
+        If G_3 > G_2 Then Call NumberFormatter.Swap(G_2, G_3)
         ' Only G_2 is compared against the grade limit and written to box 5. On failure, the
         ' offsets advance by 0.125 until the limit passes or 0.5 is reached.
-        If G_2 <= NumberFormatter.FiMB321gIPZ(GradeCombo.Text, 0).kfBB3IdrZ0q Then
-            _depthBoxes(5).Valore = NumberFormatter.PUJB3Qh7Asj(G_2, 2)
+        If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).kfBB3IdrZ0q Then
+            _depthBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
         Else
 RipasseVerticale1:
             kCls = kCls + 0.125
@@ -424,9 +424,9 @@ RipasseVerticale1:
             End If
             G_2 = (E17Z - G2 * kCls / 2) / (TauO * (G7Z - RapP2 + 2 * (Lh - G7Z) / 3))
             G_3 = (E17Z - G2 * Dalpha / 2) / (TauO * (G8Z - RapP2 + 2 * (Lh - G8Z) / 3))
-            If G_3 > G_2 Then Call NumberFormatter.zN4B3MbECml(G_2, G_3)
-            If G_2 <= NumberFormatter.FiMB321gIPZ(GradeCombo.Text, 0).kfBB3IdrZ0q Then
-                _depthBoxes(5).Valore = NumberFormatter.PUJB3Qh7Asj(G_2, 2)
+            If G_3 > G_2 Then Call NumberFormatter.Swap(G_2, G_3)
+            If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).kfBB3IdrZ0q Then
+                _depthBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
             Else
                 GoTo RipasseVerticale1
             End If
@@ -458,8 +458,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         Sigma1 = E18(12)
-        _depthBoxes(6).Valore = NumberFormatter.PUJB3Qh7Asj(E18(12), 2)
-        _depthBoxes(7).Valore = NumberFormatter.PUJB3Qh7Asj(Abs(E18(3)), 2)
+        _depthBoxes(6).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _depthBoxes(7).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         Bf(1) = V0
         Bf(2) = TauO
@@ -488,8 +488,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         G7Z = E18(1)
-        _depthBoxes(8).Valore = NumberFormatter.PUJB3Qh7Asj(E18(12), 2)
-        _depthBoxes(9).Valore = NumberFormatter.PUJB3Qh7Asj(Abs(E18(3)), 2)
+        _depthBoxes(8).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _depthBoxes(9).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         Bf(1) = V0
         Bf(2) = V0
@@ -518,8 +518,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         Sigma2 = E18(12)
-        _depthBoxes(10).Valore = NumberFormatter.PUJB3Qh7Asj(E18(12), 2)
-        _depthBoxes(11).Valore = NumberFormatter.PUJB3Qh7Asj(Abs(E18(3)), 2)
+        _depthBoxes(10).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _depthBoxes(11).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         Bf(1) = V0
         Bf(2) = TauO
@@ -548,14 +548,14 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         G8Z = E18(1)
-        _depthBoxes(12).Valore = NumberFormatter.PUJB3Qh7Asj(E18(12), 2)
-        _depthBoxes(13).Valore = NumberFormatter.PUJB3Qh7Asj(Abs(E18(3)), 2)
+        _depthBoxes(12).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _depthBoxes(13).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         ' This is the smaller root of G2·x²/2 − E17Z·x + Bw03 = 0. For example, E17Z=12.6,
         ' G2=6, Bw03=8.82 gives (12.6 − √52.92)/6 ≈ 0.888. If E17Z² < 2·G2·Bw03, Sqrt returns
         ' NaN and the result is NaN.
         E12Z = (E17Z - Sqrt(E17Z ^ 2 - 2 * G2 * Bw03)) / G2
-        E12Z = NumberFormatter.GDLB3tkJa9I(E12Z, 5, 2, 1)
+        E12Z = NumberFormatter.RoundUp(E12Z, 5, 2, 1)
         Select Case -1 * CShort(E13Z2 <> 0) - 2 * CShort(E15Z2 <> 0)
             Case 1
                 _cachedValue1 = 0
@@ -575,17 +575,17 @@ RipasseVerticale1:
                 Bw03r = Bw03 - 0.8 * Lh * xO * GetStirrupBarArea(CS) * Rck * 0.01
                 E9Z = (E17Z - Sqrt(E17Z ^ 2 - 2 * G2 * Bw03r)) / G2
                 If E9Z < 0 Then E9Z = kCls
-                E9Z = NumberFormatter.GDLB3tkJa9I(E9Z, 5, 2, 1)
+                E9Z = NumberFormatter.RoundUp(E9Z, 5, 2, 1)
                 FiZ = E13Z2 * xO * GetStirrupBarArea(CS) * Rck * 0.001
                 FiZ = FiZ / (2 * E8Z2 * xO * (GetStirrupBarArea(CS) + GetSideBarArea(CS)))
-                FiZ = NumberFormatter.GDLB3tkJa9I(FiZ, 5, 2, 1)
+                FiZ = NumberFormatter.RoundUp(FiZ, 5, 2, 1)
                 _cachedValue2 = ComputeBarSpacing(E13Z2, Sigma1, 0.5 * E8Z2)
                 DistInf = E9Z + _cachedValue2 + FiZ
         End Select
-        _depthBoxes(27).Valore = NumberFormatter.PUJB3Qh7Asj(DistSup, 2)
-        _depthBoxes(26).Valore = NumberFormatter.PUJB3Qh7Asj(DistInf, 2)
+        _depthBoxes(27).Valore = NumberFormatter.RoundValue(DistSup, 2)
+        _depthBoxes(26).Valore = NumberFormatter.RoundValue(DistInf, 2)
         E12Z = (E17Z - Sqrt(E17Z ^ 2 - 2 * G2 * Bw11)) / G2
-        E12Z = NumberFormatter.GDLB3tkJa9I(E12Z, 5, 2, 1)
+        E12Z = NumberFormatter.RoundUp(E12Z, 5, 2, 1)
         DistSup = 0
         DistInf = 0
         Select Case -1 * CShort(E13Z22 <> 0) - 2 * CShort(E15Z22 <> 0)
@@ -605,19 +605,19 @@ RipasseVerticale1:
                 Bw11r = Bw11 - 0.8 * Lh * xO * GetStirrupBarArea(EssonoMiseLo) * Rck * 0.01
                 E9Z = (E17Z - Sqrt(E17Z ^ 2 - 2 * G2 * Bw11r)) / G2
                 If E9Z < 0 Then E9Z = Dalpha
-                E9Z = NumberFormatter.GDLB3tkJa9I(E9Z, 5, 2, 1)
+                E9Z = NumberFormatter.RoundUp(E9Z, 5, 2, 1)
                 FiZ = E13Z22 * xO * GetStirrupBarArea(EssonoMiseLo) * Rck * 0.001
                 FiZ = FiZ / (2 * E8Z2 * xO * (GetStirrupBarArea(EssonoMiseLo) + GetSideBarArea(EssonoMiseLo)))
-                FiZ = NumberFormatter.GDLB3tkJa9I(FiZ, 5, 2, 1)
+                FiZ = NumberFormatter.RoundUp(FiZ, 5, 2, 1)
                 _cachedValue4 = ComputeBarSpacing(E13Z22, Sigma2, 0.5 * E8Z2)
                 DistInf = E9Z + _cachedValue4 + FiZ
         End Select
-        _depthBoxes(29).Valore = NumberFormatter.PUJB3Qh7Asj(DistSup, 2)
-        _depthBoxes(28).Valore = NumberFormatter.PUJB3Qh7Asj(DistInf, 2)
+        _depthBoxes(29).Valore = NumberFormatter.RoundValue(DistSup, 2)
+        _depthBoxes(28).Valore = NumberFormatter.RoundValue(DistInf, 2)
         ' When both offsets are zero, no rounding is needed and the raw values are shown.
         If kCls <> 0 OrElse Dalpha <> 0 Then
-            _depthBoxes(30).Valore = NumberFormatter.PUJB3Qh7Asj(kCls, 3)
-            _depthBoxes(31).Valore = NumberFormatter.PUJB3Qh7Asj(Dalpha, 3)
+            _depthBoxes(30).Valore = NumberFormatter.RoundValue(kCls, 3)
+            _depthBoxes(31).Valore = NumberFormatter.RoundValue(Dalpha, 3)
         Else
             _depthBoxes(30).Valore = kCls
             _depthBoxes(31).Valore = Dalpha

@@ -8,8 +8,8 @@ Public Class NumberFormatterNumericTests
     <Fact>
     Public Sub ArrotondamentoAlPassoEAiDecimali()
         ' passo in cm (GDL_Tronca) e in m (GDL_Arrotonda), per eccesso ai 5 cm
-        Assert.Equal(100.0, NumberFormatter.GDLB3tkJa9I(97.74, 5, NumberFormatter.EnumGDL.GDL_Tronca, 1))
-        Assert.Equal(0.9, NumberFormatter.GDLB3tkJa9I(0.888, 5, NumberFormatter.EnumGDL.GDL_Arrotonda, 1), 9)
+        Assert.Equal(100.0, NumberFormatter.RoundUp(97.74, 5, NumberFormatter.EnumGDL.GDL_Tronca, 1))
+        Assert.Equal(0.9, NumberFormatter.RoundUp(0.888, 5, NumberFormatter.EnumGDL.GDL_Arrotonda, 1), 9)
         Assert.Equal(1.25, NumberFormatter.RoundUp(1.21, 5, 2, 1), 9)
         ' carico al 5 superiore; (x, decimali) e (x, decimali, "") ai decimali
         Assert.Equal(325.0, NumberFormatter.RoundValue(321.2, 5, 0, 1))

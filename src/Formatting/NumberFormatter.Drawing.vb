@@ -34,7 +34,7 @@ Namespace Global.Formatting
             GARBETIA.StruttureModuloRutine.DisegnaSezione(g, Zero, nPunti, Punti, Campitura, Scala, Campita)
         End Sub
 
-        Public Shared Sub jgRB3mWbUGV(ByVal g As Graphics, ByVal Zero As Point, ByVal nPunti As Integer,
+        Public Shared Sub DisegnaSezione(ByVal g As Graphics, ByVal Zero As Point, ByVal nPunti As Integer,
             ByVal Punti() As Point, ByVal Campitura As Color, Optional ByVal Scala As Integer = 0, Optional ByVal Campita As Boolean = False)
             GARBETIA.StruttureModuloRutine.DisegnaSezione(g, Zero, nPunti, Punti, Campitura, Scala, Campita)
         End Sub

@@ -82,10 +82,6 @@ Namespace Global.Formatting
             Return New ClassProperties(Beton(Tipo, Resistenza))
         End Function
 
-        Public Shared Function FiMB321gIPZ(Tipo As String, Resistenza As Double) As ClassProperties
-            Return GetClassProperties(Tipo, Resistenza)
-        End Function
-
         Public Shared Function GetConcreteData(Tipo As String, Resistenza As Double) As ClassProperties
             Return GetClassProperties(Tipo, Resistenza)
         End Function
@@ -114,10 +110,6 @@ Namespace Global.Formatting
 
         Public Shared Function GetIronProperties(Tipo As String) As IronProperties
             Return New IronProperties(Acciaio(ChiaveAcciaio(Tipo)))
-        End Function
-
-        Public Shared Function ShoB3ELxb2e(Tipo As String) As IronProperties
-            Return GetIronProperties(Tipo)
         End Function
 
         Public Shared Function GetSteelData(Tipo As String) As IronProperties
@@ -195,10 +187,6 @@ Namespace Global.Formatting
             Return TrovaTrave(Tipo)
         End Function
 
-        Public Shared Function CmoB3oy8aba(Tipo As String) As JoistRecord
-            Return TrovaTrave(Tipo)
-        End Function
-
         ''' <summary>Profile keyed by series and height ("IPE 140"), from Putrelle.</summary>
         Public Shared Function CapacitaPutrella(Tipo As String) As JoistRecord
             Dim profilo As New ELST_MaterialiElementiStrutture.Putrelle
@@ -227,10 +215,6 @@ Namespace Global.Formatting
             Return Val(Right(Tipo, 2))
         End Function
 
-        Public Shared Function h4qB3lmDHyl(Tipo As String) As Double
-            Return GetClassHeight(Tipo)
-        End Function
-
         '********************************************************
         ' Not lookups: the rounding and the truncated text of a number that the floor windows use.
         '********************************************************
@@ -241,8 +225,8 @@ Namespace Global.Formatting
         End Function
 
         ''' <summary>The number truncated to nDecimali as text (Tronca_S); the caller's value is left alone.</summary>
-        Public Shared Function DlSB3yDN6er(ByVal Numero As Double, Optional nDecimali As Integer = -2) As String
-            Return Tronca_S(Numero, nDecimali)
+        Public Shared Function Tronca_S(ByVal Numero As Double, Optional nDecimali As Integer = -2) As String
+            Return StruttureModuloRutine.Tronca_S(Numero, nDecimali)
         End Function
 
     End Class

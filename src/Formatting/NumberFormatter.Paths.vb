@@ -265,10 +265,6 @@ Namespace Global.Formatting
             Return ChapterTitle(Paragrafo, Titolo)
         End Function
 
-        Public Shared Function mAFB3pTUsJm(ByRef Paragrafo As Integer, ByVal Titolo As String) As String
-            Return ChapterTitle(Paragrafo, Titolo)
-        End Function
-
         Public Shared Function DefFileXLS(ByRef Paragrafo As Integer, ByVal Titolo As String) As String
             Return ChapterTitle(Paragrafo, Titolo)
         End Function

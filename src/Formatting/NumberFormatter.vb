@@ -7,7 +7,7 @@ Namespace Global.Formatting
     ''' </summary>
     Partial Public NotInheritable Class NumberFormatter
 
-        ''' <summary>Third argument of GDLB3tkJa9I: the position of the rounding step (0 units, 2 hundredths).</summary>
+        ''' <summary>Third argument of RoundUp: the position of the rounding step (0 units, 2 hundredths).</summary>
         Public Enum EnumGDL As Byte
             GDL_Tronca = 0
             GDL_Arrotonda = 2
@@ -32,12 +32,6 @@ Namespace Global.Formatting
             Return StruttureModuloRutine.dblArrotonda(dblNumero, dblArrotondamento, bytPosizione, bytMetodo)
         End Function
 
-        'es. (97.74, 5, GDL_Tronca, 1) = 100: per eccesso ai 5 cm successivi
-        Public Shared Function GDLB3tkJa9I(ByVal dblNumero As Double, ByVal dblArrotondamento As Double,
-                                           Optional ByVal bytPosizione As Byte = 0, Optional ByVal bytMetodo As Byte = 1) As Double
-            Return StruttureModuloRutine.dblArrotonda(dblNumero, dblArrotondamento, bytPosizione, bytMetodo)
-        End Function
-
         Public Shared Function Arrotonda_Allo_STEP(ByVal Numero As Double, Optional ByVal Decimali As Integer = 2,
                                                    Optional ByRef ParteDecimale As String = "") As Double
             Return StruttureModuloRutine.Tronca(Numero, Decimali, ParteDecimale)
@@ -45,11 +39,6 @@ Namespace Global.Formatting
 
         Public Shared Function cFormat(ByVal Numero As Double, Optional ByVal Decimali As Integer = 2,
                                        Optional ByRef ParteDecimale As String = "") As Double
-            Return StruttureModuloRutine.Tronca(Numero, Decimali, ParteDecimale)
-        End Function
-
-        Public Shared Function PUJB3Qh7Asj(ByVal Numero As Double, Optional ByVal Decimali As Integer = 2,
-                                           Optional ByRef ParteDecimale As String = "") As Double
             Return StruttureModuloRutine.Tronca(Numero, Decimali, ParteDecimale)
         End Function
 
@@ -76,11 +65,6 @@ Namespace Global.Formatting
 
         Public Shared Function troncaDecDXaSX(ByVal Numero As Double, Optional ByVal Decimali As Integer = -2) As String
             Return StruttureModuloRutine.sTronca(Numero, Decimali)
-        End Function
-
-        'testo della relazione rientrato come IndentText
-        Public Shared Function anpB3eLkjLJ(ByVal Testo As String, ByVal Rientro As Integer) As String
-            Return IndentText(Testo, Rientro)
         End Function
 
 #End Region
@@ -160,10 +144,6 @@ Namespace Global.Formatting
         End Function
 
         Public Shared Sub Swap(ByRef PrimaVariabile As Double, ByRef SecondaVariabile As Double)
-            StruttureModuloRutine.Swappa(PrimaVariabile, SecondaVariabile)
-        End Sub
-
-        Public Shared Sub zN4B3MbECml(ByRef PrimaVariabile As Double, ByRef SecondaVariabile As Double)
             StruttureModuloRutine.Swappa(PrimaVariabile, SecondaVariabile)
         End Sub
 
