@@ -747,7 +747,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                 ' Each property read from the joist calls TrovaTrave again on the current
                 ' cboPutrella.Text.
-                joistWidth = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).YKoBZGs0sgS / 1000
+                joistWidth = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).LarghezzaTravetto / 1000
                 spanLength = Inputs(10).Valore / 100
                 armLength = Inputs(11).Valore / 100
                 innerSpan = supportWidth + joistWidth
@@ -765,7 +765,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                 ' joistWeight acts as a uniform load along armLength with no taper term, unlike
                 ' the beam in case 2.
-                joistWeight = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).twEBZVvIuGF
+                joistWeight = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).PesoProprio
 
                 slabForce = unitWeight * thickness * innerWidth
                 edgeForce = edgeLoad
@@ -979,10 +979,10 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 ' Case 3 writes results(6) and results(7) instead of results(3) and results(4). A
                 ' zero divisor from the TrovaTrave record gives Infinity or NaN, not an
                 ' exception.
-                results(6) = beamMoment * 100 / Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).DqEBZrxVxhi
-                results(7) = beamShear * 100 / (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).atPBZauyWAb *
-                    (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).dtyB3zYsIuI -
-                    2 * Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).wTIBZjOcsik))
+                results(6) = beamMoment * 100 / Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).ModuloResistenza
+                results(7) = beamShear * 100 / (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).SpessoreAnima *
+                    (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza -
+                    2 * Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).SpessoreAla))
 
                 ' Same coefficient as in cases 1 and 2, with joistWidth as the width.
                 coefficients(1) = 2 * (2 * beamShear + 3 * beamMoment / spanLength) / (joistWidth * spanLength * 10 ^ 4)

@@ -40,21 +40,21 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Lh2 = lp + luce - RapP3
         Lh3 = lp + luce - RapP4
         Dim Bc As NumberFormatter.IronProperties = NumberFormatter.GetIronProperties(GradeSelector.Text)
-        Rck = Bc.Q6nBZJUmKdi
+        Rck = Bc.AllowableStress
         Dim Rck0 As NumberFormatter.ClassProperties
-        ' The factor on kfBB3IdrZ0q is 3 when Rck exceeds 1600 and 1.5 otherwise.
+        ' The factor on Tau0 is 3 when Rck exceeds 1600 and 1.5 otherwise.
         If Rck > 1600 Then
             Rck0 = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
-            E8Z2 = 3 * Rck0.kfBB3IdrZ0q
+            E8Z2 = 3 * Rck0.Tau0
         Else
             Rck0 = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
-            E8Z2 = 1.5 * Rck0.kfBB3IdrZ0q
+            E8Z2 = 1.5 * Rck0.Tau0
         End If
         Rck0 = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
         Dim Rck1 As NumberFormatter.ClassProperties = NumberFormatter.GetClassProperties(GradeCombo.Text, 0)
         ' CShort(True) is -1, so only one term survives. The first property applies up to
         ' HeightCombo 4, and the second above 4.
-        E15Z = -Rck0.BE3B3sucFOK * CShort(CDbl(HeightCombo.Text) <= 4) - Rck1.PfZB34llEJy * CShort(CDbl(HeightCombo.Text) > 4)
+        E15Z = -Rck0.SigmaCThin * CShort(CDbl(HeightCombo.Text) <= 4) - Rck1.SigmaC * CShort(CDbl(HeightCombo.Text) > 4)
         'Calcolo delle azioni
         G2 = (_crBoxes(1).Valore + _crBoxes(2).Valore + _crBoxes(3).Valore) * E
         ' For example, G2=6 and G0=4 give 0.5·6·4.2 = 12.6.
@@ -411,7 +411,7 @@ EsciSottoIlSole2:
         If G_3 > G_2 Then Call NumberFormatter.Swap(G_2, G_3)
         ' Only G_2 is compared against the grade limit and written to box 5. On failure, the
         ' offsets advance by 0.125 until the limit passes or 0.5 is reached.
-        If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).kfBB3IdrZ0q Then
+        If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).Tau0 Then
             _depthBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
         Else
 RipasseVerticale1:
@@ -425,7 +425,7 @@ RipasseVerticale1:
             G_2 = (E17Z - G2 * kCls / 2) / (TauO * (G7Z - RapP2 + 2 * (Lh - G7Z) / 3))
             G_3 = (E17Z - G2 * Dalpha / 2) / (TauO * (G8Z - RapP2 + 2 * (Lh - G8Z) / 3))
             If G_3 > G_2 Then Call NumberFormatter.Swap(G_2, G_3)
-            If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).kfBB3IdrZ0q Then
+            If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).Tau0 Then
                 _depthBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
             Else
                 GoTo RipasseVerticale1

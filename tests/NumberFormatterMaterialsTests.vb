@@ -38,7 +38,7 @@ Public Class NumberFormatterMaterialsTests
         Assert.Equal(140.0, ipn.Altezza)
         Assert.Equal(81.8, ipn.ModuloResistenza)
         Assert.Equal(14.3, ipn.PesoProprio)
-        Assert.Equal(66.0, NumberFormatter.TrovaTrave("140").YKoBZGs0sgS)
+        Assert.Equal(66.0, NumberFormatter.TrovaTrave("140").LarghezzaTravetto)
         ' IPE 80: 0.06 kN/m is 6 daN/m, and the elastic modulus is Jy / (h/2) = 80.14 / 4.
         Dim ipe As NumberFormatter.JoistRecord = NumberFormatter.CapacitaPutrella("IPE 80")
         Assert.Equal(6.0, ipe.Peso, 9)

@@ -25,11 +25,11 @@ Namespace Global.Formatting
             ' compressione semplice (0.7 della generica)
             Public ShearStress, FcdAxial, ReducedStrength, StrainLimit, SecondaryLimit As Double
             ' travi con soletta di 5 cm e oltre
-            Public SigmaC, NormalStress, PfZB34llEJy As Double
+            Public SigmaC, NormalStress As Double
             ' travi con soletta sotto 5 cm
-            Public SigmaCThin, ReducedStress, BE3B3sucFOK As Double
+            Public SigmaCThin, ReducedStress As Double
             ' tau c0
-            Public Tau0, TangentialStress, kfBB3IdrZ0q As Double
+            Public Tau0, TangentialStress As Double
             ' tau c1: SolaiUNIC_TA puts it, as Ec_sle, in the same anchorage length d·σ/(4·τ) where
             ' SolaiUNIC_SLU puts ShearLimitMax
             Public Ec As Double
@@ -37,9 +37,9 @@ Namespace Global.Formatting
             Friend Sub New(c As StruttureModuloRutine.Calcestruzzo)
                 AllowableStress = c.TensAmmissibileGenerica : Fcd = AllowableStress : DesignStrength = AllowableStress : PrimaryLimit = AllowableStress
                 ShearStress = c.TensAmmissibileCompressioneSemplice : FcdAxial = ShearStress : ReducedStrength = ShearStress : StrainLimit = ShearStress : SecondaryLimit = ShearStress
-                SigmaC = c.TensAmmissibileTraviConSolettaMaggiore5 : NormalStress = SigmaC : PfZB34llEJy = SigmaC
-                SigmaCThin = c.TensAmmissibileTraviConSolettaMinore5 : ReducedStress = SigmaCThin : BE3B3sucFOK = SigmaCThin
-                Tau0 = c.TauB0 : TangentialStress = Tau0 : kfBB3IdrZ0q = Tau0
+                SigmaC = c.TensAmmissibileTraviConSolettaMaggiore5 : NormalStress = SigmaC
+                SigmaCThin = c.TensAmmissibileTraviConSolettaMinore5 : ReducedStress = SigmaCThin
+                Tau0 = c.TauB0 : TangentialStress = Tau0
                 Ec = c.TauB1
             End Sub
         End Structure
@@ -64,14 +64,14 @@ Namespace Global.Formatting
         ''' </summary>
         Public Structure IronProperties
             ' tensione normale ammissibile
-            Public AllowableStress, Fyd, DesignYield, SigmaF, Q6nBZJUmKdi, DesignStrength, DesignStress, StressLimit, SigmaAmmissibile, getFykmax As Double
+            Public AllowableStress, Fyd, DesignYield, SigmaF, DesignStrength, DesignStress, StressLimit, SigmaAmmissibile, getFykmax As Double
             ' tensione tangenziale ammissibile
             Public ShearLimit, TauAmmissibile, getFtkmax As Double
             ' tensione di snervamento
             Public YieldStrength, Fyk, CharacteristicYield As Double
 
             Friend Sub New(m As StruttureModuloRutine.Metallo)
-                AllowableStress = m.TensioneN_Amm : Fyd = AllowableStress : DesignYield = AllowableStress : SigmaF = AllowableStress : Q6nBZJUmKdi = AllowableStress
+                AllowableStress = m.TensioneN_Amm : Fyd = AllowableStress : DesignYield = AllowableStress : SigmaF = AllowableStress
                 DesignStrength = AllowableStress : DesignStress = AllowableStress : StressLimit = AllowableStress : SigmaAmmissibile = AllowableStress : getFykmax = AllowableStress
                 ShearLimit = m.TensioneT_Amm : TauAmmissibile = ShearLimit : getFtkmax = ShearLimit
                 YieldStrength = m.TensioneSnervamento : Fyk = YieldStrength : CharacteristicYield = YieldStrength
@@ -146,13 +146,13 @@ Namespace Global.Formatting
         ''' not in the profile tables and stay 0 unless set.
         ''' </summary>
         Public Structure JoistRecord
-            Public Altezza, Height, Y, dtyB3zYsIuI As Double
-            Public LarghezzaTravetto, YKoBZGs0sgS As Double
-            Public PesoProprio, Peso, twEBZVvIuGF As Double
+            Public Altezza, Height, Y As Double
+            Public LarghezzaTravetto As Double
+            Public PesoProprio, Peso As Double
             Public Area As Double
-            Public ModuloResistenza, Z, DqEBZrxVxhi As Double
-            Public SpessoreAnima, IX, atPBZauyWAb As Double
-            Public SpessoreAla, X, wTIBZjOcsik As Double
+            Public ModuloResistenza, Z As Double
+            Public SpessoreAnima, IX As Double
+            Public SpessoreAla, X As Double
             Public MomentoInerzia As Double
             Public MaxL, Passo_Tavelloni_MPa_Finalizzato As Double
 
@@ -167,13 +167,13 @@ Namespace Global.Formatting
             End Sub
 
             Private Sub New(h As Double, b As Double, g As Double, a As Double, w As Double, anima As Double, ala As Double, j As Double)
-                Altezza = h : Height = h : Y = h : dtyB3zYsIuI = h
-                LarghezzaTravetto = b : YKoBZGs0sgS = b
-                PesoProprio = g : Peso = g : twEBZVvIuGF = g
+                Altezza = h : Height = h : Y = h
+                LarghezzaTravetto = b
+                PesoProprio = g : Peso = g
                 Area = a
-                ModuloResistenza = w : Z = w : DqEBZrxVxhi = w
-                SpessoreAnima = anima : IX = anima : atPBZauyWAb = anima
-                SpessoreAla = ala : X = ala : wTIBZjOcsik = ala
+                ModuloResistenza = w : Z = w
+                SpessoreAnima = anima : IX = anima
+                SpessoreAla = ala : X = ala
                 MomentoInerzia = j
             End Sub
         End Structure
