@@ -28,7 +28,7 @@ Public Class ELST_T_TATests
     Private Shared Function Fondo(ByVal f As ELST_T_TA) As Integer
         Using b As New Bitmap(f.Lavagna.Width, f.Lavagna.Height)
             f.Lavagna.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
-            Return b.GetPixel(690, 230).ToArgb()
+            Return b.GetPixel(b.Width - 10, b.Height - 10).ToArgb()
         End Using
     End Function
 
