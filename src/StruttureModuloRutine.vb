@@ -565,18 +565,18 @@ Module StruttureModuloRutine
     '                 disegnare la circonferenza.
     'Parametro punto : Point -> è il centro della circonferenza
     'Parametro Diametro : Integer -> è il diametro della circonferenza
-    Public Sub Sezione(ByVal g As Graphics, ByVal punto As Point, ByVal Diametro As Integer)
+    Public Sub DisegnaFerro(ByVal g As Graphics, ByVal punto As Point, ByVal Diametro As Integer)
 
         Dim Pennello As New SolidBrush(Color.Red)
-        Dim CentroX As Integer
-        Dim CentroY As Integer
+        Dim AngoloX As Integer
+        Dim AngoloY As Integer
 
         ' FillEllipse takes the top-left corner, so half the diameter is subtracted: centre
         ' (50,50) and diameter 10 give a box at (45,45).
-        CentroX = CInt(punto.X - Diametro / 2)
-        CentroY = CInt(punto.Y - Diametro / 2)
+        AngoloX = CInt(punto.X - Diametro / 2)
+        AngoloY = CInt(punto.Y - Diametro / 2)
 
-        g.FillEllipse(Pennello, CentroX, CentroY, Diametro, Diametro)
+        g.FillEllipse(Pennello, AngoloX, AngoloY, Diametro, Diametro)
 
         Pennello.Dispose()
 
