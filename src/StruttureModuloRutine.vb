@@ -627,7 +627,7 @@ Module StruttureModuloRutine
         Dim Bordo As New Pen(Color.Black, 2)
         Dim Tratteggio As HatchBrush
         Dim Normale As SolidBrush
-        Dim PuntiDiCollasso(UBound(Punti)) As Point
+        Dim PuntiInScala(UBound(Punti)) As Point
         Dim Ciclo As Integer
 
         ' With Campita True the polygon is hatched in green and Campitura is not applied.
@@ -640,16 +640,16 @@ Module StruttureModuloRutine
         For Ciclo = 0 To UBound(Punti)
             ' Coordinates are multiplied by Scala as Integers, so the default Scala 0 puts every
             ' point at the origin; callers must pass a scale.
-            PuntiDiCollasso(Ciclo).X = Punti(Ciclo).X * Scala
-            PuntiDiCollasso(Ciclo).Y = Punti(Ciclo).Y * Scala
+            PuntiInScala(Ciclo).X = Punti(Ciclo).X * Scala
+            PuntiInScala(Ciclo).Y = Punti(Ciclo).Y * Scala
         Next Ciclo
 
         If Campita Then
-            g.FillPolygon(Tratteggio, PuntiDiCollasso)
-            g.DrawPolygon(Bordo, PuntiDiCollasso)
+            g.FillPolygon(Tratteggio, PuntiInScala)
+            g.DrawPolygon(Bordo, PuntiInScala)
         Else
-            g.FillPolygon(Normale, PuntiDiCollasso)
-            g.DrawPolygon(Bordo, PuntiDiCollasso)
+            g.FillPolygon(Normale, PuntiInScala)
+            g.DrawPolygon(Bordo, PuntiInScala)
         End If
 
         Bordo.Dispose()
@@ -667,17 +667,17 @@ Module StruttureModuloRutine
 
         'Dichiarazione delle variabili
         Dim Bordo As New Pen(Color.Black, 1)
-        Dim PuntiDiCollasso(UBound(Punti)) As Point
+        Dim PuntiInScala(UBound(Punti)) As Point
         Dim Ciclo As Integer
 
         Bordo.DashStyle = Drawing2D.DashStyle.Dash
 
         For Ciclo = 0 To UBound(Punti)
-            PuntiDiCollasso(Ciclo).X = Punti(Ciclo).X * Scala
-            PuntiDiCollasso(Ciclo).Y = Punti(Ciclo).Y * Scala
+            PuntiInScala(Ciclo).X = Punti(Ciclo).X * Scala
+            PuntiInScala(Ciclo).Y = Punti(Ciclo).Y * Scala
         Next Ciclo
 
-        g.DrawPolygon(Bordo, PuntiDiCollasso)
+        g.DrawPolygon(Bordo, PuntiInScala)
         Bordo.Dispose()
 
     End Sub
@@ -743,11 +743,11 @@ Module StruttureModuloRutine
         Dim Ciclo As Integer
         Dim Vero As Boolean = True
         Dim PuntoSuAsse As Point
-        Dim PuntiDiCollasso(UBound(Punti)) As Point
+        Dim PuntiInScala(UBound(Punti)) As Point
 
         For Ciclo = 0 To UBound(Punti)
-            PuntiDiCollasso(Ciclo).X = Punti(Ciclo).X * Scala
-            PuntiDiCollasso(Ciclo).Y = Punti(Ciclo).Y * Scala
+            PuntiInScala(Ciclo).X = Punti(Ciclo).X * Scala
+            PuntiInScala(Ciclo).Y = Punti(Ciclo).Y * Scala
         Next Ciclo
 
         ' asse is in the same units as Punti and is scaled together with them.
@@ -758,28 +758,28 @@ Module StruttureModuloRutine
 
         ' Only consecutive pairs are walked. The edge from the last point back to the first is
         ' closed by CloseFigure and is never split at the axis.
-        For Ciclo = 0 To UBound(PuntiDiCollasso) - 1
+        For Ciclo = 0 To UBound(PuntiInScala) - 1
 
             ' Screen Y grows downward, so Y <= asse is the part drawn above the neutral axis.
-            If PuntiDiCollasso(Ciclo).Y <= asse AndAlso PuntiDiCollasso(Ciclo + 1).Y <= asse Then
-                PathSopra.AddLine(PuntiDiCollasso(Ciclo).X, PuntiDiCollasso(Ciclo).Y, PuntiDiCollasso(Ciclo + 1).X, PuntiDiCollasso(Ciclo + 1).Y)
-            ElseIf PuntiDiCollasso(Ciclo).Y > asse AndAlso PuntiDiCollasso(Ciclo + 1).Y > asse Then
-                PathSotto.AddLine(PuntiDiCollasso(Ciclo).X, PuntiDiCollasso(Ciclo).Y, PuntiDiCollasso(Ciclo + 1).X, PuntiDiCollasso(Ciclo + 1).Y)
+            If PuntiInScala(Ciclo).Y <= asse AndAlso PuntiInScala(Ciclo + 1).Y <= asse Then
+                PathSopra.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo + 1).X, PuntiInScala(Ciclo + 1).Y)
+            ElseIf PuntiInScala(Ciclo).Y > asse AndAlso PuntiInScala(Ciclo + 1).Y > asse Then
+                PathSotto.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo + 1).X, PuntiInScala(Ciclo + 1).Y)
             Else
                 ' An edge crossing the axis is cut at the X of its start vertex, so a sloping
                 ' crossing edge is drawn as if it were vertical. Vero marks the first crossing.
                 ' The second crossing joins the axis segment from PuntoSuAsse, so the outline is
                 ' expected to cross the axis exactly twice.
                 If Vero Then
-                    PathSopra.AddLine(PuntiDiCollasso(Ciclo).X, PuntiDiCollasso(Ciclo).Y, PuntiDiCollasso(Ciclo).X, CInt(asse))
-                    PuntoSuAsse.X = PuntiDiCollasso(Ciclo).X
+                    PathSopra.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo).X, CInt(asse))
+                    PuntoSuAsse.X = PuntiInScala(Ciclo).X
                     PuntoSuAsse.Y = CInt(asse)
-                    PathSotto.AddLine(PuntiDiCollasso(Ciclo).X, CInt(asse), PuntiDiCollasso(Ciclo + 1).X, PuntiDiCollasso(Ciclo + 1).Y)
+                    PathSotto.AddLine(PuntiInScala(Ciclo).X, CInt(asse), PuntiInScala(Ciclo + 1).X, PuntiInScala(Ciclo + 1).Y)
                     Vero = False
                 Else
-                    PathSotto.AddLine(PuntiDiCollasso(Ciclo).X, PuntiDiCollasso(Ciclo).Y, PuntiDiCollasso(Ciclo).X, CInt(asse))
-                    PathSopra.AddLine(PuntoSuAsse.X, PuntoSuAsse.Y, PuntiDiCollasso(Ciclo).X, CInt(asse))
-                    PathSopra.AddLine(PuntiDiCollasso(Ciclo).X, CInt(asse), PuntiDiCollasso(Ciclo + 1).X, PuntiDiCollasso(Ciclo + 1).Y)
+                    PathSotto.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo).X, CInt(asse))
+                    PathSopra.AddLine(PuntoSuAsse.X, PuntoSuAsse.Y, PuntiInScala(Ciclo).X, CInt(asse))
+                    PathSopra.AddLine(PuntiInScala(Ciclo).X, CInt(asse), PuntiInScala(Ciclo + 1).X, PuntiInScala(Ciclo + 1).Y)
                 End If
             End If
         Next Ciclo
