@@ -741,7 +741,7 @@ Module StruttureModuloRutine
         Dim PathSopra As New GraphicsPath
         Dim PathSotto As New GraphicsPath
         Dim Ciclo As Integer
-        Dim Vero As Boolean = True
+        Dim PrimoAttraversamento As Boolean = True
         Dim PuntoSuAsse As Point
         Dim PuntiInScala(UBound(Punti)) As Point
 
@@ -767,15 +767,15 @@ Module StruttureModuloRutine
                 PathSotto.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo + 1).X, PuntiInScala(Ciclo + 1).Y)
             Else
                 ' An edge crossing the axis is cut at the X of its start vertex, so a sloping
-                ' crossing edge is drawn as if it were vertical. Vero marks the first crossing.
+                ' crossing edge is drawn as if it were vertical. PrimoAttraversamento marks the first crossing.
                 ' The second crossing joins the axis segment from PuntoSuAsse, so the outline is
                 ' expected to cross the axis exactly twice.
-                If Vero Then
+                If PrimoAttraversamento Then
                     PathSopra.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo).X, CInt(asse))
                     PuntoSuAsse.X = PuntiInScala(Ciclo).X
                     PuntoSuAsse.Y = CInt(asse)
                     PathSotto.AddLine(PuntiInScala(Ciclo).X, CInt(asse), PuntiInScala(Ciclo + 1).X, PuntiInScala(Ciclo + 1).Y)
-                    Vero = False
+                    PrimoAttraversamento = False
                 Else
                     PathSotto.AddLine(PuntiInScala(Ciclo).X, PuntiInScala(Ciclo).Y, PuntiInScala(Ciclo).X, CInt(asse))
                     PathSopra.AddLine(PuntoSuAsse.X, PuntoSuAsse.Y, PuntiInScala(Ciclo).X, CInt(asse))
