@@ -949,10 +949,10 @@ Module StruttureModuloRutine
                             ByVal Lterna As Integer, ByVal Hterna As Integer,
                             ByVal Xterna As Integer, ByVal Yterna As Integer, ByVal Bordo As Integer, ByVal Scala As Double)
 
-        Dim y As Integer
+        Dim xAscissa As Integer
         Dim yOrdinata As Integer
         Dim NumLinee As Integer
-        Dim SistemaCartesiano As GraphicsPath
+        Dim FormaPunta As GraphicsPath
         Dim Punta As CustomLineCap
 
         ' The matrix flips Y so that positive ordinates go up. The appended translation then puts
@@ -963,12 +963,12 @@ Module StruttureModuloRutine
         RiquadroDisegno.TranslateTransform(Xterna, Yterna, MatrixOrder.Append)
 
         ' The cap path is in pen-width units, so the arrow head grows with the 3-pixel pen.
-        SistemaCartesiano = New GraphicsPath
-        SistemaCartesiano.AddLine(New Point(0, 0), New Point(0, 2))
-        SistemaCartesiano.AddLine(New Point(0, 2), New Point(1, 0))
-        SistemaCartesiano.AddLine(New Point(1, 0), New Point(-1, 0))
-        SistemaCartesiano.AddLine(New Point(-1, 0), New Point(0, 3))
-        Punta = New CustomLineCap(Nothing, SistemaCartesiano)
+        FormaPunta = New GraphicsPath
+        FormaPunta.AddLine(New Point(0, 0), New Point(0, 2))
+        FormaPunta.AddLine(New Point(0, 2), New Point(1, 0))
+        FormaPunta.AddLine(New Point(1, 0), New Point(-1, 0))
+        FormaPunta.AddLine(New Point(-1, 0), New Point(0, 3))
+        Punta = New CustomLineCap(Nothing, FormaPunta)
 
         Dim penne As Pen
         Dim altrapenna As Pen
@@ -980,18 +980,18 @@ Module StruttureModuloRutine
         RiquadroDisegno.DrawLine(penne, 0, -10, 0, Hterna - Bordo)
 
         '*** PER LA X
-        NumLinee = 0 : y = 0
+        NumLinee = 0 : xAscissa = 0
         Dim nDim As Double
         nDim = 5
         ' Ticks come every nDim = 5 model units, spaced 5·Scala pixels: Scala 4 gives a tick every
         ' 20 px, labelled 5, 10, 15. Scala must be positive: with 0 the step stays 0 and this loop
         ' never ends.
-        While y < (Lterna - Bordo - 10)
-            If y <> 0 Then
-                RiquadroDisegno.DrawLine(altrapenna, y, -10, y, 0)
+        While xAscissa < (Lterna - Bordo - 10)
+            If xAscissa <> 0 Then
+                RiquadroDisegno.DrawLine(altrapenna, xAscissa, -10, xAscissa, 0)
             End If
             NumLinee += 1
-            y = CInt(NumLinee * nDim * Scala)
+            xAscissa = CInt(NumLinee * nDim * Scala)
         End While
 
         '*** PER LA Y
@@ -1018,36 +1018,36 @@ Module StruttureModuloRutine
 
         'inserimento delle coordinate di X e Y
         Dim staff As New Font("Tahoma", 9, GraphicsUnit.Pixel)    'bisogna impostare la scala a pixel!!!!!!!!!!
-        Dim coordy As Integer
+        Dim Coordinata As Integer
         Dim Stringa As String
-        Dim PunteggioDiStampa As Integer
+        Dim LarghezzaEtichetta As Integer
 
-        y = 0 : NumLinee = 0            'Coordinate partenza delle ascisse
+        xAscissa = 0 : NumLinee = 0            'Coordinate partenza delle ascisse
 
-        While y < (Lterna - Bordo - 10)
-            If y <> 0 Then
-                Stringa = coordy.ToString
-                PunteggioDiStampa = CInt(RiquadroDisegno.MeasureString(Stringa, staff).Width)
-                RiquadroDisegno.DrawString(Stringa, staff, Brushes.Red, CInt(y - PunteggioDiStampa / 2), 15)
+        While xAscissa < (Lterna - Bordo - 10)
+            If xAscissa <> 0 Then
+                Stringa = Coordinata.ToString
+                LarghezzaEtichetta = CInt(RiquadroDisegno.MeasureString(Stringa, staff).Width)
+                RiquadroDisegno.DrawString(Stringa, staff, Brushes.Red, CInt(xAscissa - LarghezzaEtichetta / 2), 15)
             End If
             NumLinee += 1
-            ' coordy uses the same NumLinee as y, so each label shows the model coordinate of its
+            ' Coordinata uses the same NumLinee as xAscissa, so each label shows the model coordinate of its
             ' tick.
-            coordy = CInt(NumLinee * nDim)
-            y = CInt(NumLinee * nDim * Scala)
+            Coordinata = CInt(NumLinee * nDim)
+            xAscissa = CInt(NumLinee * nDim * Scala)
         End While
 
-        ' coordy is reassigned before the first ordinate label is drawn, so the value left by the
+        ' Coordinata is reassigned before the first ordinate label is drawn, so the value left by the
         ' X loop is never shown.
         yOrdinata = 0 : NumLinee = 0
         While yOrdinata < Hterna - Bordo
             If yOrdinata <> 0 Then
-                Stringa = coordy.ToString
-                PunteggioDiStampa = CInt(RiquadroDisegno.MeasureString(Stringa, staff).Width)
-                RiquadroDisegno.DrawString(Stringa, staff, Brushes.Red, -15 - PunteggioDiStampa, CInt(-yOrdinata - 9 / 2))
+                Stringa = Coordinata.ToString
+                LarghezzaEtichetta = CInt(RiquadroDisegno.MeasureString(Stringa, staff).Width)
+                RiquadroDisegno.DrawString(Stringa, staff, Brushes.Red, -15 - LarghezzaEtichetta, CInt(-yOrdinata - 9 / 2))
             End If
             NumLinee += 1
-            coordy = CInt(NumLinee * nDim)
+            Coordinata = CInt(NumLinee * nDim)
             yOrdinata = CInt(NumLinee * nDim * Scala)
         End While
 
@@ -1056,7 +1056,7 @@ Module StruttureModuloRutine
         staff.Dispose()
         penne.Dispose()
         Punta.Dispose()
-        SistemaCartesiano.Dispose()
+        FormaPunta.Dispose()
         StaffLetterario.Dispose()
 
     End Sub
