@@ -472,16 +472,16 @@ Module StruttureModuloRutine
         'Dichiarazione delle variabili
         Dim i As Integer
         'inizio procedura
-        Dim MaxArray(UBound(Vettore)) As Double
+        Dim ArrayLocale(UBound(Vettore)) As Double
         ' The copy keeps Array.Sort from reordering the caller's array. The result is the smallest
         ' signed value, not the smallest magnitude. An empty array raises
         ' IndexOutOfRangeException.
         For i = 0 To UBound(Vettore)
-            MaxArray(i) = Vettore(i)
+            ArrayLocale(i) = Vettore(i)
         Next
 
-        Array.Sort(MaxArray)
-        MinimoAssoluto = MaxArray(0)
+        Array.Sort(ArrayLocale)
+        MinimoAssoluto = ArrayLocale(0)
 
     End Function
 
@@ -1440,7 +1440,7 @@ Module StruttureModuloRutine
 
     '********************************************************
     Public Function Interasse(Tipo As String) As Double
-        Dim Underscore() As String
+        Dim Parti() As String
         Dim Tipologia As Double
 
         If Tipo = "" Then
@@ -1448,8 +1448,8 @@ Module StruttureModuloRutine
         Else
             ' The split is on single spaces, so a double space yields an empty token. The first
             ' token must convert with CDbl in the current culture.
-            Underscore = Split(Tipo, " ")   '*** Interasse
-            Tipologia = CDbl(Underscore(0))
+            Parti = Split(Tipo, " ")   '*** Interasse
+            Tipologia = CDbl(Parti(0))
         End If
         Return Tipologia
 
@@ -1457,16 +1457,16 @@ Module StruttureModuloRutine
 
     '********************************************************
     Public Function Altezza(Tipo As String) As Double
-        Dim Underscore() As String
+        Dim Parti() As String
         Dim Tipologia As Double
 
         If Tipo = "" Then
             Tipologia = 0             '**** valore di Tavellone di default su StringBox
         Else
-            Underscore = Split(Tipo, " ")
+            Parti = Split(Tipo, " ")
             ' The fourth space-separated token is read. Fewer than four tokens raise
             ' IndexOutOfRangeException, and a double space shifts the index.
-            Tipologia = CDbl(Underscore(3))
+            Tipologia = CDbl(Parti(3))
         End If
         Return Tipologia
 
