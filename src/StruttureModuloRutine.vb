@@ -1669,43 +1669,43 @@ Module StruttureModuloRutine
 
         'Dichiarazione delle variabili
         Dim Parag() As String 'contiene il testo totale
-        Dim Parag_labeled() As String     'contiene le parole del paragrafo
+        Dim Parole() As String     'contiene le parole del paragrafo
         Dim Paragrafo As String
-        Dim i As String
-        Dim stLinea() As Char
+        Dim Riga As String
+        Dim Separatore() As Char
         Dim stLineaTemp As String
-        Dim j As String
+        Dim Parola As String
         Dim Spazio As String
 
         Parag = Testo.Split(New String() {vbCrLf}, StringSplitOptions.None)
         Paragrafo = New String(CChar(" "), Colonna)
 
-        For Each i In Parag
+        For Each Riga In Parag
             ' Lines are wrapped at 80 − Colonna characters, for example 75 with Colonna 5; shorter
             ' lines pass unchanged.
-            If i.Length < 80 - Colonna Then
-                Paragrafo &= i & vbCrLf
+            If Riga.Length < 80 - Colonna Then
+                Paragrafo &= Riga & vbCrLf
             Else
                 stLineaTemp = ""
-                stLinea = New Char() {" "c}
+                Separatore = New Char() {" "c}
                 ' Words are split on single spaces and each is followed by a space, so wrapped
                 ' lines end with a trailing blank.
-                Parag_labeled = i.Split(stLinea)
-                For Each j In Parag_labeled
-                    If stLineaTemp.Length + j.Length <= 80 - Colonna Then
-                        stLineaTemp &= j & " "
+                Parole = Riga.Split(Separatore)
+                For Each Parola In Parole
+                    If stLineaTemp.Length + Parola.Length <= 80 - Colonna Then
+                        stLineaTemp &= Parola & " "
                     Else
                         Paragrafo &= stLineaTemp & vbCrLf
-                        stLineaTemp = j & " "
+                        stLineaTemp = Parola & " "
                     End If
-                Next j
+                Next Parola
 
                 If stLineaTemp <> "" Then
                     Paragrafo &= stLineaTemp & vbCrLf
                 End If
             End If
 
-        Next i
+        Next Riga
 
         ' Every line break gets the indent, and the check below removes the indent and CRLF left
         ' after the last line. With Colonna 0 the empty Spazio always matches, so the final CRLF
