@@ -439,11 +439,7 @@ Module StruttureModuloRutine
 
         'Dichiarazione delle variabili
         Dim i As Integer
-        Dim MaxArray() As Double       'conterrà i termini positivi
-        Dim MaxArray_Temp(0) As Double  'array di appoggio
-
-        MaxArray_Temp(0) = 0
-        MaxArray = MaxArray_Temp
+        Dim MaxArray(0) As Double       'conterrà i termini positivi
 
         ' Each non-negative term is stored at its own index, and ReDim Preserve fills skipped
         ' slots with 0. The result is therefore 0 when every term is negative or the array is
@@ -737,7 +733,6 @@ Module StruttureModuloRutine
         'oggetto generale
         Dim Bordo As New Pen(Color.Black, 1)             'bordo nero spesso 1
         Dim Tratteggio As New HatchBrush(System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.Transparent)
-        Dim Normale As New SolidBrush(Color.White)
         Dim PathSopra As New GraphicsPath
         Dim PathSotto As New GraphicsPath
         Dim Ciclo As Integer
@@ -804,7 +799,6 @@ Module StruttureModuloRutine
         'end routine cleanup
         Bordo.Dispose()
         Tratteggio.Dispose()
-        Normale.Dispose()
         PathSopra.Dispose()
         PathSotto.Dispose()
 
@@ -878,7 +872,6 @@ Module StruttureModuloRutine
         'Dichiarazione delle variabili
         Dim Bordo As New Pen(Color.Black, 1)    'bordo nero spesso 1
         Dim Tratteggio As New HatchBrush(System.Drawing.Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.Transparent)
-        Dim Normale As New SolidBrush(Color.White)
 
         Dim rP As Integer    'raggio esterno
         Dim rN As Integer    'raggio interno
@@ -936,7 +929,6 @@ Module StruttureModuloRutine
         'end routine cleanup
         Bordo.Dispose()
         Tratteggio.Dispose()
-        Normale.Dispose()
         rPath.Dispose()
         rRegion.Dispose()
 
@@ -1597,7 +1589,6 @@ Module StruttureModuloRutine
     'Funzione per il ricaricamento dal file di INIT dei valori caricati precedentemente
     Public Function ReadINI(ByVal Filename As String, ByVal Section As String, ByVal Key As String) As String
         Dim p As Integer
-        Dim ritorno As String
         ' The buffer holds 255 characters, so longer values come back cut to 254. The return value
         ' counts only the characters copied.
         Dim tmp As String = New String(Chr(32), 255)
@@ -1605,9 +1596,8 @@ Module StruttureModuloRutine
 
         ' A missing file, section or key yields the empty default, so the result is "".
         p = GetPrivateProfileString(Section, Key, Defa, tmp, tmp.Length, Filename)
-        ritorno = tmp.Substring(0, p)
 
-        Return ritorno
+        Return tmp.Substring(0, p)
 
     End Function
 
