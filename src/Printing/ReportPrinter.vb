@@ -10,12 +10,12 @@ Namespace Global.Printing
 Module ReportPrinter
 
 
-    Sub OpenLink(ByRef cols As LinkLabel)
+    Sub OpenLink(ByRef pLink As LinkLabel)
 
         Try
             ' The link is marked visited before the start is tried, so it stays visited even when
             ' the start fails.
-            cols.LinkVisited = True
+            pLink.LinkVisited = True
             System.Diagnostics.Process.Start(StringTable.StringTable.GetString(432500))
         Catch
             ' Any exception from starting the process ends here and only shows a message.
@@ -62,26 +62,26 @@ Module ReportPrinter
         '
 
         Dim Lng, StartIn, NrChar As Integer
-        Dim WidthChar, OffSetLeftRight As Single
-        Dim StrCalc, Space As String
+        Dim FontSize, OffSetLeftRight As Single
+        Dim FontName, Space As String
         Dim WidthTutto, Width2 As Single
 
 
         ' Twelve extra spaces are always added on top of the measured padding.
         Lng = 12
 
-        StrCalc = StringTable.StringTable.GetString(432622)
-        WidthChar = 9
+        FontName = StringTable.StringTable.GetString(432622)
+        FontSize = 9
 
 
         '
         ' Width di tutto il testo
         '
-        WidthTutto = MeasureTextWidth(frm.Text, StrCalc, WidthChar)
+        WidthTutto = MeasureTextWidth(frm.Text, FontName, FontSize)
         '
         ' Width di due apici
         '
-        Width2 = MeasureTextWidth(StringTable.StringTable.GetString(432640), StrCalc, WidthChar)
+        Width2 = MeasureTextWidth(StringTable.StringTable.GetString(432640), FontName, FontSize)
 
         '
         ' Border3DSize = Spessore bordo
@@ -244,22 +244,22 @@ Module ReportPrinter
     '
     ' Inserisce una riga vuota
     '
-    Sub PrintBlankLines(ByVal FileNumb As Integer, Optional ByVal Col As Byte = 1)
+    Sub PrintBlankLines(ByVal FileNumb As Integer, Optional ByVal NrLines As Byte = 1)
 
-        ' A Col of 0 writes nothing.
+        ' A NrLines of 0 writes nothing.
         Dim Index As Byte
-        For Index = 1 To Col
+        For Index = 1 To NrLines
             PrintLine(FileNumb, StringTable.StringTable.GetString(433986))
         Next Index
     End Sub
 
     ' Altri nomi di PrintBlankLines usati dalle finestre
-    Sub scriviRigaVuota(ByVal FileNumb As Integer, Optional ByVal Col As Byte = 1)
-        PrintBlankLines(FileNumb, Col)
+    Sub scriviRigaVuota(ByVal FileNumb As Integer, Optional ByVal NrLines As Byte = 1)
+        PrintBlankLines(FileNumb, NrLines)
     End Sub
 
-    Sub PrintParagraph(ByVal FileNumb As Integer, Optional ByVal Col As Byte = 1)
-        PrintBlankLines(FileNumb, Col)
+    Sub PrintParagraph(ByVal FileNumb As Integer, Optional ByVal NrLines As Byte = 1)
+        PrintBlankLines(FileNumb, NrLines)
     End Sub
 
     ''' <summary>
