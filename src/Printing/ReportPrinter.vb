@@ -103,10 +103,10 @@ Module ReportPrinter
         ' 234 spaces. A title over 254 characters makes the count negative and New String throws.
         If NrChar + frm.Text.Length < 255 - Lng Then
             Space = New String(" ", NrChar + Lng)
-            frm.Text = CStr(Space) + CStr(frm.Text)
+            frm.Text = Space + frm.Text
         Else
             Space = New String(" ", 242 - frm.Text.Length + Lng)
-            frm.Text = CStr(Space) + CStr(frm.Text)
+            frm.Text = Space + frm.Text
         End If
 
     End Sub
@@ -498,7 +498,6 @@ Module ReportPrinter
         '
 
         Dim Spaz As Decimal
-        Dim Spaz1 As String
 
         ' Longer strings are truncated to PasCh.
         If str.Length >= PasCh Then
@@ -516,8 +515,7 @@ Module ReportPrinter
                 Case Else
                     Spaz = PasCh - str.Length - Centra
                     If Spaz > 0 Then
-                        Spaz1 = New String(" ", Centra)
-                        str += Spaz1
+                        str += New String(" ", Centra)
                         Return str.PadLeft(PasCh)
                     Else
                         Return str.PadLeft(PasCh)
@@ -532,8 +530,7 @@ Module ReportPrinter
 
         ' The width is measured on a 1×1 bitmap, so it is in pixels at that bitmap's resolution.
         Using Font As New System.Drawing.Font(fontnamestring, fontsizefloat), bm As New Bitmap(1, 1, Imaging.PixelFormat.Format32bppArgb), g As Graphics = Graphics.FromImage(bm)
-            Dim SizeF As SizeF = g.MeasureString(textstring, Font)
-            Return SizeF.Width
+            Return g.MeasureString(textstring, Font).Width
         End Using
 
     End Function
