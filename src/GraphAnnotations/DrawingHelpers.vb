@@ -177,15 +177,15 @@ Module DrawingHelpers
 
     End Sub
 
-    Public Sub DrawAxes(ByVal Gra As Graphics, ByVal X0 As Integer, ByVal Y0 As Integer, ByVal Xo As Integer, ByVal Yo As Integer, ByVal scala As Double)
+    Public Sub DrawAxes(ByVal Gra As Graphics, ByVal LunghezzaX As Integer, ByVal LunghezzaY As Integer, ByVal Xo As Integer, ByVal Yo As Integer, ByVal scala As Double)
 
         Dim Maglie As Integer = 5
         Dim Dimfreccia As Integer = 2
 
-        ' Axis lengths add two tick spacings to the base length, e.g. X0 = 200 and scala = 10 give
+        ' Axis lengths add two tick spacings to the base length, e.g. LunghezzaX = 200 and scala = 10 give
         ' 300.
-        Dim XDim As Integer = X0 + Dimfreccia * Maglie * scala
-        Dim YDim As Integer = Y0 + Dimfreccia * Maglie * scala
+        Dim XDim As Integer = LunghezzaX + Dimfreccia * Maglie * scala
+        Dim YDim As Integer = LunghezzaY + Dimfreccia * Maglie * scala
 
         Gra.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
 
@@ -216,31 +216,31 @@ Module DrawingHelpers
         Gra.DrawLine(Pe1, -10, 0, XDim, 0)  ' asse x
         Gra.DrawLine(Pe1, 0, -10, 0, YDim)   ' asse y
 
-        Dim Freccia As Integer
-        Dim FrecciaY As Integer
+        Dim TaccaX As Integer
+        Dim TaccaY As Integer
         Dim NumMaglia As Integer
         Dim Maglia As Integer
 
-        ' Ticks are Maglie * scala pixels apart. scala must be greater than zero, or Freccia never
-        ' reaches XDim. Freccia starts at 0 and the origin gets no tick.
-        While Freccia < XDim  ' X
-            If Freccia <> 0 Then
-                Gra.DrawLine(Pe2, Freccia, -10, Freccia, 0)
+        ' Ticks are Maglie * scala pixels apart. scala must be greater than zero, or TaccaX never
+        ' reaches XDim. TaccaX starts at 0 and the origin gets no tick.
+        While TaccaX < XDim  ' X
+            If TaccaX <> 0 Then
+                Gra.DrawLine(Pe2, TaccaX, -10, TaccaX, 0)
             End If
             NumMaglia += 1
-            Freccia = NumMaglia * Maglie * scala
+            TaccaX = NumMaglia * Maglie * scala
 
         End While
 
-        ' Only NumMaglia needs resetting; FrecciaY is still 0.
+        ' Only NumMaglia needs resetting; TaccaY is still 0.
         NumMaglia = 0
 
-        While FrecciaY < YDim  ' Y
-            If FrecciaY <> 0 Then
-                Gra.DrawLine(Pe2, -10, FrecciaY, 0, FrecciaY)
+        While TaccaY < YDim  ' Y
+            If TaccaY <> 0 Then
+                Gra.DrawLine(Pe2, -10, TaccaY, 0, TaccaY)
             End If
             NumMaglia += 1
-            FrecciaY = NumMaglia * Maglie * scala
+            TaccaY = NumMaglia * Maglie * scala
         End While
 
         '     i numeri.
@@ -271,36 +271,36 @@ Module DrawingHelpers
         Dim StrSiz As Integer
 
 
-        Freccia = 0
+        TaccaX = 0
         NumMaglia = 0
 
         ' Labels count in axis units, not pixels: with scala = 10 the tick at 50 pixels reads "5".
         ' Maglia is updated one step ahead, so it matches the next tick.
-        While Freccia < XDim  ' X
-            If Freccia <> 0 Then
+        While TaccaX < XDim  ' X
+            If TaccaX <> 0 Then
                 Str = Maglia.ToString
                 StrSiz = Gra.MeasureString(Str, F1).Width
-                Gra.DrawString(Str, F1, Brushes.Red, CInt(Freccia - StrSiz / 2), 15)
+                Gra.DrawString(Str, F1, Brushes.Red, CInt(TaccaX - StrSiz / 2), 15)
             End If
             NumMaglia += 1
             Maglia = NumMaglia * Maglie
-            Freccia = NumMaglia * Maglie * scala
+            TaccaX = NumMaglia * Maglie * scala
 
         End While
 
-        FrecciaY = 0
+        TaccaY = 0
         NumMaglia = 0
 
-        While FrecciaY < YDim  ' Y
-            If FrecciaY <> 0 Then
+        While TaccaY < YDim  ' Y
+            If TaccaY <> 0 Then
                 Str = Maglia.ToString
                 StrSiz = Gra.MeasureString(Str, F1).Width
                 ' Subtracting half the 9-pixel font height centres the number on the tick.
-                Gra.DrawString(Str, F1, Brushes.Red, -15 - StrSiz, CInt(-FrecciaY - 9 / 2))
+                Gra.DrawString(Str, F1, Brushes.Red, -15 - StrSiz, CInt(-TaccaY - 9 / 2))
             End If
             NumMaglia += 1
             Maglia = NumMaglia * Maglie
-            FrecciaY = NumMaglia * Maglie * scala
+            TaccaY = NumMaglia * Maglie * scala
         End While
 
         Pe2.Dispose()
@@ -316,7 +316,7 @@ Module DrawingHelpers
 
 
     Public Sub DrawTextAtOrigin(ByVal Gra As Graphics, ByVal Testo As String, ByVal Font As Font, _
-                            ByVal Sfondo As SolidBrush, ByVal X As Integer, ByVal Y As Integer, _
+                            ByVal Pennello As SolidBrush, ByVal X As Integer, ByVal Y As Integer, _
                             ByVal XO As Integer, ByVal YO As Integer)   ' X e Y residuo rispetto all'origine
 
         ' Save and Restore keep the caller's transform. Y is negated so positive Y goes up from
@@ -324,7 +324,7 @@ Module DrawingHelpers
         Dim GState As System.Drawing.Drawing2D.GraphicsState = Gra.Save
         Gra.ResetTransform()
         Gra.TranslateTransform(XO, YO, Drawing2D.MatrixOrder.Append)
-        Gra.DrawString(Testo, Font, Sfondo, X, 0 - Y)
+        Gra.DrawString(Testo, Font, Pennello, X, 0 - Y)
         Gra.Restore(GState)
 
     End Sub
