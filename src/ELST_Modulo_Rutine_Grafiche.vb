@@ -113,7 +113,7 @@ Module ELST_Modulo_Rutine_Grafiche
     End Sub
     Public Sub DisegnaAssi(ByVal Disegno As System.Drawing.Graphics, ByVal Lterna As Integer, ByVal Hterna As Integer, ByVal Xterna As Integer, ByVal Yterna As Integer, ByVal Scala As Double)
 
-        Dim x, y, LTesto, LMassima, HMassima, Incremento, Espansione, Passo, Quota As Integer
+        Dim x, Etichetta, LTesto, LMassima, HMassima, Incremento, Espansione, Passo, Quota As Integer
         Dim Stringa As String
 
         Incremento = 5
@@ -184,12 +184,12 @@ Module ELST_Modulo_Rutine_Grafiche
         ' reads "5". Each label is centred on its tick and placed 15 px below the axis.
         While (x < LMassima)
             If (x <> 0) Then
-                Stringa = y.ToString
+                Stringa = Etichetta.ToString
                 LTesto = Disegno.MeasureString(Stringa, FontReferenze).Width
                 Disegno.DrawString(Stringa, FontReferenze, Brushes.Red, CInt(x - LTesto / 2), 15)
             End If
             Passo += 1
-            y = Passo * Incremento
+            Etichetta = Passo * Incremento
             x = Passo * Incremento * Scala
         End While
 
@@ -197,14 +197,14 @@ Module ELST_Modulo_Rutine_Grafiche
         Quota = 0 : Passo = 0
         While (Quota < HMassima)
             If (Quota <> 0) Then
-                Stringa = y.ToString
+                Stringa = Etichetta.ToString
                 LTesto = Disegno.MeasureString(Stringa, FontReferenze).Width
                 ' Labels are right-aligned 15 px left of the axis and raised by half the 9 px
                 ' font. For Quota = 50, the top is at CInt(-54.5) = -54.
                 Disegno.DrawString(Stringa, FontReferenze, Brushes.Red, -15 - LTesto, CInt(0 - Quota - 9 / 2))
             End If
             Passo += 1
-            y = Passo * Incremento
+            Etichetta = Passo * Incremento
             Quota = Passo * Incremento * Scala
         End While
         ' The translation to (Xterna, Yterna) stays on Disegno after return.
