@@ -67,9 +67,9 @@ Module ELST_Matrici
         Next
     End Sub
     ''' <summary>
-    ''' The bounds come only from Matrice1, so Matrice2 and MatriceS must be at least that large.
+    ''' The bounds come only from Matrice1, so Matrice2 and MatriceD must be at least that large.
     ''' </summary>
-    Public Sub MatriceDifferenza(ByRef Matrice1(,) As Double, ByRef Matrice2(,) As Double, ByRef MatriceS(,) As Double)
+    Public Sub MatriceDifferenza(ByRef Matrice1(,) As Double, ByRef Matrice2(,) As Double, ByRef MatriceD(,) As Double)
 
         'Calcola la differenza tra le matrici Matrice1 e Matrice2, le due matrici devono avere le stesse dimensioni.
 
@@ -77,7 +77,7 @@ Module ELST_Matrici
 
         For r = 0 To Matrice1.GetUpperBound(0)
             For c = 0 To Matrice1.GetUpperBound(1)
-                MatriceS(r, c) = Matrice1(r, c) - Matrice2(r, c) ' Esegue la differenza punto-punto delle matrici
+                MatriceD(r, c) = Matrice1(r, c) - Matrice2(r, c) ' Esegue la differenza punto-punto delle matrici
             Next
         Next
     End Sub
