@@ -29,30 +29,30 @@ Partial Class ELST_0_Main
         Me.OpenEditorItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SecondSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProjectMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProjectItemsMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RoofItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ColumnItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SlabQuantityItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProjectTypesMenu = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProjectTypeRItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VerificationMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SingleSpanMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SingleSpanBalconiesMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SteelRectangularBalconyItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConcreteRectangularBalconyItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SandwichBalconyItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SingleSpanStepsMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SteelRectangularStepsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StairsMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolbarTextBox = New System.Windows.Forms.ToolStripTextBox()
         Me.BalconyPlanItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StairsItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CheckMessageItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DiaphragmsItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BracketsItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MessageItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SafetyMessageItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CurvedInAirItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TedusItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReinforcementMenu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BalconiesMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.CantileverItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BalconyRebarItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FloorMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.FloorJoistItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FloorRebarItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FloorTrussItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FloorCodesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FloorUnidirectionalMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.FloorTaItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FloorSluItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenu = New System.Windows.Forms.ToolStripMenuItem()
@@ -69,7 +69,7 @@ Partial Class ELST_0_Main
         Me.MainMenu.BackgroundImage = My.Resources.Blocchi_cemento
         Me.MainMenu.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MainMenu.GripStyle = System.Windows.Forms.ToolStripGripStyle.Visible
-        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DocumentMenu, Me.ProjectMenu, Me.VerificationMenu, Me.ReinforcementMenu, Me.FloorMenu, Me.HelpMenu})
+        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DocumentMenu, Me.SingleSpanMenu, Me.StairsMenu, Me.BalconiesMenu, Me.FloorMenu, Me.HelpMenu})
         Me.MainMenu.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.MainMenu.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu.Name = "MenuPrincipale"
@@ -143,77 +143,77 @@ Partial Class ELST_0_Main
         Me.ExitItem.Size = New System.Drawing.Size(274, 22)
         Me.ExitItem.Text = "Chiudi Programma"
         '
-        'ProjectMenu
+        'SingleSpanMenu
         '
-        Me.ProjectMenu.BackColor = System.Drawing.Color.Transparent
-        Me.ProjectMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.ProjectMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProjectItemsMenu, Me.ProjectTypesMenu})
-        Me.ProjectMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ProjectMenu.ForeColor = System.Drawing.Color.Black
-        Me.ProjectMenu.Name = "Menu2"
-        Me.ProjectMenu.Size = New System.Drawing.Size(118, 28)
-        Me.ProjectMenu.Text = "&Solo 1 Campata"
+        Me.SingleSpanMenu.BackColor = System.Drawing.Color.Transparent
+        Me.SingleSpanMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.SingleSpanMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SingleSpanBalconiesMenu, Me.SingleSpanStepsMenu})
+        Me.SingleSpanMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SingleSpanMenu.ForeColor = System.Drawing.Color.Black
+        Me.SingleSpanMenu.Name = "Menu2"
+        Me.SingleSpanMenu.Size = New System.Drawing.Size(118, 28)
+        Me.SingleSpanMenu.Text = "&Solo 1 Campata"
         '
-        'ProjectItemsMenu
+        'SingleSpanBalconiesMenu
         '
-        Me.ProjectItemsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RoofItem, Me.ColumnItem, Me.SlabQuantityItem})
-        Me.ProjectItemsMenu.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ProjectItemsMenu.ForeColor = System.Drawing.Color.Blue
-        Me.ProjectItemsMenu.Name = "Menu2_1"
-        Me.ProjectItemsMenu.Size = New System.Drawing.Size(178, 22)
-        Me.ProjectItemsMenu.Text = "Balconi"
+        Me.SingleSpanBalconiesMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SteelRectangularBalconyItem, Me.ConcreteRectangularBalconyItem, Me.SandwichBalconyItem})
+        Me.SingleSpanBalconiesMenu.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SingleSpanBalconiesMenu.ForeColor = System.Drawing.Color.Blue
+        Me.SingleSpanBalconiesMenu.Name = "Menu2_1"
+        Me.SingleSpanBalconiesMenu.Size = New System.Drawing.Size(178, 22)
+        Me.SingleSpanBalconiesMenu.Text = "Balconi"
         '
-        'RoofItem
+        'SteelRectangularBalconyItem
         '
-        Me.RoofItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RoofItem.ForeColor = System.Drawing.Color.Blue
-        Me.RoofItem.Name = "Menu2_1_R"
-        Me.RoofItem.Size = New System.Drawing.Size(228, 22)
-        Me.RoofItem.Text = "Rettangolare Sezione In Ferro"
+        Me.SteelRectangularBalconyItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SteelRectangularBalconyItem.ForeColor = System.Drawing.Color.Blue
+        Me.SteelRectangularBalconyItem.Name = "Menu2_1_R"
+        Me.SteelRectangularBalconyItem.Size = New System.Drawing.Size(228, 22)
+        Me.SteelRectangularBalconyItem.Text = "Rettangolare Sezione In Ferro"
         '
-        'ColumnItem
+        'ConcreteRectangularBalconyItem
         '
-        Me.ColumnItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ColumnItem.ForeColor = System.Drawing.Color.Blue
-        Me.ColumnItem.Name = "Menu2_1_C"
-        Me.ColumnItem.Size = New System.Drawing.Size(228, 22)
-        Me.ColumnItem.Text = "In C.A. Sezione Rettangolare Generica"
+        Me.ConcreteRectangularBalconyItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ConcreteRectangularBalconyItem.ForeColor = System.Drawing.Color.Blue
+        Me.ConcreteRectangularBalconyItem.Name = "Menu2_1_C"
+        Me.ConcreteRectangularBalconyItem.Size = New System.Drawing.Size(228, 22)
+        Me.ConcreteRectangularBalconyItem.Text = "In C.A. Sezione Rettangolare Generica"
         '
-        'SlabQuantityItem
+        'SandwichBalconyItem
         '
-        Me.SlabQuantityItem.BackColor = System.Drawing.SystemColors.Control
-        Me.SlabQuantityItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SlabQuantityItem.ForeColor = System.Drawing.Color.Blue
-        Me.SlabQuantityItem.Name = "Menu2_1_Q"
-        Me.SlabQuantityItem.Size = New System.Drawing.Size(228, 22)
-        Me.SlabQuantityItem.Text = "In C.A. Tipo Sandwich"
+        Me.SandwichBalconyItem.BackColor = System.Drawing.SystemColors.Control
+        Me.SandwichBalconyItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SandwichBalconyItem.ForeColor = System.Drawing.Color.Blue
+        Me.SandwichBalconyItem.Name = "Menu2_1_Q"
+        Me.SandwichBalconyItem.Size = New System.Drawing.Size(228, 22)
+        Me.SandwichBalconyItem.Text = "In C.A. Tipo Sandwich"
         '
-        'ProjectTypesMenu
+        'SingleSpanStepsMenu
         '
-        Me.ProjectTypesMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProjectTypeRItem})
-        Me.ProjectTypesMenu.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ProjectTypesMenu.ForeColor = System.Drawing.Color.Blue
-        Me.ProjectTypesMenu.Name = "Menu2_2"
-        Me.ProjectTypesMenu.Size = New System.Drawing.Size(178, 22)
-        Me.ProjectTypesMenu.Text = "Gradini"
+        Me.SingleSpanStepsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SteelRectangularStepsItem})
+        Me.SingleSpanStepsMenu.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SingleSpanStepsMenu.ForeColor = System.Drawing.Color.Blue
+        Me.SingleSpanStepsMenu.Name = "Menu2_2"
+        Me.SingleSpanStepsMenu.Size = New System.Drawing.Size(178, 22)
+        Me.SingleSpanStepsMenu.Text = "Gradini"
         '
-        'ProjectTypeRItem
+        'SteelRectangularStepsItem
         '
-        Me.ProjectTypeRItem.BackColor = System.Drawing.SystemColors.Control
-        Me.ProjectTypeRItem.Name = "Menu2_2_R"
-        Me.ProjectTypeRItem.Size = New System.Drawing.Size(228, 22)
-        Me.ProjectTypeRItem.Text = "Rettangolare In Ferro"
+        Me.SteelRectangularStepsItem.BackColor = System.Drawing.SystemColors.Control
+        Me.SteelRectangularStepsItem.Name = "Menu2_2_R"
+        Me.SteelRectangularStepsItem.Size = New System.Drawing.Size(228, 22)
+        Me.SteelRectangularStepsItem.Text = "Rettangolare In Ferro"
         '
-        'VerificationMenu
+        'StairsMenu
         '
-        Me.VerificationMenu.BackColor = System.Drawing.Color.Transparent
-        Me.VerificationMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.VerificationMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolbarTextBox, Me.BalconyPlanItem, Me.StairsItem, Me.CheckMessageItem, Me.BracketsItem, Me.MessageItem, Me.SafetyMessageItem, Me.TestItem})
-        Me.VerificationMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VerificationMenu.ForeColor = System.Drawing.Color.Black
-        Me.VerificationMenu.Name = "Menu3"
-        Me.VerificationMenu.Size = New System.Drawing.Size(153, 28)
-        Me.VerificationMenu.Text = "&Scale"
+        Me.StairsMenu.BackColor = System.Drawing.Color.Transparent
+        Me.StairsMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.StairsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolbarTextBox, Me.BalconyPlanItem, Me.StairsItem, Me.DiaphragmsItem, Me.BracketsItem, Me.CurvedInAirItem, Me.TedusItem, Me.TestItem})
+        Me.StairsMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StairsMenu.ForeColor = System.Drawing.Color.Black
+        Me.StairsMenu.Name = "Menu3"
+        Me.StairsMenu.Size = New System.Drawing.Size(153, 28)
+        Me.StairsMenu.Text = "&Scale"
         '
         'ToolbarTextBox
         '
@@ -243,13 +243,13 @@ Partial Class ELST_0_Main
         Me.StairsItem.Size = New System.Drawing.Size(258, 22)
         Me.StairsItem.Text = "In Pressione"
         '
-        'CheckMessageItem
+        'DiaphragmsItem
         '
-        Me.CheckMessageItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckMessageItem.ForeColor = System.Drawing.Color.Red
-        Me.CheckMessageItem.Name = "Menu3_3"
-        Me.CheckMessageItem.Size = New System.Drawing.Size(258, 22)
-        Me.CheckMessageItem.Text = "Diaframmi"
+        Me.DiaphragmsItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DiaphragmsItem.ForeColor = System.Drawing.Color.Red
+        Me.DiaphragmsItem.Name = "Menu3_3"
+        Me.DiaphragmsItem.Size = New System.Drawing.Size(258, 22)
+        Me.DiaphragmsItem.Text = "Diaframmi"
         '
         'BracketsItem
         '
@@ -259,23 +259,23 @@ Partial Class ELST_0_Main
         Me.BracketsItem.Size = New System.Drawing.Size(258, 22)
         Me.BracketsItem.Text = "Mensoloni"
         '
-        'MessageItem
+        'CurvedInAirItem
         '
-        Me.MessageItem.BackColor = System.Drawing.SystemColors.Control
-        Me.MessageItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MessageItem.ForeColor = System.Drawing.Color.Red
-        Me.MessageItem.Name = "Menu3_5"
-        Me.MessageItem.Size = New System.Drawing.Size(258, 22)
-        Me.MessageItem.Text = "In Aria Curvi"
+        Me.CurvedInAirItem.BackColor = System.Drawing.SystemColors.Control
+        Me.CurvedInAirItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CurvedInAirItem.ForeColor = System.Drawing.Color.Red
+        Me.CurvedInAirItem.Name = "Menu3_5"
+        Me.CurvedInAirItem.Size = New System.Drawing.Size(258, 22)
+        Me.CurvedInAirItem.Text = "In Aria Curvi"
         '
-        'SafetyMessageItem
+        'TedusItem
         '
-        Me.SafetyMessageItem.BackColor = System.Drawing.SystemColors.Control
-        Me.SafetyMessageItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SafetyMessageItem.ForeColor = System.Drawing.Color.Red
-        Me.SafetyMessageItem.Name = "Menu3_6"
-        Me.SafetyMessageItem.Size = New System.Drawing.Size(258, 22)
-        Me.SafetyMessageItem.Text = "Versamento su Tedus"
+        Me.TedusItem.BackColor = System.Drawing.SystemColors.Control
+        Me.TedusItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TedusItem.ForeColor = System.Drawing.Color.Red
+        Me.TedusItem.Name = "Menu3_6"
+        Me.TedusItem.Size = New System.Drawing.Size(258, 22)
+        Me.TedusItem.Text = "Versamento su Tedus"
         '
         'TestItem
         '
@@ -284,16 +284,16 @@ Partial Class ELST_0_Main
         Me.TestItem.Size = New System.Drawing.Size(258, 22)
         Me.TestItem.Text = "In Aria Curvi"
         '
-        'ReinforcementMenu
+        'BalconiesMenu
         '
-        Me.ReinforcementMenu.BackColor = System.Drawing.Color.Transparent
-        Me.ReinforcementMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.ReinforcementMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CantileverItem, Me.BalconyRebarItem})
-        Me.ReinforcementMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReinforcementMenu.ForeColor = System.Drawing.Color.Black
-        Me.ReinforcementMenu.Name = "Menu4"
-        Me.ReinforcementMenu.Size = New System.Drawing.Size(66, 28)
-        Me.ReinforcementMenu.Text = "&Balconi"
+        Me.BalconiesMenu.BackColor = System.Drawing.Color.Transparent
+        Me.BalconiesMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.BalconiesMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CantileverItem, Me.BalconyRebarItem})
+        Me.BalconiesMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BalconiesMenu.ForeColor = System.Drawing.Color.Black
+        Me.BalconiesMenu.Name = "Menu4"
+        Me.BalconiesMenu.Size = New System.Drawing.Size(66, 28)
+        Me.BalconiesMenu.Text = "&Balconi"
         '
         'CantileverItem
         '
@@ -317,7 +317,7 @@ Partial Class ELST_0_Main
         '
         Me.FloorMenu.BackColor = System.Drawing.Color.Transparent
         Me.FloorMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.FloorMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FloorJoistItem, Me.FloorRebarItem, Me.FloorTrussItem, Me.FloorCodesItem})
+        Me.FloorMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FloorJoistItem, Me.FloorRebarItem, Me.FloorTrussItem, Me.FloorUnidirectionalMenu})
         Me.FloorMenu.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FloorMenu.ForeColor = System.Drawing.Color.Black
         Me.FloorMenu.Name = "Menu5"
@@ -351,15 +351,15 @@ Partial Class ELST_0_Main
         Me.FloorTrussItem.Size = New System.Drawing.Size(260, 22)
         Me.FloorTrussItem.Text = "Ferro  Traliccio - Incompatibilità da Risolvere"
         '
-        'FloorCodesItem
+        'FloorUnidirectionalMenu
         '
-        Me.FloorCodesItem.BackColor = System.Drawing.SystemColors.Control
-        Me.FloorCodesItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FloorTaItem, Me.FloorSluItem})
-        Me.FloorCodesItem.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FloorCodesItem.ForeColor = System.Drawing.Color.Blue
-        Me.FloorCodesItem.Name = "Menu5_3"
-        Me.FloorCodesItem.Size = New System.Drawing.Size(260, 22)
-        Me.FloorCodesItem.Text = "Ferro SolaioUnidirezionale"
+        Me.FloorUnidirectionalMenu.BackColor = System.Drawing.SystemColors.Control
+        Me.FloorUnidirectionalMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FloorTaItem, Me.FloorSluItem})
+        Me.FloorUnidirectionalMenu.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FloorUnidirectionalMenu.ForeColor = System.Drawing.Color.Blue
+        Me.FloorUnidirectionalMenu.Name = "Menu5_3"
+        Me.FloorUnidirectionalMenu.Size = New System.Drawing.Size(260, 22)
+        Me.FloorUnidirectionalMenu.Text = "Ferro SolaioUnidirezionale"
         '
         'FloorTaItem
         '
@@ -440,9 +440,9 @@ Partial Class ELST_0_Main
     End Sub
     Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
     Friend WithEvents DocumentMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ProjectMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VerificationMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReinforcementMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SingleSpanMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StairsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BalconiesMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FloorMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ProgramInterfaceItem As System.Windows.Forms.ToolStripMenuItem
@@ -452,7 +452,7 @@ Partial Class ELST_0_Main
     Friend WithEvents CantileverItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FloorJoistItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FloorTrussItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FloorCodesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FloorUnidirectionalMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FloorTaItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FloorSluItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ManualItem As System.Windows.Forms.ToolStripMenuItem
@@ -461,20 +461,20 @@ Partial Class ELST_0_Main
     Friend WithEvents OpenWordProcessorItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FirstSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SecondSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ProjectItemsMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ProjectTypesMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RoofItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ColumnItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SlabQuantityItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ProjectTypeRItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SingleSpanBalconiesMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SingleSpanStepsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SteelRectangularBalconyItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConcreteRectangularBalconyItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SandwichBalconyItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SteelRectangularStepsItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FloorRebarItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BalconyRebarItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MessageItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SafetyMessageItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CurvedInAirItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TedusItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenEditorItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StairsItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarTextBox As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents BracketsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CheckMessageItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiaphragmsItem As System.Windows.Forms.ToolStripMenuItem
 End Class

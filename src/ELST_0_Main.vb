@@ -95,7 +95,7 @@ Public NotInheritable Class ELST_0_Main
     '*** Sezione Generale pulizia LbMain Quando esce dal menu.
     '
     Private Sub TopMenu_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-       DocumentMenu.MouseEnter, ProjectMenu.MouseEnter, VerificationMenu.MouseEnter, ReinforcementMenu.MouseEnter, _
+       DocumentMenu.MouseEnter, SingleSpanMenu.MouseEnter, StairsMenu.MouseEnter, BalconiesMenu.MouseEnter, _
        FloorMenu.MouseEnter, HelpMenu.MouseEnter
         'Sfiora il menu
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
@@ -185,9 +185,9 @@ Public NotInheritable Class ELST_0_Main
     '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
     '*** Menu2_2 Solo 1 Campata
     '
-    Private Sub ProjectMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-      ProjectItemsMenu.MouseEnter, ProjectTypesMenu.MouseEnter, RoofItem.MouseEnter, ColumnItem.MouseEnter, _
-      SlabQuantityItem.MouseEnter, ProjectTypeRItem.MouseEnter
+    Private Sub SingleSpanMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+      SingleSpanBalconiesMenu.MouseEnter, SingleSpanStepsMenu.MouseEnter, SteelRectangularBalconyItem.MouseEnter, ConcreteRectangularBalconyItem.MouseEnter, _
+      SandwichBalconyItem.MouseEnter, SteelRectangularStepsItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
         Dim s As String = name
@@ -204,7 +204,7 @@ Public NotInheritable Class ELST_0_Main
 
     End Sub
 
-    Private Sub RoofItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RoofItem.Click
+    Private Sub SteelRectangularBalconyItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SteelRectangularBalconyItem.Click
 
         StatusLabel.Text = "RUN -> ELST Balconi Rettangolare T.A."
 
@@ -217,7 +217,7 @@ Public NotInheritable Class ELST_0_Main
 
     End Sub
 
-    Private Sub ColumnItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColumnItem.Click
+    Private Sub ConcreteRectangularBalconyItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConcreteRectangularBalconyItem.Click
         StatusLabel.Text = "RUN -> ELST Balconi Rettangolare C"
 
         Dim balconi As ELST_C = New ELST_C()
@@ -228,7 +228,7 @@ Public NotInheritable Class ELST_0_Main
         ELST_Inizializza_Main()
     End Sub
 
-    Private Sub SlabQuantityItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlabQuantityItem.Click
+    Private Sub SandwichBalconyItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SandwichBalconyItem.Click
         StatusLabel.Text = "RUN -> ELST Solo 1 Campata"
 
         Dim balconi As ELST_2_VerSezQ = New ELST_2_VerSezQ()
@@ -240,13 +240,13 @@ Public NotInheritable Class ELST_0_Main
     End Sub
 
     'Chiama balconi solo 1 campata 2
-    Private Sub ProjectTypeRItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProjectTypeRItem.Click
+    Private Sub SteelRectangularStepsItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SteelRectangularStepsItem.Click
 
         StatusLabel.Text = "RUN -> ELST Balconi Ambito Generale"
 
         Dim balconi As ELST_2_VerSezT = New ELST_2_VerSezT()
         ' The module gets a reference to this form before it is shown. It is disposed after it
-        ' closes, as is the module in SlabQuantityItem_Click.
+        ' closes, as is the module in SandwichBalconyItem_Click.
         balconi.objForm = Me
         balconi.ShowDialog()
         balconi.Dispose()
@@ -258,9 +258,9 @@ Public NotInheritable Class ELST_0_Main
     '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
     '*** Menu2_2 Gradini
     '
-    Private Sub VerificationMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-       BalconyPlanItem.MouseEnter, StairsItem.MouseEnter, CheckMessageItem.MouseEnter, _
-       BracketsItem.MouseEnter, MessageItem.MouseEnter, SafetyMessageItem.MouseEnter, TestItem.MouseEnter
+    Private Sub StairsMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+       BalconyPlanItem.MouseEnter, StairsItem.MouseEnter, DiaphragmsItem.MouseEnter, _
+       BracketsItem.MouseEnter, CurvedInAirItem.MouseEnter, TedusItem.MouseEnter, TestItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
         Dim s As String = name
@@ -287,13 +287,13 @@ Public NotInheritable Class ELST_0_Main
 
     Private Sub StairsItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StairsItem.Click
         StatusLabel.Text = "RUN -> ELST Gradini"
-        Dim balconi As ELST_3_2_GradiniP = New ELST_3_2_GradiniP()
-        balconi.ShowDialog()
-        balconi.Dispose()
+        Dim gradini As ELST_3_2_GradiniP = New ELST_3_2_GradiniP()
+        gradini.ShowDialog()
+        gradini.Dispose()
         ELST_Inizializza_Main()
     End Sub
 
-    Private Sub CheckMessageItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMessageItem.Click
+    Private Sub DiaphragmsItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiaphragmsItem.Click
         StatusLabel.Text = "RUN -> ELST Diaframmi"
 
         ' The module is not available yet. The message replaces it and the status is reset as for
@@ -315,14 +315,14 @@ Public NotInheritable Class ELST_0_Main
 
     End Sub
 
-    Private Sub MessageItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MessageItem.Click
+    Private Sub CurvedInAirItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurvedInAirItem.Click
         StatusLabel.Text = "RUN -> Comando per Bridge in Java"
         MessageBox.Show("Modulo in Via di Sviluppo", "Attenzione", MessageBoxButtons.OK)
         'pulisce la presentazione
         ELST_Inizializza_Main()
     End Sub
 
-    Private Sub SafetyMessageItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SafetyMessageItem.Click
+    Private Sub TedusItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TedusItem.Click
         StatusLabel.Text = "RUN -> Comando per Bridge in Java"
         MessageBox.Show("Modulo in Via di Sviluppo", "Attenzione", MessageBoxButtons.OK)
         'pulisce la presentazione
@@ -340,7 +340,7 @@ Public NotInheritable Class ELST_0_Main
     '^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
     '*** Menu3_1_4 Balconi Ferro.
     '
-    Private Sub ReinforcementMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+    Private Sub BalconiesMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
     CantileverItem.MouseEnter, BalconyRebarItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
@@ -369,7 +369,7 @@ Public NotInheritable Class ELST_0_Main
     End Sub
 
     Private Sub FloorMenuItems_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-      FloorJoistItem.MouseEnter, FloorTrussItem.MouseEnter, FloorCodesItem.MouseEnter, _
+      FloorJoistItem.MouseEnter, FloorTrussItem.MouseEnter, FloorUnidirectionalMenu.MouseEnter, _
         FloorTaItem.MouseEnter, FloorSluItem.MouseEnter, FloorRebarItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name

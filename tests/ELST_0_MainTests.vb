@@ -33,7 +33,7 @@ Public Class ELST_0_MainTests
             Assert.True(principale.ProgramInterfaceItem.Enabled)
             Assert.True(Formatting.NumberFormatter.caricamentoOk)
             Dim aperta As Form = Nothing
-            Modali.Esegui(Sub() principale.RoofItem.PerformClick(), Sub(f) aperta = f)
+            Modali.Esegui(Sub() principale.SteelRectangularBalconyItem.PerformClick(), Sub(f) aperta = f)
             Assert.IsType(Of ELST_T_TA)(aperta)
             Assert.Equal("ELST --> ", principale.StatusLabel.Text)
         Finally
@@ -62,7 +62,7 @@ Public Class ELST_0_MainTests
     Public Sub ModuliInSviluppoRispondonoConIlLoroMessaggio()
         Dim principale As ELST_0_Main = Avvia()
         Try
-            For Each voce As ToolStripMenuItem In {principale.CheckMessageItem, principale.MessageItem, principale.SafetyMessageItem}
+            For Each voce As ToolStripMenuItem In {principale.DiaphragmsItem, principale.CurvedInAirItem, principale.TedusItem}
                 Assert.Equal({"Modulo in Via di Sviluppo"}, Modali.Esegui(Sub() voce.PerformClick()))
             Next
         Finally
