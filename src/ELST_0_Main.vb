@@ -99,10 +99,9 @@ Public NotInheritable Class ELST_0_Main
        FloorMenu.MouseEnter, HelpMenu.MouseEnter
         'Sfiora il menu
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
         ' The cases match the Name property set in the designer ("Menu1".."Menu6"), not the field
         ' names, so renaming an item's Name in the designer silently stops its case from matching.
-        Select Case s
+        Select Case name
             ' All top-level menus currently show a blank status, so hovering one clears the
             ' previous hint.
             Case "Menu1" : StatusLabel.Text = " "
@@ -120,8 +119,7 @@ Public NotInheritable Class ELST_0_Main
 
         'Sfiora il menu
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
-        Select Case s
+        Select Case name
             Case "Menu1_1" : StatusLabel.Text = " "
             Case "Menu1_2" : StatusLabel.Text = " "
             Case "Menu1_3" : StatusLabel.Text = " "
@@ -190,8 +188,7 @@ Public NotInheritable Class ELST_0_Main
       SandwichBalconyItem.MouseEnter, SteelRectangularStepsItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
-        Select Case s
+        Select Case name
             ' Blank texts for the submenu headers clear the status. The other cases hold the hint
             ' for each module item.
             Case "Menu2_1" : StatusLabel.Text = ""
@@ -263,8 +260,7 @@ Public NotInheritable Class ELST_0_Main
        BracketsItem.MouseEnter, CurvedInAirItem.MouseEnter, TedusItem.MouseEnter, TestItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
-        Select Case s
+        Select Case name
             Case "Menu3_1" : StatusLabel.Text = "Seleziona Gradini Pedata In Aria."
             Case "Menu3_2" : StatusLabel.Text = "Seleziona Gradini Pedata In Pressione."
             Case "Menu3_3" : StatusLabel.Text = "Seleziona Gradini Pedata  T.A."
@@ -344,8 +340,7 @@ Public NotInheritable Class ELST_0_Main
     CantileverItem.MouseEnter, BalconyRebarItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
-        Select Case s
+        Select Case name
             Case "Menu3_2_1" : StatusLabel.Text = "Seleziona Balconi In Aria."
             Case "Menu3_2_2" : StatusLabel.Text = "Seleziona Balconi In Pressione"
         End Select
@@ -373,8 +368,7 @@ Public NotInheritable Class ELST_0_Main
         FloorTaItem.MouseEnter, FloorSluItem.MouseEnter, FloorRebarItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
-        Select Case s
+        Select Case name
             Case "Menu5_1" : StatusLabel.Text = "Seleziona Solaio Putrelle T.A."
             Case "Menu5_2" : StatusLabel.Text = "Seleziona Solaio Ferro Traliccio T.A."
             Case "Menu5_3" : StatusLabel.Text = ""
@@ -435,8 +429,7 @@ Public NotInheritable Class ELST_0_Main
          ManualItem.MouseEnter, AboutItem.MouseEnter
 
         Dim name As String = DirectCast(sender, ToolStripMenuItem).Name
-        Dim s As String = name
-        Select Case s
+        Select Case name
             Case "Menu6_1" : StatusLabel.Text = "Manuale Utilizzo Programma."
             Case "Menu6_2" : StatusLabel.Text = "Informazioni Sul Programma"
         End Select
