@@ -4,9 +4,9 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     Public ReadOnly Property carico() As Double
         Get
             ' Load8Box is summed here but Recalculate never writes it, so its value comes from
-            ' elsewhere. Each read of carico recomputes the sum and overwrites _loadFactor.
-            _loadFactor = GetLoad1Box().Valore + GetLoad2Box().Valore + GetLoad3Box().Valore + GetLoad4Box().Valore + GetLoad5Box().Valore + GetLoad6Box().Valore + GetLoad7Box().Valore + GetLoad8Box().Valore
-            carico = _loadFactor
+            ' elsewhere. Each read of carico recomputes the sum and overwrites _totalLoad.
+            _totalLoad = GetLoad1Box().Valore + GetLoad2Box().Valore + GetLoad3Box().Valore + GetLoad4Box().Valore + GetLoad5Box().Valore + GetLoad6Box().Valore + GetLoad7Box().Valore + GetLoad8Box().Valore
+            carico = _totalLoad
         End Get
     End Property
 
@@ -15,7 +15,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     ''' The status label always shows the same string-table entry, whatever the sender.
     ''' </summary>
     Private Sub SetCaptionText(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        GetStatusLabel().Text = StringTable.StringTable.GetString(61906)
+        GetNotaE().Text = StringTable.StringTable.GetString(61906)
     End Sub
 
     Private Sub OnRecalculateClick(ByVal sender As Object, ByVal e As EventArgs) Handles _
@@ -52,23 +52,23 @@ cmdOK.Click
     ''' (1 - 0.025 * 12) = 67.5 * 0.7 = 47.25 in Load1Box.
     ''' </summary>
     Private Sub Recalculate()
-        Dim TS_Pendenza_Y, TS_Pendenza_X, Inclinazione As Double
+        Dim TS_Quota, TS_Pendenza_X, CaricoBase As Double
         '*************************************************
         ' Inizializzo le variabili
         '*************************************************
         If Me.GetOptionTwo().Checked = True Then
-            Inclinazione = 90
+            CaricoBase = 90
         ElseIf Me.GetOptionOne().Checked = True Then
-            Inclinazione = 60
+            CaricoBase = 60
         Else
-            Inclinazione = 0
+            CaricoBase = 0
         End If
 
         ' Only the part of Numeric1 above 300 counts; values at or under 300 add nothing.
         If GetNumeric1().Valore <= 300 Then
-            TS_Pendenza_Y = 0
+            TS_Quota = 0
         Else
-            TS_Pendenza_Y = GetNumeric1().Valore - 300
+            TS_Quota = GetNumeric1().Valore - 300
         End If
         ' Only the part of Numeric2 above 20 counts. At 60 the reduction factor below reaches 0,
         ' and above 60 it goes negative.
@@ -83,7 +83,7 @@ cmdOK.Click
         '       CALCOLO CARICO PARETI e soppalchi
         '********************************************
         GetLoad1Box().Valore = _
-            Formatting.NumberFormatter.RoundValue(((Inclinazione) + 0.15 * (TS_Pendenza_Y)) * (1.0 - 0.025 * (TS_Pendenza_X)), 2)
+            Formatting.NumberFormatter.RoundValue(((CaricoBase) + 0.15 * (TS_Quota)) * (1.0 - 0.025 * (TS_Pendenza_X)), 2)
 
 
         ' VB converts True to -1, so each negative unit weight turns positive when its box is
@@ -121,7 +121,7 @@ cmdOK.Click
         GetLoad6Box().Valore = _
         Formatting.NumberFormatter.RoundValue(-25 * CInt(Me.GetChoice25().Checked) _
         - 10 * CInt(Me.GetOptionF2().Checked) _
-        - Me.GetImpermanentLoadBox().Valore * CInt(Me.GetOptionF3().Checked), 2)
+        - Me.GetCdImper().Valore * CInt(Me.GetOptionF3().Checked), 2)
         '3.2.6 Apparati Minori e13
         GetLoad7Box().Valore = _
         Formatting.NumberFormatter.RoundValue(-40 * CInt(Me.GetOptionG1().Checked) _

@@ -373,7 +373,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 		Me.LoadGroup5.Controls.Add(Me.GetNumeric11())
 		Me.LoadGroup5.Controls.Add(Me.GetNumeric10())
 		Me.LoadGroup5.Controls.Add(Me.GetNumeric9())
-		Me.LoadGroup5.Controls.Add(Me.GetStatusLabel())
+		Me.LoadGroup5.Controls.Add(Me.GetNotaE())
 		Me.LoadGroup5.Controls.Add(Me.GetChoice24())
 		Me.LoadGroup5.Controls.Add(Me.GetChoice23())
 		Me.LoadGroup5.Controls.Add(Me.PartitionLabel4)
@@ -490,16 +490,16 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 		Me.GetNumeric9().ValoreMassimo = 5000.0R
 		Me.GetNumeric9().ValoreMinimo = 0.0R
 		'
-		'StatusLabel
+		'NotaE
 		'
-		Me.GetStatusLabel().BackColor = System.Drawing.Color.Moccasin
-		Me.GetStatusLabel().Dock = System.Windows.Forms.DockStyle.Bottom
-		Me.GetStatusLabel().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(55424), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.GetStatusLabel().Location = New System.Drawing.Point(3, 173)
-		Me.GetStatusLabel().Name = StringTable.StringTable.Lookup(55440)
-		Me.GetStatusLabel().Size = New System.Drawing.Size(594, 56)
-		Me.GetStatusLabel().TabIndex = 110
-		Me.GetStatusLabel().Text = StringTable.StringTable.Lookup(55456)
+		Me.GetNotaE().BackColor = System.Drawing.Color.Moccasin
+		Me.GetNotaE().Dock = System.Windows.Forms.DockStyle.Bottom
+		Me.GetNotaE().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(55424), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.GetNotaE().Location = New System.Drawing.Point(3, 173)
+		Me.GetNotaE().Name = StringTable.StringTable.Lookup(55440)
+		Me.GetNotaE().Size = New System.Drawing.Size(594, 56)
+		Me.GetNotaE().TabIndex = 110
+		Me.GetNotaE().Text = StringTable.StringTable.Lookup(55456)
 		'
 		'Choice24
 		'
@@ -735,7 +735,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 		'LoadGroup6
 		'
 		Me.LoadGroup6.BackColor = System.Drawing.SystemColors.Control
-		Me.LoadGroup6.Controls.Add(Me.GetImpermanentLoadBox())
+		Me.LoadGroup6.Controls.Add(Me.GetCdImper())
 		Me.LoadGroup6.Controls.Add(Me.GetOptionF3())
 		Me.LoadGroup6.Controls.Add(Me.GetOptionF2())
 		Me.LoadGroup6.Controls.Add(Me.GetChoice25())
@@ -748,25 +748,25 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 		Me.LoadGroup6.TabStop = False
 		Me.LoadGroup6.Text = StringTable.StringTable.Lookup(57112)
 		'
-		'ImpermanentLoadBox
+		'CdImper
 		'
-		Me.GetImpermanentLoadBox().BackColor = System.Drawing.Color.LightSkyBlue
-		Me.GetImpermanentLoadBox().ColoreFocus = System.Drawing.Color.Ivory
-		Me.GetImpermanentLoadBox().ConsentiZero = True
-		Me.GetImpermanentLoadBox().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(57156), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.GetImpermanentLoadBox().Location = New System.Drawing.Point(288, 76)
-		Me.GetImpermanentLoadBox().MantieniColore = False
-		Me.GetImpermanentLoadBox().Multiline = True
-		Me.GetImpermanentLoadBox().Name = StringTable.StringTable.Lookup(57172)
-		Me.GetImpermanentLoadBox().NumeroCifreDecimali = 2
-		Me.GetImpermanentLoadBox().SempreDecimali = False
-		Me.GetImpermanentLoadBox().Size = New System.Drawing.Size(70, 23)
-		Me.GetImpermanentLoadBox().TabIndex = 59
-		Me.GetImpermanentLoadBox().Text = StringTable.StringTable.Lookup(57190)
-		Me.GetImpermanentLoadBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-		Me.GetImpermanentLoadBox().Valore = 0.0R
-		Me.GetImpermanentLoadBox().ValoreMassimo = 5000.0R
-		Me.GetImpermanentLoadBox().ValoreMinimo = 0.0R
+		Me.GetCdImper().BackColor = System.Drawing.Color.LightSkyBlue
+		Me.GetCdImper().ColoreFocus = System.Drawing.Color.Ivory
+		Me.GetCdImper().ConsentiZero = True
+		Me.GetCdImper().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(57156), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.GetCdImper().Location = New System.Drawing.Point(288, 76)
+		Me.GetCdImper().MantieniColore = False
+		Me.GetCdImper().Multiline = True
+		Me.GetCdImper().Name = StringTable.StringTable.Lookup(57172)
+		Me.GetCdImper().NumeroCifreDecimali = 2
+		Me.GetCdImper().SempreDecimali = False
+		Me.GetCdImper().Size = New System.Drawing.Size(70, 23)
+		Me.GetCdImper().TabIndex = 59
+		Me.GetCdImper().Text = StringTable.StringTable.Lookup(57190)
+		Me.GetCdImper().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		Me.GetCdImper().Valore = 0.0R
+		Me.GetCdImper().ValoreMassimo = 5000.0R
+		Me.GetCdImper().ValoreMinimo = 0.0R
 		'
 		'OptionF3
 		'

@@ -115,7 +115,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     ''' <summary>
     ''' This holds 0 until something assigns it, so any code that reads it before then gets zero.
     ''' </summary>
-    Dim _loadFactor As Double
+    Dim _totalLoad As Double
 
     ''' <summary>
     ''' Every control field stays Nothing until it is assigned, so no code in the constructor should
@@ -320,7 +320,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     Public Function GetChoice24() As Opzione.opzione
         Return OpE2
     End Function
-    Public Function GetStatusLabel() As System.Windows.Forms.Label
+    Public Function GetNotaE() As System.Windows.Forms.Label
         Return Nota_E
     End Function
     Public Function GetNumeric10() As BoxNumerico.BoxNumerico
@@ -344,7 +344,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     Public Function GetOptionF3() As Opzione.opzione
         Return OpF3
     End Function
-    Public Function GetImpermanentLoadBox() As BoxNumerico.BoxNumerico
+    Public Function GetCdImper() As BoxNumerico.BoxNumerico
         Return cdImper
     End Function
     Public Function GetMainTabControl() As System.Windows.Forms.TabControl
