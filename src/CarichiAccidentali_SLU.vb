@@ -74,14 +74,14 @@ Public NotInheritable Class CarichiAccidentali_SLU
                 Epsilon = -1.12 * Classe1.Checked - 1.22 * Classe2.Checked
                 subtotale1 = Epsilon * MU_1
 
-                Dim CaricoAccidentaleFinestre As Double
+                Dim CaricoNeve As Double
                 ' With zone 1, 500 m, class 1 and both factors at 1, this gives 0.8 * 1.12 * 2.5 =
                 ' 2.24. The next step keeps the larger of the roof load alone and the reduced roof
                 ' load plus this term, so Riduzione = 100 leaves max(roof load, snow).
-                CaricoAccidentaleFinestre = 0.8 * cEsposizione.Valore * cTermico.Valore * subtotale1
+                CaricoNeve = 0.8 * cEsposizione.Valore * cTermico.Valore * subtotale1
 
                 ' SECONDO OCCORRENZA DEL PER IN TAV. 3.1
-                DD = Math.Max(CaricoAccidentale, CaricoAccidentale * (100 - Riduzione.Valore) / 100 + CaricoAccidentaleFinestre)
+                DD = Math.Max(CaricoAccidentale, CaricoAccidentale * (100 - Riduzione.Valore) / 100 + CaricoNeve)
 
             End If
             ' This branch and the next overwrite DD instead of adding to it, so if several options
