@@ -2,7 +2,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
 
     ReadOnly Property Carico() As Double
         Get
-            Return azzeraNeve(False)
+            Return calcolaNeve(False)
         End Get
     End Property
     ReadOnly Property DescrizioneCarichi() As String
@@ -63,36 +63,36 @@ Public NotInheritable Class ELST_00_Carichi_Neve
     Private Sub Aggiorna(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles Zona0.CheckedChanged, Zona1m.CheckedChanged, Zona2.CheckedChanged, Zona3.CheckedChanged, Altezzaslm.TextChanged _
         , Zona1a.CheckedChanged
-        CaricoNeveSuolo.Valore = azzeraNeve(True)
+        CaricoNeveSuolo.Valore = calcolaNeve(True)
     End Sub
 
-    Private Function azzeraNeve(ByVal scrivi As Boolean) As Double
+    Private Function calcolaNeve(ByVal scrivi As Boolean) As Double
         ' The zone labelled "Zona 3A" gives zero load.
         If Zona0.Checked Then Return 0
-        Dim coeff As Double
+        Dim caricoSuolo As Double
 
         If Zona1a.Checked Then
             ' The load grows with the square of altitude and has a floor. At 0 m this gives 1.39,
             ' raised to 1.5; at 728 m it gives 2.78.
-            coeff = 1.39 * (1 + (Altezzaslm.Valore / 728) ^ 2)
-            If coeff < 1.5 Then coeff = 1.5
+            caricoSuolo = 1.39 * (1 + (Altezzaslm.Valore / 728) ^ 2)
+            If caricoSuolo < 1.5 Then caricoSuolo = 1.5
         End If
         If Zona1m.Checked Then
-            coeff = 1.35 * (1 + (Altezzaslm.Valore / 602) ^ 2)
-            If coeff < 1.5 Then coeff = 1.5
+            caricoSuolo = 1.35 * (1 + (Altezzaslm.Valore / 602) ^ 2)
+            If caricoSuolo < 1.5 Then caricoSuolo = 1.5
         End If
         If Zona2.Checked Then
-            coeff = 0.85 * (1 + (Altezzaslm.Valore / 481) ^ 2)
-            If coeff < 1.0 Then coeff = 1.0
+            caricoSuolo = 0.85 * (1 + (Altezzaslm.Valore / 481) ^ 2)
+            If caricoSuolo < 1.0 Then caricoSuolo = 1.0
         End If
         If Zona3.Checked Then
-            coeff = 0.51 * (1 + (Altezzaslm.Valore / 481) ^ 2)
-            If coeff < 0.6 Then coeff = 0.6
+            caricoSuolo = 0.51 * (1 + (Altezzaslm.Valore / 481) ^ 2)
+            If caricoSuolo < 0.6 Then caricoSuolo = 0.6
         End If
 
         ' With scrivi True only the ground load from zone and altitude is returned, for the
         ' read-only box; exposure, thermal factor, pitch and return period are skipped.
-        If scrivi Then Return coeff
+        If scrivi Then Return caricoSuolo
 
         Dim valoreEsposizione As Double
 
@@ -103,7 +103,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
             valoreEsposizione = CDbl(cbEsposizione.Text.Substring(0, 4))
         End If
 
-        Return carico_neve(AngoloFalda.Valore) * valoreEsposizione * cTermico.Valore * tKn(PeriodoRitorno.Valore) * coeff
+        Return coefficienteForma(AngoloFalda.Valore) * valoreEsposizione * cTermico.Valore * tKn(PeriodoRitorno.Valore) * caricoSuolo
     End Function
     Private Function stampaStringe() As String
         Dim stringa As String = ""
@@ -118,7 +118,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
             stringa += "Esposizione                    - zona:  " & cbEsposizione.Text & vbCrLf
             stringa += "Fattore termico da tabella 5  m:   " & Printing.ReportPrinter.FitString(cTermico.Valore.ToString("0.00"), 6, 0) & vbCrLf
             stringa += "Angolo falda                  °:  " & Printing.ReportPrinter.FitString(AngoloFalda.Valore.ToString("0.00"), 6, 0) & vbCrLf
-            stringa += "Carico NEVE sul suolo qk [kN/mq]:" & Printing.ReportPrinter.FitString(azzeraNeve(True).ToString("0.00"), 6, 0) & vbCrLf
+            stringa += "Carico NEVE sul suolo qk [kN/mq]:" & Printing.ReportPrinter.FitString(calcolaNeve(True).ToString("0.00"), 6, 0) & vbCrLf
             stringa += "Coeff. per periodo di ritorno T  :" & Printing.ReportPrinter.FitString(PeriodoRitorno.Valore.ToString("0.00"), 6, 0)
         End If
         Return stringa
@@ -130,7 +130,7 @@ Public NotInheritable Class ELST_00_Carichi_Neve
         ' the logarithms to be defined; the control's minimum is 20.
         Return 0.273 * (1 - 0.5 * Math.Log(-Math.Log(1 - 1 / T))) / 0.80561
     End Function
-    Private Function carico_neve(ByVal angolo As Double) As Double
+    Private Function coefficienteForma(ByVal angolo As Double) As Double
         Dim risultato = 0.0
         Dim a = angolo
         ' Pitch coefficient is 0.8 up to 30°, falls linearly to 0 at 60°, and stays 0 beyond. At
