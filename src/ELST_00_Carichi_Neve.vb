@@ -132,12 +132,11 @@ Public NotInheritable Class ELST_00_Carichi_Neve
     End Function
     Private Function coefficienteForma(ByVal angolo As Double) As Double
         Dim risultato = 0.0
-        Dim a = angolo
         ' Pitch coefficient is 0.8 up to 30°, falls linearly to 0 at 60°, and stays 0 beyond. At
         ' 45° it is 0.4.
-        If a <= 30 Then
+        If angolo <= 30 Then
             risultato = 0.8
-        ElseIf a >= 60 Then
+        ElseIf angolo >= 60 Then
             risultato = 0.0
         Else
             risultato = 0.8 * (60 - angolo) / 30 '30 sta per 60-30
