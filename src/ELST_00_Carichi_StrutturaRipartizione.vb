@@ -64,7 +64,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
     End Property
 
  
-    Private Sub ModifaLabels(ByVal e As System.Object, ByVal s As System.EventArgs) Handles MyBase.Load
+    Private Sub FORM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Global.Printing.ReportPrinter.CenterTitle(Me, 5.8)
     End Sub
 
@@ -72,8 +72,8 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
     ''' Handles every CheckedChanged, including a button being cleared, and never tests Checked, so
     ''' the case for the cleared button runs too.
     ''' </summary>
-    Private Sub ImpostaDefault(ByVal e As System.Object, ByVal s As System.EventArgs) Handles Opzione1.CheckedChanged, Opzione2.CheckedChanged, Opzione3.CheckedChanged, Opzione4.CheckedChanged, Opzione5.CheckedChanged
-        Select Case CType(e, Opzione.opzione).Name
+    Private Sub ImpostaDefault(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Opzione1.CheckedChanged, Opzione2.CheckedChanged, Opzione3.CheckedChanged, Opzione4.CheckedChanged, Opzione5.CheckedChanged
+        Select Case CType(sender, Opzione.opzione).Name
             Case Is = "Opzione1"
                 Label21.Text = "SPESSORE" & vbCrLf & "(cm)"
                 ' This layer uses a fixed weight of 25 that the user cannot edit and Salva never
@@ -131,7 +131,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
     ''' Writes the box values back into the fields of whichever layer is checked, so ImpostaDefault
     ''' brings them back when that layer is picked again.
     ''' </summary>
-    Private Sub Salva(ByVal e As System.Object, ByVal s As System.EventArgs) Handles Opzione1.Leave, Opzione2.Leave, Opzione4.Leave, Opzione5.Leave, Peso.Leave, Spessore.Leave
+    Private Sub Salva(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Opzione1.Leave, Opzione2.Leave, Opzione4.Leave, Opzione5.Leave, Peso.Leave, Spessore.Leave
         If Opzione1.Checked Then
             SpessoreCartongessoNaturale = Spessore.Valore
         End If
@@ -153,7 +153,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
         End If
     End Sub
 
-    Private Sub ESCI_Click(ByVal e As Object, ByVal s As System.EventArgs) Handles ESCI.Click
+    Private Sub ESCI_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ESCI.Click
         ' The product is zero when either value is zero, and the user must confirm leaving with no
         ' load.
         If Spessore.Valore * Peso.Valore = 0 Then
