@@ -5,11 +5,11 @@
 Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
 
 
-    Private PesoCartongestoNaturale, SpessoreCartongessoNaturale As Double
+    Private PesoCartongessoLinoleum, SpessoreCartongessoNaturale As Double
     Private SpessoreCartongessoLinoleum As Double
     Private PesoParquet, SpessoreParquet As Double
     Private PesoCeramica, SpessoreCeramica As Double
-    Private PesoCartongestoRicerca, PesoCartongestoCasa As Double
+    Private PesoCartongestoRicerca, SpessoreCartongessoCasa As Double
 
     ''' <summary>
     ''' Only three weights get defaults, and every thickness starts at zero.
@@ -20,7 +20,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
         InitializeComponent()
 
         ' Aggiungere il codice di inizializzazione dopo la chiamata InitializeComponent().
-        PesoCartongestoNaturale = 8
+        PesoCartongessoLinoleum = 8
         PesoParquet = 20
         PesoCeramica = 78.5
     End Sub
@@ -91,7 +91,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
 
                 Peso.BackColor = Color.LightSkyBlue
                 Spessore.Valore = SpessoreCartongessoLinoleum
-                Peso.Valore = PesoCartongestoNaturale
+                Peso.Valore = PesoCartongessoLinoleum
 
             Case Is = "Opzione3"
                 Label21.Text = "SPESSORE" & vbCrLf & "(cm)"
@@ -114,7 +114,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
                 Peso.ReadOnly = False
 
                 Peso.BackColor = Color.LightSkyBlue
-                Spessore.Valore = PesoCartongestoCasa
+                Spessore.Valore = SpessoreCartongessoCasa
                 Peso.Valore = PesoCartongestoRicerca
 
             Case Else
@@ -137,7 +137,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
         End If
         If Opzione2.Checked Then
             SpessoreCartongessoLinoleum = Spessore.Valore
-            PesoCartongestoNaturale = Peso.Valore
+            PesoCartongessoLinoleum = Peso.Valore
         End If
         If Opzione3.Checked Then
             SpessoreParquet = Spessore.Valore
@@ -148,7 +148,7 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
             PesoCeramica = Peso.Valore
         End If
         If Opzione5.Checked Then
-            PesoCartongestoCasa = Spessore.Valore
+            SpessoreCartongessoCasa = Spessore.Valore
             PesoCartongestoRicerca = Peso.Valore
         End If
     End Sub
