@@ -32,54 +32,54 @@ Public NotInheritable Class ELST_00_Carichi_Tramezzi
     '
     Public ReadOnly Property DescrizioneCarichi() As String
         Get
-            Return ba1()
+            Return FormaDescrizioneCarichi()
         End Get
     End Property
     '
     '/*********************************************************************************/
     '/*                               ELENCO PROCEDURE...                             */
     '/*                            ------------------------                           */
-    '/* ba1...: Forma descrizione carichi.                                            */
+    '/* FormaDescrizioneCarichi: Forma descrizione carichi.                           */
     '/*********************************************************************************/
     '
     '/*********************************************************************************/
     '/*                  Forma Descrizione Carichi Scelti.                            */
     '/*********************************************************************************/
-    Private Function ba1() As String
+    Private Function FormaDescrizioneCarichi() As String
         ' Each option is tested on its own and its text appended, so the result is an empty string
         ' when nothing is checked.
-        ba1 = ""
+        FormaDescrizioneCarichi = ""
         If Me.Opzione1.Checked Then
-            ba1 = ba1 & " Nessun carico"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & " Nessun carico"
         End If
         '
         If Me.Opzione2.Checked Then
-            ba1 = ba1 & "Carico <= 0.4 KN/mq"
-            ba1 = ba1 & Global.StringTable.StringTable.GetString(52446) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(0.4, -2), 4, 0) & Global.StringTable.StringTable.GetString(52546)
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & "Carico <= 0.4 KN/mq"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & Global.StringTable.StringTable.GetString(52446) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(0.4, -2), 4, 0) & Global.StringTable.StringTable.GetString(52546)
         End If
         '
         If Me.Opzione3.Checked Then
-            ba1 = ba1 & "Carico <= 0.8 KN/mq"
-            ba1 = ba1 & Global.StringTable.StringTable.GetString(52682) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(0.8, -2), 4, 0) & Global.StringTable.StringTable.GetString(52782)
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & "Carico <= 0.8 KN/mq"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & Global.StringTable.StringTable.GetString(52682) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(0.8, -2), 4, 0) & Global.StringTable.StringTable.GetString(52782)
         End If
         '
         If Me.Opzione4.Checked Then
-            ba1 = ba1 & "Carico <= 1.2 KN/mq"
-            ba1 = ba1 & Global.StringTable.StringTable.GetString(52918) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(1.2, -2), 4, 0) & Global.StringTable.StringTable.GetString(53018)
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & "Carico <= 1.2 KN/mq"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & Global.StringTable.StringTable.GetString(52918) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(1.2, -2), 4, 0) & Global.StringTable.StringTable.GetString(53018)
         End If
         '
         If Me.Opzione5.Checked Then
-            ba1 = ba1 & "Carico <= 1.6 KN/mq"
-            ba1 = ba1 & Global.StringTable.StringTable.GetString(53154) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(1.6, -2), 4, 0) & Global.StringTable.StringTable.GetString(53254)
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & "Carico <= 1.6 KN/mq"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & Global.StringTable.StringTable.GetString(53154) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(1.6, -2), 4, 0) & Global.StringTable.StringTable.GetString(53254)
         End If
         '
         If Me.Opzione6.Checked Then
-            ba1 = ba1 & "Carico <= 2 KN/mq"
-            ba1 = ba1 & Global.StringTable.StringTable.GetString(53390) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(2, -2), 4, 0) & Global.StringTable.StringTable.GetString(53490)
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & "Carico <= 2 KN/mq"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & Global.StringTable.StringTable.GetString(53390) & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(2, -2), 4, 0) & Global.StringTable.StringTable.GetString(53490)
         End If
         '
         If Me.Opzione7.Checked Then
-            ba1 = ba1 & "Valore Inserito di " & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue((Me.CaricoRipartitoTramezzatura.Valore), -2), 4, 0) & " KN/mq"
+            FormaDescrizioneCarichi = FormaDescrizioneCarichi & "Valore Inserito di " & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue((Me.CaricoRipartitoTramezzatura.Valore), -2), 4, 0) & " KN/mq"
         End If
     End Function
     '
