@@ -10,7 +10,6 @@ Public NotInheritable Class ELST_00_Carichi_Tramezzi
     ''' </summary>
     Public ReadOnly Property carico() As Double
         Get
-            Dim Appoggio As Double = 0
             If Me.Opzione1.Checked Then
                 Return 0
             ElseIf Me.Opzione2.Checked Then
@@ -26,7 +25,7 @@ Public NotInheritable Class ELST_00_Carichi_Tramezzi
             ElseIf Me.Opzione7.Checked Then
                 Return CaricoRipartitoTramezzatura.Valore
             End If
-            Return Appoggio
+            Return 0
         End Get
     End Property
     '
