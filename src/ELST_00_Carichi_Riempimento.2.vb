@@ -23,11 +23,11 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
     Public WithEvents lblRiempimento4 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Write-only; the flag can be read only inside the class, through _initialized.
+    ''' Write-only; the flag can be read only inside the class, through _nuoveNorme.
     ''' </summary>
     Public WriteOnly Property NuoveNorme() As Boolean
         Set(ByVal value As Boolean)
-            _initialized = value
+            _nuoveNorme = value
             blnAutoCalcolaPortata = value
         End Set
     End Property

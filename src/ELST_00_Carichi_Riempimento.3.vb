@@ -71,9 +71,9 @@ Partial Public Class ELST_00_Carichi_Riempimento
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim spessoreAla As Double
-        ' The first load, while uninitialized, only strips the pages and sets defaults. Later
-        ' loads rebuild the block lists from the current profile and spacing.
-        Select Case _initialized
+        ' Under the old rules (NuoveNorme False) the load only strips the pages and sets defaults.
+        ' Under the new rules it rebuilds the block lists from the current profile and spacing.
+        Select Case _nuoveNorme
             Case False
                 GetThirdGroupBox().Visible = False
 

@@ -74,7 +74,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
     '----------------------------------------------------------------------------
     '                         DICHIARAZIONE DELLE VARIABILI GLOBALI
     '----------------------------------------------------------------------------
-    Private _initialized As Boolean
+    Private _nuoveNorme As Boolean
     ''' <summary>
     ''' Field initializers run before the constructor body, so every form instance gets its own
     ''' profile object before any control exists.
