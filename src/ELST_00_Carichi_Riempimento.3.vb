@@ -175,7 +175,7 @@ Partial Public Class ELST_00_Carichi_Riempimento
         End Select
     End Sub
 
-    Private Sub OnOpenTileDialogClick(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub OnFormLoadCenterTitle(sender As Object, e As EventArgs) Handles MyBase.Load
         Printing.ReportPrinter.CenterTitle(Me, 5.5)
     End Sub
 
