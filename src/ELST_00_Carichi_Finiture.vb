@@ -59,7 +59,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Finiture
     Private Sub RecalculateTotalLoad(ByVal sender As Object, ByVal e As EventArgs) Handles LoadInputA.TextChanged, LoadInputB.TextChanged, LoadInputF.TextChanged, LoadInputE.TextChanged, LoadInputD.TextChanged, LoadInputC.TextChanged
         TotalLoadInput.Valore = LoadInputA.Valore + LoadInputB.Valore + LoadInputC.Valore + LoadInputD.Valore + LoadInputE.Valore + LoadInputF.Valore
     End Sub
-    Private Sub OnFirstOptionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
+    Private Sub OnOptionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
 option1.CheckedChanged, option2.CheckedChanged, option3.CheckedChanged, option4.CheckedChanged, option5.CheckedChanged, option6.CheckedChanged, option7.CheckedChanged, option8.CheckedChanged, _
 option9.CheckedChanged, option10.CheckedChanged, option11.CheckedChanged, option12.CheckedChanged, option13.CheckedChanged, option14.CheckedChanged, option15.CheckedChanged, option16.CheckedChanged, _
 option17.CheckedChanged, option18.CheckedChanged, option19.CheckedChanged, option20.CheckedChanged, option21.CheckedChanged, option22.CheckedChanged, option23.CheckedChanged, option24.CheckedChanged, _
@@ -67,12 +67,12 @@ option25.CheckedChanged, option26.CheckedChanged, option27.CheckedChanged, optio
 OptionC4.CheckedChanged, OptionC5.CheckedChanged, OptionD1.CheckedChanged, OptionD2.CheckedChanged, OptionD3.CheckedChanged, OptionD4.CheckedChanged, OptionD5.CheckedChanged, OptionD6.CheckedChanged
         CalculateValues()
     End Sub
-    Private Sub OnSecondOptionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
+    Private Sub OnInputTextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _
 CoatingInput.TextChanged, FloorInput.TextChanged, WaterproofInput.TextChanged, ScreedSlabInput.TextChanged, ScreedLoadInput.TextChanged, _
 TileInput1.TextChanged, TileInput2.TextChanged, TileInput3.TextChanged
         CalculateValues()
     End Sub
-    Private Sub OnNoteLabelClick(ByVal sender As Object, ByVal e As EventArgs) Handles TypeLabel52.Click, TypeLabel22.Click, TypeLabel42.Click, TypeLabel32.Click, TypeLabel12.Click, TypeLabel02.Click
+    Private Sub OnTypeLabelClick(ByVal sender As Object, ByVal e As EventArgs) Handles TypeLabel52.Click, TypeLabel22.Click, TypeLabel42.Click, TypeLabel32.Click, TypeLabel12.Click, TypeLabel02.Click
         Dim pageIndex As Integer = CInt(VB.Val(CType(sender, Label).Name.Substring(7, 1)))
         ' An index of 5 leaves the current tab selected.
         If pageIndex <> 5 Then mainTabControl.SelectedIndex = pageIndex
