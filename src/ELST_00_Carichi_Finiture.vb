@@ -48,8 +48,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Finiture
         End Get
     End Property
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim thisForm As Form = Me
-        Printing.ReportPrinter.CenterTitle(thisForm, 5.6)
+        Printing.ReportPrinter.CenterTitle(Me, 5.6)
     End Sub
 
     ''' <summary>
