@@ -634,7 +634,6 @@ Module ELSTModuloSegnalazioni
         ' These locals shadow the module fields of the same names, so this function neither reads
         ' nor changes them.
         Dim aCapo As String
-        Dim Risposta As DialogResult
         'Definisce il pulsante che seleziona il Default (senza fare click)
         'Se è quello a SINISTRA!
         [Default] = MessageBoxDefaultButton.Button1 'Setta "SI" per impostazione di default
@@ -744,14 +743,11 @@ Module ELSTModuloSegnalazioni
         End Select
 
         'Attiva la diplayizzazione del messaggio e attende selezione tasto "OK"
-        Risposta = MessageBox.Show(TestoMessaggio,
+        Domanda = MessageBox.Show(TestoMessaggio,
                                          Titolo,
                                          Pulsante,
                                          Icona,
                                          [Default])
-
-        'Assegna il risultato della scelta nella finestra di "dialogo"
-        Domanda = Risposta
 
     End Function
 
