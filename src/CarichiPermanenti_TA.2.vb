@@ -48,7 +48,7 @@ cmdOK.Click
     End Sub
 
     ''' <summary>
-    ''' Worked example: OptionOne checked, Numeric1 = 350 and Numeric2 = 32 give (60 + 0.15 * 50) *
+    ''' Worked example: OptionA2 checked, Numeric1 = 350 and Numeric2 = 32 give (60 + 0.15 * 50) *
     ''' (1 - 0.025 * 12) = 67.5 * 0.7 = 47.25 in Load1Box.
     ''' </summary>
     Private Sub Recalculate()
@@ -56,9 +56,9 @@ cmdOK.Click
         '*************************************************
         ' Inizializzo le variabili
         '*************************************************
-        If Me.GetOptionTwo().Checked = True Then
+        If Me.GetOptionA1().Checked = True Then
             CaricoBase = 90
-        ElseIf Me.GetOptionOne().Checked = True Then
+        ElseIf Me.GetOptionA2().Checked = True Then
             CaricoBase = 60
         Else
             CaricoBase = 0

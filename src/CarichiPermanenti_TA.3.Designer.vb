@@ -583,8 +583,8 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 		Me.frameA.BackColor = System.Drawing.SystemColors.Control
 		Me.frameA.Controls.Add(Me.GetNumeric2())
 		Me.frameA.Controls.Add(Me.GetNumeric1())
-		Me.frameA.Controls.Add(Me.GetOptionOne())
-		Me.frameA.Controls.Add(Me.GetOptionTwo())
+		Me.frameA.Controls.Add(Me.GetOptionA2())
+		Me.frameA.Controls.Add(Me.GetOptionA1())
 		Me.frameA.Controls.Add(Me.lblCARICHIPERMANENTI5_3)
 		Me.frameA.Controls.Add(Me.lblCARICHIPERMANENTI5_0)
 		Me.frameA.Controls.Add(Me.lblCARICHIPERMANENTI8)
@@ -639,27 +639,27 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
 		Me.GetNumeric1().ValoreMassimo = 5000.0R
 		Me.GetNumeric1().ValoreMinimo = 0.0R
 		'
-		'OptionOne
+		'OptionA2
 		'
-		Me.GetOptionOne().ColoreEvidenza = System.Drawing.Color.Maroon
-		Me.GetOptionOne().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(56438), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.GetOptionOne().ForeColor = System.Drawing.Color.Blue
-		Me.GetOptionOne().Location = New System.Drawing.Point(16, 48)
-		Me.GetOptionOne().Name = StringTable.StringTable.Lookup(56454)
-		Me.GetOptionOne().Size = New System.Drawing.Size(216, 21)
-		Me.GetOptionOne().TabIndex = 113
-		Me.GetOptionOne().Text = StringTable.StringTable.Lookup(56466)
+		Me.GetOptionA2().ColoreEvidenza = System.Drawing.Color.Maroon
+		Me.GetOptionA2().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(56438), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.GetOptionA2().ForeColor = System.Drawing.Color.Blue
+		Me.GetOptionA2().Location = New System.Drawing.Point(16, 48)
+		Me.GetOptionA2().Name = StringTable.StringTable.Lookup(56454)
+		Me.GetOptionA2().Size = New System.Drawing.Size(216, 21)
+		Me.GetOptionA2().TabIndex = 113
+		Me.GetOptionA2().Text = StringTable.StringTable.Lookup(56466)
 		'
-		'OptionTwo
+		'OptionA1
 		'
-		Me.GetOptionTwo().ColoreEvidenza = System.Drawing.Color.Maroon
-		Me.GetOptionTwo().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(56484), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.GetOptionTwo().ForeColor = System.Drawing.Color.Blue
-		Me.GetOptionTwo().Location = New System.Drawing.Point(16, 24)
-		Me.GetOptionTwo().Name = StringTable.StringTable.Lookup(56500)
-		Me.GetOptionTwo().Size = New System.Drawing.Size(216, 25)
-		Me.GetOptionTwo().TabIndex = 112
-		Me.GetOptionTwo().Text = StringTable.StringTable.Lookup(56512)
+		Me.GetOptionA1().ColoreEvidenza = System.Drawing.Color.Maroon
+		Me.GetOptionA1().Font = New System.Drawing.Font(StringTable.StringTable.Lookup(56484), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.GetOptionA1().ForeColor = System.Drawing.Color.Blue
+		Me.GetOptionA1().Location = New System.Drawing.Point(16, 24)
+		Me.GetOptionA1().Name = StringTable.StringTable.Lookup(56500)
+		Me.GetOptionA1().Size = New System.Drawing.Size(216, 25)
+		Me.GetOptionA1().TabIndex = 112
+		Me.GetOptionA1().Text = StringTable.StringTable.Lookup(56512)
 		'
 		'lblCARICHIPERMANENTI5_3
 		'

@@ -224,10 +224,10 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     Public Function GetOptionG17() As Opzione.opzione
         Return OpG17
     End Function
-    Public Function GetOptionOne() As Opzione.opzione
+    Public Function GetOptionA2() As Opzione.opzione
         Return OpA2
     End Function
-    Public Function GetOptionTwo() As Opzione.opzione
+    Public Function GetOptionA1() As Opzione.opzione
         Return OpA1
     End Function
     Public Function GetNumeric1() As BoxNumerico.BoxNumerico
