@@ -210,15 +210,15 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
             ' tra le orditure poste sui martelli
             '
             If GetRadioOldOne().Checked Then
-                MC = GetBoxClassOne().Valore / 100
+                MC = GetBoxCls1Old().Valore / 100
             End If
 
             If GetRadioOldTwo().Checked Then
-                MC = GetBoxClassTwo().Valore / 100
+                MC = GetBoxCls2Old().Valore / 100
             End If
 
             If GetRadioOldThree().Checked Then
-                MC = GetBoxClassThree().Valore / 100
+                MC = GetBoxCls3Old().Valore / 100
             End If
 
             ' For example, 25% gives MC = 0.25. With a finalised pitch of 600, Passo 12 and a

@@ -65,18 +65,18 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         Me.SetEighthTextBox(New BoxN.BoxN())
         Me.SetTabPageFour(New System.Windows.Forms.TabPage())
         Me.fraNormale = New System.Windows.Forms.GroupBox()
-        Me.SetBoxClassOne(New BoxN.BoxN())
+        Me.SetBoxCls1Old(New BoxN.BoxN())
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.SetRadioOldThree(New Opzione.opzione())
         Me.SetRadioOldTwo(New Opzione.opzione())
         Me.SetRadioOldOne(New Opzione.opzione())
         Me.fraAllegerito = New System.Windows.Forms.GroupBox()
-        Me.SetBoxClassTwo(New BoxN.BoxN())
+        Me.SetBoxCls2Old(New BoxN.BoxN())
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.fraMISTO = New System.Windows.Forms.GroupBox()
-        Me.SetBoxClassThree(New BoxN.BoxN())
+        Me.SetBoxCls3Old(New BoxN.BoxN())
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.cboTavellone = New System.Windows.Forms.ComboBox()
@@ -960,7 +960,7 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         'fraNormale
         '
         Me.fraNormale.BackColor = System.Drawing.SystemColors.Control
-        Me.fraNormale.Controls.Add(Me.GetBoxClassOne())
+        Me.fraNormale.Controls.Add(Me.GetBoxCls1Old())
         Me.fraNormale.Controls.Add(Me.Label16)
         Me.fraNormale.Controls.Add(Me.Label20)
         Me.fraNormale.ForeColor = System.Drawing.SystemColors.ControlText
@@ -973,24 +973,24 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         '
         'BoxN_Peso_Specifico_Chiusi_No_Vuoto
         '
-        Me.GetBoxClassOne().BackColor = System.Drawing.Color.LightSkyBlue
-        Me.GetBoxClassOne().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetBoxClassOne().ConsentiZero = True
-        Me.GetBoxClassOne().Font = New System.Drawing.Font(StringTable.StringTable.GetString(37432), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetBoxClassOne().Location = New System.Drawing.Point(16, 50)
-        Me.GetBoxClassOne().MantieniColore = False
-        Me.GetBoxClassOne().Multiline = True
-        Me.GetBoxClassOne().Name = StringTable.StringTable.GetString(37448)
-        Me.GetBoxClassOne().NumeroCifreDecimali = 0
-        Me.GetBoxClassOne().SempreDecimali = False
-        Me.GetBoxClassOne().Size = New System.Drawing.Size(64, 23)
-        Me.GetBoxClassOne().TabIndex = 158
-        Me.GetBoxClassOne().Text = StringTable.StringTable.GetString(37468)
-        Me.GetBoxClassOne().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetBoxClassOne().Tronca = True
-        Me.GetBoxClassOne().Valore = 2400.0R
-        Me.GetBoxClassOne().ValoreMassimo = 2700.0R
-        Me.GetBoxClassOne().ValoreMinimo = 2000.0R
+        Me.GetBoxCls1Old().BackColor = System.Drawing.Color.LightSkyBlue
+        Me.GetBoxCls1Old().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetBoxCls1Old().ConsentiZero = True
+        Me.GetBoxCls1Old().Font = New System.Drawing.Font(StringTable.StringTable.GetString(37432), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetBoxCls1Old().Location = New System.Drawing.Point(16, 50)
+        Me.GetBoxCls1Old().MantieniColore = False
+        Me.GetBoxCls1Old().Multiline = True
+        Me.GetBoxCls1Old().Name = StringTable.StringTable.GetString(37448)
+        Me.GetBoxCls1Old().NumeroCifreDecimali = 0
+        Me.GetBoxCls1Old().SempreDecimali = False
+        Me.GetBoxCls1Old().Size = New System.Drawing.Size(64, 23)
+        Me.GetBoxCls1Old().TabIndex = 158
+        Me.GetBoxCls1Old().Text = StringTable.StringTable.GetString(37468)
+        Me.GetBoxCls1Old().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetBoxCls1Old().Tronca = True
+        Me.GetBoxCls1Old().Valore = 2400.0R
+        Me.GetBoxCls1Old().ValoreMassimo = 2700.0R
+        Me.GetBoxCls1Old().ValoreMinimo = 2000.0R
         '
         'Label16
         '
@@ -1056,7 +1056,7 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         'fraAllegerito
         '
         Me.fraAllegerito.BackColor = System.Drawing.SystemColors.Control
-        Me.fraAllegerito.Controls.Add(Me.GetBoxClassTwo())
+        Me.fraAllegerito.Controls.Add(Me.GetBoxCls2Old())
         Me.fraAllegerito.Controls.Add(Me.Label21)
         Me.fraAllegerito.Controls.Add(Me.Label22)
         Me.fraAllegerito.ForeColor = System.Drawing.SystemColors.ControlText
@@ -1069,24 +1069,24 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         '
         'BoxN_Peso_Specifico_Chiusi_Si_Vuoto
         '
-        Me.GetBoxClassTwo().BackColor = System.Drawing.Color.LightSkyBlue
-        Me.GetBoxClassTwo().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetBoxClassTwo().ConsentiZero = True
-        Me.GetBoxClassTwo().Font = New System.Drawing.Font(StringTable.StringTable.GetString(37852), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetBoxClassTwo().Location = New System.Drawing.Point(16, 50)
-        Me.GetBoxClassTwo().MantieniColore = False
-        Me.GetBoxClassTwo().Multiline = True
-        Me.GetBoxClassTwo().Name = StringTable.StringTable.GetString(37868)
-        Me.GetBoxClassTwo().NumeroCifreDecimali = 0
-        Me.GetBoxClassTwo().SempreDecimali = False
-        Me.GetBoxClassTwo().Size = New System.Drawing.Size(64, 23)
-        Me.GetBoxClassTwo().TabIndex = 159
-        Me.GetBoxClassTwo().Text = StringTable.StringTable.GetString(37888)
-        Me.GetBoxClassTwo().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetBoxClassTwo().Tronca = True
-        Me.GetBoxClassTwo().Valore = 0.0R
-        Me.GetBoxClassTwo().ValoreMassimo = 3000.0R
-        Me.GetBoxClassTwo().ValoreMinimo = 0.0R
+        Me.GetBoxCls2Old().BackColor = System.Drawing.Color.LightSkyBlue
+        Me.GetBoxCls2Old().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetBoxCls2Old().ConsentiZero = True
+        Me.GetBoxCls2Old().Font = New System.Drawing.Font(StringTable.StringTable.GetString(37852), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetBoxCls2Old().Location = New System.Drawing.Point(16, 50)
+        Me.GetBoxCls2Old().MantieniColore = False
+        Me.GetBoxCls2Old().Multiline = True
+        Me.GetBoxCls2Old().Name = StringTable.StringTable.GetString(37868)
+        Me.GetBoxCls2Old().NumeroCifreDecimali = 0
+        Me.GetBoxCls2Old().SempreDecimali = False
+        Me.GetBoxCls2Old().Size = New System.Drawing.Size(64, 23)
+        Me.GetBoxCls2Old().TabIndex = 159
+        Me.GetBoxCls2Old().Text = StringTable.StringTable.GetString(37888)
+        Me.GetBoxCls2Old().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetBoxCls2Old().Tronca = True
+        Me.GetBoxCls2Old().Valore = 0.0R
+        Me.GetBoxCls2Old().ValoreMassimo = 3000.0R
+        Me.GetBoxCls2Old().ValoreMinimo = 0.0R
         '
         'Label21
         '
@@ -1119,7 +1119,7 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         'fraMISTO
         '
         Me.fraMISTO.BackColor = System.Drawing.SystemColors.Control
-        Me.fraMISTO.Controls.Add(Me.GetBoxClassThree())
+        Me.fraMISTO.Controls.Add(Me.GetBoxCls3Old())
         Me.fraMISTO.Controls.Add(Me.Label23)
         Me.fraMISTO.Controls.Add(Me.Label24)
         Me.fraMISTO.Controls.Add(Me.cboTavellone)
@@ -1134,24 +1134,24 @@ Partial NotInheritable Class ELST_00_Carichi_Riempimento
         '
         'BoxN_Perc_Alleggerita
         '
-        Me.GetBoxClassThree().BackColor = System.Drawing.Color.LightSkyBlue
-        Me.GetBoxClassThree().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetBoxClassThree().ConsentiZero = True
-        Me.GetBoxClassThree().Font = New System.Drawing.Font(StringTable.StringTable.GetString(38024), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetBoxClassThree().Location = New System.Drawing.Point(152, 50)
-        Me.GetBoxClassThree().MantieniColore = False
-        Me.GetBoxClassThree().Multiline = True
-        Me.GetBoxClassThree().Name = StringTable.StringTable.GetString(38040)
-        Me.GetBoxClassThree().NumeroCifreDecimali = 0
-        Me.GetBoxClassThree().SempreDecimali = False
-        Me.GetBoxClassThree().Size = New System.Drawing.Size(64, 23)
-        Me.GetBoxClassThree().TabIndex = 160
-        Me.GetBoxClassThree().Text = StringTable.StringTable.GetString(38060)
-        Me.GetBoxClassThree().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetBoxClassThree().Tronca = True
-        Me.GetBoxClassThree().Valore = 0.0R
-        Me.GetBoxClassThree().ValoreMassimo = 3000.0R
-        Me.GetBoxClassThree().ValoreMinimo = 0.0R
+        Me.GetBoxCls3Old().BackColor = System.Drawing.Color.LightSkyBlue
+        Me.GetBoxCls3Old().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetBoxCls3Old().ConsentiZero = True
+        Me.GetBoxCls3Old().Font = New System.Drawing.Font(StringTable.StringTable.GetString(38024), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetBoxCls3Old().Location = New System.Drawing.Point(152, 50)
+        Me.GetBoxCls3Old().MantieniColore = False
+        Me.GetBoxCls3Old().Multiline = True
+        Me.GetBoxCls3Old().Name = StringTable.StringTable.GetString(38040)
+        Me.GetBoxCls3Old().NumeroCifreDecimali = 0
+        Me.GetBoxCls3Old().SempreDecimali = False
+        Me.GetBoxCls3Old().Size = New System.Drawing.Size(64, 23)
+        Me.GetBoxCls3Old().TabIndex = 160
+        Me.GetBoxCls3Old().Text = StringTable.StringTable.GetString(38060)
+        Me.GetBoxCls3Old().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetBoxCls3Old().Tronca = True
+        Me.GetBoxCls3Old().Valore = 0.0R
+        Me.GetBoxCls3Old().ValoreMassimo = 3000.0R
+        Me.GetBoxCls3Old().ValoreMinimo = 0.0R
         '
         'Label23
         '

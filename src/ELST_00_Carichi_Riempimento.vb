@@ -347,22 +347,22 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
     Private Sub SetRadioOldThree(ByVal value As Opzione.opzione)
         R3_OLD = value
     End Sub
-    Friend Function GetBoxClassOne() As BoxN.BoxN
+    Friend Function GetBoxCls1Old() As BoxN.BoxN
         Return cls1_old
     End Function
-    Private Sub SetBoxClassOne(ByVal value As BoxN.BoxN)
+    Private Sub SetBoxCls1Old(ByVal value As BoxN.BoxN)
         cls1_old = value
     End Sub
-    Friend Function GetBoxClassTwo() As BoxN.BoxN
+    Friend Function GetBoxCls2Old() As BoxN.BoxN
         Return cls2_old
     End Function
-    Private Sub SetBoxClassTwo(ByVal value As BoxN.BoxN)
+    Private Sub SetBoxCls2Old(ByVal value As BoxN.BoxN)
         cls2_old = value
     End Sub
-    Friend Function GetBoxClassThree() As BoxN.BoxN
+    Friend Function GetBoxCls3Old() As BoxN.BoxN
         Return cls3_old
     End Function
-    Private Sub SetBoxClassThree(ByVal value As BoxN.BoxN)
+    Private Sub SetBoxCls3Old(ByVal value As BoxN.BoxN)
         cls3_old = value
     End Sub
 
