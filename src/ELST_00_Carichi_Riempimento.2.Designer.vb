@@ -7,7 +7,7 @@ Partial Class ELST_00_Carichi_Riempimento
     Public WithEvents cbTavellone2 As System.Windows.Forms.ComboBox
     Public WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents cls2Box As BoxN.BoxN
-    Friend WithEvents supplementaryThrowGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents supplementaryPourGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents cls3Box As BoxN.BoxN
     Friend WithEvents optionR3 As Opzione.opzione
     Friend WithEvents option2 As Opzione.opzione
@@ -18,7 +18,7 @@ Partial Class ELST_00_Carichi_Riempimento
     Friend WithEvents option5 As Opzione.opzione
     Public WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents slabThicknessBox As BoxN.BoxN
-    Friend WithEvents completionThrowGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents completionPourGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents clsC1Box As BoxN.BoxN
     Public WithEvents Label7 As System.Windows.Forms.Label
     Public WithEvents Label8 As System.Windows.Forms.Label
