@@ -28,7 +28,7 @@ Partial Public NotInheritable Class CarichiPermanenti_TA
     Friend WithEvents optionC4 As Opzione.opzione
     Friend WithEvents optionC5 As Opzione.opzione
     Friend WithEvents screedBox As BoxNumerico.BoxNumerico
-    Friend WithEvents mantleLoadBox As BoxNumerico.BoxNumerico
+    Friend WithEvents screedLoadBox As BoxNumerico.BoxNumerico
     Friend WithEvents optionD1 As Opzione.opzione
     Friend WithEvents optionD2 As Opzione.opzione
     Friend WithEvents optionD3 As Opzione.opzione
