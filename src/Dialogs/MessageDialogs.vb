@@ -526,8 +526,8 @@ Module MessageDialogs
     ''' Apre la guida del programma sull argomento richiesto
     ''' </summary>
     ''' <param name="form">finestra che apre la guida</param>
-    ''' <param name="StringaPagina">numero dell argomento da visualizzare</param>
-    Public Sub ShowHelpTopic(ByVal form As Form, ByVal StringaPagina As Integer)
+    ''' <param name="NumeroArgomento">numero dell argomento da visualizzare</param>
+    Public Sub ShowHelpTopic(ByVal form As Form, ByVal NumeroArgomento As Integer)
         ' With context help turned off, message 2 is shown and no help opens.
         If Not Formatting.NumberFormatter.contextHelpState Then
             ShowMessage(2, MessageBoxIcon.Exclamation, MessageBoxButtons.OK)
@@ -537,7 +537,7 @@ Module MessageDialogs
             ' The help file path is helpFileName followed by a fixed suffix from the string table.
             Dim helpFile As String = Formatting.NumberFormatter.helpFileName + StringTable.StringTable.GetString(427330)
 
-            Select Case StringaPagina
+            Select Case NumeroArgomento
                 Case 0
                     page = StringTable.StringTable.GetString(427366)
                 Case 1
