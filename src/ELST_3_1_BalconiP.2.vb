@@ -114,7 +114,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Call UpdateValidationState()
     End Sub
 
-    Private Sub OnCloseClicked(ByVal e As Object, ByVal o As EventArgs) Handles CalculateButton.Click
+    Private Sub OnCloseClicked(ByVal e As Object, ByVal o As EventArgs) Handles ExitButton.Click
         Me.Close()
     End Sub
 

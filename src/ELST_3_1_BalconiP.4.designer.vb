@@ -45,8 +45,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetButtonCalculate() As Button
         Return ButtonCalculate
     End Function
-    Private Function GetCalculateButton() As Button
-        Return CalculateButton
+    Private Function GetExitButton() As Button
+        Return ExitButton
     End Function
     Private Function GetButtonHelp() As Button
         Return ButtonHelp

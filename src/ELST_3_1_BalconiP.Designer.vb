@@ -44,7 +44,7 @@ Partial Class ELST_3_1_BalconiP
     Friend WithEvents EpsilonBox As BoxNumerico.BoxNumerico
     Friend WithEvents ZetaBox As BoxNumerico.BoxNumerico
     Friend WithEvents EtaBox As BoxNumerico.BoxNumerico
-    Friend WithEvents CalculateButton As System.Windows.Forms.Button
+    Friend WithEvents ExitButton As System.Windows.Forms.Button
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents ButtonHelp As System.Windows.Forms.Button
     Friend WithEvents OptionsGroupBox As System.Windows.Forms.GroupBox
@@ -170,7 +170,7 @@ Partial Class ELST_3_1_BalconiP
         Me.lblSigma2 = New System.Windows.Forms.Label()
         Me.TauLabel2 = New System.Windows.Forms.Label()
         Me.ResultLabel06 = New System.Windows.Forms.Label()
-        Me.CalculateButton = New System.Windows.Forms.Button()
+        Me.ExitButton = New System.Windows.Forms.Button()
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.ButtonHelp = New System.Windows.Forms.Button()
         Me.OptionsGroupBox = New System.Windows.Forms.GroupBox()
@@ -1798,17 +1798,17 @@ Partial Class ELST_3_1_BalconiP
         Me.ResultLabel06.Text = "Safety Factor"
         Me.ResultLabel06.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CalculateButton
+        'ExitButton
         '
-        Me.CalculateButton.BackColor = System.Drawing.Color.LightGreen
-        Me.CalculateButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.CalculateButton.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CalculateButton.Image = My.Resources.Resources.WAYOUT
-        Me.CalculateButton.Location = New System.Drawing.Point(160, 2)
-        Me.CalculateButton.Name = "CalculateButton"
-        Me.CalculateButton.Size = New System.Drawing.Size(60, 40)
-        Me.CalculateButton.TabIndex = 135
-        Me.CalculateButton.UseVisualStyleBackColor = False
+        Me.ExitButton.BackColor = System.Drawing.Color.LightGreen
+        Me.ExitButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.ExitButton.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExitButton.Image = My.Resources.Resources.WAYOUT
+        Me.ExitButton.Location = New System.Drawing.Point(160, 2)
+        Me.ExitButton.Name = "ExitButton"
+        Me.ExitButton.Size = New System.Drawing.Size(60, 40)
+        Me.ExitButton.TabIndex = 135
+        Me.ExitButton.UseVisualStyleBackColor = False
         '
         'ToolTip
         '
@@ -2184,7 +2184,7 @@ Partial Class ELST_3_1_BalconiP
         '
         Me.PanelButtons.Controls.Add(Me.cmdSTAMPA)
         Me.PanelButtons.Controls.Add(Me.ButtonCalculate)
-        Me.PanelButtons.Controls.Add(Me.CalculateButton)
+        Me.PanelButtons.Controls.Add(Me.ExitButton)
         Me.PanelButtons.Location = New System.Drawing.Point(730, 500)
         Me.PanelButtons.Name = "PanelButtons"
         Me.PanelButtons.Size = New System.Drawing.Size(220, 43)

@@ -129,7 +129,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
             ' here instead.
             FileClose(fileNum)
             Dialogs.MessageDialogs.ShowFormattedMessage(2, StringTable.StringTable.GetString(189004), errore.Message)
-            GetCalculateButton().PerformClick()
+            GetExitButton().PerformClick()
             Return
         End Try
 
