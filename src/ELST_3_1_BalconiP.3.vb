@@ -84,7 +84,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
             ReportPrinter.PrintIndentedLine(A3, 0, "PIETRA MENSOLE:" & cboPietra_Mensole.Text, False)
             ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Pedata_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput5().Valore, -2), 8, 0), False)
             ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Zoccolino_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput2().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Rosone_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetCorbelRosetteBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Rosone_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput1().Valore, -2), 8, 0), False)
         End If
         If BalconyType = 3 Then
             ReportPrinter.PrintIndentedLine(A3, 0, "", False)
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
         ReportPrinter.PrintIndentedLine(A3, 2, "SUDDIVISIONE GRINGHIERE RINGHIERA", False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraBloccoN, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetRailingBlockBox().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraBloccoN, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR08().Valore, -2), 8, 0), False)
         ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraAngolo, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR09().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
         ReportPrinter.PrintIndentedLine(A3, 2, "SUDDIVISIONE RINGHIERA", False)
         ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_BloccoN, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetEtaBox().Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Angolo, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetTriangleCapBox().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Angolo, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetSlabTauBox().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
             ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_BloccoN_PROT, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetZetaBox().Valore, -2), 8, 0), False)

@@ -124,7 +124,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Return LeaveNumericInput8
     End Function
     ' Inputs(1), accanto a GridLabel01
-    Private Function GetLeaveNumericInput9() As BoxNumerico.BoxNumerico
+    Private Function GetFirstValueBox() As BoxNumerico.BoxNumerico
         Return FirstValueBox
     End Function
     Private Function GetThetaBox() As BoxNumerico.BoxNumerico
@@ -139,11 +139,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetEtaBox() As BoxNumerico.BoxNumerico
         Return EtaBox
     End Function
-    Private Function GetBetaBox() As BoxNumerico.BoxNumerico
-        Return SigmaBox
-    End Function
-    Private Function GetTriangleCapBox() As BoxNumerico.BoxNumerico
-        Return SigmaBox
+    Private Function GetSlabTauBox() As BoxNumerico.BoxNumerico
+        Return SlabTauBox
     End Function
     Private Function GetZetaBox() As BoxNumerico.BoxNumerico
         Return ZetaBox
@@ -163,9 +160,6 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetBoxR08() As BoxNumerico.BoxNumerico
         Return BoxR08
     End Function
-    Private Function GetRailingBlockBox() As BoxNumerico.BoxNumerico
-        Return BoxR08
-    End Function
     Private Function GetBoxR09() As BoxNumerico.BoxNumerico
         Return BoxR09
     End Function
@@ -181,9 +175,6 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetBoxR13() As BoxNumerico.BoxNumerico
         Return BoxR13
     End Function
-    Private Function GetCorbelRosetteBox() As BoxNumerico.BoxNumerico
-        Return NumericInput1
-    End Function
     Private Function GetActionsGroupBox() As GroupBox
         Return ActionsGroupBox
     End Function
@@ -191,7 +182,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Return GroupEquilibrium
     End Function
     ' il riquadro della seconda serie di dimensioni (Inputs 7-12): nascosto per il tipo 1, titolo per i tipi 2 e 3
-    Private Function GetLabelO1() As GroupBox
-        Return SigmaGroupBox
+    Private Function GetBeamGroupBox() As GroupBox
+        Return BeamGroupBox
     End Function
 End Class

@@ -22,7 +22,7 @@ Partial Class ELST_3_1_BalconiP
     Friend WithEvents ModeOptionA As Opzione.opzione
     Friend WithEvents ModeOptionB As Opzione.opzione
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
-    Friend WithEvents SigmaGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents BeamGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents IotaBox As BoxNumerico.BoxNumerico
     Friend WithEvents KappaBox As BoxNumerico.BoxNumerico
     Friend WithEvents LeaveNumericInput1 As BoxNumerico.BoxNumerico
@@ -37,7 +37,7 @@ Partial Class ELST_3_1_BalconiP
     Friend WithEvents ThetaBox As BoxNumerico.BoxNumerico
     Friend WithEvents FirstValueBox As BoxNumerico.BoxNumerico
     Friend WithEvents ButtonCalculate As System.Windows.Forms.Button
-    Friend WithEvents SigmaBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SlabTauBox As BoxNumerico.BoxNumerico
     Friend WithEvents TauBox As BoxNumerico.BoxNumerico
     Friend WithEvents DeltaBox As BoxNumerico.BoxNumerico
     Friend WithEvents GammaBox As BoxNumerico.BoxNumerico
@@ -115,7 +115,7 @@ Partial Class ELST_3_1_BalconiP
         Me.ConcreteClass2Label = New System.Windows.Forms.Label()
         Me.ConcreteClass1Label = New System.Windows.Forms.Label()
         Me.gbGeometria = New System.Windows.Forms.GroupBox()
-        Me.SigmaGroupBox = New System.Windows.Forms.GroupBox()
+        Me.BeamGroupBox = New System.Windows.Forms.GroupBox()
         Me.GridLabel11 = New System.Windows.Forms.Label()
         Me.GridLabel12 = New System.Windows.Forms.Label()
         Me.IotaBox = New BoxNumerico.BoxNumerico()
@@ -157,7 +157,7 @@ Partial Class ELST_3_1_BalconiP
         Me.LeaveNumericInput6 = New BoxNumerico.BoxNumerico()
         Me.ButtonCalculate = New System.Windows.Forms.Button()
         Me.gbTensioni = New System.Windows.Forms.GroupBox()
-        Me.SigmaBox = New BoxNumerico.BoxNumerico()
+        Me.SlabTauBox = New BoxNumerico.BoxNumerico()
         Me.TauBox = New BoxNumerico.BoxNumerico()
         Me.DeltaBox = New BoxNumerico.BoxNumerico()
         Me.GammaBox = New BoxNumerico.BoxNumerico()
@@ -207,7 +207,7 @@ Partial Class ELST_3_1_BalconiP
         Me.GroupCriteria.SuspendLayout()
         Me.gbCarichi.SuspendLayout()
         Me.gbGeometria.SuspendLayout()
-        Me.SigmaGroupBox.SuspendLayout()
+        Me.BeamGroupBox.SuspendLayout()
         Me.ValuesGroupBox.SuspendLayout()
         Me.gbTensioni.SuspendLayout()
         Me.OptionsGroupBox.SuspendLayout()
@@ -855,7 +855,7 @@ Partial Class ELST_3_1_BalconiP
         'gbGeometria
         '
         Me.gbGeometria.BackColor = System.Drawing.Color.Azure
-        Me.gbGeometria.Controls.Add(Me.SigmaGroupBox)
+        Me.gbGeometria.Controls.Add(Me.BeamGroupBox)
         Me.gbGeometria.Controls.Add(Me.ValuesGroupBox)
         Me.gbGeometria.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbGeometria.ForeColor = System.Drawing.Color.Blue
@@ -867,34 +867,34 @@ Partial Class ELST_3_1_BalconiP
         Me.gbGeometria.TabStop = False
         Me.gbGeometria.Text = "Geometria"
         '
-        'SigmaGroupBox
+        'BeamGroupBox
         '
-        Me.SigmaGroupBox.Controls.Add(Me.GridLabel11)
-        Me.SigmaGroupBox.Controls.Add(Me.GridLabel12)
-        Me.SigmaGroupBox.Controls.Add(Me.IotaBox)
-        Me.SigmaGroupBox.Controls.Add(Me.KappaBox)
-        Me.SigmaGroupBox.Controls.Add(Me.AltGridLabel11)
-        Me.SigmaGroupBox.Controls.Add(Me.AltGridLabel12)
-        Me.SigmaGroupBox.Controls.Add(Me.GridLabel07)
-        Me.SigmaGroupBox.Controls.Add(Me.GridLabel09)
-        Me.SigmaGroupBox.Controls.Add(Me.cboPutrella)
-        Me.SigmaGroupBox.Controls.Add(Me.GridLabel08)
-        Me.SigmaGroupBox.Controls.Add(Me.PermanentLoadLabel)
-        Me.SigmaGroupBox.Controls.Add(Me.GridLabel10)
-        Me.SigmaGroupBox.Controls.Add(Me.LeaveNumericInput1)
-        Me.SigmaGroupBox.Controls.Add(Me.AltGridLabel07)
-        Me.SigmaGroupBox.Controls.Add(Me.LeaveNumericInput2)
-        Me.SigmaGroupBox.Controls.Add(Me.AltGridLabel08)
-        Me.SigmaGroupBox.Controls.Add(Me.LeaveNumericInput3)
-        Me.SigmaGroupBox.Controls.Add(Me.AltGridLabel09)
-        Me.SigmaGroupBox.Controls.Add(Me.LeaveNumericInput4)
-        Me.SigmaGroupBox.Controls.Add(Me.AltGridLabel10)
-        Me.SigmaGroupBox.Location = New System.Drawing.Point(235, 15)
-        Me.SigmaGroupBox.Name = "SigmaGroupBox"
-        Me.SigmaGroupBox.Size = New System.Drawing.Size(225, 172)
-        Me.SigmaGroupBox.TabIndex = 61
-        Me.SigmaGroupBox.TabStop = False
-        Me.SigmaGroupBox.Text = "Muretto a secco"
+        Me.BeamGroupBox.Controls.Add(Me.GridLabel11)
+        Me.BeamGroupBox.Controls.Add(Me.GridLabel12)
+        Me.BeamGroupBox.Controls.Add(Me.IotaBox)
+        Me.BeamGroupBox.Controls.Add(Me.KappaBox)
+        Me.BeamGroupBox.Controls.Add(Me.AltGridLabel11)
+        Me.BeamGroupBox.Controls.Add(Me.AltGridLabel12)
+        Me.BeamGroupBox.Controls.Add(Me.GridLabel07)
+        Me.BeamGroupBox.Controls.Add(Me.GridLabel09)
+        Me.BeamGroupBox.Controls.Add(Me.cboPutrella)
+        Me.BeamGroupBox.Controls.Add(Me.GridLabel08)
+        Me.BeamGroupBox.Controls.Add(Me.PermanentLoadLabel)
+        Me.BeamGroupBox.Controls.Add(Me.GridLabel10)
+        Me.BeamGroupBox.Controls.Add(Me.LeaveNumericInput1)
+        Me.BeamGroupBox.Controls.Add(Me.AltGridLabel07)
+        Me.BeamGroupBox.Controls.Add(Me.LeaveNumericInput2)
+        Me.BeamGroupBox.Controls.Add(Me.AltGridLabel08)
+        Me.BeamGroupBox.Controls.Add(Me.LeaveNumericInput3)
+        Me.BeamGroupBox.Controls.Add(Me.AltGridLabel09)
+        Me.BeamGroupBox.Controls.Add(Me.LeaveNumericInput4)
+        Me.BeamGroupBox.Controls.Add(Me.AltGridLabel10)
+        Me.BeamGroupBox.Location = New System.Drawing.Point(235, 15)
+        Me.BeamGroupBox.Name = "BeamGroupBox"
+        Me.BeamGroupBox.Size = New System.Drawing.Size(225, 172)
+        Me.BeamGroupBox.TabIndex = 61
+        Me.BeamGroupBox.TabStop = False
+        Me.BeamGroupBox.Text = "Muretto a secco"
         '
         'GridLabel11
         '
@@ -1542,7 +1542,7 @@ Partial Class ELST_3_1_BalconiP
         'gbTensioni
         '
         Me.gbTensioni.BackColor = System.Drawing.Color.Ivory
-        Me.gbTensioni.Controls.Add(Me.SigmaBox)
+        Me.gbTensioni.Controls.Add(Me.SlabTauBox)
         Me.gbTensioni.Controls.Add(Me.TauBox)
         Me.gbTensioni.Controls.Add(Me.DeltaBox)
         Me.gbTensioni.Controls.Add(Me.GammaBox)
@@ -1567,26 +1567,26 @@ Partial Class ELST_3_1_BalconiP
         Me.gbTensioni.TabStop = False
         Me.gbTensioni.Text = "Tensioni sul muretto"
         '
-        'SigmaBox
+        'SlabTauBox
         '
-        Me.SigmaBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.SigmaBox.ColoreFocus = System.Drawing.Color.Ivory
-        Me.SigmaBox.ConsentiZero = True
-        Me.SigmaBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SigmaBox.Location = New System.Drawing.Point(200, 33)
-        Me.SigmaBox.MantieniColore = False
-        Me.SigmaBox.Multiline = True
-        Me.SigmaBox.Name = "SigmaBox"
-        Me.SigmaBox.NumeroCifreDecimali = 2
-        Me.SigmaBox.ReadOnly = True
-        Me.SigmaBox.SempreDecimali = False
-        Me.SigmaBox.Size = New System.Drawing.Size(64, 22)
-        Me.SigmaBox.TabIndex = 111
-        Me.SigmaBox.Text = "0.00"
-        Me.SigmaBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.SigmaBox.Valore = 0R
-        Me.SigmaBox.ValoreMassimo = 1000R
-        Me.SigmaBox.ValoreMinimo = 0R
+        Me.SlabTauBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.SlabTauBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.SlabTauBox.ConsentiZero = True
+        Me.SlabTauBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SlabTauBox.Location = New System.Drawing.Point(200, 33)
+        Me.SlabTauBox.MantieniColore = False
+        Me.SlabTauBox.Multiline = True
+        Me.SlabTauBox.Name = "SlabTauBox"
+        Me.SlabTauBox.NumeroCifreDecimali = 2
+        Me.SlabTauBox.ReadOnly = True
+        Me.SlabTauBox.SempreDecimali = False
+        Me.SlabTauBox.Size = New System.Drawing.Size(64, 22)
+        Me.SlabTauBox.TabIndex = 111
+        Me.SlabTauBox.Text = "0.00"
+        Me.SlabTauBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.SlabTauBox.Valore = 0R
+        Me.SlabTauBox.ValoreMassimo = 1000R
+        Me.SlabTauBox.ValoreMinimo = 0R
         '
         'TauBox
         '
@@ -2257,8 +2257,8 @@ Partial Class ELST_3_1_BalconiP
         Me.gbCarichi.ResumeLayout(False)
         Me.gbCarichi.PerformLayout()
         Me.gbGeometria.ResumeLayout(False)
-        Me.SigmaGroupBox.ResumeLayout(False)
-        Me.SigmaGroupBox.PerformLayout()
+        Me.BeamGroupBox.ResumeLayout(False)
+        Me.BeamGroupBox.PerformLayout()
         Me.ValuesGroupBox.ResumeLayout(False)
         Me.ValuesGroupBox.PerformLayout()
         Me.gbTensioni.ResumeLayout(False)

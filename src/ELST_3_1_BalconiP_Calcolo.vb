@@ -21,7 +21,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ' Inputs, Outputs and AllLabels are used from index 1. For i from 1 to 12, Inputs(i) sits
         ' beside GridLabel i and AltGridLabel i, and the per-type visibility loops depend on that
         ' pairing.
-        Inputs(1) = GetLeaveNumericInput9()
+        Inputs(1) = GetFirstValueBox()
         Inputs(2) = GetLeaveNumericInput8()
         Inputs(3) = GetLeaveNumericInput7()
         Inputs(4) = GetLeaveNumericInput6()
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Inputs(12) = GetIotaBox()
 
         Outputs(1) = GetEtaBox()
-        Outputs(2) = GetBetaBox()
+        Outputs(2) = GetSlabTauBox()
         Outputs(3) = GetZetaBox()
         Outputs(4) = GetTauBox()
         Outputs(5) = GetEpsilonBox()
@@ -261,13 +261,13 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                 ' Tab order is renumbered per type so focus moves through the visible fields in
                 ' screen order. Hidden controls are skipped by Tab.
-                GetLeaveNumericInput9().TabIndex = 1
+                GetFirstValueBox().TabIndex = 1
                 GetLeaveNumericInput8().TabIndex = 2
                 GetLeaveNumericInput7().TabIndex = 3
                 GetLeaveNumericInput6().TabIndex = 4
                 GetThetaBox().TabIndex = 5
                 GetLeaveNumericInput5().TabIndex = 6
-                GetLabelO1().Visible = False
+                GetBeamGroupBox().Visible = False
                 GetNumericInput8().TabIndex = 7
                 GetNumericInput7().TabIndex = 8
                 ' Types 1 and 2 reset these two fields to 35 and 400; type 3 leaves them as they
@@ -320,12 +320,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GridLabel04.Text = "Asse soletta"
                 AltGridLabel04.Text = "m"
 
-                GetLeaveNumericInput9().TabIndex = 1
+                GetFirstValueBox().TabIndex = 1
                 GetLeaveNumericInput8().TabIndex = 2
                 GetLeaveNumericInput7().TabIndex = 3
                 GetLeaveNumericInput6().TabIndex = 4
-                GetLabelO1().Visible = True
-                GetLabelO1().Text = "O1"
+                GetBeamGroupBox().Visible = True
+                GetBeamGroupBox().Text = "O1"
 
                 GridLabel07.Visible = True
                 GridLabel08.Visible = True
@@ -419,12 +419,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GridLabel04.Text = "Asse soletta"
                 AltGridLabel04.Text = "m"
 
-                GetLeaveNumericInput9().TabIndex = 1
+                GetFirstValueBox().TabIndex = 1
                 GetLeaveNumericInput8().TabIndex = 2
                 GetLeaveNumericInput7().TabIndex = 3
                 GetLeaveNumericInput6().TabIndex = 4
-                GetLabelO1().Visible = True
-                GetLabelO1().Text = "P"
+                GetBeamGroupBox().Visible = True
+                GetBeamGroupBox().Text = "P"
 
                 GridLabel10.Visible = True
                 GridLabel11.Visible = True

@@ -58,7 +58,7 @@ Public Class ELST_3_1_BalconiPTests
             Assert.Equal(1504.96, f.BoxR08.Valore, 6)
             Assert.Equal(898.356, f.BoxR09.Valore, 6)
             Assert.Equal(6 * 898.356 * 0.0001 / 0.04, f.EtaBox.Valore, 6)
-            Assert.Equal(9 * 1504.96 * 0.0001 / 0.4, f.SigmaBox.Valore, 6)
+            Assert.Equal(9 * 1504.96 * 0.0001 / 0.4, f.SlabTauBox.Valore, 6)
             Assert.Equal(2 * (2 * 1504.96 + 3 * 898.356) / 10000, f.EpsilonBox.Valore, 6)
             Assert.Equal("ü", f.StatusLabel.Text)
             Assert.True(f.cmdSTAMPA.Enabled)
@@ -146,7 +146,7 @@ Public Class ELST_3_1_BalconiPTests
             Assert.Equal(0.0, f.FirstValueBox.Valore)
             Assert.False(f.ThetaBox.Visible)
             Assert.True(f.cboPutrella.Visible)
-            Assert.Equal("P", f.SigmaGroupBox.Text)
+            Assert.Equal("P", f.BeamGroupBox.Text)
         Finally
             f.Close()
         End Try
