@@ -8,11 +8,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Friend WithEvents MaterialNumericBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents MaterialNumericBox1 As BoxNumerico.BoxNumerico
     Public WithEvents cboTipoDiFerro As System.Windows.Forms.ComboBox
-    Public WithEvents Moment3Label As System.Windows.Forms.Label
+    Public WithEvents SteelTypeLabel As System.Windows.Forms.Label
     Public WithEvents Tau1Label As System.Windows.Forms.Label
     Public WithEvents lblSigma1 As System.Windows.Forms.Label
-    Public WithEvents Moment1Label As System.Windows.Forms.Label
-    Public WithEvents Moment2Label As System.Windows.Forms.Label
+    Public WithEvents SlabLabel As System.Windows.Forms.Label
+    Public WithEvents CorbelLabel As System.Windows.Forms.Label
     Public WithEvents gbTipo As System.Windows.Forms.GroupBox
     Friend WithEvents TypeOption3 As Opzione.opzione
     Friend WithEvents TypeOption2 As Opzione.opzione
@@ -26,11 +26,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Friend WithEvents LoadNumericBox3 As BoxNumerico.BoxNumerico
     Friend WithEvents LoadNumericBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents LoadNumericBox1 As BoxNumerico.BoxNumerico
-    Public WithEvents ConcreteClass2Label As System.Windows.Forms.Label
-    Public WithEvents ConcreteClass1Label As System.Windows.Forms.Label
+    Public WithEvents SnowLoadLabel As System.Windows.Forms.Label
+    Public WithEvents VerticalLoadsLabel As System.Windows.Forms.Label
     Public WithEvents gbGeometria As System.Windows.Forms.GroupBox
     Public WithEvents cboPutrella As System.Windows.Forms.ComboBox
-    Public WithEvents PermanentLoadLabel As System.Windows.Forms.Label
+    Public WithEvents JoistSectionLabel As System.Windows.Forms.Label
     Friend WithEvents GeometryNumericBox10 As BoxNumerico.BoxNumerico
     Friend WithEvents GeometryNumericBox9 As BoxNumerico.BoxNumerico
     Friend WithEvents GeometryNumericBox8 As BoxNumerico.BoxNumerico

@@ -2,18 +2,18 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Catalogue records are indexed from 1, so combo item 0 reads LoadCases(1).
+    ''' Catalogue records are indexed from 1, so combo item 0 reads Stones(1).
     ''' </summary>
     Private Sub OnSlabSelected(ByVal e As Object, ByVal o As EventArgs) Handles cboPietra_Lastra.SelectedIndexChanged
         Dim i As Integer
         i = cboPietra_Lastra.SelectedIndex
-        GetNumericInput6().Valore = LoadCases(i + 1).GetWidth()
+        GetNumericInput6().Valore = Stones(i + 1).GetWidth()
         ' This value and the next become the limits compared against CHK(1) and CHK(2) when
         ' calculating. Example: depth 12 and radius 4 give 3.
-        GetNumericInput4().Valore = LoadCases(i + 1).GetDepth() / LoadCases(i + 1).GetRadius()
+        GetNumericInput4().Valore = Stones(i + 1).GetDepth() / Stones(i + 1).GetRadius()
         ' Division runs left to right. Example: height 60, perimeter 3 and ratio 2 give 60 / 3 / 2
         ' = 10.
-        GetNumericInput3().Valore = LoadCases(i + 1).GetHeight() / LoadCases(i + 1).GetPerimeter() / LoadCases(i + 1).GetRatio()
+        GetNumericInput3().Valore = Stones(i + 1).GetHeight() / Stones(i + 1).GetPerimeter() / Stones(i + 1).GetRatio()
         ' Shown results no longer match the changed inputs, so they are cleared.
         Call ClearResults()
         Call UpdateValidationState()
@@ -22,11 +22,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Sub OnShelfSelected(ByVal e As Object, ByVal o As EventArgs) Handles cboPietra_Mensole.SelectedIndexChanged
         Dim i As Integer
         i = cboPietra_Mensole.SelectedIndex
-        GetNumericInput5().Valore = LoadCases(i + 1).GetWidth()
+        GetNumericInput5().Valore = Stones(i + 1).GetWidth()
         ' These two values become the limits for CHK(3) and CHK(4), which are checked only for
         ' BalconyType 2.
-        GetNumericInput2().Valore = LoadCases(i + 1).GetDepth() / LoadCases(i + 1).GetRadius()
-        GetNumericInput1().Valore = LoadCases(i + 1).GetHeight() / LoadCases(i + 1).GetPerimeter() / LoadCases(i + 1).GetRatio()
+        GetNumericInput2().Valore = Stones(i + 1).GetDepth() / Stones(i + 1).GetRadius()
+        GetNumericInput1().Valore = Stones(i + 1).GetHeight() / Stones(i + 1).GetPerimeter() / Stones(i + 1).GetRatio()
         Call ClearResults()
         Call UpdateValidationState()
     End Sub
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Call ClearResults()
     End Sub
 
-    Private Sub OnCodeTextChanged(ByVal e As Object, ByVal o As EventArgs) Handles StatusLabel.TextChanged
+    Private Sub OnStatusTextChanged(ByVal e As Object, ByVal o As EventArgs) Handles StatusLabel.TextChanged
         ' An empty status gets neutral colours. Otherwise the last character picks the colours,
         ' and a final "1" defers to the character before it.
         If GetStatusLabel().Text = "" Then

@@ -5,10 +5,10 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Writes the quotation sheet for the current balcony type and embeds the corbel picture.
+    ''' Writes the report for the current balcony type and embeds the balcony sketch.
     ''' It then opens the sheet in the configured editor and deletes it afterwards.
     ''' </summary>
-    Private Sub ExportAndPrintLabels(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
+    Private Sub OnPrintClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
 
         Dim A3, i, X As Integer
         Dim TxB As New RichTextBox
@@ -16,7 +16,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         A3 = FreeFile()
         Dim NomeFile As String = ""
         A3 = FreeFile()
-        FileOpen(A3, NumberFormatter.Dir_di_Riferimento & NomePreventivo, OpenMode.Output)
+        FileOpen(A3, NumberFormatter.Dir_di_Riferimento & NomeRelazione, OpenMode.Output)
         ReportPrinter.PrintHeader(A3, "<<MODELLO0>>")
         ReportPrinter.PrintLabeledLine(A3, "<<BALCONI1>>", 0, True, False, 20, 20)
         ReportPrinter.PrintLabeledLine(A3, "<<TABULAZIONI4>>", 0, True, False, 20, 20)
@@ -69,22 +69,22 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         If GetNumericInput8().Valore <> 0 Then
             ' Substring throws if the label text is shorter than 9 characters; the line below
             ' needs at least 11.
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(ConcreteClass1Label.Text.Substring(0, 9), 32, "") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput8().Valore, 0), 3, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(VerticalLoadsLabel.Text.Substring(0, 9), 32, "") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput8().Valore, 0), 3, 0), False)
         End If
         If GetNumericInput7().Valore <> 0 Then
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(ConcreteClass2Label.Text.Substring(0, 11), 32, "") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput7().Valore, 0), 3, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(SnowLoadLabel.Text.Substring(0, 11), 32, "") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput7().Valore, 0), 3, 0), False)
         End If
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
         ReportPrinter.PrintIndentedLine(A3, 0, "PIETRA LASTRA:" & cboPietra_Lastra.Text, False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Zoccolino_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput6().Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Gocciolatoio_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput4().Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Zoccolino_Pedata, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput3().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_PesoSpecifico_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput6().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_SigmaAmm_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput4().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_TauAmm_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput3().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 0, "PIETRA MENSOLE:" & cboPietra_Mensole.Text, False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Pedata_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput5().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Zoccolino_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput2().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Rosone_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput1().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_PesoSpecifico_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput5().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_SigmaAmm_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput2().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_TauAmm_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetNumericInput1().Valore, -2), 8, 0), False)
         End If
         If BalconyType = 3 Then
             ReportPrinter.PrintIndentedLine(A3, 0, "", False)
@@ -93,62 +93,62 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
         ReportPrinter.PrintIndentedLine(A3, 2, "SUDDIVISIONE GRINGHIERE RINGHIERA", False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraBloccoN, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR08().Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraAngolo, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR09().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Taglio_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR08().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Momento_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR09().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraBloccoN_PROT, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetOutputBox().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraAngolo_PROT, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetInputBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Taglio_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetOutputBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Momento_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetInputBox().Valore, -2), 8, 0), False)
         End If
         If BalconyType = 3 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
             ' Type 3 prints the same two boxes as type 2 under a different heading. The second
             ' row has an empty label.
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_GringhieraPREDISPOSTA, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetOutputBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_TaglioMomento_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetOutputBox().Valore, -2), 8, 0), False)
             ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetInputBox().Valore, -2), 8, 0), False)
         End If
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
         ReportPrinter.PrintIndentedLine(A3, 2, "SUDDIVISIONE RINGHIERA", False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_BloccoN, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetEtaBox().Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Angolo, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetSlabTauBox().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetEtaBox().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Tau_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetSlabTauBox().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_BloccoN_PROT, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetZetaBox().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Angolo_PROT, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetTauBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetZetaBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Tau_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetTauBox().Valore, -2), 8, 0), False)
         End If
         If BalconyType = 3 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", True)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_RingHieraPREDISPOSTA, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetGammaBox().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Cesta, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetDeltaBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetGammaBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Tau_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetDeltaBox().Valore, -2), 8, 0), False)
         End If
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_BorchiaTappoTriangolo, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetEpsilonBox().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Pressione_Muro, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetEpsilonBox().Valore, -2), 8, 0), False)
         ReportPrinter.scriviRigaVuota(A3, 2)
         ReportPrinter.PrintSeparator(A3)
         FileClose(A3)
 
         ' LoadFile(path) expects RTF, so the text written by ReportPrinter must be valid RTF.
         ' The file has to be closed first so all of it is written before it is read back.
-        TxB.LoadFile(NumberFormatter.Dir_di_Riferimento & NomePreventivo)
-        ' Paste takes its content from the system clipboard, so the corbel bitmap must be
+        TxB.LoadFile(NumberFormatter.Dir_di_Riferimento & NomeRelazione)
+        ' Paste takes its content from the system clipboard, so the sketch bitmap must be
         ' placed there first. This replaces whatever the user had copied.
         Clipboard.Clear()
-        Clipboard.SetImage(CorbelBitmap)
+        Clipboard.SetImage(SketchBitmap)
         ' The marker is found only because the header line for "<<BALCONI1>>" was written
         ' above. If Find returns -1, Select throws on a negative start.
         i = TxB.Find("<<BALCONI1>>")
         TxB.Select(i, "<<BALCONI1>>".Length)
         TxB.Paste()
-        TxB.SaveFile(NumberFormatter.Dir_di_Riferimento & NomePreventivo)
+        TxB.SaveFile(NumberFormatter.Dir_di_Riferimento & NomeRelazione)
         TxB.Dispose()
         ' Wait is True, so this call blocks until the editor exits. The delete below therefore
         ' cannot remove the file while it is still open. The path is passed in quotes, so it
         ' reaches the editor as one argument even if it contains spaces.
-        Shell(Chr(34) & NumberFormatter.EditorDiTesto & Chr(34) & " " & Chr(34) & NumberFormatter.Dir_di_Riferimento & NomePreventivo & Chr(34), AppWinStyle.NormalFocus, True)
+        Shell(Chr(34) & NumberFormatter.EditorDiTesto & Chr(34) & " " & Chr(34) & NumberFormatter.Dir_di_Riferimento & NomeRelazione & Chr(34), AppWinStyle.NormalFocus, True)
         ' The file is temporary; it is removed once the editor closes, so its contents are not
         ' kept.
-        My.Computer.FileSystem.DeleteFile(NumberFormatter.Dir_di_Riferimento & NomePreventivo)
+        My.Computer.FileSystem.DeleteFile(NumberFormatter.Dir_di_Riferimento & NomeRelazione)
     End Sub
 End Class

@@ -90,11 +90,11 @@ Partial Class ELST_3_1_BalconiP
         Me.NumericInput3 = New BoxNumerico.BoxNumerico()
         Me.NumericInput4 = New BoxNumerico.BoxNumerico()
         Me.cboTipoDiFerro = New System.Windows.Forms.ComboBox()
-        Me.Moment3Label = New System.Windows.Forms.Label()
+        Me.SteelTypeLabel = New System.Windows.Forms.Label()
         Me.Tau1Label = New System.Windows.Forms.Label()
         Me.lblSigma1 = New System.Windows.Forms.Label()
-        Me.Moment1Label = New System.Windows.Forms.Label()
-        Me.Moment2Label = New System.Windows.Forms.Label()
+        Me.SlabLabel = New System.Windows.Forms.Label()
+        Me.CorbelLabel = New System.Windows.Forms.Label()
         Me.gbTipo = New System.Windows.Forms.GroupBox()
         Me.RadioOption1 = New Opzione.opzione()
         Me.RadioOption2 = New Opzione.opzione()
@@ -112,8 +112,8 @@ Partial Class ELST_3_1_BalconiP
         Me.gbCarichi = New System.Windows.Forms.GroupBox()
         Me.NumericInput7 = New BoxNumerico.BoxNumerico()
         Me.NumericInput8 = New BoxNumerico.BoxNumerico()
-        Me.ConcreteClass2Label = New System.Windows.Forms.Label()
-        Me.ConcreteClass1Label = New System.Windows.Forms.Label()
+        Me.SnowLoadLabel = New System.Windows.Forms.Label()
+        Me.VerticalLoadsLabel = New System.Windows.Forms.Label()
         Me.gbGeometria = New System.Windows.Forms.GroupBox()
         Me.BeamGroupBox = New System.Windows.Forms.GroupBox()
         Me.GridLabel11 = New System.Windows.Forms.Label()
@@ -126,7 +126,7 @@ Partial Class ELST_3_1_BalconiP
         Me.GridLabel09 = New System.Windows.Forms.Label()
         Me.cboPutrella = New System.Windows.Forms.ComboBox()
         Me.GridLabel08 = New System.Windows.Forms.Label()
-        Me.PermanentLoadLabel = New System.Windows.Forms.Label()
+        Me.JoistSectionLabel = New System.Windows.Forms.Label()
         Me.GridLabel10 = New System.Windows.Forms.Label()
         Me.LeaveNumericInput1 = New BoxNumerico.BoxNumerico()
         Me.AltGridLabel07 = New System.Windows.Forms.Label()
@@ -264,11 +264,11 @@ Partial Class ELST_3_1_BalconiP
         Me.gbMateriali.Controls.Add(Me.NumericInput3)
         Me.gbMateriali.Controls.Add(Me.NumericInput4)
         Me.gbMateriali.Controls.Add(Me.cboTipoDiFerro)
-        Me.gbMateriali.Controls.Add(Me.Moment3Label)
+        Me.gbMateriali.Controls.Add(Me.SteelTypeLabel)
         Me.gbMateriali.Controls.Add(Me.Tau1Label)
         Me.gbMateriali.Controls.Add(Me.lblSigma1)
-        Me.gbMateriali.Controls.Add(Me.Moment1Label)
-        Me.gbMateriali.Controls.Add(Me.Moment2Label)
+        Me.gbMateriali.Controls.Add(Me.SlabLabel)
+        Me.gbMateriali.Controls.Add(Me.CorbelLabel)
         Me.gbMateriali.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbMateriali.ForeColor = System.Drawing.Color.Blue
         Me.gbMateriali.Location = New System.Drawing.Point(200, 200)
@@ -527,19 +527,19 @@ Partial Class ELST_3_1_BalconiP
         Me.cboTipoDiFerro.Size = New System.Drawing.Size(124, 23)
         Me.cboTipoDiFerro.TabIndex = 91
         '
-        'Moment3Label
+        'SteelTypeLabel
         '
-        Me.Moment3Label.BackColor = System.Drawing.Color.Transparent
-        Me.Moment3Label.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Moment3Label.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Moment3Label.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Moment3Label.Location = New System.Drawing.Point(2, 96)
-        Me.Moment3Label.Name = "lblM3"
-        Me.Moment3Label.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Moment3Label.Size = New System.Drawing.Size(50, 20)
-        Me.Moment3Label.TabIndex = 92
-        Me.Moment3Label.Text = "Tipo acc."
-        Me.Moment3Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SteelTypeLabel.BackColor = System.Drawing.Color.Transparent
+        Me.SteelTypeLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.SteelTypeLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SteelTypeLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.SteelTypeLabel.Location = New System.Drawing.Point(2, 96)
+        Me.SteelTypeLabel.Name = "lblM3"
+        Me.SteelTypeLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SteelTypeLabel.Size = New System.Drawing.Size(50, 20)
+        Me.SteelTypeLabel.TabIndex = 92
+        Me.SteelTypeLabel.Text = "Tipo acc."
+        Me.SteelTypeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Tau1Label
         '
@@ -573,33 +573,33 @@ Partial Class ELST_3_1_BalconiP
         Me.lblSigma1.Text = "σ"
         Me.lblSigma1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Moment1Label
+        'SlabLabel
         '
-        Me.Moment1Label.BackColor = System.Drawing.Color.Transparent
-        Me.Moment1Label.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Moment1Label.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Moment1Label.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Moment1Label.Location = New System.Drawing.Point(2, 48)
-        Me.Moment1Label.Name = "lblM1"
-        Me.Moment1Label.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Moment1Label.Size = New System.Drawing.Size(50, 22)
-        Me.Moment1Label.TabIndex = 5
-        Me.Moment1Label.Text = "Lastra"
-        Me.Moment1Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SlabLabel.BackColor = System.Drawing.Color.Transparent
+        Me.SlabLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.SlabLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SlabLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.SlabLabel.Location = New System.Drawing.Point(2, 48)
+        Me.SlabLabel.Name = "lblM1"
+        Me.SlabLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SlabLabel.Size = New System.Drawing.Size(50, 22)
+        Me.SlabLabel.TabIndex = 5
+        Me.SlabLabel.Text = "Lastra"
+        Me.SlabLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'Moment2Label
+        'CorbelLabel
         '
-        Me.Moment2Label.BackColor = System.Drawing.Color.Transparent
-        Me.Moment2Label.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Moment2Label.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Moment2Label.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Moment2Label.Location = New System.Drawing.Point(2, 72)
-        Me.Moment2Label.Name = "lblM2"
-        Me.Moment2Label.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Moment2Label.Size = New System.Drawing.Size(50, 22)
-        Me.Moment2Label.TabIndex = 4
-        Me.Moment2Label.Text = "Mensola"
-        Me.Moment2Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.CorbelLabel.BackColor = System.Drawing.Color.Transparent
+        Me.CorbelLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.CorbelLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CorbelLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.CorbelLabel.Location = New System.Drawing.Point(2, 72)
+        Me.CorbelLabel.Name = "lblM2"
+        Me.CorbelLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.CorbelLabel.Size = New System.Drawing.Size(50, 22)
+        Me.CorbelLabel.TabIndex = 4
+        Me.CorbelLabel.Text = "Mensola"
+        Me.CorbelLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'gbTipo
         '
@@ -772,8 +772,8 @@ Partial Class ELST_3_1_BalconiP
         Me.gbCarichi.BackColor = System.Drawing.Color.Azure
         Me.gbCarichi.Controls.Add(Me.NumericInput7)
         Me.gbCarichi.Controls.Add(Me.NumericInput8)
-        Me.gbCarichi.Controls.Add(Me.ConcreteClass2Label)
-        Me.gbCarichi.Controls.Add(Me.ConcreteClass1Label)
+        Me.gbCarichi.Controls.Add(Me.SnowLoadLabel)
+        Me.gbCarichi.Controls.Add(Me.VerticalLoadsLabel)
         Me.gbCarichi.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbCarichi.ForeColor = System.Drawing.Color.Blue
         Me.gbCarichi.Location = New System.Drawing.Point(5, 260)
@@ -824,33 +824,33 @@ Partial Class ELST_3_1_BalconiP
         Me.NumericInput8.ValoreMassimo = 500R
         Me.NumericInput8.ValoreMinimo = 0R
         '
-        'ConcreteClass2Label
+        'SnowLoadLabel
         '
-        Me.ConcreteClass2Label.BackColor = System.Drawing.Color.Transparent
-        Me.ConcreteClass2Label.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ConcreteClass2Label.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConcreteClass2Label.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ConcreteClass2Label.Location = New System.Drawing.Point(8, 42)
-        Me.ConcreteClass2Label.Name = "lblC2"
-        Me.ConcreteClass2Label.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ConcreteClass2Label.Size = New System.Drawing.Size(105, 22)
-        Me.ConcreteClass2Label.TabIndex = 18
-        Me.ConcreteClass2Label.Text = "Carico neve"
-        Me.ConcreteClass2Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.SnowLoadLabel.BackColor = System.Drawing.Color.Transparent
+        Me.SnowLoadLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.SnowLoadLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SnowLoadLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.SnowLoadLabel.Location = New System.Drawing.Point(8, 42)
+        Me.SnowLoadLabel.Name = "lblC2"
+        Me.SnowLoadLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SnowLoadLabel.Size = New System.Drawing.Size(105, 22)
+        Me.SnowLoadLabel.TabIndex = 18
+        Me.SnowLoadLabel.Text = "Carico neve"
+        Me.SnowLoadLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ConcreteClass1Label
+        'VerticalLoadsLabel
         '
-        Me.ConcreteClass1Label.BackColor = System.Drawing.Color.Transparent
-        Me.ConcreteClass1Label.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ConcreteClass1Label.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConcreteClass1Label.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ConcreteClass1Label.Location = New System.Drawing.Point(8, 20)
-        Me.ConcreteClass1Label.Name = "lblC1"
-        Me.ConcreteClass1Label.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ConcreteClass1Label.Size = New System.Drawing.Size(105, 22)
-        Me.ConcreteClass1Label.TabIndex = 16
-        Me.ConcreteClass1Label.Text = "Carichi verticali"
-        Me.ConcreteClass1Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.VerticalLoadsLabel.BackColor = System.Drawing.Color.Transparent
+        Me.VerticalLoadsLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.VerticalLoadsLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.VerticalLoadsLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.VerticalLoadsLabel.Location = New System.Drawing.Point(8, 20)
+        Me.VerticalLoadsLabel.Name = "lblC1"
+        Me.VerticalLoadsLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.VerticalLoadsLabel.Size = New System.Drawing.Size(105, 22)
+        Me.VerticalLoadsLabel.TabIndex = 16
+        Me.VerticalLoadsLabel.Text = "Carichi verticali"
+        Me.VerticalLoadsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'gbGeometria
         '
@@ -879,7 +879,7 @@ Partial Class ELST_3_1_BalconiP
         Me.BeamGroupBox.Controls.Add(Me.GridLabel09)
         Me.BeamGroupBox.Controls.Add(Me.cboPutrella)
         Me.BeamGroupBox.Controls.Add(Me.GridLabel08)
-        Me.BeamGroupBox.Controls.Add(Me.PermanentLoadLabel)
+        Me.BeamGroupBox.Controls.Add(Me.JoistSectionLabel)
         Me.BeamGroupBox.Controls.Add(Me.GridLabel10)
         Me.BeamGroupBox.Controls.Add(Me.LeaveNumericInput1)
         Me.BeamGroupBox.Controls.Add(Me.AltGridLabel07)
@@ -1047,19 +1047,19 @@ Partial Class ELST_3_1_BalconiP
         Me.GridLabel08.Text = "N° putrelle/filare"
         Me.GridLabel08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'PermanentLoadLabel
+        'JoistSectionLabel
         '
-        Me.PermanentLoadLabel.BackColor = System.Drawing.Color.Transparent
-        Me.PermanentLoadLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.PermanentLoadLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PermanentLoadLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.PermanentLoadLabel.Location = New System.Drawing.Point(6, 138)
-        Me.PermanentLoadLabel.Name = "lblG13"
-        Me.PermanentLoadLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PermanentLoadLabel.Size = New System.Drawing.Size(120, 19)
-        Me.PermanentLoadLabel.TabIndex = 55
-        Me.PermanentLoadLabel.Text = "Sez. putrella"
-        Me.PermanentLoadLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.JoistSectionLabel.BackColor = System.Drawing.Color.Transparent
+        Me.JoistSectionLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.JoistSectionLabel.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JoistSectionLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.JoistSectionLabel.Location = New System.Drawing.Point(6, 138)
+        Me.JoistSectionLabel.Name = "lblG13"
+        Me.JoistSectionLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.JoistSectionLabel.Size = New System.Drawing.Size(120, 19)
+        Me.JoistSectionLabel.TabIndex = 55
+        Me.JoistSectionLabel.Text = "Sez. putrella"
+        Me.JoistSectionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'GridLabel10
         '

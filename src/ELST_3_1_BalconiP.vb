@@ -81,19 +81,19 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     ''' <summary>
     ''' Upper bound 1 gives exactly two records, at indices 0 and 1.
     ''' </summary>
-    Private LoadCases(1) As SteelCatalog.SectionCatalog.SectionRecord
+    Private Stones(1) As SteelCatalog.SectionCatalog.SectionRecord
     Private SlabBitmap As Bitmap
     ''' <summary>
     ''' Bound 24 gives 25 label slots, indices 0 to 24. An index of 25 throws
     ''' IndexOutOfRangeException.
     ''' </summary>
     Private AllLabels(24) As Label
-    Private CorbelBitmap As Bitmap
+    Private SketchBitmap As Bitmap
 
     ' carattere della riga di stato (UpdateValidationState)
     Private Const FONTE_TESTO As String = "Arial"
     ' file della relazione, scritto in Dir_di_Riferimento e cancellato alla chiusura dell'editor
-    Private Const NomePreventivo As String = "ELST_3_1_BalconiP.rtf"
+    Private Const NomeRelazione As String = "ELST_3_1_BalconiP.rtf"
     ' nome (al massimo 26 caratteri) e descrizione dei tre tipi nella relazione
     Private Const SINGOLA As String = "LASTRA A SBALZO"
     Private Const SINGOLAD As String = "lastra in pietra incastrata nel muro"
@@ -102,24 +102,24 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Const TRIPLA As String = "LASTRA SU PUTRELLE"
     Private Const TRIPLAD As String = "lastra in pietra su putrelle in acciaio"
     ' voci della relazione (al massimo 32 caratteri): pietre e risultati che stampano
-    Private Const Dett_Zoccolino_Lastra As String = "Peso specifico [kg/m3]"
-    Private Const Dett_Gocciolatoio_Lastra As String = "Sigma ammissibile [kg/cm2]"
-    Private Const Dett_Zoccolino_Pedata As String = "Tau ammissibile [kg/cm2]"
-    Private Const Dett_Pedata_Mensola As String = "Peso specifico [kg/m3]"
-    Private Const Dett_Zoccolino_Mensola As String = "Sigma ammissibile [kg/cm2]"
-    Private Const Dett_Rosone_Mensola As String = "Tau ammissibile [kg/cm2]"
-    Private Const Dett_GringhieraBloccoN As String = "Taglio lastra [kg]"
-    Private Const Dett_GringhieraAngolo As String = "Momento lastra [kgm]"
-    Private Const Dett_GringhieraBloccoN_PROT As String = "Taglio mensola [kg]"
-    Private Const Dett_GringhieraAngolo_PROT As String = "Momento mensola [kgm]"
-    Private Const Dett_GringhieraPREDISPOSTA As String = "Taglio e momento putrella"
-    Private Const Dett_BloccoN As String = "Sigma lastra [kg/cm2]"
-    Private Const Dett_Angolo As String = "Tau lastra [kg/cm2]"
-    Private Const Dett_BloccoN_PROT As String = "Sigma mensola [kg/cm2]"
-    Private Const Dett_Angolo_PROT As String = "Tau mensola [kg/cm2]"
-    Private Const Dett_RingHieraPREDISPOSTA As String = "Sigma putrella [kg/cm2]"
-    Private Const Dett_Cesta As String = "Tau putrella [kg/cm2]"
-    Private Const Dett_BorchiaTappoTriangolo As String = "Pressione sul muro [kg/cm2]"
+    Private Const Dett_PesoSpecifico_Lastra As String = "Peso specifico [kg/m3]"
+    Private Const Dett_SigmaAmm_Lastra As String = "Sigma ammissibile [kg/cm2]"
+    Private Const Dett_TauAmm_Lastra As String = "Tau ammissibile [kg/cm2]"
+    Private Const Dett_PesoSpecifico_Mensola As String = "Peso specifico [kg/m3]"
+    Private Const Dett_SigmaAmm_Mensola As String = "Sigma ammissibile [kg/cm2]"
+    Private Const Dett_TauAmm_Mensola As String = "Tau ammissibile [kg/cm2]"
+    Private Const Dett_Taglio_Lastra As String = "Taglio lastra [kg]"
+    Private Const Dett_Momento_Lastra As String = "Momento lastra [kgm]"
+    Private Const Dett_Taglio_Mensola As String = "Taglio mensola [kg]"
+    Private Const Dett_Momento_Mensola As String = "Momento mensola [kgm]"
+    Private Const Dett_TaglioMomento_Putrella As String = "Taglio e momento putrella"
+    Private Const Dett_Sigma_Lastra As String = "Sigma lastra [kg/cm2]"
+    Private Const Dett_Tau_Lastra As String = "Tau lastra [kg/cm2]"
+    Private Const Dett_Sigma_Mensola As String = "Sigma mensola [kg/cm2]"
+    Private Const Dett_Tau_Mensola As String = "Tau mensola [kg/cm2]"
+    Private Const Dett_Sigma_Putrella As String = "Sigma putrella [kg/cm2]"
+    Private Const Dett_Tau_Putrella As String = "Tau putrella [kg/cm2]"
+    Private Const Dett_Pressione_Muro As String = "Pressione sul muro [kg/cm2]"
 
     ''' <summary>
     ''' Every WithEvents control field is Nothing until it is assigned, so no code that reads the

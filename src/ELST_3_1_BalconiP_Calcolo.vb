@@ -86,38 +86,38 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
             ' field.
             Input(fileNum, nPietre)   'lettura numero di tipi pietra contenuti nel database
             Input(fileNum, messaggio2) 'lettura segno di fine sezione
-            ' ReDim makes LoadCases run from 0 to nPietre, but slot 0 is never filled. Stone i
-            ' therefore sits at LoadCases(i) and at index i - 1 in both stone combo boxes.
-            ReDim LoadCases(nPietre)
+            ' ReDim makes Stones run from 0 to nPietre, but slot 0 is never filled. Stone i
+            ' therefore sits at Stones(i) and at index i - 1 in both stone combo boxes.
+            ReDim Stones(nPietre)
             ' Each stone record is seven fields in this exact order: name, then width, height,
             ' depth, radius, perimeter and ratio. A missing or non-numeric field raises an error
             ' and jumps to the Catch.
             For i = 1 To nPietre
-                LoadCases(i) = New SteelCatalog.SectionCatalog.SectionRecord
+                Stones(i) = New SteelCatalog.SectionCatalog.SectionRecord
                 ' Input fills its ByRef target according to the variable's type, so messaggio2
                 ' must stay a String and valore a Double. Whatever the getter returned is replaced
                 ' by the value read from the file.
-                messaggio2 = LoadCases(i).GetLabel()
+                messaggio2 = Stones(i).GetLabel()
                 Input(fileNum, messaggio2)
-                LoadCases(i).SetLabel(messaggio2) 'lettura nome pietra
-                valore = LoadCases(i).GetWidth()
+                Stones(i).SetLabel(messaggio2) 'lettura nome pietra
+                valore = Stones(i).GetWidth()
                 Input(fileNum, valore)
-                LoadCases(i).SetWidth(valore)
-                valore = LoadCases(i).GetHeight()
+                Stones(i).SetWidth(valore)
+                valore = Stones(i).GetHeight()
                 Input(fileNum, valore)
-                LoadCases(i).SetHeight(valore)
-                valore = LoadCases(i).GetDepth()
+                Stones(i).SetHeight(valore)
+                valore = Stones(i).GetDepth()
                 Input(fileNum, valore)
-                LoadCases(i).SetDepth(valore)
-                valore = LoadCases(i).GetRadius()
+                Stones(i).SetDepth(valore)
+                valore = Stones(i).GetRadius()
                 Input(fileNum, valore)
-                LoadCases(i).SetRadius(valore)
-                valore = LoadCases(i).GetPerimeter()
+                Stones(i).SetRadius(valore)
+                valore = Stones(i).GetPerimeter()
                 Input(fileNum, valore)
-                LoadCases(i).SetPerimeter(valore)
-                valore = LoadCases(i).GetRatio()
+                Stones(i).SetPerimeter(valore)
+                valore = Stones(i).GetRatio()
                 Input(fileNum, valore)
-                LoadCases(i).SetRatio(valore)
+                Stones(i).SetRatio(valore)
             Next
             Dim mioVettore(0) As Integer
             mioVettore(0) = fileNum
@@ -137,11 +137,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         For i = 1 To nPietre
             ' Names longer than 32 characters keep only their first 32; a 40-character name loses
             ' its last 8. The record itself is updated, so later uses also see the shortened name.
-            If LoadCases(i).GetLabel().Length > 32 Then
-                LoadCases(i).SetLabel(LoadCases(i).GetLabel().Substring(0, 32))
+            If Stones(i).GetLabel().Length > 32 Then
+                Stones(i).SetLabel(Stones(i).GetLabel().Substring(0, 32))
             End If
-            cboPietra_Lastra.Items.Add(LoadCases(i).GetLabel())
-            cboPietra_Mensole.Items.Add(LoadCases(i).GetLabel())
+            cboPietra_Lastra.Items.Add(Stones(i).GetLabel())
+            cboPietra_Mensole.Items.Add(Stones(i).GetLabel())
         Next
 
         GetComboDelta().SelectedIndex = 0
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         GridLabel10.Visible = False
         GridLabel11.Visible = False
         GridLabel12.Visible = False
-        PermanentLoadLabel.Visible = False
+        JoistSectionLabel.Visible = False
         AltGridLabel07.Visible = False
         AltGridLabel08.Visible = False
         AltGridLabel09.Visible = False
@@ -275,12 +275,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GetNumericInput8().Valore = 35
                 GetNumericInput7().Valore = 400
 
-                Moment2Label.Visible = False
+                CorbelLabel.Visible = False
                 cboPietra_Mensole.Visible = False
                 GetNumericInput5().Visible = False
                 GetNumericInput2().Visible = False
                 GetNumericInput1().Visible = False
-                Moment3Label.Visible = False
+                SteelTypeLabel.Visible = False
                 cboTipoDiFerro.Visible = False
                 GetNumericInput6().TabIndex = 9
                 GetNumericInput4().TabIndex = 10
@@ -372,12 +372,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GetNumericInput8().Valore = 35
                 GetNumericInput7().Valore = 400
 
-                Moment2Label.Visible = True
+                CorbelLabel.Visible = True
                 cboPietra_Mensole.Visible = True
                 GetNumericInput5().Visible = True
                 GetNumericInput2().Visible = True
                 GetNumericInput1().Visible = True
-                Moment3Label.Visible = False
+                SteelTypeLabel.Visible = False
                 cboTipoDiFerro.Visible = False
                 GetNumericInput6().TabIndex = 13
                 GetNumericInput4().TabIndex = 14
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                 GridLabel10.Visible = True
                 GridLabel11.Visible = True
-                PermanentLoadLabel.Visible = True
+                JoistSectionLabel.Visible = True
                 AltGridLabel10.Visible = True
                 AltGridLabel11.Visible = True
 
@@ -450,12 +450,12 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GetNumericInput8().TabIndex = 8
                 GetNumericInput7().TabIndex = 9
 
-                Moment2Label.Visible = False
+                CorbelLabel.Visible = False
                 cboPietra_Mensole.Visible = False
                 GetNumericInput5().Visible = False
                 GetNumericInput2().Visible = False
                 GetNumericInput1().Visible = False
-                Moment3Label.Visible = True
+                SteelTypeLabel.Visible = True
                 cboTipoDiFerro.Visible = True
                 GetNumericInput6().TabIndex = 10
                 GetNumericInput4().TabIndex = 11
@@ -483,9 +483,9 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         GrLav.Dispose()
 
         pbLavagna.Image = pic
-        ' pbLavagna and CorbelBitmap hold the same Bitmap instance, so drawing on one changes the
+        ' pbLavagna and SketchBitmap hold the same Bitmap instance, so drawing on one changes the
         ' other.
-        CorbelBitmap = pic
+        SketchBitmap = pic
         Call ClearResults()
         Call UpdateValidationState()
 
@@ -499,7 +499,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     ''' <summary>
     ''' Same two steps as the other change handlers: clear the results, then re-check the inputs.
     ''' </summary>
-    Private Sub OnDimensionChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged
+    Private Sub OnSteelTypeChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged
         Call ClearResults()
         Call UpdateValidationState()
     End Sub
