@@ -31,10 +31,10 @@ Partial Public Class ELST_3_2_GradiniP
                    GetNumericBox1().Valore = 0.0# _
                     Then
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205108)
-                    GetSaveButton().Enabled = False
+                    GetCalculateButton().Enabled = False
                 Else
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205236)
-                    GetSaveButton().Enabled = True
+                    GetCalculateButton().Enabled = True
                 End If
             Case 2
                 If _firstBoxes(1).Valore = 0.0# OrElse _
@@ -46,10 +46,10 @@ Partial Public Class ELST_3_2_GradiniP
                    GetNumericBox1().Valore = 0.0# _
                     Then
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205278)
-                    GetSaveButton().Enabled = False
+                    GetCalculateButton().Enabled = False
                 Else
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205406)
-                    GetSaveButton().Enabled = True
+                    GetCalculateButton().Enabled = True
                 End If
             Case 3
                 If _firstBoxes(1).Valore = 0.0# OrElse _
@@ -61,10 +61,10 @@ Partial Public Class ELST_3_2_GradiniP
                    GetNumericBox1().Valore = 0.0# _
                     Then
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205448)
-                    GetSaveButton().Enabled = False
+                    GetCalculateButton().Enabled = False
                 Else
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205576)
-                    GetSaveButton().Enabled = True
+                    GetCalculateButton().Enabled = True
                 End If
             Case 4
                 If _firstBoxes(1).Valore = 0.0# OrElse _
@@ -76,10 +76,10 @@ Partial Public Class ELST_3_2_GradiniP
                    GetNumericBox1().Valore = 0.0# _
                     Then
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205618)
-                    GetSaveButton().Enabled = False
+                    GetCalculateButton().Enabled = False
                 Else
                     GetStatusLabel().Text = StringTable.StringTable.GetString(205746)
-                    GetSaveButton().Enabled = True
+                    GetCalculateButton().Enabled = True
                 End If
         End Select
     End Sub
@@ -89,7 +89,7 @@ Partial Public Class ELST_3_2_GradiniP
     ''' </summary>
     Private Sub ShowInvalidStatus()
         GetStatusLabel().Text = StringTable.StringTable.GetString(205788)
-        GetSaveButton().Enabled = False
+        GetCalculateButton().Enabled = False
     End Sub
 
     Private Function FormatLine(ByVal S As String, ByVal L As Integer, ByVal S2 As String) As String
@@ -113,9 +113,9 @@ Partial Public Class ELST_3_2_GradiniP
         ' Only option 4 brings in the bp = 0.4 terms and reads Mp from the combo box text. The
         ' text is converted implicitly, so a non-numeric entry raises a conversion error.
         ' Otherwise every bp and Mp term below is zero.
-        If GetOptionButton4().Checked = True Then
+        If GetSeismicZoneYesOption().Checked = True Then
             bp = 0.4
-            Mp = GetSlabComboBox().Text
+            Mp = GetDeltaComboBox().Text
         Else
             bp = 0.0#
             Mp = 0.0#
@@ -153,7 +153,7 @@ Partial Public Class ELST_3_2_GradiniP
                 ' load term would vanish.
                 If bp = 0.0# Then
                     Mm3 = A4 * K4
-                ElseIf GetCheckedOption().Checked = True Then
+                ElseIf GetLiveLoadMaxOption().Checked = True Then
                     Mm3 = A4 * K4
                 Else
                     Mm3 = Mp * A4 * K4
@@ -175,7 +175,7 @@ Partial Public Class ELST_3_2_GradiniP
                 Mas1 = 0.5 * A3 * K4 ^ 2.0#
                 If bp = 0.0# Then
                     Mas2 = 0.5 * A4 * K4 ^ 2.0#
-                ElseIf GetCheckedOption().Checked = True Then
+                ElseIf GetLiveLoadMaxOption().Checked = True Then
                     Mas2 = 0.5 * A4 * K4 ^ 2.0#
                 Else
                     Mas2 = Mp * 0.5 * A4 * K4 ^ 2.0#
@@ -245,7 +245,7 @@ Partial Public Class ELST_3_2_GradiniP
                     a1 = A8 * Kt / 2.0# - 0.5 * A3 * (Kt / 2.0# + c2) ^ 2.0# - 0.5 * A4 * (Kt / 2.0#) ^ 2.0# - 0.5 * A5 * (Kt / 2.0#) ^ 2.0#
                     Cf = Ic1
                     A9 = 0.5 * A3 * (K3 - c2) ^ 2.0# - 0.5 * bp * A3 * (K3 - c2) ^ 2.0#
-                    GetThirdNumericBox().Valore = A9 / Ic1
+                    GetResultBox6().Valore = A9 / Ic1
                     ' The user is asked whether to go on only when A9 is less than 1.5 times Ic1.
                     ' For example, A9 = 12 and Ic1 = 10 gives a ratio of 1.2, which triggers the
                     ' question.
@@ -267,7 +267,7 @@ Partial Public Class ELST_3_2_GradiniP
                     Cf = Ic1
                     ' With no overhang there is no overturning moment, so 999 is shown instead of
                     ' the A9 / Ic1 ratio.
-                    GetThirdNumericBox().Valore = 999.0#
+                    GetResultBox6().Valore = 999.0#
                 End If
                 Dim Msdi = 0.0#
                 ' Each design moment is the larger of the overhang moment and the span moment.

@@ -44,130 +44,130 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
     Private Sub SetTotalNumericBox(ByVal value As BoxNumerico.BoxNumerico)
         bnC4 = value
     End Sub
-    Private Function GetNumericBox10() As BoxNumerico.BoxNumerico
+    Private Function GetInputBox1() As BoxNumerico.BoxNumerico
         Return bnI01
     End Function
-    Private Sub SetNumericBox10(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetInputBox1(ByVal value As BoxNumerico.BoxNumerico)
         bnI01 = value
     End Sub
-    Private Function GetNumericBox9() As BoxNumerico.BoxNumerico
+    Private Function GetInputBox2() As BoxNumerico.BoxNumerico
         Return bnI02
     End Function
-    Private Sub SetNumericBox9(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetInputBox2(ByVal value As BoxNumerico.BoxNumerico)
         bnI02 = value
     End Sub
-    Private Function GetNumericBox8() As BoxNumerico.BoxNumerico
+    Private Function GetInputBox3() As BoxNumerico.BoxNumerico
         Return bnI03
     End Function
-    Private Sub SetNumericBox8(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetInputBox3(ByVal value As BoxNumerico.BoxNumerico)
         bnI03 = value
     End Sub
-    Private Function GetNumericBox7() As BoxNumerico.BoxNumerico
+    Private Function GetInputBox4() As BoxNumerico.BoxNumerico
         Return bnI04
     End Function
-    Private Sub SetNumericBox7(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetInputBox4(ByVal value As BoxNumerico.BoxNumerico)
         bnI04 = value
     End Sub
-    Private Function GetLeaveNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetInputBox5() As BoxNumerico.BoxNumerico
         Return bnI05
     End Function
-    Private Sub SetLeaveNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetInputBox5(ByVal value As BoxNumerico.BoxNumerico)
         bnI05 = value
     End Sub
-    Private Function GetNumericBox6() As BoxNumerico.BoxNumerico
+    Private Function GetInputBox6() As BoxNumerico.BoxNumerico
         Return bnI06
     End Function
-    Private Sub SetNumericBox6(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetInputBox6(ByVal value As BoxNumerico.BoxNumerico)
         bnI06 = value
     End Sub
-    Private Function GetResultBox3() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox1() As BoxNumerico.BoxNumerico
         Return bnR01
     End Function
-    Private Sub SetResultBox3(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox1(ByVal value As BoxNumerico.BoxNumerico)
         bnR01 = value
     End Sub
-    Private Function GetResultBox1() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox2() As BoxNumerico.BoxNumerico
         Return bnR02
     End Function
-    Private Sub SetResultBox1(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox2(ByVal value As BoxNumerico.BoxNumerico)
         bnR02 = value
     End Sub
-    Private Function GetResultBox2() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox3() As BoxNumerico.BoxNumerico
         Return bnR03
     End Function
-    Private Sub SetResultBox2(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox3(ByVal value As BoxNumerico.BoxNumerico)
         bnR03 = value
     End Sub
-    Private Function GetSecondNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox4() As BoxNumerico.BoxNumerico
         Return bnR04
     End Function
-    Private Sub SetSecondNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox4(ByVal value As BoxNumerico.BoxNumerico)
         bnR04 = value
     End Sub
-    Private Function GetFirstNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox5() As BoxNumerico.BoxNumerico
         Return bnR05
     End Function
-    Private Sub SetFirstNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox5(ByVal value As BoxNumerico.BoxNumerico)
         bnR05 = value
     End Sub
-    Private Function GetThirdNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox6() As BoxNumerico.BoxNumerico
         Return bnR06
     End Function
-    Private Sub SetThirdNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox6(ByVal value As BoxNumerico.BoxNumerico)
         bnR06 = value
     End Sub
-    Private Function GetOptionButton3() As Opzione.opzione
+    Private Function GetTypeOption1() As Opzione.opzione
         Return opTipo1
     End Function
-    Private Sub SetOptionButton3(ByVal value As Opzione.opzione)
+    Private Sub SetTypeOption1(ByVal value As Opzione.opzione)
         opTipo1 = value
     End Sub
-    Private Function GetOptionButton2() As Opzione.opzione
+    Private Function GetTypeOption2() As Opzione.opzione
         Return opTipo2
     End Function
-    Private Sub SetOptionButton2(ByVal value As Opzione.opzione)
+    Private Sub SetTypeOption2(ByVal value As Opzione.opzione)
         opTipo2 = value
     End Sub
-    Private Function GetOptionButton1() As Opzione.opzione
+    Private Function GetTypeOption3() As Opzione.opzione
         Return opTipo3
     End Function
-    Private Sub SetOptionButton1(ByVal value As Opzione.opzione)
+    Private Sub SetTypeOption3(ByVal value As Opzione.opzione)
         opTipo3 = value
     End Sub
-    Private Function GetSelectedOption() As Opzione.opzione
+    Private Function GetTypeOption4() As Opzione.opzione
         Return opTipo4
     End Function
-    Private Sub SetSelectedOption(ByVal value As Opzione.opzione)
+    Private Sub SetTypeOption4(ByVal value As Opzione.opzione)
         opTipo4 = value
     End Sub
-    Private Function GetOptionButton4() As Opzione.opzione
+    Private Function GetSeismicZoneYesOption() As Opzione.opzione
         Return opZonaSi
     End Function
-    Private Sub SetOptionButton4(ByVal value As Opzione.opzione)
+    Private Sub SetSeismicZoneYesOption(ByVal value As Opzione.opzione)
         opZonaSi = value
     End Sub
-    Private Function GetOptionSelection1() As Opzione.opzione
+    Private Function GetSeismicZoneNoOption() As Opzione.opzione
         Return opZonaNo
     End Function
-    Private Sub SetOptionSelection1(ByVal value As Opzione.opzione)
+    Private Sub SetSeismicZoneNoOption(ByVal value As Opzione.opzione)
         opZonaNo = value
     End Sub
-    Private Function GetCheckedOption() As Opzione.opzione
+    Private Function GetLiveLoadMaxOption() As Opzione.opzione
         Return opQaccidentalemax
     End Function
-    Private Sub SetCheckedOption(ByVal value As Opzione.opzione)
+    Private Sub SetLiveLoadMaxOption(ByVal value As Opzione.opzione)
         opQaccidentalemax = value
     End Sub
-    Private Function GetPlainOption() As Opzione.opzione
+    Private Function GetLiveLoadReducedOption() As Opzione.opzione
         Return opQaccidentaleridotto
     End Function
-    Private Sub SetPlainOption(ByVal value As Opzione.opzione)
+    Private Sub SetLiveLoadReducedOption(ByVal value As Opzione.opzione)
         opQaccidentaleridotto = value
     End Sub
-    Private Function GetSlabComboBox() As ComboBox
+    Private Function GetDeltaComboBox() As ComboBox
         Return cboDelta
     End Function
-    Private Sub SetSlabComboBox(ByVal value As ComboBox)
+    Private Sub SetDeltaComboBox(ByVal value As ComboBox)
         cboDelta = value
     End Sub
     Private Function GetSubtitleLabel() As Label
@@ -260,22 +260,22 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
     Private Sub SetHintToolTip(ByVal value As ToolTip)
         ToolTip1 = value
     End Sub
-    Private Function GetSaveButton() As Button
+    Private Function GetCalculateButton() As Button
         Return cmdCALCOLA
     End Function
-    Private Sub SetSaveButton(ByVal value As Button)
+    Private Sub SetCalculateButton(ByVal value As Button)
         cmdCALCOLA = value
     End Sub
-    Private Function GetActionButton() As Button
+    Private Function GetExitButton() As Button
         Return cmdESCI
     End Function
-    Private Sub SetActionButton(ByVal value As Button)
+    Private Sub SetExitButton(ByVal value As Button)
         cmdESCI = value
     End Sub
-    Private Function GetCancelButton() As Button
+    Private Function GetHelpButton() As Button
         Return cmdHELP
     End Function
-    Private Sub SetCancelButton(ByVal value As Button)
+    Private Sub SetHelpButton(ByVal value As Button)
         cmdHELP = value
     End Sub
 

@@ -24,20 +24,20 @@ Partial Class ELST_3_2_GradiniP
         Me.lblSigma1 = New System.Windows.Forms.Label()
         Me.M1Label = New System.Windows.Forms.Label()
         Me.gbTipo = New System.Windows.Forms.GroupBox()
-        SetSelectedOption(New Opzione.opzione())
-        SetOptionButton1(New Opzione.opzione())
-        SetOptionButton2(New Opzione.opzione())
-        SetOptionButton3(New Opzione.opzione())
+        SetTypeOption4(New Opzione.opzione())
+        SetTypeOption3(New Opzione.opzione())
+        SetTypeOption2(New Opzione.opzione())
+        SetTypeOption1(New Opzione.opzione())
         Me.gbZonaSismica = New System.Windows.Forms.GroupBox()
         SetLeftPanel(New System.Windows.Forms.Panel())
-        SetSlabComboBox(New System.Windows.Forms.ComboBox())
+        SetDeltaComboBox(New System.Windows.Forms.ComboBox())
         SetSubtitleLabel(New System.Windows.Forms.Label())
         SetFourthGroupBox(New System.Windows.Forms.GroupBox())
-        SetPlainOption(New Opzione.opzione())
+        SetLiveLoadReducedOption(New Opzione.opzione())
         SetInfoLabel1(New System.Windows.Forms.Label())
-        SetCheckedOption(New Opzione.opzione())
-        SetOptionSelection1(New Opzione.opzione())
-        SetOptionButton4(New Opzione.opzione())
+        SetLiveLoadMaxOption(New Opzione.opzione())
+        SetSeismicZoneNoOption(New Opzione.opzione())
+        SetSeismicZoneYesOption(New Opzione.opzione())
         Me.gbCarichi = New System.Windows.Forms.GroupBox()
         SetTotalNumericBox(New BoxNumerico.BoxNumerico())
         Me.C4Label = New System.Windows.Forms.Label()
@@ -47,46 +47,46 @@ Partial Class ELST_3_2_GradiniP
         Me.C1Label = New System.Windows.Forms.Label()
         Me.gbGeometria = New System.Windows.Forms.GroupBox()
         SetFirstGroupBox(New System.Windows.Forms.GroupBox())
-        SetNumericBox9(New BoxNumerico.BoxNumerico())
-        SetLeaveNumericBox(New BoxNumerico.BoxNumerico())
+        SetInputBox2(New BoxNumerico.BoxNumerico())
+        SetInputBox5(New BoxNumerico.BoxNumerico())
         Me.G04Label = New System.Windows.Forms.Label()
         Me.G05aLabel = New System.Windows.Forms.Label()
         Me.G03Label = New System.Windows.Forms.Label()
         Me.G05Label = New System.Windows.Forms.Label()
         Me.G02Label = New System.Windows.Forms.Label()
-        SetNumericBox6(New BoxNumerico.BoxNumerico())
+        SetInputBox6(New BoxNumerico.BoxNumerico())
         Me.G01Label = New System.Windows.Forms.Label()
         Me.G01aLabel = New System.Windows.Forms.Label()
         Me.G02aLabel = New System.Windows.Forms.Label()
         Me.G03aLabel = New System.Windows.Forms.Label()
         Me.G04aLabel = New System.Windows.Forms.Label()
         Me.G06aLabel = New System.Windows.Forms.Label()
-        SetNumericBox10(New BoxNumerico.BoxNumerico())
-        SetNumericBox8(New BoxNumerico.BoxNumerico())
+        SetInputBox1(New BoxNumerico.BoxNumerico())
+        SetInputBox3(New BoxNumerico.BoxNumerico())
         Me.G06Label = New System.Windows.Forms.Label()
-        SetNumericBox7(New BoxNumerico.BoxNumerico())
+        SetInputBox4(New BoxNumerico.BoxNumerico())
         Me.gbTensioni = New System.Windows.Forms.GroupBox()
-        SetResultBox1(New BoxNumerico.BoxNumerico())
         SetResultBox2(New BoxNumerico.BoxNumerico())
         SetResultBox3(New BoxNumerico.BoxNumerico())
+        SetResultBox1(New BoxNumerico.BoxNumerico())
         Me.R01Label = New System.Windows.Forms.Label()
         Me.R05Label = New System.Windows.Forms.Label()
         Me.lblSigma2 = New System.Windows.Forms.Label()
         Me.Tau2Label = New System.Windows.Forms.Label()
         SetHintToolTip(New System.Windows.Forms.ToolTip(Me._components))
-        SetSaveButton(New System.Windows.Forms.Button())
-        SetActionButton(New System.Windows.Forms.Button())
-        SetCancelButton(New System.Windows.Forms.Button())
+        SetCalculateButton(New System.Windows.Forms.Button())
+        SetExitButton(New System.Windows.Forms.Button())
+        SetHelpButton(New System.Windows.Forms.Button())
         SetSecondGroupBox(New System.Windows.Forms.GroupBox())
         SetThirdGroupBox(New System.Windows.Forms.GroupBox())
         Me.R09aLabel = New System.Windows.Forms.Label()
         Me.R08aLabel = New System.Windows.Forms.Label()
-        SetFirstNumericBox(New BoxNumerico.BoxNumerico())
-        SetSecondNumericBox(New BoxNumerico.BoxNumerico())
+        SetResultBox5(New BoxNumerico.BoxNumerico())
+        SetResultBox4(New BoxNumerico.BoxNumerico())
         Me.R09Label = New System.Windows.Forms.Label()
         Me.R08Label = New System.Windows.Forms.Label()
         SetFifthGroupBox(New System.Windows.Forms.GroupBox())
-        SetThirdNumericBox(New BoxNumerico.BoxNumerico())
+        SetResultBox6(New BoxNumerico.BoxNumerico())
         SetFooterLabel(New System.Windows.Forms.Label())
         SetHeaderLabel(New System.Windows.Forms.Label())
         SetMainPanel(New System.Windows.Forms.Panel())
@@ -364,10 +364,10 @@ Partial Class ELST_3_2_GradiniP
         'gbTipo
         '
         Me.gbTipo.BackColor = System.Drawing.Color.LavenderBlush
-        Me.gbTipo.Controls.Add(GetSelectedOption())
-        Me.gbTipo.Controls.Add(GetOptionButton1())
-        Me.gbTipo.Controls.Add(GetOptionButton2())
-        Me.gbTipo.Controls.Add(GetOptionButton3())
+        Me.gbTipo.Controls.Add(GetTypeOption4())
+        Me.gbTipo.Controls.Add(GetTypeOption3())
+        Me.gbTipo.Controls.Add(GetTypeOption2())
+        Me.gbTipo.Controls.Add(GetTypeOption1())
         Me.gbTipo.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbTipo.ForeColor = System.Drawing.Color.Blue
         Me.gbTipo.Location = New System.Drawing.Point(5, 4)
@@ -380,55 +380,55 @@ Partial Class ELST_3_2_GradiniP
         '
         'tpEESterna
         '
-        GetSelectedOption().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetSelectedOption().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetSelectedOption().ForeColor = System.Drawing.Color.Blue
-        GetSelectedOption().Location = New System.Drawing.Point(740, 20)
-        GetSelectedOption().Name = "tpEESterna"
-        GetSelectedOption().Size = New System.Drawing.Size(200, 20)
-        GetSelectedOption().TabIndex = 88
-        GetSelectedOption().Text = "Elemento Estruso - sporgenze verso interno"
+        GetTypeOption4().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetTypeOption4().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetTypeOption4().ForeColor = System.Drawing.Color.Blue
+        GetTypeOption4().Location = New System.Drawing.Point(740, 20)
+        GetTypeOption4().Name = "tpEESterna"
+        GetTypeOption4().Size = New System.Drawing.Size(200, 20)
+        GetTypeOption4().TabIndex = 88
+        GetTypeOption4().Text = "Elemento Estruso - sporgenze verso interno"
         '
         'ttEESterna
         '
-        GetOptionButton1().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetOptionButton1().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetOptionButton1().ForeColor = System.Drawing.Color.Blue
-        GetOptionButton1().Location = New System.Drawing.Point(505, 20)
-        GetOptionButton1().Name = "ttEESterna"
-        GetOptionButton1().Size = New System.Drawing.Size(200, 20)
-        GetOptionButton1().TabIndex = 87
-        GetOptionButton1().Text = "Elemento Estruso - sporgenze verso esterno"
+        GetTypeOption3().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetTypeOption3().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetTypeOption3().ForeColor = System.Drawing.Color.Blue
+        GetTypeOption3().Location = New System.Drawing.Point(505, 20)
+        GetTypeOption3().Name = "ttEESterna"
+        GetTypeOption3().Size = New System.Drawing.Size(200, 20)
+        GetTypeOption3().TabIndex = 87
+        GetTypeOption3().Text = "Elemento Estruso - sporgenze verso esterno"
         '
         'tpEstrosa
         '
-        GetOptionButton2().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetOptionButton2().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetOptionButton2().ForeColor = System.Drawing.Color.Blue
-        GetOptionButton2().Location = New System.Drawing.Point(270, 20)
-        GetOptionButton2().Name = "tpEstrosa"
-        GetOptionButton2().Size = New System.Drawing.Size(200, 20)
-        GetOptionButton2().TabIndex = 86
-        GetOptionButton2().Text = "Elemento Estruso nel campo"
+        GetTypeOption2().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetTypeOption2().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetTypeOption2().ForeColor = System.Drawing.Color.Blue
+        GetTypeOption2().Location = New System.Drawing.Point(270, 20)
+        GetTypeOption2().Name = "tpEstrosa"
+        GetTypeOption2().Size = New System.Drawing.Size(200, 20)
+        GetTypeOption2().TabIndex = 86
+        GetTypeOption2().Text = "Elemento Estruso nel campo"
         '
         'tpLisciata
         '
-        GetOptionButton3().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetOptionButton3().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetOptionButton3().ForeColor = System.Drawing.Color.Blue
-        GetOptionButton3().Location = New System.Drawing.Point(35, 20)
-        GetOptionButton3().Name = "tpLisciata"
-        GetOptionButton3().Size = New System.Drawing.Size(200, 20)
-        GetOptionButton3().TabIndex = 85
-        GetOptionButton3().Text = "Elemento Lisciato"
+        GetTypeOption1().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetTypeOption1().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetTypeOption1().ForeColor = System.Drawing.Color.Blue
+        GetTypeOption1().Location = New System.Drawing.Point(35, 20)
+        GetTypeOption1().Name = "tpLisciata"
+        GetTypeOption1().Size = New System.Drawing.Size(200, 20)
+        GetTypeOption1().TabIndex = 85
+        GetTypeOption1().Text = "Elemento Lisciato"
         '
         'gbZonaSismica
         '
         Me.gbZonaSismica.BackColor = System.Drawing.Color.Azure
         Me.gbZonaSismica.Controls.Add(GetLeftPanel())
         Me.gbZonaSismica.Controls.Add(GetFourthGroupBox())
-        Me.gbZonaSismica.Controls.Add(GetOptionSelection1())
-        Me.gbZonaSismica.Controls.Add(GetOptionButton4())
+        Me.gbZonaSismica.Controls.Add(GetSeismicZoneNoOption())
+        Me.gbZonaSismica.Controls.Add(GetSeismicZoneYesOption())
         Me.gbZonaSismica.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gbZonaSismica.ForeColor = System.Drawing.Color.Blue
         Me.gbZonaSismica.Location = New System.Drawing.Point(5, 3)
@@ -441,7 +441,7 @@ Partial Class ELST_3_2_GradiniP
         '
         'Panel17
         '
-        GetLeftPanel().Controls.Add(GetSlabComboBox())
+        GetLeftPanel().Controls.Add(GetDeltaComboBox())
         GetLeftPanel().Controls.Add(GetSubtitleLabel())
         GetLeftPanel().Location = New System.Drawing.Point(9, 40)
         GetLeftPanel().Name = "Panel17"
@@ -450,15 +450,15 @@ Partial Class ELST_3_2_GradiniP
         '
         'cbFascia
         '
-        GetSlabComboBox().BackColor = System.Drawing.Color.Lavender
-        GetSlabComboBox().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetSlabComboBox().FormattingEnabled = True
-        GetSlabComboBox().Items.AddRange(New Object() {"0,1", "0,2", "0,3"})
-        GetSlabComboBox().Location = New System.Drawing.Point(90, 13)
-        GetSlabComboBox().Name = "cbFascia"
-        GetSlabComboBox().Size = New System.Drawing.Size(60, 23)
-        GetSlabComboBox().TabIndex = 138
-        GetHintToolTip().SetToolTip(GetSlabComboBox(), "Scegliere la fascia per le capri - Ha influenza sullo " & _
+        GetDeltaComboBox().BackColor = System.Drawing.Color.Lavender
+        GetDeltaComboBox().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetDeltaComboBox().FormattingEnabled = True
+        GetDeltaComboBox().Items.AddRange(New Object() {"0,1", "0,2", "0,3"})
+        GetDeltaComboBox().Location = New System.Drawing.Point(90, 13)
+        GetDeltaComboBox().Name = "cbFascia"
+        GetDeltaComboBox().Size = New System.Drawing.Size(60, 23)
+        GetDeltaComboBox().TabIndex = 138
+        GetHintToolTip().SetToolTip(GetDeltaComboBox(), "Scegliere la fascia per le capri - Ha influenza sullo " & _
                 "spessore minimo")
         '
         'lblFascia
@@ -473,9 +473,9 @@ Partial Class ELST_3_2_GradiniP
         '
         'gbTipoVite
         '
-        GetFourthGroupBox().Controls.Add(GetPlainOption())
+        GetFourthGroupBox().Controls.Add(GetLiveLoadReducedOption())
         GetFourthGroupBox().Controls.Add(GetInfoLabel1())
-        GetFourthGroupBox().Controls.Add(GetCheckedOption())
+        GetFourthGroupBox().Controls.Add(GetLiveLoadMaxOption())
         GetFourthGroupBox().ForeColor = System.Drawing.Color.DarkRed
         GetFourthGroupBox().Location = New System.Drawing.Point(8, 95)
         GetFourthGroupBox().Name = "gbTipoVite"
@@ -486,14 +486,14 @@ Partial Class ELST_3_2_GradiniP
         '
         'opTipoElemento
         '
-        GetPlainOption().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetPlainOption().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetPlainOption().ForeColor = System.Drawing.Color.Blue
-        GetPlainOption().Location = New System.Drawing.Point(78, 30)
-        GetPlainOption().Name = "opTipoElemento"
-        GetPlainOption().Size = New System.Drawing.Size(75, 24)
-        GetPlainOption().TabIndex = 78
-        GetPlainOption().Text = "Vite Singola"
+        GetLiveLoadReducedOption().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetLiveLoadReducedOption().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetLiveLoadReducedOption().ForeColor = System.Drawing.Color.Blue
+        GetLiveLoadReducedOption().Location = New System.Drawing.Point(78, 30)
+        GetLiveLoadReducedOption().Name = "opTipoElemento"
+        GetLiveLoadReducedOption().Size = New System.Drawing.Size(75, 24)
+        GetLiveLoadReducedOption().TabIndex = 78
+        GetLiveLoadReducedOption().Text = "Vite Singola"
         '
         'Label68
         '
@@ -509,36 +509,36 @@ Partial Class ELST_3_2_GradiniP
         '
         'tpVitePortante
         '
-        GetCheckedOption().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetCheckedOption().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetCheckedOption().ForeColor = System.Drawing.Color.Blue
-        GetCheckedOption().Location = New System.Drawing.Point(14, 30)
-        GetCheckedOption().Name = "tpVitePortante"
-        GetCheckedOption().Size = New System.Drawing.Size(59, 24)
-        GetCheckedOption().TabIndex = 79
-        GetCheckedOption().Text = "Portante"
+        GetLiveLoadMaxOption().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetLiveLoadMaxOption().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetLiveLoadMaxOption().ForeColor = System.Drawing.Color.Blue
+        GetLiveLoadMaxOption().Location = New System.Drawing.Point(14, 30)
+        GetLiveLoadMaxOption().Name = "tpVitePortante"
+        GetLiveLoadMaxOption().Size = New System.Drawing.Size(59, 24)
+        GetLiveLoadMaxOption().TabIndex = 79
+        GetLiveLoadMaxOption().Text = "Portante"
         '
         'tpViteResistente
         '
-        GetOptionSelection1().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetOptionSelection1().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetOptionSelection1().ForeColor = System.Drawing.Color.Blue
-        GetOptionSelection1().Location = New System.Drawing.Point(100, 14)
-        GetOptionSelection1().Name = "tpViteResistente"
-        GetOptionSelection1().Size = New System.Drawing.Size(60, 24)
-        GetOptionSelection1().TabIndex = 4
-        GetOptionSelection1().Text = "Resist."
+        GetSeismicZoneNoOption().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetSeismicZoneNoOption().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetSeismicZoneNoOption().ForeColor = System.Drawing.Color.Blue
+        GetSeismicZoneNoOption().Location = New System.Drawing.Point(100, 14)
+        GetSeismicZoneNoOption().Name = "tpViteResistente"
+        GetSeismicZoneNoOption().Size = New System.Drawing.Size(60, 24)
+        GetSeismicZoneNoOption().TabIndex = 4
+        GetSeismicZoneNoOption().Text = "Resist."
         '
         'tpNocciolo
         '
-        GetOptionButton4().ColoreEvidenza = System.Drawing.Color.Maroon
-        GetOptionButton4().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetOptionButton4().ForeColor = System.Drawing.Color.Blue
-        GetOptionButton4().Location = New System.Drawing.Point(20, 14)
-        GetOptionButton4().Name = "tpNocciolo"
-        GetOptionButton4().Size = New System.Drawing.Size(60, 24)
-        GetOptionButton4().TabIndex = 3
-        GetOptionButton4().Text = "Noccio"
+        GetSeismicZoneYesOption().ColoreEvidenza = System.Drawing.Color.Maroon
+        GetSeismicZoneYesOption().Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetSeismicZoneYesOption().ForeColor = System.Drawing.Color.Blue
+        GetSeismicZoneYesOption().Location = New System.Drawing.Point(20, 14)
+        GetSeismicZoneYesOption().Name = "tpNocciolo"
+        GetSeismicZoneYesOption().Size = New System.Drawing.Size(60, 24)
+        GetSeismicZoneYesOption().TabIndex = 3
+        GetSeismicZoneYesOption().Text = "Noccio"
         '
         'gbCarichi
         '
@@ -677,24 +677,24 @@ Partial Class ELST_3_2_GradiniP
         '
         'Panel10
         '
-        GetFirstGroupBox().Controls.Add(GetNumericBox9())
-        GetFirstGroupBox().Controls.Add(GetLeaveNumericBox())
+        GetFirstGroupBox().Controls.Add(GetInputBox2())
+        GetFirstGroupBox().Controls.Add(GetInputBox5())
         GetFirstGroupBox().Controls.Add(Me.G04Label)
         GetFirstGroupBox().Controls.Add(Me.G05aLabel)
         GetFirstGroupBox().Controls.Add(Me.G03Label)
         GetFirstGroupBox().Controls.Add(Me.G05Label)
         GetFirstGroupBox().Controls.Add(Me.G02Label)
-        GetFirstGroupBox().Controls.Add(GetNumericBox6())
+        GetFirstGroupBox().Controls.Add(GetInputBox6())
         GetFirstGroupBox().Controls.Add(Me.G01Label)
         GetFirstGroupBox().Controls.Add(Me.G01aLabel)
         GetFirstGroupBox().Controls.Add(Me.G02aLabel)
         GetFirstGroupBox().Controls.Add(Me.G03aLabel)
         GetFirstGroupBox().Controls.Add(Me.G04aLabel)
         GetFirstGroupBox().Controls.Add(Me.G06aLabel)
-        GetFirstGroupBox().Controls.Add(GetNumericBox10())
-        GetFirstGroupBox().Controls.Add(GetNumericBox8())
+        GetFirstGroupBox().Controls.Add(GetInputBox1())
+        GetFirstGroupBox().Controls.Add(GetInputBox3())
         GetFirstGroupBox().Controls.Add(Me.G06Label)
-        GetFirstGroupBox().Controls.Add(GetNumericBox7())
+        GetFirstGroupBox().Controls.Add(GetInputBox4())
         GetFirstGroupBox().Location = New System.Drawing.Point(6, 15)
         GetFirstGroupBox().Name = "Panel10"
         GetFirstGroupBox().Size = New System.Drawing.Size(225, 140)
@@ -704,43 +704,43 @@ Partial Class ELST_3_2_GradiniP
         '
         'bxe
         '
-        GetNumericBox9().BackColor = System.Drawing.Color.LightSkyBlue
-        GetNumericBox9().ColoreFocus = System.Drawing.Color.Ivory
-        GetNumericBox9().ConsentiZero = True
-        GetNumericBox9().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetNumericBox9().Location = New System.Drawing.Point(160, 35)
-        GetNumericBox9().MantieniColore = False
-        GetNumericBox9().Multiline = True
-        GetNumericBox9().Name = "bxe"
-        GetNumericBox9().NumeroCifreDecimali = 1
-        GetNumericBox9().SempreDecimali = False
-        GetNumericBox9().Size = New System.Drawing.Size(60, 19)
-        GetNumericBox9().TabIndex = 1
-        GetNumericBox9().Text = "0.0"
-        GetNumericBox9().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetNumericBox9().Valore = 0.0R
-        GetNumericBox9().ValoreMassimo = 1000.0R
-        GetNumericBox9().ValoreMinimo = 0R
+        GetInputBox2().BackColor = System.Drawing.Color.LightSkyBlue
+        GetInputBox2().ColoreFocus = System.Drawing.Color.Ivory
+        GetInputBox2().ConsentiZero = True
+        GetInputBox2().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetInputBox2().Location = New System.Drawing.Point(160, 35)
+        GetInputBox2().MantieniColore = False
+        GetInputBox2().Multiline = True
+        GetInputBox2().Name = "bxe"
+        GetInputBox2().NumeroCifreDecimali = 1
+        GetInputBox2().SempreDecimali = False
+        GetInputBox2().Size = New System.Drawing.Size(60, 19)
+        GetInputBox2().TabIndex = 1
+        GetInputBox2().Text = "0.0"
+        GetInputBox2().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetInputBox2().Valore = 0.0R
+        GetInputBox2().ValoreMassimo = 1000.0R
+        GetInputBox2().ValoreMinimo = 0R
         '
         'bxV
         '
-        GetLeaveNumericBox().BackColor = System.Drawing.Color.LightSkyBlue
-        GetLeaveNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        GetLeaveNumericBox().ConsentiZero = True
-        GetLeaveNumericBox().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetLeaveNumericBox().Location = New System.Drawing.Point(160, 95)
-        GetLeaveNumericBox().MantieniColore = False
-        GetLeaveNumericBox().Multiline = True
-        GetLeaveNumericBox().Name = "bxV"
-        GetLeaveNumericBox().NumeroCifreDecimali = 1
-        GetLeaveNumericBox().SempreDecimali = False
-        GetLeaveNumericBox().Size = New System.Drawing.Size(60, 19)
-        GetLeaveNumericBox().TabIndex = 5
-        GetLeaveNumericBox().Text = "0.0"
-        GetLeaveNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetLeaveNumericBox().Valore = 0.0R
-        GetLeaveNumericBox().ValoreMassimo = 1000.0R
-        GetLeaveNumericBox().ValoreMinimo = 0R
+        GetInputBox5().BackColor = System.Drawing.Color.LightSkyBlue
+        GetInputBox5().ColoreFocus = System.Drawing.Color.Ivory
+        GetInputBox5().ConsentiZero = True
+        GetInputBox5().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetInputBox5().Location = New System.Drawing.Point(160, 95)
+        GetInputBox5().MantieniColore = False
+        GetInputBox5().Multiline = True
+        GetInputBox5().Name = "bxV"
+        GetInputBox5().NumeroCifreDecimali = 1
+        GetInputBox5().SempreDecimali = False
+        GetInputBox5().Size = New System.Drawing.Size(60, 19)
+        GetInputBox5().TabIndex = 5
+        GetInputBox5().Text = "0.0"
+        GetInputBox5().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetInputBox5().Valore = 0.0R
+        GetInputBox5().ValoreMassimo = 1000.0R
+        GetInputBox5().ValoreMinimo = 0R
         '
         'lblG04
         '
@@ -814,23 +814,23 @@ Partial Class ELST_3_2_GradiniP
         '
         'bxDe
         '
-        GetNumericBox6().BackColor = System.Drawing.Color.LightSkyBlue
-        GetNumericBox6().ColoreFocus = System.Drawing.Color.Ivory
-        GetNumericBox6().ConsentiZero = True
-        GetNumericBox6().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetNumericBox6().Location = New System.Drawing.Point(160, 115)
-        GetNumericBox6().MantieniColore = False
-        GetNumericBox6().Multiline = True
-        GetNumericBox6().Name = "bxDe"
-        GetNumericBox6().NumeroCifreDecimali = 1
-        GetNumericBox6().SempreDecimali = False
-        GetNumericBox6().Size = New System.Drawing.Size(60, 19)
-        GetNumericBox6().TabIndex = 6
-        GetNumericBox6().Text = "0.0"
-        GetNumericBox6().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetNumericBox6().Valore = 0.0R
-        GetNumericBox6().ValoreMassimo = 1000.0R
-        GetNumericBox6().ValoreMinimo = 0R
+        GetInputBox6().BackColor = System.Drawing.Color.LightSkyBlue
+        GetInputBox6().ColoreFocus = System.Drawing.Color.Ivory
+        GetInputBox6().ConsentiZero = True
+        GetInputBox6().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetInputBox6().Location = New System.Drawing.Point(160, 115)
+        GetInputBox6().MantieniColore = False
+        GetInputBox6().Multiline = True
+        GetInputBox6().Name = "bxDe"
+        GetInputBox6().NumeroCifreDecimali = 1
+        GetInputBox6().SempreDecimali = False
+        GetInputBox6().Size = New System.Drawing.Size(60, 19)
+        GetInputBox6().TabIndex = 6
+        GetInputBox6().Text = "0.0"
+        GetInputBox6().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetInputBox6().Valore = 0.0R
+        GetInputBox6().ValoreMassimo = 1000.0R
+        GetInputBox6().ValoreMinimo = 0R
         '
         'lblG01
         '
@@ -918,43 +918,43 @@ Partial Class ELST_3_2_GradiniP
         '
         'bxd1
         '
-        GetNumericBox10().BackColor = System.Drawing.Color.LightSkyBlue
-        GetNumericBox10().ColoreFocus = System.Drawing.Color.Ivory
-        GetNumericBox10().ConsentiZero = True
-        GetNumericBox10().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetNumericBox10().Location = New System.Drawing.Point(160, 15)
-        GetNumericBox10().MantieniColore = False
-        GetNumericBox10().Multiline = True
-        GetNumericBox10().Name = "bxd1"
-        GetNumericBox10().NumeroCifreDecimali = 1
-        GetNumericBox10().SempreDecimali = False
-        GetNumericBox10().Size = New System.Drawing.Size(60, 19)
-        GetNumericBox10().TabIndex = 0
-        GetNumericBox10().Text = "0.0"
-        GetNumericBox10().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetNumericBox10().Valore = 0.0R
-        GetNumericBox10().ValoreMassimo = 1000.0R
-        GetNumericBox10().ValoreMinimo = 0R
+        GetInputBox1().BackColor = System.Drawing.Color.LightSkyBlue
+        GetInputBox1().ColoreFocus = System.Drawing.Color.Ivory
+        GetInputBox1().ConsentiZero = True
+        GetInputBox1().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetInputBox1().Location = New System.Drawing.Point(160, 15)
+        GetInputBox1().MantieniColore = False
+        GetInputBox1().Multiline = True
+        GetInputBox1().Name = "bxd1"
+        GetInputBox1().NumeroCifreDecimali = 1
+        GetInputBox1().SempreDecimali = False
+        GetInputBox1().Size = New System.Drawing.Size(60, 19)
+        GetInputBox1().TabIndex = 0
+        GetInputBox1().Text = "0.0"
+        GetInputBox1().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetInputBox1().Valore = 0.0R
+        GetInputBox1().ValoreMassimo = 1000.0R
+        GetInputBox1().ValoreMinimo = 0R
         '
         'bxBp
         '
-        GetNumericBox8().BackColor = System.Drawing.Color.LightSkyBlue
-        GetNumericBox8().ColoreFocus = System.Drawing.Color.Ivory
-        GetNumericBox8().ConsentiZero = True
-        GetNumericBox8().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetNumericBox8().Location = New System.Drawing.Point(160, 55)
-        GetNumericBox8().MantieniColore = False
-        GetNumericBox8().Multiline = True
-        GetNumericBox8().Name = "bxBp"
-        GetNumericBox8().NumeroCifreDecimali = 1
-        GetNumericBox8().SempreDecimali = False
-        GetNumericBox8().Size = New System.Drawing.Size(60, 19)
-        GetNumericBox8().TabIndex = 2
-        GetNumericBox8().Text = "0.0"
-        GetNumericBox8().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetNumericBox8().Valore = 0.0R
-        GetNumericBox8().ValoreMassimo = 1000.0R
-        GetNumericBox8().ValoreMinimo = 0R
+        GetInputBox3().BackColor = System.Drawing.Color.LightSkyBlue
+        GetInputBox3().ColoreFocus = System.Drawing.Color.Ivory
+        GetInputBox3().ConsentiZero = True
+        GetInputBox3().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetInputBox3().Location = New System.Drawing.Point(160, 55)
+        GetInputBox3().MantieniColore = False
+        GetInputBox3().Multiline = True
+        GetInputBox3().Name = "bxBp"
+        GetInputBox3().NumeroCifreDecimali = 1
+        GetInputBox3().SempreDecimali = False
+        GetInputBox3().Size = New System.Drawing.Size(60, 19)
+        GetInputBox3().TabIndex = 2
+        GetInputBox3().Text = "0.0"
+        GetInputBox3().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetInputBox3().Valore = 0.0R
+        GetInputBox3().ValoreMassimo = 1000.0R
+        GetInputBox3().ValoreMinimo = 0R
         '
         'lblG06
         '
@@ -972,30 +972,30 @@ Partial Class ELST_3_2_GradiniP
         '
         'bxLp
         '
-        GetNumericBox7().BackColor = System.Drawing.Color.LightSkyBlue
-        GetNumericBox7().ColoreFocus = System.Drawing.Color.Ivory
-        GetNumericBox7().ConsentiZero = True
-        GetNumericBox7().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetNumericBox7().Location = New System.Drawing.Point(160, 75)
-        GetNumericBox7().MantieniColore = False
-        GetNumericBox7().Multiline = True
-        GetNumericBox7().Name = "bxLp"
-        GetNumericBox7().NumeroCifreDecimali = 1
-        GetNumericBox7().SempreDecimali = False
-        GetNumericBox7().Size = New System.Drawing.Size(60, 19)
-        GetNumericBox7().TabIndex = 4
-        GetNumericBox7().Text = "0.0"
-        GetNumericBox7().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetNumericBox7().Valore = 0.0R
-        GetNumericBox7().ValoreMassimo = 1000.0R
-        GetNumericBox7().ValoreMinimo = 0R
+        GetInputBox4().BackColor = System.Drawing.Color.LightSkyBlue
+        GetInputBox4().ColoreFocus = System.Drawing.Color.Ivory
+        GetInputBox4().ConsentiZero = True
+        GetInputBox4().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetInputBox4().Location = New System.Drawing.Point(160, 75)
+        GetInputBox4().MantieniColore = False
+        GetInputBox4().Multiline = True
+        GetInputBox4().Name = "bxLp"
+        GetInputBox4().NumeroCifreDecimali = 1
+        GetInputBox4().SempreDecimali = False
+        GetInputBox4().Size = New System.Drawing.Size(60, 19)
+        GetInputBox4().TabIndex = 4
+        GetInputBox4().Text = "0.0"
+        GetInputBox4().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetInputBox4().Valore = 0.0R
+        GetInputBox4().ValoreMassimo = 1000.0R
+        GetInputBox4().ValoreMinimo = 0R
         '
         'gbTensioni
         '
         Me.gbTensioni.BackColor = System.Drawing.Color.Ivory
-        Me.gbTensioni.Controls.Add(GetResultBox1())
         Me.gbTensioni.Controls.Add(GetResultBox2())
         Me.gbTensioni.Controls.Add(GetResultBox3())
+        Me.gbTensioni.Controls.Add(GetResultBox1())
         Me.gbTensioni.Controls.Add(Me.R01Label)
         Me.gbTensioni.Controls.Add(Me.R05Label)
         Me.gbTensioni.Controls.Add(Me.lblSigma2)
@@ -1014,66 +1014,66 @@ Partial Class ELST_3_2_GradiniP
         '
         'bxRm_1
         '
-        GetResultBox1().BackColor = System.Drawing.Color.LightGoldenrodYellow
-        GetResultBox1().ColoreFocus = System.Drawing.Color.Ivory
-        GetResultBox1().ConsentiZero = True
-        GetResultBox1().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetResultBox1().Location = New System.Drawing.Point(200, 33)
-        GetResultBox1().MantieniColore = False
-        GetResultBox1().Multiline = True
-        GetResultBox1().Name = "bxRm_1"
-        GetResultBox1().NumeroCifreDecimali = 2
-        GetResultBox1().ReadOnly = True
-        GetResultBox1().SempreDecimali = False
-        GetResultBox1().Size = New System.Drawing.Size(64, 22)
-        GetResultBox1().TabIndex = 111
-        GetResultBox1().Text = "0.00"
-        GetResultBox1().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetResultBox1().Valore = 0.0R
-        GetResultBox1().ValoreMassimo = 1000.0R
-        GetResultBox1().ValoreMinimo = 0R
-        '
-        'bxSigma2max
-        '
         GetResultBox2().BackColor = System.Drawing.Color.LightGoldenrodYellow
         GetResultBox2().ColoreFocus = System.Drawing.Color.Ivory
         GetResultBox2().ConsentiZero = True
         GetResultBox2().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetResultBox2().Location = New System.Drawing.Point(130, 60)
+        GetResultBox2().Location = New System.Drawing.Point(200, 33)
         GetResultBox2().MantieniColore = False
         GetResultBox2().Multiline = True
-        GetResultBox2().Name = "bxSigma2max"
+        GetResultBox2().Name = "bxRm_1"
         GetResultBox2().NumeroCifreDecimali = 2
         GetResultBox2().ReadOnly = True
         GetResultBox2().SempreDecimali = False
         GetResultBox2().Size = New System.Drawing.Size(64, 22)
-        GetResultBox2().TabIndex = 106
+        GetResultBox2().TabIndex = 111
         GetResultBox2().Text = "0.00"
         GetResultBox2().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         GetResultBox2().Valore = 0.0R
         GetResultBox2().ValoreMassimo = 1000.0R
         GetResultBox2().ValoreMinimo = 0R
         '
-        'bxTau2
+        'bxSigma2max
         '
         GetResultBox3().BackColor = System.Drawing.Color.LightGoldenrodYellow
         GetResultBox3().ColoreFocus = System.Drawing.Color.Ivory
         GetResultBox3().ConsentiZero = True
         GetResultBox3().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetResultBox3().Location = New System.Drawing.Point(130, 33)
+        GetResultBox3().Location = New System.Drawing.Point(130, 60)
         GetResultBox3().MantieniColore = False
         GetResultBox3().Multiline = True
-        GetResultBox3().Name = "bxTau2"
+        GetResultBox3().Name = "bxSigma2max"
         GetResultBox3().NumeroCifreDecimali = 2
         GetResultBox3().ReadOnly = True
         GetResultBox3().SempreDecimali = False
         GetResultBox3().Size = New System.Drawing.Size(64, 22)
-        GetResultBox3().TabIndex = 104
+        GetResultBox3().TabIndex = 106
         GetResultBox3().Text = "0.00"
         GetResultBox3().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         GetResultBox3().Valore = 0.0R
         GetResultBox3().ValoreMassimo = 1000.0R
         GetResultBox3().ValoreMinimo = 0R
+        '
+        'bxTau2
+        '
+        GetResultBox1().BackColor = System.Drawing.Color.LightGoldenrodYellow
+        GetResultBox1().ColoreFocus = System.Drawing.Color.Ivory
+        GetResultBox1().ConsentiZero = True
+        GetResultBox1().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetResultBox1().Location = New System.Drawing.Point(130, 33)
+        GetResultBox1().MantieniColore = False
+        GetResultBox1().Multiline = True
+        GetResultBox1().Name = "bxTau2"
+        GetResultBox1().NumeroCifreDecimali = 2
+        GetResultBox1().ReadOnly = True
+        GetResultBox1().SempreDecimali = False
+        GetResultBox1().Size = New System.Drawing.Size(64, 22)
+        GetResultBox1().TabIndex = 104
+        GetResultBox1().Text = "0.00"
+        GetResultBox1().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetResultBox1().Valore = 0.0R
+        GetResultBox1().ValoreMassimo = 1000.0R
+        GetResultBox1().ValoreMinimo = 0R
         '
         'lblR01
         '
@@ -1139,43 +1139,43 @@ Partial Class ELST_3_2_GradiniP
         '
         'btnCALCOLA
         '
-        GetSaveButton().BackColor = System.Drawing.Color.MistyRose
-        GetSaveButton().BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        GetSaveButton().Cursor = System.Windows.Forms.Cursors.Default
-        GetSaveButton().Image = My.Resources.Resources.CALC
-        GetSaveButton().Location = New System.Drawing.Point(0, 2)
-        GetSaveButton().Name = "btnCALCOLA"
-        GetSaveButton().RightToLeft = System.Windows.Forms.RightToLeft.No
-        GetSaveButton().Size = New System.Drawing.Size(60, 40)
-        GetSaveButton().TabIndex = 131
-        GetHintToolTip().SetToolTip(GetSaveButton(), "Avvia il calcolo")
-        GetSaveButton().UseVisualStyleBackColor = False
+        GetCalculateButton().BackColor = System.Drawing.Color.MistyRose
+        GetCalculateButton().BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        GetCalculateButton().Cursor = System.Windows.Forms.Cursors.Default
+        GetCalculateButton().Image = My.Resources.Resources.CALC
+        GetCalculateButton().Location = New System.Drawing.Point(0, 2)
+        GetCalculateButton().Name = "btnCALCOLA"
+        GetCalculateButton().RightToLeft = System.Windows.Forms.RightToLeft.No
+        GetCalculateButton().Size = New System.Drawing.Size(60, 40)
+        GetCalculateButton().TabIndex = 131
+        GetHintToolTip().SetToolTip(GetCalculateButton(), "Avvia il calcolo")
+        GetCalculateButton().UseVisualStyleBackColor = False
         '
         'btnWayOut
         '
-        GetActionButton().BackColor = System.Drawing.Color.LightGreen
-        GetActionButton().BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        GetActionButton().Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetActionButton().Image = My.Resources.Resources.WAYOUT
-        GetActionButton().Location = New System.Drawing.Point(160, 2)
-        GetActionButton().Name = "btnWayOut"
-        GetActionButton().Size = New System.Drawing.Size(60, 40)
-        GetActionButton().TabIndex = 135
-        GetHintToolTip().SetToolTip(GetActionButton(), "Uscita dal programma")
-        GetActionButton().UseVisualStyleBackColor = False
+        GetExitButton().BackColor = System.Drawing.Color.LightGreen
+        GetExitButton().BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        GetExitButton().Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetExitButton().Image = My.Resources.Resources.WAYOUT
+        GetExitButton().Location = New System.Drawing.Point(160, 2)
+        GetExitButton().Name = "btnWayOut"
+        GetExitButton().Size = New System.Drawing.Size(60, 40)
+        GetExitButton().TabIndex = 135
+        GetHintToolTip().SetToolTip(GetExitButton(), "Uscita dal programma")
+        GetExitButton().UseVisualStyleBackColor = False
         '
         'btnHelp
         '
-        GetCancelButton().AutoSize = True
-        GetCancelButton().BackColor = System.Drawing.Color.White
-        GetCancelButton().BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        GetCancelButton().Image = CType(resources.GetObject("btnHelp.Image"), System.Drawing.Image)
-        GetCancelButton().Location = New System.Drawing.Point(813, 370)
-        GetCancelButton().Name = "btnHelp"
-        GetCancelButton().Size = New System.Drawing.Size(54, 54)
-        GetCancelButton().TabIndex = 141
-        GetHintToolTip().SetToolTip(GetCancelButton(), "Help on line")
-        GetCancelButton().UseVisualStyleBackColor = False
+        GetHelpButton().AutoSize = True
+        GetHelpButton().BackColor = System.Drawing.Color.White
+        GetHelpButton().BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        GetHelpButton().Image = CType(resources.GetObject("btnHelp.Image"), System.Drawing.Image)
+        GetHelpButton().Location = New System.Drawing.Point(813, 370)
+        GetHelpButton().Name = "btnHelp"
+        GetHelpButton().Size = New System.Drawing.Size(54, 54)
+        GetHelpButton().TabIndex = 141
+        GetHintToolTip().SetToolTip(GetHelpButton(), "Help on line")
+        GetHelpButton().UseVisualStyleBackColor = False
         '
         'gbDadiV1
         '
@@ -1196,8 +1196,8 @@ Partial Class ELST_3_2_GradiniP
         '
         GetThirdGroupBox().Controls.Add(Me.R09aLabel)
         GetThirdGroupBox().Controls.Add(Me.R08aLabel)
-        GetThirdGroupBox().Controls.Add(GetFirstNumericBox())
-        GetThirdGroupBox().Controls.Add(GetSecondNumericBox())
+        GetThirdGroupBox().Controls.Add(GetResultBox5())
+        GetThirdGroupBox().Controls.Add(GetResultBox4())
         GetThirdGroupBox().Controls.Add(Me.R09Label)
         GetThirdGroupBox().Controls.Add(Me.R08Label)
         GetThirdGroupBox().ForeColor = System.Drawing.Color.Firebrick
@@ -1238,45 +1238,45 @@ Partial Class ELST_3_2_GradiniP
         '
         'bx_Dado_l_InVite
         '
-        GetFirstNumericBox().BackColor = System.Drawing.Color.LightGoldenrodYellow
-        GetFirstNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        GetFirstNumericBox().ConsentiZero = True
-        GetFirstNumericBox().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetFirstNumericBox().Location = New System.Drawing.Point(90, 40)
-        GetFirstNumericBox().MantieniColore = False
-        GetFirstNumericBox().Multiline = True
-        GetFirstNumericBox().Name = "bx_Dado_l_InVite"
-        GetFirstNumericBox().NumeroCifreDecimali = 2
-        GetFirstNumericBox().ReadOnly = True
-        GetFirstNumericBox().SempreDecimali = False
-        GetFirstNumericBox().Size = New System.Drawing.Size(64, 22)
-        GetFirstNumericBox().TabIndex = 107
-        GetFirstNumericBox().Text = "0.00"
-        GetFirstNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetFirstNumericBox().Valore = 0.0R
-        GetFirstNumericBox().ValoreMassimo = 1000.0R
-        GetFirstNumericBox().ValoreMinimo = 0R
+        GetResultBox5().BackColor = System.Drawing.Color.LightGoldenrodYellow
+        GetResultBox5().ColoreFocus = System.Drawing.Color.Ivory
+        GetResultBox5().ConsentiZero = True
+        GetResultBox5().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetResultBox5().Location = New System.Drawing.Point(90, 40)
+        GetResultBox5().MantieniColore = False
+        GetResultBox5().Multiline = True
+        GetResultBox5().Name = "bx_Dado_l_InVite"
+        GetResultBox5().NumeroCifreDecimali = 2
+        GetResultBox5().ReadOnly = True
+        GetResultBox5().SempreDecimali = False
+        GetResultBox5().Size = New System.Drawing.Size(64, 22)
+        GetResultBox5().TabIndex = 107
+        GetResultBox5().Text = "0.00"
+        GetResultBox5().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetResultBox5().Valore = 0.0R
+        GetResultBox5().ValoreMassimo = 1000.0R
+        GetResultBox5().ValoreMinimo = 0R
         '
         'SecondNumericBox
         '
-        GetSecondNumericBox().BackColor = System.Drawing.Color.LightGoldenrodYellow
-        GetSecondNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        GetSecondNumericBox().ConsentiZero = True
-        GetSecondNumericBox().Font = New System.Drawing.Font("", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetSecondNumericBox().Location = New System.Drawing.Point(90, 15)
-        GetSecondNumericBox().MantieniColore = False
-        GetSecondNumericBox().Multiline = True
-        GetSecondNumericBox().Name = ""
-        GetSecondNumericBox().NumeroCifreDecimali = 2
-        GetSecondNumericBox().ReadOnly = True
-        GetSecondNumericBox().SempreDecimali = False
-        GetSecondNumericBox().Size = New System.Drawing.Size(64, 22)
-        GetSecondNumericBox().TabIndex = 105
-        GetSecondNumericBox().Text = ""
-        GetSecondNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetSecondNumericBox().Valore = 0.0R
-        GetSecondNumericBox().ValoreMassimo = 1000.0R
-        GetSecondNumericBox().ValoreMinimo = 0R
+        GetResultBox4().BackColor = System.Drawing.Color.LightGoldenrodYellow
+        GetResultBox4().ColoreFocus = System.Drawing.Color.Ivory
+        GetResultBox4().ConsentiZero = True
+        GetResultBox4().Font = New System.Drawing.Font("", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetResultBox4().Location = New System.Drawing.Point(90, 15)
+        GetResultBox4().MantieniColore = False
+        GetResultBox4().Multiline = True
+        GetResultBox4().Name = ""
+        GetResultBox4().NumeroCifreDecimali = 2
+        GetResultBox4().ReadOnly = True
+        GetResultBox4().SempreDecimali = False
+        GetResultBox4().Size = New System.Drawing.Size(64, 22)
+        GetResultBox4().TabIndex = 105
+        GetResultBox4().Text = ""
+        GetResultBox4().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetResultBox4().Valore = 0.0R
+        GetResultBox4().ValoreMassimo = 1000.0R
+        GetResultBox4().ValoreMinimo = 0R
         '
         'R09Label
         '
@@ -1309,7 +1309,7 @@ Partial Class ELST_3_2_GradiniP
         'gbTensioni2
         '
         GetFifthGroupBox().BackColor = System.Drawing.Color.Ivory
-        GetFifthGroupBox().Controls.Add(GetThirdNumericBox())
+        GetFifthGroupBox().Controls.Add(GetResultBox6())
         GetFifthGroupBox().Controls.Add(GetFooterLabel())
         GetFifthGroupBox().Controls.Add(GetHeaderLabel())
         GetFifthGroupBox().Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1325,24 +1325,24 @@ Partial Class ELST_3_2_GradiniP
         '
         'bxRm_2
         '
-        GetThirdNumericBox().BackColor = System.Drawing.Color.LightGoldenrodYellow
-        GetThirdNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        GetThirdNumericBox().ConsentiZero = True
-        GetThirdNumericBox().Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        GetThirdNumericBox().Location = New System.Drawing.Point(190, 21)
-        GetThirdNumericBox().MantieniColore = False
-        GetThirdNumericBox().Multiline = True
-        GetThirdNumericBox().Name = "bxRm_2"
-        GetThirdNumericBox().NumeroCifreDecimali = 2
-        GetThirdNumericBox().ReadOnly = True
-        GetThirdNumericBox().SempreDecimali = False
-        GetThirdNumericBox().Size = New System.Drawing.Size(64, 18)
-        GetThirdNumericBox().TabIndex = 109
-        GetThirdNumericBox().Text = "0.00"
-        GetThirdNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        GetThirdNumericBox().Valore = 0.0R
-        GetThirdNumericBox().ValoreMassimo = 1000.0R
-        GetThirdNumericBox().ValoreMinimo = 0R
+        GetResultBox6().BackColor = System.Drawing.Color.LightGoldenrodYellow
+        GetResultBox6().ColoreFocus = System.Drawing.Color.Ivory
+        GetResultBox6().ConsentiZero = True
+        GetResultBox6().Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        GetResultBox6().Location = New System.Drawing.Point(190, 21)
+        GetResultBox6().MantieniColore = False
+        GetResultBox6().Multiline = True
+        GetResultBox6().Name = "bxRm_2"
+        GetResultBox6().NumeroCifreDecimali = 2
+        GetResultBox6().ReadOnly = True
+        GetResultBox6().SempreDecimali = False
+        GetResultBox6().Size = New System.Drawing.Size(64, 18)
+        GetResultBox6().TabIndex = 109
+        GetResultBox6().Text = "0.00"
+        GetResultBox6().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        GetResultBox6().Valore = 0.0R
+        GetResultBox6().ValoreMassimo = 1000.0R
+        GetResultBox6().ValoreMinimo = 0R
         '
         'lblS
         '
@@ -1369,8 +1369,8 @@ Partial Class ELST_3_2_GradiniP
         'Panel2
         '
         GetMainPanel().Controls.Add(Me.cmdSTAMPA)
-        GetMainPanel().Controls.Add(GetSaveButton())
-        GetMainPanel().Controls.Add(GetActionButton())
+        GetMainPanel().Controls.Add(GetCalculateButton())
+        GetMainPanel().Controls.Add(GetExitButton())
         GetMainPanel().Location = New System.Drawing.Point(730, 461)
         GetMainPanel().Name = "Panel2"
         GetMainPanel().Size = New System.Drawing.Size(220, 43)
@@ -1447,7 +1447,7 @@ Partial Class ELST_3_2_GradiniP
         Me.ClientSize = New System.Drawing.Size(990, 578)
         Me.ControlBox = False
         Me.Controls.Add(GetFilterPanel())
-        Me.Controls.Add(GetCancelButton())
+        Me.Controls.Add(GetHelpButton())
         Me.Controls.Add(GetBottomPanel())
         Me.Controls.Add(GetRightPanel())
         Me.Controls.Add(GetMainPanel())
