@@ -14,7 +14,7 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         ' matches no case and leaves only the bitmap drawn.
         If VanoSel = 0 Then Exit Sub
         ' The bitmap is drawn first so every diagram paints over it.
-        g.DrawImage(_slabBitmap, 0, 0)
+        g.DrawImage(_backgroundBitmap, 0, 0)
         Dim ptr As Drawing.Pen
         Dim brh As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.BackwardDiagonal, Color.Green, Color.White)
         Dim brhA As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.HorizontalBrick, Color.BurlyWood, Color.White)

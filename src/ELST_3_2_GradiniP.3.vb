@@ -21,11 +21,11 @@ Partial Public Class ELST_3_2_GradiniP
             Case 1
                 ' Scheme 1 also requires box 6, because it is a divisor in ComputeResults. Box 5
                 ' may be zero in every scheme.
-                If _firstBoxes(1).Valore = 0.0# OrElse _
-                   _firstBoxes(2).Valore = 0.0# OrElse _
-                   _firstBoxes(3).Valore = 0.0# OrElse _
-                   _firstBoxes(4).Valore = 0.0# OrElse _
-                   _firstBoxes(6).Valore = 0.0# OrElse _
+                If _inputBoxes(1).Valore = 0.0# OrElse _
+                   _inputBoxes(2).Valore = 0.0# OrElse _
+                   _inputBoxes(3).Valore = 0.0# OrElse _
+                   _inputBoxes(4).Valore = 0.0# OrElse _
+                   _inputBoxes(6).Valore = 0.0# OrElse _
                    GetNumericBox3().Valore = 0.0# OrElse _
                    GetNumericBox2().Valore = 0.0# OrElse _
                    GetNumericBox1().Valore = 0.0# _
@@ -37,10 +37,10 @@ Partial Public Class ELST_3_2_GradiniP
                     GetCalculateButton().Enabled = True
                 End If
             Case 2
-                If _firstBoxes(1).Valore = 0.0# OrElse _
-                   _firstBoxes(2).Valore = 0.0# OrElse _
-                   _firstBoxes(3).Valore = 0.0# OrElse _
-                   _firstBoxes(4).Valore = 0.0# OrElse _
+                If _inputBoxes(1).Valore = 0.0# OrElse _
+                   _inputBoxes(2).Valore = 0.0# OrElse _
+                   _inputBoxes(3).Valore = 0.0# OrElse _
+                   _inputBoxes(4).Valore = 0.0# OrElse _
                    GetNumericBox3().Valore = 0.0# OrElse _
                    GetNumericBox2().Valore = 0.0# OrElse _
                    GetNumericBox1().Valore = 0.0# _
@@ -52,10 +52,10 @@ Partial Public Class ELST_3_2_GradiniP
                     GetCalculateButton().Enabled = True
                 End If
             Case 3
-                If _firstBoxes(1).Valore = 0.0# OrElse _
-                   _firstBoxes(2).Valore = 0.0# OrElse _
-                   _firstBoxes(3).Valore = 0.0# OrElse _
-                   _firstBoxes(4).Valore = 0.0# OrElse _
+                If _inputBoxes(1).Valore = 0.0# OrElse _
+                   _inputBoxes(2).Valore = 0.0# OrElse _
+                   _inputBoxes(3).Valore = 0.0# OrElse _
+                   _inputBoxes(4).Valore = 0.0# OrElse _
                    GetNumericBox3().Valore = 0.0# OrElse _
                    GetNumericBox2().Valore = 0.0# OrElse _
                    GetNumericBox1().Valore = 0.0# _
@@ -67,10 +67,10 @@ Partial Public Class ELST_3_2_GradiniP
                     GetCalculateButton().Enabled = True
                 End If
             Case 4
-                If _firstBoxes(1).Valore = 0.0# OrElse _
-                   _firstBoxes(2).Valore = 0.0# OrElse _
-                   _firstBoxes(3).Valore = 0.0# OrElse _
-                   _firstBoxes(4).Valore = 0.0# OrElse _
+                If _inputBoxes(1).Valore = 0.0# OrElse _
+                   _inputBoxes(2).Valore = 0.0# OrElse _
+                   _inputBoxes(3).Valore = 0.0# OrElse _
+                   _inputBoxes(4).Valore = 0.0# OrElse _
                    GetNumericBox3().Valore = 0.0# OrElse _
                    GetNumericBox2().Valore = 0.0# OrElse _
                    GetNumericBox1().Valore = 0.0# _
@@ -110,7 +110,7 @@ Partial Public Class ELST_3_2_GradiniP
         Dim Ipal As Double
         Dim Er As Short
         Dim bp As Double
-        ' Only option 4 brings in the bp = 0.4 terms and reads Mp from the combo box text. The
+        ' Only a seismic zone brings in the bp = 0.4 terms and reads Mp from the combo box text. The
         ' text is converted implicitly, so a non-numeric entry raises a conversion error.
         ' Otherwise every bp and Mp term below is zero.
         If GetSeismicZoneYesOption().Checked = True Then
@@ -126,12 +126,12 @@ Partial Public Class ELST_3_2_GradiniP
         Select Case _activeIndex
             Case 1
                 ' Every entered value is divided by 100 before use, so an entry of 30 becomes 0.3.
-                Dim K1 As Double = _firstBoxes(1).Valore / 100.0#
-                Dim K2 As Double = _firstBoxes(2).Valore / 100.0#
-                Dim K3 As Double = _firstBoxes(3).Valore / 100.0#
-                Dim K4 As Double = _firstBoxes(4).Valore / 100.0#
-                Dim K5 As Double = _firstBoxes(5).Valore / 100.0#
-                Dim K6 As Double = _firstBoxes(6).Valore / 100.0#
+                Dim K1 As Double = _inputBoxes(1).Valore / 100.0#
+                Dim K2 As Double = _inputBoxes(2).Valore / 100.0#
+                Dim K3 As Double = _inputBoxes(3).Valore / 100.0#
+                Dim K4 As Double = _inputBoxes(4).Valore / 100.0#
+                Dim K5 As Double = _inputBoxes(5).Valore / 100.0#
+                Dim K6 As Double = _inputBoxes(6).Valore / 100.0#
                 qc = GetNumericBox5().Valore
                 qp = GetNumericBox4().Valore
                 Ipal = GetNumericBox3().Valore
@@ -212,11 +212,11 @@ Partial Public Class ELST_3_2_GradiniP
                 Dim A10 As Double
                 Dim A11 As Double
                 Dim Cf As Double
-                Dim K1 As Double = _firstBoxes(1).Valore / 100.0#
-                Dim K2 As Double = _firstBoxes(2).Valore / 100.0#
-                Dim K3 As Double = _firstBoxes(3).Valore / 100.0#
-                Dim K4 As Double = _firstBoxes(4).Valore / 100.0#
-                Dim K5 As Double = _firstBoxes(5).Valore / 100.0#
+                Dim K1 As Double = _inputBoxes(1).Valore / 100.0#
+                Dim K2 As Double = _inputBoxes(2).Valore / 100.0#
+                Dim K3 As Double = _inputBoxes(3).Valore / 100.0#
+                Dim K4 As Double = _inputBoxes(4).Valore / 100.0#
+                Dim K5 As Double = _inputBoxes(5).Valore / 100.0#
                 ' K4 must be non-zero to pass validation, so Kt stays non-zero for any
                 ' non-negative K5.
                 Dim Kt As Double = K4 + K5
@@ -280,12 +280,12 @@ Partial Public Class ELST_3_2_GradiniP
                 M(2) = 9.0# * Msdp * 0.0001 / (2.0# * K2 * K1)
                 M(8) = Msdp
             Case 3
-                Dim K1 As Double = _firstBoxes(1).Valore / 100.0#
-                Dim K2 As Double = _firstBoxes(2).Valore / 100.0#
-                Dim K3 As Double = _firstBoxes(3).Valore / 100.0#
-                Dim K4 As Double = _firstBoxes(4).Valore / 100.0#
-                Dim K5 As Double = _firstBoxes(5).Valore / 100.0#
-                Dim K6 As Double = _firstBoxes(6).Valore / 100.0#
+                Dim K1 As Double = _inputBoxes(1).Valore / 100.0#
+                Dim K2 As Double = _inputBoxes(2).Valore / 100.0#
+                Dim K3 As Double = _inputBoxes(3).Valore / 100.0#
+                Dim K4 As Double = _inputBoxes(4).Valore / 100.0#
+                Dim K5 As Double = _inputBoxes(5).Valore / 100.0#
+                Dim K6 As Double = _inputBoxes(6).Valore / 100.0#
                 ' Cf is the part of K3 beyond K5 + K6, clamped at zero. A1 is zero when there is
                 ' none, which removes the overhang terms below.
                 Dim Lb As Double = K5 + K6 / 2.0#
@@ -359,10 +359,10 @@ Partial Public Class ELST_3_2_GradiniP
                 Mar(2) = 4.0# * (5.0# * Msd / 4.0# + 3.0# * IcC / (2.0# * K4)) / (K2 * K4 * 10000.0#)
                 Formatting.NumberFormatter.TolleranzaArmatura(Mar, 2, M(5), Tol, Er, Er)
             Case 4
-                Dim K1 As Double = _firstBoxes(1).Valore / 100.0#
-                Dim K2 As Double = _firstBoxes(2).Valore / 100.0#
-                Dim K3 As Double = _firstBoxes(3).Valore / 100.0#
-                Dim K4 As Double = _firstBoxes(4).Valore / 100.0#
+                Dim K1 As Double = _inputBoxes(1).Valore / 100.0#
+                Dim K2 As Double = _inputBoxes(2).Valore / 100.0#
+                Dim K3 As Double = _inputBoxes(3).Valore / 100.0#
+                Dim K4 As Double = _inputBoxes(4).Valore / 100.0#
                 qp = GetNumericBox4().Valore
                 Ipal = GetNumericBox3().Valore
                 Isol = GetTotalNumericBox().Valore

@@ -24,32 +24,32 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         R09Label.Text = "Momento"
 
         ' dati e risultati dall'indice 1, come li legge il calcolo
-        _firstBoxes(1) = bnI01
-        _firstBoxes(2) = bnI02
-        _firstBoxes(3) = bnI03
-        _firstBoxes(4) = bnI04
-        _firstBoxes(5) = bnI05
-        _firstBoxes(6) = bnI06
+        _inputBoxes(1) = bnI01
+        _inputBoxes(2) = bnI02
+        _inputBoxes(3) = bnI03
+        _inputBoxes(4) = bnI04
+        _inputBoxes(5) = bnI05
+        _inputBoxes(6) = bnI06
         _resultBoxes(1) = bnR01
         _resultBoxes(2) = bnR02
         _resultBoxes(3) = bnR03
         _resultBoxes(4) = bnR04
         _resultBoxes(5) = bnR05
         _resultBoxes(6) = bnR06
-        _resultLabels(1) = G01Label
-        _resultLabels(2) = G02Label
-        _resultLabels(3) = G03Label
-        _resultLabels(4) = G04Label
-        _resultLabels(5) = G05Label
-        _resultLabels(6) = G06Label
-        _resultLabels(7) = G01aLabel
-        _resultLabels(8) = G02aLabel
-        _resultLabels(9) = G03aLabel
-        _resultLabels(10) = G04aLabel
-        _resultLabels(11) = G05aLabel
-        _resultLabels(12) = G06aLabel
+        _inputLabels(1) = G01Label
+        _inputLabels(2) = G02Label
+        _inputLabels(3) = G03Label
+        _inputLabels(4) = G04Label
+        _inputLabels(5) = G05Label
+        _inputLabels(6) = G06Label
+        _inputLabels(7) = G01aLabel
+        _inputLabels(8) = G02aLabel
+        _inputLabels(9) = G03aLabel
+        _inputLabels(10) = G04aLabel
+        _inputLabels(11) = G05aLabel
+        _inputLabels(12) = G06aLabel
         ' nessuna immagine di fondo per gli schemi: un foglio vuoto delle misure della lavagna
-        _slabBitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
+        _backgroundBitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
 
         ' tabella delle pietre: 10 campi di intestazione, il numero delle pietre, il segno di fine
         ' sezione, poi per ogni pietra nome, peso, resistenza a taglio, a flessione e tre coefficienti
@@ -61,16 +61,16 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
             Next
             Input(fileNum, nPietre)
             Input(fileNum, messaggio2)
-            ReDim _loadCases(nPietre)
+            ReDim _stones(nPietre)
             For i = 1 To nPietre
-                _loadCases(i) = New SteelCatalog.SectionCatalog.SectionRecord
-                Input(fileNum, messaggio2) : _loadCases(i).SetLabel(messaggio2)
-                Input(fileNum, valore) : _loadCases(i).SetWidth(valore)
-                Input(fileNum, valore) : _loadCases(i).SetHeight(valore)
-                Input(fileNum, valore) : _loadCases(i).SetDepth(valore)
-                Input(fileNum, valore) : _loadCases(i).SetRadius(valore)
-                Input(fileNum, valore) : _loadCases(i).SetPerimeter(valore)
-                Input(fileNum, valore) : _loadCases(i).SetRatio(valore)
+                _stones(i) = New SteelCatalog.SectionCatalog.SectionRecord
+                Input(fileNum, messaggio2) : _stones(i).SetLabel(messaggio2)
+                Input(fileNum, valore) : _stones(i).SetWidth(valore)
+                Input(fileNum, valore) : _stones(i).SetHeight(valore)
+                Input(fileNum, valore) : _stones(i).SetDepth(valore)
+                Input(fileNum, valore) : _stones(i).SetRadius(valore)
+                Input(fileNum, valore) : _stones(i).SetPerimeter(valore)
+                Input(fileNum, valore) : _stones(i).SetRatio(valore)
             Next
             FileClose(fileNum)
         Catch ex As Exception
@@ -80,8 +80,8 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
             Exit Sub
         End Try
         For i = 1 To nPietre
-            If _loadCases(i).GetLabel().Length > 32 Then _loadCases(i).SetLabel(_loadCases(i).GetLabel().Substring(0, 32))
-            cboPietra_Lastra.Items.Add(_loadCases(i).GetLabel())
+            If _stones(i).GetLabel().Length > 32 Then _stones(i).SetLabel(_stones(i).GetLabel().Substring(0, 32))
+            cboPietra_Lastra.Items.Add(_stones(i).GetLabel())
         Next
 
         cboDelta.SelectedIndex = 0
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
 
         ' ogni dato cambiato cancella i risultati e riesamina i dati
         For i = 1 To 6
-            AddHandler _firstBoxes(i).TextChanged, AddressOf OnDataChanged
+            AddHandler _inputBoxes(i).TextChanged, AddressOf OnDataChanged
         Next
         AddHandler bnC1.TextChanged, AddressOf OnDataChanged
         AddHandler bnC2.TextChanged, AddressOf OnDataChanged
@@ -122,9 +122,9 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
             _activeIndex = 4 : nDati = 4
         End If
         For i = 1 To 6
-            _firstBoxes(i).Visible = (i <= nDati)
-            _resultLabels(i).Visible = (i <= nDati)
-            _resultLabels(i + 6).Visible = (i <= nDati)
+            _inputBoxes(i).Visible = (i <= nDati)
+            _inputLabels(i).Visible = (i <= nDati)
+            _inputLabels(i + 6).Visible = (i <= nDati)
         Next
         ' solo lo schema 2 calcola il rapporto di equilibrio
         gbEquilibrio.Visible = (_activeIndex = 2)
@@ -153,15 +153,15 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
     End Sub
 
     ''' <summary>
-    ''' Stone records are indexed from 1, so combo item 0 reads _loadCases(1).
+    ''' Stone records are indexed from 1, so combo item 0 reads _stones(1).
     ''' </summary>
     Private Sub cboPietra_Lastra_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPietra_Lastra.SelectedIndexChanged
         Dim i As Integer = cboPietra_Lastra.SelectedIndex
-        GetNumericBox3().Valore = _loadCases(i + 1).GetWidth()
+        GetNumericBox3().Valore = _stones(i + 1).GetWidth()
         ' tensioni ammissibili: sigma = resistenza a flessione / coefficiente, tau = resistenza a
         ' taglio / due coefficienti
-        GetNumericBox2().Valore = _loadCases(i + 1).GetDepth() / _loadCases(i + 1).GetRadius()
-        GetNumericBox1().Valore = _loadCases(i + 1).GetHeight() / _loadCases(i + 1).GetPerimeter() / _loadCases(i + 1).GetRatio()
+        GetNumericBox2().Valore = _stones(i + 1).GetDepth() / _stones(i + 1).GetRadius()
+        GetNumericBox1().Valore = _stones(i + 1).GetHeight() / _stones(i + 1).GetPerimeter() / _stones(i + 1).GetRatio()
         Call OnDataChanged(sender, e)
     End Sub
 
@@ -215,8 +215,8 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
         ReportPrinter.scriviRigaVuota(N, 1)
         ReportPrinter.PrintIndentedLine(N, 0, gbGeometria.Text, True)
         For i = 1 To 6
-            If _firstBoxes(i).Visible Then
-                PrintValueLine(N, _resultLabels(i).Text & Space(26 - _resultLabels(i).Text.Length) & _resultLabels(i + 6).Text, _firstBoxes(i).Valore)
+            If _inputBoxes(i).Visible Then
+                PrintValueLine(N, _inputLabels(i).Text & Space(26 - _inputLabels(i).Text.Length) & _inputLabels(i + 6).Text, _inputBoxes(i).Valore)
             End If
         Next i
         ReportPrinter.scriviRigaVuota(N, 1)

@@ -95,20 +95,20 @@ Partial Public NotInheritable Class ELST_3_2_GradiniP
     ''' <summary>
     ''' VB array bounds are inclusive, so 0 To 12 gives 13 labels, indices 0 through 12.
     ''' </summary>
-    Private _resultLabels(0 To 12) As Label
+    Private _inputLabels(0 To 12) As Label
     ''' <summary>
     ''' 0 To 6 holds seven boxes; index 7 raises IndexOutOfRangeException.
     ''' </summary>
-    Private _firstBoxes(0 To 6) As BoxNumerico.BoxNumerico
+    Private _inputBoxes(0 To 6) As BoxNumerico.BoxNumerico
     ''' <summary>
-    ''' Same size as _firstBoxes: seven slots, indices 0 through 6.
+    ''' Same size as _inputBoxes: seven slots, indices 0 through 6.
     ''' </summary>
     Private _resultBoxes(0 To 6) As BoxNumerico.BoxNumerico
     ''' <summary>
     ''' Two slots only, indices 0 and 1.
     ''' </summary>
-    Private _loadCases(0 To 1) As SteelCatalog.SectionCatalog.SectionRecord
-    Private _slabBitmap As Bitmap
+    Private _stones(0 To 1) As SteelCatalog.SectionCatalog.SectionRecord
+    Private _backgroundBitmap As Bitmap
     Private _outputBitmap As Bitmap
 
 End Class
