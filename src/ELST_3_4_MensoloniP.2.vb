@@ -12,7 +12,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     ''' Writes the corbel sheet to a temporary rich-text file, pastes the drawing into it, shows it
     ''' in the viewer and then deletes the file.
     ''' </summary>
-    Private Sub PrintShelfLabels(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
+    Private Sub OnPrintClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
         'stampa mensolone
         Dim N As Integer
         Dim W As New RichTextBox
@@ -33,12 +33,12 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         'Stampo le misure
         ReportPrinter.PrintParagraph(N, 1)
         ReportPrinter.PrintIndentedLine(N, 0, StringTable.StringTable.GetString(211486), True)
-        ' The loop starts at 1, so _inputBoxes needs indices 1 to 6 and _gradeLabels needs 1 to
+        ' The loop starts at 1, so _inputBoxes needs indices 1 to 6 and _geometryLabels needs 1 to
         ' 12.
         For I = 1 To 6
-            ' _gradeLabels is read at 1 to 12, so each label here must be at most 26 characters
+            ' _geometryLabels is read at 1 to 12, so each label here must be at most 26 characters
             ' long, or Space gets a negative count and fails.
-            ReportPrinter.PrintIndentedLine(N, 4, PRN_NCOL(_gradeLabels(I).Text & Space(26 - _gradeLabels(I).Text.Length) & _gradeLabels(I + 6).Text, 32, StringTable.StringTable.GetString(211538)) _
+            ReportPrinter.PrintIndentedLine(N, 4, PRN_NCOL(_geometryLabels(I).Text & Space(26 - _geometryLabels(I).Text.Length) & _geometryLabels(I + 6).Text, 32, StringTable.StringTable.GetString(211538)) _
             & Space(3) & ReportPrinter.FitString(NumberFormatter.NUMERO20(_inputBoxes(I).Valore, 3), 3, 0), False)
         Next
         ReportPrinter.PrintParagraph(N, 1)
@@ -108,7 +108,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         My.Computer.FileSystem.DeleteFile(NumberFormatter.drnPC & "Elab.erd")
     End Sub
 
-    Private Sub HandleOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+    Private Sub HandleHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dialogs.MessageDialogs.ShowHelpTopic(Me, 9)
     End Sub
 

@@ -95,10 +95,10 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     Private Function cmdCHIUDI() As Button
         Return cmdUscita
     End Function
-    Private Function cmdopn() As Button
+    Private Function cmdGuida() As Button
         Return btnHelp
     End Function
-    Private Function Nomme() As Label
+    Private Function lblEsito() As Label
         Return lblEsito_Sfilamento
     End Function
     Private Function rb06() As Opzione.opzione
@@ -118,18 +118,18 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     End Function
 
     ' testi delle caselle della geometria e dell'esito
-    Private Const HJV_filius As String = "Incastro"
-    Private Const FERRO As String = "Sbalzo"
-    Private Const CLS As String = "Muro"
+    Private Const TESTO_INCASTRO As String = "Incastro"
+    Private Const TESTO_SBALZO As String = "Sbalzo"
+    Private Const TESTO_MURO As String = "Muro"
     ' l'esito si colora dagli ultimi caratteri (HighlightStatus): ...20 rosso, ...40 giallo, altri 0 neutro
     Private Const NR_ok As String = "VERIFICA SODDISFATTA"
     Private Const NR_not_satisfied As String = "VERIFICA NON SODDISFATTA - 20"
 
     ' immagine di fondo della lavagna, nella cartella del programma
-    Private Const casc As String = "ELST_MensoloniP.png"
+    Private Const NomeSfondo As String = "ELST_MensoloniP.png"
 
     ''' <summary>Nome del catalogo delle pietre: la radice seguita da "PIETRE" (ELSTPI.Z0Z).</summary>
-    Private Function nextFileName(ByVal radice As String) As String
+    Private Function NomeCatalogoPietre(ByVal radice As String) As String
         Return radice & "PIETRE"
     End Function
 
@@ -146,28 +146,28 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         cmdSTAMPA.Enabled = False
         Dim lavagna As Bitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
         Dim grafica As Graphics = Graphics.FromImage(lavagna)
-        DisegnaSchema_Ferri(If(rb06.Checked, 2, 1), grafica)
+        DisegnaSchema(If(rb06.Checked, 2, 1), grafica)
         grafica.Dispose()
         pbLavagna.Image = lavagna
         _boardBitmap = lavagna
     End Sub
 
     ''' <summary>Abilita il calcolo solo con geometria (il tratto rastremato può mancare) e pietra diverse da zero.</summary>
-    Private Sub Esegui_Verifica()
+    Private Sub Controlla_Dati()
         Dim completi As Boolean = PBox1.Valore <> 0 AndAlso PBox2.Valore <> 0 AndAlso PBox3.Valore <> 0
         For i As Integer = 1 To 5
             If _inputBoxes(i).Valore = 0 Then completi = False
         Next
         If completi Then
-            Nomme.Text = "DATI COMPLETI: ESEGUIRE IL CALCOLO - 00"
+            lblEsito.Text = "DATI COMPLETI: ESEGUIRE IL CALCOLO - 00"
         Else
-            Nomme.Text = "DATI INCOMPLETI - 40"
+            lblEsito.Text = "DATI INCOMPLETI - 40"
         End If
         btnCalcolo_Teta.Enabled = completi
     End Sub
 
-    Private Sub pnStato_Enter()
-        Nomme.Text = "GEOMETRIA NON AMMISSIBILE - 20"
+    Private Sub Segnala_Geometria_Errata()
+        lblEsito.Text = "GEOMETRIA NON AMMISSIBILE - 20"
         btnCalcolo_Teta.Enabled = False
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     ''' Disegna sul fondo il muro e il mensolone in scala con le sue misure e i carichi; tipo 2
     ''' aggiunge l'azione sismica verticale, tipo 0 non disegna nulla.
     ''' </summary>
-    Private Sub DisegnaSchema_Ferri(ByVal tipo As Integer, ByVal g As Graphics)
+    Private Sub DisegnaSchema(ByVal tipo As Integer, ByVal g As Graphics)
         If tipo = 0 Then Exit Sub
         g.DrawImage(_backgroundBitmap, 0, 0)
         Dim H As Double = _inputBoxes(2).Valore, hp As Double = _inputBoxes(3).Valore

@@ -86,8 +86,8 @@ Partial Class ELST_3_4_MensoloniP
 
     Private _inputBoxes(6) As BoxNumerico.BoxNumerico
     Private _resultBoxes(5) As BoxNumerico.BoxNumerico
-    Private _gradeLabels(12) As System.Windows.Forms.Label
-    Private _loadCases(1) As Global.SteelCatalog.SectionCatalog.SectionRecord
+    Private _geometryLabels(12) As System.Windows.Forms.Label
+    Private _stones(1) As Global.SteelCatalog.SectionCatalog.SectionRecord
     Private _backgroundBitmap As System.Drawing.Bitmap
     Private _boardBitmap As System.Drawing.Bitmap
 End Class

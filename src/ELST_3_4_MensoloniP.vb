@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     Public WithEvents lblGamma As System.Windows.Forms.Label
 
     Private Sub InitializeShelves(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
-        _backgroundBitmap = New Bitmap(IO.File.OpenRead(Formatting.NumberFormatter.PERCORSO_RISORSE & casc))
+        _backgroundBitmap = New Bitmap(IO.File.OpenRead(Formatting.NumberFormatter.PERCORSO_RISORSE & NomeSfondo))
 
         lblSigma2.Text = "σ"
         LabelTau2.Text = "τ"
@@ -37,18 +37,18 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         _inputBoxes(5) = MBox5
         _inputBoxes(6) = MBox6
 
-        _gradeLabels(1) = LabelG01
-        _gradeLabels(2) = LabelG02
-        _gradeLabels(3) = LabelG03
-        _gradeLabels(4) = LabelG04
-        _gradeLabels(5) = LabelG05
-        _gradeLabels(6) = LabelG06
-        _gradeLabels(7) = LabelG01a
-        _gradeLabels(8) = LabelG02a
-        _gradeLabels(9) = LabelG03a
-        _gradeLabels(10) = LabelG04a
-        _gradeLabels(11) = LabelG05a
-        _gradeLabels(12) = LabelG06a
+        _geometryLabels(1) = LabelG01
+        _geometryLabels(2) = LabelG02
+        _geometryLabels(3) = LabelG03
+        _geometryLabels(4) = LabelG04
+        _geometryLabels(5) = LabelG05
+        _geometryLabels(6) = LabelG06
+        _geometryLabels(7) = LabelG01a
+        _geometryLabels(8) = LabelG02a
+        _geometryLabels(9) = LabelG03a
+        _geometryLabels(10) = LabelG04a
+        _geometryLabels(11) = LabelG05a
+        _geometryLabels(12) = LabelG06a
 
         _resultBoxes(1) = GBox1
         _resultBoxes(2) = GBox2
@@ -57,18 +57,18 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         _resultBoxes(5) = GBox5
 
         _inputBoxes(4).ValoreMinimo = 20
-        LabelG01.Text = HJV_filius
-        LabelG01a.Text = FERRO
-        LabelG02.Text = HJV_filius
-        LabelG02a.Text = FERRO
-        LabelG03.Text = FERRO
-        LabelG03a.Text = CLS
-        LabelG04.Text = CLS
-        LabelG04a.Text = CLS
-        LabelG05.Text = FERRO
-        LabelG05a.Text = FERRO
-        LabelG06.Text = FERRO
-        LabelG06a.Text = FERRO
+        LabelG01.Text = TESTO_INCASTRO
+        LabelG01a.Text = TESTO_SBALZO
+        LabelG02.Text = TESTO_INCASTRO
+        LabelG02a.Text = TESTO_SBALZO
+        LabelG03.Text = TESTO_SBALZO
+        LabelG03a.Text = TESTO_MURO
+        LabelG04.Text = TESTO_MURO
+        LabelG04a.Text = TESTO_MURO
+        LabelG05.Text = TESTO_SBALZO
+        LabelG05a.Text = TESTO_SBALZO
+        LabelG06.Text = TESTO_SBALZO
+        LabelG06a.Text = TESTO_SBALZO
         _inputBoxes(1).Valore = 40
         _inputBoxes(2).Valore = 60
         _inputBoxes(3).Valore = 40
@@ -101,8 +101,8 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         Try
             TRY_File_Open = FreeFile()
             ' The catalogue file name is the resource path, "ELST", the first two characters
-            ' returned by nextFileName(""), and the extension ".Z0Z".
-            FileOpen(TRY_File_Open, Formatting.NumberFormatter.PERCORSO_RISORSE & "ELST" & nextFileName("").Substring(0, 2) & ".Z0Z", OpenMode.Input, , , -1)
+            ' returned by NomeCatalogoPietre(""), and the extension ".Z0Z".
+            FileOpen(TRY_File_Open, Formatting.NumberFormatter.PERCORSO_RISORSE & "ELST" & NomeCatalogoPietre("").Substring(0, 2) & ".Z0Z", OpenMode.Input, , , -1)
             ' The first ten fields are a header that is skipped. The record count follows, then
             ' one more field that is also skipped.
             For i = 1 To 10
@@ -111,19 +111,19 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
             Input(TRY_File_Open, NN)
             Input(TRY_File_Open, dL)
             ' The catalogue is 1-based like the other arrays here, so element 0 stays empty.
-            ReDim _loadCases(NN)
+            ReDim _stones(NN)
             For i = 1 To NN
-                _loadCases(i) = New SteelCatalog.SectionCatalog.SectionRecord()
+                _stones(i) = New SteelCatalog.SectionCatalog.SectionRecord()
                 ' Each record must hold its fields in this order: label, width, height, depth,
                 ' radius, perimeter, ratio. The Get call only gives the variable its starting
                 ' value, which Input then overwrites.
-                dL = _loadCases(i).GetLabel() : Input(TRY_File_Open, dL) : _loadCases(i).SetLabel(dL)
-                ramo = _loadCases(i).GetWidth() : Input(TRY_File_Open, ramo) : _loadCases(i).SetWidth(ramo)
-                vuot = _loadCases(i).GetHeight() : Input(TRY_File_Open, vuot) : _loadCases(i).SetHeight(vuot)
-                proh = _loadCases(i).GetDepth() : Input(TRY_File_Open, proh) : _loadCases(i).SetDepth(proh)
-                ramo = _loadCases(i).GetRadius() : Input(TRY_File_Open, ramo) : _loadCases(i).SetRadius(ramo)
-                ramo = _loadCases(i).GetPerimeter() : Input(TRY_File_Open, ramo) : _loadCases(i).SetPerimeter(ramo)
-                ramo = _loadCases(i).GetRatio() : Input(TRY_File_Open, ramo) : _loadCases(i).SetRatio(ramo)
+                dL = _stones(i).GetLabel() : Input(TRY_File_Open, dL) : _stones(i).SetLabel(dL)
+                ramo = _stones(i).GetWidth() : Input(TRY_File_Open, ramo) : _stones(i).SetWidth(ramo)
+                vuot = _stones(i).GetHeight() : Input(TRY_File_Open, vuot) : _stones(i).SetHeight(vuot)
+                proh = _stones(i).GetDepth() : Input(TRY_File_Open, proh) : _stones(i).SetDepth(proh)
+                ramo = _stones(i).GetRadius() : Input(TRY_File_Open, ramo) : _stones(i).SetRadius(ramo)
+                ramo = _stones(i).GetPerimeter() : Input(TRY_File_Open, ramo) : _stones(i).SetPerimeter(ramo)
+                ramo = _stones(i).GetRatio() : Input(TRY_File_Open, ramo) : _stones(i).SetRatio(ramo)
             Next
             FileClose(TRY_File_Open)
         Catch ex As Exception
@@ -134,57 +134,57 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         End Try
         For i = 1 To NN
             ' Labels longer than 32 characters are cut to 32 before they are listed.
-            If _loadCases(i).GetLabel().Length > 32 Then _loadCases(i).SetLabel(_loadCases(i).GetLabel().Substring(0, 32))
-            cboPietra_Mensole.Items.Add(_loadCases(i).GetLabel())
+            If _stones(i).GetLabel().Length > 32 Then _stones(i).SetLabel(_stones(i).GetLabel().Substring(0, 32))
+            cboPietra_Mensole.Items.Add(_stones(i).GetLabel())
         Next
 
         ' Index 0 is selected here, so the catalogue needs at least one record.
         rb02.SelectedIndex = 0 : cboPietra_Mensole.SelectedIndex = 0
         rb01.Checked = True : rb06.Checked = True
         cmdSTAMPA.Enabled = False
-        If Formatting.NumberFormatter.OPENFOLD Then cmdopn.Enabled = True Else cmdopn.Enabled = False
+        If Formatting.NumberFormatter.OPENFOLD Then cmdGuida.Enabled = True Else cmdGuida.Enabled = False
 
         ' The board is 10 pixels smaller than the picture box in each direction, so the box must
         ' be larger than 10 pixels or the Bitmap constructor throws.
         Dim lavagna As Bitmap = New Bitmap(pbLavagna.Width - 10, pbLavagna.Height - 10)
         Dim grafica As Graphics = Graphics.FromImage(lavagna)
-        DisegnaSchema_Ferri(2, grafica)
+        DisegnaSchema(2, grafica)
         grafica.Dispose()
         pbLavagna.Image = lavagna
         _boardBitmap = lavagna
 
 
         Call Aggiorna_Lavagna()
-        Call Esegui_Verifica()
+        Call Controlla_Dati()
     End Sub
 
     Private Sub OnResizeRedraw(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.ResizeEnd
         Call Aggiorna_Lavagna()
-        Call Esegui_Verifica()
+        Call Controlla_Dati()
     End Sub
 
     Private Sub OnSettingChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles nAlfa.SelectedIndexChanged, optSismaZ3.CheckedChanged
         Call Aggiorna_Lavagna()
-        Call Esegui_Verifica()
+        Call Controlla_Dati()
     End Sub
 
     Private Sub OnInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles BoxNumericoG06a.Leave, BoxNumericoG03.Leave, BoxNumericoG04.Leave, BoxNumericoG03a.Leave, BoxNumerico_D1.Leave, BoxNumerico_D2.Leave, BoxNumerico_C1.Leave, BoxNumerico_C2.Leave, boxPietra_M_x.Leave, BoxNumerico_A.Leave, BoxNumerico_B.Leave
         Call Aggiorna_Lavagna()
-        Call Esegui_Verifica()
+        Call Controlla_Dati()
     End Sub
 
     Private Sub OnStoneSelected(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboPietra_Mensole.SelectedIndexChanged
         Dim indice As Integer = cboPietra_Mensole.SelectedIndex
         ' The combo index starts at 0, but the catalogue starts at 1, hence the +1.
-        PBox1.Valore = _loadCases(indice + 1).GetWidth()
+        PBox1.Valore = _stones(indice + 1).GetWidth()
         ' Allowable values come from the stored fields. For example, a height of 300, perimeter of
         ' 2 and ratio of 1.5 give 300 / 2 / 1.5 = 100. Because these are Double divisions, a zero
         ' divisor gives Infinity or NaN rather than an exception.
-        PBox2.Valore = _loadCases(indice + 1).GetDepth() / _loadCases(indice + 1).GetRadius()
-        PBox3.Valore = _loadCases(indice + 1).GetHeight() / _loadCases(indice + 1).GetPerimeter() / _loadCases(indice + 1).GetRatio()
+        PBox2.Valore = _stones(indice + 1).GetDepth() / _stones(indice + 1).GetRadius()
+        PBox3.Valore = _stones(indice + 1).GetHeight() / _stones(indice + 1).GetPerimeter() / _stones(indice + 1).GetRatio()
 
         Call Aggiorna_Lavagna()
-        Call Esegui_Verifica()
+        Call Controlla_Dati()
     End Sub
 
     Private Sub OnViewToggled(ByVal e As System.Object, ByVal o As System.EventArgs) Handles optSismaZ4.CheckedChanged
@@ -198,20 +198,20 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     End Sub
 
     Private Sub HighlightStatus(ByVal e As System.Object, ByVal o As System.EventArgs) Handles lblEsito_Sfilamento.TextChanged
-        If Nomme.Text = "" Then Nomme.BackColor = Color.Linen : Nomme.ForeColor = Color.Blue : Exit Sub
+        If lblEsito.Text = "" Then lblEsito.BackColor = Color.Linen : lblEsito.ForeColor = Color.Blue : Exit Sub
         ' The colour depends on the last one or two characters of the verdict text.
-        Dim vio As String = Nomme.Text.Substring(Nomme.Text.Length - 1, 1)
+        Dim vio As String = lblEsito.Text.Substring(lblEsito.Text.Length - 1, 1)
         If vio = "0" Then
-            Dim nio As String = Nomme.Text.Substring(Nomme.Text.Length - 2, 1)
+            Dim nio As String = lblEsito.Text.Substring(lblEsito.Text.Length - 2, 1)
             If nio = "2" Then
-                Nomme.BackColor = Color.Red : Nomme.ForeColor = Color.Yellow
+                lblEsito.BackColor = Color.Red : lblEsito.ForeColor = Color.Yellow
             ElseIf nio = "4" Then
-                Nomme.BackColor = Color.Yellow : Nomme.ForeColor = Color.Red
+                lblEsito.BackColor = Color.Yellow : lblEsito.ForeColor = Color.Red
             Else
-                Nomme.BackColor = Color.Linen : Nomme.ForeColor = Color.Blue
+                lblEsito.BackColor = Color.Linen : lblEsito.ForeColor = Color.Blue
             End If
         Else
-            Nomme.BackColor = Color.Green : Nomme.ForeColor = Color.Black
+            lblEsito.BackColor = Color.Green : lblEsito.ForeColor = Color.Black
             ' This is the only line that enables printing, so printing becomes available only
             ' after a green verdict.
             cmdSTAMPA.Enabled = True
@@ -219,18 +219,18 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
     End Sub
 
 
-    Private Sub OnCalculateClicked(ByVal e As System.Object, ByVal o As System.EventArgs) Handles BoxNumericoG01a.Leave, BoxNumericoG02.Leave
+    Private Sub ValidateGeometry(ByVal e As System.Object, ByVal o As System.EventArgs) Handles BoxNumericoG01a.Leave, BoxNumericoG02.Leave
         Call Aggiorna_Lavagna()
         ' Input 2 must not be smaller than input 3, and input 5 must not be smaller than input 6.
         ' Otherwise the check is skipped and focus returns to the offending box. The defaults
         ' (60/40 and 90/20) satisfy both rules.
         If _inputBoxes(2).Valore < _inputBoxes(3).Valore Then
-            Dialogs.MessageDialogs.ShowErrorDetail(1, 1) : pnStato_Enter() : _inputBoxes(2).Focus() : Exit Sub
+            Dialogs.MessageDialogs.ShowErrorDetail(1, 1) : Segnala_Geometria_Errata() : _inputBoxes(2).Focus() : Exit Sub
         End If
         If _inputBoxes(5).Valore < _inputBoxes(6).Valore Then
-            Dialogs.MessageDialogs.ShowErrorDetail(1, 9) : pnStato_Enter() : _inputBoxes(5).Focus() : Exit Sub
+            Dialogs.MessageDialogs.ShowErrorDetail(1, 9) : Segnala_Geometria_Errata() : _inputBoxes(5).Focus() : Exit Sub
         End If
-        Call Esegui_Verifica()
+        Call Controlla_Dati()
     End Sub
 
     Private Sub OnCloseClicked(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdUscita.Click
@@ -250,11 +250,11 @@ Partial Public NotInheritable Class ELST_3_4_MensoloniP
         ' passes only when both values are within the selected stone's limits.
         If Math.Abs(verifica(3)) <= PBox2.Valore AndAlso Math.Abs(verifica(4)) <= PBox3.Valore Then segno = True
         If Not segno Then
-            Nomme.Font = New System.Drawing.Font("Comic Sans MS", 11.25, FontStyle.Bold)
-            Nomme.Text = NR_not_satisfied
+            lblEsito.Font = New System.Drawing.Font("Comic Sans MS", 11.25, FontStyle.Bold)
+            lblEsito.Text = NR_not_satisfied
         Else
-            Nomme.Font = New System.Drawing.Font("Tahoma", 11.25, FontStyle.Bold)
-            Nomme.Text = NR_ok
+            lblEsito.Font = New System.Drawing.Font("Tahoma", 11.25, FontStyle.Bold)
+            lblEsito.Text = NR_ok
         End If
         ' Elements 1 to 5 go to the result boxes. Element 0 holds only the status.
         _resultBoxes(1).Valore = verifica(1)
