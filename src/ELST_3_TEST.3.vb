@@ -45,11 +45,11 @@ Partial Public NotInheritable Class ELST_3_test
         ' CInt(True) is -1 in VB, so mode 1 gives 4 - 2 * (-1) = 6 rows and every other mode gives
         ' 4 - 0 = 4.
         CheckRow = 4 - 2 * CInt([Step] = 1)
-        ' Reads _groundLabels up to CheckRow + 2 and _resultBoxes up to CheckRow. So with 6 rows
+        ' Reads _captionLabels up to CheckRow + 2 and _resultBoxes up to CheckRow. So with 6 rows
         ' the arrays need indices up to 8 and 6.
         For TRow = 1 To CheckRow
             ' Space throws on a negative count, so each left label must be at most 26 characters.
-            ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(_groundLabels(TRow).Text & Space(26 - _groundLabels(TRow).Text.Length) & _groundLabels(TRow + 2).Text, 32, "TRovA") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(_resultBoxes(TRow).Valore, 3), 3, 0), False)
+            ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(_captionLabels(TRow).Text & Space(26 - _captionLabels(TRow).Text.Length) & _captionLabels(TRow + 2).Text, 32, "TRovA") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(_resultBoxes(TRow).Valore, 3), 3, 0), False)
         Next TRow
 
         ReportPrinter.PrintBlankLines(FileNum, 1)
@@ -58,33 +58,33 @@ Partial Public NotInheritable Class ELST_3_test
         ' Each count line prints only when the value is nonzero. The new-pair line is never
         ' printed in mode 4. Substring needs the label text to have at least 9 characters here and
         ' 11 in the next two lines.
-        If [Step] <> 4 AndAlso NewPairBox.Valore <> 0 Then ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(InfoLabelOne.Text.Substring(0, 9), 32, "RiCOnOSCiMenTo nUOVO PAIO") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(NewPairBox.Valore, 0), 3, 0), False)
-        If SamePairBox.Valore <> 0 Then ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(InfoLabelFour.Text.Substring(0, 11), 32, "STesSO PAIO") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(SamePairBox.Valore, 0), 3, 0), False)
-        If UnknownNewBox.Valore <> 0 Then ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(InfoLabelTwo.Text.Substring(0, 11), 32, "SCOnOSCIUTO NUOVO") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(UnknownNewBox.Valore, 0), 3, 0), False)
+        If [Step] <> 4 AndAlso nbEdgeLoad.Valore <> 0 Then ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(InfoLabelOne.Text.Substring(0, 9), 32, "RiCOnOSCiMenTo nUOVO PAIO") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(nbEdgeLoad.Valore, 0), 3, 0), False)
+        If nbFinishLoad.Valore <> 0 Then ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(InfoLabelFour.Text.Substring(0, 11), 32, "STesSO PAIO") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(nbFinishLoad.Valore, 0), 3, 0), False)
+        If nbLiveLoad.Valore <> 0 Then ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn(InfoLabelTwo.Text.Substring(0, 11), 32, "SCOnOSCIUTO NUOVO") & Space(3) & ReportPrinter.FitString(NumberFormatter.FormatValue(nbLiveLoad.Valore, 0), 3, 0), False)
 
         ReportPrinter.PrintBlankLines(FileNum, 1)
         ReportPrinter.PrintIndentedLine(FileNum, 0, "", True)
 
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI ORDINATO DENTRO TOLLERANZA", 32, "TR MEDI ORD:DT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox1.Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI ORDINATO TOTALE", 32, "TR MEDI ORD:TOT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox2.Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI DESTRUTTURATO DENTRO TOLLERANZA", 32, "TR MEDI DES:DT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox3.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI ORDINATO DENTRO TOLLERANZA", 32, "TR MEDI ORD:DT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(nbUnitWeight.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI ORDINATO TOTALE", 32, "TR MEDI ORD:TOT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(nbCheckValue1.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI DESTRUTTURATO DENTRO TOLLERANZA", 32, "TR MEDI DES:DT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(nbCheckValue2.Valore, -2), 8, 0), False)
 
         ReportPrinter.PrintBlankLines(FileNum, 1)
         ReportPrinter.PrintIndentedLine(FileNum, 0, "", True)
 
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI DESTRUTTURATO TOTALE", 32, "TR MEDI DES:TOT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox4.Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI PUNTUALI DENTRO TOLLERANZA", 32, "TR MEDI PUNT:DT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox5.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI DESTRUTTURATO TOTALE", 32, "TR MEDI DES:TOT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(BoxFormula_1.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI PUNTUALI DENTRO TOLLERANZA", 32, "TR MEDI PUNT:DT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(BoxFormula_2.Valore, -2), 8, 0), False)
 
         ReportPrinter.PrintBlankLines(FileNum, 1)
         ReportPrinter.PrintIndentedLine(FileNum, 0, "", True)
 
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI PUNTUALI TOTALE", 32, "TR MEDI PUNT:TOT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox6.Valore, -2), 8, 0), False)
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox7.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("TEMPO DI REAZIONE MEDI PUNTUALI TOTALE", 32, "TR MEDI PUNT:TOT") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(BoxFormula_3.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(BoxFormula_4.Valore, -2), 8, 0), False)
 
         ReportPrinter.PrintBlankLines(FileNum, 1)
         ReportPrinter.PrintIndentedLine(FileNum, 0, "", True)
 
-        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(ReactionTimeBox8.Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(FileNum, 4, FormatColumn("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(BoxFormula_5.Valore, -2), 8, 0), False)
 
         ReportPrinter.PrintBlankLines(FileNum, 2)
         ReportPrinter.PrintSeparator(FileNum)
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class ELST_3_test
         ' Replaces whatever the user had on the clipboard, because Paste can only insert the logo
         ' from there.
         Clipboard.Clear()
-        Clipboard.SetImage(_logoImage)
+        Clipboard.SetImage(_diagramImage)
         ' Find returns -1 when the marker is absent. The five selected characters are then
         ' replaced by the logo.
         CheckRow = RText.Find("GRAFICO PERCENTUALE...NON PREVISTO")
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class ELST_3_test
         Shell(Chr(34) + NumberFormatter.PrintProgram + Chr(34) + " /T /C " + Chr(34) + NumberFormatter.d_Path + "TESTO.txt" + Chr(34), AppWinStyle.NormalFocus, True)
         My.Computer.FileSystem.DeleteFile(NumberFormatter.d_Path + "TESTO.txt")
     End Sub
-    Private Sub NavigateByMode(sender As Object, e As System.EventArgs) Handles cmdAzione2.Click
+    Private Sub ShowHelpForStep(sender As Object, e As System.EventArgs) Handles cmdAzione2.Click
 
         Select Case [Step]
             Case 1

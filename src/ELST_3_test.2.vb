@@ -32,23 +32,23 @@ Partial Public NotInheritable Class ELST_3_test
         BoxN(1) = BoxN_1_1
         BoxN(2) = BoxN_1_2
         BoxN(3) = BoxN_1_3
-        Inputs(1) = BoxFormula_1
-        Inputs(2) = BoxFormula_2
-        Inputs(3) = BoxFormula_3
-        Inputs(4) = BoxFormula_4
-        Inputs(5) = BoxFormula_5
+        ResultBoxes(1) = BoxFormula_1
+        ResultBoxes(2) = BoxFormula_2
+        ResultBoxes(3) = BoxFormula_3
+        ResultBoxes(4) = BoxFormula_4
+        ResultBoxes(5) = BoxFormula_5
 
-        _groundLabels(1) = lblG01
-        _groundLabels(2) = lblG02
-        _groundLabels(3) = lblG02a
-        _groundLabels(4) = lblG01a
-        _groundLabels(5) = lblG03
-        _groundLabels(6) = lblG03a
-        _groundLabels(7) = lblR01
-        _groundLabels(8) = lblR05
-        BoxN(4) = Inputs(1)
-        BoxN(5) = Inputs(2)
-        BoxN(6) = Inputs(3)
+        _captionLabels(1) = lblG01
+        _captionLabels(2) = lblG02
+        _captionLabels(3) = lblG02a
+        _captionLabels(4) = lblG01a
+        _captionLabels(5) = lblG03
+        _captionLabels(6) = lblG03a
+        _captionLabels(7) = lblR01
+        _captionLabels(8) = lblR05
+        BoxN(4) = ResultBoxes(1)
+        BoxN(5) = ResultBoxes(2)
+        BoxN(6) = ResultBoxes(3)
 
         PointXInputs(1) = TxtTampA1a
         PointXInputs(2) = TxtTampA2a
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class ELST_3_test
         optTagliOTT.PerformClick()
     End Sub
 
-    Private Sub OnZoneOptionChanged(sender As Object, e As EventArgs) Handles optSecondaria.Click, optPrincipale.Click
+    Private Sub OnFixingTypeClick(sender As Object, e As EventArgs) Handles optSecondaria.Click, optPrincipale.Click
         Dim LBox As System.Drawing.Graphics
         ' Clearing the three boxes and disabling print means values and a passing result from the
         ' previous fixing type never carry over.
@@ -272,13 +272,13 @@ Partial Public NotInheritable Class ELST_3_test
         LBox.Dispose()
         Dim OldPic As System.Drawing.Image = pbLavagnaSchema.Image
         pbLavagnaSchema.Image = BPic
-        If OldPic IsNot Nothing AndAlso OldPic Is _logoImage Then OldPic.Dispose()
+        If OldPic IsNot Nothing AndAlso OldPic Is _diagramImage Then OldPic.Dispose()
         ' The same bitmap object is kept in both places, not a copy.
-        _logoImage = BPic
+        _diagramImage = BPic
 
         ' Formulas are refreshed only after the defaults are written, so they see the new
         ' geometry.
-        FormulePredefinite()
+        ClearResults()
         UpdateButtonState()
 
     End Sub
@@ -293,27 +293,27 @@ Partial Public NotInheritable Class ELST_3_test
             BoxCoeffC.Visible = False
         End If
 
-        FormulePredefinite()
+        ClearResults()
 
     End Sub
 
     Private Sub OnFirstInputChanged(sender As Object, e As EventArgs) Handles Txt1a.TextChanged
 
-        FormulePredefinite()
+        ClearResults()
         UpdateButtonState()
 
     End Sub
 
     Private Sub OnSecondInputChanged(sender As Object, e As EventArgs) Handles Txt1c.TextChanged
 
-        FormulePredefinite()
+        ClearResults()
         UpdateButtonState()
 
     End Sub
 
     Private Sub OnThirdInputChanged(sender As Object, e As EventArgs) Handles Txt1b.TextChanged
 
-        FormulePredefinite()
+        ClearResults()
         UpdateButtonState()
 
     End Sub
@@ -330,7 +330,7 @@ Partial Public NotInheritable Class ELST_3_test
         BoxFormula_17.Valore = DatiMat(i + 1).GetHeight() / DatiMat(i + 1).GetPerimeter() / DatiMat(i + 1).GetRatio()
 
 
-        FormulePredefinite()
+        ClearResults()
         UpdateButtonState()
 
     End Sub
@@ -375,7 +375,7 @@ Partial Public NotInheritable Class ELST_3_test
 
     Private Sub OnModeChanged(sender As Object, e As System.EventArgs) Handles PSismica.SelectedIndexChanged
 
-        FormulePredefinite()
+        ClearResults()
 
         Select Case [Step]
             Case 1
@@ -439,11 +439,11 @@ Partial Public NotInheritable Class ELST_3_test
         End If
 
         ' Results are copied to the output boxes whether or not the check passed.
-        Inputs(1).Valore = VetResult(1)
-        Inputs(2).Valore = VetResult(2)
-        Inputs(3).Valore = VetResult(5)
-        Inputs(4).Valore = VetResult(8)
-        Inputs(5).Valore = VetResult(9)
+        ResultBoxes(1).Valore = VetResult(1)
+        ResultBoxes(2).Valore = VetResult(2)
+        ResultBoxes(3).Valore = VetResult(5)
+        ResultBoxes(4).Valore = VetResult(8)
+        ResultBoxes(5).Valore = VetResult(9)
 
     End Sub
 

@@ -102,16 +102,16 @@ Partial Public Class ELST_3_test
 #Region "Reset spessori"
 
     ' Dopo ogni cambio dei dati i risultati mostrati non valgono più: si azzerano.
-    Private Sub FormulePredefinite()
-        ResetInputs()
+    Private Sub ClearResults()
+        ResetResults()
     End Sub
 
-    Private Sub ResetInputs()
+    Private Sub ResetResults()
         Dim index As Integer
         For index = 1 To 5
-            ' Resetting stops at the first missing input, so later inputs keep their values.
-            If Inputs(index) Is Nothing Then Exit Sub
-            Inputs(index).Valore = 0
+            ' Resetting stops at the first missing box, so later boxes keep their values.
+            If ResultBoxes(index) Is Nothing Then Exit Sub
+            ResultBoxes(index).Valore = 0
         Next
     End Sub
 #End Region

@@ -207,39 +207,6 @@ Partial Public Class ELST_3_test
     Private Function nbLiveLoad() As BoxNumerico.BoxNumerico
         Return Txt2f
     End Function
-    Private Function NewPairBox() As BoxNumerico.BoxNumerico
-        Return Txt2e
-    End Function
-    Private Function SamePairBox() As BoxNumerico.BoxNumerico
-        Return Txt2h
-    End Function
-    Private Function UnknownNewBox() As BoxNumerico.BoxNumerico
-        Return Txt2f
-    End Function
-    Private Function ReactionTimeBox1() As BoxNumerico.BoxNumerico
-        Return Txt2g
-    End Function
-    Private Function ReactionTimeBox2() As BoxNumerico.BoxNumerico
-        Return Ts
-    End Function
-    Private Function ReactionTimeBox3() As BoxNumerico.BoxNumerico
-        Return Tt
-    End Function
-    Private Function ReactionTimeBox4() As BoxNumerico.BoxNumerico
-        Return Tasd
-    End Function
-    Private Function ReactionTimeBox5() As BoxNumerico.BoxNumerico
-        Return Sasd
-    End Function
-    Private Function ReactionTimeBox6() As BoxNumerico.BoxNumerico
-        Return Sa
-    End Function
-    Private Function ReactionTimeBox7() As BoxNumerico.BoxNumerico
-        Return sR5c
-    End Function
-    Private Function ReactionTimeBox8() As BoxNumerico.BoxNumerico
-        Return sR6c
-    End Function
     Private Function optTagliOTT() As Opzione.opzione
         Return optSecondaria
     End Function
@@ -292,12 +259,12 @@ Partial Public Class ELST_3_test
     ''' <summary>
     ''' The declared bounds give 9, 7, 6 and 2 slots respectively, because index 0 counts.
     ''' </summary>
-    Private _groundLabels(8) As System.Windows.Forms.Label
+    Private _captionLabels(8) As System.Windows.Forms.Label
     Private _extraInputs(6) As BoxNumerico.BoxNumerico
-    Private Inputs(5) As BoxNumerico.BoxNumerico
+    Private ResultBoxes(5) As BoxNumerico.BoxNumerico
     Private _sectionRecords(1) As SteelCatalog.SectionCatalog.SectionRecord
     Private ProfileImage As System.Drawing.Bitmap
-    Private _logoImage As System.Drawing.Bitmap
+    Private _diagramImage As System.Drawing.Bitmap
     ''' <summary>
     ''' Arrays sized with this constant get _maxRows + 1 slots, 0 to 20, because a Visual Basic
     ''' array declaration gives the upper bound, not the length. The twenty pairs of vertex boxes,
