@@ -43,59 +43,59 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
             MomentResultBox().Valore = 0
             Return False
         Else
-            _joistSpan = JoistSpacingBox().Valore
-            _deflectionLimit = BeamWeightBox().Valore
-            _additionalLoad = LineLoadBox().Valore + (DistributionStructureBox().Valore + FillBox().Valore + FloorFinishBox().Valore + OtherPermanentBox().Valore) * _joistSpan
-            ' UpperOffset and _tipLoad first hold the quasi-permanent weights: self weight and
+            _joistSpacing = JoistSpacingBox().Valore
+            _beamWeight = BeamWeightBox().Valore
+            _additionalLoad = LineLoadBox().Valore + (DistributionStructureBox().Valore + FillBox().Valore + FloorFinishBox().Valore + OtherPermanentBox().Valore) * _joistSpacing
+            ' _seismicLineForce and _tipLoad first hold the quasi-permanent weights: self weight and
             ' permanent loads, plus each variable action times its psi2. Area loads are multiplied
-            ' by _joistSpan to become line loads. LineLoadBox and VariableLineLoadBox are already
+            ' by _joistSpacing to become line loads. LineLoadBox and VariableLineLoadBox are already
             ' per length, so they are not multiplied.
-            UpperOffset = _deflectionLimit + _additionalLoad + _snowLoads.PSI_2 * SnowLoadBox().Valore * _joistSpan + LineLoadPsi2Box().Valore * VariableLineLoadBox().Valore + _accidentalLoad.PSI_2 * LiveLoadBox().Valore * _joistSpan + OtherPsi2Box().Valore * OtherVariableLoadBox().Valore * _joistSpan
-            _permanentLoadBottom = TipPermanentLoadBox().Valore * _joistSpan
-            _tipLoad = _permanentLoadBottom + ParapetPsi2Box().Valore * ParapetLoadBox().Valore * _joistSpan
+            _seismicLineForce = _beamWeight + _additionalLoad + _snowLoads.PSI_2 * SnowLoadBox().Valore * _joistSpacing + LineLoadPsi2Box().Valore * VariableLineLoadBox().Valore + _accidentalLoad.PSI_2 * LiveLoadBox().Valore * _joistSpacing + OtherPsi2Box().Valore * OtherVariableLoadBox().Valore * _joistSpacing
+            _tipPermanentLoad = TipPermanentLoadBox().Valore * _joistSpacing
+            _tipLoad = _tipPermanentLoad + ParapetPsi2Box().Valore * ParapetLoadBox().Valore * _joistSpacing
 
             'Calcolo sisma
-            _naturalPeriod = CalculateAngularFrequency(UpperOffset, _tipLoad)
+            _naturalPeriod = CalculateNaturalPeriod(_seismicLineForce, _tipLoad)
             _seismicLoad.PeriodoProprio = _naturalPeriod
             SeismicAccelerationBox().Valore = _seismicLoad.AccelerazioneSismicaV
             ' Divides the weight by 9.806 to get mass, then multiplies by the acceleration. For
             ' example, 9.806 with an acceleration of 2 gives 2.
-            UpperOffset = UpperOffset / 9.806 * SeismicAccelerationBox().Valore
+            _seismicLineForce = _seismicLineForce / 9.806 * SeismicAccelerationBox().Valore
             _tipLoad = _tipLoad / 9.806 * SeismicAccelerationBox().Valore
-            ' la relazione legge la forza sismica in punta come LowerOffset e PuntSx
-            LowerOffset = _tipLoad : PuntSx = _tipLoad
+            ' la relazione legge la forza sismica in punta come _seismicTipForce e PuntSx
+            _seismicTipForce = _tipLoad : PuntSx = _tipLoad
 
-            ' DetailLevel is reset on each run and counts the variable actions that are nonzero.
-            DetailLevel = 0
-            Dim shearSelfWeight As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, _deflectionLimit, 0)
-            Dim momentSelfWeight As Double = ComputeMomentEffect(OverhangBox().Valore, _deflectionLimit, 0, 0)
-            Dim shearPermanent As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, _additionalLoad, _permanentLoadBottom)
-            Dim momentPermanent As Double = ComputeMomentEffect(OverhangBox().Valore, _additionalLoad, _permanentLoadBottom, 0)
+            ' VariableActionCount is reset on each run and counts the variable actions that are nonzero.
+            VariableActionCount = 0
+            Dim shearSelfWeight As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, _beamWeight, 0)
+            Dim momentSelfWeight As Double = ComputeMomentEffect(OverhangBox().Valore, _beamWeight, 0, 0)
+            Dim shearPermanent As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, _additionalLoad, _tipPermanentLoad)
+            Dim momentPermanent As Double = ComputeMomentEffect(OverhangBox().Valore, _additionalLoad, _tipPermanentLoad, 0)
 
 
-            If SnowLoadBox().Valore <> 0 Then DetailLevel += 1
-            Dim shearSnow As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, SnowLoadBox().Valore * _joistSpan, 0)
-            Dim momentSnow As Double = ComputeMomentEffect(OverhangBox().Valore, SnowLoadBox().Valore * _joistSpan, 0, 0)
+            If SnowLoadBox().Valore <> 0 Then VariableActionCount += 1
+            Dim shearSnow As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, SnowLoadBox().Valore * _joistSpacing, 0)
+            Dim momentSnow As Double = ComputeMomentEffect(OverhangBox().Valore, SnowLoadBox().Valore * _joistSpacing, 0, 0)
 
-            If VariableLineLoadBox().Valore <> 0 Then DetailLevel += 1
+            If VariableLineLoadBox().Valore <> 0 Then VariableActionCount += 1
             Dim shearLineLoad As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, VariableLineLoadBox().Valore, 0)
             Dim momentLineLoad As Double = ComputeMomentEffect(OverhangBox().Valore, VariableLineLoadBox().Valore, 0, 0)
 
-            If ParapetLoadBox().Valore <> 0 OrElse ParapetMomentBox().Valore <> 0 Then DetailLevel += 1
-            Dim shearParapet As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, 0, ParapetLoadBox().Valore * _joistSpan)
-            Dim momentParapet As Double = ComputeMomentEffect(OverhangBox().Valore, 0, ParapetLoadBox().Valore * _joistSpan,
-                                                    ParapetMomentBox().Valore * _joistSpan)
+            If ParapetLoadBox().Valore <> 0 OrElse ParapetMomentBox().Valore <> 0 Then VariableActionCount += 1
+            Dim shearParapet As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, 0, ParapetLoadBox().Valore * _joistSpacing)
+            Dim momentParapet As Double = ComputeMomentEffect(OverhangBox().Valore, 0, ParapetLoadBox().Valore * _joistSpacing,
+                                                    ParapetMomentBox().Valore * _joistSpacing)
 
-            If LiveLoadBox().Valore <> 0 Then DetailLevel += 1
-            Dim shearLive As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, LiveLoadBox().Valore * _joistSpan, 0)
-            Dim momentLive As Double = ComputeMomentEffect(OverhangBox().Valore, LiveLoadBox().Valore * _joistSpan, 0, 0)
+            If LiveLoadBox().Valore <> 0 Then VariableActionCount += 1
+            Dim shearLive As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, LiveLoadBox().Valore * _joistSpacing, 0)
+            Dim momentLive As Double = ComputeMomentEffect(OverhangBox().Valore, LiveLoadBox().Valore * _joistSpacing, 0, 0)
 
-            If OtherVariableLoadBox().Valore <> 0 Then DetailLevel += 1
-            Dim shearOther As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, OtherVariableLoadBox().Valore * _joistSpan, 0)
-            Dim momentOther As Double = ComputeMomentEffect(OverhangBox().Valore, OtherVariableLoadBox().Valore * _joistSpan, 0, 0)
+            If OtherVariableLoadBox().Valore <> 0 Then VariableActionCount += 1
+            Dim shearOther As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, OtherVariableLoadBox().Valore * _joistSpacing, 0)
+            Dim momentOther As Double = ComputeMomentEffect(OverhangBox().Valore, OtherVariableLoadBox().Valore * _joistSpacing, 0, 0)
 
-            Dim shearSeismic As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, UpperOffset, _tipLoad)
-            Dim momentSeismic As Double = ComputeMomentEffect(OverhangBox().Valore, UpperOffset, _tipLoad, 0)
+            Dim shearSeismic As Double = ComputeDistributedLoadEffect(OverhangBox().Valore, _seismicLineForce, _tipLoad)
+            Dim momentSeismic As Double = ComputeMomentEffect(OverhangBox().Valore, _seismicLineForce, _tipLoad, 0)
 
             ' The base term is 1.3 times self weight plus PermanentFactorBox times the other
             ' permanent loads, and it is shared by combinations 1 to 5.
@@ -103,63 +103,63 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
             Dim momentBase As Double = (1.3 * momentSelfWeight + PermanentFactorBox().Valore * momentPermanent)
 
             ' Combination 0 is the seismic one: permanent loads and seismic effect at full value,
-            ' with every variable action at its psi2. FirstValues and SecondValues must already
+            ' with every variable action at its psi2. ShearValues and MomentValues must already
             ' hold at least six elements before this runs.
-            FirstValues(0) = shearSelfWeight + shearPermanent + shearSeismic + _snowLoads.PSI_2 * shearSnow +
+            ShearValues(0) = shearSelfWeight + shearPermanent + shearSeismic + _snowLoads.PSI_2 * shearSnow +
                 LineLoadPsi2Box().Valore * shearLineLoad + ParapetPsi2Box().Valore * shearParapet +
                 _accidentalLoad.PSI_2 * shearLive + OtherPsi2Box().Valore * shearOther
-            SecondValues(0) = momentSelfWeight + momentPermanent + momentSeismic + _snowLoads.PSI_2 * momentSnow +
+            MomentValues(0) = momentSelfWeight + momentPermanent + momentSeismic + _snowLoads.PSI_2 * momentSnow +
                 LineLoadPsi2Box().Valore * momentLineLoad + ParapetPsi2Box().Valore * momentParapet +
                 _accidentalLoad.PSI_2 * momentLive + OtherPsi2Box().Valore * momentOther
 
             ' In combinations 1 to 5, one variable action in turn leads at 1.5. The others enter
             ' at 1.5 times psi0. Here snow leads, then line load, parapet, live and other.
-            FirstValues(1) = shearBase + 1.5 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
+            ShearValues(1) = shearBase + 1.5 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
                 1.5 * ParapetPsi0Box().Valore * shearParapet + 1.5 * _accidentalLoad.PSI_0 * shearLive +
                 1.5 * OtherPsi0Box().Valore * shearOther
-            SecondValues(1) = momentBase + 1.5 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
+            MomentValues(1) = momentBase + 1.5 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
                 1.5 * ParapetPsi0Box().Valore * momentParapet + 1.5 * _accidentalLoad.PSI_0 * momentLive +
                 1.5 * OtherPsi0Box().Valore * momentOther
 
-            FirstValues(2) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * shearLineLoad +
+            ShearValues(2) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * shearLineLoad +
                 1.5 * ParapetPsi0Box().Valore * shearParapet + 1.5 * _accidentalLoad.PSI_0 * shearLive +
                 1.5 * OtherPsi0Box().Valore * shearOther
-            SecondValues(2) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * momentLineLoad +
+            MomentValues(2) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * momentLineLoad +
                 1.5 * ParapetPsi0Box().Valore * momentParapet + 1.5 * _accidentalLoad.PSI_0 * momentLive +
                 1.5 * OtherPsi0Box().Valore * momentOther
 
-            FirstValues(3) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
+            ShearValues(3) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
                 1.5 * shearParapet + 1.5 * _accidentalLoad.PSI_0 * shearLive + 1.5 * OtherPsi0Box().Valore * shearOther
-            SecondValues(3) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
+            MomentValues(3) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
                 1.5 * momentParapet + 1.5 * _accidentalLoad.PSI_0 * momentLive + 1.5 * OtherPsi0Box().Valore * momentOther
 
-            FirstValues(4) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
+            ShearValues(4) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
                 1.5 * ParapetPsi0Box().Valore * shearParapet + 1.5 * shearLive +
                 1.5 * OtherPsi0Box().Valore * shearOther
-            SecondValues(4) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
+            MomentValues(4) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
                 1.5 * ParapetPsi0Box().Valore * momentParapet + 1.5 * momentLive +
                 1.5 * OtherPsi0Box().Valore * momentOther
 
-            FirstValues(5) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
+            ShearValues(5) = shearBase + 1.5 * _snowLoads.PSI_0 * shearSnow + 1.5 * LineLoadPsi0Box().Valore * shearLineLoad +
                 1.5 * ParapetPsi0Box().Valore * shearParapet + 1.5 * _accidentalLoad.PSI_0 * shearLive +
                 1.5 * shearOther
-            SecondValues(5) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
+            MomentValues(5) = momentBase + 1.5 * _snowLoads.PSI_0 * momentSnow + 1.5 * LineLoadPsi0Box().Valore * momentLineLoad +
                 1.5 * ParapetPsi0Box().Valore * momentParapet + 1.5 * _accidentalLoad.PSI_0 * momentLive +
                 1.5 * momentOther
 
             ' The design shear and moment are the largest of the six combinations.
-            ShearResultBox().Valore = Formatting.NumberFormatter.MaxValue(FirstValues)
-            MomentResultBox().Valore = Formatting.NumberFormatter.MaxValue(SecondValues)
+            ShearResultBox().Valore = Formatting.NumberFormatter.MaxValue(ShearValues)
+            MomentResultBox().Valore = Formatting.NumberFormatter.MaxValue(MomentValues)
 
             ' Self weight and permanent loads form one distributed load, with the tip permanent
             ' load as the end load.
-            Dim deflectionPermanent As Double = ComputeDeflection(OverhangBox().Valore, _deflectionLimit + _additionalLoad, _permanentLoadBottom, 0)
-            Dim deflectionSnow As Double = ComputeDeflection(OverhangBox().Valore, SnowLoadBox().Valore * _joistSpan, 0, 0)
+            Dim deflectionPermanent As Double = ComputeDeflection(OverhangBox().Valore, _beamWeight + _additionalLoad, _tipPermanentLoad, 0)
+            Dim deflectionSnow As Double = ComputeDeflection(OverhangBox().Valore, SnowLoadBox().Valore * _joistSpacing, 0, 0)
             Dim deflectionLineLoad As Double = ComputeDeflection(OverhangBox().Valore, VariableLineLoadBox().Valore, 0, 0)
-            Dim deflectionParapet As Double = ComputeDeflection(OverhangBox().Valore, 0, ParapetLoadBox().Valore * _joistSpan,
-                                                    ParapetMomentBox().Valore * _joistSpan)
-            Dim deflectionLive As Double = ComputeDeflection(OverhangBox().Valore, LiveLoadBox().Valore * _joistSpan, 0, 0)
-            Dim deflectionOther As Double = ComputeDeflection(OverhangBox().Valore, OtherVariableLoadBox().Valore * _joistSpan, 0, 0)
+            Dim deflectionParapet As Double = ComputeDeflection(OverhangBox().Valore, 0, ParapetLoadBox().Valore * _joistSpacing,
+                                                    ParapetMomentBox().Valore * _joistSpacing)
+            Dim deflectionLive As Double = ComputeDeflection(OverhangBox().Valore, LiveLoadBox().Valore * _joistSpacing, 0, 0)
+            Dim deflectionOther As Double = ComputeDeflection(OverhangBox().Valore, OtherVariableLoadBox().Valore * _joistSpacing, 0, 0)
             Dim quasiPermanentVariable As Double = _snowLoads.PSI_2 * deflectionSnow + LineLoadPsi2Box().Valore * deflectionLineLoad +
                 ParapetPsi2Box().Valore * deflectionParapet + _accidentalLoad.PSI_2 * deflectionLive +
                 OtherPsi2Box().Valore * deflectionOther
@@ -268,33 +268,33 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
         Dim I As Integer = 0
 
         If _printCount = 1 Then
-            _caption = ""
-            _caption += StringTable.StringTable.GetString(234212)
+            _reportText = ""
+            _reportText += StringTable.StringTable.GetString(234212)
         Else
-            _caption += StringTable.StringTable.GetString(234364)
+            _reportText += StringTable.StringTable.GetString(234364)
             ' Heading numbering restarts at 0 for each report. Each builder takes I ByRef, so it
             ' advances the count for the next one.
             I = 0
         End If
 
-        _caption += StringTable.StringTable.GetString(234374)
-        _caption += BuildSectionText(I)
-        _caption += BuildLoadDescription(I)
-        _caption += BuildStructuralSummary(I)
-        _caption += BuildSummarySection(I)
-        _caption += BuildValuesSection(I)
-        _caption += BuildFirstRangeReport(I)
-        _caption += BuildSecondRangeReport(I)
-        _caption += StringTable.StringTable.GetString(234444)
+        _reportText += StringTable.StringTable.GetString(234374)
+        _reportText += BuildSectionText(I)
+        _reportText += BuildLoadDescription(I)
+        _reportText += BuildStructuralSummary(I)
+        _reportText += BuildSummarySection(I)
+        _reportText += BuildValuesSection(I)
+        _reportText += BuildFirstRangeReport(I)
+        _reportText += BuildSecondRangeReport(I)
+        _reportText += StringTable.StringTable.GetString(234444)
 
-        _caption += New String("_"c, 20) & StringTable.StringTable.GetString(234456)
+        _reportText += New String("_"c, 20) & StringTable.StringTable.GetString(234456)
 
-        _caption += StringTable.StringTable.GetString(234464) & Format(Now(), StringTable.StringTable.GetString(234500)) & StringTable.StringTable.GetString(234536) & TimeString & StringTable.StringTable.GetString(234542)
+        _reportText += StringTable.StringTable.GetString(234464) & Format(Now(), StringTable.StringTable.GetString(234500)) & StringTable.StringTable.GetString(234536) & TimeString & StringTable.StringTable.GetString(234542)
 
         ' The With block closes the writer, so the file is complete before the viewer is started
         ' below.
         With New IO.StreamWriter(Formatting.NumberFormatter.The_Path & StringTable.StringTable.GetString(234548))
-            .Write(_caption)
+            .Write(_reportText)
             .Close()
         End With
 

@@ -11,7 +11,7 @@ Imports Printing
 Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
     Inherits System.Windows.Forms.Form
 
-    Private LowerOffset As Double
+    Private _seismicTipForce As Double
 
     ''' <summary>
     ''' Builds the load part of the report: spacing first, then distributed loads, snow and seismic
@@ -176,28 +176,28 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
         t = t & StringTable.StringTable.GetString(240524)
         t = t & StringTable.StringTable.GetString(240532)
 
-        ' The deflection limit line is always present, whatever the loads.
-        t = t & StringTable.StringTable.GetString(240572) & ReportPrinter.FitString(_deflectionLimit.ToString(StringTable.StringTable.GetString(240590)), 6, 0) & StringTable.StringTable.GetString(240598)
+        ' The beam weight line is always present, whatever the loads.
+        t = t & StringTable.StringTable.GetString(240572) & ReportPrinter.FitString(_beamWeight.ToString(StringTable.StringTable.GetString(240590)), 6, 0) & StringTable.StringTable.GetString(240598)
 
-        If _additionalLoad + _permanentLoadBottom > 0 Then
+        If _additionalLoad + _tipPermanentLoad > 0 Then
             t = t & StringTable.StringTable.GetString(240622)
             If _additionalLoad <> 0 Then
                 t = t & StringTable.StringTable.GetString(240662) & ReportPrinter.FitString(_additionalLoad.ToString(StringTable.StringTable.GetString(240680)), 6, 0) & StringTable.StringTable.GetString(240688)
             End If
-            If _permanentLoadBottom <> 0 Then
-                t = t & StringTable.StringTable.GetString(240712) & ReportPrinter.FitString(_permanentLoadBottom.ToString(StringTable.StringTable.GetString(240730)), 6, 0) & StringTable.StringTable.GetString(240738)
+            If _tipPermanentLoad <> 0 Then
+                t = t & StringTable.StringTable.GetString(240712) & ReportPrinter.FitString(_tipPermanentLoad.ToString(StringTable.StringTable.GetString(240730)), 6, 0) & StringTable.StringTable.GetString(240738)
             End If
         End If
 
-        ' The offsets are shown only under a positive seismic load. A nonzero offset with no
+        ' The seismic forces are shown only under a positive seismic load. A nonzero force with no
         ' seismic load is not printed.
         If qSisma.Valore > 0 Then
             t = t & StringTable.StringTable.GetString(240762)
-            If UpperOffset <> 0 Then
-                t = t & StringTable.StringTable.GetString(240790) & ReportPrinter.FitString(UpperOffset.ToString(StringTable.StringTable.GetString(240808)), 6, 0) & StringTable.StringTable.GetString(240816)
+            If _seismicLineForce <> 0 Then
+                t = t & StringTable.StringTable.GetString(240790) & ReportPrinter.FitString(_seismicLineForce.ToString(StringTable.StringTable.GetString(240808)), 6, 0) & StringTable.StringTable.GetString(240816)
             End If
-            If LowerOffset <> 0 Then
-                t = t & StringTable.StringTable.GetString(240840) & ReportPrinter.FitString(LowerOffset.ToString(StringTable.StringTable.GetString(240858)), 6, 0) & StringTable.StringTable.GetString(240866)
+            If _seismicTipForce <> 0 Then
+                t = t & StringTable.StringTable.GetString(240840) & ReportPrinter.FitString(_seismicTipForce.ToString(StringTable.StringTable.GetString(240858)), 6, 0) & StringTable.StringTable.GetString(240866)
             End If
         End If
 

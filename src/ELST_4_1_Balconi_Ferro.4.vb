@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
 
 #Region "Stampa"
     ''' <summary>
-    ''' Builds the header rows of the values table. With DetailLevel above zero it writes three
+    ''' Builds the header rows of the values table. With VariableActionCount above zero it writes three
     ''' header rows; otherwise it writes one.
     ''' </summary>
     Private Function BuildSummarySection(ByRef RowIndex As Integer) As String
@@ -19,7 +19,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
 
         Riga = ""
 
-        If DetailLevel > 0 Then
+        If VariableActionCount > 0 Then
             Riga = Riga & ""
             Riga = Riga & ""
             Riga = Riga & ""
@@ -34,9 +34,9 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
         End If
         Stringa = Stringa & NumberFormatter.intestaCampiXLS(Riga, 1) & ""
 
-        ' This must use the same condition as the UpperOffset + PuntSx row in BuildValuesSection,
+        ' This must use the same condition as the _seismicLineForce + PuntSx row in BuildValuesSection,
         ' so the extra header appears only when that row is written.
-        If UpperOffset + PuntSx > 0 Then
+        If _seismicLineForce + PuntSx > 0 Then
             Riga = ""
             Stringa = Stringa & NumberFormatter.intestaCampiXLS(Riga, 1) & ""
         End If
@@ -45,8 +45,8 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
     End Function
 
     ''' <summary>
-    ''' Writes one row per item. FirstValues and SecondValues need index 1 when DetailLevel is 0,
-    ''' and indices 1 to 5 otherwise. Index 0 is read only when UpperOffset + PuntSx is above zero.
+    ''' Writes one row per item. ShearValues and MomentValues need index 1 when VariableActionCount is 0,
+    ''' and indices 1 to 5 otherwise. Index 0 is read only when _seismicLineForce + PuntSx is above zero.
     ''' </summary>
     Private Function BuildValuesSection(ByRef RowIndex As Integer) As String
         Dim Conta As Integer
@@ -54,19 +54,19 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
 
         Conta = 0
         ' This row has no sequence number, so it does not advance Conta.
-        If UpperOffset + PuntSx > 0 Then
+        If _seismicLineForce + PuntSx > 0 Then
             Stringa = Stringa & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(0).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(0).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(0).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(0).ToString(""), 6, 0) & ""
         End If
 
-        ' With DetailLevel 0 only the item at index 1 is written, and the method returns early.
+        ' With VariableActionCount 0 only the item at index 1 is written, and the method returns early.
         ' The per-item boxes below are never read in that case.
-        If DetailLevel = 0 Then
+        If VariableActionCount = 0 Then
             Conta = Conta + 1
             Stringa = Stringa & "" & Conta.ToString("") & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(1).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(1).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(1).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(1).ToString(""), 6, 0) & ""
             Return Stringa
         End If
 
@@ -76,37 +76,37 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
         If FirstItemBox.Valore <> 0 Then
             Conta = Conta + 1
             Stringa = Stringa & "" & Conta.ToString("") & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(1).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(1).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(1).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(1).ToString(""), 6, 0) & ""
         End If
 
         If SecondItemBox.Valore <> 0 Then
             Conta = Conta + 1
             Stringa = Stringa & "" & Conta.ToString("") & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(2).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(2).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(2).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(2).ToString(""), 6, 0) & ""
         End If
 
         ' The third item is written when either of its two boxes is non-zero.
         If ThirdItemBoxA.Valore <> 0 OrElse ThirdItemBoxB.Valore <> 0 Then
             Conta = Conta + 1
             Stringa = Stringa & "" & Conta.ToString("") & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(3).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(3).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(3).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(3).ToString(""), 6, 0) & ""
         End If
 
         If FourthItemBox.Valore <> 0 Then
             Conta = Conta + 1
             Stringa = Stringa & "" & Conta.ToString("") & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(4).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(4).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(4).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(4).ToString(""), 6, 0) & ""
         End If
 
         If FifthItemBox.Valore <> 0 Then
             Conta = Conta + 1
             Stringa = Stringa & "" & Conta.ToString("") & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(FirstValues(5).ToString(""), 6, 0) & ""
-            Stringa = Stringa & "" & ReportPrinter.FitString(SecondValues(5).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(ShearValues(5).ToString(""), 6, 0) & ""
+            Stringa = Stringa & "" & ReportPrinter.FitString(MomentValues(5).ToString(""), 6, 0) & ""
         End If
 
         Return Stringa

@@ -63,7 +63,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
 
 
 #Region "Calcolo w frequenza"
-    Private Function CalculateAngularFrequency(ByVal q As Double, ByVal dRiferimento As Double) As Double
+    Private Function CalculateNaturalPeriod(ByVal q As Double, ByVal dRiferimento As Double) As Double
         ' funzione che calcola e restituisce il periodo di vibrazione della trave
 
         ' DI

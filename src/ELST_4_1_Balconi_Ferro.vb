@@ -174,21 +174,21 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
     ''' Until they are assigned, the numeric fields read as 0 and the caption reads as Nothing, so
     ''' any code that reads them earlier gets those values.
     ''' </summary>
-    Dim _caption As String
-    Dim _joistSpan As Double
-    Dim _deflectionLimit As Double
+    Dim _reportText As String
+    Dim _joistSpacing As Double
+    Dim _beamWeight As Double
     Dim _additionalLoad As Double
-    Dim _permanentLoadBottom As Double
-    Dim UpperOffset As Double
+    Dim _tipPermanentLoad As Double
+    Dim _seismicLineForce As Double
     Dim _extraValue As Double
     Dim _naturalPeriod As Double
     ''' <summary>
     ''' In Visual Basic, New Double(5) gives the upper bound rather than the length. These arrays
     ''' hold six values, indexes 0 to 5, all starting at 0.
     ''' </summary>
-    Dim FirstValues As Double() = New Double(5) {}
-    Dim SecondValues As Double() = New Double(5) {}
-    Dim DetailLevel As Integer
+    Dim ShearValues As Double() = New Double(5) {}
+    Dim MomentValues As Double() = New Double(5) {}
+    Dim VariableActionCount As Integer
     ''' <summary>
     ''' A Byte holds only 0 to 255. With integer overflow checks on, counting past 255 raises an
     ''' OverflowException.
