@@ -14,8 +14,8 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
         'Loads values in arrays.
 
-        _mainBoxes(1) = GetSecondNumericBox()
-        _mainBoxes(2) = GetFirstNumericBox()
+        _mainBoxes(1) = GetLoadBox1()
+        _mainBoxes(2) = GetLoadBox2()
         _mainBoxes(3) = GetLoadBox3()
         _mainBoxes(4) = GetLoadBox4()
         _mainBoxes(5) = GetLoadBox5()
@@ -28,13 +28,13 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         _loadLabels(5) = ResultLabel5
         _loadLabels(6) = ResultLabel6
 
-        _directBoxes(1) = GetSpanNumericBox()
-        _directBoxes(2) = GetLoadNumericBox()
+        _steelLimitBoxes(1) = GetSteelLimitBox1()
+        _steelLimitBoxes(2) = GetSteelLimitBox2()
 
-        _spanBoxes(1) = GetResultBox1()
-        _spanBoxes(2) = GetResultBox2()
-        _spanBoxes(3) = GetHeightNumericBox()
-        _spanBoxes(4) = GetWidthNumericBox()
+        _resultBoxes(1) = GetResultBox1()
+        _resultBoxes(2) = GetResultBox2()
+        _resultBoxes(3) = GetResultBox3()
+        _resultBoxes(4) = GetResultBox4()
 
         _reactionLabels(1) = ReactionLabel1
         _reactionLabels(2) = ReactionLabel2
@@ -42,14 +42,14 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         _endBoxes(1) = GetFourthNumericBox()
         _endBoxes(2) = GetThirdNumericBox()
 
-        _valueBoxes(1) = GetReactionNumericBox()
-        _valueBoxes(2) = GetLengthNumericBox()
+        _valueBoxes(1) = GetEndLoadBox()
+        _valueBoxes(2) = GetEndCoupleBox()
 
         _sectionLabels(1) = EccentricLabel1
         _sectionLabels(2) = EccentricLabel2
 
-        _resultLabels(1) = Attenzione1
-        _resultLabels(2) = Attenzione2
+        _warningLabels(1) = Attenzione1
+        _warningLabels(2) = Attenzione2
 
         _pointLabels(1) = PanelLabel1
         _pointLabels(2) = PanelLabel2
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         'Settaggio grandezza tavellone di default
         cboTavellone.SelectedIndex = 20
 
-        DirectCast(GetOptionRadioButton(), RadioButton).Checked = True
+        DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True
         DirectCast(_municipalSeismic.C3(), RadioButton).Checked = True
         DirectCast(_municipalSeismic.C4(), RadioButton).Checked = True
         DirectCast(_accidentalLoads.C3(), RadioButton).Checked = True
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         _valueBoxes(2).Valore = _endLoadCalc.Coppia
         ' This raises the click so the handlers bound to this option run once with all the
         ' defaults in place.
-        DirectCast(GetOptionRadioButton(), RadioButton).PerformClick()
+        DirectCast(GetSeismicZoneYesOption(), RadioButton).PerformClick()
         UpdateButtonStates()
 
     End Sub
@@ -99,20 +99,20 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     Private Sub UpdateLoadThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpessoreSoletta.TextChanged
 
         If (_mainBoxes(3) IsNot Nothing) Then
-            If (GetDefaultNumericBox() Is Nothing) Then
+            If (GetSlabThicknessBox() Is Nothing) Then
                 Exit Sub
             End If
 
             ' For example, a value of 0.04 gives load 3 = 1.0.
-            _mainBoxes(3).Valore = 25 * GetDefaultNumericBox().Valore
+            _mainBoxes(3).Valore = 25 * GetSlabThicknessBox().Valore
         End If
 
     End Sub
 
     Private Sub OnIronTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged
 
-        _directBoxes(1).Valore = Formatting.NumberFormatter.ProprietaFerro(cboTipoDiFerro.Text).getFykmax
-        _directBoxes(2).Valore = Formatting.NumberFormatter.ProprietaFerro(cboTipoDiFerro.Text).getFtkmax
+        _steelLimitBoxes(1).Valore = Formatting.NumberFormatter.ProprietaFerro(cboTipoDiFerro.Text).getFykmax
+        _steelLimitBoxes(2).Valore = Formatting.NumberFormatter.ProprietaFerro(cboTipoDiFerro.Text).getFtkmax
     End Sub
 
     Private Sub OnTavelloneChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTavellone.SelectedIndexChanged
@@ -138,39 +138,39 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
     Private Sub UpdateWarningVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdRisultati3.TextChanged, cdRisultati4.TextChanged, VA1.TextChanged, VA2.TextChanged
         ' This exits only when both labels are missing.
-        If (_resultLabels(1) Is Nothing AndAlso _resultLabels(2) Is Nothing) Then
+        If (_warningLabels(1) Is Nothing AndAlso _warningLabels(2) Is Nothing) Then
             Exit Sub
         End If
 
 
-        ' _spanBoxes(3) is this same box, so this compares the bending stress with the limit taken
+        ' _resultBoxes(3) is this same box, so this compares the bending stress with the limit taken
         ' from the steel type.
-        If GetHeightNumericBox().Valore <= GetSpanNumericBox().Valore Then
-            _resultLabels(1).Visible = False
+        If GetResultBox3().Valore <= GetSteelLimitBox1().Valore Then
+            _warningLabels(1).Visible = False
 
         Else
-            _resultLabels(1).Visible = True
+            _warningLabels(1).Visible = True
 
         End If
 
-        ' _spanBoxes(4) is this same box, so this compares the shear stress with the second steel
+        ' _resultBoxes(4) is this same box, so this compares the shear stress with the second steel
         ' limit.
-        If GetWidthNumericBox().Valore <= GetLoadNumericBox().Valore Then
-            _resultLabels(2).Visible = False
+        If GetResultBox4().Valore <= GetSteelLimitBox2().Valore Then
+            _warningLabels(2).Visible = False
         Else
-            _resultLabels(2).Visible = True
+            _warningLabels(2).Visible = True
 
         End If
 
     End Sub
 
-    Private Sub OnLoadModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ZonaSi.Click, ZonaNo.Click
-        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+    Private Sub OnSeismicZoneChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ZonaSi.Click, ZonaNo.Click
+        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
 
-            GetExitButton().Visible = True
+            GetSeismicButton().Visible = True
 
         Else
-            GetExitButton().Visible = False
+            GetSeismicButton().Visible = False
 
         End If
         ResetResults()
@@ -309,13 +309,13 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         _mainBoxes(5).Valore = _fillLoads.Carico
     End Sub
 
-    Private Sub EditSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub EditSeismic(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         _municipalSeismic.ShowDialog()
 
     End Sub
 
-    Private Sub EditPairValues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub EditEndLoads(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         _endLoadCalc.ShowDialog()
         _valueBoxes(1).Valore = _endLoadCalc.Carico
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         ' end depends on that.
         For i = 1 To 2
 
-            _resultLabels(i).Visible = False
+            _warningLabels(i).Visible = False
 
         Next
 
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         Dim perc As Double = _mainBoxes(1).Valore * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
         Dim perc2 As Double = (_mainBoxes(2).Valore + _mainBoxes(3).Valore + _mainBoxes(4).Valore + _mainBoxes(5).Valore + _mainBoxes(6).Valore) * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
         Dim gamm, gammacon, distribv, gammaconcused, wequi, fattore As Double
-        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
             ' In VB a True Boolean becomes -1 in arithmetic, so the negated sum gives 1.4, 1.2 or
             ' 1 for the checked option, and 0 if none is checked.
             x = -1.4 * DirectCast(_municipalSeismic.C1(), RadioButton).Checked - 1.2 * DirectCast(_municipalSeismic.C2(), RadioButton).Checked - 1 * DirectCast(_municipalSeismic.C3(), RadioButton).Checked
@@ -367,7 +367,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
 
         'componente gamma per concentrati paralleli..
-        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
             ' This must use the sum from before the next line adds the seismic term to it.
             gammacon = 0.4 * x * gammaconcused
         Else
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
             con2 = 0
         End If
         ' Only con1 gets a seismic term; the couple con2 enters the moment unchanged.
-        If DirectCast(GetOptionRadioButton(), RadioButton).Checked = True Then
+        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
             gammaparal = 0.4 * x * con1
         Else
             gammaparal = 0
@@ -406,35 +406,35 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         Dim concunico As Double = distribv * luce + con1 + gammaparal
         Dim decomp As Double
 
-        _spanBoxes(1).Valore = Formatting.NumberFormatter.cFormat(concunico, 2, "")
+        _resultBoxes(1).Valore = Formatting.NumberFormatter.cFormat(concunico, 2, "")
         ' With the same numbers and con2 = 1, the moment is 0.5 * 10 * 2.25 + 3 + 1 = 15.25.
         momento = 0.5 * distribv * luce ^ 2 + (con1 + gammaparal) * luce + con2
-        _spanBoxes(2).Valore = Formatting.NumberFormatter.cFormat(momento, 2, "")
+        _resultBoxes(2).Valore = Formatting.NumberFormatter.cFormat(momento, 2, "")
 
         ' Shear times 100 is divided by IX times (Y - 2 * X) of the chosen profile, then compared
         ' with the second steel limit.
         decomp = concunico * 100 / (Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).IX * (Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).Y - 2 * Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).X))
         decomp = Formatting.NumberFormatter.cFormat(decomp, 2, "")
 
-        If decomp > _directBoxes(2).Valore Then
+        If decomp > _steelLimitBoxes(2).Valore Then
 
-            _resultLabels(2).Visible = True
+            _warningLabels(2).Visible = True
 
         End If
 
-        _spanBoxes(4).Valore = decomp
+        _resultBoxes(4).Valore = decomp
         ' The moment times 100 is divided by Z of the profile, then compared with the first steel
         ' limit.
         decompint = momento * 100 / Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text).Z
         decompint = Formatting.NumberFormatter.cFormat(decompint, 2, "")
-        If decompint > _directBoxes(1).Valore Then
-            _resultLabels(1).Visible = True
+        If decompint > _steelLimitBoxes(1).Valore Then
+            _warningLabels(1).Visible = True
         End If
 
-        _spanBoxes(3).Valore = decompint
+        _resultBoxes(3).Valore = decompint
 
         ' The note text depends on the warning visibility set just above.
-        If _resultLabels(1).Visible = False AndAlso _resultLabels(2).Visible = False Then
+        If _warningLabels(1).Visible = False AndAlso _warningLabels(2).Visible = False Then
             GetNoteLabel().Text = StringTable.StringTable.GetString(253104)
         Else
             GetNoteLabel().Text = StringTable.StringTable.GetString(253142)
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         PrintLine(_stateCode, StringTable.StringTable.GetString(253344) & _selectedIndex)
 
         PrintLine(_stateCode, StringTable.StringTable.GetString(253370) & GetLengthBox().Valore / 100)
-        PrintLine(_stateCode, StringTable.StringTable.GetString(253456) & GetDefaultNumericBox().Valore)
+        PrintLine(_stateCode, StringTable.StringTable.GetString(253456) & GetSlabThicknessBox().Valore)
         PrintLine(_stateCode, StringTable.StringTable.GetString(253542) & cboPutrella.Text)
         PrintLine(_stateCode, StringTable.StringTable.GetString(253628) & cboTipoDiFerro.Text)
 
@@ -505,14 +505,14 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
         PrintLine(_stateCode, StringTable.StringTable.GetString(254018))
 
-        PrintLine(_stateCode, _reactionLabels(1).Text, TAB(45), _spanBoxes(1).Valore)
-        PrintLine(_stateCode, _reactionLabels(2).Text, TAB(45), _spanBoxes(2).Valore)
+        PrintLine(_stateCode, _reactionLabels(1).Text, TAB(45), _resultBoxes(1).Valore)
+        PrintLine(_stateCode, _reactionLabels(2).Text, TAB(45), _resultBoxes(2).Valore)
         PrintLine(_stateCode, StringTable.StringTable.GetString(254050))
 
-        PrintLine(_stateCode, StringTable.StringTable.GetString(254070), TAB(45), _spanBoxes(3).Valore, TAB(60), StringTable.StringTable.GetString(254118) & _directBoxes(1).Valore, TAB(80), StringTable.StringTable.GetString(254142))
+        PrintLine(_stateCode, StringTable.StringTable.GetString(254070), TAB(45), _resultBoxes(3).Valore, TAB(60), StringTable.StringTable.GetString(254118) & _steelLimitBoxes(1).Valore, TAB(80), StringTable.StringTable.GetString(254142))
 
 
-        PrintLine(_stateCode, StringTable.StringTable.GetString(254158), TAB(45), _spanBoxes(4).Valore, TAB(60), StringTable.StringTable.GetString(254210) & _directBoxes(2).Valore, TAB(80), StringTable.StringTable.GetString(254234))
+        PrintLine(_stateCode, StringTable.StringTable.GetString(254158), TAB(45), _resultBoxes(4).Valore, TAB(60), StringTable.StringTable.GetString(254210) & _steelLimitBoxes(2).Valore, TAB(80), StringTable.StringTable.GetString(254234))
 
         ' The file is closed before Shell, so every line is written when the command runs.
         FileClose(_stateCode)
@@ -551,11 +551,11 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         ' arrays are filled.
         Do While i <= 4
 
-            If (_spanBoxes(i) Is Nothing) Then
+            If (_resultBoxes(i) Is Nothing) Then
                 Exit Sub
             End If
 
-            _spanBoxes(i).Valore = 0
+            _resultBoxes(i).Valore = 0
 
             i = i + 1
         Loop

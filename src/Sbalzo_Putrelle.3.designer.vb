@@ -9,9 +9,9 @@ Partial Class Sbalzo_Putrelle
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Sbalzo_Putrelle))
         Me.fraPOSIZIONE = New System.Windows.Forms.GroupBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.SetExitButton(New System.Windows.Forms.Button())
-        Me.SetSelectedOption(New Opzione.opzione())
-        Me.SetOptionRadioButton(New Opzione.opzione())
+        Me.SetSeismicButton(New System.Windows.Forms.Button())
+        Me.SetSeismicZoneNoOption(New Opzione.opzione())
+        Me.SetSeismicZoneYesOption(New Opzione.opzione())
         Me.fraGEOMETRIA = New System.Windows.Forms.GroupBox()
         Me.StatusLabel1 = New System.Windows.Forms.Label()
         Me.StatusLabel4 = New System.Windows.Forms.Label()
@@ -40,15 +40,15 @@ Partial Class Sbalzo_Putrelle
         Me.PanelLabel2 = New System.Windows.Forms.Label()
         Me.SetFourthNumericBox(New BoxNumerico.BoxNumerico())
         Me.fraCARICHIRIPARTITI = New System.Windows.Forms.GroupBox()
-        Me.SetPrintButton(New System.Windows.Forms.Button())
-        Me.SetResetButton(New System.Windows.Forms.Button())
-        Me.SetCalculateButton(New System.Windows.Forms.Button())
+        Me.SetFillLoadsButton(New System.Windows.Forms.Button())
+        Me.SetPermanentLoadsButton(New System.Windows.Forms.Button())
+        Me.SetAccidentalLoadsButton(New System.Windows.Forms.Button())
         Me.SetLoadBox6(New BoxNumerico.BoxNumerico())
         Me.SetLoadBox5(New BoxNumerico.BoxNumerico())
         Me.SetLoadBox4(New BoxNumerico.BoxNumerico())
         Me.SetReferenceNumericBox(New BoxNumerico.BoxNumerico())
-        Me.SetFirstNumericBox(New BoxNumerico.BoxNumerico())
-        Me.SetSecondNumericBox(New BoxNumerico.BoxNumerico())
+        Me.SetLoadBox2(New BoxNumerico.BoxNumerico())
+        Me.SetLoadBox1(New BoxNumerico.BoxNumerico())
         Me.ResultLabel6 = New System.Windows.Forms.Label()
         Me.ResultLabel5 = New System.Windows.Forms.Label()
         Me.ResultLabel4 = New System.Windows.Forms.Label()
@@ -59,18 +59,18 @@ Partial Class Sbalzo_Putrelle
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.SetOptionsGroup(New System.Windows.Forms.GroupBox())
-        Me.SetHelpButton(New System.Windows.Forms.Button())
-        Me.SetLengthNumericBox(New BoxNumerico.BoxNumerico())
-        Me.SetReactionNumericBox(New BoxNumerico.BoxNumerico())
+        Me.SetEndLoadsButton(New System.Windows.Forms.Button())
+        Me.SetEndCoupleBox(New BoxNumerico.BoxNumerico())
+        Me.SetEndLoadBox(New BoxNumerico.BoxNumerico())
         Me.EccentricLabel2 = New System.Windows.Forms.Label()
         Me.EccentricLabel1 = New System.Windows.Forms.Label()
         Me.SetSummaryGroup(New System.Windows.Forms.GroupBox())
         Me.lblDATIBALCONE7 = New System.Windows.Forms.Label()
         Me.lblDATIBALCONE8 = New System.Windows.Forms.Label()
-        Me.SetLoadNumericBox(New BoxNumerico.BoxNumerico())
-        Me.SetSpanNumericBox(New BoxNumerico.BoxNumerico())
-        Me.SetWidthNumericBox(New BoxNumerico.BoxNumerico())
-        Me.SetHeightNumericBox(New BoxNumerico.BoxNumerico())
+        Me.SetSteelLimitBox2(New BoxNumerico.BoxNumerico())
+        Me.SetSteelLimitBox1(New BoxNumerico.BoxNumerico())
+        Me.SetResultBox4(New BoxNumerico.BoxNumerico())
+        Me.SetResultBox3(New BoxNumerico.BoxNumerico())
         Me.Attenzione2 = New System.Windows.Forms.Label()
         Me.Attenzione1 = New System.Windows.Forms.Label()
         Me.lblVALORIAMMESSI = New System.Windows.Forms.Label()
@@ -91,9 +91,9 @@ Partial Class Sbalzo_Putrelle
         'fraPOSIZIONE
         Me.fraPOSIZIONE.BackColor = System.Drawing.Color.WhiteSmoke
         Me.fraPOSIZIONE.Controls.Add(Me.Label2)
-        Me.fraPOSIZIONE.Controls.Add(Me.GetExitButton())
-        Me.fraPOSIZIONE.Controls.Add(Me.GetSelectedOption())
-        Me.fraPOSIZIONE.Controls.Add(Me.GetOptionRadioButton())
+        Me.fraPOSIZIONE.Controls.Add(Me.GetSeismicButton())
+        Me.fraPOSIZIONE.Controls.Add(Me.GetSeismicZoneNoOption())
+        Me.fraPOSIZIONE.Controls.Add(Me.GetSeismicZoneYesOption())
         Me.fraPOSIZIONE.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraPOSIZIONE.ForeColor = System.Drawing.Color.Blue
         Me.fraPOSIZIONE.Location = New System.Drawing.Point(8, 185)
@@ -114,38 +114,38 @@ Partial Class Sbalzo_Putrelle
         Me.Label2.Text = "Per ""N"" né ""T"" inserire i valori in [cm], per ""S"" va bene anche [kN] e [°C]."
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         'ExitButton
-        Me.GetExitButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetExitButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetExitButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetExitButton().Image = CType(resources.GetObject("kD63HunX0wl.Image"), System.Drawing.Image)
-        Me.GetExitButton().Location = New System.Drawing.Point(48, 16)
-        Me.GetExitButton().Name = "ExitButton"
-        Me.GetExitButton().Size = New System.Drawing.Size(24, 23)
-        Me.GetExitButton().TabIndex = 76
-        Me.GetExitButton().UseVisualStyleBackColor = False
+        Me.GetSeismicButton().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetSeismicButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetSeismicButton().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetSeismicButton().Image = CType(resources.GetObject("kD63HunX0wl.Image"), System.Drawing.Image)
+        Me.GetSeismicButton().Location = New System.Drawing.Point(48, 16)
+        Me.GetSeismicButton().Name = "ExitButton"
+        Me.GetSeismicButton().Size = New System.Drawing.Size(24, 23)
+        Me.GetSeismicButton().TabIndex = 76
+        Me.GetSeismicButton().UseVisualStyleBackColor = False
         'SelectedOption
-        Me.GetSelectedOption().ColoreEvidenza = System.Drawing.Color.Maroon
-        Me.GetSelectedOption().Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetSelectedOption().ForeColor = System.Drawing.Color.Blue
-        Me.GetSelectedOption().Location = New System.Drawing.Point(88, 16)
-        Me.GetSelectedOption().Name = "SelectedOption"
-        Me.GetSelectedOption().Size = New System.Drawing.Size(42, 24)
-        Me.GetSelectedOption().TabIndex = 4
-        Me.GetSelectedOption().Text = "(S)"
+        Me.GetSeismicZoneNoOption().ColoreEvidenza = System.Drawing.Color.Maroon
+        Me.GetSeismicZoneNoOption().Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetSeismicZoneNoOption().ForeColor = System.Drawing.Color.Blue
+        Me.GetSeismicZoneNoOption().Location = New System.Drawing.Point(88, 16)
+        Me.GetSeismicZoneNoOption().Name = "SelectedOption"
+        Me.GetSeismicZoneNoOption().Size = New System.Drawing.Size(42, 24)
+        Me.GetSeismicZoneNoOption().TabIndex = 4
+        Me.GetSeismicZoneNoOption().Text = "(S)"
         'OptionRadioButton
-        Me.GetOptionRadioButton().ColoreEvidenza = System.Drawing.Color.Maroon
-        Me.GetOptionRadioButton().Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetOptionRadioButton().ForeColor = System.Drawing.Color.Blue
-        Me.GetOptionRadioButton().Location = New System.Drawing.Point(8, 16)
-        Me.GetOptionRadioButton().Name = "OptionRadioButton"
-        Me.GetOptionRadioButton().Size = New System.Drawing.Size(40, 24)
-        Me.GetOptionRadioButton().TabIndex = 3
-        Me.GetOptionRadioButton().Text = "(N)"
+        Me.GetSeismicZoneYesOption().ColoreEvidenza = System.Drawing.Color.Maroon
+        Me.GetSeismicZoneYesOption().Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetSeismicZoneYesOption().ForeColor = System.Drawing.Color.Blue
+        Me.GetSeismicZoneYesOption().Location = New System.Drawing.Point(8, 16)
+        Me.GetSeismicZoneYesOption().Name = "OptionRadioButton"
+        Me.GetSeismicZoneYesOption().Size = New System.Drawing.Size(40, 24)
+        Me.GetSeismicZoneYesOption().TabIndex = 3
+        Me.GetSeismicZoneYesOption().Text = "(N)"
         'fraGEOMETRIA
         Me.fraGEOMETRIA.BackColor = System.Drawing.Color.WhiteSmoke
         Me.fraGEOMETRIA.Controls.Add(Me.StatusLabel1)
         Me.fraGEOMETRIA.Controls.Add(Me.StatusLabel4)
-        Me.fraGEOMETRIA.Controls.Add(Me.GetDefaultNumericBox())
+        Me.fraGEOMETRIA.Controls.Add(Me.GetSlabThicknessBox())
         Me.fraGEOMETRIA.Controls.Add(Me.GetLengthBox())
         Me.fraGEOMETRIA.Controls.Add(Me.FrameOneLabelTwo)
         Me.fraGEOMETRIA.Controls.Add(Me.FrameOneLabelOne)
@@ -183,23 +183,23 @@ Partial Class Sbalzo_Putrelle
         Me.StatusLabel4.Text = "[m]"
         Me.StatusLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         'DefaultNumericBox
-        Me.GetDefaultNumericBox().BackColor = System.Drawing.Color.LightSkyBlue
-        Me.GetDefaultNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetDefaultNumericBox().ConsentiZero = True
-        Me.GetDefaultNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetDefaultNumericBox().Location = New System.Drawing.Point(184, 38)
-        Me.GetDefaultNumericBox().MantieniColore = False
-        Me.GetDefaultNumericBox().Multiline = True
-        Me.GetDefaultNumericBox().Name = "DefaultNumericBox"
-        Me.GetDefaultNumericBox().NumeroCifreDecimali = 1
-        Me.GetDefaultNumericBox().SempreDecimali = False
-        Me.GetDefaultNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetDefaultNumericBox().TabIndex = 1
-        Me.GetDefaultNumericBox().Text = "0,1"
-        Me.GetDefaultNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetDefaultNumericBox().Valore = 0R
-        Me.GetDefaultNumericBox().ValoreMassimo = 100.0R
-        Me.GetDefaultNumericBox().ValoreMinimo = 0R
+        Me.GetSlabThicknessBox().BackColor = System.Drawing.Color.LightSkyBlue
+        Me.GetSlabThicknessBox().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetSlabThicknessBox().ConsentiZero = True
+        Me.GetSlabThicknessBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetSlabThicknessBox().Location = New System.Drawing.Point(184, 38)
+        Me.GetSlabThicknessBox().MantieniColore = False
+        Me.GetSlabThicknessBox().Multiline = True
+        Me.GetSlabThicknessBox().Name = "DefaultNumericBox"
+        Me.GetSlabThicknessBox().NumeroCifreDecimali = 1
+        Me.GetSlabThicknessBox().SempreDecimali = False
+        Me.GetSlabThicknessBox().Size = New System.Drawing.Size(64, 22)
+        Me.GetSlabThicknessBox().TabIndex = 1
+        Me.GetSlabThicknessBox().Text = "0,1"
+        Me.GetSlabThicknessBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetSlabThicknessBox().Valore = 0R
+        Me.GetSlabThicknessBox().ValoreMassimo = 100.0R
+        Me.GetSlabThicknessBox().ValoreMinimo = 0R
         'LengthBox
         Me.GetLengthBox().BackColor = System.Drawing.Color.LightSkyBlue
         Me.GetLengthBox().ColoreFocus = System.Drawing.Color.Ivory
@@ -523,15 +523,15 @@ Partial Class Sbalzo_Putrelle
         Me.GetFourthNumericBox().ValoreMinimo = 0R
         'fraCARICHIRIPARTITI
         Me.fraCARICHIRIPARTITI.BackColor = System.Drawing.Color.Transparent
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetPrintButton())
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetResetButton())
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetCalculateButton())
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetFillLoadsButton())
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetPermanentLoadsButton())
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetAccidentalLoadsButton())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetLoadBox6())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetLoadBox5())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetLoadBox4())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetLoadBox3())
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetFirstNumericBox())
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetSecondNumericBox())
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetLoadBox2())
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetLoadBox1())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.ResultLabel6)
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.ResultLabel5)
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.ResultLabel4)
@@ -548,35 +548,35 @@ Partial Class Sbalzo_Putrelle
         Me.fraCARICHIRIPARTITI.TabStop = False
         Me.fraCARICHIRIPARTITI.Text = "Tratto ""Sbalzo"" Carichi Ripartiti non Trapezoidali (Reali o Equivalenti)"
         'PrintButton
-        Me.GetPrintButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetPrintButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetPrintButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetPrintButton().Image = CType(resources.GetObject("hNbI3bNtyWX.Image"), System.Drawing.Image)
-        Me.GetPrintButton().Location = New System.Drawing.Point(216, 104)
-        Me.GetPrintButton().Name = "PrintButton"
-        Me.GetPrintButton().Size = New System.Drawing.Size(24, 23)
-        Me.GetPrintButton().TabIndex = 77
-        Me.GetPrintButton().UseVisualStyleBackColor = False
+        Me.GetFillLoadsButton().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetFillLoadsButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetFillLoadsButton().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetFillLoadsButton().Image = CType(resources.GetObject("hNbI3bNtyWX.Image"), System.Drawing.Image)
+        Me.GetFillLoadsButton().Location = New System.Drawing.Point(216, 104)
+        Me.GetFillLoadsButton().Name = "PrintButton"
+        Me.GetFillLoadsButton().Size = New System.Drawing.Size(24, 23)
+        Me.GetFillLoadsButton().TabIndex = 77
+        Me.GetFillLoadsButton().UseVisualStyleBackColor = False
         'ResetButton
-        Me.GetResetButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetResetButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetResetButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetResetButton().Image = CType(resources.GetObject("iY5I3sDKw3C.Image"), System.Drawing.Image)
-        Me.GetResetButton().Location = New System.Drawing.Point(216, 40)
-        Me.GetResetButton().Name = "ResetButton"
-        Me.GetResetButton().Size = New System.Drawing.Size(24, 23)
-        Me.GetResetButton().TabIndex = 76
-        Me.GetResetButton().UseVisualStyleBackColor = False
+        Me.GetPermanentLoadsButton().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetPermanentLoadsButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetPermanentLoadsButton().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetPermanentLoadsButton().Image = CType(resources.GetObject("iY5I3sDKw3C.Image"), System.Drawing.Image)
+        Me.GetPermanentLoadsButton().Location = New System.Drawing.Point(216, 40)
+        Me.GetPermanentLoadsButton().Name = "ResetButton"
+        Me.GetPermanentLoadsButton().Size = New System.Drawing.Size(24, 23)
+        Me.GetPermanentLoadsButton().TabIndex = 76
+        Me.GetPermanentLoadsButton().UseVisualStyleBackColor = False
         'CalculateButton
-        Me.GetCalculateButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetCalculateButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetCalculateButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetCalculateButton().Image = CType(resources.GetObject("elX3OelxhKO.Image"), System.Drawing.Image)
-        Me.GetCalculateButton().Location = New System.Drawing.Point(216, 16)
-        Me.GetCalculateButton().Name = "CalculateButton"
-        Me.GetCalculateButton().Size = New System.Drawing.Size(24, 23)
-        Me.GetCalculateButton().TabIndex = 75
-        Me.GetCalculateButton().UseVisualStyleBackColor = False
+        Me.GetAccidentalLoadsButton().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetAccidentalLoadsButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetAccidentalLoadsButton().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetAccidentalLoadsButton().Image = CType(resources.GetObject("elX3OelxhKO.Image"), System.Drawing.Image)
+        Me.GetAccidentalLoadsButton().Location = New System.Drawing.Point(216, 16)
+        Me.GetAccidentalLoadsButton().Name = "CalculateButton"
+        Me.GetAccidentalLoadsButton().Size = New System.Drawing.Size(24, 23)
+        Me.GetAccidentalLoadsButton().TabIndex = 75
+        Me.GetAccidentalLoadsButton().UseVisualStyleBackColor = False
         'LoadBox6
         Me.GetLoadBox6().BackColor = System.Drawing.Color.LightSkyBlue
         Me.GetLoadBox6().ColoreFocus = System.Drawing.Color.Ivory
@@ -655,43 +655,43 @@ Partial Class Sbalzo_Putrelle
         Me.GetLoadBox3().ValoreMassimo = 1000.0R
         Me.GetLoadBox3().ValoreMinimo = 0R
         'FirstNumericBox
-        Me.GetFirstNumericBox().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetFirstNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetFirstNumericBox().ConsentiZero = True
-        Me.GetFirstNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetFirstNumericBox().Location = New System.Drawing.Point(152, 38)
-        Me.GetFirstNumericBox().MantieniColore = False
-        Me.GetFirstNumericBox().Multiline = True
-        Me.GetFirstNumericBox().Name = "FirstNumericBox"
-        Me.GetFirstNumericBox().NumeroCifreDecimali = 2
-        Me.GetFirstNumericBox().ReadOnly = True
-        Me.GetFirstNumericBox().SempreDecimali = False
-        Me.GetFirstNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetFirstNumericBox().TabIndex = 68
-        Me.GetFirstNumericBox().Text = "0,15"
-        Me.GetFirstNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetFirstNumericBox().Valore = 0R
-        Me.GetFirstNumericBox().ValoreMassimo = 1000.0R
-        Me.GetFirstNumericBox().ValoreMinimo = 0R
+        Me.GetLoadBox2().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetLoadBox2().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetLoadBox2().ConsentiZero = True
+        Me.GetLoadBox2().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetLoadBox2().Location = New System.Drawing.Point(152, 38)
+        Me.GetLoadBox2().MantieniColore = False
+        Me.GetLoadBox2().Multiline = True
+        Me.GetLoadBox2().Name = "FirstNumericBox"
+        Me.GetLoadBox2().NumeroCifreDecimali = 2
+        Me.GetLoadBox2().ReadOnly = True
+        Me.GetLoadBox2().SempreDecimali = False
+        Me.GetLoadBox2().Size = New System.Drawing.Size(64, 22)
+        Me.GetLoadBox2().TabIndex = 68
+        Me.GetLoadBox2().Text = "0,15"
+        Me.GetLoadBox2().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetLoadBox2().Valore = 0R
+        Me.GetLoadBox2().ValoreMassimo = 1000.0R
+        Me.GetLoadBox2().ValoreMinimo = 0R
         'SecondNumericBox
-        Me.GetSecondNumericBox().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetSecondNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetSecondNumericBox().ConsentiZero = True
-        Me.GetSecondNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetSecondNumericBox().Location = New System.Drawing.Point(152, 16)
-        Me.GetSecondNumericBox().MantieniColore = False
-        Me.GetSecondNumericBox().Multiline = True
-        Me.GetSecondNumericBox().Name = "SecondNumericBox"
-        Me.GetSecondNumericBox().NumeroCifreDecimali = 2
-        Me.GetSecondNumericBox().ReadOnly = True
-        Me.GetSecondNumericBox().SempreDecimali = False
-        Me.GetSecondNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetSecondNumericBox().TabIndex = 67
-        Me.GetSecondNumericBox().Text = "1,00"
-        Me.GetSecondNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetSecondNumericBox().Valore = 0R
-        Me.GetSecondNumericBox().ValoreMassimo = 1000.0R
-        Me.GetSecondNumericBox().ValoreMinimo = 0R
+        Me.GetLoadBox1().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetLoadBox1().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetLoadBox1().ConsentiZero = True
+        Me.GetLoadBox1().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetLoadBox1().Location = New System.Drawing.Point(152, 16)
+        Me.GetLoadBox1().MantieniColore = False
+        Me.GetLoadBox1().Multiline = True
+        Me.GetLoadBox1().Name = "SecondNumericBox"
+        Me.GetLoadBox1().NumeroCifreDecimali = 2
+        Me.GetLoadBox1().ReadOnly = True
+        Me.GetLoadBox1().SempreDecimali = False
+        Me.GetLoadBox1().Size = New System.Drawing.Size(64, 22)
+        Me.GetLoadBox1().TabIndex = 67
+        Me.GetLoadBox1().Text = "1,00"
+        Me.GetLoadBox1().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetLoadBox1().Valore = 0R
+        Me.GetLoadBox1().ValoreMassimo = 1000.0R
+        Me.GetLoadBox1().ValoreMinimo = 0R
         'ResultLabel6
         Me.ResultLabel6.BackColor = System.Drawing.Color.Transparent
         Me.ResultLabel6.Cursor = System.Windows.Forms.Cursors.Default
@@ -800,9 +800,9 @@ Partial Class Sbalzo_Putrelle
         Me.Label1.Text = "Per ""N"" né ""T"" inserire i valori in [cm], per ""S"" va bene anche [kN] e [°C]."
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         'OptionsGroup
-        Me.GetOptionsGroup().Controls.Add(Me.GetHelpButton())
-        Me.GetOptionsGroup().Controls.Add(Me.GetLengthNumericBox())
-        Me.GetOptionsGroup().Controls.Add(Me.GetReactionNumericBox())
+        Me.GetOptionsGroup().Controls.Add(Me.GetEndLoadsButton())
+        Me.GetOptionsGroup().Controls.Add(Me.GetEndCoupleBox())
+        Me.GetOptionsGroup().Controls.Add(Me.GetEndLoadBox())
         Me.GetOptionsGroup().Controls.Add(Me.EccentricLabel2)
         Me.GetOptionsGroup().Controls.Add(Me.EccentricLabel1)
         Me.GetOptionsGroup().ForeColor = System.Drawing.Color.Blue
@@ -813,53 +813,53 @@ Partial Class Sbalzo_Putrelle
         Me.GetOptionsGroup().TabStop = False
         Me.GetOptionsGroup().Text = "Carichi Equivalenti ad un Trapezio"
         'HelpButton
-        Me.GetHelpButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetHelpButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetHelpButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetHelpButton().Image = CType(resources.GetObject("cfWI3oOjnkC.Image"), System.Drawing.Image)
-        Me.GetHelpButton().Location = New System.Drawing.Point(216, 18)
-        Me.GetHelpButton().Name = "HelpButton"
-        Me.GetHelpButton().Size = New System.Drawing.Size(24, 42)
-        Me.GetHelpButton().TabIndex = 82
-        Me.GetHelpButton().UseVisualStyleBackColor = False
+        Me.GetEndLoadsButton().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetEndLoadsButton().Font = New System.Drawing.Font("Script", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetEndLoadsButton().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetEndLoadsButton().Image = CType(resources.GetObject("cfWI3oOjnkC.Image"), System.Drawing.Image)
+        Me.GetEndLoadsButton().Location = New System.Drawing.Point(216, 18)
+        Me.GetEndLoadsButton().Name = "HelpButton"
+        Me.GetEndLoadsButton().Size = New System.Drawing.Size(24, 42)
+        Me.GetEndLoadsButton().TabIndex = 82
+        Me.GetEndLoadsButton().UseVisualStyleBackColor = False
         'LengthNumericBox
-        Me.GetLengthNumericBox().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetLengthNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetLengthNumericBox().ConsentiZero = True
-        Me.GetLengthNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetLengthNumericBox().Location = New System.Drawing.Point(152, 40)
-        Me.GetLengthNumericBox().MantieniColore = False
-        Me.GetLengthNumericBox().Multiline = True
-        Me.GetLengthNumericBox().Name = "LengthNumericBox"
-        Me.GetLengthNumericBox().NumeroCifreDecimali = 2
-        Me.GetLengthNumericBox().ReadOnly = True
-        Me.GetLengthNumericBox().SempreDecimali = False
-        Me.GetLengthNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetLengthNumericBox().TabIndex = 81
-        Me.GetLengthNumericBox().Text = "0"
-        Me.GetLengthNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetLengthNumericBox().Valore = 0R
-        Me.GetLengthNumericBox().ValoreMassimo = 1000.0R
-        Me.GetLengthNumericBox().ValoreMinimo = 0R
+        Me.GetEndCoupleBox().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetEndCoupleBox().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetEndCoupleBox().ConsentiZero = True
+        Me.GetEndCoupleBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetEndCoupleBox().Location = New System.Drawing.Point(152, 40)
+        Me.GetEndCoupleBox().MantieniColore = False
+        Me.GetEndCoupleBox().Multiline = True
+        Me.GetEndCoupleBox().Name = "LengthNumericBox"
+        Me.GetEndCoupleBox().NumeroCifreDecimali = 2
+        Me.GetEndCoupleBox().ReadOnly = True
+        Me.GetEndCoupleBox().SempreDecimali = False
+        Me.GetEndCoupleBox().Size = New System.Drawing.Size(64, 22)
+        Me.GetEndCoupleBox().TabIndex = 81
+        Me.GetEndCoupleBox().Text = "0"
+        Me.GetEndCoupleBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetEndCoupleBox().Valore = 0R
+        Me.GetEndCoupleBox().ValoreMassimo = 1000.0R
+        Me.GetEndCoupleBox().ValoreMinimo = 0R
         'ReactionNumericBox
-        Me.GetReactionNumericBox().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetReactionNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetReactionNumericBox().ConsentiZero = True
-        Me.GetReactionNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetReactionNumericBox().Location = New System.Drawing.Point(152, 18)
-        Me.GetReactionNumericBox().MantieniColore = False
-        Me.GetReactionNumericBox().Multiline = True
-        Me.GetReactionNumericBox().Name = "ReactionNumericBox"
-        Me.GetReactionNumericBox().NumeroCifreDecimali = 2
-        Me.GetReactionNumericBox().ReadOnly = True
-        Me.GetReactionNumericBox().SempreDecimali = False
-        Me.GetReactionNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetReactionNumericBox().TabIndex = 80
-        Me.GetReactionNumericBox().Text = "0"
-        Me.GetReactionNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetReactionNumericBox().Valore = 0R
-        Me.GetReactionNumericBox().ValoreMassimo = 1000.0R
-        Me.GetReactionNumericBox().ValoreMinimo = 0R
+        Me.GetEndLoadBox().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetEndLoadBox().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetEndLoadBox().ConsentiZero = True
+        Me.GetEndLoadBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetEndLoadBox().Location = New System.Drawing.Point(152, 18)
+        Me.GetEndLoadBox().MantieniColore = False
+        Me.GetEndLoadBox().Multiline = True
+        Me.GetEndLoadBox().Name = "ReactionNumericBox"
+        Me.GetEndLoadBox().NumeroCifreDecimali = 2
+        Me.GetEndLoadBox().ReadOnly = True
+        Me.GetEndLoadBox().SempreDecimali = False
+        Me.GetEndLoadBox().Size = New System.Drawing.Size(64, 22)
+        Me.GetEndLoadBox().TabIndex = 80
+        Me.GetEndLoadBox().Text = "0"
+        Me.GetEndLoadBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetEndLoadBox().Valore = 0R
+        Me.GetEndLoadBox().ValoreMassimo = 1000.0R
+        Me.GetEndLoadBox().ValoreMinimo = 0R
         'EccentricLabel2
         Me.EccentricLabel2.BackColor = System.Drawing.Color.Transparent
         Me.EccentricLabel2.Cursor = System.Windows.Forms.Cursors.Default
@@ -888,10 +888,10 @@ Partial Class Sbalzo_Putrelle
         Me.GetSummaryGroup().BackColor = System.Drawing.Color.WhiteSmoke
         Me.GetSummaryGroup().Controls.Add(Me.lblDATIBALCONE7)
         Me.GetSummaryGroup().Controls.Add(Me.lblDATIBALCONE8)
-        Me.GetSummaryGroup().Controls.Add(Me.GetLoadNumericBox())
-        Me.GetSummaryGroup().Controls.Add(Me.GetSpanNumericBox())
-        Me.GetSummaryGroup().Controls.Add(Me.GetWidthNumericBox())
-        Me.GetSummaryGroup().Controls.Add(Me.GetHeightNumericBox())
+        Me.GetSummaryGroup().Controls.Add(Me.GetSteelLimitBox2())
+        Me.GetSummaryGroup().Controls.Add(Me.GetSteelLimitBox1())
+        Me.GetSummaryGroup().Controls.Add(Me.GetResultBox4())
+        Me.GetSummaryGroup().Controls.Add(Me.GetResultBox3())
         Me.GetSummaryGroup().Controls.Add(Me.Attenzione2)
         Me.GetSummaryGroup().Controls.Add(Me.Attenzione1)
         Me.GetSummaryGroup().Controls.Add(Me.lblVALORIAMMESSI)
@@ -928,81 +928,81 @@ Partial Class Sbalzo_Putrelle
         Me.lblDATIBALCONE8.Text = "[kN]"
         Me.lblDATIBALCONE8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         'LoadNumericBox
-        Me.GetLoadNumericBox().BackColor = System.Drawing.Color.Gold
-        Me.GetLoadNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetLoadNumericBox().ConsentiZero = True
-        Me.GetLoadNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetLoadNumericBox().Location = New System.Drawing.Point(172, 52)
-        Me.GetLoadNumericBox().MantieniColore = False
-        Me.GetLoadNumericBox().Multiline = True
-        Me.GetLoadNumericBox().Name = "LoadNumericBox"
-        Me.GetLoadNumericBox().NumeroCifreDecimali = 2
-        Me.GetLoadNumericBox().ReadOnly = True
-        Me.GetLoadNumericBox().SempreDecimali = False
-        Me.GetLoadNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetLoadNumericBox().TabIndex = 110
-        Me.GetLoadNumericBox().Text = "2000"
-        Me.GetLoadNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetLoadNumericBox().Valore = 0R
-        Me.GetLoadNumericBox().ValoreMassimo = 5000.0R
-        Me.GetLoadNumericBox().ValoreMinimo = 0R
+        Me.GetSteelLimitBox2().BackColor = System.Drawing.Color.Gold
+        Me.GetSteelLimitBox2().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetSteelLimitBox2().ConsentiZero = True
+        Me.GetSteelLimitBox2().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetSteelLimitBox2().Location = New System.Drawing.Point(172, 52)
+        Me.GetSteelLimitBox2().MantieniColore = False
+        Me.GetSteelLimitBox2().Multiline = True
+        Me.GetSteelLimitBox2().Name = "LoadNumericBox"
+        Me.GetSteelLimitBox2().NumeroCifreDecimali = 2
+        Me.GetSteelLimitBox2().ReadOnly = True
+        Me.GetSteelLimitBox2().SempreDecimali = False
+        Me.GetSteelLimitBox2().Size = New System.Drawing.Size(64, 22)
+        Me.GetSteelLimitBox2().TabIndex = 110
+        Me.GetSteelLimitBox2().Text = "2000"
+        Me.GetSteelLimitBox2().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetSteelLimitBox2().Valore = 0R
+        Me.GetSteelLimitBox2().ValoreMassimo = 5000.0R
+        Me.GetSteelLimitBox2().ValoreMinimo = 0R
         'SpanNumericBox
-        Me.GetSpanNumericBox().BackColor = System.Drawing.Color.Gold
-        Me.GetSpanNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetSpanNumericBox().ConsentiZero = True
-        Me.GetSpanNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetSpanNumericBox().Location = New System.Drawing.Point(172, 30)
-        Me.GetSpanNumericBox().MantieniColore = False
-        Me.GetSpanNumericBox().Multiline = True
-        Me.GetSpanNumericBox().Name = "SpanNumericBox"
-        Me.GetSpanNumericBox().NumeroCifreDecimali = 2
-        Me.GetSpanNumericBox().ReadOnly = True
-        Me.GetSpanNumericBox().SempreDecimali = False
-        Me.GetSpanNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetSpanNumericBox().TabIndex = 109
-        Me.GetSpanNumericBox().Text = "5000"
-        Me.GetSpanNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetSpanNumericBox().Valore = 0R
-        Me.GetSpanNumericBox().ValoreMassimo = 5000.0R
-        Me.GetSpanNumericBox().ValoreMinimo = 0R
+        Me.GetSteelLimitBox1().BackColor = System.Drawing.Color.Gold
+        Me.GetSteelLimitBox1().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetSteelLimitBox1().ConsentiZero = True
+        Me.GetSteelLimitBox1().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetSteelLimitBox1().Location = New System.Drawing.Point(172, 30)
+        Me.GetSteelLimitBox1().MantieniColore = False
+        Me.GetSteelLimitBox1().Multiline = True
+        Me.GetSteelLimitBox1().Name = "SpanNumericBox"
+        Me.GetSteelLimitBox1().NumeroCifreDecimali = 2
+        Me.GetSteelLimitBox1().ReadOnly = True
+        Me.GetSteelLimitBox1().SempreDecimali = False
+        Me.GetSteelLimitBox1().Size = New System.Drawing.Size(64, 22)
+        Me.GetSteelLimitBox1().TabIndex = 109
+        Me.GetSteelLimitBox1().Text = "5000"
+        Me.GetSteelLimitBox1().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetSteelLimitBox1().Valore = 0R
+        Me.GetSteelLimitBox1().ValoreMassimo = 5000.0R
+        Me.GetSteelLimitBox1().ValoreMinimo = 0R
         'WidthNumericBox
-        Me.GetWidthNumericBox().BackColor = System.Drawing.Color.Gold
-        Me.GetWidthNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetWidthNumericBox().ConsentiZero = True
-        Me.GetWidthNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetWidthNumericBox().Location = New System.Drawing.Point(76, 52)
-        Me.GetWidthNumericBox().MantieniColore = False
-        Me.GetWidthNumericBox().Multiline = True
-        Me.GetWidthNumericBox().Name = "WidthNumericBox"
-        Me.GetWidthNumericBox().NumeroCifreDecimali = 2
-        Me.GetWidthNumericBox().ReadOnly = True
-        Me.GetWidthNumericBox().SempreDecimali = False
-        Me.GetWidthNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetWidthNumericBox().TabIndex = 108
-        Me.GetWidthNumericBox().Text = "1000"
-        Me.GetWidthNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetWidthNumericBox().Valore = 0R
-        Me.GetWidthNumericBox().ValoreMassimo = 1000.0R
-        Me.GetWidthNumericBox().ValoreMinimo = 0R
+        Me.GetResultBox4().BackColor = System.Drawing.Color.Gold
+        Me.GetResultBox4().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetResultBox4().ConsentiZero = True
+        Me.GetResultBox4().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetResultBox4().Location = New System.Drawing.Point(76, 52)
+        Me.GetResultBox4().MantieniColore = False
+        Me.GetResultBox4().Multiline = True
+        Me.GetResultBox4().Name = "WidthNumericBox"
+        Me.GetResultBox4().NumeroCifreDecimali = 2
+        Me.GetResultBox4().ReadOnly = True
+        Me.GetResultBox4().SempreDecimali = False
+        Me.GetResultBox4().Size = New System.Drawing.Size(64, 22)
+        Me.GetResultBox4().TabIndex = 108
+        Me.GetResultBox4().Text = "1000"
+        Me.GetResultBox4().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetResultBox4().Valore = 0R
+        Me.GetResultBox4().ValoreMassimo = 1000.0R
+        Me.GetResultBox4().ValoreMinimo = 0R
         'HeightNumericBox
-        Me.GetHeightNumericBox().BackColor = System.Drawing.Color.Gold
-        Me.GetHeightNumericBox().ColoreFocus = System.Drawing.Color.Ivory
-        Me.GetHeightNumericBox().ConsentiZero = True
-        Me.GetHeightNumericBox().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetHeightNumericBox().Location = New System.Drawing.Point(76, 30)
-        Me.GetHeightNumericBox().MantieniColore = False
-        Me.GetHeightNumericBox().Multiline = True
-        Me.GetHeightNumericBox().Name = "HeightNumericBox"
-        Me.GetHeightNumericBox().NumeroCifreDecimali = 2
-        Me.GetHeightNumericBox().ReadOnly = True
-        Me.GetHeightNumericBox().SempreDecimali = False
-        Me.GetHeightNumericBox().Size = New System.Drawing.Size(64, 22)
-        Me.GetHeightNumericBox().TabIndex = 107
-        Me.GetHeightNumericBox().Text = "50"
-        Me.GetHeightNumericBox().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GetHeightNumericBox().Valore = 0R
-        Me.GetHeightNumericBox().ValoreMassimo = 1000.0R
-        Me.GetHeightNumericBox().ValoreMinimo = 0R
+        Me.GetResultBox3().BackColor = System.Drawing.Color.Gold
+        Me.GetResultBox3().ColoreFocus = System.Drawing.Color.Ivory
+        Me.GetResultBox3().ConsentiZero = True
+        Me.GetResultBox3().Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetResultBox3().Location = New System.Drawing.Point(76, 30)
+        Me.GetResultBox3().MantieniColore = False
+        Me.GetResultBox3().Multiline = True
+        Me.GetResultBox3().Name = "HeightNumericBox"
+        Me.GetResultBox3().NumeroCifreDecimali = 2
+        Me.GetResultBox3().ReadOnly = True
+        Me.GetResultBox3().SempreDecimali = False
+        Me.GetResultBox3().Size = New System.Drawing.Size(64, 22)
+        Me.GetResultBox3().TabIndex = 107
+        Me.GetResultBox3().Text = "50"
+        Me.GetResultBox3().TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.GetResultBox3().Valore = 0R
+        Me.GetResultBox3().ValoreMassimo = 1000.0R
+        Me.GetResultBox3().ValoreMinimo = 0R
         'Attenzione2
         Me.Attenzione2.BackColor = System.Drawing.Color.Transparent
         Me.Attenzione2.Cursor = System.Windows.Forms.Cursors.Default

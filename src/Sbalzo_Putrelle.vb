@@ -55,12 +55,12 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     ''' three; every slot is Nothing until something assigns it.
     ''' </summary>
     Private _mainBoxes(0 To 6) As BoxNumerico.BoxNumerico
-    Private _directBoxes(0 To 2) As BoxNumerico.BoxNumerico
-    Private _spanBoxes(0 To 4) As BoxNumerico.BoxNumerico
+    Private _steelLimitBoxes(0 To 2) As BoxNumerico.BoxNumerico
+    Private _resultBoxes(0 To 4) As BoxNumerico.BoxNumerico
     Private _endBoxes(0 To 2) As BoxNumerico.BoxNumerico
     Private _valueBoxes(0 To 2) As BoxNumerico.BoxNumerico
 
-    Private _resultLabels(0 To 2) As Label
+    Private _warningLabels(0 To 2) As Label
     ''' <summary>
     ''' These field initializers run when the form is constructed, before InitializeComponent, so
     ''' each form instance gets its own load calculators.
@@ -86,28 +86,28 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     Private _stateCode As Integer
 
     ' i controlli della finestra sotto i nomi con cui il designer e il codice li chiamano
-    Private Function GetExitButton() As System.Windows.Forms.Button
+    Private Function GetSeismicButton() As System.Windows.Forms.Button
         Return Button4
     End Function
-    Private Sub SetExitButton(ByVal value As System.Windows.Forms.Button)
+    Private Sub SetSeismicButton(ByVal value As System.Windows.Forms.Button)
         Button4 = value
     End Sub
-    Private Function GetSelectedOption() As Opzione.opzione
+    Private Function GetSeismicZoneNoOption() As Opzione.opzione
         Return ZonaNo
     End Function
-    Private Sub SetSelectedOption(ByVal value As Opzione.opzione)
+    Private Sub SetSeismicZoneNoOption(ByVal value As Opzione.opzione)
         ZonaNo = value
     End Sub
-    Private Function GetOptionRadioButton() As Opzione.opzione
+    Private Function GetSeismicZoneYesOption() As Opzione.opzione
         Return ZonaSi
     End Function
-    Private Sub SetOptionRadioButton(ByVal value As Opzione.opzione)
+    Private Sub SetSeismicZoneYesOption(ByVal value As Opzione.opzione)
         ZonaSi = value
     End Sub
     Private Sub SetThicknessInput(ByVal value As BoxNumerico.BoxNumerico)
         SpessoreSoletta = value
     End Sub
-    Private Function GetDefaultNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetSlabThicknessBox() As BoxNumerico.BoxNumerico
         Return SpessoreSoletta
     End Function
     Private Function GetLengthBox() As BoxNumerico.BoxNumerico
@@ -140,34 +140,34 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     Private Sub SetThirdNumericBox(ByVal value As BoxNumerico.BoxNumerico)
         CD2 = value
     End Sub
-    Private Function GetCalculateButton() As System.Windows.Forms.Button
+    Private Function GetAccidentalLoadsButton() As System.Windows.Forms.Button
         Return Button1
     End Function
-    Private Sub SetCalculateButton(ByVal value As System.Windows.Forms.Button)
+    Private Sub SetAccidentalLoadsButton(ByVal value As System.Windows.Forms.Button)
         Button1 = value
     End Sub
-    Private Function GetResetButton() As System.Windows.Forms.Button
+    Private Function GetPermanentLoadsButton() As System.Windows.Forms.Button
         Return Button2
     End Function
-    Private Sub SetResetButton(ByVal value As System.Windows.Forms.Button)
+    Private Sub SetPermanentLoadsButton(ByVal value As System.Windows.Forms.Button)
         Button2 = value
     End Sub
-    Private Function GetPrintButton() As System.Windows.Forms.Button
+    Private Function GetFillLoadsButton() As System.Windows.Forms.Button
         Return Button3
     End Function
-    Private Sub SetPrintButton(ByVal value As System.Windows.Forms.Button)
+    Private Sub SetFillLoadsButton(ByVal value As System.Windows.Forms.Button)
         Button3 = value
     End Sub
-    Private Function GetSecondNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetLoadBox1() As BoxNumerico.BoxNumerico
         Return CR1
     End Function
-    Private Sub SetSecondNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetLoadBox1(ByVal value As BoxNumerico.BoxNumerico)
         CR1 = value
     End Sub
-    Private Function GetFirstNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetLoadBox2() As BoxNumerico.BoxNumerico
         Return CR2
     End Function
-    Private Sub SetFirstNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetLoadBox2(ByVal value As BoxNumerico.BoxNumerico)
         CR2 = value
     End Sub
     Private Sub SetReferenceNumericBox(ByVal value As BoxNumerico.BoxNumerico)
@@ -200,22 +200,22 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     Private Sub SetOptionsGroup(ByVal value As System.Windows.Forms.GroupBox)
         FraCARICHIESTREMITA = value
     End Sub
-    Private Function GetHelpButton() As System.Windows.Forms.Button
+    Private Function GetEndLoadsButton() As System.Windows.Forms.Button
         Return Button5
     End Function
-    Private Sub SetHelpButton(ByVal value As System.Windows.Forms.Button)
+    Private Sub SetEndLoadsButton(ByVal value As System.Windows.Forms.Button)
         Button5 = value
     End Sub
-    Private Function GetReactionNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetEndLoadBox() As BoxNumerico.BoxNumerico
         Return cdCE1
     End Function
-    Private Sub SetReactionNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetEndLoadBox(ByVal value As BoxNumerico.BoxNumerico)
         cdCE1 = value
     End Sub
-    Private Function GetLengthNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetEndCoupleBox() As BoxNumerico.BoxNumerico
         Return cdCE2
     End Function
-    Private Sub SetLengthNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetEndCoupleBox(ByVal value As BoxNumerico.BoxNumerico)
         cdCE2 = value
     End Sub
     Private Function GetSummaryGroup() As System.Windows.Forms.GroupBox
@@ -224,28 +224,28 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     Private Sub SetSummaryGroup(ByVal value As System.Windows.Forms.GroupBox)
         GroupBox3 = value
     End Sub
-    Private Function GetSpanNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetSteelLimitBox1() As BoxNumerico.BoxNumerico
         Return VA1
     End Function
-    Private Sub SetSpanNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetSteelLimitBox1(ByVal value As BoxNumerico.BoxNumerico)
         VA1 = value
     End Sub
-    Private Function GetLoadNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetSteelLimitBox2() As BoxNumerico.BoxNumerico
         Return VA2
     End Function
-    Private Sub SetLoadNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetSteelLimitBox2(ByVal value As BoxNumerico.BoxNumerico)
         VA2 = value
     End Sub
-    Private Function GetHeightNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox3() As BoxNumerico.BoxNumerico
         Return cdRisultati3
     End Function
-    Private Sub SetHeightNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox3(ByVal value As BoxNumerico.BoxNumerico)
         cdRisultati3 = value
     End Sub
-    Private Function GetWidthNumericBox() As BoxNumerico.BoxNumerico
+    Private Function GetResultBox4() As BoxNumerico.BoxNumerico
         Return cdRisultati4
     End Function
-    Private Sub SetWidthNumericBox(ByVal value As BoxNumerico.BoxNumerico)
+    Private Sub SetResultBox4(ByVal value As BoxNumerico.BoxNumerico)
         cdRisultati4 = value
     End Sub
     Private Function GetNoteLabel() As System.Windows.Forms.Label
