@@ -418,8 +418,7 @@ Public Class ProfileSection
         ' Double division does not raise on zero. An unlisted three-character code makes numerator
         ' and denominator both 0 and returns NaN, so callers must test the result rather than rely
         ' on an exception. A designation shorter than three characters still throws, from Altezza.
-        Dim fb_hA As Double = GetSectionPerimeter() * 100 / (GetSectionInertia() * Me.Altezza)
-        Return fb_hA
+        Return GetSectionPerimeter() * 100 / (GetSectionInertia() * Me.Altezza)
     End Function
 
 End Class
