@@ -299,7 +299,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Dim wallFactor As Double
 
         ' verificare se l'armatura di parete concorre alla resistenza E(12)
-        If DirectCast(GetRadioOption5(), RadioButton).Checked = True Then
+        If GetRadioOption5().Checked = True Then
             ' 0.4 multiplies every wall term below; at 0 all those terms drop out. CDbl reads the
             ' combo text with the current culture and throws InvalidCastException if the text is
             ' not a number.
@@ -364,7 +364,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 ' Otherwise mode A takes it in full and the other mode scales it by delta.
                 If wallFactor = 0 Then
                     shearLive = liveForce * armLength
-                ElseIf DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                ElseIf GetModeOptionA().Checked Then
                     shearLive = liveForce * armLength
                 Else
                     shearLive = delta * liveForce * armLength
@@ -385,7 +385,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 momentEdge = 0.5 * edgeForce * armLength ^ 2
                 If wallFactor = 0 Then
                     momentLive = 0.5 * liveForce * armLength ^ 2
-                ElseIf DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                ElseIf GetModeOptionA().Checked Then
                     momentLive = 0.5 * liveForce * armLength ^ 2
                 Else
                     momentLive = delta * 0.5 * liveForce * armLength ^ 2
@@ -648,7 +648,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                     ' Here only GetModeOptionA decides. When it is unchecked, the live load is
                     ' scaled by delta, which is 0 when the wall option is off.
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamShear += halfLiveForce * armLength + liveOverhangMoment
                     Else
                         beamShear += delta * halfLiveForce * armLength + delta * liveOverhangMoment
@@ -674,7 +674,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                     beamMoment += slabOverhangSecond + edgeOverhangSecond +
                                   liveOverhangSecond + wallOverhangSecond
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamMoment += 0.5 * halfLiveForce * armLength ^ 2 + liveOverhangMoment * armLength
                     Else
                         beamMoment += delta * 0.5 * halfLiveForce * armLength ^ 2 + delta *
@@ -694,7 +694,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                     beamShear += railLoad + wallRailLoad
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamShear += halfLiveForce * innerWidth
                     Else
                         beamShear += delta * halfLiveForce * innerWidth
@@ -714,7 +714,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                     beamMoment += railLoad * armLength + wallRailLoad * armLength
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamMoment += 0.5 * halfLiveForce * innerWidth ^ 2
                     Else
                         beamMoment += delta * 0.5 * halfLiveForce * innerWidth ^ 2
@@ -924,7 +924,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                                 halfEdgeForce * armLength + halfWallForce * armLength +
                                 slabOverhangMoment + edgeOverhangMoment + wallOverhangMoment
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamShear += halfLiveForce * armLength + liveOverhangMoment
                     Else
                         beamShear += delta * halfLiveForce * armLength + delta * liveOverhangMoment
@@ -940,7 +940,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                     beamMoment += slabOverhangSecond + edgeOverhangSecond +
                                   liveOverhangSecond + wallOverhangSecond
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamMoment += 0.5 * halfLiveForce * armLength ^ 2 + liveOverhangMoment * armLength
                     Else
                         beamMoment += delta * 0.5 * halfLiveForce * armLength ^ 2 + delta *
@@ -954,7 +954,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                     beamShear = joistForce * armLength + wallJoistForce * armLength + halfSlabForce * innerWidth +
                                 halfEdgeForce * innerWidth + halfWallForce * innerWidth + railLoad + wallRailLoad
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamShear += halfLiveForce * innerWidth
                     Else
                         beamShear += delta * halfLiveForce * innerWidth
@@ -967,7 +967,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
 
                     beamMoment += railLoad * armLength + wallRailLoad * armLength
 
-                    If DirectCast(GetModeOptionA(), RadioButton).Checked Then
+                    If GetModeOptionA().Checked Then
                         beamMoment += 0.5 * halfLiveForce * innerWidth ^ 2
                     Else
                         beamMoment += delta * 0.5 * halfLiveForce * innerWidth ^ 2

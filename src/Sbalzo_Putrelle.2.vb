@@ -62,22 +62,22 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         'Settaggio grandezza tavellone di default
         cboTavellone.SelectedIndex = 20
 
-        DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True
-        DirectCast(_municipalSeismic.C3(), RadioButton).Checked = True
-        DirectCast(_municipalSeismic.C4(), RadioButton).Checked = True
-        DirectCast(_accidentalLoads.C3(), RadioButton).Checked = True
+        GetSeismicZoneYesOption().Checked = True
+        _municipalSeismic.C3().Checked = True
+        _municipalSeismic.C4().Checked = True
+        _accidentalLoads.C3().Checked = True
         _permanentLoads.txtF().Valore = 100
         _fillLoads.NuoveNorme = False
-        DirectCast(_fillLoads.C3(), RadioButton).Checked = True
+        _fillLoads.C3().Checked = True
 
         _fillLoads.PutrellaUsataOLD = Formatting.NumberFormatter.CapacitaPutrella(cboPutrella.Text)
         _fillLoads.TavelloneUsatoOld = cboTavellone.Text
 
         _endLoadCalc.NuoveNorme = False
-        DirectCast(_endLoadCalc.O17(), RadioButton).Checked = True
+        _endLoadCalc.O17().Checked = True
         _endLoadCalc.gamma().Valore = 1.1
 
-        DirectCast(_endLoadCalc.C18(), RadioButton).Checked = True
+        _endLoadCalc.C18().Checked = True
         'carico1
         _mainBoxes(1).Valore = _accidentalLoads.carico
         'carico2
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         _valueBoxes(2).Valore = _endLoadCalc.Coppia
         ' This raises the click so the handlers bound to this option run once with all the
         ' defaults in place.
-        DirectCast(GetSeismicZoneYesOption(), RadioButton).PerformClick()
+        GetSeismicZoneYesOption().PerformClick()
         UpdateButtonStates()
 
     End Sub
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
     End Sub
 
     Private Sub OnSeismicZoneChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ZonaSi.Click, ZonaNo.Click
-        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
+        If GetSeismicZoneYesOption().Checked = True Then
 
             GetSeismicButton().Visible = True
 
@@ -345,13 +345,13 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
         Dim perc As Double = _mainBoxes(1).Valore * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
         Dim perc2 As Double = (_mainBoxes(2).Valore + _mainBoxes(3).Valore + _mainBoxes(4).Valore + _mainBoxes(5).Valore + _mainBoxes(6).Valore) * Formatting.NumberFormatter.CapacitaTavellone(cboTavellone.Text) / 100
         Dim gamm, gammacon, distribv, gammaconcused, wequi, fattore As Double
-        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
+        If GetSeismicZoneYesOption().Checked = True Then
             ' In VB a True Boolean becomes -1 in arithmetic, so the negated sum gives 1.4, 1.2 or
             ' 1 for the checked option, and 0 if none is checked.
-            x = -1.4 * DirectCast(_municipalSeismic.C1(), RadioButton).Checked - 1.2 * DirectCast(_municipalSeismic.C2(), RadioButton).Checked - 1 * DirectCast(_municipalSeismic.C3(), RadioButton).Checked
+            x = -1.4 * _municipalSeismic.C1().Checked - 1.2 * _municipalSeismic.C2().Checked - 1 * _municipalSeismic.C3().Checked
 
             ' This uses the same Boolean trick and gives 0.33, 0.5 or 1.
-            fattore = -0.33 * DirectCast(_municipalSeismic.C4(), RadioButton).Checked - 0.5 * DirectCast(_municipalSeismic.C5(), RadioButton).Checked - 1 * DirectCast(_municipalSeismic.C6(), RadioButton).Checked
+            fattore = -0.33 * _municipalSeismic.C4().Checked - 0.5 * _municipalSeismic.C5().Checked - 1 * _municipalSeismic.C6().Checked
             ' With x = 1.2, fattore = 0.33, perc2 = 500 and perc = 200, this gives 0.4 * 1.2 * 566
             ' = 271.68.
             gamm = 0.4 * x * (perc2 + perc * fattore)
@@ -367,7 +367,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
 
 
         'componente gamma per concentrati paralleli..
-        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
+        If GetSeismicZoneYesOption().Checked = True Then
             ' This must use the sum from before the next line adds the seismic term to it.
             gammacon = 0.4 * x * gammaconcused
         Else
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class Sbalzo_Putrelle
             con2 = 0
         End If
         ' Only con1 gets a seismic term; the couple con2 enters the moment unchanged.
-        If DirectCast(GetSeismicZoneYesOption(), RadioButton).Checked = True Then
+        If GetSeismicZoneYesOption().Checked = True Then
             gammaparal = 0.4 * x * con1
         Else
             gammaparal = 0
