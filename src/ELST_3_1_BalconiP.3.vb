@@ -10,11 +10,9 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     ''' </summary>
     Private Sub OnPrintClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSTAMPA.Click
 
-        Dim A3, i, X As Integer
+        Dim A3, i As Integer
         Dim TxB As New RichTextBox
 
-        A3 = FreeFile()
-        Dim NomeFile As String = ""
         A3 = FreeFile()
         FileOpen(A3, NumberFormatter.Dir_di_Riferimento & NomeRelazione, OpenMode.Output)
         ReportPrinter.PrintHeader(A3, "<<MODELLO0>>")

@@ -275,12 +275,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     ''' totalWidth.
     ''' </summary>
     Private Function FormatColumnLine(leftText As String, totalWidth As Integer, rightText As String) As String
-        Dim result As String
-        result = ""
-
-        result = leftText + Space(totalWidth - leftText.Length - rightText.Length) + rightText
-
-        Return result
+        Return leftText + Space(totalWidth - leftText.Length - rightText.Length) + rightText
     End Function
 
 

@@ -93,12 +93,10 @@ Partial Public Class ELST_3_2_GradiniP
     End Sub
 
     Private Function FormatLine(ByVal S As String, ByVal L As Integer, ByVal S2 As String) As String
-        Dim SS As String = ""
         ' This pads with spaces so the result is exactly L characters long. For example, "ab", 6
         ' and "c" give "ab   c". If S and S2 together are longer than L, Space receives a negative
         ' count and raises an ArgumentException.
-        SS = S & Space(L - S.Length - S2.Length) & S2
-        Return SS
+        Return S & Space(L - S.Length - S2.Length) & S2
     End Function
 
     Private Sub ComputeResults(ByRef M() As Double)

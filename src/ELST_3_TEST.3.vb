@@ -13,7 +13,6 @@ Partial Public NotInheritable Class ELST_3_test
         Dim TRow, CheckRow As Integer
         ' Inserisce il testo in membro RichText non visibile dal form
         Dim RText As New RichTextBox
-        FileNum = FreeFile()
 
         'apre file di testo
         FileNum = FreeFile()

@@ -161,12 +161,10 @@ Partial Public Class ELST_3_test
 #Region "Funzioni varie"
 
     Private Function FormatColumn(ByVal text As String, ByVal width As Integer, ByVal suffix As String) As String
-        Dim result As String = ""
         ' Pads so the text and suffix fill exactly width characters. For "M", width 10 and " kNm":
         ' 1 + 5 spaces + 4. If text and suffix are longer than width, they are joined with no
         ' padding.
-        result = text & Space(Math.Max(0, width - text.Length - suffix.Length)) & suffix
-        Return result
+        Return text & Space(Math.Max(0, width - text.Length - suffix.Length)) & suffix
     End Function
 
     ''' <summary>
