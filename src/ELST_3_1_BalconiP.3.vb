@@ -95,20 +95,20 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Momento_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBoxR09().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Taglio_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetOutputBox().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Momento_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetInputBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Taglio_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBeamShearBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Momento_Mensola, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBeamMomentBox().Valore, -2), 8, 0), False)
         End If
         If BalconyType = 3 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
             ' Type 3 prints the same two boxes as type 2 under a different heading. The second
             ' row has an empty label.
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_TaglioMomento_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetOutputBox().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetInputBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_TaglioMomento_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBeamShearBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine("", 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetBeamMomentBox().Valore, -2), 8, 0), False)
         End If
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)
         ReportPrinter.PrintIndentedLine(A3, 2, "SUDDIVISIONE RINGHIERA", False)
-        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetEtaBox().Valore, -2), 8, 0), False)
+        ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetSlabSigmaBox().Valore, -2), 8, 0), False)
         ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Tau_Lastra, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetSlabTauBox().Valore, -2), 8, 0), False)
         If BalconyType = 2 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", False)
@@ -117,8 +117,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         End If
         If BalconyType = 3 Then
             ReportPrinter.PrintIndentedLine(A3, 2, "", True)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetGammaBox().Valore, -2), 8, 0), False)
-            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Tau_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetDeltaBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Sigma_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetJoistSigmaBox().Valore, -2), 8, 0), False)
+            ReportPrinter.PrintIndentedLine(A3, 4, FormatColumnLine(Dett_Tau_Putrella, 32, "") & Space(1) & ReportPrinter.FitString(NumberFormatter.FormatValue(GetJoistTauBox().Valore, -2), 8, 0), False)
         End If
         ReportPrinter.scriviRigaVuota(A3, 1)
         ReportPrinter.PrintIndentedLine(A3, 0, "_________________________________________________________________________________________________________", True)

@@ -136,8 +136,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetIotaBox() As BoxNumerico.BoxNumerico
         Return IotaBox
     End Function
-    Private Function GetEtaBox() As BoxNumerico.BoxNumerico
-        Return EtaBox
+    Private Function GetSlabSigmaBox() As BoxNumerico.BoxNumerico
+        Return SlabSigmaBox
     End Function
     Private Function GetSlabTauBox() As BoxNumerico.BoxNumerico
         Return SlabTauBox
@@ -151,11 +151,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetEpsilonBox() As BoxNumerico.BoxNumerico
         Return EpsilonBox
     End Function
-    Private Function GetGammaBox() As BoxNumerico.BoxNumerico
-        Return GammaBox
+    Private Function GetJoistSigmaBox() As BoxNumerico.BoxNumerico
+        Return JoistSigmaBox
     End Function
-    Private Function GetDeltaBox() As BoxNumerico.BoxNumerico
-        Return DeltaBox
+    Private Function GetJoistTauBox() As BoxNumerico.BoxNumerico
+        Return JoistTauBox
     End Function
     Private Function GetBoxR08() As BoxNumerico.BoxNumerico
         Return BoxR08
@@ -163,11 +163,11 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     Private Function GetBoxR09() As BoxNumerico.BoxNumerico
         Return BoxR09
     End Function
-    Private Function GetOutputBox() As BoxNumerico.BoxNumerico
-        Return OutputBox
+    Private Function GetBeamShearBox() As BoxNumerico.BoxNumerico
+        Return BeamShearBox
     End Function
-    Private Function GetInputBox() As BoxNumerico.BoxNumerico
-        Return InputBox
+    Private Function GetBeamMomentBox() As BoxNumerico.BoxNumerico
+        Return BeamMomentBox
     End Function
     Private Function GetBoxR12() As BoxNumerico.BoxNumerico
         Return BoxR12

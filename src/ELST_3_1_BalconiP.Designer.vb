@@ -39,18 +39,18 @@ Partial Class ELST_3_1_BalconiP
     Friend WithEvents ButtonCalculate As System.Windows.Forms.Button
     Friend WithEvents SlabTauBox As BoxNumerico.BoxNumerico
     Friend WithEvents TauBox As BoxNumerico.BoxNumerico
-    Friend WithEvents DeltaBox As BoxNumerico.BoxNumerico
-    Friend WithEvents GammaBox As BoxNumerico.BoxNumerico
+    Friend WithEvents JoistTauBox As BoxNumerico.BoxNumerico
+    Friend WithEvents JoistSigmaBox As BoxNumerico.BoxNumerico
     Friend WithEvents EpsilonBox As BoxNumerico.BoxNumerico
     Friend WithEvents ZetaBox As BoxNumerico.BoxNumerico
-    Friend WithEvents EtaBox As BoxNumerico.BoxNumerico
+    Friend WithEvents SlabSigmaBox As BoxNumerico.BoxNumerico
     Friend WithEvents ExitButton As System.Windows.Forms.Button
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents ButtonHelp As System.Windows.Forms.Button
     Friend WithEvents OptionsGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents ActionsGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents InputBox As BoxNumerico.BoxNumerico
-    Friend WithEvents OutputBox As BoxNumerico.BoxNumerico
+    Friend WithEvents BeamMomentBox As BoxNumerico.BoxNumerico
+    Friend WithEvents BeamShearBox As BoxNumerico.BoxNumerico
     Friend WithEvents SolLastraGroup As System.Windows.Forms.GroupBox
     Friend WithEvents BoxR08 As BoxNumerico.BoxNumerico
     Friend WithEvents BoxR09 As BoxNumerico.BoxNumerico
@@ -159,11 +159,11 @@ Partial Class ELST_3_1_BalconiP
         Me.gbTensioni = New System.Windows.Forms.GroupBox()
         Me.SlabTauBox = New BoxNumerico.BoxNumerico()
         Me.TauBox = New BoxNumerico.BoxNumerico()
-        Me.DeltaBox = New BoxNumerico.BoxNumerico()
-        Me.GammaBox = New BoxNumerico.BoxNumerico()
+        Me.JoistTauBox = New BoxNumerico.BoxNumerico()
+        Me.JoistSigmaBox = New BoxNumerico.BoxNumerico()
         Me.EpsilonBox = New BoxNumerico.BoxNumerico()
         Me.ZetaBox = New BoxNumerico.BoxNumerico()
-        Me.EtaBox = New BoxNumerico.BoxNumerico()
+        Me.SlabSigmaBox = New BoxNumerico.BoxNumerico()
         Me.ResultLabel03 = New System.Windows.Forms.Label()
         Me.ResultLabel01 = New System.Windows.Forms.Label()
         Me.ResultLabel05 = New System.Windows.Forms.Label()
@@ -177,8 +177,8 @@ Partial Class ELST_3_1_BalconiP
         Me.ActionsGroupBox = New System.Windows.Forms.GroupBox()
         Me.lblR11a = New System.Windows.Forms.Label()
         Me.lblR10a = New System.Windows.Forms.Label()
-        Me.InputBox = New BoxNumerico.BoxNumerico()
-        Me.OutputBox = New BoxNumerico.BoxNumerico()
+        Me.BeamMomentBox = New BoxNumerico.BoxNumerico()
+        Me.BeamShearBox = New BoxNumerico.BoxNumerico()
         Me.lblR11 = New System.Windows.Forms.Label()
         Me.lblR10 = New System.Windows.Forms.Label()
         Me.SolLastraGroup = New System.Windows.Forms.GroupBox()
@@ -1544,11 +1544,11 @@ Partial Class ELST_3_1_BalconiP
         Me.gbTensioni.BackColor = System.Drawing.Color.Ivory
         Me.gbTensioni.Controls.Add(Me.SlabTauBox)
         Me.gbTensioni.Controls.Add(Me.TauBox)
-        Me.gbTensioni.Controls.Add(Me.DeltaBox)
-        Me.gbTensioni.Controls.Add(Me.GammaBox)
+        Me.gbTensioni.Controls.Add(Me.JoistTauBox)
+        Me.gbTensioni.Controls.Add(Me.JoistSigmaBox)
         Me.gbTensioni.Controls.Add(Me.EpsilonBox)
         Me.gbTensioni.Controls.Add(Me.ZetaBox)
-        Me.gbTensioni.Controls.Add(Me.EtaBox)
+        Me.gbTensioni.Controls.Add(Me.SlabSigmaBox)
         Me.gbTensioni.Controls.Add(Me.ResultLabel03)
         Me.gbTensioni.Controls.Add(Me.ResultLabel01)
         Me.gbTensioni.Controls.Add(Me.ResultLabel05)
@@ -1609,47 +1609,47 @@ Partial Class ELST_3_1_BalconiP
         Me.TauBox.ValoreMassimo = 1000R
         Me.TauBox.ValoreMinimo = 0R
         '
-        'DeltaBox
+        'JoistTauBox
         '
-        Me.DeltaBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.DeltaBox.ColoreFocus = System.Drawing.Color.Ivory
-        Me.DeltaBox.ConsentiZero = True
-        Me.DeltaBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeltaBox.Location = New System.Drawing.Point(200, 99)
-        Me.DeltaBox.MantieniColore = False
-        Me.DeltaBox.Multiline = True
-        Me.DeltaBox.Name = "DeltaBox"
-        Me.DeltaBox.NumeroCifreDecimali = 2
-        Me.DeltaBox.ReadOnly = True
-        Me.DeltaBox.SempreDecimali = False
-        Me.DeltaBox.Size = New System.Drawing.Size(64, 22)
-        Me.DeltaBox.TabIndex = 108
-        Me.DeltaBox.Text = "0.00"
-        Me.DeltaBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DeltaBox.Valore = 0R
-        Me.DeltaBox.ValoreMassimo = 1000R
-        Me.DeltaBox.ValoreMinimo = 0R
+        Me.JoistTauBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.JoistTauBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.JoistTauBox.ConsentiZero = True
+        Me.JoistTauBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JoistTauBox.Location = New System.Drawing.Point(200, 99)
+        Me.JoistTauBox.MantieniColore = False
+        Me.JoistTauBox.Multiline = True
+        Me.JoistTauBox.Name = "JoistTauBox"
+        Me.JoistTauBox.NumeroCifreDecimali = 2
+        Me.JoistTauBox.ReadOnly = True
+        Me.JoistTauBox.SempreDecimali = False
+        Me.JoistTauBox.Size = New System.Drawing.Size(64, 22)
+        Me.JoistTauBox.TabIndex = 108
+        Me.JoistTauBox.Text = "0.00"
+        Me.JoistTauBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.JoistTauBox.Valore = 0R
+        Me.JoistTauBox.ValoreMassimo = 1000R
+        Me.JoistTauBox.ValoreMinimo = 0R
         '
-        'GammaBox
+        'JoistSigmaBox
         '
-        Me.GammaBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.GammaBox.ColoreFocus = System.Drawing.Color.Ivory
-        Me.GammaBox.ConsentiZero = True
-        Me.GammaBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GammaBox.Location = New System.Drawing.Point(130, 99)
-        Me.GammaBox.MantieniColore = False
-        Me.GammaBox.Multiline = True
-        Me.GammaBox.Name = "GammaBox"
-        Me.GammaBox.NumeroCifreDecimali = 2
-        Me.GammaBox.ReadOnly = True
-        Me.GammaBox.SempreDecimali = False
-        Me.GammaBox.Size = New System.Drawing.Size(64, 22)
-        Me.GammaBox.TabIndex = 107
-        Me.GammaBox.Text = "0.00"
-        Me.GammaBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.GammaBox.Valore = 0R
-        Me.GammaBox.ValoreMassimo = 1000R
-        Me.GammaBox.ValoreMinimo = 0R
+        Me.JoistSigmaBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.JoistSigmaBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.JoistSigmaBox.ConsentiZero = True
+        Me.JoistSigmaBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JoistSigmaBox.Location = New System.Drawing.Point(130, 99)
+        Me.JoistSigmaBox.MantieniColore = False
+        Me.JoistSigmaBox.Multiline = True
+        Me.JoistSigmaBox.Name = "JoistSigmaBox"
+        Me.JoistSigmaBox.NumeroCifreDecimali = 2
+        Me.JoistSigmaBox.ReadOnly = True
+        Me.JoistSigmaBox.SempreDecimali = False
+        Me.JoistSigmaBox.Size = New System.Drawing.Size(64, 22)
+        Me.JoistSigmaBox.TabIndex = 107
+        Me.JoistSigmaBox.Text = "0.00"
+        Me.JoistSigmaBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.JoistSigmaBox.Valore = 0R
+        Me.JoistSigmaBox.ValoreMassimo = 1000R
+        Me.JoistSigmaBox.ValoreMinimo = 0R
         '
         'EpsilonBox
         '
@@ -1693,26 +1693,26 @@ Partial Class ELST_3_1_BalconiP
         Me.ZetaBox.ValoreMassimo = 1000R
         Me.ZetaBox.ValoreMinimo = 0R
         '
-        'EtaBox
+        'SlabSigmaBox
         '
-        Me.EtaBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.EtaBox.ColoreFocus = System.Drawing.Color.Ivory
-        Me.EtaBox.ConsentiZero = True
-        Me.EtaBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EtaBox.Location = New System.Drawing.Point(130, 33)
-        Me.EtaBox.MantieniColore = False
-        Me.EtaBox.Multiline = True
-        Me.EtaBox.Name = "EtaBox"
-        Me.EtaBox.NumeroCifreDecimali = 2
-        Me.EtaBox.ReadOnly = True
-        Me.EtaBox.SempreDecimali = False
-        Me.EtaBox.Size = New System.Drawing.Size(64, 22)
-        Me.EtaBox.TabIndex = 104
-        Me.EtaBox.Text = "0.00"
-        Me.EtaBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.EtaBox.Valore = 0R
-        Me.EtaBox.ValoreMassimo = 1000R
-        Me.EtaBox.ValoreMinimo = 0R
+        Me.SlabSigmaBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.SlabSigmaBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.SlabSigmaBox.ConsentiZero = True
+        Me.SlabSigmaBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SlabSigmaBox.Location = New System.Drawing.Point(130, 33)
+        Me.SlabSigmaBox.MantieniColore = False
+        Me.SlabSigmaBox.Multiline = True
+        Me.SlabSigmaBox.Name = "SlabSigmaBox"
+        Me.SlabSigmaBox.NumeroCifreDecimali = 2
+        Me.SlabSigmaBox.ReadOnly = True
+        Me.SlabSigmaBox.SempreDecimali = False
+        Me.SlabSigmaBox.Size = New System.Drawing.Size(64, 22)
+        Me.SlabSigmaBox.TabIndex = 104
+        Me.SlabSigmaBox.Text = "0.00"
+        Me.SlabSigmaBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.SlabSigmaBox.Valore = 0R
+        Me.SlabSigmaBox.ValoreMassimo = 1000R
+        Me.SlabSigmaBox.ValoreMinimo = 0R
         '
         'ResultLabel03
         '
@@ -1850,8 +1850,8 @@ Partial Class ELST_3_1_BalconiP
         '
         Me.ActionsGroupBox.Controls.Add(Me.lblR11a)
         Me.ActionsGroupBox.Controls.Add(Me.lblR10a)
-        Me.ActionsGroupBox.Controls.Add(Me.InputBox)
-        Me.ActionsGroupBox.Controls.Add(Me.OutputBox)
+        Me.ActionsGroupBox.Controls.Add(Me.BeamMomentBox)
+        Me.ActionsGroupBox.Controls.Add(Me.BeamShearBox)
         Me.ActionsGroupBox.Controls.Add(Me.lblR11)
         Me.ActionsGroupBox.Controls.Add(Me.lblR10)
         Me.ActionsGroupBox.ForeColor = System.Drawing.Color.Firebrick
@@ -1890,47 +1890,47 @@ Partial Class ELST_3_1_BalconiP
         Me.lblR10a.Text = "ton"
         Me.lblR10a.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'InputBox
+        'BeamMomentBox
         '
-        Me.InputBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.InputBox.ColoreFocus = System.Drawing.Color.Ivory
-        Me.InputBox.ConsentiZero = True
-        Me.InputBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InputBox.Location = New System.Drawing.Point(90, 40)
-        Me.InputBox.MantieniColore = False
-        Me.InputBox.Multiline = True
-        Me.InputBox.Name = "InputBox"
-        Me.InputBox.NumeroCifreDecimali = 2
-        Me.InputBox.ReadOnly = True
-        Me.InputBox.SempreDecimali = False
-        Me.InputBox.Size = New System.Drawing.Size(64, 22)
-        Me.InputBox.TabIndex = 111
-        Me.InputBox.Text = "0.00"
-        Me.InputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.InputBox.Valore = 0R
-        Me.InputBox.ValoreMassimo = 1000R
-        Me.InputBox.ValoreMinimo = 0R
+        Me.BeamMomentBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.BeamMomentBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.BeamMomentBox.ConsentiZero = True
+        Me.BeamMomentBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BeamMomentBox.Location = New System.Drawing.Point(90, 40)
+        Me.BeamMomentBox.MantieniColore = False
+        Me.BeamMomentBox.Multiline = True
+        Me.BeamMomentBox.Name = "BeamMomentBox"
+        Me.BeamMomentBox.NumeroCifreDecimali = 2
+        Me.BeamMomentBox.ReadOnly = True
+        Me.BeamMomentBox.SempreDecimali = False
+        Me.BeamMomentBox.Size = New System.Drawing.Size(64, 22)
+        Me.BeamMomentBox.TabIndex = 111
+        Me.BeamMomentBox.Text = "0.00"
+        Me.BeamMomentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.BeamMomentBox.Valore = 0R
+        Me.BeamMomentBox.ValoreMassimo = 1000R
+        Me.BeamMomentBox.ValoreMinimo = 0R
         '
-        'OutputBox
+        'BeamShearBox
         '
-        Me.OutputBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        Me.OutputBox.ColoreFocus = System.Drawing.Color.Ivory
-        Me.OutputBox.ConsentiZero = True
-        Me.OutputBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OutputBox.Location = New System.Drawing.Point(90, 15)
-        Me.OutputBox.MantieniColore = False
-        Me.OutputBox.Multiline = True
-        Me.OutputBox.Name = "OutputBox"
-        Me.OutputBox.NumeroCifreDecimali = 2
-        Me.OutputBox.ReadOnly = True
-        Me.OutputBox.SempreDecimali = False
-        Me.OutputBox.Size = New System.Drawing.Size(64, 22)
-        Me.OutputBox.TabIndex = 110
-        Me.OutputBox.Text = "0.00"
-        Me.OutputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.OutputBox.Valore = 0R
-        Me.OutputBox.ValoreMassimo = 1000R
-        Me.OutputBox.ValoreMinimo = 0R
+        Me.BeamShearBox.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.BeamShearBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.BeamShearBox.ConsentiZero = True
+        Me.BeamShearBox.Font = New System.Drawing.Font(Global.Microsoft.VisualBasic.ChrW(67), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BeamShearBox.Location = New System.Drawing.Point(90, 15)
+        Me.BeamShearBox.MantieniColore = False
+        Me.BeamShearBox.Multiline = True
+        Me.BeamShearBox.Name = "BeamShearBox"
+        Me.BeamShearBox.NumeroCifreDecimali = 2
+        Me.BeamShearBox.ReadOnly = True
+        Me.BeamShearBox.SempreDecimali = False
+        Me.BeamShearBox.Size = New System.Drawing.Size(64, 22)
+        Me.BeamShearBox.TabIndex = 110
+        Me.BeamShearBox.Text = "0.00"
+        Me.BeamShearBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.BeamShearBox.Valore = 0R
+        Me.BeamShearBox.ValoreMassimo = 1000R
+        Me.BeamShearBox.ValoreMinimo = 0R
         '
         'lblR11
         '

@@ -34,17 +34,17 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Inputs(11) = GetKappaBox()
         Inputs(12) = GetIotaBox()
 
-        Outputs(1) = GetEtaBox()
+        Outputs(1) = GetSlabSigmaBox()
         Outputs(2) = GetSlabTauBox()
         Outputs(3) = GetZetaBox()
         Outputs(4) = GetTauBox()
         Outputs(5) = GetEpsilonBox()
-        Outputs(6) = GetGammaBox()
-        Outputs(7) = GetDeltaBox()
+        Outputs(6) = GetJoistSigmaBox()
+        Outputs(7) = GetJoistTauBox()
         Outputs(8) = GetBoxR08()
         Outputs(9) = GetBoxR09()
-        Outputs(10) = GetOutputBox()
-        Outputs(11) = GetInputBox()
+        Outputs(10) = GetBeamShearBox()
+        Outputs(11) = GetBeamMomentBox()
         Outputs(12) = GetBoxR12()
         Outputs(13) = GetBoxR13()
 
@@ -290,8 +290,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GetZetaBox().Visible = False
                 GetTauBox().Visible = False
                 ResultLabel06.Visible = False
-                GetGammaBox().Visible = False
-                GetDeltaBox().Visible = False
+                GetJoistSigmaBox().Visible = False
+                GetJoistTauBox().Visible = False
                 GetGroupEquilibrium().Visible = False
 
             Case "RadioButtonBAL"
@@ -391,8 +391,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GetZetaBox().Visible = True
                 GetTauBox().Visible = True
                 ResultLabel06.Visible = False
-                GetGammaBox().Visible = False
-                GetDeltaBox().Visible = False
+                GetJoistSigmaBox().Visible = False
+                GetJoistTauBox().Visible = False
                 GetGroupEquilibrium().Visible = True
 
             Case "RadioButtonCTT"
@@ -467,8 +467,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
                 GetZetaBox().Visible = False
                 GetTauBox().Visible = False
                 ResultLabel06.Visible = True
-                GetGammaBox().Visible = True
-                GetDeltaBox().Visible = True
+                GetJoistSigmaBox().Visible = True
+                GetJoistTauBox().Visible = True
                 GetGroupEquilibrium().Visible = True
 
         End Select

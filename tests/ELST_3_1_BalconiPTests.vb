@@ -57,7 +57,7 @@ Public Class ELST_3_1_BalconiPTests
             ' V = 599,4 + 84 + 480 + 292,56 + 35 + 14, M = 335,34 + 50,4 + 288 + 165,816 + 42 + 16,8
             Assert.Equal(1504.96, f.BoxR08.Valore, 6)
             Assert.Equal(898.356, f.BoxR09.Valore, 6)
-            Assert.Equal(6 * 898.356 * 0.0001 / 0.04, f.EtaBox.Valore, 6)
+            Assert.Equal(6 * 898.356 * 0.0001 / 0.04, f.SlabSigmaBox.Valore, 6)
             Assert.Equal(9 * 1504.96 * 0.0001 / 0.4, f.SlabTauBox.Valore, 6)
             Assert.Equal(2 * (2 * 1504.96 + 3 * 898.356) / 10000, f.EpsilonBox.Valore, 6)
             Assert.Equal("ü", f.StatusLabel.Text)
@@ -89,10 +89,10 @@ Public Class ELST_3_1_BalconiPTests
             Assert.Equal(1000.0, f.BoxR13.Valore)
             Assert.Equal(390.6, f.BoxR08.Valore, 6)
             Assert.Equal(117.18, f.BoxR09.Valore, 6)
-            Assert.Equal(6 * 117.18 * 0.0001 / 0.0064, f.EtaBox.Valore, 6)
+            Assert.Equal(6 * 117.18 * 0.0001 / 0.0064, f.SlabSigmaBox.Valore, 6)
             ' mensola: peso 0,0945·2650 + 509,44 di taglio, 0,05355·2650 + 275,3 di momento
-            Assert.Equal(759.865, f.OutputBox.Valore, 6)
-            Assert.Equal(417.2075, f.InputBox.Valore, 6)
+            Assert.Equal(759.865, f.BeamShearBox.Valore, 6)
+            Assert.Equal(417.2075, f.BeamMomentBox.Valore, 6)
             Assert.Equal(6 * 417.2075 * 0.0001 / 0.018, f.ZetaBox.Valore, 6)
             Assert.Equal(3 * 759.865 * 0.0001 / 0.12, f.TauBox.Valore, 6)
             Assert.Equal("ü", f.StatusLabel.Text)
@@ -112,10 +112,10 @@ Public Class ELST_3_1_BalconiPTests
             Assert.Equal({"[424472][423802][424614]"}, messaggi.ToArray())
             Assert.Equal(285.768 / 354.897, f.BoxR12.Valore, 6)
             Assert.Equal(0.0, f.BoxR08.Valore)
-            Assert.Equal(0.0, f.OutputBox.Valore)
+            Assert.Equal(0.0, f.BeamShearBox.Valore)
             Calcola(f, DialogResult.Yes)
             Assert.NotEqual(0.0, f.BoxR08.Valore)
-            Assert.NotEqual(0.0, f.OutputBox.Valore)
+            Assert.NotEqual(0.0, f.BeamShearBox.Valore)
         Finally
             f.Close()
         End Try
