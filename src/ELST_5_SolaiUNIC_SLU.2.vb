@@ -31,7 +31,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
     Friend WithEvents GetOption4 As Opzione.opzione
 
-    Friend WithEvents GetActionButton As System.Windows.Forms.Button
+    Friend WithEvents ExitButton As System.Windows.Forms.Button
 
 #Region "DICHIARAZIONI"
     ''' <summary>
@@ -305,11 +305,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         UpdateCalculateButtonState()
     End Sub
     Private Sub OnOptionToggled(ByVal e As System.Object, ByVal o As System.EventArgs) Handles secondaryOption.CheckedChanged
-        ' The calculate button is shown only while GetSecondaryOption is checked.
+        ' The seismic data button is shown only while GetSecondaryOption is checked.
         If GetSecondaryOption.Checked = True Then
-            GetCalculateButton.Visible = True
+            GetSeismicDataButton.Visible = True
         Else
-            GetCalculateButton.Visible = False
+            GetSeismicDataButton.Visible = False
         End If
         UpdateCalculateButtonState()
     End Sub
@@ -340,14 +340,14 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         End If
     End Sub
 
-    Private Sub OnOpenLoadDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles saveButton.Click
+    Private Sub OnOpenFinishLoadDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles finishLoadsButton.Click
         ' ShowDialog blocks until the dialog closes. The total is copied back however it was
         ' closed, because the result is not checked.
         _finishLoads.ShowDialog()
         GetThirteenthNumericBox.Valore = _finishLoads.Carico
     End Sub
 
-    Private Sub OnOpenSecondDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles resetButton.Click
+    Private Sub OnOpenPermanentLoadDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles permanentLoadsButton.Click
         _permanentLoads.ShowDialog()
         GetEleventhNumericBox.Valore = _permanentLoads.carico
     End Sub

@@ -24,21 +24,21 @@ Partial Class ELST_5_SolaiUNIC_SLU
     Public WithEvents gb_tp3_CarichiCampate As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Public WithEvents gb_tp3_ZonaSismica As System.Windows.Forms.GroupBox
-    Friend WithEvents calculateButton2 As System.Windows.Forms.Button
+    Friend WithEvents seismicDataButton As System.Windows.Forms.Button
     Friend WithEvents primaryOption As Opzione.opzione
     Friend WithEvents secondaryOption As Opzione.opzione
     Public WithEvents gb_tp3_CarichiCampate_2 As System.Windows.Forms.GroupBox
     Friend WithEvents eleventhNumericBox As BoxNumerico.BoxNumerico
-    Friend WithEvents resetButton As System.Windows.Forms.Button
+    Friend WithEvents permanentLoadsButton As System.Windows.Forms.Button
     Public WithEvents SeismicLabel4 As System.Windows.Forms.Label
     Friend WithEvents twelfthNumericBox As BoxNumerico.BoxNumerico
-    Friend WithEvents printButton As System.Windows.Forms.Button
+    Friend WithEvents liveLoadsButton As System.Windows.Forms.Button
     Public WithEvents SeismicLabel3 As System.Windows.Forms.Label
     Public WithEvents gb_tp3_CarichiCampate_1 As System.Windows.Forms.GroupBox
     Friend WithEvents thirteenthNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents fourteenthNumericBox As BoxNumerico.BoxNumerico
     Public WithEvents SeismicLabel2 As System.Windows.Forms.Label
-    Friend WithEvents saveButton As System.Windows.Forms.Button
+    Friend WithEvents finishLoadsButton As System.Windows.Forms.Button
     Public WithEvents SeismicLabel1 As System.Windows.Forms.Label
     Public WithEvents gb_tp3_CarichiAggiuntivi As System.Windows.Forms.GroupBox
     Public WithEvents Label2 As System.Windows.Forms.Label

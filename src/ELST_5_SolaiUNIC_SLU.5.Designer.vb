@@ -92,18 +92,18 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Me.fourteenthNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_1, 192, 22)
         Me.SeismicLabel2 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_1, "G2 finiture", 8, 54, 180)
         Me.thirteenthNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_1, 192, 52)
-        Me.saveButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_1, "...", 260, 50, 32)
+        Me.finishLoadsButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_1, "...", 260, 50, 32)
         Me.gb_tp3_CarichiCampate_2 = NuovoGruppo(Me.ThirdTab, "Aleatori e variabili [kN/m2]", 384, 8, 364, 84)
         Me.SeismicLabel4 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_2, "Permanenti aleatori", 8, 24, 180)
         Me.eleventhNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_2, 192, 22)
-        Me.resetButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_2, "...", 260, 20, 32)
+        Me.permanentLoadsButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_2, "...", 260, 20, 32)
         Me.SeismicLabel3 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_2, "Variabili", 8, 54, 180)
         Me.twelfthNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_2, 192, 52)
-        Me.printButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_2, "...", 260, 50, 32)
+        Me.liveLoadsButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_2, "...", 260, 50, 32)
         Me.gb_tp3_ZonaSismica = NuovoGruppo(Me.ThirdTab, "Zona sismica", 8, 100, 368, 56)
         Me.primaryOption = NuovaOpzione(Me.gb_tp3_ZonaSismica, "No", 12, 22, 60)
         Me.secondaryOption = NuovaOpzione(Me.gb_tp3_ZonaSismica, "Si", 84, 22, 60)
-        Me.calculateButton2 = NuovoPulsante(Me.gb_tp3_ZonaSismica, "Dati sismici", 192, 18, 120)
+        Me.seismicDataButton = NuovoPulsante(Me.gb_tp3_ZonaSismica, "Dati sismici", 192, 18, 120)
         Me.gb_tp3_CarichiAggiuntivi = NuovoGruppo(Me.ThirdTab, "Carichi aggiuntivi per campata", 8, 164, 740, 220)
         Me.Label2 = NuovaEtichetta(Me.gb_tp3_CarichiAggiuntivi, "Ripartito perm. [kN/m]", 120, 20, 140)
         Me.Label3 = NuovaEtichetta(Me.gb_tp3_CarichiAggiuntivi, "Ripartito var. [kN/m]", 270, 20, 140)
@@ -154,8 +154,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Me.StatusLabel = New System.Windows.Forms.Label With {.Location = New Point(8, 520), .Size = New Size(520, 24), _
                                                              .TextAlign = ContentAlignment.MiddleLeft}
         Me.cmdCalcola = New System.Windows.Forms.Button With {.Text = "Calcola", .Location = New Point(560, 516), .Size = New Size(100, 30)}
-        Me.GetActionButton = New System.Windows.Forms.Button With {.Text = "Esci", .Location = New Point(672, 516), .Size = New Size(100, 30)}
-        Me.Controls.AddRange(New Control() {Me.TabHost, Me.StatusLabel, Me.cmdCalcola, Me.GetActionButton})
+        Me.ExitButton = New System.Windows.Forms.Button With {.Text = "Esci", .Location = New Point(672, 516), .Size = New Size(100, 30)}
+        Me.Controls.AddRange(New Control() {Me.TabHost, Me.StatusLabel, Me.cmdCalcola, Me.ExitButton})
 
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New Size(780, 556)
@@ -249,8 +249,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Private Function GetSecondaryOption() As Opzione.opzione
         Return secondaryOption
     End Function
-    Private Function GetCalculateButton() As Button
-        Return calculateButton2
+    Private Function GetSeismicDataButton() As Button
+        Return seismicDataButton
     End Function
     ' GetNumericBox01 - 24: carichi per campata dalla 6 alla 1 (concentrato var., concentrato perm.,
     ' ripartito var., ripartito perm.); 25 - 34: sbalzi

@@ -230,16 +230,16 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 #End Region
 
 #Region "CARICHI E USCITA"
-    Private Sub OnOpenLiveLoadDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printButton.Click
+    Private Sub OnOpenLiveLoadDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles liveLoadsButton.Click
         _accidentalLoads.ShowDialog()
         GetTwelfthNumericBox.Valore = _accidentalLoads.carico
     End Sub
 
-    Private Sub OnOpenSeismicDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calculateButton2.Click
+    Private Sub OnOpenSeismicDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles seismicDataButton.Click
         _commonLoads.ShowDialog()
     End Sub
 
-    Private Sub OnExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetActionButton.Click
+    Private Sub OnExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         Me.Close()
     End Sub
 #End Region

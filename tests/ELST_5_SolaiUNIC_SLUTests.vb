@@ -174,14 +174,14 @@ Public Class ELST_5_SolaiUNIC_SLUTests
         Try
             Dim aperti As New List(Of String)
             f.TabHost.SelectedTab = f.ThirdTab
-            Modali.Esegui(Sub() f.saveButton.PerformClick(),
+            Modali.Esegui(Sub() f.finishLoadsButton.PerformClick(),
                           Sub(d)
                               Dim c = DirectCast(d, ELST_00_Carichi_Finiture)
                               c.LoadInputF.Text = "0,9"
                               c.ExitButton.PerformClick()
                           End Sub)
             Assert.Equal(0.9, f.thirteenthNumericBox.Valore, 9)
-            Modali.Esegui(Sub() f.resetButton.PerformClick(),
+            Modali.Esegui(Sub() f.permanentLoadsButton.PerformClick(),
                           Sub(d)
                               Dim c = DirectCast(d, CarichiPermanentiAleatori_SLU)
                               c.CaricoB.Checked = True
@@ -190,7 +190,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
                           End Sub)
             ' Qk tra 1 e 2: 0,8
             Assert.Equal(0.8, f.eleventhNumericBox.Valore, 9)
-            Modali.Esegui(Sub() f.printButton.PerformClick(),
+            Modali.Esegui(Sub() f.liveLoadsButton.PerformClick(),
                           Sub(d)
                               Dim c = DirectCast(d, ELST_00_Carichi_Accidentali)
                               c.AltriSovraccarichi.Text = "1,5"
@@ -198,11 +198,11 @@ Public Class ELST_5_SolaiUNIC_SLUTests
                           End Sub)
             ' 1A su interpiano 0, piu' gli altri 1,5
             Assert.Equal(1.5, f.twelfthNumericBox.Valore, 9)
-            Assert.True(f.calculateButton2.Visible)
-            Modali.Esegui(Sub() f.calculateButton2.PerformClick(), Sub(d) aperti.Add(d.GetType().Name))
+            Assert.True(f.seismicDataButton.Visible)
+            Modali.Esegui(Sub() f.seismicDataButton.PerformClick(), Sub(d) aperti.Add(d.GetType().Name))
             Assert.Equal({"ELST_00_Comuni_CarSis_TA"}, aperti)
             f.primaryOption.Checked = True
-            Assert.False(f.calculateButton2.Visible)
+            Assert.False(f.seismicDataButton.Visible)
         Finally
             f.Close()
         End Try
