@@ -35,7 +35,7 @@ Partial Class ELST_5_SolaiUNIC_SLU
     Public WithEvents Label07 As System.Windows.Forms.Label
     Public WithEvents Label08 As System.Windows.Forms.Label
     Public WithEvents gb_tp1_Schema As System.Windows.Forms.GroupBox
-    Friend WithEvents MaterialNumeric As BoxNumerico.BoxNumerico
+    Friend WithEvents spanCountBox As BoxNumerico.BoxNumerico
     Friend WithEvents SchemeAGroup As System.Windows.Forms.GroupBox
     Public WithEvents nA7 As System.Windows.Forms.Label
     Public WithEvents nA2 As System.Windows.Forms.Label
@@ -46,8 +46,8 @@ Partial Class ELST_5_SolaiUNIC_SLU
     Public WithEvents nA6 As System.Windows.Forms.Label
     Public WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents LengthNumeric As BoxNumerico.BoxNumerico
+    Friend WithEvents SupportA3Box As BoxNumerico.BoxNumerico
     Public WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents WidthNumeric As BoxNumerico.BoxNumerico
-    Friend WithEvents HeightNumeric As BoxNumerico.BoxNumerico
+    Friend WithEvents SupportA1Box As BoxNumerico.BoxNumerico
+    Friend WithEvents SupportA2Box As BoxNumerico.BoxNumerico
 End Class

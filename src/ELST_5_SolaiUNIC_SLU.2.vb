@@ -70,41 +70,41 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' one index. Every array must be filled before any handler that indexes it runs.
     ''' </summary>
     Private Sub LoadDefaults(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
-        _sectionLabels(0) = Me.ResultLabel1
-        _sectionLabels(1) = Me.ResultLabel2
-        _sectionLabels(2) = Me.ResultLabel3
-        _sectionLabels(3) = Me.ResultLabel4
-        _sectionLabels(4) = Me.ResultLabel5
-        _sectionLabels(5) = Me.ResultLabel6
-        _resultLabels(0) = Me.ValueLabel1
-        _resultLabels(1) = Me.ValueLabel2
-        _resultLabels(2) = Me.ValueLabel3
-        _resultLabels(3) = Me.ValueLabel4
-        _resultLabels(4) = Me.ResultLabelExtra5
-        _resultLabels(5) = Me.ResultLabelExtra6
-        ' Seven load labels and seven result boxes against six span boxes. Entry 0 is a leading
+        _spanLabels(0) = Me.SpanLabel1
+        _spanLabels(1) = Me.SpanLabel2
+        _spanLabels(2) = Me.SpanLabel3
+        _spanLabels(3) = Me.SpanLabel4
+        _spanLabels(4) = Me.SpanLabel5
+        _spanLabels(5) = Me.SpanLabel6
+        _loadRowLabels(0) = Me.LoadRowLabel1
+        _loadRowLabels(1) = Me.LoadRowLabel2
+        _loadRowLabels(2) = Me.LoadRowLabel3
+        _loadRowLabels(3) = Me.LoadRowLabel4
+        _loadRowLabels(4) = Me.LoadRowLabel5
+        _loadRowLabels(5) = Me.LoadRowLabel6
+        ' Seven support labels and seven support boxes against six span boxes. Entry 0 is a leading
         ' item, and span i pairs with entry i + 1.
-        _loadLabels(0) = Me.nA1
-        _loadLabels(1) = Me.nA2
-        _loadLabels(2) = Me.nA3
-        _loadLabels(3) = Me.nA4
-        _loadLabels(4) = Me.nA5
-        _loadLabels(5) = Me.nA6
-        _loadLabels(6) = Me.nA7
+        _supportLabels(0) = Me.nA1
+        _supportLabels(1) = Me.nA2
+        _supportLabels(2) = Me.nA3
+        _supportLabels(3) = Me.nA4
+        _supportLabels(4) = Me.nA5
+        _supportLabels(5) = Me.nA6
+        _supportLabels(6) = Me.nA7
         'array di campi numerici per disattivare campi di input
-        _leftSpanBoxes(0) = GetFifthNumericBox
-        _leftSpanBoxes(1) = GetNinthNumericBox
-        _leftSpanBoxes(2) = GetSixthNumericBox
-        _leftSpanBoxes(3) = GetSeventhNumericBox
-        _leftSpanBoxes(4) = GetEighthNumericBox
-        _leftSpanBoxes(5) = GetTenthNumericBox
-        _resultBoxes(0) = WidthNumeric
-        _resultBoxes(1) = HeightNumeric
-        _resultBoxes(2) = LengthNumeric
-        _resultBoxes(3) = GetSecondNumericBox
-        _resultBoxes(4) = GetFourthNumericBox
-        _resultBoxes(5) = GetThirdNumericBox
-        _resultBoxes(6) = GetPrimaryNumericBox
+        _spanLengthBoxes(0) = GetFifthNumericBox
+        _spanLengthBoxes(1) = GetNinthNumericBox
+        _spanLengthBoxes(2) = GetSixthNumericBox
+        _spanLengthBoxes(3) = GetSeventhNumericBox
+        _spanLengthBoxes(4) = GetEighthNumericBox
+        _spanLengthBoxes(5) = GetTenthNumericBox
+        _supportWidthBoxes(0) = SupportA1Box
+        _supportWidthBoxes(1) = SupportA2Box
+        _supportWidthBoxes(2) = SupportA3Box
+        _supportWidthBoxes(3) = GetSecondNumericBox
+        _supportWidthBoxes(4) = GetFourthNumericBox
+        _supportWidthBoxes(5) = GetThirdNumericBox
+        _supportWidthBoxes(6) = GetPrimaryNumericBox
         'radiobutton sezione:
         _constraintOptions(0) = GetOption1
         _constraintOptions(1) = GetOption2
@@ -167,21 +167,21 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _finishLoads.GetCoefficientBox.Valore = 1.0
         ' Number of visible span rows. With UpdateRowVisibility, 3 leaves rows 0 to 2 shown and
         ' hides rows 3 to 5.
-        Me.MaterialNumeric.Valore = 3.0
-        _leftSpanBoxes(0).Valore = 4.0
-        _leftSpanBoxes(1).Valore = 5.0
-        _leftSpanBoxes(2).Valore = 6.0
-        _leftSpanBoxes(3).Valore = 6.0
-        _leftSpanBoxes(4).Valore = 5.0
-        _leftSpanBoxes(5).Valore = 4.0
-        'interferro ramificazione
-        _resultBoxes(0).Valore = 30.0
-        _resultBoxes(1).Valore = 30.0
-        _resultBoxes(2).Valore = 30.0
-        _resultBoxes(3).Valore = 30.0
-        _resultBoxes(4).Valore = 30.0
-        _resultBoxes(5).Valore = 30.0
-        _resultBoxes(6).Valore = 30.0
+        Me.spanCountBox.Valore = 3.0
+        _spanLengthBoxes(0).Valore = 4.0
+        _spanLengthBoxes(1).Valore = 5.0
+        _spanLengthBoxes(2).Valore = 6.0
+        _spanLengthBoxes(3).Valore = 6.0
+        _spanLengthBoxes(4).Valore = 5.0
+        _spanLengthBoxes(5).Valore = 4.0
+        'larghezza degli appoggi
+        _supportWidthBoxes(0).Valore = 30.0
+        _supportWidthBoxes(1).Valore = 30.0
+        _supportWidthBoxes(2).Valore = 30.0
+        _supportWidthBoxes(3).Valore = 30.0
+        _supportWidthBoxes(4).Valore = 30.0
+        _supportWidthBoxes(5).Valore = 30.0
+        _supportWidthBoxes(6).Valore = 30.0
         _extraPermanentBoxes(0).Valore = 1.0
         _extraPermanentBoxes(1).Valore = 2.0
         _extraPermanentBoxes(2).Valore = 3.0
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     End Sub
 
     Private Sub OnInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles _
-        WidthNumeric.TextChanged, HeightNumeric.TextChanged, LengthNumeric.TextChanged, secondNumericBox.TextChanged, _
+        SupportA1Box.TextChanged, SupportA2Box.TextChanged, SupportA3Box.TextChanged, secondNumericBox.TextChanged, _
         fourthNumericBox.TextChanged, thirdNumericBox.TextChanged, primaryNumericBox.TextChanged, fifthNumericBox.TextChanged, _
         ninthNumericBox.TextChanged, sixthNumericBox.TextChanged, seventhNumericBox.TextChanged, eighthNumericBox.TextChanged, _
         tenthNumericBox.TextChanged
@@ -352,44 +352,44 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         GetEleventhNumericBox.Valore = _permanentLoads.carico
     End Sub
 
-    Private Sub UpdateRowVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MaterialNumeric.TextChanged
+    Private Sub UpdateRowVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles spanCountBox.TextChanged
         Dim i As Integer
         ' Skips work until LoadDefaults has filled the arrays, which guards against calls that
         ' arrive earlier.
-        If Not _leftSpanBoxes(0) Is Nothing Then
-            ' First shows every row up to _leftBoxCount, then hides the surplus. Rows dropped by
+        If Not _spanLengthBoxes(0) Is Nothing Then
+            ' First shows every row up to _maxSpans, then hides the surplus. Rows dropped by
             ' an earlier smaller count therefore reappear.
-            For i = 0 To (_leftBoxCount - 1)
-                _leftSpanBoxes(i).Visible = True
-                _resultBoxes(i + 1).Visible = True
-                _sectionLabels(i).Visible = True
-                _loadLabels(i + 1).Visible = True
-                _resultLabels(i).Visible = True
+            For i = 0 To (_maxSpans - 1)
+                _spanLengthBoxes(i).Visible = True
+                _supportWidthBoxes(i + 1).Visible = True
+                _spanLabels(i).Visible = True
+                _supportLabels(i + 1).Visible = True
+                _loadRowLabels(i).Visible = True
                 _extraPermanentBoxes(i).Visible = True
                 _extraLiveBoxes(i).Visible = True
                 _fixedLoadBoxes(i).Visible = True
                 _deflectionBoxes(i).Visible = True
             Next
-            _resultBoxes(0).Visible = True
-            _loadLabels(0).Visible = True
-            ' Counts down from the last row to MaterialNumeric.Valore. With 6 rows and a value of
-            ' 4, rows 5 and 4 are hidden. If the value is at least _leftBoxCount, the loop does
+            _supportWidthBoxes(0).Visible = True
+            _supportLabels(0).Visible = True
+            ' Counts down from the last row to spanCountBox.Valore. With 6 rows and a value of
+            ' 4, rows 5 and 4 are hidden. If the value is at least _maxSpans, the loop does
             ' not run.
-            For i = (_leftBoxCount - 1) To MaterialNumeric.Valore Step -1
-                _sectionLabels(i).Visible = False
-                _resultLabels(i).Visible = False
-                _loadLabels(i + 1).Visible = False
-                _leftSpanBoxes(i).Visible = False
-                _resultBoxes(i + 1).Visible = False
+            For i = (_maxSpans - 1) To spanCountBox.Valore Step -1
+                _spanLabels(i).Visible = False
+                _loadRowLabels(i).Visible = False
+                _supportLabels(i + 1).Visible = False
+                _spanLengthBoxes(i).Visible = False
+                _supportWidthBoxes(i + 1).Visible = False
                 _extraPermanentBoxes(i).Visible = False
                 _extraLiveBoxes(i).Visible = False
                 _fixedLoadBoxes(i).Visible = False
                 _deflectionBoxes(i).Visible = False
             Next
-            ' The leading result box and load label are hidden only when there are zero spans.
-            If MaterialNumeric.Valore = 0 Then
-                _resultBoxes(0).Visible = False
-                _loadLabels(0).Visible = False
+            ' The leading support width box and support label are hidden only when there are zero spans.
+            If spanCountBox.Valore = 0 Then
+                _supportWidthBoxes(0).Visible = False
+                _supportLabels(0).Visible = False
             End If
             Call UpdateCalculateButtonState()
         End If

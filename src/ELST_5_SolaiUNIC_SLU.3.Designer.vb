@@ -5,15 +5,15 @@ Partial Class ELST_5_SolaiUNIC_SLU
     Friend WithEvents secondNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents thirdNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents fourthNumericBox As BoxNumerico.BoxNumerico
-    Friend WithEvents loadGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents spanGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents fifthNumericBox As BoxNumerico.BoxNumerico
-    Public WithEvents ResultLabel2 As System.Windows.Forms.Label
+    Public WithEvents SpanLabel2 As System.Windows.Forms.Label
     Public WithEvents lblLUCI As System.Windows.Forms.Label
-    Public WithEvents ResultLabel1 As System.Windows.Forms.Label
-    Public WithEvents ResultLabel3 As System.Windows.Forms.Label
-    Public WithEvents ResultLabel4 As System.Windows.Forms.Label
-    Public WithEvents ResultLabel5 As System.Windows.Forms.Label
-    Public WithEvents ResultLabel6 As System.Windows.Forms.Label
+    Public WithEvents SpanLabel1 As System.Windows.Forms.Label
+    Public WithEvents SpanLabel3 As System.Windows.Forms.Label
+    Public WithEvents SpanLabel4 As System.Windows.Forms.Label
+    Public WithEvents SpanLabel5 As System.Windows.Forms.Label
+    Public WithEvents SpanLabel6 As System.Windows.Forms.Label
     Public WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents sixthNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents seventhNumericBox As BoxNumerico.BoxNumerico
@@ -46,7 +46,7 @@ Partial Class ELST_5_SolaiUNIC_SLU
     Public WithEvents Label4 As System.Windows.Forms.Label
     Public WithEvents Label13 As System.Windows.Forms.Label
     Public WithEvents Label14 As System.Windows.Forms.Label
-    Public WithEvents ResultLabelExtra6 As System.Windows.Forms.Label
-    Public WithEvents ResultLabelExtra5 As System.Windows.Forms.Label
+    Public WithEvents LoadRowLabel6 As System.Windows.Forms.Label
+    Public WithEvents LoadRowLabel5 As System.Windows.Forms.Label
 
 End Class

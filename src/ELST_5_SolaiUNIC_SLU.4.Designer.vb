@@ -1,10 +1,10 @@
 Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents ValueLabel4 As System.Windows.Forms.Label
-    Public WithEvents ValueLabel3 As System.Windows.Forms.Label
-    Public WithEvents ValueLabel2 As System.Windows.Forms.Label
-    Public WithEvents ValueLabel1 As System.Windows.Forms.Label
+    Public WithEvents LoadRowLabel4 As System.Windows.Forms.Label
+    Public WithEvents LoadRowLabel3 As System.Windows.Forms.Label
+    Public WithEvents LoadRowLabel2 As System.Windows.Forms.Label
+    Public WithEvents LoadRowLabel1 As System.Windows.Forms.Label
     Friend WithEvents cacV6Box As BoxNumerico.BoxNumerico
     Friend WithEvents cacF6Box As BoxNumerico.BoxNumerico
     Friend WithEvents carV6Box As BoxNumerico.BoxNumerico

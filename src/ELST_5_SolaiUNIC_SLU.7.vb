@@ -17,8 +17,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _beamCount = 26 : _firstColumnGap = 6 : _headerIndent = 4 : _footerIndent = 6 : _firstLoadFactor = 8
         _columnStep = _firstLoadFactor + _firstColumnGap + _headerIndent + _footerIndent
 
-        _spanCount = MaterialNumeric.ValoreIntero
-        If _spanCount < 1 OrElse _spanCount > _leftBoxCount Then
+        _spanCount = spanCountBox.ValoreIntero
+        If _spanCount < 1 OrElse _spanCount > _maxSpans Then
             MsgBox("Solai insufficienti per il modello prescelto.", MsgBoxStyle.Exclamation, "Attenzione!")
             Exit Sub
         End If
@@ -26,15 +26,15 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _optionEnabled = GetSecondaryOption().Checked
 
         For i = 0 To _spanCount
-            _supports(i) = New Appoggio With {.Larghezza = _resultBoxes(i).Valore}
+            _supports(i) = New Appoggio With {.Larghezza = _supportWidthBoxes(i).Valore}
         Next
         ' estremi: Incastro sinistro (GetOption2) e destro (GetOption3)
         _supports(0).Vincolo = If(_constraintOptions(1).Checked, 1, 0)
         _supports(_spanCount).Vincolo = If(_constraintOptions(2).Checked, 1, 0)
         For i = 0 To _spanCount - 1
             ' luce netta tra i fili: 5 m tra appoggi di 30 e 40 cm danno 4,65 m
-            _spans(i) = New Campata With {.Lunghezza = _leftSpanBoxes(i).Valore, _
-                                          .LunghezzaNetta = _leftSpanBoxes(i).Valore - (_resultBoxes(i).Valore + _resultBoxes(i + 1).Valore) / 200}
+            _spans(i) = New Campata With {.Lunghezza = _spanLengthBoxes(i).Valore, _
+                                          .LunghezzaNetta = _spanLengthBoxes(i).Valore - (_supportWidthBoxes(i).Valore + _supportWidthBoxes(i + 1).Valore) / 200}
         Next
 
         _brickHeight = Val(cboAltezzaLaterizio.Text)
@@ -211,11 +211,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Dim completo As Boolean = True
         Dim i As Integer
         ' i gestori arrivano anche prima che LoadDefaults abbia riempito le schiere
-        If _resultBoxes(_rightBoxCount - 1) Is Nothing OrElse _leftSpanBoxes(_leftBoxCount - 1) Is Nothing Then Exit Sub
-        If _resultBoxes(0).Valore = 0 Then completo = False
-        For i = 0 To Math.Min(MaterialNumeric.ValoreIntero, _leftBoxCount) - 1
-            If _leftSpanBoxes(i).Valore = 0 Then completo = False
-            If _resultBoxes(i + 1).Valore = 0 Then completo = False
+        If _supportWidthBoxes(_maxSupports - 1) Is Nothing OrElse _spanLengthBoxes(_maxSpans - 1) Is Nothing Then Exit Sub
+        If _supportWidthBoxes(0).Valore = 0 Then completo = False
+        For i = 0 To Math.Min(spanCountBox.ValoreIntero, _maxSpans) - 1
+            If _spanLengthBoxes(i).Valore = 0 Then completo = False
+            If _supportWidthBoxes(i + 1).Valore = 0 Then completo = False
         Next
         If completo Then
             StatusLabel.Text = ""

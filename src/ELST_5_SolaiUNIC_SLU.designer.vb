@@ -6,19 +6,19 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Dim _finishLoads As New ELST_00_Carichi_Finiture
     Dim _permanentLoads As New CarichiPermanentiAleatori_SLU
     Dim _commonLoads As New ELST_00_Comuni_CarSis_TA
-    Dim _leftBoxCount As Integer = 6 'Numero di Campate
+    Dim _maxSpans As Integer = 6 'Numero di Campate
 
-    Dim _rightBoxCount As Integer = _leftBoxCount + 1 'Numero degli appoggi
-    Dim _sectionLabels(0 To _leftBoxCount - 1) As Windows.Forms.Label
-    Dim _loadLabels(0 To _rightBoxCount - 1) As Windows.Forms.Label
-    Dim _resultLabels(0 To _leftBoxCount - 1) As Windows.Forms.Label
-    Dim _leftSpanBoxes(0 To _leftBoxCount - 1) As BoxNumerico.BoxNumerico
-    Dim _resultBoxes(0 To _rightBoxCount - 1) As BoxNumerico.BoxNumerico
+    Dim _maxSupports As Integer = _maxSpans + 1 'Numero degli appoggi
+    Dim _spanLabels(0 To _maxSpans - 1) As Windows.Forms.Label
+    Dim _supportLabels(0 To _maxSupports - 1) As Windows.Forms.Label
+    Dim _loadRowLabels(0 To _maxSpans - 1) As Windows.Forms.Label
+    Dim _spanLengthBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
+    Dim _supportWidthBoxes(0 To _maxSupports - 1) As BoxNumerico.BoxNumerico
     Dim _supportOptions(0 To 3) As Opzione.opzione
-    Dim _extraPermanentBoxes(0 To _leftBoxCount - 1) As BoxNumerico.BoxNumerico
-    Dim _extraLiveBoxes(0 To _leftBoxCount - 1) As BoxNumerico.BoxNumerico
-    Dim _fixedLoadBoxes(0 To _leftBoxCount - 1) As BoxNumerico.BoxNumerico
-    Dim _deflectionBoxes(0 To _leftBoxCount - 1) As BoxNumerico.BoxNumerico
+    Dim _extraPermanentBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
+    Dim _extraLiveBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
+    Dim _fixedLoadBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
+    Dim _deflectionBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
     Dim _crackBoxes(0 To 4) As BoxNumerico.BoxNumerico
 
     Dim _cornerBoxes(0 To 4) As BoxNumerico.BoxNumerico
@@ -62,15 +62,15 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     "D                  ", _
     "E                  ", _
     "F                  "}
-    Dim _supports(0 To _rightBoxCount - 1) As Appoggio
-    Dim _spans(0 To _leftBoxCount - 1) As Campata
-    Dim _distributedLoads(0 To _leftBoxCount - 1) As Double
-    Dim _loadValues(0 To _leftBoxCount - 1) As Double
-    Dim _momentTable(0 To 6, 0 To _leftBoxCount) As Double
-    Dim _shearTable(0 To 6, 0 To _leftBoxCount) As Double
-    Dim _deflectionTable(0 To 6, 0 To _leftBoxCount) As Double
-    Dim _deflectionTable2(0 To 6, 0 To _leftBoxCount) As Double
-    Dim _combinationTable(0 To _leftBoxCount, 0 To 8) As Double
+    Dim _supports(0 To _maxSupports - 1) As Appoggio
+    Dim _spans(0 To _maxSpans - 1) As Campata
+    Dim _distributedLoads(0 To _maxSpans - 1) As Double
+    Dim _loadValues(0 To _maxSpans - 1) As Double
+    Dim _momentTable(0 To 6, 0 To _maxSpans) As Double
+    Dim _shearTable(0 To 6, 0 To _maxSpans) As Double
+    Dim _deflectionTable(0 To 6, 0 To _maxSpans) As Double
+    Dim _deflectionTable2(0 To 6, 0 To _maxSpans) As Double
+    Dim _combinationTable(0 To _maxSpans, 0 To 8) As Double
     Dim _cantileverLoads(0 To 2) As Double
     Dim _cantileverHeights(0 To 2) As Double
     Dim _cantileverSlabs(0 To 2) As Double
@@ -79,8 +79,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Dim _cantileverExtraLoadsA(0 To 2) As Double
     Dim _cantileverExtraLoadsB(0 To 2) As Double
     Dim _cantileverExtraLoadsC(0 To 2) As Double
-    Dim _assembledMatrixA(0 To _rightBoxCount - 1, 0 To 6) As Double
-    Dim _assembledMatrixB(0 To _rightBoxCount - 1, 0 To 6) As Double
+    Dim _assembledMatrixA(0 To _maxSupports - 1, 0 To 6) As Double
+    Dim _assembledMatrixB(0 To _maxSupports - 1, 0 To 6) As Double
 
     Public Sub New()
         InitializeComponent()

@@ -48,9 +48,9 @@ Public Class ELST_5_SolaiUNIC_SLUTests
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "solaiunic_" & Guid.NewGuid().ToString("N"))
         Dim f = Apri()
         Try
-            Assert.Equal(3.0, f.MaterialNumeric.Valore)
+            Assert.Equal(3.0, f.spanCountBox.Valore)
             Assert.True(f.cmdCalcola.Enabled)
-            f.MaterialNumeric.Valore = 2
+            f.spanCountBox.Valore = 2
             f.fifthNumericBox.Valore = 4
             f.ninthNumericBox.Valore = 4
             Carichi(f)
@@ -88,7 +88,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "solaiunic_" & Guid.NewGuid().ToString("N"))
         Dim f = Apri()
         Try
-            f.MaterialNumeric.Valore = 1
+            f.spanCountBox.Valore = 1
             f.fifthNumericBox.Valore = 6
             Carichi(f)
             f.eleventhNumericBox.Valore = 0
@@ -131,13 +131,13 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             Assert.True(f.cmdCalcola.Enabled)
             Assert.Equal("", f.StatusLabel.Text)
             ' le righe oltre il numero di campate si nascondono; senza campate il calcolo avverte
-            f.MaterialNumeric.Valore = 0
+            f.spanCountBox.Valore = 0
             Assert.False(f.fifthNumericBox.Visible)
-            Assert.False(f.WidthNumeric.Visible)
+            Assert.False(f.SupportA1Box.Visible)
             Assert.Equal({"Solai insufficienti per il modello prescelto."}, Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
             ' rialzandolo tornano anche i carichi aggiuntivi delle righe
             f.TabHost.SelectedTab = f.ThirdTab
-            f.MaterialNumeric.Valore = 1
+            f.spanCountBox.Valore = 1
             Assert.True(f.carF1Box.Visible)
             Assert.True(f.cacV1Box.Visible)
         Finally
