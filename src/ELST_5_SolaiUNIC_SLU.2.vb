@@ -124,28 +124,28 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _extraLiveBoxes(3) = GetNumericBox11
         _extraLiveBoxes(4) = GetNumericBox07
         _extraLiveBoxes(5) = GetNumericBox03
-        _fixedLoadBoxes(0) = GetNumericBox22
-        _fixedLoadBoxes(1) = GetNumericBox18
-        _fixedLoadBoxes(2) = GetNumericBox14
-        _fixedLoadBoxes(3) = GetNumericBox10
-        _fixedLoadBoxes(4) = GetNumericBox06
-        _fixedLoadBoxes(5) = GetNumericBox02
-        _deflectionBoxes(0) = GetNumericBox21
-        _deflectionBoxes(1) = GetNumericBox17
-        _deflectionBoxes(2) = GetNumericBox13
-        _deflectionBoxes(3) = GetNumericBox09
-        _deflectionBoxes(4) = GetNumericBox05
-        _deflectionBoxes(5) = GetNumericBox01
+        _pointPermanentBoxes(0) = GetNumericBox22
+        _pointPermanentBoxes(1) = GetNumericBox18
+        _pointPermanentBoxes(2) = GetNumericBox14
+        _pointPermanentBoxes(3) = GetNumericBox10
+        _pointPermanentBoxes(4) = GetNumericBox06
+        _pointPermanentBoxes(5) = GetNumericBox02
+        _pointLiveBoxes(0) = GetNumericBox21
+        _pointLiveBoxes(1) = GetNumericBox17
+        _pointLiveBoxes(2) = GetNumericBox13
+        _pointLiveBoxes(3) = GetNumericBox09
+        _pointLiveBoxes(4) = GetNumericBox05
+        _pointLiveBoxes(5) = GetNumericBox01
         ' These two arrays start at index 1. Index 0 is never assigned, so loops over them must
         ' skip it.
-        _crackBoxes(1) = GetNumericBox26
-        _crackBoxes(2) = GetNumericBox32
-        _crackBoxes(3) = GetNumericBox31
-        _crackBoxes(4) = GetNumericBox30
-        _cornerBoxes(1) = GetNumericBox25
-        _cornerBoxes(2) = GetNumericBox29
-        _cornerBoxes(3) = GetNumericBox28
-        _cornerBoxes(4) = GetNumericBox27
+        _leftCantileverBoxes(1) = GetNumericBox26
+        _leftCantileverBoxes(2) = GetNumericBox32
+        _leftCantileverBoxes(3) = GetNumericBox31
+        _leftCantileverBoxes(4) = GetNumericBox30
+        _rightCantileverBoxes(1) = GetNumericBox25
+        _rightCantileverBoxes(2) = GetNumericBox29
+        _rightCantileverBoxes(3) = GetNumericBox28
+        _rightCantileverBoxes(4) = GetNumericBox27
         Call FourthOption.PerformClick()
         Call SecondOption.PerformClick()
         'viene preimpostato
@@ -194,26 +194,26 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _extraLiveBoxes(3).Valore = 4.0
         _extraLiveBoxes(4).Valore = 5.0
         _extraLiveBoxes(5).Valore = 6.0
-        _fixedLoadBoxes(0).Valore = 1.0
-        _fixedLoadBoxes(1).Valore = 2.0
-        _fixedLoadBoxes(2).Valore = 3.0
-        _fixedLoadBoxes(3).Valore = 4.0
-        _fixedLoadBoxes(4).Valore = 5.0
-        _fixedLoadBoxes(5).Valore = 6.0
-        _deflectionBoxes(0).Valore = 1.0
-        _deflectionBoxes(1).Valore = 2.0
-        _deflectionBoxes(2).Valore = 3.0
-        _deflectionBoxes(3).Valore = 4.0
-        _deflectionBoxes(4).Valore = 5.0
-        _deflectionBoxes(5).Valore = 6.0
-        _crackBoxes(1).Valore = 1.5
-        _crackBoxes(2).Valore = 1.1
-        _crackBoxes(3).Valore = 1.1
-        _crackBoxes(4).Valore = 1.1
-        _cornerBoxes(1).Valore = 2.0
-        _cornerBoxes(2).Valore = 1.2
-        _cornerBoxes(3).Valore = 1.2
-        _cornerBoxes(4).Valore = 1.2
+        _pointPermanentBoxes(0).Valore = 1.0
+        _pointPermanentBoxes(1).Valore = 2.0
+        _pointPermanentBoxes(2).Valore = 3.0
+        _pointPermanentBoxes(3).Valore = 4.0
+        _pointPermanentBoxes(4).Valore = 5.0
+        _pointPermanentBoxes(5).Valore = 6.0
+        _pointLiveBoxes(0).Valore = 1.0
+        _pointLiveBoxes(1).Valore = 2.0
+        _pointLiveBoxes(2).Valore = 3.0
+        _pointLiveBoxes(3).Valore = 4.0
+        _pointLiveBoxes(4).Valore = 5.0
+        _pointLiveBoxes(5).Valore = 6.0
+        _leftCantileverBoxes(1).Valore = 1.5
+        _leftCantileverBoxes(2).Valore = 1.1
+        _leftCantileverBoxes(3).Valore = 1.1
+        _leftCantileverBoxes(4).Valore = 1.1
+        _rightCantileverBoxes(1).Valore = 2.0
+        _rightCantileverBoxes(2).Valore = 1.2
+        _rightCantileverBoxes(3).Valore = 1.2
+        _rightCantileverBoxes(4).Valore = 1.2
         ' The load boxes are copied from the dialogs' current totals so they match before the user
         ' opens either dialog.
         GetThirteenthNumericBox.Valore = _finishLoads.Carico
@@ -367,8 +367,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 _loadRowLabels(i).Visible = True
                 _extraPermanentBoxes(i).Visible = True
                 _extraLiveBoxes(i).Visible = True
-                _fixedLoadBoxes(i).Visible = True
-                _deflectionBoxes(i).Visible = True
+                _pointPermanentBoxes(i).Visible = True
+                _pointLiveBoxes(i).Visible = True
             Next
             _supportWidthBoxes(0).Visible = True
             _supportLabels(0).Visible = True
@@ -383,8 +383,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 _supportWidthBoxes(i + 1).Visible = False
                 _extraPermanentBoxes(i).Visible = False
                 _extraLiveBoxes(i).Visible = False
-                _fixedLoadBoxes(i).Visible = False
-                _deflectionBoxes(i).Visible = False
+                _pointPermanentBoxes(i).Visible = False
+                _pointLiveBoxes(i).Visible = False
             Next
             ' The leading support width box and support label are hidden only when there are zero spans.
             If spanCountBox.Valore = 0 Then

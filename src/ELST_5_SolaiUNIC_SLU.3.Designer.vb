@@ -30,16 +30,16 @@ Partial Class ELST_5_SolaiUNIC_SLU
     Public WithEvents gb_tp3_CarichiCampate_2 As System.Windows.Forms.GroupBox
     Friend WithEvents eleventhNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents permanentLoadsButton As System.Windows.Forms.Button
-    Public WithEvents SeismicLabel4 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel4 As System.Windows.Forms.Label
     Friend WithEvents twelfthNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents liveLoadsButton As System.Windows.Forms.Button
-    Public WithEvents SeismicLabel3 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel3 As System.Windows.Forms.Label
     Public WithEvents gb_tp3_CarichiCampate_1 As System.Windows.Forms.GroupBox
     Friend WithEvents thirteenthNumericBox As BoxNumerico.BoxNumerico
     Friend WithEvents fourteenthNumericBox As BoxNumerico.BoxNumerico
-    Public WithEvents SeismicLabel2 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel2 As System.Windows.Forms.Label
     Friend WithEvents finishLoadsButton As System.Windows.Forms.Button
-    Public WithEvents SeismicLabel1 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel1 As System.Windows.Forms.Label
     Public WithEvents gb_tp3_CarichiAggiuntivi As System.Windows.Forms.GroupBox
     Public WithEvents Label2 As System.Windows.Forms.Label
     Public WithEvents Label3 As System.Windows.Forms.Label

@@ -196,13 +196,13 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintHeader(False)
         Print(_fileNumber, StringTable.StringTable.GetString(343160))
         PrintSpans(_spans, StringTable.StringTable.GetString(343240), -2, False)
-        ' The cantilever load row appears only in the same mode that printed the cantilever data
+        ' The cantilever length row appears only in the same mode that printed the cantilever data
         ' in the report heading.
         If _printMode <> 0 Then
             Print(_fileNumber, StringTable.StringTable.GetString(343272))
             PrintBorder(False, True)
             Print(_fileNumber, StringTable.StringTable.GetString(343320))
-            PrintLoads(_cantileverLoads, -2, False)
+            PrintLoads(_cantileverLengths, -2, False)
         End If
         PrintLine(_fileNumber, "")
     End Sub

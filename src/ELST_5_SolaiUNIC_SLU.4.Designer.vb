@@ -30,8 +30,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Friend WithEvents carV1Box As BoxNumerico.BoxNumerico
     Friend WithEvents carF1Box As BoxNumerico.BoxNumerico
     Public WithEvents GroupBox10 As System.Windows.Forms.GroupBox
-    Friend WithEvents loadSdBox As BoxNumerico.BoxNumerico
-    Friend WithEvents loadSsBox As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthSdBox As BoxNumerico.BoxNumerico
+    Friend WithEvents lengthSsBox As BoxNumerico.BoxNumerico
     Public WithEvents Label32 As System.Windows.Forms.Label
     Public WithEvents Label33 As System.Windows.Forms.Label
     Public WithEvents Label34 As System.Windows.Forms.Label

@@ -151,7 +151,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         For i = 0 To _spanCount - 1
 
-            A(i) = _fixedLoadBoxes(i).Valore
+            A(i) = _pointPermanentBoxes(i).Valore
 
         Next
 
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         For i = 0 To _spanCount - 1
 
-            A(i) = _deflectionBoxes(i).Valore
+            A(i) = _pointLiveBoxes(i).Valore
 
         Next
 
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             PrintLine(_fileNumber, "")
             Print(_fileNumber, "")
 
-            PrintLoads(_firstVector, -2, False)
+            PrintLoads(_cantileverSelfWeights, -2, False)
             Print(_fileNumber, "")
 
             PrintLoads(_cantileverExtraLoadsA, -2, False)

@@ -88,16 +88,16 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         'CARICHI
         Me.gb_tp3_CarichiCampate_1 = NuovoGruppo(Me.ThirdTab, "Permanenti [kN/m2]", 8, 8, 368, 84)
-        Me.SeismicLabel1 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_1, "G1 peso proprio solaio", 8, 24, 180)
+        Me.LoadLabel1 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_1, "G1 peso proprio solaio", 8, 24, 180)
         Me.fourteenthNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_1, 192, 22)
-        Me.SeismicLabel2 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_1, "G2 finiture", 8, 54, 180)
+        Me.LoadLabel2 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_1, "G2 finiture", 8, 54, 180)
         Me.thirteenthNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_1, 192, 52)
         Me.finishLoadsButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_1, "...", 260, 50, 32)
         Me.gb_tp3_CarichiCampate_2 = NuovoGruppo(Me.ThirdTab, "Aleatori e variabili [kN/m2]", 384, 8, 364, 84)
-        Me.SeismicLabel4 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_2, "Permanenti aleatori", 8, 24, 180)
+        Me.LoadLabel4 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_2, "Permanenti aleatori", 8, 24, 180)
         Me.eleventhNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_2, 192, 22)
         Me.permanentLoadsButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_2, "...", 260, 20, 32)
-        Me.SeismicLabel3 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_2, "Variabili", 8, 54, 180)
+        Me.LoadLabel3 = NuovaEtichetta(Me.gb_tp3_CarichiCampate_2, "Variabili", 8, 54, 180)
         Me.twelfthNumericBox = NuovaCasella(Me.gb_tp3_CarichiCampate_2, 192, 52)
         Me.liveLoadsButton = NuovoPulsante(Me.gb_tp3_CarichiCampate_2, "...", 260, 50, 32)
         Me.gb_tp3_ZonaSismica = NuovoGruppo(Me.ThirdTab, "Zona sismica", 8, 100, 368, 56)
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Me.Label36 = NuovaEtichetta(Me.GroupBox10, "Permanente [kN/m2]", 8, 102, 180)
         Me.Label37 = NuovaEtichetta(Me.GroupBox10, "Variabile [kN/m2]", 8, 130, 180)
         Me.Label38 = NuovaEtichetta(Me.GroupBox10, "All'estremita' [kN/m]", 8, 158, 180)
-        Me.loadSsBox = NuovaCasella(Me.GroupBox10, 200, 44) : Me.loadSdBox = NuovaCasella(Me.GroupBox10, 300, 44)
+        Me.lengthSsBox = NuovaCasella(Me.GroupBox10, 200, 44) : Me.lengthSdBox = NuovaCasella(Me.GroupBox10, 300, 44)
         Me.ppSsBox = NuovaCasella(Me.GroupBox10, 200, 72) : Me.ppSdBox = NuovaCasella(Me.GroupBox10, 300, 72)
         Me.pSsBox = NuovaCasella(Me.GroupBox10, 200, 100) : Me.pSdBox = NuovaCasella(Me.GroupBox10, 300, 100)
         Me.aSsBox = NuovaCasella(Me.GroupBox10, 200, 128) : Me.aSdBox = NuovaCasella(Me.GroupBox10, 300, 128)
@@ -327,10 +327,10 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Return carF1Box
     End Function
     Private Function GetNumericBox25() As BoxNumerico.BoxNumerico
-        Return loadSdBox
+        Return lengthSdBox
     End Function
     Private Function GetNumericBox26() As BoxNumerico.BoxNumerico
-        Return loadSsBox
+        Return lengthSsBox
     End Function
     Private Function GetNumericBox27() As BoxNumerico.BoxNumerico
         Return eSdBox

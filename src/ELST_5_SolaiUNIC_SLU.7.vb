@@ -44,15 +44,15 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _joistSpacing = Val(cboInterasseTravetti.Text) / 100
 
         ' sbalzi: indice 1 sinistro, 2 destro
-        _cantileverLoads(1) = _crackBoxes(1).Valore : _cantileverLoads(2) = _cornerBoxes(1).Valore
+        _cantileverLengths(1) = _leftCantileverBoxes(1).Valore : _cantileverLengths(2) = _rightCantileverBoxes(1).Valore
         _cantileverHeights(1) = Val(cboAltezzaLaterizio_Sbalzo_S.Text) : _cantileverHeights(2) = Val(cboAltezzaLaterizio_Sbalzo_D.Text)
         _cantileverSlabs(1) = Val(cboSolettina_Sbalzo_S.Text) : _cantileverSlabs(2) = Val(cboSolettina_Sbalzo_D.Text)
-        _firstVector(1) = GetNumericBox34().Valore : _firstVector(2) = GetNumericBox33().Valore
-        _cantileverExtraLoadsA(1) = _crackBoxes(2).Valore : _cantileverExtraLoadsA(2) = _cornerBoxes(2).Valore
-        _cantileverExtraLoadsB(1) = _crackBoxes(3).Valore : _cantileverExtraLoadsB(2) = _cornerBoxes(3).Valore
-        _cantileverExtraLoadsC(1) = _crackBoxes(4).Valore : _cantileverExtraLoadsC(2) = _cornerBoxes(4).Valore
+        _cantileverSelfWeights(1) = GetNumericBox34().Valore : _cantileverSelfWeights(2) = GetNumericBox33().Valore
+        _cantileverExtraLoadsA(1) = _leftCantileverBoxes(2).Valore : _cantileverExtraLoadsA(2) = _rightCantileverBoxes(2).Valore
+        _cantileverExtraLoadsB(1) = _leftCantileverBoxes(3).Valore : _cantileverExtraLoadsB(2) = _rightCantileverBoxes(3).Valore
+        _cantileverExtraLoadsC(1) = _leftCantileverBoxes(4).Valore : _cantileverExtraLoadsC(2) = _rightCantileverBoxes(4).Valore
         ' 1 sbalzo sinistro, 2 destro, 3 entrambi
-        _printMode = If(_cantileverLoads(1) <> 0, 1, 0) + If(_cantileverLoads(2) <> 0, 2, 0)
+        _printMode = If(_cantileverLengths(1) <> 0, 1, 0) + If(_cantileverLengths(2) <> 0, 2, 0)
 
         ComputeUnitCases(moments, momentPairs)
         FillLoadTables()
@@ -139,8 +139,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 If c < 2 Then caricata = (i Mod 2 = c) Else caricata = (i = c - 2 OrElse i = c - 1)
                 g = GetFourteenthNumericBox().Valore + GetThirteenthNumericBox().Valore + _extraPermanentBoxes(i).Valore
                 q = GetEleventhNumericBox().Valore + GetTwelfthNumericBox().Valore + _extraLiveBoxes(i).Valore
-                gc = _fixedLoadBoxes(i).Valore
-                qc = _deflectionBoxes(i).Valore
+                gc = _pointPermanentBoxes(i).Valore
+                qc = _pointLiveBoxes(i).Valore
                 If caricata Then
                     _momentTable(c, i) = 1.4 * g + 1.5 * q : _shearTable(c, i) = 1.4 * gc + 1.5 * qc
                     _deflectionTable(c, i) = g + q : _deflectionTable2(c, i) = gc + qc
@@ -169,8 +169,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' gammaG, variabile per gammaQ su C^2/2, carico all'estremita' per gammaG su C.
     ''' </summary>
     Private Function CantileverMoment(ByVal k As Integer, ByVal gammaG As Double, ByVal gammaQ As Double) As Double
-        Dim c As Double = _cantileverLoads(k)
-        Return (gammaG * (_firstVector(k) + _cantileverExtraLoadsA(k)) + gammaQ * _cantileverExtraLoadsB(k)) * c ^ 2 / 2 _
+        Dim c As Double = _cantileverLengths(k)
+        Return (gammaG * (_cantileverSelfWeights(k) + _cantileverExtraLoadsA(k)) + gammaQ * _cantileverExtraLoadsB(k)) * c ^ 2 / 2 _
                + gammaG * _cantileverExtraLoadsC(k) * c
     End Function
 

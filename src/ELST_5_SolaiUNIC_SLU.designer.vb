@@ -17,11 +17,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Dim _supportOptions(0 To 3) As Opzione.opzione
     Dim _extraPermanentBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
     Dim _extraLiveBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
-    Dim _fixedLoadBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
-    Dim _deflectionBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
-    Dim _crackBoxes(0 To 4) As BoxNumerico.BoxNumerico
+    Dim _pointPermanentBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
+    Dim _pointLiveBoxes(0 To _maxSpans - 1) As BoxNumerico.BoxNumerico
+    Dim _leftCantileverBoxes(0 To 4) As BoxNumerico.BoxNumerico
 
-    Dim _cornerBoxes(0 To 4) As BoxNumerico.BoxNumerico
+    Dim _rightCantileverBoxes(0 To 4) As BoxNumerico.BoxNumerico
 
     Dim _sectionNames() As String = { _
         "(Luce-Bordo zanca)°Bordo zanca  ", _
@@ -71,10 +71,10 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Dim _deflectionTable(0 To 6, 0 To _maxSpans) As Double
     Dim _deflectionTable2(0 To 6, 0 To _maxSpans) As Double
     Dim _combinationTable(0 To _maxSpans, 0 To 8) As Double
-    Dim _cantileverLoads(0 To 2) As Double
+    Dim _cantileverLengths(0 To 2) As Double
     Dim _cantileverHeights(0 To 2) As Double
     Dim _cantileverSlabs(0 To 2) As Double
-    Dim _firstVector(0 To 2) As Double
+    Dim _cantileverSelfWeights(0 To 2) As Double
 
     Dim _cantileverExtraLoadsA(0 To 2) As Double
     Dim _cantileverExtraLoadsB(0 To 2) As Double

@@ -24,8 +24,8 @@ Public Class ELST_5_SolaiUNIC_SLUTests
         f.thirteenthNumericBox.Valore = 1
         f.eleventhNumericBox.Valore = 0.5
         f.twelfthNumericBox.Valore = 2
-        f.loadSsBox.Valore = 0
-        f.loadSdBox.Valore = 0
+        f.lengthSsBox.Valore = 0
+        f.lengthSdBox.Valore = 0
     End Sub
 
     ''' <summary>Esegue il calcolo in una cartella di prova, con un editor che non apre finestre.</summary>
@@ -94,7 +94,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             f.eleventhNumericBox.Valore = 0
             f.carF1Box.Valore = 0 : f.carV1Box.Valore = 0 : f.cacF1Box.Valore = 0 : f.cacV1Box.Valore = 0
             ' sbalzo sinistro 1,5 m: peso 2, permanente 1, variabile 2, all'estremita' 1; destro incastrato
-            f.loadSsBox.Valore = 1.5
+            f.lengthSsBox.Valore = 1.5
             f.ppSsBox.Valore = 2 : f.pSsBox.Valore = 1 : f.aSsBox.Valore = 2 : f.eSsBox.Valore = 1
             f.GetOption1.Checked = True
             f.GetOption3.Checked = True
@@ -108,7 +108,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             Dim relazione As String = File.ReadAllText(Path.Combine(cartella, "[338282]"))
             Assert.Contains("(|)(+|+)", relazione.Replace(" ", ""))
             ' incastrati entrambi gli estremi: -q L^2/12
-            f.loadSsBox.Valore = 0
+            f.lengthSsBox.Valore = 0
             f.GetOption2.Checked = True
             Calcola(f, cartella)
             slu = DirectCast(Campo(f, "_assembledMatrixA"), Double(,))
