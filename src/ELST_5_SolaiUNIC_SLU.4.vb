@@ -196,7 +196,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     End Sub
 
     ''' <summary>
-    ''' Prints the two per-support tables and the assembled matrix. Each table has _spanCount + 1
+    ''' Prints the two per-support tables and the support moments. Each table has _spanCount + 1
     ''' rows.
     ''' </summary>
     Private Sub PrintMatrixReport()
@@ -223,12 +223,12 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintHeader(False)
 
         ' Runs from row 0 to _spanCount, labelled G1 to G(_spanCount + 1). For example, _spanCount
-        ' = 3 prints G1 to G4. _momentTable therefore needs at least _spanCount + 1 rows and
+        ' = 3 prints G1 to G4. _ultimateDistributedLoads therefore needs at least _spanCount + 1 rows and
         ' _spanCount columns.
         For row = 0 To 2 + _spanCount - 1 - 1
             Print(_fileNumber, "G" & (row + 1).ToString() & " [N/m]")
             For col = 0 To _spanCount - 1
-                A(col) = _momentTable(row, col)
+                A(col) = _ultimateDistributedLoads(row, col)
             Next
             PrintValues(A, -2, False)
         Next
@@ -240,11 +240,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         PrintHeader(False)
 
-        ' _shearTable has the same row and column requirements as _momentTable.
+        ' _ultimatePointLoads has the same row and column requirements as _ultimateDistributedLoads.
         For row = 0 To 2 + _spanCount - 1 - 1
             Print(_fileNumber, "G" & (row + 1).ToString() & " [N/m]")
             For col = 0 To _spanCount - 1
-                A(col) = _shearTable(row, col)
+                A(col) = _ultimatePointLoads(row, col)
             Next
             PrintValues(A, -2, False)
         Next
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             For col = 0 To _columnCount - 1
                 ' This matrix is indexed (column, row), transposed compared with the two tables
                 ' above. Swapping the indices changes which values appear on each G line.
-                A(col) = _assembledMatrixA(col, row)
+                A(col) = _ultimateSupportMoments(col, row)
             Next
             ' Uses PrintRow with -3, unlike the -2 passed to PrintValues for the tables above.
             PrintRow(A, -3)

@@ -34,7 +34,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             Print(_fileNumber, "ARM." & (r + 1).ToString() & ". ")
 
             For j As Integer = 0 To _spanCount - 1
-                e(j) = _deflectionTable(r, j)
+                e(j) = _serviceDistributedLoads(r, j)
             Next
 
             Call PrintValues(e, -2, False)
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             Print(_fileNumber, "ARM." & (r + 1).ToString() & ". ")
 
             For j As Integer = 0 To _spanCount - 1
-                e(j) = _deflectionTable2(r, j)
+                e(j) = _servicePointLoads(r, j)
             Next
 
             Call PrintValues(e, -2, False)
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             For j As Integer = 0 To _columnCount - 1
                 ' This matrix is indexed column first, row second, the reverse of the two upper
                 ' tables. It needs at least _columnCount by _spanCount + 1 entries.
-                e(j) = _assembledMatrixB(j, r)
+                e(j) = _serviceSupportMoments(j, r)
             Next
 
             Call PrintRow(e, -3)

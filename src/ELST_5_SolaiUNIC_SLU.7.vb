@@ -5,7 +5,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' <summary>
     ''' Trave continua allo SLU: momenti sugli appoggi per i casi unitari (ComputeUnitCases), carichi
     ''' delle combinazioni (FillLoadTables), momenti sugli appoggi di ogni combinazione allo SLU
-    ''' (_assembledMatrixA) e in esercizio (_assembledMatrixB); poi la relazione, passata all'editor.
+    ''' (_ultimateSupportMoments) e in esercizio (_serviceSupportMoments); poi la relazione, passata all'editor.
     ''' </summary>
     Private Sub cmdCalcola_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcola.Click
         Dim i, c As Integer
@@ -58,8 +58,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         FillLoadTables()
         For c = 0 To _spanCount
             For i = 0 To _spanCount
-                _assembledMatrixA(i, c) = SupportMoment(moments, i, c, _momentTable, _shearTable, 1.4, 1.5)
-                _assembledMatrixB(i, c) = SupportMoment(moments, i, c, _deflectionTable, _deflectionTable2, 1, 1)
+                _ultimateSupportMoments(i, c) = SupportMoment(moments, i, c, _ultimateDistributedLoads, _ultimatePointLoads, 1.4, 1.5)
+                _serviceSupportMoments(i, c) = SupportMoment(moments, i, c, _serviceDistributedLoads, _servicePointLoads, 1, 1)
             Next
         Next
 
@@ -126,8 +126,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' <summary>
     ''' Carichi per campata delle _spanCount + 1 combinazioni (righe): 0 campate 1a, 3a, 5a caricate,
     ''' 1 campate 2a, 4a, 6a, dalla 2 in poi le coppie di campate adiacenti. Caricata: 1,4 G + 1,5 Q
-    ''' allo SLU (_momentTable ripartiti, _shearTable concentrati), G + Q in esercizio
-    ''' (_deflectionTable, _deflectionTable2); scarica 0,9 G allo SLU e G in esercizio.
+    ''' allo SLU (_ultimateDistributedLoads ripartiti, _ultimatePointLoads concentrati), G + Q in esercizio
+    ''' (_serviceDistributedLoads, _servicePointLoads); scarica 0,9 G allo SLU e G in esercizio.
     ''' G: peso proprio, finiture e ripartito permanente; Q: aleatori, variabili e ripartito variabile.
     ''' </summary>
     Private Sub FillLoadTables()
@@ -142,11 +142,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 gc = _pointPermanentBoxes(i).Valore
                 qc = _pointLiveBoxes(i).Valore
                 If caricata Then
-                    _momentTable(c, i) = 1.4 * g + 1.5 * q : _shearTable(c, i) = 1.4 * gc + 1.5 * qc
-                    _deflectionTable(c, i) = g + q : _deflectionTable2(c, i) = gc + qc
+                    _ultimateDistributedLoads(c, i) = 1.4 * g + 1.5 * q : _ultimatePointLoads(c, i) = 1.4 * gc + 1.5 * qc
+                    _serviceDistributedLoads(c, i) = g + q : _servicePointLoads(c, i) = gc + qc
                 Else
-                    _momentTable(c, i) = 0.9 * g : _shearTable(c, i) = 0.9 * gc
-                    _deflectionTable(c, i) = g : _deflectionTable2(c, i) = gc
+                    _ultimateDistributedLoads(c, i) = 0.9 * g : _ultimatePointLoads(c, i) = 0.9 * gc
+                    _serviceDistributedLoads(c, i) = g : _servicePointLoads(c, i) = gc
                 End If
             Next
         Next

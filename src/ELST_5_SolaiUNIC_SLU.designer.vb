@@ -66,10 +66,10 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Dim _spans(0 To _maxSpans - 1) As Campata
     Dim _distributedLoads(0 To _maxSpans - 1) As Double
     Dim _loadValues(0 To _maxSpans - 1) As Double
-    Dim _momentTable(0 To 6, 0 To _maxSpans) As Double
-    Dim _shearTable(0 To 6, 0 To _maxSpans) As Double
-    Dim _deflectionTable(0 To 6, 0 To _maxSpans) As Double
-    Dim _deflectionTable2(0 To 6, 0 To _maxSpans) As Double
+    Dim _ultimateDistributedLoads(0 To 6, 0 To _maxSpans) As Double
+    Dim _ultimatePointLoads(0 To 6, 0 To _maxSpans) As Double
+    Dim _serviceDistributedLoads(0 To 6, 0 To _maxSpans) As Double
+    Dim _servicePointLoads(0 To 6, 0 To _maxSpans) As Double
     Dim _combinationTable(0 To _maxSpans, 0 To 8) As Double
     Dim _cantileverLengths(0 To 2) As Double
     Dim _cantileverHeights(0 To 2) As Double
@@ -79,8 +79,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Dim _cantileverExtraLoadsA(0 To 2) As Double
     Dim _cantileverExtraLoadsB(0 To 2) As Double
     Dim _cantileverExtraLoadsC(0 To 2) As Double
-    Dim _assembledMatrixA(0 To _maxSupports - 1, 0 To 6) As Double
-    Dim _assembledMatrixB(0 To _maxSupports - 1, 0 To 6) As Double
+    Dim _ultimateSupportMoments(0 To _maxSupports - 1, 0 To 6) As Double
+    Dim _serviceSupportMoments(0 To _maxSupports - 1, 0 To 6) As Double
 
     Public Sub New()
         InitializeComponent()

@@ -57,8 +57,8 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             Assert.Empty(Calcola(f, cartella))
             ' campata 1: G 3+1+1, Q 0,5+2+1, concentrati 1 e 1; campata 2: G 6, Q 4,5, concentrati 2 e 2
             ' appoggio centrale: ripartito 1 su una campata -L^2/16 = -1, concentrato in mezzeria -3L/32
-            Dim slu = DirectCast(Campo(f, "_assembledMatrixA"), Double(,))
-            Dim sle = DirectCast(Campo(f, "_assembledMatrixB"), Double(,))
+            Dim slu = DirectCast(Campo(f, "_ultimateSupportMoments"), Double(,))
+            Dim sle = DirectCast(Campo(f, "_serviceSupportMoments"), Double(,))
             ' combinazione 1 (prima campata caricata): -(12,25 + 0,9·6) - 0,375·(2,9 + 0,9·2)
             Assert.Equal(-19.4125, slu(1, 0), 9)
             ' combinazione 3 (entrambe caricate): -(12,25 + 15,15) - 0,375·(2,9 + 5,8)
@@ -99,7 +99,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             f.GetOption1.Checked = True
             f.GetOption3.Checked = True
             Assert.Empty(Calcola(f, cartella))
-            Dim slu = DirectCast(Campo(f, "_assembledMatrixA"), Double(,))
+            Dim slu = DirectCast(Campo(f, "_ultimateSupportMoments"), Double(,))
             ' sbalzo: (1,4·3 + 1,5·2)·1,5^2/2 + 1,4·1·1,5 = 10,2; campata 1,4·4 + 1,5·2 = 8,6 su 6 m
             Assert.Equal(-10.2, slu(0, 0), 9)
             ' incastro: L/6 M0 + L/3 M1 = -q L^3/24, M1 = -q L^2/8 - M0/2
@@ -111,7 +111,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             f.lengthSsBox.Valore = 0
             f.GetOption2.Checked = True
             Calcola(f, cartella)
-            slu = DirectCast(Campo(f, "_assembledMatrixA"), Double(,))
+            slu = DirectCast(Campo(f, "_ultimateSupportMoments"), Double(,))
             Assert.Equal(-8.6 * 36 / 12, slu(0, 0), 9)
             Assert.Equal(-8.6 * 36 / 12, slu(1, 0), 9)
         Finally
