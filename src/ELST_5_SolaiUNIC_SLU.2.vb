@@ -42,7 +42,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Handles cboAltezzaLaterizio_Sbalzo_S.SelectedIndexChanged, cboSolettina_Sbalzo_S.SelectedIndexChanged, _
         cboLarghezzaTravetto.SelectedIndexChanged, cboInterasseTravetti.SelectedIndexChanged
         GetNumericBox34.Valore = Global.Formatting.NumberFormatter.DBricercaSAPOLA( _
-                                    ComputeMasonryWeight(Me.cboAltezzaLaterizio_Sbalzo_S.Text, _
+                                    ComputeSlabWeight(Me.cboAltezzaLaterizio_Sbalzo_S.Text, _
                                                            Me.cboSolettina_Sbalzo_S.Text, _
                                                            Me.cboLarghezzaTravetto.Text, _
                                                            Me.cboInterasseTravetti.Text), _
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Handles cboAltezzaLaterizio_Sbalzo_D.SelectedIndexChanged, cboSolettina_Sbalzo_D.SelectedIndexChanged, _
         cboLarghezzaTravetto.SelectedIndexChanged, cboInterasseTravetti.SelectedIndexChanged
         GetNumericBox33.Valore = Global.Formatting.NumberFormatter.DBricercaSAPOLA( _
-                                                        ComputeMasonryWeight(Me.cboAltezzaLaterizio_Sbalzo_D.Text, _
+                                                        ComputeSlabWeight(Me.cboAltezzaLaterizio_Sbalzo_D.Text, _
                                                            Me.cboSolettina_Sbalzo_D.Text, _
                                                            Me.cboLarghezzaTravetto.Text, _
                                                            Me.cboInterasseTravetti.Text), _
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         ' The main slab weight depends on all four lists. Any one of them changing triggers this
         ' recompute.
         GetFourteenthNumericBox.Valore = Global.Formatting.NumberFormatter.DBricercaSAPOLA( _
-                                        ComputeMasonryWeight(Me.cboAltezzaLaterizio.Text, _
+                                        ComputeSlabWeight(Me.cboAltezzaLaterizio.Text, _
                                                            Me.cboSpessoreSolettina.Text, _
                                                            Me.cboLarghezzaTravetto.Text, _
                                                            Me.cboInterasseTravetti.Text), _

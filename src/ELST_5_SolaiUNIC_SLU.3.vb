@@ -9,7 +9,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
 
 #Region "Variabili Globali"
-    Dim _optionEnabled As Boolean
+    Dim _seismicZone As Boolean
 
 #End Region
 
@@ -18,10 +18,10 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     Private Sub WriteReportFile()
         ' Counts the calls. The first call starts a new report and later calls add to it. CByte
         ' throws OverflowException once the count would pass 255.
-        _statusFlags = CByte(_statusFlags + 1)
+        _reportCount = CByte(_reportCount + 1)
         ' OpenMode.Output empties any existing file, so only the first call writes the opening
         ' heading. Later calls open in Append mode and keep what was written before.
-        If _statusFlags = 1 Then
+        If _reportCount = 1 Then
             ' The number from FreeFile stays in _fileNumber and the file is left open. The other
             ' Write subs print to that number, so they must run after this one.
             _fileNumber = FreeFile()
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             PrintLine(_fileNumber, StringTable.StringTable.GetString(338876))
         End If
         PrintLine(_fileNumber, StringTable.StringTable.GetString(338958) & _note)
-        If _optionEnabled Then
+        If _seismicZone Then
             PrintLine(_fileNumber, StringTable.StringTable.GetString(339014))
         Else
             PrintLine(_fileNumber, StringTable.StringTable.GetString(339054))
@@ -60,16 +60,16 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, StringTable.StringTable.GetString(339660))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(339766))
-        ' A non-zero mode prints the per-support height and slab tables. Zero prints the
+        ' A cantilever on either side prints the per-support height and slab tables. Zero prints the
         ' single-value brick and joist block instead.
-        If _printMode <> 0 Then
+        If _cantileverSides <> 0 Then
             PrintLine(_fileNumber, StringTable.StringTable.GetString(339872))
             PrintLine(_fileNumber, StringTable.StringTable.GetString(339958) & ReportPrinter.FitString(_joistWidth.ToString(), 6, 0))
             ' The spacing is printed scaled by 100, so 0.5 prints as 50.
             PrintLine(_fileNumber, StringTable.StringTable.GetString(340040) & ReportPrinter.FitString((_joistSpacing * 100).ToString(), 6, 0))
             PrintLine(_fileNumber, StringTable.StringTable.GetString(340122))
             PrintLine(_fileNumber, StringTable.StringTable.GetString(340146) & ReportPrinter.FitString(_brickHeight.ToString(), 6, 0))
-            PrintLine(_fileNumber, StringTable.StringTable.GetString(340228) & ReportPrinter.FitString(_bendingStress.ToString(), 6, 0))
+            PrintLine(_fileNumber, StringTable.StringTable.GetString(340228) & ReportPrinter.FitString(_slabThickness.ToString(), 6, 0))
             ' Print leaves the line open. PrintBorder and PrintLoads finish the row after the
             ' label.
             Print(_fileNumber, StringTable.StringTable.GetString(340310))
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             PrintLine(_fileNumber, StringTable.StringTable.GetString(340688) & ReportPrinter.FitString(_joistWidth.ToString(), 6, 0))
             PrintLine(_fileNumber, StringTable.StringTable.GetString(340770) & ReportPrinter.FitString((_joistSpacing * 100).ToString(), 6, 0))
             PrintLine(_fileNumber, StringTable.StringTable.GetString(340852) & ReportPrinter.FitString(_brickHeight.ToString(), 6, 0))
-            PrintLine(_fileNumber, StringTable.StringTable.GetString(340934) & ReportPrinter.FitString(_bendingStress.ToString(), 6, 0))
+            PrintLine(_fileNumber, StringTable.StringTable.GetString(340934) & ReportPrinter.FitString(_slabThickness.ToString(), 6, 0))
         End If
         PrintLine(_fileNumber, "")
     End Sub
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintSpans(_spans, StringTable.StringTable.GetString(343240), -2, False)
         ' The cantilever length row appears only in the same mode that printed the cantilever data
         ' in the report heading.
-        If _printMode <> 0 Then
+        If _cantileverSides <> 0 Then
             Print(_fileNumber, StringTable.StringTable.GetString(343272))
             PrintBorder(False, True)
             Print(_fileNumber, StringTable.StringTable.GetString(343320))

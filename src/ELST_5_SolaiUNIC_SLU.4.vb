@@ -36,10 +36,10 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         '-----------------------------------------------------------------------------------
         PrintLine(_fileNumber, _accidentalLoads.DescrizioneCarichi)
 
-        ' _printMode 1 adds Q1k–Q4k, 2 adds Q5k–Q8k, 3 adds both, and 0 adds neither. The box
+        ' _cantileverSides 1 adds Q1k–Q4k, 2 adds Q5k–Q8k, 3 adds both, and 0 adds neither. The box
         ' feeding each label is not in numeric order, so keep the label and box pairs together
         ' when editing.
-        If _printMode = 1 OrElse _printMode = 3 Then
+        If _cantileverSides = 1 OrElse _cantileverSides = 3 Then
             PrintLine(_fileNumber, "")
             PrintLine(_fileNumber, "")
             PrintLine(_fileNumber, "Q1k [N/m2] = " & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(GetNumericBox34().Valore, -2), 6, 0))
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             PrintLine(_fileNumber, "Q4k [N/m2] = " & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(GetNumericBox30().Valore, -2), 6, 0))
         End If
 
-        If _printMode = 2 OrElse _printMode = 3 Then
+        If _cantileverSides = 2 OrElse _cantileverSides = 3 Then
             PrintLine(_fileNumber, "")
             PrintLine(_fileNumber, "")
             PrintLine(_fileNumber, "Q5k [N/m2] = " & Global.Printing.ReportPrinter.FitString(Global.Formatting.NumberFormatter.FormatValue(GetNumericBox33().Valore, -2), 6, 0))
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
     ''' <summary>
     ''' Prints one row per load source, repeating each single value across every span. It then
-    ''' prints the four extra load vectors when _printMode is not 0.
+    ''' prints the four extra load vectors when _cantileverSides is not 0.
     ''' </summary>
     Private Sub PrintVectorReport()
 
@@ -167,9 +167,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         PrintValues(A, -2, False)
 
-        ' Any nonzero _printMode prints all four vectors. Mode 1 does not restrict this block to
+        ' Any nonzero _cantileverSides prints all four vectors. Mode 1 does not restrict this block to
         ' the first pair.
-        If _printMode <> 0 Then
+        If _cantileverSides <> 0 Then
             Print(_fileNumber, "", TAB(40), "")
 
             PrintBorder(False, True)

@@ -131,7 +131,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         ' 0 prints no end pieces at all. 1 and 3 draw the first column's piece, and 2 and 3 draw
         ' the last column's piece.
-        If _printMode = 0 Then Exit Sub
+        If _cantileverSides = 0 Then Exit Sub
 
         Dim s As String = ""
         Dim i As Integer
@@ -156,9 +156,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             ' Middle columns add nothing here, so the right piece directly follows the left one.
             ' With one column and mode 3, only the left piece is drawn because of the ElseIf.
             For i = 1 To _columnCount
-                If i = 1 AndAlso (_printMode = 1 Or _printMode = 3) Then
+                If i = 1 AndAlso (_cantileverSides = 1 Or _cantileverSides = 3) Then
                     s = s & cns
-                ElseIf i = _columnCount AndAlso (_printMode = 2 Or _printMode = 3) Then
+                ElseIf i = _columnCount AndAlso (_cantileverSides = 2 Or _cantileverSides = 3) Then
                     s = s & x5
                 Else
                     s = s & ""
@@ -167,9 +167,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             PrintLine(_fileNumber, TAB(_concreteCoverMm), s)
         Else
             For i = 1 To _columnCount
-                If i = 1 AndAlso (_printMode = 1 Or _printMode = 3) Then
+                If i = 1 AndAlso (_cantileverSides = 1 Or _cantileverSides = 3) Then
                     s = s & x6
-                ElseIf i = _columnCount AndAlso (_printMode = 2 Or _printMode = 3) Then
+                ElseIf i = _columnCount AndAlso (_cantileverSides = 2 Or _cantileverSides = 3) Then
                     s = s & New String(" "c, _barDiameterTop) & x7
                 Else
                     ' Middle columns are padded to one full column step, so the last piece lands
@@ -314,15 +314,15 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Dim i As Integer
         Dim s As String = ""
 
-        If _printMode = 0 Then Exit Sub
+        If _cantileverSides = 0 Then Exit Sub
 
         If vinc3 Then
             For i = 0 To _columnCount - 1
-                If i = 0 AndAlso (_printMode = 1 Or _printMode = 3) Then
+                If i = 0 AndAlso (_cantileverSides = 1 Or _cantileverSides = 3) Then
                     ' Only e(1) for the first support and e(2) for the last are used. Both go into
                     ' fixed 10-wide fields and middle columns add nothing.
                     s = s & Printing.ReportPrinter.FitString(Formatting.NumberFormatter.FormatValue(e(1), decimali), 10, 3)
-                ElseIf i = _columnCount - 1 AndAlso (_printMode = 2 Or _printMode = 3) Then
+                ElseIf i = _columnCount - 1 AndAlso (_cantileverSides = 2 Or _cantileverSides = 3) Then
                     s = s & Printing.ReportPrinter.FitString(Formatting.NumberFormatter.FormatValue(e(2), decimali), 10, 3)
                 Else
                     s = s & ""
@@ -331,9 +331,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             Print(_fileNumber, TAB(_concreteCoverMm), s)
         Else
             For i = 0 To _columnCount - 1
-                If i = 0 AndAlso (_printMode = 1 Or _printMode = 3) Then
+                If i = 0 AndAlso (_cantileverSides = 1 Or _cantileverSides = 3) Then
                     s = Formatting.NumberFormatter.FormatValue(e(1), decimali)
-                ElseIf i = _columnCount - 1 AndAlso (_printMode = 2 Or _printMode = 3) Then
+                ElseIf i = _columnCount - 1 AndAlso (_cantileverSides = 2 Or _cantileverSides = 3) Then
                     s = Formatting.NumberFormatter.FormatValue(e(2), decimali)
                 Else
                     ' Middle supports show this label in place of a value.
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Dim i As Integer
         Dim s As String = ""
 
-        If _printMode = 0 Then Exit Sub
+        If _cantileverSides = 0 Then Exit Sub
 
         ' Only the first and last supports get a restraint symbol, chosen by whether Vincolo is 0.
         ' With a single column, only the left symbol is printed.

@@ -23,7 +23,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             Exit Sub
         End If
         _columnCount = _spanCount + 1
-        _optionEnabled = GetSecondaryOption().Checked
+        _seismicZone = GetSecondaryOption().Checked
 
         For i = 0 To _spanCount
             _supports(i) = New Appoggio With {.Larghezza = _supportWidthBoxes(i).Valore}
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         _brickHeight = Val(cboAltezzaLaterizio.Text)
         _brickLength = Val(cboLunghezzaLaterizio.Text)
-        _bendingStress = Val(cboSpessoreSolettina.Text)
+        _slabThickness = Val(cboSpessoreSolettina.Text)
         _joistWidth = Val(cboLarghezzaTravetto.Text)
         _joistSpacing = Val(cboInterasseTravetti.Text) / 100
 
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         _cantileverExtraLoadsB(1) = _leftCantileverBoxes(3).Valore : _cantileverExtraLoadsB(2) = _rightCantileverBoxes(3).Valore
         _cantileverExtraLoadsC(1) = _leftCantileverBoxes(4).Valore : _cantileverExtraLoadsC(2) = _rightCantileverBoxes(4).Valore
         ' 1 sbalzo sinistro, 2 destro, 3 entrambi
-        _printMode = If(_cantileverLengths(1) <> 0, 1, 0) + If(_cantileverLengths(2) <> 0, 2, 0)
+        _cantileverSides = If(_cantileverLengths(1) <> 0, 1, 0) + If(_cantileverLengths(2) <> 0, 2, 0)
 
         ComputeUnitCases(moments, momentPairs)
         FillLoadTables()
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintReport()
         FileClose(_fileNumber)
         ' la prima relazione e' scritta in [338282], le successive vi si accodano sotto [338460]
-        Shell(Formatting.NumberFormatter.Percorso & StringTable.StringTable.GetString(If(_statusFlags = 1, 338282, 338460)), AppWinStyle.NormalFocus, False)
+        Shell(Formatting.NumberFormatter.Percorso & StringTable.StringTable.GetString(If(_reportCount = 1, 338282, 338460)), AppWinStyle.NormalFocus, False)
     End Sub
 
     ''' <summary>
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' laterizi (1 - b/i) h per il peso di LaterizioPeso. Es. h 16, s 4, b 8, i 50: 1 + 0,64 +
     ''' 0,84 x 0,16 x 5,4 = 2,366. Le voci non numeriche valgono 0; senza interasse resta la soletta.
     ''' </summary>
-    Private Function ComputeMasonryWeight(ByVal altezza As String, ByVal solettina As String, ByVal larghezza As String, ByVal interasse As String) As Double
+    Private Function ComputeSlabWeight(ByVal altezza As String, ByVal solettina As String, ByVal larghezza As String, ByVal interasse As String) As Double
         Dim hp As Double = Val(altezza) / 100
         Dim soletta As Double = Val(solettina) / 100 * 25
         Dim psi As Double

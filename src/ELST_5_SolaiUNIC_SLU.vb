@@ -122,7 +122,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
     Private _checkResult As String
     Private _note As String
     Private _brickHeight As Double
-    Private _bendingStress As Double
+    Private _slabThickness As Double
     Private _slabWidth As Double
     Private _joistWidth As Double
     Private _brickLength As Double
@@ -138,12 +138,12 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
     ''' </summary>
     Private _spansReady As Boolean
     'VARIABILI PER CALCOLARE LE INFLUENZE 
-    Private _printMode As Integer
+    Private _cantileverSides As Integer
 
     Private _fileNumber As Integer
     ''' <summary>
     ''' Byte holds only 0 to 255. Converting a negative or larger value into it raises
     ''' OverflowException.
     ''' </summary>
-    Private _statusFlags As Byte
+    Private _reportCount As Byte
 End Class

@@ -104,7 +104,7 @@ Public Class ELST_5_SolaiUNIC_SLUTests
             Assert.Equal(-10.2, slu(0, 0), 9)
             ' incastro: L/6 M0 + L/3 M1 = -q L^3/24, M1 = -q L^2/8 - M0/2
             Assert.Equal(-38.7 + 5.1, slu(1, 0), 9)
-            Assert.Equal(1, DirectCast(Campo(f, "_printMode"), Integer))
+            Assert.Equal(1, DirectCast(Campo(f, "_cantileverSides"), Integer))
             Dim relazione As String = File.ReadAllText(Path.Combine(cartella, "[338282]"))
             Assert.Contains("(|)(+|+)", relazione.Replace(" ", ""))
             ' incastrati entrambi gli estremi: -q L^2/12
