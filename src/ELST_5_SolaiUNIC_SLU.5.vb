@@ -84,8 +84,8 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 #Region "STAMPA INTESTAZIONE - FOOTER - REPORT"
 
     ''' <summary>
-    ''' When Stampato is False, each label is centred on the bar gap of span j. With cover 5, width
-    ''' 10 and extra 4, span 1 centres on 17. "Ø1 h°" has length 5, so TAB(CShort(14.5)) rounds to
+    ''' When Stampato is False, each label is centred on the cell gap of span j. With margin 5, width
+    ''' 10 and gap 4, span 1 centres on 17. "Ø1 h°" has length 5, so TAB(CShort(14.5)) rounds to
     ''' even and gives 14.
     ''' </summary>
     Private Sub PrintHeader(ByVal Stampato As Boolean)
@@ -95,9 +95,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             Dim testo As String = "Ø" + j.ToString + " h°"
 
             If Stampato Then
-                Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent + _footerIndent + CInt(_firstLoadFactor / 2) + _columnStep * (j - 1) - CShort(testo.Length / 2)), testo)
+                Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 + _wideWidth3 + CInt(_wideWidth4 / 2) + _columnStep * (j - 1) - CShort(testo.Length / 2)), testo)
             Else
-                Print(_fileNumber, TAB(CShort(_concreteCoverMm + _cellWidth + _barDiameterTop / 2 + (_cellWidth + _barDiameterTop) * (j - 1) - testo.Length / 2)), testo)
+                Print(_fileNumber, TAB(CShort(_leftMargin + _cellWidth + _cellGap / 2 + (_cellWidth + _cellGap) * (j - 1) - testo.Length / 2)), testo)
             End If
         Next
 
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     End Sub
 
     ''' <summary>
-    ''' Labels are centred on the middle of each cell (cover + width / 2). This sits half a bar gap
+    ''' Labels are centred on the middle of each cell (margin + width / 2). This sits half a cell gap
     ''' left of where PrintHeader centres its labels, so supports and spans alternate.
     ''' </summary>
     Private Sub PrintFooter(ByVal Stampato As Boolean)
@@ -117,9 +117,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
             Dim testo As String = "Ø" + j.ToString + " h°"
 
             If Stampato Then
-                Print(_fileNumber, TAB(_beamCount + _firstColumnGap + CShort(_headerIndent / 2) + CShort(_columnStep * (j - 1)) - CShort(testo.Length / 2)), testo)
+                Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + CShort(_wideWidth2 / 2) + CShort(_columnStep * (j - 1)) - CShort(testo.Length / 2)), testo)
             Else
-                Print(_fileNumber, TAB(CShort(_concreteCoverMm + _cellWidth / 2 + (_cellWidth + _barDiameterTop) * (j - 1) - testo.Length / 2)), testo)
+                Print(_fileNumber, TAB(CShort(_leftMargin + _cellWidth / 2 + (_cellWidth + _cellGap) * (j - 1) - testo.Length / 2)), testo)
             End If
         Next
 
@@ -164,20 +164,20 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                     s = s & ""
                 End If
             Next
-            PrintLine(_fileNumber, TAB(_concreteCoverMm), s)
+            PrintLine(_fileNumber, TAB(_leftMargin), s)
         Else
             For i = 1 To _columnCount
                 If i = 1 AndAlso (_cantileverSides = 1 Or _cantileverSides = 3) Then
                     s = s & x6
                 ElseIf i = _columnCount AndAlso (_cantileverSides = 2 Or _cantileverSides = 3) Then
-                    s = s & New String(" "c, _barDiameterTop) & x7
+                    s = s & New String(" "c, _cellGap) & x7
                 Else
                     ' Middle columns are padded to one full column step, so the last piece lands
                     ' under the last support.
-                    s = s & New String(" "c, _cellWidth + _barDiameterTop)
+                    s = s & New String(" "c, _cellWidth + _cellGap)
                 End If
             Next
-            PrintLine(_fileNumber, TAB(_concreteCoverMm), s)
+            PrintLine(_fileNumber, TAB(_leftMargin), s)
         End If
 
     End Sub
@@ -193,9 +193,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         For i As Integer = 0 To _spanCount - 1
 
             Dim Stringa As String = Formatting.NumberFormatter.FormatValue(e(i), decimali)
-            ' Right-aligned so the text ends just before cover + width + extra + step * i. With 5,
+            ' Right-aligned so the text ends just before margin + width + gap + step * i. With 5,
             ' 10 and 4, span 1 ends before column 32.
-            Print(_fileNumber, TAB(_concreteCoverMm + _cellWidth + _barDiameterTop - 1 + (_cellWidth + _barDiameterTop) * i - Stringa.Length), Stringa)
+            Print(_fileNumber, TAB(_leftMargin + _cellWidth + _cellGap - 1 + (_cellWidth + _cellGap) * i - Stringa.Length), Stringa)
 
         Next
 
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
             ' The pair is right-aligned 3 columns further right than PrintValues, so the second
             ' value takes the extra room.
-            Print(_fileNumber, TAB(_concreteCoverMm + _cellWidth + _barDiameterTop - 1 + (_cellWidth + _barDiameterTop) * i + 3 - Stringa.Length), Stringa)
+            Print(_fileNumber, TAB(_leftMargin + _cellWidth + _cellGap - 1 + (_cellWidth + _cellGap) * i + 3 - Stringa.Length), Stringa)
 
         Next
 
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         For i = 0 To _spanCount - 1
             stringa = Formatting.NumberFormatter.FormatValue(aRR(i), decimali)
-            Print(_fileNumber, TAB(_concreteCoverMm + _cellWidth + _barDiameterTop - 1 + (_cellWidth + _barDiameterTop) * i - stringa.Length), stringa)
+            Print(_fileNumber, TAB(_leftMargin + _cellWidth + _cellGap - 1 + (_cellWidth + _cellGap) * i - stringa.Length), stringa)
         Next
 
         If noad_CR = False Then PrintLine(_fileNumber, "")
@@ -269,9 +269,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         For i = 0 To _columnCount - 1
             stringa = Formatting.NumberFormatter.FormatValue(e(i), decimali)
-            ' This ends extra columns to the left of PrintValues, aligning values under the
+            ' This ends gap columns to the left of PrintValues, aligning values under the
             ' supports rather than the spans.
-            Print(_fileNumber, TAB(_concreteCoverMm + _cellWidth - 1 + (_cellWidth + _barDiameterTop) * i - stringa.Length), stringa)
+            Print(_fileNumber, TAB(_leftMargin + _cellWidth - 1 + (_cellWidth + _cellGap) * i - stringa.Length), stringa)
 
         Next
 
@@ -300,7 +300,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         For i = 0 To _columnCount - 1
             stringa = Formatting.NumberFormatter.FormatValue(bp(i), decimali)
-            Print(_fileNumber, TAB(_concreteCoverMm + _cellWidth - 1 + (_cellWidth + _barDiameterTop) * i - stringa.Length), stringa)
+            Print(_fileNumber, TAB(_leftMargin + _cellWidth - 1 + (_cellWidth + _cellGap) * i - stringa.Length), stringa)
         Next
 
         PrintLine(_fileNumber, "")
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                     s = s & ""
                 End If
             Next
-            Print(_fileNumber, TAB(_concreteCoverMm), s)
+            Print(_fileNumber, TAB(_leftMargin), s)
         Else
             For i = 0 To _columnCount - 1
                 If i = 0 AndAlso (_cantileverSides = 1 Or _cantileverSides = 3) Then
@@ -341,7 +341,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 End If
                 ' s holds one value per support here. It is right-aligned one column left of
                 ' PrintRow.
-                Print(_fileNumber, TAB(_concreteCoverMm + _cellWidth - 2 + (_cellWidth + _barDiameterTop) * i - s.Length), s)
+                Print(_fileNumber, TAB(_leftMargin + _cellWidth - 2 + (_cellWidth + _cellGap) * i - s.Length), s)
             Next
         End If
 
@@ -367,16 +367,16 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
                 End If
             ElseIf i = _columnCount - 1 Then
                 If e(_columnCount - 1).Vincolo = 0 Then
-                    s = s & New String(" "c, _barDiameterTop) & "(+|)"
+                    s = s & New String(" "c, _cellGap) & "(+|)"
                 Else
-                    s = s & New String(" "c, _barDiameterTop) & "(+|+)"
+                    s = s & New String(" "c, _cellGap) & "(+|+)"
                 End If
             Else
-                s = s & New String(" "c, _cellWidth + _barDiameterTop)
+                s = s & New String(" "c, _cellWidth + _cellGap)
             End If
         Next
 
-        PrintLine(_fileNumber, TAB(_concreteCoverMm), s)
+        PrintLine(_fileNumber, TAB(_leftMargin), s)
 
     End Sub
 
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         For i = 1 To _columnCount
             If e(i) = 0 Then s = "" Else s = Formatting.NumberFormatter.FormatValue(e(i), decimali)
             s = Trim(s)
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent - 2 + CShort(_columnStep * (i - 1)) - CShort(s.Length)), s)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 - 2 + CShort(_columnStep * (i - 1)) - CShort(s.Length)), s)
         Next
 
         PrintLine(_fileNumber, "")
@@ -407,7 +407,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         ' This reads indices 1 to _spanCount, so e(0) is ignored. Zero values print as blanks.
         For i = 1 To _spanCount
             If e(i) = 0 Then stringa = "" Else stringa = Formatting.NumberFormatter.FormatValue(e(i), decimali)
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor - 3 + CShort(_columnStep * (i - 1)) - CShort(stringa.Length)), stringa)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4 - 3 + CShort(_columnStep * (i - 1)) - CShort(stringa.Length)), stringa)
         Next
 
         PrintLine(_fileNumber, "")

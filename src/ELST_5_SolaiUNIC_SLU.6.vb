@@ -21,7 +21,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
             ' Subtracting the text length right-aligns each value at its column end; each column
             ' lies _columnStep further right. If the position is already past the target, TAB
             ' moves to the next line.
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent - 2 + (_columnStep * (GG - 1)) - testo_riga.Length), testo_riga)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 - 2 + (_columnStep * (GG - 1)) - testo_riga.Length), testo_riga)
         Next
         PrintLine(_fileNumber, "")
     End Sub
@@ -36,7 +36,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
             Else
                 testo_riga = NumberFormatter.ConvNumDinG(vettore(GG), formato)
             End If
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor - 3 + (_columnStep * (GG - 1)) - testo_riga.Length), testo_riga)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4 - 3 + (_columnStep * (GG - 1)) - testo_riga.Length), testo_riga)
         Next
         PrintLine(_fileNumber, "")
     End Sub
@@ -61,7 +61,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
             testocsup = testo_riga & " --> " & testocinf
             ' The offset uses the first value plus a five-character suffix, so the pair starts at
             ' that point and runs past the column end.
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor - 3 + (_columnStep * (GG - 1)) - (testo_riga & " mm^2").Length), testocsup)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4 - 3 + (_columnStep * (GG - 1)) - (testo_riga & " mm^2").Length), testocsup)
         Next
         PrintLine(_fileNumber, "")
     End Sub
@@ -78,27 +78,27 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
                     If testo_riga = StringTable.StringTable.GetString(349358) Then testo_riga = StringTable.StringTable.GetString(349364)
                     ' Column spacing here is the sum of the four widths, not _columnStep; middle
                     ' columns print empty text to keep the spacing.
-                    Print(_fileNumber, TAB(_beamCount + _firstColumnGap - 1 + ((_firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor) * (GG - 1)) - testo_riga.Length), testo_riga)
+                    Print(_fileNumber, TAB(_wideMargin + _wideWidth1 - 1 + ((_wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4) * (GG - 1)) - testo_riga.Length), testo_riga)
                     num = matrice(GG, 2) * 100
                     testo_riga = NumberFormatter.ConvNumDinG(num, formato)
                     If testo_riga = StringTable.StringTable.GetString(349376) Then testo_riga = StringTable.StringTable.GetString(349382)
-                    ' The second value sits _headerIndent plus half of _footerIndent further
+                    ' The second value sits _wideWidth2 plus half of _wideWidth3 further
                     ' right; CShort rounds halves to even, e.g. 5/2 gives 2 and 7/2 gives 4.
-                    Print(_fileNumber, TAB(_beamCount + _firstColumnGap - 1 + _headerIndent + CShort(_footerIndent / 2) + ((_firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor) * (GG - 1)) - testo_riga.Length), testo_riga)
+                    Print(_fileNumber, TAB(_wideMargin + _wideWidth1 - 1 + _wideWidth2 + CShort(_wideWidth3 / 2) + ((_wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4) * (GG - 1)) - testo_riga.Length), testo_riga)
                 Case _columnCount
                     num = matrice(GG, 1) * 100
                     testo_riga = NumberFormatter.ConvNumDinG(num, formato)
                     If testo_riga = StringTable.StringTable.GetString(349394) Then testo_riga = StringTable.StringTable.GetString(349400)
-                    Print(_fileNumber, TAB(_beamCount + _firstColumnGap - 1 + ((_firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor) * (GG - 1)) - testo_riga.Length), testo_riga)
+                    Print(_fileNumber, TAB(_wideMargin + _wideWidth1 - 1 + ((_wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4) * (GG - 1)) - testo_riga.Length), testo_riga)
                     num = matrice(GG, 2) * 100
                     testo_riga = NumberFormatter.ConvNumDinG(num, formato)
                     If testo_riga = StringTable.StringTable.GetString(349412) Then testo_riga = StringTable.StringTable.GetString(349418)
-                    Print(_fileNumber, TAB(_beamCount + _firstColumnGap - 1 + _headerIndent + CShort(_footerIndent / 2) + ((_firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor) * (GG - 1)) - testo_riga.Length), testo_riga)
+                    Print(_fileNumber, TAB(_wideMargin + _wideWidth1 - 1 + _wideWidth2 + CShort(_wideWidth3 / 2) + ((_wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4) * (GG - 1)) - testo_riga.Length), testo_riga)
                 Case Else
                     testo_riga = ""
-                    Print(_fileNumber, TAB(_beamCount + _firstColumnGap - 1 + ((_firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor) * (GG - 1)) - testo_riga.Length), testo_riga)
+                    Print(_fileNumber, TAB(_wideMargin + _wideWidth1 - 1 + ((_wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4) * (GG - 1)) - testo_riga.Length), testo_riga)
                     testo_riga = ""
-                    Print(_fileNumber, TAB(_beamCount + _firstColumnGap - 1 + _headerIndent + CShort(_footerIndent / 2) + ((_firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor) * (GG - 1)) - testo_riga.Length), testo_riga)
+                    Print(_fileNumber, TAB(_wideMargin + _wideWidth1 - 1 + _wideWidth2 + CShort(_wideWidth3 / 2) + ((_wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4) * (GG - 1)) - testo_riga.Length), testo_riga)
             End Select
         Next
         PrintLine(_fileNumber, "")
@@ -124,7 +124,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
             If testo4 = StringTable.StringTable.GetString(349490) Then testo4 = StringTable.StringTable.GetString(349496)
             testo2 = Trim(testo3) & StringTable.StringTable.GetString(349508) & Trim(testo4)
             testo3 = testo_riga & StringTable.StringTable.GetString(349514) & testo2
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent + _footerIndent + _firstLoadFactor - 3 + (_columnStep * (GG - 1)) - (testo_riga & StringTable.StringTable.GetString(349522)).Length), testo3)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 + _wideWidth3 + _wideWidth4 - 3 + (_columnStep * (GG - 1)) - (testo_riga & StringTable.StringTable.GetString(349522)).Length), testo3)
         Next
         PrintLine(_fileNumber, "")
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
             testo = Trim(testo_riga) & StringTable.StringTable.GetString(349558) & Trim(testo)
             ' Aligned on the first value's length plus one, so the combined text runs past the
             ' column end.
-            Print(_fileNumber, TAB(_beamCount + _firstColumnGap + _headerIndent - 2 + (_columnStep * (GG - 1)) - (testo_riga.Length + 1)), testo)
+            Print(_fileNumber, TAB(_wideMargin + _wideWidth1 + _wideWidth2 - 2 + (_columnStep * (GG - 1)) - (testo_riga.Length + 1)), testo)
         Next
         PrintLine(_fileNumber, "")
     End Sub

@@ -13,9 +13,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Dim momentPairs(,,) As Double
 
         ' colonne della relazione
-        _concreteCoverMm = 40 : _cellWidth = 8 : _barDiameterTop = 8
-        _beamCount = 26 : _firstColumnGap = 6 : _headerIndent = 4 : _footerIndent = 6 : _firstLoadFactor = 8
-        _columnStep = _firstLoadFactor + _firstColumnGap + _headerIndent + _footerIndent
+        _leftMargin = 40 : _cellWidth = 8 : _cellGap = 8
+        _wideMargin = 26 : _wideWidth1 = 6 : _wideWidth2 = 4 : _wideWidth3 = 6 : _wideWidth4 = 8
+        _columnStep = _wideWidth4 + _wideWidth1 + _wideWidth2 + _wideWidth3
 
         _spanCount = spanCountBox.ValoreIntero
         If _spanCount < 1 OrElse _spanCount > _maxSpans Then

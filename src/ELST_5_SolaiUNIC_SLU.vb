@@ -110,14 +110,14 @@ Partial Public Class ELST_5_SolaiUNIC_SLU
     ''' Short holds only -32768 to 32767. Converting a larger Integer or Double into it raises
     ''' OverflowException, and a fractional value is rounded, not truncated.
     ''' </summary>
-    Private _concreteCoverMm As Short
+    Private _leftMargin As Short
     Private _cellWidth As Integer
-    Private _barDiameterTop As Integer
-    Private _beamCount As Integer
-    Private _firstLoadFactor As Integer
-    Private _firstColumnGap As Integer
-    Private _headerIndent As Integer
-    Private _footerIndent As Integer
+    Private _cellGap As Integer
+    Private _wideMargin As Integer
+    Private _wideWidth4 As Integer
+    Private _wideWidth1 As Integer
+    Private _wideWidth2 As Integer
+    Private _wideWidth3 As Integer
     Private _columnStep As Integer
     Private _checkResult As String
     Private _note As String
