@@ -322,7 +322,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         UpdateCalculateButtonState()
     End Sub
 
-    Private Sub ValidateInputColor(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StatusLabel.TextChanged
+    Private Sub RecolorStatusLabel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StatusLabel.TextChanged
         ' The empty case is tested first. Without it, Substring would be called with start index
         ' -1 and throw.
         If Me.StatusLabel.Text = "" Then

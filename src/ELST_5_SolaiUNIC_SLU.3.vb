@@ -93,7 +93,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, StringTable.StringTable.GetString(341016))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(341164))
         Print(_fileNumber, StringTable.StringTable.GetString(341312))
-        PrintHeader(False)
+        PrintSpanCaptions(False)
         Print(_fileNumber, StringTable.StringTable.GetString(341336))
         PrintSpans(_spans, StringTable.StringTable.GetString(341416), -2, False)
         Print(_fileNumber, StringTable.StringTable.GetString(341438))
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, StringTable.StringTable.GetString(341740))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(341934))
         Print(_fileNumber, StringTable.StringTable.GetString(342090), TAB(40), "")
-        PrintFooter(False)
+        PrintSupportCaptions(False)
         ' The first _spanCount columns form one group of rows, numbered from 1.
         For span = 0 To _spanCount - 1
             Print(_fileNumber, StringTable.StringTable.GetString(342142) & (span + 1).ToString() & StringTable.StringTable.GetString(342200))
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintRow(values, -3)
 
         Print(_fileNumber, StringTable.StringTable.GetString(342466), TAB(40), "")
-        PrintHeader(False)
+        PrintSpanCaptions(False)
         ' Same column layout as above. Index 0 and index 1 of the last dimension print side by
         ' side as a pair.
         For span = 0 To _spanCount - 1
@@ -189,11 +189,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, StringTable.StringTable.GetString(342854))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(342932))
         Print(_fileNumber, StringTable.StringTable.GetString(343010))
-        PrintFooter(False)
+        PrintSupportCaptions(False)
         Print(_fileNumber, StringTable.StringTable.GetString(343034))
         PrintSupports(_supports, StringTable.StringTable.GetString(343114), 0)
         Print(_fileNumber, StringTable.StringTable.GetString(343136))
-        PrintHeader(False)
+        PrintSpanCaptions(False)
         Print(_fileNumber, StringTable.StringTable.GetString(343160))
         PrintSpans(_spans, StringTable.StringTable.GetString(343240), -2, False)
         ' The cantilever length row appears only in the same mode that printed the cantilever data

@@ -79,7 +79,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, "Appoggio finale dei carichi...")
         Print(_fileNumber, "Permanenti Portati:", TAB(40), "")
 
-        PrintHeader(False)
+        PrintSpanCaptions(False)
 
         PrintLine(_fileNumber, "")
         Print(_fileNumber, "")
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         '--------------------------------------------
         Print(_fileNumber, "Solaio Precedente:", TAB(40), "")
 
-        PrintHeader(False)
+        PrintSpanCaptions(False)
 
         ' Runs from row 0 to _spanCount, labelled G1 to G(_spanCount + 1). For example, _spanCount
         ' = 3 prints G1 to G4. _ultimateDistributedLoads therefore needs at least _spanCount + 1 rows and
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         '-----------------------------------------------------------------------------------
         Print(_fileNumber, "Finiture portate:", TAB(40), "")
 
-        PrintHeader(False)
+        PrintSpanCaptions(False)
 
         ' _ultimatePointLoads has the same row and column requirements as _ultimateDistributedLoads.
         For row = 0 To 2 + _spanCount - 1 - 1
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, "")
         Print(_fileNumber, "Solaio Successivo:", TAB(40), "")
 
-        PrintFooter(False)
+        PrintSupportCaptions(False)
 
         For row = 0 To 2 + _spanCount - 1 - 1
             Print(_fileNumber, "G" & (row + 1).ToString() & " [N/m]")

@@ -24,9 +24,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, "N DIAM  LUNGH    PASSO")
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, "")
-        ' No line break here, so the column labels from PrintHeader continue the current line.
+        ' No line break here, so the column labels from PrintSpanCaptions continue the current line.
         Print(_fileNumber, "", TAB(40), "")
-        Call PrintHeader(False)
+        Call PrintSpanCaptions(False)
 
         ' 2 + _spanCount - 1 - 1 equals _spanCount, so rows ARM.1 to ARM.(_spanCount + 1) are
         ' printed. Both upper tables need at least that many rows.
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
         ' The caption and the column labels share one line, as in the positive table.
         Print(_fileNumber, "   Sollecitazione Negativa", TAB(40), "")
-        Call PrintHeader(False)
+        Call PrintSpanCaptions(False)
 
         For r = 0 To 2 + _spanCount - 1 - 1
             Print(_fileNumber, "ARM." & (r + 1).ToString() & ". ")
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         PrintLine(_fileNumber, "")
         Print(_fileNumber, "", TAB(40), "")
 
-        Call PrintFooter(False)
+        Call PrintSupportCaptions(False)
 
         For r = 0 To 2 + _spanCount - 1 - 1
 
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
     ''' 10 and gap 4, span 1 centres on 17. "Ø1 h°" has length 5, so TAB(CShort(14.5)) rounds to
     ''' even and gives 14.
     ''' </summary>
-    Private Sub PrintHeader(ByVal Stampato As Boolean)
+    Private Sub PrintSpanCaptions(ByVal Stampato As Boolean)
 
         For j As Integer = 1 To _spanCount
 
@@ -107,9 +107,9 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
 
     ''' <summary>
     ''' Labels are centred on the middle of each cell (margin + width / 2). This sits half a cell gap
-    ''' left of where PrintHeader centres its labels, so supports and spans alternate.
+    ''' left of where PrintSpanCaptions centres its labels, so supports and spans alternate.
     ''' </summary>
-    Private Sub PrintFooter(ByVal Stampato As Boolean)
+    Private Sub PrintSupportCaptions(ByVal Stampato As Boolean)
 
 
         For j As Integer = 1 To _columnCount
