@@ -238,13 +238,11 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Dim stringa As String
 
         Dim aRR(_spanCount - 1) As Double
-        Dim aCHA As String
 
         For i = 0 To _spanCount - 1
-            aCHA = c
             ' "LungTot" prints Lunghezza and "Lunghezza" prints LunghezzaNetta. Any other key
             ' leaves every value at 0.
-            Select Case aCHA
+            Select Case c
                 Case "LungTot"
                     aRR(i) = e(i).Lunghezza
                 Case "Lunghezza"
@@ -287,12 +285,10 @@ Partial Public NotInheritable Class ELST_5_SolaiUNIC_SLU
         Dim stringa As String
 
         Dim bp(_columnCount - 1) As Double
-        Dim aCHA As String
 
         ' Only "Larghezza" is read. Any other key prints zeros.
         For i = 0 To _columnCount - 1
-            aCHA = c
-            Select Case aCHA
+            Select Case c
                 Case "Larghezza"
                     bp(i) = e(i).Larghezza
             End Select
