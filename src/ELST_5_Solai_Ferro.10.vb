@@ -56,7 +56,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' The second floor type is reported only for a value above zero. A negative value makes
         ' UpdateVisibility show the fields, but this section is still left out.
-        If GetDepthBox().Valore > 0.0 Then
+        If SpanLeftS.Valore > 0.0 Then
             Ris &= StringTable.StringTable.GetString(304550)
             Ris = Ris & StringTable.StringTable.GetString(304706) & NameLabel.Text & StringTable.StringTable.GetString(304744)
             Ris &= StringTable.StringTable.GetString(304752)
@@ -91,9 +91,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             End If
         End If
 
-        ' The third floor type follows the same rule, keyed on the width box instead of the depth
-        ' box.
-        If GetWidthBox().Valore > 0.0 Then
+        ' The third floor type follows the same rule, keyed on SpanRightD instead of SpanLeftS.
+        If SpanRightD.Valore > 0.0 Then
             Ris &= StringTable.StringTable.GetString(305354)
             Ris = Ris & StringTable.StringTable.GetString(305510) & NameLabel.Text & StringTable.StringTable.GetString(305548)
             Ris &= StringTable.StringTable.GetString(305556)
@@ -185,12 +184,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     End Function
 
     ''' <summary>
-    ''' Shows the second floor type's fields only when the depth box is nonzero, and the third's
-    ''' only when the width box is nonzero. The two checks are independent, so the third set can
+    ''' Shows the second floor type's fields only when SpanLeftS is nonzero, and the third's
+    ''' only when SpanRightD is nonzero. The two checks are independent, so the third set can
     ''' appear while the second is hidden.
     ''' </summary>
     Private Sub UpdateVisibility()
-        If GetDepthBox().Valore = 0.0# Then
+        If SpanLeftS.Valore = 0.0# Then
             ValueBox09.Visible = False
             ValueBox08.Visible = False
             ValueBox13.Visible = False
@@ -201,13 +200,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             ActionButton02.Visible = False
             ActionButton03.Visible = False
             ActionButton04.Visible = False
-            GetRemarkBox().Visible = False
-            GetSpacingBox().Visible = False
-            GetLengthBox().Visible = False
-            GetFactorBox().Visible = False
-            GetRateBox().Visible = False
-            GetCalculateButton().Visible = False
-            GetResetButton2().Visible = False
+            q01S.Visible = False
+            q02aS.Visible = False
+            q02bS.Visible = False
+            q03S.Visible = False
+            q04S.Visible = False
+            buttonQ02S.Visible = False
+            buttonQ03S.Visible = False
             ' The option is unchecked before it is hidden so it cannot stay selected while out of
             ' view. Showing it again does not restore the check.
             GetChoice3().Checked = False
@@ -223,57 +222,57 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             ActionButton02.Visible = True
             ActionButton03.Visible = True
             ActionButton04.Visible = True
-            GetRemarkBox().Visible = True
-            GetSpacingBox().Visible = True
-            GetLengthBox().Visible = True
-            GetFactorBox().Visible = True
-            GetRateBox().Visible = True
-            GetCalculateButton().Visible = True
-            GetResetButton2().Visible = True
+            q01S.Visible = True
+            q02aS.Visible = True
+            q02bS.Visible = True
+            q03S.Visible = True
+            q04S.Visible = True
+            buttonQ02S.Visible = True
+            buttonQ03S.Visible = True
             GetChoice3().Visible = True
         End If
 
 
-        If GetWidthBox().Valore = 0.0# Then
-            GetOffsetBox().Visible = False
-            GetScaleBox().Visible = False
-            GetVelocityBox().Visible = False
-            GetPressureBox().Visible = False
-            GetTemperatureBox().Visible = False
-            GetDensityBox().Visible = False
-            GetExportButton().Visible = False
-            GetPrintButton().Visible = False
-            GetSaveButton().Visible = False
-            GetClearButton().Visible = False
-            GetDetailBox().Visible = False
-            GetAuxBox().Visible = False
-            GetExtraBox().Visible = False
-            GetMemoBox().Visible = False
-            GetRefBox().Visible = False
-            GetPrintButton2().Visible = False
-            GetSearchButton().Visible = False
-            ' The same unchecking applies to the third floor type's option when the width box is
-            ' zero.
+        If SpanRightD.Valore = 0.0# Then
+            g21D.Visible = False
+            g22D.Visible = False
+            g11D.Visible = False
+            g12D.Visible = False
+            g23D.Visible = False
+            g24D.Visible = False
+            buttonG11D.Visible = False
+            buttonG12D.Visible = False
+            buttonG23D.Visible = False
+            buttonG22D.Visible = False
+            q01D.Visible = False
+            q02aD.Visible = False
+            q02bD.Visible = False
+            q03D.Visible = False
+            q04D.Visible = False
+            buttonQ02D.Visible = False
+            buttonQ03D.Visible = False
+            ' The same unchecking applies to the third floor type's option when the right cantilever
+            ' span is zero.
             GetChoice2().Checked = False
             GetChoice2().Visible = False
         Else
-            GetOffsetBox().Visible = True
-            GetScaleBox().Visible = True
-            GetVelocityBox().Visible = True
-            GetPressureBox().Visible = True
-            GetTemperatureBox().Visible = True
-            GetDensityBox().Visible = True
-            GetExportButton().Visible = True
-            GetPrintButton().Visible = True
-            GetSaveButton().Visible = True
-            GetClearButton().Visible = True
-            GetDetailBox().Visible = True
-            GetAuxBox().Visible = True
-            GetExtraBox().Visible = True
-            GetMemoBox().Visible = True
-            GetRefBox().Visible = True
-            GetPrintButton2().Visible = True
-            GetSearchButton().Visible = True
+            g21D.Visible = True
+            g22D.Visible = True
+            g11D.Visible = True
+            g12D.Visible = True
+            g23D.Visible = True
+            g24D.Visible = True
+            buttonG11D.Visible = True
+            buttonG12D.Visible = True
+            buttonG23D.Visible = True
+            buttonG22D.Visible = True
+            q01D.Visible = True
+            q02aD.Visible = True
+            q02bD.Visible = True
+            q03D.Visible = True
+            q04D.Visible = True
+            buttonQ02D.Visible = True
+            buttonQ03D.Visible = True
             GetChoice2().Visible = True
         End If
     End Sub

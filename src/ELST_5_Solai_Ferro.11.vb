@@ -7,11 +7,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             GetResultLabel().BackColor = Color.Blue
             GetResultLabel().ForeColor = Color.White
             GetResultLabel().Text = "SEZIONE NON REAGENTE"
-        ElseIf (Math.Abs(GetFourthMeasureBox().Valore) <= Math.Abs(GetFourthLimitBox().Valore)) _
+        ElseIf (Math.Abs(MaxShearDemandS.Valore) <= Math.Abs(MaxShearResistantS.Valore)) _
             AndAlso (ValueBox03.Valore <= ValueBox02.Valore) _
-            AndAlso (GetFifthMeasureBox().Valore <= ValueBox06.Valore) _
-            AndAlso (Math.Abs(GetThirdMeasureBox().Valore) <= Math.Abs(GetSecondMeasureBox().Valore)) _
-            AndAlso (Math.Abs(GetMomentoMaxBox().Valore) <= Math.Abs(GetMomentoLimitBox().Valore)) _
+            AndAlso (ValueBox07.Valore <= ValueBox06.Valore) _
+            AndAlso (Math.Abs(MaxMomentDemandS.Valore) <= Math.Abs(MaxMomentResistantS.Valore)) _
+            AndAlso (Math.Abs(GetMomentoMaxBox().Valore) <= Math.Abs(ValueBox01.Valore)) _
             AndAlso (Math.Abs(ValueBox04.Valore) <= Math.Abs(ValueBox05.Valore)) Then
             GetResultLabel().BackColor = Color.PaleGreen
             GetResultLabel().ForeColor = Color.Black

@@ -14,23 +14,23 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' A zero primary span clears the two main outputs and leaves every flag and array as it
         ' was from the previous run.
-        If Me.GetHeightBox().Valore = 0 Then
+        If Me.SpanCenterC.Valore = 0 Then
             Me.ValueBox03.Valore = 0
             Me.GetMomentoMaxBox().Valore = 0
             Return False
         End If
 
         ' Tributary width: per-area inputs are multiplied by it to give loads per unit length.
-        _calcValue01 = Me.GetLengthBox2().Valore
+        _calcValue01 = Me.ProfileSpacing.Valore
 
         'Verifica tipologia di solaio
-        If Me.GetDepthBox().Valore + Me.GetWidthBox().Valore = 0 Then
+        If Me.SpanLeftS.Valore + Me.SpanRightD.Valore = 0 Then
             ItemCount = 0
         Else
-            If Me.GetDepthBox().Valore > 0 AndAlso Me.GetWidthBox().Valore > 0 Then
+            If Me.SpanLeftS.Valore > 0 AndAlso Me.SpanRightD.Valore > 0 Then
                 ItemCount = 3
             Else
-                If Me.GetDepthBox().Valore > 0 Then
+                If Me.SpanLeftS.Valore > 0 Then
                     ItemCount = 1
                 Else
                     ItemCount = 2
@@ -40,18 +40,18 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' The two accelerations read here are those stored by the previous run, because they are
         ' rewritten only further down.
-        If ItemCount > 0 AndAlso Me.ValueBox15.Valore + Me.GetBoxN13().Valore > 0 Then
+        If ItemCount > 0 AndAlso Me.ValueBox15.Valore + Me.verticalSeismicAccelD.Valore > 0 Then
             Me.FlagStates(0) = True
         Else
             Me.FlagStates(0) = False
         End If
 
         ' Flags 1 to 4 each turn on when any of their three related inputs is nonzero.
-        If Me.GetRemarkBox().Valore = 0.0 Then
-            If Me.GetNoteBox().Valore <> 0.0 Then
+        If Me.q01S.Valore = 0.0 Then
+            If Me.q01C.Valore <> 0.0 Then
                 Me.FlagStates(1) = True
             Else
-                If Me.GetDetailBox().Valore = 0.0 Then
+                If Me.q01D.Valore = 0.0 Then
                     Me.FlagStates(1) = False
                 Else
                     Me.FlagStates(1) = True
@@ -61,11 +61,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Me.FlagStates(1) = True
         End If
 
-        If Me.GetSpacingBox().Valore + Me.GetLengthBox().Valore = 0.0 Then
-            If Me.GetBoxN15().Valore <> 0.0 Then
+        If Me.q02aS.Valore + Me.q02bS.Valore = 0.0 Then
+            If Me.q02C.Valore <> 0.0 Then
                 Me.FlagStates(2) = True
             Else
-                If Me.GetAuxBox().Valore + Me.GetExtraBox().Valore = 0.0 Then
+                If Me.q02aD.Valore + Me.q02bD.Valore = 0.0 Then
                     Me.FlagStates(2) = False
                 Else
                     Me.FlagStates(2) = True
@@ -76,11 +76,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         End If
 
 
-        If Me.GetFactorBox().Valore = 0.0 Then
-            If Me.GetCodeBox().Valore <> 0.0 Then
+        If Me.q03S.Valore = 0.0 Then
+            If Me.q03C.Valore <> 0.0 Then
                 Me.FlagStates(3) = True
             Else
-                If Me.GetMemoBox().Valore = 0.0 Then
+                If Me.q03D.Valore = 0.0 Then
                     Me.FlagStates(3) = False
                 Else
                     Me.FlagStates(3) = True
@@ -90,11 +90,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Me.FlagStates(3) = True
         End If
 
-        If Me.GetRateBox().Valore = 0.0 Then
-            If Me.GetStampBox().Valore <> 0.0 Then
+        If Me.q04S.Valore = 0.0 Then
+            If Me.q04C.Valore <> 0.0 Then
                 Me.FlagStates(4) = True
             Else
-                If Me.GetRefBox().Valore = 0.0 Then
+                If Me.q04D.Valore = 0.0 Then
                     Me.FlagStates(4) = False
                 Else
                     Me.FlagStates(4) = True
@@ -124,14 +124,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         If ItemCount > 0 Then
 
-            If Me.GetDepthBox().Valore > 0 Then
+            If Me.SpanLeftS.Valore > 0 Then
 
                 ' These vectors are shared by the three joist sections, so each section clears
                 ' them first.
                 MatrixMath.MatrixOps.ClearVector(_lineLoads)
                 MatrixMath.MatrixOps.ClearVector(_areaLoads)
 
-                _calcScalar = Me.GetDepthBox().Valore
+                _calcScalar = Me.SpanLeftS.Valore
 
                 ' Permanent line load is the fixed part plus area loads times the tributary width,
                 ' e.g. 0.2 + (1.5 + 1.0) * 0.8 = 2.2.
@@ -140,11 +140,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 SecondaryValue = Me.ValueBox09.Valore + (Me.ValueBox11.Valore + Me.ValueBox10.Valore) * _calcValue01
 
                 'Calcolo della Qs
-                _calcValue13 = SecondHeaderAmount + SecondaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.GetLoadBox().Valore * Me.GetRemarkBox().Valore + Me.GetWidthBox2().Valore * Me.GetSpacingBox().Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.GetFactorBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRateBox().Valore * _calcValue01
+                _calcValue13 = SecondHeaderAmount + SecondaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.psi2Q01.Valore * Me.q01S.Valore + Me.psi2Q02.Valore * Me.q02aS.Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.q03S.Valore * _calcValue01 + Me.psi2Q04.Valore * Me.q04S.Valore * _calcValue01
 
                 SecondaryExtra = Me.ValueBox08.Valore * _calcValue01
 
-                _calcValue17 = SecondaryExtra + Me.GetWidthBox2().Valore * Me.GetLengthBox().Valore * _calcValue01
+                _calcValue17 = SecondaryExtra + Me.psi2Q02.Valore * Me.q02bS.Valore * _calcValue01
 
                 ' The span goes in times 100, e.g. 4.5 becomes 450.
                 _calcValue19 = CalculateDampedPeriod(_calcValue13, _calcValue17, _calcScalar * 100)
@@ -171,13 +171,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                         If i <> j Then
                             Select Case j
                                 Case 1
-                                    _calcMatrix(j, i) = Me.GetCoefficientBox().Valore
+                                    _calcMatrix(j, i) = Me.psi0Q01.Valore
                                 Case 2
-                                    _calcMatrix(j, i) = Me.GetThicknessBox().Valore
+                                    _calcMatrix(j, i) = Me.psi0Q02.Valore
                                 Case 3
                                     _calcMatrix(j, i) = _liveLoadA.PSI_0
                                 Case 4
-                                    _calcMatrix(j, i) = Me.GetMassBox().Valore
+                                    _calcMatrix(j, i) = Me.psi0Q04.Valore
                                 Case 5
                                     _calcMatrix(j, i) = _snowLoad2.PSI_0
                                 Case 6
@@ -195,10 +195,10 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 ' 1.5 times its factor, e.g. 0.7 gives 1.05. Slot 5 is zero unless Choice3 is
                 ' checked.
                 SecondaryAmounts(0) = 1
-                SecondaryAmounts(1) = Me.GetRemarkBox().Valore
+                SecondaryAmounts(1) = Me.q01S.Valore
                 SecondaryAmounts(2) = 0
-                SecondaryAmounts(3) = Me.GetFactorBox().Valore * _calcValue01
-                SecondaryAmounts(4) = Me.GetRateBox().Valore * _calcValue01
+                SecondaryAmounts(3) = Me.q03S.Valore * _calcValue01
+                SecondaryAmounts(4) = Me.q04S.Valore * _calcValue01
                 SecondaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked)
                 SecondaryAmounts(6) = 0
 
@@ -206,7 +206,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 ' so that only the combination column weights it.
                 SecondaryLimits(0) = 1
                 SecondaryLimits(1) = 0
-                SecondaryLimits(2) = Me.GetSpacingBox().Valore * _calcValue01
+                SecondaryLimits(2) = Me.q02aS.Valore * _calcValue01
                 SecondaryLimits(3) = 0
                 SecondaryLimits(4) = 0
                 SecondaryLimits(5) = 0
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
                 SecondaryExtras(0) = 1
                 SecondaryExtras(1) = 0
-                SecondaryExtras(2) = Me.GetLengthBox().Valore * _calcValue01
+                SecondaryExtras(2) = Me.q02bS.Valore * _calcValue01
                 SecondaryExtras(3) = 0
                 SecondaryExtras(4) = 0
                 SecondaryExtras(5) = 0
@@ -266,31 +266,31 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     _calcArray02(i) = -_calcArray02(i)
                 Next
 
-                Me.GetFourthMeasureBox().Valore = -ValoreMax
-                Me.GetThirdMeasureBox().Valore = -ValoreMin
+                Me.MaxShearDemandS.Valore = -ValoreMax
+                Me.MaxMomentDemandS.Valore = -ValoreMin
 
             End If
 
 
-            ' This block repeats the one above for the other direction, with its own inputs,
+            ' This block repeats the one above for the right cantilever, with its own inputs,
             ' Choice2 and _liveLoadC.
-            If Me.GetWidthBox().Valore > 0 Then
+            If Me.SpanRightD.Valore > 0 Then
 
-                _calcScalar = Me.GetWidthBox().Valore
+                _calcScalar = Me.SpanRightD.Valore
 
                 MatrixMath.MatrixOps.ClearVector(_lineLoads)
                 MatrixMath.MatrixOps.ClearVector(_areaLoads)
 
-                ThirdHeaderAmount = Me.ValueBox17.Valore + (Me.GetVelocityBox().Valore + Me.GetFillLoadBox3().Valore) * _calcValue01
+                ThirdHeaderAmount = Me.ValueBox17.Valore + (Me.g11D.Valore + Me.g12D.Valore) * _calcValue01
 
-                TertiaryValue = Me.GetOffsetBox().Valore + (Me.GetTemperatureBox().Valore + Me.GetDensityBox().Valore) * _calcValue01
+                TertiaryValue = Me.g21D.Valore + (Me.g23D.Valore + Me.g24D.Valore) * _calcValue01
 
                 'Calcolo della Qs
-                _calcValue14 = ThirdHeaderAmount + TertiaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.GetLoadBox().Valore * Me.GetDetailBox().Valore + Me.GetWidthBox2().Valore * Me.GetAuxBox().Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.GetMemoBox().Valore * _calcValue01 + Me.GetAreaBox().Valore * Me.GetRefBox().Valore * _calcValue01
+                _calcValue14 = ThirdHeaderAmount + TertiaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.psi2Q01.Valore * Me.q01D.Valore + Me.psi2Q02.Valore * Me.q02aD.Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.q03D.Valore * _calcValue01 + Me.psi2Q04.Valore * Me.q04D.Valore * _calcValue01
 
-                TertiaryExtra = Me.GetScaleBox().Valore * _calcValue01
+                TertiaryExtra = Me.g22D.Valore * _calcValue01
 
-                _calcValue18 = TertiaryExtra + Me.GetWidthBox2().Valore * Me.GetExtraBox().Valore * _calcValue01
+                _calcValue18 = TertiaryExtra + Me.psi2Q02.Valore * Me.q02bD.Valore * _calcValue01
 
                 _calcValue20 = CalculateDampedPeriod(_calcValue14, _calcValue18, _calcScalar * 100)
 
@@ -298,10 +298,10 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 ' acceleration straight after setting it.
                 _seismicLoad.PeriodoProprio = _calcValue20
 
-                Me.GetBoxN13().Valore = _seismicLoad.AccelerazioneSismicaV
+                Me.verticalSeismicAccelD.Valore = _seismicLoad.AccelerazioneSismicaV
 
-                QuinaryValue = _calcValue14 / 9.806 * Me.GetBoxN13().Valore
-                QuinaryExtra = _calcValue18 / 9.806 * Me.GetBoxN13().Valore
+                QuinaryValue = _calcValue14 / 9.806 * Me.verticalSeismicAccelD.Valore
+                QuinaryExtra = _calcValue18 / 9.806 * Me.verticalSeismicAccelD.Valore
 
                 MatrixMath.MatrixOps.SetIdentityMatrix(_calcMatrix)
 
@@ -312,13 +312,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                         If i <> j Then
                             Select Case j
                                 Case 1
-                                    _calcMatrix(j, i) = Me.GetCoefficientBox().Valore
+                                    _calcMatrix(j, i) = Me.psi0Q01.Valore
                                 Case 2
-                                    _calcMatrix(j, i) = Me.GetThicknessBox().Valore
+                                    _calcMatrix(j, i) = Me.psi0Q02.Valore
                                 Case 3
                                     _calcMatrix(j, i) = _liveLoadA.PSI_0
                                 Case 4
-                                    _calcMatrix(j, i) = Me.GetMassBox().Valore
+                                    _calcMatrix(j, i) = Me.psi0Q04.Valore
                                 Case 5
                                     _calcMatrix(j, i) = _snowLoad2.PSI_0
                             End Select
@@ -330,16 +330,16 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
 
                 TertiaryAmounts(0) = 1
-                TertiaryAmounts(1) = Me.GetDetailBox().Valore
+                TertiaryAmounts(1) = Me.q01D.Valore
                 TertiaryAmounts(2) = 0
-                TertiaryAmounts(3) = Me.GetMemoBox().Valore * _calcValue01
-                TertiaryAmounts(4) = Me.GetRefBox().Valore * _calcValue01
+                TertiaryAmounts(3) = Me.q03D.Valore * _calcValue01
+                TertiaryAmounts(4) = Me.q04D.Valore * _calcValue01
                 TertiaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked)
                 TertiaryAmounts(6) = 0
 
                 TertiaryLimits(0) = 1
                 TertiaryLimits(1) = 0
-                TertiaryLimits(2) = Me.GetAuxBox().Valore * _calcValue01
+                TertiaryLimits(2) = Me.q02aD.Valore * _calcValue01
                 TertiaryLimits(3) = 0
                 TertiaryLimits(4) = 0
                 TertiaryLimits(5) = 0
@@ -347,7 +347,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
                 TertiaryExtras(0) = 1
                 TertiaryExtras(1) = 0
-                TertiaryExtras(2) = Me.GetExtraBox().Valore * _calcValue01
+                TertiaryExtras(2) = Me.q02bD.Valore * _calcValue01
                 TertiaryExtras(3) = 0
                 TertiaryExtras(4) = 0
                 TertiaryExtras(5) = 0
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     _calcArray04(i) = -_calcArray04(i)
                 Next
 
-                Me.GetFifthMeasureBox().Valore = ValoreMax
+                Me.ValueBox07.Valore = ValoreMax
                 Me.ValueBox04.Valore = -ValoreMin
             End If
         End If
@@ -399,15 +399,15 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         'Parte comune
 
-        _calcScalar = Me.GetHeightBox().Valore
+        _calcScalar = Me.SpanCenterC.Valore
         MatrixMath.MatrixOps.ClearVector(_lineLoads)
         MatrixMath.MatrixOps.ClearVector(_areaLoads)
 
-        HeaderAmount = Me.ValueBox17.Valore + (Me.GetSummaryBox().Valore + Me.GetFooterBox().Valore) * _calcValue01
+        HeaderAmount = Me.ValueBox17.Valore + (Me.g11C.Valore + Me.g12C.Valore) * _calcValue01
 
-        PrimaryValue = Me.GetLimitBox().Valore + (Me.GetHeaderBox().Valore + Me.GetSectionBox().Valore) * _calcValue01
+        PrimaryValue = Me.g21C.Valore + (Me.g23C.Valore + Me.g24C.Valore) * _calcValue01
 
-        PrimaryExtra = Me.GetBoxN14().Valore * _calcValue01
+        PrimaryExtra = Me.g22C.Valore * _calcValue01
 
 
         MatrixMath.MatrixOps.SetIdentityMatrix(_calcMatrix)
@@ -420,13 +420,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 If i <> j Then
                     Select Case j
                         Case Is = 1
-                            _calcMatrix(j, i) = Me.GetCoefficientBox().Valore
+                            _calcMatrix(j, i) = Me.psi0Q01.Valore
                         Case Is = 2
-                            _calcMatrix(j, i) = Me.GetThicknessBox().Valore
+                            _calcMatrix(j, i) = Me.psi0Q02.Valore
                         Case Is = 3
                             _calcMatrix(j, i) = _liveLoadB.PSI_0
                         Case Is = 4
-                            _calcMatrix(j, i) = Me.GetMassBox().Valore
+                            _calcMatrix(j, i) = Me.psi0Q04.Valore
                         Case Is = 5
                             _calcMatrix(j, i) = _snowLoad2.PSI_0
                     End Select
@@ -438,15 +438,15 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
 
         PrimaryAmounts(0) = 1
-        PrimaryAmounts(1) = Me.GetNoteBox().Valore
+        PrimaryAmounts(1) = Me.q01C.Valore
         PrimaryAmounts(2) = 0
-        PrimaryAmounts(3) = Me.GetCodeBox().Valore * _calcValue01
-        PrimaryAmounts(4) = Me.GetStampBox().Valore * _calcValue01
+        PrimaryAmounts(3) = Me.q03C.Valore * _calcValue01
+        PrimaryAmounts(4) = Me.q04C.Valore * _calcValue01
         PrimaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice1().Checked)
 
         PrimaryLimits(0) = 1
         PrimaryLimits(1) = 0
-        PrimaryLimits(2) = Me.GetBoxN15().Valore * _calcValue01
+        PrimaryLimits(2) = Me.q02C.Valore * _calcValue01
         PrimaryLimits(3) = 0
         PrimaryLimits(4) = 0
         PrimaryLimits(5) = 0
@@ -468,9 +468,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' Slots 0 and 7 hold the same quasi-permanent load, because no inertial term is added to
         ' the primary joist here.
-        _lineLoads(0) = HeaderAmount + PrimaryValue + Me.GetNoteBox().Valore * Me.GetLoadBox().Valore + Me.GetCodeBox().Valore * _liveLoadB.PSI_2 + Me.GetStampBox().Valore * Me.GetAreaBox().Valore
+        _lineLoads(0) = HeaderAmount + PrimaryValue + Me.q01C.Valore * Me.psi2Q01.Valore + Me.q03C.Valore * _liveLoadB.PSI_2 + Me.q04C.Valore * Me.psi2Q04.Valore
         _lineLoads(7) = _lineLoads(0)
-        _areaLoads(0) = PrimaryExtra + Me.GetBoxN15().Valore * Me.GetWidthBox2().Valore
+        _areaLoads(0) = PrimaryExtra + Me.q02C.Valore * Me.psi2Q02.Valore
         _areaLoads(7) = _areaLoads(0)
 
 
@@ -492,7 +492,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Case 0
 
                 For i As Integer = 1 To 1 + 4
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.GetRateBox2().Valore / 100, Me.GetQuantityBox().Valore / 100, _calcArray06(i), _calcArray08(i), 0)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.EfficiencyLeft.Valore / 100, Me.EfficiencyRight.Valore / 100, _calcArray06(i), _calcArray08(i), 0)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
             Case 1
@@ -500,7 +500,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 For i As Integer = 0 To 7
 
                     _calcArray06(i) = _calcArray02(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), Me.GetQuantityBox().Valore / 100, _calcArray06(i), _calcArray08(i), 1)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), Me.EfficiencyRight.Valore / 100, _calcArray06(i), _calcArray08(i), 1)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
 
                 Next
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Case 2
                 For i As Integer = 0 To 7
                     _calcArray08(i) = _calcArray04(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.GetRateBox2().Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.EfficiencyLeft.Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
 
@@ -532,15 +532,15 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         MaxSisma = Math.Max(Dir_X_Max, Dir_Y_Max)
 
-        ' The larger magnitude wins. When the seismic value wins, the sign of the sixth measure is
+        ' The larger magnitude wins. When the seismic value wins, the sign of ValueBox01 is
         ' flipped to match.
         If ValoreMin >= Abs(MaxSisma) Then
             Me.GetMomentoMaxBox().Valore = ValoreMin
         Else
             Me.GetMomentoMaxBox().Valore = MaxSisma
-            ValoreTemp = Me.GetSixthMeasureBox().Valore
+            ValoreTemp = Me.ValueBox01.Valore
 
-            Me.GetSixthMeasureBox().Valore = -ValoreTemp
+            Me.ValueBox01.Valore = -ValoreTemp
         End If
 
 

@@ -78,12 +78,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         Dim NoteGenerali As String = TP(274678)
 
-        ' The header note depends on which of depth and width is positive. If neither is positive,
+        ' The header note depends on which cantilever spans are positive. If neither is positive,
         ' the fallback text is used.
-        If GetDepthBox().Valore + GetWidthBox().Valore > 0 Then
-            If GetDepthBox().Valore > 0 AndAlso GetWidthBox().Valore > 0 Then
+        If SpanLeftS.Valore + SpanRightD.Valore > 0 Then
+            If SpanLeftS.Valore > 0 AndAlso SpanRightD.Valore > 0 Then
                 NoteGenerali &= TP(274782)
-            ElseIf GetDepthBox().Valore > 0 Then
+            ElseIf SpanLeftS.Valore > 0 Then
                 NoteGenerali &= TP(274858)
             Else
                 NoteGenerali &= TP(274944)
@@ -97,17 +97,17 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         NoteGenerali &= TP(275076)
 
         ' A zero sum selects the "nothing present" text. Otherwise each nonzero value appends its
-        ' own description: the summary value uses _distributionB and the footer value uses
+        ' own description: the g11C value uses _distributionB and the g12C value uses
         ' _fillLoad2Dialog.
-        Select Case GetSummaryBox().Valore + GetFooterBox().Valore = 0
+        Select Case g11C.Valore + g12C.Valore = 0
             Case True
                 NoteGenerali &= TP(275290)
             Case False
 
-                If GetSummaryBox().Valore <> 0 Then
+                If g11C.Valore <> 0 Then
                     NoteGenerali = NoteGenerali & TP(275332) & _distributionB.CaratteristicheStrutturaRipartizione
                 End If
-                If GetFooterBox().Valore <> 0 Then
+                If g12C.Valore <> 0 Then
                     NoteGenerali &= TP(275342)
                     NoteGenerali &= Me._fillLoad2Dialog.CaratteristicheRiempimento
 
@@ -118,9 +118,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         sStr &= DaRtfEVbANew(NoteGenerali, 0)
 
         sStr &= TP(275358)
-        ' The depth block pairs with _distributionA and _fillLoad1Dialog. Those objects are read
-        ' only when their own value is nonzero.
-        If GetDepthBox().Valore > 0 Then
+        ' The left cantilever block pairs with _distributionA and _fillLoad1Dialog. Those objects
+        ' are read only when their own value is nonzero.
+        If SpanLeftS.Valore > 0 Then
 
             sStr &= TP(275366)
             NoteGenerali = TP(275374)
@@ -145,23 +145,23 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             sStr &= TP(275608)
         End If
 
-        ' The width block pairs with _distributionC and _fillLoad3Dialog, under the same nonzero
-        ' rule.
-        If GetWidthBox().Valore > 0 Then
+        ' The right cantilever block pairs with _distributionC and _fillLoad3Dialog, under the same
+        ' nonzero rule.
+        If SpanRightD.Valore > 0 Then
 
             sStr &= TP(275616)
             NoteGenerali = TP(275624)
-            Select Case GetVelocityBox().Valore + GetFillWidthBox().Valore = 0
+            Select Case g11D.Valore + g12D.Valore = 0
                 Case True
                     NoteGenerali &= TP(275780)
                 Case False
 
-                    If GetVelocityBox().Valore <> 0 Then
+                    If g11D.Valore <> 0 Then
                         NoteGenerali = NoteGenerali & TP(275822) & _distributionC.CaratteristicheStrutturaRipartizione
                     End If
 
 
-                    If GetFillWidthBox().Valore <> 0 Then
+                    If g12D.Valore <> 0 Then
                         NoteGenerali &= TP(275838)
                         NoteGenerali &= Me._fillLoad3Dialog.CaratteristicheRiempimento
 
@@ -175,8 +175,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         End If
 
         ' The snow and seismic section appears only when one of the three values is positive. The
-        ' seismic part needs ValueBox15 or GetBoxN13.
-        If ValueBox16.Valore + ValueBox15.Valore + GetBoxN13().Valore > 0 Then
+        ' seismic part needs ValueBox15 or verticalSeismicAccelD.
+        If ValueBox16.Valore + ValueBox15.Valore + verticalSeismicAccelD.Valore > 0 Then
 
             sStr &= PaginaANumero(nProg, TP(275862))
 
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             End If
 
 
-            If ValueBox15.Valore + GetBoxN13().Valore > 0 Then
+            If ValueBox15.Valore + verticalSeismicAccelD.Valore > 0 Then
 
                 sStr &= TP(276220)
 
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         sStr = sStr & TP(276542) & cboPutrella.Text & TP(276614)
 
         ' The value is scaled by 100 before fitting, so 0.25 prints as 25.
-        sStr = sStr & TP(276622) & FitString((GetLengthBox2().Valore * 100).ToString, 6, 0)
+        sStr = sStr & TP(276622) & FitString((ProfileSpacing.Valore * 100).ToString, 6, 0)
         sStr &= TP(276694)
 
         sStr &= PaginaANumero(nProg, TP(276702))
@@ -228,21 +228,21 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 sStr &= TP(277090)
         End Select
 
-        ' A zero depth is replaced by the rate value, and a zero width by the quantity value.
-        If GetDepthBox().Valore <> 0 Then
+        ' A zero left span is replaced by EfficiencyLeft, and a zero right span by EfficiencyRight.
+        If SpanLeftS.Valore <> 0 Then
 
-            sStr = sStr & TP(277176) & FitString(GetDepthBox().Valore.ToString(TP(277248)), 6, 0) & TP(277256)
+            sStr = sStr & TP(277176) & FitString(SpanLeftS.Valore.ToString(TP(277248)), 6, 0) & TP(277256)
         Else
-            sStr = sStr & TP(277264) & FitString(GetRateBox2().Valore.ToString, 6, 0) & TP(277336)
+            sStr = sStr & TP(277264) & FitString(EfficiencyLeft.Valore.ToString, 6, 0) & TP(277336)
         End If
 
 
-        sStr = sStr & TP(277346) & FitString(GetHeightBox().Valore.ToString(TP(277418)), 6, 0) & TP(277426)
+        sStr = sStr & TP(277346) & FitString(SpanCenterC.Valore.ToString(TP(277418)), 6, 0) & TP(277426)
 
-        If GetWidthBox().Valore <> 0 Then
-            sStr = sStr & TP(277434) & FitString(GetWidthBox().Valore.ToString(TP(277506)), 6, 0) & TP(277514)
+        If SpanRightD.Valore <> 0 Then
+            sStr = sStr & TP(277434) & FitString(SpanRightD.Valore.ToString(TP(277506)), 6, 0) & TP(277514)
         Else
-            sStr = sStr & TP(277522) & FitString(GetQuantityBox().Valore.ToString, 6, 0) & TP(277594)
+            sStr = sStr & TP(277522) & FitString(EfficiencyRight.Valore.ToString, 6, 0) & TP(277594)
         End If
 
         Return sStr

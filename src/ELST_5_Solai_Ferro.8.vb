@@ -72,9 +72,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 s &= FormatLine(des, PrimaryAmounts(i), PrimaryLimits(i), 0, True) & StringTable.StringTable.GetString(290818)
             End If
         Next
-        ' The whole second-direction block depends on this box; a zero or negative value drops its
+        ' The whole left cantilever block depends on SpanLeftS; a zero or negative value drops its
         ' header row, its group rows and the value below.
-        If GetDepthBox.Valore > 0 Then
+        If SpanLeftS.Valore > 0 Then
             s &= StringTable.StringTable.GetString(290826)
             s &= StringTable.StringTable.GetString(290834)
             s &= FormatLine(StringTable.StringTable.GetString(290906), SecondHeaderAmount, 0, 0, False) & StringTable.StringTable.GetString(290932)
@@ -99,13 +99,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     s &= FormatLine(des, SecondaryAmounts(i), SecondaryLimits(i), SecondaryExtras(i), False) & StringTable.StringTable.GetString(291104)
                 End If
             Next
-            ' This check is reached only when the depth box is positive.
+            ' This check is reached only when SpanLeftS is positive.
             If ValueBox15.Valore > 0 Then
                 s &= FormatLine(StringTable.StringTable.GetString(291112), QuaternaryValue, QuaternaryExtra, 0, False) & StringTable.StringTable.GetString(291138)
             End If
         End If
-        ' The third-direction block follows the same rule, gated by the width box.
-        If GetWidthBox.Valore > 0 Then
+        ' The right cantilever block follows the same rule, gated by SpanRightD.
+        If SpanRightD.Valore > 0 Then
             s &= StringTable.StringTable.GetString(291146)
             s &= StringTable.StringTable.GetString(291154)
             s &= FormatLine(StringTable.StringTable.GetString(291222), ThirdHeaderAmount, 0, 0, False) & StringTable.StringTable.GetString(291248)
@@ -130,8 +130,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     s &= FormatLine(des, TertiaryAmounts(i), TertiaryLimits(i), TertiaryExtras(i), False) & StringTable.StringTable.GetString(291420)
                 End If
             Next
-            ' This check is reached only when the width box is positive.
-            If GetBoxN13.Valore > 0 Then
+            ' This check is reached only when SpanRightD is positive.
+            If verticalSeismicAccelD.Valore > 0 Then
                 s &= FormatLine(StringTable.StringTable.GetString(291428), QuinaryValue, QuinaryExtra, 0, False) & StringTable.StringTable.GetString(291454)
             End If
         End If

@@ -132,7 +132,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     ''' <summary>
     ''' Builds the checks section. Each pair of values is written with the wording chosen by which
-    ''' magnitude is larger. The depth and width checks are conditional, and a final verdict follows
+    ''' magnitude is larger. The cantilever checks are conditional, and a final verdict follows
     ''' the result label's color.
     ''' </summary>
     Private Function BuildSummaryText2(ByRef e As Integer) As String
@@ -159,37 +159,38 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         ' Unlike the first check, both branches here append a trailing piece after the formatted
         ' sentence.
-        If Math.Abs(GetMomentoMaxBox().Valore) <= Math.Abs(GetMomentoRdBox().Valore) Then
-            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301852), GetMomentoMaxBox().Valore, GetMomentoRdBox().Valore) & StringTable.StringTable.GetString(301968)
+        If Math.Abs(GetMomentoMaxBox().Valore) <= Math.Abs(ValueBox01.Valore) Then
+            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301852), GetMomentoMaxBox().Valore, ValueBox01.Valore) & StringTable.StringTable.GetString(301968)
         Else
-            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301976), GetMomentoMaxBox().Valore, GetMomentoRdBox().Valore) & StringTable.StringTable.GetString(302092)
+            t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(301976), GetMomentoMaxBox().Valore, ValueBox01.Valore) & StringTable.StringTable.GetString(302092)
         End If
         t &= StringTable.StringTable.GetString(302100)
 
-        ' A depth of zero or below drops this whole pair of checks, including its closing line.
-        If GetDepthBox().Valore > 0 Then
+        ' A left cantilever span of zero or below drops this whole pair of checks, including its
+        ' closing line.
+        If SpanLeftS.Valore > 0 Then
             t &= StringTable.StringTable.GetString(302108)
-            If Math.Abs(GetFourthMeasureBox().Valore) <= Math.Abs(GetFourthLimitBox().Valore) Then
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302264), GetFourthMeasureBox().Valore, GetFourthLimitBox().Valore)
+            If Math.Abs(MaxShearDemandS.Valore) <= Math.Abs(MaxShearResistantS.Valore) Then
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302264), MaxShearDemandS.Valore, MaxShearResistantS.Valore)
             Else
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302380), GetFourthMeasureBox().Valore, GetFourthLimitBox().Valore)
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302380), MaxShearDemandS.Valore, MaxShearResistantS.Valore)
             End If
             t &= StringTable.StringTable.GetString(302498)
-            If Math.Abs(GetThirdMeasureBox().Valore) <= Math.Abs(GetSecondMeasureBox().Valore) Then
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302506), GetThirdMeasureBox().Valore, GetSecondMeasureBox().Valore) & StringTable.StringTable.GetString(302622)
+            If Math.Abs(MaxMomentDemandS.Valore) <= Math.Abs(MaxMomentResistantS.Valore) Then
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302506), MaxMomentDemandS.Valore, MaxMomentResistantS.Valore) & StringTable.StringTable.GetString(302622)
             Else
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302630), GetThirdMeasureBox().Valore, GetSecondMeasureBox().Valore) & StringTable.StringTable.GetString(302746)
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302630), MaxMomentDemandS.Valore, MaxMomentResistantS.Valore) & StringTable.StringTable.GetString(302746)
             End If
             t &= StringTable.StringTable.GetString(302754)
         End If
 
-        ' As with depth, a width of zero or below omits this block entirely.
-        If GetWidthBox().Valore > 0 Then
+        ' As on the left, a right cantilever span of zero or below omits this block entirely.
+        If SpanRightD.Valore > 0 Then
             t &= StringTable.StringTable.GetString(302762)
-            If Math.Abs(GetFifthMeasureBox().Valore) <= Math.Abs(ValueBox06.Valore) Then
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302918), GetFifthMeasureBox().Valore, ValueBox06.Valore)
+            If Math.Abs(ValueBox07.Valore) <= Math.Abs(ValueBox06.Valore) Then
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(302918), ValueBox07.Valore, ValueBox06.Valore)
             Else
-                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303034), GetFifthMeasureBox().Valore, ValueBox06.Valore)
+                t &= String.Format(New String(" "c, 3) & StringTable.StringTable.GetString(303034), ValueBox07.Valore, ValueBox06.Valore)
             End If
             t &= StringTable.StringTable.GetString(303152)
             If Math.Abs(ValueBox04.Valore) <= Math.Abs(ValueBox05.Valore) Then

@@ -38,14 +38,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         GetTabsControl().SelectedIndex = 2
 
-        ' These defaults leave height and spacing nonzero, so the UpdateCalculateButtons call at
+        ' These defaults leave the span and spacing nonzero, so the UpdateCalculateButtons call at
         ' the end enables both buttons.
-        GetLengthBox2().Valore = 0.93
+        ProfileSpacing.Valore = 0.93
 
-        GetDepthBox().Valore = 0.0
-        GetHeightBox().Valore = 4.8
+        SpanLeftS.Valore = 0.0
+        SpanCenterC.Valore = 4.8
 
-        GetWidthBox().Valore = 0.0
+        SpanRightD.Valore = 0.0
 
         UpdateCalculateButtons()
 
@@ -67,13 +67,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub OnRecalcStresses(sender As Object, e As System.EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
 
-        ' A depth of 2 gives 2 * 2 * 100 / 250 = 1.6 here and 2 * 2 * 100 / 300 = 1.333 on the
-        ' next line.
-        GetBoxN3().Valore = 2 * GetDepthBox().Valore * 100 / 250
-        GetBoxN4().Valore = 2 * GetDepthBox().Valore * 100 / 300
+        ' A left cantilever span of 2 gives 2 * 2 * 100 / 250 = 1.6 here and 2 * 2 * 100 / 300 =
+        ' 1.333 on the next line.
+        GetBoxN3().Valore = 2 * SpanLeftS.Valore * 100 / 250
+        GetBoxN4().Valore = 2 * SpanLeftS.Valore * 100 / 300
 
-        GetBoxN7().Valore = 2 * GetWidthBox().Valore * 100 / 250
-        GetBoxN8().Valore = 2 * GetWidthBox().Valore * 100 / 300
+        GetBoxN7().Valore = 2 * SpanRightD.Valore * 100 / 250
+        GetBoxN8().Valore = 2 * SpanRightD.Valore * 100 / 300
         UpdateCalculateButtons()
 
     End Sub
@@ -90,11 +90,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         profile.SetDesignation(cboPutrella.Text)
 
-        GetValueBox01().Valore = rk
+        MaxShearResistantS.Valore = rk
         ValueBox02.Valore = rk
         ValueBox06.Valore = rk
-        GetSecondMeasureBox().Valore = -Ig
-        GetValueBox04().Valore = Ig
+        MaxMomentResistantS.Valore = -Ig
+        ValueBox01.Valore = Ig
         ValueBox05.Valore = -Ig
         ValueBox17.Valore = profile.Peso
 
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         _partitionA.ShowDialog()
         ' The partition dialog gives a per-area load, and multiplying by the spacing turns it into
         ' a line load. For example, 1.2 * 0.93 = 1.116.
-        GetLimitBox().Valore = _partitionA.carico * GetLengthBox2().Valore
+        g21C.Valore = _partitionA.carico * ProfileSpacing.Valore
     End Sub
 
     Private Sub OnEndLoad1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton01.Click
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         _endLoad2Dialog.Permanente = True
         _endLoad2Dialog.NuoveNorme = True
         _endLoad2Dialog.ShowDialog()
-        GetScaleBox().Valore = _endLoad2Dialog.Carico
+        g22D.Valore = _endLoad2Dialog.Carico
     End Sub
 
     Private Sub OnStructureLoad1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton02.Click
@@ -130,24 +130,24 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub OnStructureLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonG11C.Click
         _distributionB.ShowDialog()
-        GetSummaryBox().Valore = _distributionB.Carico
+        g11C.Valore = _distributionB.Carico
     End Sub
 
     Private Sub OnStructureLoad3Click(sender As System.Object, e As System.EventArgs) Handles buttonG11D.Click
         _distributionC.ShowDialog()
-        GetVelocityBox().Valore = _distributionC.Carico
+        g11D.Valore = _distributionC.Carico
     End Sub
 
     Private Sub OnFillLoad1Click(sender As System.Object, e As System.EventArgs) Handles ActionButton03.Click
 
         ' Interasse is passed to the fill dialog, so a zero spacing stops here with a message. The
         ' dialog does not open and the box keeps its old value.
-        If GetLengthBox2().Valore = 0 Then
+        If ProfileSpacing.Valore = 0 Then
             Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
             Exit Sub
         End If
 
-        _fillLoad1Dialog.Interasse = GetLengthBox2().Valore
+        _fillLoad1Dialog.Interasse = ProfileSpacing.Valore
         _fillLoad1Dialog.PutrellaUsata = cboPutrella.Text
         _fillLoad1Dialog.ShowDialog()
         ValueBox12.Valore = _fillLoad1Dialog.Carico
@@ -156,29 +156,29 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub OnFillLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonG12C.Click
 
-        If GetLengthBox2().Valore = 0 Then
+        If ProfileSpacing.Valore = 0 Then
             Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
             Exit Sub
         End If
 
-        _fillLoad2Dialog.Interasse = GetLengthBox2().Valore
+        _fillLoad2Dialog.Interasse = ProfileSpacing.Valore
         _fillLoad2Dialog.PutrellaUsata = cboPutrella.Text
         _fillLoad2Dialog.ShowDialog()
-        GetFooterBox().Valore = _fillLoad2Dialog.Carico
+        g12C.Valore = _fillLoad2Dialog.Carico
 
     End Sub
 
     Private Sub OnFillLoad3Click(sender As System.Object, e As System.EventArgs) Handles buttonG12D.Click
 
-        If GetLengthBox2().Valore = 0 Then
+        If ProfileSpacing.Valore = 0 Then
             Dialogs.MessageDialogs.ShowOptionMessage(4, 1)
             Exit Sub
         End If
 
-        _fillLoad3Dialog.Interasse = GetLengthBox2().Valore
+        _fillLoad3Dialog.Interasse = ProfileSpacing.Valore
         _fillLoad3Dialog.PutrellaUsata = cboPutrella.Text
         _fillLoad3Dialog.ShowDialog()
-        GetFillLoadBox3().Valore = _fillLoad3Dialog.Carico
+        g12D.Valore = _fillLoad3Dialog.Carico
 
     End Sub
 
@@ -189,48 +189,48 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub OnFinish2Click(sender As System.Object, e As System.EventArgs) Handles buttonG23C.Click
         _finish2Dialog.ShowDialog()
-        GetHeaderBox().Valore = _finish2Dialog.Carico
+        g23C.Valore = _finish2Dialog.Carico
     End Sub
 
     Private Sub OnFinish3Click(sender As System.Object, e As System.EventArgs) Handles buttonG23D.Click
         _finish3Dialog.ShowDialog()
-        GetTemperatureBox().Valore = _finish3Dialog.Carico
+        g23D.Valore = _finish3Dialog.Carico
     End Sub
 
     Private Sub OnPartitionClick(sender As System.Object, e As System.EventArgs) Handles buttonQ01C.Click
         _partitionB.ShowDialog()
-        GetNoteBox().Valore = _partitionB.carico * GetLengthBox2().Valore
+        q01C.Valore = _partitionB.carico * ProfileSpacing.Valore
     End Sub
 
     Private Sub OnEdgeLoad1Click(sender As System.Object, e As System.EventArgs) Handles buttonQ02S.Click
         _edgeLoad1Dialog.Permanente = False
         _edgeLoad1Dialog.NuoveNorme = True
         _edgeLoad1Dialog.ShowDialog()
-        GetSpacingBox().Valore = _edgeLoad1Dialog.Carico
-        GetLengthBox().Valore = _edgeLoad1Dialog.Coppia
+        q02aS.Valore = _edgeLoad1Dialog.Carico
+        q02bS.Valore = _edgeLoad1Dialog.Coppia
     End Sub
 
     Private Sub OnEdgeLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonQ02D.Click
         _edgeLoad2Dialog.Permanente = False
         _edgeLoad2Dialog.NuoveNorme = True
         _edgeLoad2Dialog.ShowDialog()
-        GetAuxBox().Valore = _edgeLoad2Dialog.Carico
-        GetEdgeCoupleBox2().Valore = _edgeLoad2Dialog.Coppia
+        q02aD.Valore = _edgeLoad2Dialog.Carico
+        q02bD.Valore = _edgeLoad2Dialog.Coppia
     End Sub
 
     Private Sub OnAccidentalLoad1Click(sender As System.Object, e As System.EventArgs) Handles buttonQ03S.Click
         _liveLoadA.ShowDialog()
-        GetFactorBox().Valore = _liveLoadA.carico
+        q03S.Valore = _liveLoadA.carico
     End Sub
 
     Private Sub OnAccidentalLoad2Click(sender As System.Object, e As System.EventArgs) Handles buttonQ03C.Click
         _liveLoadB.ShowDialog()
-        GetCodeBox().Valore = _liveLoadB.carico
+        q03C.Valore = _liveLoadB.carico
     End Sub
 
     Private Sub OnAccidentalLoad3Click(sender As System.Object, e As System.EventArgs) Handles buttonQ03D.Click
         _liveLoadC.ShowDialog()
-        GetMemoBox().Valore = _liveLoadC.carico
+        q03D.Valore = _liveLoadC.carico
     End Sub
 
     Private Sub OnSnowLoadClick(sender As System.Object, e As System.EventArgs) Handles ActionButton06.Click
@@ -240,45 +240,46 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub OnSeismicCalcClick(sender As System.Object, e As System.EventArgs) Handles ActionButton05.Click
 
-        _calcValue01 = GetLengthBox2().Valore
+        _calcValue01 = ProfileSpacing.Valore
 
         ' Each amount is the profile weight plus per-area loads times the spacing. With spacing
         ' 0.93 and loads of 2 and 1, that adds 3 * 0.93 = 2.79.
         SecondHeaderAmount = ValueBox17.Valore + (ValueBox13.Valore + ValueBox12.Valore) * _calcValue01
-        ThirdHeaderAmount = ValueBox17.Valore + (GetVelocityBox().Valore + GetFillLoadBox3().Valore) * _calcValue01
+        ThirdHeaderAmount = ValueBox17.Valore + (g11D.Valore + g12D.Valore) * _calcValue01
         SecondaryValue = ValueBox09.Valore + (ValueBox11.Valore + ValueBox10.Valore) * _calcValue01
-        TertiaryValue = GetOffsetBox().Valore + (GetTemperatureBox().Valore + GetDensityBox().Valore) * _calcValue01
+        TertiaryValue = g21D.Valore + (g23D.Valore + g24D.Valore) * _calcValue01
 
         ' Snow and live loads enter through their PSI_2 factors. Every per-area load is multiplied
         ' by the spacing in _calcValue01 to become a load per unit length.
         QuaternaryValue = SecondHeaderAmount + SecondaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
-            GetLoadBox().Valore * GetRemarkBox().Valore + GetWidthBox2().Valore * GetSpacingBox().Valore * _calcValue01 + _
-            _liveLoadA.PSI_2 * GetFactorBox().Valore * _calcValue01 + GetAreaBox().Valore * GetRateBox().Valore * _calcValue01
+            psi2Q01.Valore * q01S.Valore + psi2Q02.Valore * q02aS.Valore * _calcValue01 + _
+            _liveLoadA.PSI_2 * q03S.Valore * _calcValue01 + psi2Q04.Valore * q04S.Valore * _calcValue01
 
         QuinaryValue = ThirdHeaderAmount + TertiaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
-             GetLoadBox().Valore * GetDetailBox().Valore + GetWidthBox2().Valore * GetAuxBox().Valore * _calcValue01 + _
-             _liveLoadC.PSI_2 * GetMemoBox().Valore * _calcValue01 + GetAreaBox().Valore * GetRefBox().Valore * _calcValue01
+             psi2Q01.Valore * q01D.Valore + psi2Q02.Valore * q02aD.Valore * _calcValue01 + _
+             _liveLoadC.PSI_2 * q03D.Valore * _calcValue01 + psi2Q04.Valore * q04D.Valore * _calcValue01
 
         SecondaryExtra = ValueBox08.Valore * _calcValue01
-        TertiaryExtra = GetScaleBox().Valore * _calcValue01
+        TertiaryExtra = g22D.Valore * _calcValue01
 
-        QuaternaryExtra = SecondaryExtra + GetWidthBox2().Valore * GetLengthBox().Valore * _calcValue01
-        QuinaryExtra = TertiaryExtra + GetWidthBox2().Valore * GetEdgeCoupleBox2().Valore * _calcValue01
+        QuaternaryExtra = SecondaryExtra + psi2Q02.Valore * q02bS.Valore * _calcValue01
+        QuinaryExtra = TertiaryExtra + psi2Q02.Valore * q02bD.Valore * _calcValue01
 
         Dim Tmaxsis1, Tmaxsis2 As Double
-        ' Depth and width are scaled by 100 before the period calculation, matching the * 100
+        ' The cantilever spans are scaled by 100 before the period calculation, matching the * 100
         ' scaling used elsewhere.
-        Tmaxsis1 = CalculateDampedPeriod(QuaternaryValue, QuaternaryExtra, GetDepthBox().Valore * 100)
+        Tmaxsis1 = CalculateDampedPeriod(QuaternaryValue, QuaternaryExtra, SpanLeftS.Valore * 100)
 
-        Tmaxsis2 = CalculateDampedPeriod(QuinaryValue, QuinaryExtra, GetWidthBox().Valore * 100)
+        Tmaxsis2 = CalculateDampedPeriod(QuinaryValue, QuinaryExtra, SpanRightD.Valore * 100)
 
         ' The dialog is shown before either period is set. ValueBox15 pairs with Tmaxsis1 and
-        ' BoxN13 with Tmaxsis2, so keep each read right after its own PeriodoProprio assignment.
+        ' verticalSeismicAccelD with Tmaxsis2, so keep each read right after its own PeriodoProprio
+        ' assignment.
         _seismicLoad.ShowDialog()
         _seismicLoad.PeriodoProprio = Tmaxsis1
         ValueBox15.Valore = _seismicLoad.AccelerazioneSismicaV
         _seismicLoad.PeriodoProprio = Tmaxsis2
-        GetBoxN13().Valore = _seismicLoad.AccelerazioneSismicaV
+        verticalSeismicAccelD.Valore = _seismicLoad.AccelerazioneSismicaV
 
     End Sub
 
@@ -335,11 +336,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Ig = CalculateFirstLoss(cboPutrella.Text, cboTipoDiFerro.Text)
         rk = CalculateSecondLoss(cboPutrella.Text, cboTipoDiFerro.Text)
 
-        GetValueBox01().Valore = -rk
+        MaxShearResistantS.Valore = -rk
         ValueBox02.Valore = rk
         ValueBox06.Valore = rk
-        GetSecondMeasureBox().Valore = Ig
-        GetValueBox04().Valore = Ig
+        MaxMomentResistantS.Valore = Ig
+        ValueBox01.Valore = Ig
         ValueBox05.Valore = Ig
 
     End Sub
@@ -348,26 +349,26 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub UpdateControlVisibility(sender As Object, e As EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
 
-        ' A zero depth keeps RateBox2 editable and hides GroupBox3. A nonzero depth does the
-        ' reverse, and width drives QuantityBox and GroupBox4 the same way.
-        If GetDepthBox().Valore = 0 Then
-            GetRateBox2().Enabled = True
+        ' A zero left span keeps EfficiencyLeft editable and hides GroupBox3. A nonzero one does
+        ' the reverse, and the right span drives EfficiencyRight and GroupBox4 the same way.
+        If SpanLeftS.Valore = 0 Then
+            EfficiencyLeft.Enabled = True
             GetGroupBox3().Visible = False
         Else
-            GetRateBox2().Enabled = False
+            EfficiencyLeft.Enabled = False
             GetGroupBox3().Visible = True
         End If
 
-        If GetWidthBox().Valore = 0 Then
-            GetQuantityBox().Enabled = True
+        If SpanRightD.Valore = 0 Then
+            EfficiencyRight.Enabled = True
             GetGroupBox4().Visible = False
         Else
-            GetQuantityBox().Enabled = False
+            EfficiencyRight.Enabled = False
             GetGroupBox4().Visible = True
         End If
 
-        ' ActionButton05 stays disabled only while depth and width are both zero.
-        If GetDepthBox().Valore + GetWidthBox().Valore = 0 Then
+        ' ActionButton05 stays disabled only while both cantilever spans are zero.
+        If SpanLeftS.Valore + SpanRightD.Valore = 0 Then
             ActionButton05.Enabled = False
         Else
             ActionButton05.Enabled = True
@@ -377,12 +378,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub UpdateCalculateButtons()
 
-        ' When GetHeightBox returns Nothing the buttons are left as they are.
-        If GetHeightBox() Is Nothing Then Exit Sub
+        ' When SpanCenterC is Nothing the buttons are left as they are.
+        If SpanCenterC Is Nothing Then Exit Sub
 
-        ' Calculating and printing both need a nonzero height and spacing. Either one at zero
+        ' Calculating and printing both need a nonzero span and spacing. Either one at zero
         ' disables both buttons.
-        If GetHeightBox().Valore = 0 OrElse GetLengthBox2().Valore = 0 Then
+        If SpanCenterC.Valore = 0 OrElse ProfileSpacing.Valore = 0 Then
 
             GetSummaryLabel2().Text = My.Resources.NON_CALCOLABILE
             CALCOLARE.BackColor = Color.WhiteSmoke
