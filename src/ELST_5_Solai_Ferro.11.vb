@@ -42,13 +42,13 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         End If
     End Sub
 
-    Private Function CalculateFirstLoss(ByVal e As String, ByVal o As String) As Double
+    Private Function ComputeResistingMoment(ByVal e As String, ByVal o As String) As Double
         Dim section As New SteelCatalog.SectionCatalog.ProfileSection
         Call section.SetDesignation(e)
 
         Dim yieldStrength As Double
         ' A grade string not listed here leaves the yield strength at zero, and the result is
-        ' then zero. This table is repeated in CalculateSecondLoss, and the two must be kept
+        ' then zero. This table is repeated in ComputeResistingShear, and the two must be kept
         ' the same.
         Select Case o
             Case "Fe B 38k" : yieldStrength = 23.5
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Return (section.GetSectionRadius() * yieldStrength) / 1.05 / 100
     End Function
 
-    Private Function CalculateSecondLoss(ByVal e As String, ByVal o As String) As Double
+    Private Function ComputeResistingShear(ByVal e As String, ByVal o As String) As Double
         Dim section As New SteelCatalog.SectionCatalog.ProfileSection
         Call section.SetDesignation(e)
         Dim yieldStrength As Double
@@ -71,7 +71,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Return (section.GetSectionThickness() * yieldStrength) / 1.5143620488227787
     End Function
 
-    Private Function CalculateDampedPeriod(ByVal distributedLoad As Double, ByVal concentratedLoad As Double, ByVal span As Double) As Double
+    Private Function CalculatePeriod(ByVal distributedLoad As Double, ByVal concentratedLoad As Double, ByVal span As Double) As Double
         'Calcolo del coefficiente in funzione del tipo di vincoli terminali
         Dim coefficient As Double = InterpolateCoefficient(distributedLoad, concentratedLoad)
 

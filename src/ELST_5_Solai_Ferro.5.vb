@@ -3,11 +3,11 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Runs the whole check for one floor: it classifies the floor from the two secondary spans,
-    ''' computes the secondary joist results per direction, then the primary joist results, and
+    ''' Runs the whole check for one floor: it classifies the floor from the two cantilever spans,
+    ''' computes the cantilever results on each side, then the span results, and
     ''' writes the extremes to the output boxes. Returns False only when the primary span is zero.
     ''' </summary>
-    Private Function ComputeSeismicForces() As Boolean
+    Private Function ComputeChecks() As Boolean
 
         Dim Dir_X_Max, Dir_Y_Max, ValoreMin, ValoreMax As Double
         Dim MaxSisma, ValoreTemp As Double
@@ -126,8 +126,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
             If Me.SpanLeftS.Valore > 0 Then
 
-                ' These vectors are shared by the three joist sections, so each section clears
-                ' them first.
+                ' These vectors are shared by the span and the two cantilevers, so each section
+                ' clears them first.
                 MatrixMath.MatrixOps.ClearVector(_lineLoads)
                 MatrixMath.MatrixOps.ClearVector(_areaLoads)
 
@@ -147,10 +147,10 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 _calcValue17 = SecondaryExtra + Me.psi2Q02.Valore * Me.q02bS.Valore * _calcValue01
 
                 ' The span goes in times 100, e.g. 4.5 becomes 450.
-                _calcValue19 = CalculateDampedPeriod(_calcValue13, _calcValue17, _calcScalar * 100)
+                _calcValue19 = CalculatePeriod(_calcValue13, _calcValue17, _calcScalar * 100)
 
                 ' The period is set before AccelerazioneSismicaV is read, so the value read
-                ' belongs to this joist's period.
+                ' belongs to this cantilever's period.
                 _seismicLoad.PeriodoProprio = _calcValue19
 
                 Me.ValueBox15.Valore = _seismicLoad.AccelerazioneSismicaV
@@ -243,24 +243,24 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Next
 
                 For i As Integer = 1 To 1 + 5
-                    _calcArray01(i) = LinearTerm(_calcScalar, _lineLoads(i), _areaLoads(i))
-                    _calcArray02(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
+                    _calcArray01(i) = CantileverShear(_calcScalar, _lineLoads(i), _areaLoads(i))
+                    _calcArray02(i) = CantileverMoment(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
                 Next
 
                 ' Slots 0 and 7 are the quasi-permanent load with the vertical inertial load added
                 ' and subtracted, covering both directions of the seismic action.
-                _calcArray01(0) = LinearTerm(_calcScalar, _calcValue13 + QuaternaryValue, _calcValue17 + QuaternaryExtra)
-                _calcArray02(0) = QuadraticDeflection(_calcScalar, _calcValue13 + QuaternaryValue, _calcValue17 + QuaternaryExtra, 0)
+                _calcArray01(0) = CantileverShear(_calcScalar, _calcValue13 + QuaternaryValue, _calcValue17 + QuaternaryExtra)
+                _calcArray02(0) = CantileverMoment(_calcScalar, _calcValue13 + QuaternaryValue, _calcValue17 + QuaternaryExtra, 0)
 
-                _calcArray01(7) = LinearTerm(_calcScalar, _calcValue13 - QuaternaryValue, _calcValue17 - QuaternaryExtra)
-                _calcArray02(7) = QuadraticDeflection(_calcScalar, _calcValue13 - QuaternaryValue, _calcValue17 - QuaternaryExtra, 0)
+                _calcArray01(7) = CantileverShear(_calcScalar, _calcValue13 - QuaternaryValue, _calcValue17 - QuaternaryExtra)
+                _calcArray02(7) = CantileverMoment(_calcScalar, _calcValue13 - QuaternaryValue, _calcValue17 - QuaternaryExtra, 0)
 
 
                 Call Formatting.NumberFormatter.FindExtremes(_calcArray01, ValoreMax, 0, 0, 0, True)
                 Call Formatting.NumberFormatter.FindExtremes(_calcArray02, ValoreMin, 0, 0, 0, True)
 
                 ' The extremes above were taken before the sign change and are negated separately.
-                ' The negated arrays are what ItemCount 1 and 3 copy into the primary joist.
+                ' The negated arrays are what ItemCount 1 and 3 copy into the span.
                 For i As Integer = 0 To 7
                     _calcArray01(i) = -_calcArray01(i)
                     _calcArray02(i) = -_calcArray02(i)
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
                 _calcValue18 = TertiaryExtra + Me.psi2Q02.Valore * Me.q02bD.Valore * _calcValue01
 
-                _calcValue20 = CalculateDampedPeriod(_calcValue14, _calcValue18, _calcScalar * 100)
+                _calcValue20 = CalculatePeriod(_calcValue14, _calcValue18, _calcScalar * 100)
 
                 ' This overwrites the period set by the block above, so each block reads its
                 ' acceleration straight after setting it.
@@ -372,16 +372,16 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Next
 
                 For i As Integer = 1 To 1 + 5
-                    _calcArray03(i) = LinearTerm(_calcScalar, _lineLoads(i), _areaLoads(i))
-                    _calcArray04(i) = QuadraticDeflection(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
+                    _calcArray03(i) = CantileverShear(_calcScalar, _lineLoads(i), _areaLoads(i))
+                    _calcArray04(i) = CantileverMoment(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
                 Next
 
-                _calcArray03(0) = LinearTerm(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra)
-                _calcArray04(0) = QuadraticDeflection(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra, 0)
+                _calcArray03(0) = CantileverShear(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra)
+                _calcArray04(0) = CantileverMoment(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra, 0)
 
 
-                _calcArray03(7) = LinearTerm(_calcScalar, _calcValue14 - QuinaryValue, _calcValue18 - QuinaryExtra)
-                _calcArray04(7) = QuadraticDeflection(_calcScalar, _calcValue14 - QuinaryValue, _calcValue18 - QuinaryExtra, 0)
+                _calcArray03(7) = CantileverShear(_calcScalar, _calcValue14 - QuinaryValue, _calcValue18 - QuinaryExtra)
+                _calcArray04(7) = CantileverMoment(_calcScalar, _calcValue14 - QuinaryValue, _calcValue18 - QuinaryExtra, 0)
 
 
                 Call Formatting.NumberFormatter.FindExtremes(_calcArray03, ValoreMax, 0, 0, 0, True)
@@ -414,7 +414,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         _calcMatrix(0, 0) = 0.0
 
-        ' The primary joist uses five actions only, with _liveLoadB for action 3.
+        ' The span uses five actions only, with _liveLoadB for action 3.
         For i As Integer = 1 To 1 + 4
             For j As Integer = 1 To 1 + 4
                 If i <> j Then
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Call Formatting.NumberFormatter.FindExtremes(_areaLoads, _areaLoads(6), 0, 0, 0, False)
 
         ' Slots 0 and 7 hold the same quasi-permanent load, because no inertial term is added to
-        ' the primary joist here.
+        ' the span here.
         _lineLoads(0) = HeaderAmount + PrimaryValue + Me.q01C.Valore * Me.psi2Q01.Valore + Me.q03C.Valore * _liveLoadB.PSI_2 + Me.q04C.Valore * Me.psi2Q04.Valore
         _lineLoads(7) = _lineLoads(0)
         _areaLoads(0) = PrimaryExtra + Me.q02C.Valore * Me.psi2Q02.Valore
@@ -484,9 +484,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             _calcArray09(i) = 0
         Next
 
-        ' The floor type decides where the end values of the primary joist come from. Case 0 takes
+        ' The floor type decides where the end values of the span come from. Case 0 takes
         ' them from the two percentage inputs (/100 turns a percentage into a fraction). Cases 1
-        ' to 3 take them from the secondary joist results. Case 3 takes both from those results
+        ' to 3 take them from the cantilever results. Case 3 takes both from those results
         ' and skips ComputeFixedEndMoments.
         Select Case ItemCount
             Case 0
@@ -549,7 +549,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Call UpdateIndicators()
 
 
-        ComputeSeismicForces = True
+        ComputeChecks = True
 
 
     End Function

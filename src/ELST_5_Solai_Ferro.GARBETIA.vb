@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnRecalcStresses(sender As Object, e As System.EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
+    Private Sub UpdateAllowedDeflections(sender As Object, e As System.EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
 
         ' A left cantilever span of 2 gives 2 * 2 * 100 / 250 = 1.6 here and 2 * 2 * 100 / 300 =
         ' 1.333 on the next line.
@@ -83,8 +83,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         Dim Ig, rk As Double
 
-        Ig = CalculateFirstLoss(cboPutrella.Text, cboTipoDiFerro.Text)
-        rk = CalculateSecondLoss(cboPutrella.Text, cboTipoDiFerro.Text)
+        Ig = ComputeResistingMoment(cboPutrella.Text, cboTipoDiFerro.Text)
+        rk = ComputeResistingShear(cboPutrella.Text, cboTipoDiFerro.Text)
 
         Dim profile As New SteelCatalog.SectionCatalog.ProfileSection
 
@@ -268,9 +268,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Dim Tmaxsis1, Tmaxsis2 As Double
         ' The cantilever spans are scaled by 100 before the period calculation, matching the * 100
         ' scaling used elsewhere.
-        Tmaxsis1 = CalculateDampedPeriod(QuaternaryValue, QuaternaryExtra, SpanLeftS.Valore * 100)
+        Tmaxsis1 = CalculatePeriod(QuaternaryValue, QuaternaryExtra, SpanLeftS.Valore * 100)
 
-        Tmaxsis2 = CalculateDampedPeriod(QuinaryValue, QuinaryExtra, SpanRightD.Valore * 100)
+        Tmaxsis2 = CalculatePeriod(QuinaryValue, QuinaryExtra, SpanRightD.Valore * 100)
 
         ' The dialog is shown before either period is set. ValueBox15 pairs with Tmaxsis1 and
         ' verticalSeismicAccelD with Tmaxsis2, so keep each read right after its own PeriodoProprio
@@ -285,14 +285,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
 #End Region
 
-    Private Sub OnValidateInput(sender As System.Object, e As System.EventArgs) Handles CALCOLARE.Click
-        ComputeSeismicForces()
+    Private Sub OnCalculateClick(sender As System.Object, e As System.EventArgs) Handles CALCOLARE.Click
+        ComputeChecks()
     End Sub
 
-    Private Sub OnConfirmAndSave(sender As System.Object, e As System.EventArgs) Handles STAMPARE.Click
-        ' Printing happens only when ComputeSeismicForces returns True, so a failed calculation
+    Private Sub OnReportClick(sender As System.Object, e As System.EventArgs) Handles STAMPARE.Click
+        ' Printing happens only when ComputeChecks returns True, so a failed calculation
         ' never reaches the report.
-        If Not ComputeSeismicForces() Then Exit Sub
+        If Not ComputeChecks() Then Exit Sub
         WriteRelazione()
     End Sub
 
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     End Sub
 
-    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles SpanCenterC.TextChanged, ProfileSpacing.TextChanged
+    Private Sub OnSpanOrSpacingChanged(sender As Object, e As EventArgs) Handles SpanCenterC.TextChanged, ProfileSpacing.TextChanged
         UpdateCalculateButtons()
     End Sub
 
@@ -333,8 +333,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         Dim Ig, rk As Double
 
-        Ig = CalculateFirstLoss(cboPutrella.Text, cboTipoDiFerro.Text)
-        rk = CalculateSecondLoss(cboPutrella.Text, cboTipoDiFerro.Text)
+        Ig = ComputeResistingMoment(cboPutrella.Text, cboTipoDiFerro.Text)
+        rk = ComputeResistingShear(cboPutrella.Text, cboTipoDiFerro.Text)
 
         MaxShearResistantS.Valore = -rk
         ValueBox02.Valore = rk
@@ -405,21 +405,21 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
 #End Region
 
-    Private Function LinearTerm(ByVal x As Double,
-                                ByVal slope As Double,
-                                ByVal offset As Double) As Double
+    Private Function CantileverShear(ByVal length As Double,
+                                ByVal distributedLoad As Double,
+                                ByVal pointLoad As Double) As Double
 
-        Return offset + slope * x
+        Return pointLoad + distributedLoad * length
 
     End Function
 
-    Private Function QuadraticDeflection(ByVal x As Double,
-                                ByVal curvature As Double,
-                                ByVal slope As Double,
-                                ByVal offset As Double) As Double
+    Private Function CantileverMoment(ByVal length As Double,
+                                ByVal distributedLoad As Double,
+                                ByVal pointLoad As Double,
+                                ByVal endMoment As Double) As Double
 
         ' In VB the / operator always gives a Double, so 1 / 2 is 0.5, not 0.
-        Return slope * x + 1 / 2 * curvature * x ^ 2 + offset
+        Return pointLoad * length + 1 / 2 * distributedLoad * length ^ 2 + endMoment
 
     End Function
 
