@@ -10,40 +10,40 @@ Partial Class ELST_5_Solai_Ferro
     Public WithEvents Label8 As System.Windows.Forms.Label
     Public WithEvents Lb_VA_D2 As System.Windows.Forms.Label
     Public WithEvents Lb_VA_D1 As System.Windows.Forms.Label
-    Friend WithEvents variableLoadArrowComputedS As BoxN.BoxN
+    Friend WithEvents variableLoadDeflectionComputedS As BoxN.BoxN
     Public WithEvents Lb_D2 As System.Windows.Forms.Label
-    Friend WithEvents totalLoadArrowComputedS As BoxN.BoxN
+    Friend WithEvents totalLoadDeflectionComputedS As BoxN.BoxN
     Public WithEvents Lb_D1 As System.Windows.Forms.Label
     Public WithEvents NameLabel As System.Windows.Forms.Label
-    Friend WithEvents totalLoadArrowAllowedS As BoxN.BoxN
+    Friend WithEvents totalLoadDeflectionAllowedS As BoxN.BoxN
     Public WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents variableLoadArrowAllowedS As BoxN.BoxN
+    Friend WithEvents variableLoadDeflectionAllowedS As BoxN.BoxN
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Public WithEvents Label81 As System.Windows.Forms.Label
     Public WithEvents Label82 As System.Windows.Forms.Label
     Public WithEvents Label83 As System.Windows.Forms.Label
     Public WithEvents Label84 As System.Windows.Forms.Label
-    Friend WithEvents variableLoadArrowComputedD As BoxN.BoxN
+    Friend WithEvents variableLoadDeflectionComputedD As BoxN.BoxN
     Public WithEvents Label85 As System.Windows.Forms.Label
-    Friend WithEvents totalLoadArrowComputedD As BoxN.BoxN
+    Friend WithEvents totalLoadDeflectionComputedD As BoxN.BoxN
     Public WithEvents Label86 As System.Windows.Forms.Label
     Public WithEvents Label87 As System.Windows.Forms.Label
-    Friend WithEvents totalLoadArrowAllowedD As BoxN.BoxN
+    Friend WithEvents totalLoadDeflectionAllowedD As BoxN.BoxN
     Public WithEvents Label88 As System.Windows.Forms.Label
-    Friend WithEvents variableLoadArrowAllowedD As BoxN.BoxN
+    Friend WithEvents variableLoadDeflectionAllowedD As BoxN.BoxN
     Friend WithEvents groupSection3 As System.Windows.Forms.GroupBox
     Public WithEvents Label18 As System.Windows.Forms.Label
     Public WithEvents Label19 As System.Windows.Forms.Label
     Public WithEvents Label25 As System.Windows.Forms.Label
     Public WithEvents Label30 As System.Windows.Forms.Label
-    Friend WithEvents variableLoadArrowComputedC As BoxN.BoxN
+    Friend WithEvents variableLoadDeflectionComputedC As BoxN.BoxN
     Public WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents totalLoadArrowComputedC As BoxN.BoxN
+    Friend WithEvents totalLoadDeflectionComputedC As BoxN.BoxN
     Public WithEvents Label34 As System.Windows.Forms.Label
     Public WithEvents Label35 As System.Windows.Forms.Label
-    Friend WithEvents totalLoadArrowAllowedC As BoxN.BoxN
+    Friend WithEvents totalLoadDeflectionAllowedC As BoxN.BoxN
     Public WithEvents Label80 As System.Windows.Forms.Label
-    Friend WithEvents variableLoadArrowAllowedC As BoxN.BoxN
+    Friend WithEvents variableLoadDeflectionAllowedC As BoxN.BoxN
     Friend WithEvents deformabilityLabel As System.Windows.Forms.Label
     Friend WithEvents cantileverDGroup As System.Windows.Forms.GroupBox
     Public WithEvents Label15 As System.Windows.Forms.Label

@@ -53,8 +53,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Public WithEvents Label24 As System.Windows.Forms.Label
     Public WithEvents cboPutrella As System.Windows.Forms.ComboBox
     Public WithEvents FrequencyLabelOne As System.Windows.Forms.Label
-    Friend WithEvents EfficiencyRight As BoxN.BoxN
-    Friend WithEvents EfficiencyLeft As BoxN.BoxN
+    Friend WithEvents FixityRight As BoxN.BoxN
+    Friend WithEvents FixityLeft As BoxN.BoxN
 
     Public WithEvents Label9 As System.Windows.Forms.Label
 

@@ -20,8 +20,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.SpanCenterC = New BoxN.BoxN()
         Me.SpanRightD = New BoxN.BoxN()
         Me.ProfileSpacing = New BoxN.BoxN()
-        Me.EfficiencyLeft = New BoxN.BoxN()
-        Me.EfficiencyRight = New BoxN.BoxN()
+        Me.FixityLeft = New BoxN.BoxN()
+        Me.FixityRight = New BoxN.BoxN()
         Me.MainTabs = New System.Windows.Forms.TabControl()
         Me.EntryPage02 = New System.Windows.Forms.TabPage()
         Me.EntryPage03 = New System.Windows.Forms.TabPage()
@@ -121,18 +121,18 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.deformabilityGroup = New System.Windows.Forms.GroupBox()
         Me.NameLabel = New System.Windows.Forms.Label()
         Me.ValueLabel = New System.Windows.Forms.Label()
-        Me.totalLoadArrowComputedS = New BoxN.BoxN()
-        Me.totalLoadArrowComputedC = New BoxN.BoxN()
-        Me.totalLoadArrowComputedD = New BoxN.BoxN()
-        Me.totalLoadArrowAllowedS = New BoxN.BoxN()
-        Me.totalLoadArrowAllowedC = New BoxN.BoxN()
-        Me.totalLoadArrowAllowedD = New BoxN.BoxN()
-        Me.variableLoadArrowComputedS = New BoxN.BoxN()
-        Me.variableLoadArrowComputedC = New BoxN.BoxN()
-        Me.variableLoadArrowComputedD = New BoxN.BoxN()
-        Me.variableLoadArrowAllowedS = New BoxN.BoxN()
-        Me.variableLoadArrowAllowedC = New BoxN.BoxN()
-        Me.variableLoadArrowAllowedD = New BoxN.BoxN()
+        Me.totalLoadDeflectionComputedS = New BoxN.BoxN()
+        Me.totalLoadDeflectionComputedC = New BoxN.BoxN()
+        Me.totalLoadDeflectionComputedD = New BoxN.BoxN()
+        Me.totalLoadDeflectionAllowedS = New BoxN.BoxN()
+        Me.totalLoadDeflectionAllowedC = New BoxN.BoxN()
+        Me.totalLoadDeflectionAllowedD = New BoxN.BoxN()
+        Me.variableLoadDeflectionComputedS = New BoxN.BoxN()
+        Me.variableLoadDeflectionComputedC = New BoxN.BoxN()
+        Me.variableLoadDeflectionComputedD = New BoxN.BoxN()
+        Me.variableLoadDeflectionAllowedS = New BoxN.BoxN()
+        Me.variableLoadDeflectionAllowedC = New BoxN.BoxN()
+        Me.variableLoadDeflectionAllowedD = New BoxN.BoxN()
         Me.deformabilityLabel = New System.Windows.Forms.Label()
         Me.NoteLabel = New System.Windows.Forms.Label()
         Me.CALCOLARE = New System.Windows.Forms.Button()
@@ -179,10 +179,10 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Casella(Me.fraGEOMETRIA, "Luce della campata [m]", Me.SpanCenterC, 80)
         Casella(Me.fraGEOMETRIA, "Luce dello sbalzo destro [m]", Me.SpanRightD, 106)
         Casella(Me.fraGEOMETRIA, "Interasse dei profilati [m]", Me.ProfileSpacing, 132)
-        Casella(Me.fraGEOMETRIA, "Incastro a sinistra, senza sbalzo [%]", Me.EfficiencyLeft, 158)
-        Casella(Me.fraGEOMETRIA, "Incastro a destra, senza sbalzo [%]", Me.EfficiencyRight, 184)
-        Me.EfficiencyLeft.ValoreMassimo = 100
-        Me.EfficiencyRight.ValoreMassimo = 100
+        Casella(Me.fraGEOMETRIA, "Incastro a sinistra, senza sbalzo [%]", Me.FixityLeft, 158)
+        Casella(Me.fraGEOMETRIA, "Incastro a destra, senza sbalzo [%]", Me.FixityRight, 184)
+        Me.FixityLeft.ValoreMassimo = 100
+        Me.FixityRight.ValoreMassimo = 100
         '
         'Carichi
         '
@@ -277,12 +277,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Intestazioni(Me.deformabilityGroup)
         Me.NameLabel.Text = "Freccia carichi totali [cm]"
         Colloca(Me.deformabilityGroup, Me.NameLabel, 8, 44, 160, 20)
-        Riga(Me.deformabilityGroup, "calcolata", 40, Me.totalLoadArrowComputedS, Nothing, Me.totalLoadArrowComputedC, Nothing, Me.totalLoadArrowComputedD, Nothing, 170)
-        Riga(Me.deformabilityGroup, "ammessa", 66, Me.totalLoadArrowAllowedS, Nothing, Me.totalLoadArrowAllowedC, Nothing, Me.totalLoadArrowAllowedD, Nothing, 170)
+        Riga(Me.deformabilityGroup, "calcolata", 40, Me.totalLoadDeflectionComputedS, Nothing, Me.totalLoadDeflectionComputedC, Nothing, Me.totalLoadDeflectionComputedD, Nothing, 170)
+        Riga(Me.deformabilityGroup, "ammessa", 66, Me.totalLoadDeflectionAllowedS, Nothing, Me.totalLoadDeflectionAllowedC, Nothing, Me.totalLoadDeflectionAllowedD, Nothing, 170)
         Me.ValueLabel.Text = "Freccia carichi variabili [cm]"
         Colloca(Me.deformabilityGroup, Me.ValueLabel, 8, 96, 160, 20)
-        Riga(Me.deformabilityGroup, "calcolata", 92, Me.variableLoadArrowComputedS, Nothing, Me.variableLoadArrowComputedC, Nothing, Me.variableLoadArrowComputedD, Nothing, 170)
-        Riga(Me.deformabilityGroup, "ammessa", 118, Me.variableLoadArrowAllowedS, Nothing, Me.variableLoadArrowAllowedC, Nothing, Me.variableLoadArrowAllowedD, Nothing, 170)
+        Riga(Me.deformabilityGroup, "calcolata", 92, Me.variableLoadDeflectionComputedS, Nothing, Me.variableLoadDeflectionComputedC, Nothing, Me.variableLoadDeflectionComputedD, Nothing, 170)
+        Riga(Me.deformabilityGroup, "ammessa", 118, Me.variableLoadDeflectionAllowedS, Nothing, Me.variableLoadDeflectionAllowedC, Nothing, Me.variableLoadDeflectionAllowedD, Nothing, 170)
         Esito(Me.deformabilityGroup, Me.deformabilityLabel)
         For Each risultato As Control In New Control() {Me.GroupSection4, Me.deformabilityGroup}
             For Each c As Control In risultato.Controls
@@ -414,40 +414,40 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     ' frecce: variabili calcolata, totali calcolata, totali ammessa, variabili ammessa
     Private Function GetBoxN1() As BoxN.BoxN
-        Return variableLoadArrowComputedS
+        Return variableLoadDeflectionComputedS
     End Function
     Private Function GetBoxN2() As BoxN.BoxN
-        Return totalLoadArrowComputedS
+        Return totalLoadDeflectionComputedS
     End Function
     Private Function GetBoxN3() As BoxN.BoxN
-        Return totalLoadArrowAllowedS
+        Return totalLoadDeflectionAllowedS
     End Function
     Private Function GetBoxN4() As BoxN.BoxN
-        Return variableLoadArrowAllowedS
+        Return variableLoadDeflectionAllowedS
     End Function
     Private Function GetBoxN5() As BoxN.BoxN
-        Return variableLoadArrowComputedD
+        Return variableLoadDeflectionComputedD
     End Function
     Private Function GetBoxN6() As BoxN.BoxN
-        Return totalLoadArrowComputedD
+        Return totalLoadDeflectionComputedD
     End Function
     Private Function GetBoxN7() As BoxN.BoxN
-        Return totalLoadArrowAllowedD
+        Return totalLoadDeflectionAllowedD
     End Function
     Private Function GetBoxN8() As BoxN.BoxN
-        Return variableLoadArrowAllowedD
+        Return variableLoadDeflectionAllowedD
     End Function
     Private Function GetBoxN9() As BoxN.BoxN
-        Return variableLoadArrowComputedC
+        Return variableLoadDeflectionComputedC
     End Function
     Private Function GetBoxN10() As BoxN.BoxN
-        Return totalLoadArrowComputedC
+        Return totalLoadDeflectionComputedC
     End Function
     Private Function GetBoxN11() As BoxN.BoxN
-        Return totalLoadArrowAllowedC
+        Return totalLoadDeflectionAllowedC
     End Function
     Private Function GetBoxN12() As BoxN.BoxN
-        Return variableLoadArrowAllowedC
+        Return variableLoadDeflectionAllowedC
     End Function
 
 End Class

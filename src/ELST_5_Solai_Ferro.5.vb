@@ -492,7 +492,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Case 0
 
                 For i As Integer = 1 To 1 + 4
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.EfficiencyLeft.Valore / 100, Me.EfficiencyRight.Valore / 100, _calcArray06(i), _calcArray08(i), 0)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.FixityLeft.Valore / 100, Me.FixityRight.Valore / 100, _calcArray06(i), _calcArray08(i), 0)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
             Case 1
@@ -500,7 +500,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 For i As Integer = 0 To 7
 
                     _calcArray06(i) = _calcArray02(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), Me.EfficiencyRight.Valore / 100, _calcArray06(i), _calcArray08(i), 1)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), Me.FixityRight.Valore / 100, _calcArray06(i), _calcArray08(i), 1)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
 
                 Next
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Case 2
                 For i As Integer = 0 To 7
                     _calcArray08(i) = _calcArray04(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.EfficiencyLeft.Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.FixityLeft.Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
                     Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
 

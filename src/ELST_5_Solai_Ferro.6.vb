@@ -228,12 +228,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 sStr &= TP(277090)
         End Select
 
-        ' A zero left span is replaced by EfficiencyLeft, and a zero right span by EfficiencyRight.
+        ' A zero left span is replaced by FixityLeft, and a zero right span by FixityRight.
         If SpanLeftS.Valore <> 0 Then
 
             sStr = sStr & TP(277176) & FitString(SpanLeftS.Valore.ToString(TP(277248)), 6, 0) & TP(277256)
         Else
-            sStr = sStr & TP(277264) & FitString(EfficiencyLeft.Valore.ToString, 6, 0) & TP(277336)
+            sStr = sStr & TP(277264) & FitString(FixityLeft.Valore.ToString, 6, 0) & TP(277336)
         End If
 
 
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         If SpanRightD.Valore <> 0 Then
             sStr = sStr & TP(277434) & FitString(SpanRightD.Valore.ToString(TP(277506)), 6, 0) & TP(277514)
         Else
-            sStr = sStr & TP(277522) & FitString(EfficiencyRight.Valore.ToString, 6, 0) & TP(277594)
+            sStr = sStr & TP(277522) & FitString(FixityRight.Valore.ToString, 6, 0) & TP(277594)
         End If
 
         Return sStr

@@ -349,21 +349,21 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     Private Sub UpdateControlVisibility(sender As Object, e As EventArgs) Handles SpanLeftS.TextChanged, SpanRightD.TextChanged
 
-        ' A zero left span keeps EfficiencyLeft editable and hides GroupBox3. A nonzero one does
-        ' the reverse, and the right span drives EfficiencyRight and GroupBox4 the same way.
+        ' A zero left span keeps FixityLeft editable and hides GroupBox3. A nonzero one does
+        ' the reverse, and the right span drives FixityRight and GroupBox4 the same way.
         If SpanLeftS.Valore = 0 Then
-            EfficiencyLeft.Enabled = True
+            FixityLeft.Enabled = True
             GetGroupBox3().Visible = False
         Else
-            EfficiencyLeft.Enabled = False
+            FixityLeft.Enabled = False
             GetGroupBox3().Visible = True
         End If
 
         If SpanRightD.Valore = 0 Then
-            EfficiencyRight.Enabled = True
+            FixityRight.Enabled = True
             GetGroupBox4().Visible = False
         Else
-            EfficiencyRight.Enabled = False
+            FixityRight.Enabled = False
             GetGroupBox4().Visible = True
         End If
 

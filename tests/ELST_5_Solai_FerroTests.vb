@@ -65,16 +65,16 @@ Public Class ELST_5_Solai_FerroTests
     Public Sub SbalziDecidonoIncastroSismaNeveEFrecceAmmesse()
         Dim f = Apri()
         Try
-            Assert.True(f.EfficiencyLeft.Enabled)
+            Assert.True(f.FixityLeft.Enabled)
             Assert.False(f.ActionButton05.Enabled)
             f.SpanLeftS.Valore = 1.5
             ' the cantilever takes the place of the fixed end and brings the vertical seismic action
-            Assert.False(f.EfficiencyLeft.Enabled)
-            Assert.True(f.EfficiencyRight.Enabled)
+            Assert.False(f.FixityLeft.Enabled)
+            Assert.True(f.FixityRight.Enabled)
             Assert.True(f.ActionButton05.Enabled)
             ' allowed deflections 2L/250 and 2L/300 in cm
-            Assert.Equal(1.2, f.totalLoadArrowAllowedS.Valore, 6)
-            Assert.Equal(1.0, f.variableLoadArrowAllowedS.Valore, 6)
+            Assert.Equal(1.2, f.totalLoadDeflectionAllowedS.Valore, 6)
+            Assert.Equal(1.0, f.variableLoadDeflectionAllowedS.Valore, 6)
             ' snow on a right cantilever of no length is dropped when the loads page opens
             f.selectionTwo.Checked = True
             f.selectionOne.Checked = True
