@@ -76,7 +76,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
 
     'Variabili:
-    Private PrimaryAmounts(7), SecondaryAmounts(7), TertiaryAmounts(7), PrimaryLimits(7), SecondaryLimits(7), TertiaryLimits(7), SecondaryExtras(7), TertiaryExtras(7), PrimaryExtras(7), _areaLoads(7), _calcArray20(7) As Double
+    Private PrimaryLineLoads(7), SecondaryLineLoads(7), TertiaryLineLoads(7), PrimaryPointLoads(7), SecondaryPointLoads(7), TertiaryPointLoads(7), SecondaryCouples(7), TertiaryCouples(7), PrimaryCouples(7), _pointLoads(7), _calcArray20(7) As Double
     Private _lineLoads(7) As Double
     ''' <summary>
     ''' Eight labels, one per index 0 to 7 of the arrays above.

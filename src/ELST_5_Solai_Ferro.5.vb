@@ -25,22 +25,22 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         'Verifica tipologia di solaio
         If Me.SpanLeftS.Valore + Me.SpanRightD.Valore = 0 Then
-            ItemCount = 0
+            CantileverSides = 0
         Else
             If Me.SpanLeftS.Valore > 0 AndAlso Me.SpanRightD.Valore > 0 Then
-                ItemCount = 3
+                CantileverSides = 3
             Else
                 If Me.SpanLeftS.Valore > 0 Then
-                    ItemCount = 1
+                    CantileverSides = 1
                 Else
-                    ItemCount = 2
+                    CantileverSides = 2
                 End If
             End If
         End If
 
         ' The two accelerations read here are those stored by the previous run, because they are
         ' rewritten only further down.
-        If ItemCount > 0 AndAlso Me.ValueBox15.Valore + Me.verticalSeismicAccelD.Valore > 0 Then
+        If CantileverSides > 0 AndAlso Me.ValueBox15.Valore + Me.verticalSeismicAccelD.Valore > 0 Then
             Me.FlagStates(0) = True
         Else
             Me.FlagStates(0) = False
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Me.FlagStates(5) = False
         End If
 
-        If ItemCount > 0 Then
+        If CantileverSides > 0 Then
             Me.FlagStates(6) = True
         Else
             Me.FlagStates(6) = False
@@ -122,25 +122,25 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' With no category flagged, flag 1 is forced on so at least one category stays active.
         If Me.FlagStates(1) = False AndAlso Me.FlagStates(2) = False AndAlso Me.FlagStates(3) = False AndAlso Me.FlagStates(4) = False Then Me.FlagStates(1) = True
 
-        If ItemCount > 0 Then
+        If CantileverSides > 0 Then
 
             If Me.SpanLeftS.Valore > 0 Then
 
                 ' These vectors are shared by the span and the two cantilevers, so each section
                 ' clears them first.
                 MatrixMath.MatrixOps.ClearVector(_lineLoads)
-                MatrixMath.MatrixOps.ClearVector(_areaLoads)
+                MatrixMath.MatrixOps.ClearVector(_pointLoads)
 
                 _calcScalar = Me.SpanLeftS.Valore
 
                 ' Permanent line load is the fixed part plus area loads times the tributary width,
                 ' e.g. 0.2 + (1.5 + 1.0) * 0.8 = 2.2.
-                SecondHeaderAmount = Me.ValueBox17.Valore + (Me.ValueBox13.Valore + Me.ValueBox12.Valore) * _calcValue01
+                SecondaryG1 = Me.ValueBox17.Valore + (Me.ValueBox13.Valore + Me.ValueBox12.Valore) * _calcValue01
 
                 SecondaryValue = Me.ValueBox09.Valore + (Me.ValueBox11.Valore + Me.ValueBox10.Valore) * _calcValue01
 
                 'Calcolo della Qs
-                _calcValue13 = SecondHeaderAmount + SecondaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.psi2Q01.Valore * Me.q01S.Valore + Me.psi2Q02.Valore * Me.q02aS.Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.q03S.Valore * _calcValue01 + Me.psi2Q04.Valore * Me.q04S.Valore * _calcValue01
+                _calcValue13 = SecondaryG1 + SecondaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked) + Me.psi2Q01.Valore * Me.q01S.Valore + Me.psi2Q02.Valore * Me.q02aS.Valore * _calcValue01 + _liveLoadA.PSI_2 * Me.q03S.Valore * _calcValue01 + Me.psi2Q04.Valore * Me.q04S.Valore * _calcValue01
 
                 SecondaryExtra = Me.ValueBox08.Valore * _calcValue01
 
@@ -194,47 +194,47 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 ' After the 1.5 scaling a leading action weighs 1.5 and an accompanying one weighs
                 ' 1.5 times its factor, e.g. 0.7 gives 1.05. Slot 5 is zero unless Choice3 is
                 ' checked.
-                SecondaryAmounts(0) = 1
-                SecondaryAmounts(1) = Me.q01S.Valore
-                SecondaryAmounts(2) = 0
-                SecondaryAmounts(3) = Me.q03S.Valore * _calcValue01
-                SecondaryAmounts(4) = Me.q04S.Valore * _calcValue01
-                SecondaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked)
-                SecondaryAmounts(6) = 0
+                SecondaryLineLoads(0) = 1
+                SecondaryLineLoads(1) = Me.q01S.Valore
+                SecondaryLineLoads(2) = 0
+                SecondaryLineLoads(3) = Me.q03S.Valore * _calcValue01
+                SecondaryLineLoads(4) = Me.q04S.Valore * _calcValue01
+                SecondaryLineLoads(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice3().Checked)
+                SecondaryLineLoads(6) = 0
 
                 ' Only slot 2 carries a variable load for this vector. The other slots stay zero
                 ' so that only the combination column weights it.
-                SecondaryLimits(0) = 1
-                SecondaryLimits(1) = 0
-                SecondaryLimits(2) = Me.q02aS.Valore * _calcValue01
-                SecondaryLimits(3) = 0
-                SecondaryLimits(4) = 0
-                SecondaryLimits(5) = 0
-                SecondaryLimits(6) = 0
+                SecondaryPointLoads(0) = 1
+                SecondaryPointLoads(1) = 0
+                SecondaryPointLoads(2) = Me.q02aS.Valore * _calcValue01
+                SecondaryPointLoads(3) = 0
+                SecondaryPointLoads(4) = 0
+                SecondaryPointLoads(5) = 0
+                SecondaryPointLoads(6) = 0
 
 
-                SecondaryExtras(0) = 1
-                SecondaryExtras(1) = 0
-                SecondaryExtras(2) = Me.q02bS.Valore * _calcValue01
-                SecondaryExtras(3) = 0
-                SecondaryExtras(4) = 0
-                SecondaryExtras(5) = 0
-                SecondaryExtras(6) = 0
+                SecondaryCouples(0) = 1
+                SecondaryCouples(1) = 0
+                SecondaryCouples(2) = Me.q02bS.Valore * _calcValue01
+                SecondaryCouples(3) = 0
+                SecondaryCouples(4) = 0
+                SecondaryCouples(5) = 0
+                SecondaryCouples(6) = 0
 
-                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryAmounts, _lineLoads)
-                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryLimits, _areaLoads)
-                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryExtras, _calcArray20)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryLineLoads, _lineLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryPointLoads, _pointLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, SecondaryCouples, _calcArray20)
 
                 'Creazione delle combinazioni ELU
                 For i As Integer = 1 To 5
                     ' The factored permanent loads are added equally to combinations 1 to 5. Slot
                     ' 6 is set below to the unfactored permanent loads.
-                    _lineLoads(i) += (1.3 * SecondHeaderAmount + Me.ValueBox14.Valore * SecondaryValue)
-                    _areaLoads(i) += 1.3 * SecondaryExtra
+                    _lineLoads(i) += (1.3 * SecondaryG1 + Me.ValueBox14.Valore * SecondaryValue)
+                    _pointLoads(i) += 1.3 * SecondaryExtra
                 Next
 
-                _lineLoads(6) = SecondHeaderAmount + SecondaryValue
-                _areaLoads(6) = SecondaryExtra
+                _lineLoads(6) = SecondaryG1 + SecondaryValue
+                _pointLoads(6) = SecondaryExtra
 
                 ' Slot 7 is not cleared here because it is written explicitly below.
                 For i As Integer = 0 To 6
@@ -243,8 +243,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Next
 
                 For i As Integer = 1 To 1 + 5
-                    _calcArray01(i) = CantileverShear(_calcScalar, _lineLoads(i), _areaLoads(i))
-                    _calcArray02(i) = CantileverMoment(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
+                    _calcArray01(i) = CantileverShear(_calcScalar, _lineLoads(i), _pointLoads(i))
+                    _calcArray02(i) = CantileverMoment(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray20(i))
                 Next
 
                 ' Slots 0 and 7 are the quasi-permanent load with the vertical inertial load added
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Call Formatting.NumberFormatter.FindExtremes(_calcArray02, ValoreMin, 0, 0, 0, True)
 
                 ' The extremes above were taken before the sign change and are negated separately.
-                ' The negated arrays are what ItemCount 1 and 3 copy into the span.
+                ' The negated arrays are what CantileverSides 1 and 3 copy into the span.
                 For i As Integer = 0 To 7
                     _calcArray01(i) = -_calcArray01(i)
                     _calcArray02(i) = -_calcArray02(i)
@@ -279,14 +279,14 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 _calcScalar = Me.SpanRightD.Valore
 
                 MatrixMath.MatrixOps.ClearVector(_lineLoads)
-                MatrixMath.MatrixOps.ClearVector(_areaLoads)
+                MatrixMath.MatrixOps.ClearVector(_pointLoads)
 
-                ThirdHeaderAmount = Me.ValueBox17.Valore + (Me.g11D.Valore + Me.g12D.Valore) * _calcValue01
+                TertiaryG1 = Me.ValueBox17.Valore + (Me.g11D.Valore + Me.g12D.Valore) * _calcValue01
 
                 TertiaryValue = Me.g21D.Valore + (Me.g23D.Valore + Me.g24D.Valore) * _calcValue01
 
                 'Calcolo della Qs
-                _calcValue14 = ThirdHeaderAmount + TertiaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.psi2Q01.Valore * Me.q01D.Valore + Me.psi2Q02.Valore * Me.q02aD.Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.q03D.Valore * _calcValue01 + Me.psi2Q04.Valore * Me.q04D.Valore * _calcValue01
+                _calcValue14 = TertiaryG1 + TertiaryValue + _snowLoad2.PSI_2 * Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked) + Me.psi2Q01.Valore * Me.q01D.Valore + Me.psi2Q02.Valore * Me.q02aD.Valore * _calcValue01 + _liveLoadC.PSI_2 * Me.q03D.Valore * _calcValue01 + Me.psi2Q04.Valore * Me.q04D.Valore * _calcValue01
 
                 TertiaryExtra = Me.g22D.Valore * _calcValue01
 
@@ -329,42 +329,42 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 'normalizzo a 1,5
                 MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
 
-                TertiaryAmounts(0) = 1
-                TertiaryAmounts(1) = Me.q01D.Valore
-                TertiaryAmounts(2) = 0
-                TertiaryAmounts(3) = Me.q03D.Valore * _calcValue01
-                TertiaryAmounts(4) = Me.q04D.Valore * _calcValue01
-                TertiaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked)
-                TertiaryAmounts(6) = 0
+                TertiaryLineLoads(0) = 1
+                TertiaryLineLoads(1) = Me.q01D.Valore
+                TertiaryLineLoads(2) = 0
+                TertiaryLineLoads(3) = Me.q03D.Valore * _calcValue01
+                TertiaryLineLoads(4) = Me.q04D.Valore * _calcValue01
+                TertiaryLineLoads(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice2().Checked)
+                TertiaryLineLoads(6) = 0
 
-                TertiaryLimits(0) = 1
-                TertiaryLimits(1) = 0
-                TertiaryLimits(2) = Me.q02aD.Valore * _calcValue01
-                TertiaryLimits(3) = 0
-                TertiaryLimits(4) = 0
-                TertiaryLimits(5) = 0
-                TertiaryLimits(6) = 0
+                TertiaryPointLoads(0) = 1
+                TertiaryPointLoads(1) = 0
+                TertiaryPointLoads(2) = Me.q02aD.Valore * _calcValue01
+                TertiaryPointLoads(3) = 0
+                TertiaryPointLoads(4) = 0
+                TertiaryPointLoads(5) = 0
+                TertiaryPointLoads(6) = 0
 
-                TertiaryExtras(0) = 1
-                TertiaryExtras(1) = 0
-                TertiaryExtras(2) = Me.q02bD.Valore * _calcValue01
-                TertiaryExtras(3) = 0
-                TertiaryExtras(4) = 0
-                TertiaryExtras(5) = 0
-                TertiaryExtras(6) = 0
+                TertiaryCouples(0) = 1
+                TertiaryCouples(1) = 0
+                TertiaryCouples(2) = Me.q02bD.Valore * _calcValue01
+                TertiaryCouples(3) = 0
+                TertiaryCouples(4) = 0
+                TertiaryCouples(5) = 0
+                TertiaryCouples(6) = 0
 
-                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryAmounts, _lineLoads)
-                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryLimits, _areaLoads)
-                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryExtras, _calcArray20)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryLineLoads, _lineLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryPointLoads, _pointLoads)
+                MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, TertiaryCouples, _calcArray20)
 
                 'Creazione delle combinazioni ELU
                 For i As Integer = 1 To 5
-                    _lineLoads(i) += (1.3 * ThirdHeaderAmount + Me.ValueBox14.Valore * TertiaryValue)
-                    _areaLoads(i) += 1.3 * TertiaryExtra
+                    _lineLoads(i) += (1.3 * TertiaryG1 + Me.ValueBox14.Valore * TertiaryValue)
+                    _pointLoads(i) += 1.3 * TertiaryExtra
                 Next
 
-                _lineLoads(6) = ThirdHeaderAmount + TertiaryValue
-                _areaLoads(6) = TertiaryExtra
+                _lineLoads(6) = TertiaryG1 + TertiaryValue
+                _pointLoads(6) = TertiaryExtra
 
                 For i As Integer = 0 To 6
                     _calcArray04(i) = 0.0
@@ -372,8 +372,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                 Next
 
                 For i As Integer = 1 To 1 + 5
-                    _calcArray03(i) = CantileverShear(_calcScalar, _lineLoads(i), _areaLoads(i))
-                    _calcArray04(i) = CantileverMoment(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray20(i))
+                    _calcArray03(i) = CantileverShear(_calcScalar, _lineLoads(i), _pointLoads(i))
+                    _calcArray04(i) = CantileverMoment(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray20(i))
                 Next
 
                 _calcArray03(0) = CantileverShear(_calcScalar, _calcValue14 + QuinaryValue, _calcValue18 + QuinaryExtra)
@@ -401,9 +401,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         _calcScalar = Me.SpanCenterC.Valore
         MatrixMath.MatrixOps.ClearVector(_lineLoads)
-        MatrixMath.MatrixOps.ClearVector(_areaLoads)
+        MatrixMath.MatrixOps.ClearVector(_pointLoads)
 
-        HeaderAmount = Me.ValueBox17.Valore + (Me.g11C.Valore + Me.g12C.Valore) * _calcValue01
+        PrimaryG1 = Me.ValueBox17.Valore + (Me.g11C.Valore + Me.g12C.Valore) * _calcValue01
 
         PrimaryValue = Me.g21C.Valore + (Me.g23C.Valore + Me.g24C.Valore) * _calcValue01
 
@@ -437,41 +437,41 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         'normalizzo a 1,5
         MatrixMath.MatrixOps.ScaleMatrix(_calcMatrix, 1.5, _calcMatrix)
 
-        PrimaryAmounts(0) = 1
-        PrimaryAmounts(1) = Me.q01C.Valore
-        PrimaryAmounts(2) = 0
-        PrimaryAmounts(3) = Me.q03C.Valore * _calcValue01
-        PrimaryAmounts(4) = Me.q04C.Valore * _calcValue01
-        PrimaryAmounts(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice1().Checked)
+        PrimaryLineLoads(0) = 1
+        PrimaryLineLoads(1) = Me.q01C.Valore
+        PrimaryLineLoads(2) = 0
+        PrimaryLineLoads(3) = Me.q03C.Valore * _calcValue01
+        PrimaryLineLoads(4) = Me.q04C.Valore * _calcValue01
+        PrimaryLineLoads(5) = Me.ValueBox16.Valore * _calcValue01 * System.Convert.ToDouble(Me.GetChoice1().Checked)
 
-        PrimaryLimits(0) = 1
-        PrimaryLimits(1) = 0
-        PrimaryLimits(2) = Me.q02C.Valore * _calcValue01
-        PrimaryLimits(3) = 0
-        PrimaryLimits(4) = 0
-        PrimaryLimits(5) = 0
+        PrimaryPointLoads(0) = 1
+        PrimaryPointLoads(1) = 0
+        PrimaryPointLoads(2) = Me.q02C.Valore * _calcValue01
+        PrimaryPointLoads(3) = 0
+        PrimaryPointLoads(4) = 0
+        PrimaryPointLoads(5) = 0
 
         ' These calls overwrite slots 0 to 5. Slots 6 and 7 are assigned further down.
-        MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, PrimaryAmounts, _lineLoads)
-        MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, PrimaryLimits, _areaLoads)
+        MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, PrimaryLineLoads, _lineLoads)
+        MatrixMath.MatrixOps.MultiplyMatrixVector(_calcMatrix, PrimaryPointLoads, _pointLoads)
 
         'Creazione delle combinazioni ELU
         For i As Integer = 1 To 5
-            _lineLoads(i) += (1.3 * HeaderAmount + Me.ValueBox14.Valore * PrimaryValue)
-            _areaLoads(i) += 1.3 * PrimaryExtra
+            _lineLoads(i) += (1.3 * PrimaryG1 + Me.ValueBox14.Valore * PrimaryValue)
+            _pointLoads(i) += 1.3 * PrimaryExtra
         Next
 
         ' Slot 6 receives the value FindExtremes returns over the vector and so stands for the
         ' envelope of combinations 1 to 5.
         Call Formatting.NumberFormatter.FindExtremes(_lineLoads, _lineLoads(6), 0, 0, 0, False)
-        Call Formatting.NumberFormatter.FindExtremes(_areaLoads, _areaLoads(6), 0, 0, 0, False)
+        Call Formatting.NumberFormatter.FindExtremes(_pointLoads, _pointLoads(6), 0, 0, 0, False)
 
         ' Slots 0 and 7 hold the same quasi-permanent load, because no inertial term is added to
         ' the span here.
-        _lineLoads(0) = HeaderAmount + PrimaryValue + Me.q01C.Valore * Me.psi2Q01.Valore + Me.q03C.Valore * _liveLoadB.PSI_2 + Me.q04C.Valore * Me.psi2Q04.Valore
+        _lineLoads(0) = PrimaryG1 + PrimaryValue + Me.q01C.Valore * Me.psi2Q01.Valore + Me.q03C.Valore * _liveLoadB.PSI_2 + Me.q04C.Valore * Me.psi2Q04.Valore
         _lineLoads(7) = _lineLoads(0)
-        _areaLoads(0) = PrimaryExtra + Me.q02C.Valore * Me.psi2Q02.Valore
-        _areaLoads(7) = _areaLoads(0)
+        _pointLoads(0) = PrimaryExtra + Me.q02C.Valore * Me.psi2Q02.Valore
+        _pointLoads(7) = _pointLoads(0)
 
 
         ' All eight slots are cleared because Case 0 fills only slots 1 to 5 and the rest must
@@ -488,28 +488,28 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' them from the two percentage inputs (/100 turns a percentage into a fraction). Cases 1
         ' to 3 take them from the cantilever results. Case 3 takes both from those results
         ' and skips ComputeFixedEndMoments.
-        Select Case ItemCount
+        Select Case CantileverSides
             Case 0
 
                 For i As Integer = 1 To 1 + 4
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.FixityLeft.Valore / 100, Me.FixityRight.Valore / 100, _calcArray06(i), _calcArray08(i), 0)
-                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _pointLoads(i), Me.FixityLeft.Valore / 100, Me.FixityRight.Valore / 100, _calcArray06(i), _calcArray08(i), 0)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
             Case 1
 
                 For i As Integer = 0 To 7
 
                     _calcArray06(i) = _calcArray02(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), Me.FixityRight.Valore / 100, _calcArray06(i), _calcArray08(i), 1)
-                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray06(i), Me.FixityRight.Valore / 100, _calcArray06(i), _calcArray08(i), 1)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
 
                 Next
 
             Case 2
                 For i As Integer = 0 To 7
                     _calcArray08(i) = _calcArray04(i)
-                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _areaLoads(i), Me.FixityLeft.Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
-                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+                    Call ComputeFixedEndMoments(_calcScalar, _lineLoads(i), _pointLoads(i), Me.FixityLeft.Valore / 100, _calcArray08(i), _calcArray06(i), _calcArray08(i), 2)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
                 Next
 
             Case 3
@@ -517,7 +517,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     _calcArray06(i) = _calcArray02(i)
                     _calcArray08(i) = _calcArray04(i)
 
-                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _areaLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
+                    Call ComputeSlabStresses(_calcScalar, _lineLoads(i), _pointLoads(i), _calcArray06(i), _calcArray08(i), _calcArray05(i), _calcArray07(i), _calcArray09(i), 0)
 
                 Next
 

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
 #Region " Variabili Private"
 
-    Private _flags As Byte
+    Private _reportCount As Byte
 
 #End Region
 
@@ -22,49 +22,49 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' This counts calls. Only the first call starts the report from an empty string. Later
         ' calls append to the previous report after a separator, so the file holds every run since
         ' the form was created.
-        _flags += 1
+        _reportCount += 1
         Dim stream As IO.StreamWriter
         Dim flag As Integer = 0
 
-        If _flags = 1 Then
-            _calcLabel = ""
-            _calcLabel += TP(274224)
+        If _reportCount = 1 Then
+            _reportText = ""
+            _reportText += TP(274224)
         Else
-            _calcLabel += TP(274380)
+            _reportText += TP(274380)
             flag = 0
         End If
 
-        _calcLabel += TP(274390)
+        _reportText += TP(274390)
         ' The same counter goes to each builder in order. BuildLoadSection takes it ByRef, so
         ' changes made there carry into the later sections, and reordering these calls changes the
         ' numbering.
-        _calcLabel += BuildLoadSection(flag)
+        _reportText += BuildLoadSection(flag)
 
-        _calcLabel += RelazioneCarichi(flag)
+        _reportText += RelazioneCarichi(flag)
 
-        _calcLabel += BuildQuantityReport(flag)
+        _reportText += BuildQuantityReport(flag)
 
-        _calcLabel += BuildSummaryText(flag)
+        _reportText += BuildSummaryText(flag)
 
-        _calcLabel += BuildFlagNotes(flag)
+        _reportText += BuildFlagNotes(flag)
 
-        _calcLabel += BuildSummaryText1(flag)
+        _reportText += BuildSummaryText1(flag)
 
-        _calcLabel += BuildSummaryText2(flag)
+        _reportText += BuildSummaryText2(flag)
 
-        _calcLabel += BuildReport(flag)
+        _reportText += BuildReport(flag)
 
         ' Scrittura su file di testo
-        _calcLabel += TP(274460)
+        _reportText += TP(274460)
 
-        _calcLabel += New String("_", 20) & TP(274472)
+        _reportText += New String("_", 20) & TP(274472)
 
-        Me._calcLabel &= TP(274480) & Format(Now, TP(274516)) & TP(274552) & TimeString & TP(274558)
+        Me._reportText &= TP(274480) & Format(Now, TP(274516)) & TP(274552) & TimeString & TP(274558)
 
         ' The writer is closed before the file is opened so that the text is flushed. This
         ' constructor replaces any existing file rather than appending to it.
         stream = New IO.StreamWriter(DirectoryProgetto & TP(274564))
-        stream.Write(Me._calcLabel)
+        stream.Write(Me._reportText)
         stream.Close()
 
         Call Process.Start(ApplicationPath, DirectoryProgetto & TP(274592))
@@ -216,8 +216,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         sStr &= PaginaANumero(nProg, TP(276702))
 
-        ' An ItemCount outside 0 to 3 adds no line.
-        Select Case ItemCount
+        ' A CantileverSides outside 0 to 3 adds no line.
+        Select Case CantileverSides
             Case 0
                 sStr &= TP(276808)
             Case 1

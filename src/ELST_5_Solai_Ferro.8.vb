@@ -39,23 +39,23 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         s &= StringTable.StringTable.GetString(290070)
         s &= StringTable.StringTable.GetString(290094)
         s &= StringTable.StringTable.GetString(290192)
-        If ItemCount > 0 Then
+        If CantileverSides > 0 Then
             s &= StringTable.StringTable.GetString(290308)
             s &= StringTable.StringTable.GetString(290440)
         End If
         s &= StringTable.StringTable.GetString(290562)
         s &= StringTable.StringTable.GetString(290570)
 
-        s &= FormatLine(StringTable.StringTable.GetString(290620), HeaderAmount, 0, 0, True) & StringTable.StringTable.GetString(290646)
-        ' A row is skipped when its values add up to zero or less, so a group with amount 0 and
-        ' limit 2.5 still prints, while 0 and 0 is left out.
+        s &= FormatLine(StringTable.StringTable.GetString(290620), PrimaryG1, 0, 0, True) & StringTable.StringTable.GetString(290646)
+        ' A row is skipped when its values add up to zero or less, so a group with line load 0 and
+        ' point load 2.5 still prints, while 0 and 0 is left out.
         If PrimaryValue + PrimaryExtra > 0 Then
             s &= FormatLine(StringTable.StringTable.GetString(290654), PrimaryValue, PrimaryExtra, 0, True) & StringTable.StringTable.GetString(290680)
         End If
         ' The loop runs from 1 to 5 to match the description cases below; any other index would
         ' leave the description empty.
         For i As Integer = 1 To 5
-            If PrimaryAmounts(i) + PrimaryLimits(i) > 0 Then
+            If PrimaryLineLoads(i) + PrimaryPointLoads(i) > 0 Then
                 Dim des$ = ""
                 Select Case i
                     Case 1
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                     Case 5
                         des = StringTable.StringTable.GetString(290792)
                 End Select
-                s &= FormatLine(des, PrimaryAmounts(i), PrimaryLimits(i), 0, True) & StringTable.StringTable.GetString(290818)
+                s &= FormatLine(des, PrimaryLineLoads(i), PrimaryPointLoads(i), 0, True) & StringTable.StringTable.GetString(290818)
             End If
         Next
         ' The whole left cantilever block depends on SpanLeftS; a zero or negative value drops its
@@ -77,12 +77,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         If SpanLeftS.Valore > 0 Then
             s &= StringTable.StringTable.GetString(290826)
             s &= StringTable.StringTable.GetString(290834)
-            s &= FormatLine(StringTable.StringTable.GetString(290906), SecondHeaderAmount, 0, 0, False) & StringTable.StringTable.GetString(290932)
+            s &= FormatLine(StringTable.StringTable.GetString(290906), SecondaryG1, 0, 0, False) & StringTable.StringTable.GetString(290932)
             If SecondaryValue + SecondaryExtra > 0 Then
                 s &= FormatLine(StringTable.StringTable.GetString(290940), SecondaryValue, SecondaryExtra, 0, False) & StringTable.StringTable.GetString(290966)
             End If
             For i As Integer = 1 To 5
-                If SecondaryAmounts(i) + SecondaryLimits(i) + SecondaryExtras(i) > 0 Then
+                If SecondaryLineLoads(i) + SecondaryPointLoads(i) + SecondaryCouples(i) > 0 Then
                     Dim des$ = ""
                     Select Case i
                         Case 1
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                         Case 5
                             des = StringTable.StringTable.GetString(291078)
                     End Select
-                    s &= FormatLine(des, SecondaryAmounts(i), SecondaryLimits(i), SecondaryExtras(i), False) & StringTable.StringTable.GetString(291104)
+                    s &= FormatLine(des, SecondaryLineLoads(i), SecondaryPointLoads(i), SecondaryCouples(i), False) & StringTable.StringTable.GetString(291104)
                 End If
             Next
             ' This check is reached only when SpanLeftS is positive.
@@ -108,12 +108,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         If SpanRightD.Valore > 0 Then
             s &= StringTable.StringTable.GetString(291146)
             s &= StringTable.StringTable.GetString(291154)
-            s &= FormatLine(StringTable.StringTable.GetString(291222), ThirdHeaderAmount, 0, 0, False) & StringTable.StringTable.GetString(291248)
+            s &= FormatLine(StringTable.StringTable.GetString(291222), TertiaryG1, 0, 0, False) & StringTable.StringTable.GetString(291248)
             If TertiaryValue + TertiaryExtra > 0 Then
                 s &= FormatLine(StringTable.StringTable.GetString(291256), TertiaryValue, TertiaryExtra, 0, False) & StringTable.StringTable.GetString(291282)
             End If
             For i As Integer = 1 To 5
-                If TertiaryAmounts(i) + TertiaryLimits(i) + TertiaryExtras(i) > 0 Then
+                If TertiaryLineLoads(i) + TertiaryPointLoads(i) + TertiaryCouples(i) > 0 Then
                     Dim des$ = ""
                     Select Case i
                         Case 1
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                         Case 5
                             des = StringTable.StringTable.GetString(291394)
                     End Select
-                    s &= FormatLine(des, TertiaryAmounts(i), TertiaryLimits(i), TertiaryExtras(i), False) & StringTable.StringTable.GetString(291420)
+                    s &= FormatLine(des, TertiaryLineLoads(i), TertiaryPointLoads(i), TertiaryCouples(i), False) & StringTable.StringTable.GetString(291420)
                 End If
             Next
             ' This check is reached only when SpanRightD is positive.
@@ -177,9 +177,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         b &= StringTable.StringTable.GetString(293450) & ChrW(936).ToString & StringTable.StringTable.GetString(293592)
         b &= StringTable.StringTable.GetString(293634)
         b &= StringTable.StringTable.GetString(293910)
-        ' These extra notes follow the same count rule as the extra table headings in the
+        ' These extra notes follow the same CantileverSides rule as the extra table headings in the
         ' quantities section.
-        If ItemCount > 0 Then
+        If CantileverSides > 0 Then
             b &= StringTable.StringTable.GetString(293918)
             b &= StringTable.StringTable.GetString(294234)
             b &= StringTable.StringTable.GetString(294466)

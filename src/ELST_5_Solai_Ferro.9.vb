@@ -16,17 +16,17 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         t &= StringTable.StringTable.GetString(297354)
         t &= StringTable.StringTable.GetString(297474)
         t &= StringTable.StringTable.GetString(297594)
-        ' These extra lines exist only for counts 1, 2 and 3. Count 0 gets none, although it still
-        ' builds a table below.
-        If ItemCount = 1 Then
+        ' These extra lines exist only for CantileverSides 1, 2 and 3. Value 0 gets none, although
+        ' it still builds a table below.
+        If CantileverSides = 1 Then
             t &= StringTable.StringTable.GetString(297714)
             t &= StringTable.StringTable.GetString(297856)
         End If
-        If ItemCount = 2 Then
+        If CantileverSides = 2 Then
             t &= StringTable.StringTable.GetString(297998)
             t &= StringTable.StringTable.GetString(298136)
         End If
-        If ItemCount = 3 Then
+        If CantileverSides = 3 Then
             t &= StringTable.StringTable.GetString(298274)
             t &= StringTable.StringTable.GetString(298416)
             t &= StringTable.StringTable.GetString(298554)
@@ -40,9 +40,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' Each case assigns only its own format, so a variable is unset in any other case.
         Dim rowFormat0, rowFormat1, rowFormat2, rowFormat3 As String
 
-        ' An ItemCount outside 0 to 3 matches no case and returns the header and fixed lines with
-        ' no table.
-        Select Case ItemCount
+        ' A CantileverSides outside 0 to 3 matches no case and returns the header and fixed lines
+        ' with no table.
+        Select Case CantileverSides
             Case 0
                 t &= New String(" "c, 22) & StringTable.StringTable.GetString(299124)
                 t &= New String(" "c, 18) & New String("-"c, 30) & StringTable.StringTable.GetString(299158)

@@ -242,20 +242,20 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         _calcValue01 = ProfileSpacing.Valore
 
-        ' Each amount is the profile weight plus per-area loads times the spacing. With spacing
+        ' Each G1 load is the profile weight plus per-area loads times the spacing. With spacing
         ' 0.93 and loads of 2 and 1, that adds 3 * 0.93 = 2.79.
-        SecondHeaderAmount = ValueBox17.Valore + (ValueBox13.Valore + ValueBox12.Valore) * _calcValue01
-        ThirdHeaderAmount = ValueBox17.Valore + (g11D.Valore + g12D.Valore) * _calcValue01
+        SecondaryG1 = ValueBox17.Valore + (ValueBox13.Valore + ValueBox12.Valore) * _calcValue01
+        TertiaryG1 = ValueBox17.Valore + (g11D.Valore + g12D.Valore) * _calcValue01
         SecondaryValue = ValueBox09.Valore + (ValueBox11.Valore + ValueBox10.Valore) * _calcValue01
         TertiaryValue = g21D.Valore + (g23D.Valore + g24D.Valore) * _calcValue01
 
         ' Snow and live loads enter through their PSI_2 factors. Every per-area load is multiplied
         ' by the spacing in _calcValue01 to become a load per unit length.
-        QuaternaryValue = SecondHeaderAmount + SecondaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
+        QuaternaryValue = SecondaryG1 + SecondaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
             psi2Q01.Valore * q01S.Valore + psi2Q02.Valore * q02aS.Valore * _calcValue01 + _
             _liveLoadA.PSI_2 * q03S.Valore * _calcValue01 + psi2Q04.Valore * q04S.Valore * _calcValue01
 
-        QuinaryValue = ThirdHeaderAmount + TertiaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
+        QuinaryValue = TertiaryG1 + TertiaryValue + (_snowLoad2.PSI_2 * ValueBox16.Valore * _calcValue01) + _
              psi2Q01.Valore * q01D.Valore + psi2Q02.Valore * q02aD.Valore * _calcValue01 + _
              _liveLoadC.PSI_2 * q03D.Valore * _calcValue01 + psi2Q04.Valore * q04D.Valore * _calcValue01
 

@@ -198,15 +198,15 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' A String field with no initializer starts as Nothing, not as an empty string. Code that
     ''' calls members on it before assignment raises NullReferenceException.
     ''' </summary>
-    Private _calcLabel As String
+    Private _reportText As String
     ''' <summary>
     ''' The Double fields from here down have no initializer and start at 0. A division by one of
     ''' them before it is set gives Infinity or NaN rather than an exception.
     ''' </summary>
     Private _calcValue01 As Double
-    Private SecondHeaderAmount As Double
-    Private ThirdHeaderAmount As Double
-    Private HeaderAmount As Double
+    Private SecondaryG1 As Double
+    Private TertiaryG1 As Double
+    Private PrimaryG1 As Double
     Private SecondaryValue As Double
     Private PrimaryValue As Double
     Private TertiaryValue As Double
@@ -232,8 +232,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Private _calcCount2 As Integer
     Private QuaternaryExtras() As Double
     ''' <summary>
-    ''' ItemCount is an Integer starting at 0. Nothing in these declarations ties its value to the
-    ''' length of any array above.
+    ''' CantileverSides is an Integer starting at 0. Nothing in these declarations ties its value to
+    ''' the length of any array above.
     ''' </summary>
-    Private ItemCount As Integer
+    Private CantileverSides As Integer
 End Class
