@@ -3,9 +3,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
     ''' <summary>
     ''' Builds the tabulated floor-load section. The first floor type is always printed, and the
-    ''' second and third are added only when their boxes hold a positive value. NameLabel and
-    ''' ValueLabel must be assigned first, because their text becomes the row headings of every
-    ''' floor type.
+    ''' second and third are added only when their boxes hold a positive value. TotalDeflectionLabel
+    ''' and VariableDeflectionLabel must be assigned first, because their text becomes the row
+    ''' headings of every floor type.
     ''' </summary>
     Private Function BuildReport(ByRef nParagrafo As Integer) As String
         Dim Ris As String
@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         Ris &= StringTable.StringTable.GetString(303738)
 
-        Ris = Ris & StringTable.StringTable.GetString(303894) & NameLabel.Text & StringTable.StringTable.GetString(303932)
+        Ris = Ris & StringTable.StringTable.GetString(303894) & TotalDeflectionLabel.Text & StringTable.StringTable.GetString(303932)
         Ris &= StringTable.StringTable.GetString(303940)
         Ris &= StringTable.StringTable.GetString(304020)
 
@@ -34,12 +34,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                   StringTable.StringTable.GetString(304210)
         End If
 
-        Ris = Ris & StringTable.StringTable.GetString(304218) & ValueLabel.Text & StringTable.StringTable.GetString(304256)
+        Ris = Ris & StringTable.StringTable.GetString(304218) & VariableDeflectionLabel.Text & StringTable.StringTable.GetString(304256)
         Ris &= StringTable.StringTable.GetString(304264)
         Ris &= StringTable.StringTable.GetString(304344)
 
-        ' N9 is checked against N12 under the ValueLabel heading, just as N10 is checked against
-        ' N11 under NameLabel.
+        ' N9 is checked against N12 under the VariableDeflectionLabel heading, just as N10 is
+        ' checked against N11 under TotalDeflectionLabel.
         If GetBoxN9().Valore <= GetBoxN12().Valore Then
             Ris = Ris & Printing.ReportPrinter.FitString(GetBoxN9().Valore.ToString(StringTable.StringTable.GetString(304418)), 10, 0) & _
                   StringTable.StringTable.GetString(304426) & _
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' UpdateVisibility show the fields, but this section is still left out.
         If SpanLeftS.Valore > 0.0 Then
             Ris &= StringTable.StringTable.GetString(304550)
-            Ris = Ris & StringTable.StringTable.GetString(304706) & NameLabel.Text & StringTable.StringTable.GetString(304744)
+            Ris = Ris & StringTable.StringTable.GetString(304706) & TotalDeflectionLabel.Text & StringTable.StringTable.GetString(304744)
             Ris &= StringTable.StringTable.GetString(304752)
             Ris &= StringTable.StringTable.GetString(304832)
 
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                       StringTable.StringTable.GetString(305022)
             End If
 
-            Ris = Ris & StringTable.StringTable.GetString(305030) & ValueLabel.Text & StringTable.StringTable.GetString(305068)
+            Ris = Ris & StringTable.StringTable.GetString(305030) & VariableDeflectionLabel.Text & StringTable.StringTable.GetString(305068)
             Ris &= StringTable.StringTable.GetString(305076)
             Ris &= StringTable.StringTable.GetString(305156)
 
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' The third floor type follows the same rule, keyed on SpanRightD instead of SpanLeftS.
         If SpanRightD.Valore > 0.0 Then
             Ris &= StringTable.StringTable.GetString(305354)
-            Ris = Ris & StringTable.StringTable.GetString(305510) & NameLabel.Text & StringTable.StringTable.GetString(305548)
+            Ris = Ris & StringTable.StringTable.GetString(305510) & TotalDeflectionLabel.Text & StringTable.StringTable.GetString(305548)
             Ris &= StringTable.StringTable.GetString(305556)
             Ris &= StringTable.StringTable.GetString(305636)
 
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
                       StringTable.StringTable.GetString(305826)
             End If
 
-            Ris = Ris & StringTable.StringTable.GetString(305834) & ValueLabel.Text & StringTable.StringTable.GetString(305872)
+            Ris = Ris & StringTable.StringTable.GetString(305834) & VariableDeflectionLabel.Text & StringTable.StringTable.GetString(305872)
             Ris &= StringTable.StringTable.GetString(305880)
             Ris &= StringTable.StringTable.GetString(305960)
 

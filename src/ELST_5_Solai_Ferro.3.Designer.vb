@@ -14,7 +14,7 @@ Partial Class ELST_5_Solai_Ferro
     Public WithEvents Lb_D2 As System.Windows.Forms.Label
     Friend WithEvents totalLoadDeflectionComputedS As BoxN.BoxN
     Public WithEvents Lb_D1 As System.Windows.Forms.Label
-    Public WithEvents NameLabel As System.Windows.Forms.Label
+    Public WithEvents TotalDeflectionLabel As System.Windows.Forms.Label
     Friend WithEvents totalLoadDeflectionAllowedS As BoxN.BoxN
     Public WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents variableLoadDeflectionAllowedS As BoxN.BoxN

@@ -25,7 +25,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.MainTabs = New System.Windows.Forms.TabControl()
         Me.EntryPage02 = New System.Windows.Forms.TabPage()
         Me.EntryPage03 = New System.Windows.Forms.TabPage()
-        Me.environmentActions2Tab = New System.Windows.Forms.TabPage()
+        Me.variableLoadsTab = New System.Windows.Forms.TabPage()
         Me.SectionGroup04 = New System.Windows.Forms.GroupBox()
         Me.ValueBox17 = New BoxN.BoxN()
         Me.SectionGroup01 = New System.Windows.Forms.GroupBox()
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.selectionThree = New Scelta.Scelta()
         Me.selectionOne = New Scelta.Scelta()
         Me.selectionTwo = New Scelta.Scelta()
-        Me.longPermanentGroup = New System.Windows.Forms.GroupBox()
+        Me.q01Group = New System.Windows.Forms.GroupBox()
         Me.q01S = New BoxN.BoxN()
         Me.q01C = New BoxN.BoxN()
         Me.q01D = New BoxN.BoxN()
@@ -119,8 +119,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.ValueBox05 = New BoxN.BoxN()
         Me.LabelResistance = New System.Windows.Forms.Label()
         Me.deformabilityGroup = New System.Windows.Forms.GroupBox()
-        Me.NameLabel = New System.Windows.Forms.Label()
-        Me.ValueLabel = New System.Windows.Forms.Label()
+        Me.TotalDeflectionLabel = New System.Windows.Forms.Label()
+        Me.VariableDeflectionLabel = New System.Windows.Forms.Label()
         Me.totalLoadDeflectionComputedS = New BoxN.BoxN()
         Me.totalLoadDeflectionComputedC = New BoxN.BoxN()
         Me.totalLoadDeflectionComputedD = New BoxN.BoxN()
@@ -187,9 +187,9 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         'Carichi
         '
         Me.MainTabs.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MainTabs.TabPages.AddRange(New System.Windows.Forms.TabPage() {Me.EntryPage02, Me.environmentActions2Tab, Me.EntryPage03})
+        Me.MainTabs.TabPages.AddRange(New System.Windows.Forms.TabPage() {Me.EntryPage02, Me.variableLoadsTab, Me.EntryPage03})
         Me.EntryPage02.Text = "Permanenti"
-        Me.environmentActions2Tab.Text = "Variabili"
+        Me.variableLoadsTab.Text = "Variabili"
         Me.EntryPage03.Text = "Neve e sisma"
         Me.EntryPage01.Controls.Add(Me.MainTabs)
         '
@@ -217,19 +217,19 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         '
         'Carichi variabili
         '
-        Me.longPermanentGroup.Text = "Q01 carichi lineari lungo il profilato"
-        Colloca(Me.environmentActions2Tab, Me.longPermanentGroup, 8, 4, 746, 74)
-        Intestazioni(Me.longPermanentGroup)
-        Riga(Me.longPermanentGroup, "Q01 tramezzi e carichi lineari [kN/m]", 40, Me.q01S, Nothing, Me.q01C, Me.buttonQ01C, Me.q01D, Nothing)
-        Psi(Me.longPermanentGroup, 40, Me.psi0Q01, Me.psi2Q01)
+        Me.q01Group.Text = "Q01 carichi lineari lungo il profilato"
+        Colloca(Me.variableLoadsTab, Me.q01Group, 8, 4, 746, 74)
+        Intestazioni(Me.q01Group)
+        Riga(Me.q01Group, "Q01 tramezzi e carichi lineari [kN/m]", 40, Me.q01S, Nothing, Me.q01C, Me.buttonQ01C, Me.q01D, Nothing)
+        Psi(Me.q01Group, 40, Me.psi0Q01, Me.psi2Q01)
         Me.gb_Carichitrasversali.Text = "Q02 carichi ortogonali al profilato"
-        Colloca(Me.environmentActions2Tab, Me.gb_Carichitrasversali, 8, 84, 746, 100)
+        Colloca(Me.variableLoadsTab, Me.gb_Carichitrasversali, 8, 84, 746, 100)
         Intestazioni(Me.gb_Carichitrasversali)
         Riga(Me.gb_Carichitrasversali, "Q02 concentrato [kN/m]", 40, Me.q02aS, Me.buttonQ02S, Me.q02C, Nothing, Me.q02aD, Me.buttonQ02D)
         Riga(Me.gb_Carichitrasversali, "Q02 coppia all'estremita' [kNm/m]", 66, Me.q02bS, Nothing, Nothing, Nothing, Me.q02bD, Nothing)
         Psi(Me.gb_Carichitrasversali, 40, Me.psi0Q02, Me.psi2Q02)
         Me.groupSection11.Text = "Q03 e Q04 carichi distribuiti lungo il profilato"
-        Colloca(Me.environmentActions2Tab, Me.groupSection11, 8, 190, 746, 100)
+        Colloca(Me.variableLoadsTab, Me.groupSection11, 8, 190, 746, 100)
         Intestazioni(Me.groupSection11)
         Riga(Me.groupSection11, "Q03 accidentali [kN/m2]", 40, Me.q03S, Me.buttonQ03S, Me.q03C, Me.buttonQ03C, Me.q03D, Me.buttonQ03D)
         Riga(Me.groupSection11, "Q04 altri variabili [kN/m2]", 66, Me.q04S, Nothing, Me.q04C, Nothing, Me.q04D, Nothing)
@@ -275,12 +275,12 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.deformabilityGroup.Text = "Verifiche di deformabilita'"
         Colloca(Me.TabPageFour, Me.deformabilityGroup, 8, 164, 760, 150)
         Intestazioni(Me.deformabilityGroup)
-        Me.NameLabel.Text = "Freccia carichi totali [cm]"
-        Colloca(Me.deformabilityGroup, Me.NameLabel, 8, 44, 160, 20)
+        Me.TotalDeflectionLabel.Text = "Freccia carichi totali [cm]"
+        Colloca(Me.deformabilityGroup, Me.TotalDeflectionLabel, 8, 44, 160, 20)
         Riga(Me.deformabilityGroup, "calcolata", 40, Me.totalLoadDeflectionComputedS, Nothing, Me.totalLoadDeflectionComputedC, Nothing, Me.totalLoadDeflectionComputedD, Nothing, 170)
         Riga(Me.deformabilityGroup, "ammessa", 66, Me.totalLoadDeflectionAllowedS, Nothing, Me.totalLoadDeflectionAllowedC, Nothing, Me.totalLoadDeflectionAllowedD, Nothing, 170)
-        Me.ValueLabel.Text = "Freccia carichi variabili [cm]"
-        Colloca(Me.deformabilityGroup, Me.ValueLabel, 8, 96, 160, 20)
+        Me.VariableDeflectionLabel.Text = "Freccia carichi variabili [cm]"
+        Colloca(Me.deformabilityGroup, Me.VariableDeflectionLabel, 8, 96, 160, 20)
         Riga(Me.deformabilityGroup, "calcolata", 92, Me.variableLoadDeflectionComputedS, Nothing, Me.variableLoadDeflectionComputedC, Nothing, Me.variableLoadDeflectionComputedD, Nothing, 170)
         Riga(Me.deformabilityGroup, "ammessa", 118, Me.variableLoadDeflectionAllowedS, Nothing, Me.variableLoadDeflectionAllowedC, Nothing, Me.variableLoadDeflectionAllowedD, Nothing, 170)
         Esito(Me.deformabilityGroup, Me.deformabilityLabel)

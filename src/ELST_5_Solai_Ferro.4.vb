@@ -6,8 +6,8 @@ Imports System.Drawing.Printing
 Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents environmentActions2Tab As System.Windows.Forms.TabPage
-    Friend WithEvents longPermanentGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents variableLoadsTab As System.Windows.Forms.TabPage
+    Friend WithEvents q01Group As System.Windows.Forms.GroupBox
     ''' <summary>
     ''' Each psi box belongs to an action by its suffix (Q01, Q02, Q04). Q03 has a fill button and
     ''' value box but no psi set of its own.

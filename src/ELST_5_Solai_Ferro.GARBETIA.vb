@@ -5,7 +5,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Public WithEvents Label16 As System.Windows.Forms.Label
     Public WithEvents Label17 As System.Windows.Forms.Label
     Public WithEvents Label93 As System.Windows.Forms.Label
-    Public WithEvents ValueLabel As System.Windows.Forms.Label
+    Public WithEvents VariableDeflectionLabel As System.Windows.Forms.Label
 
     Private Sub OnFormLoad(sender As Object,
                                  e As System.EventArgs) Handles MyBase.Load

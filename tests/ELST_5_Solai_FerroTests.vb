@@ -139,7 +139,7 @@ Public Class ELST_5_Solai_FerroTests
             Dim testo As String = File.ReadAllText(cartella & "[274564]")
             Assert.Contains("Fe B 44k", testo)
             Assert.Contains("412", testo)
-            Assert.Contains(f.NameLabel.Text, testo)
+            Assert.Contains(f.TotalDeflectionLabel.Text, testo)
             f.STAMPARE.PerformClick()
             testo = File.ReadAllText(cartella & "[274564]")
             Assert.Equal(2, testo.Split(New String() {"[274390]"}, StringSplitOptions.None).Length - 1)
