@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Private Function ComputeChecks() As Boolean
 
         Dim Dir_X_Max, Dir_Y_Max, ValoreMin, ValoreMax As Double
-        Dim MaxSisma, ValoreTemp As Double
+        Dim MaxSisma As Double
 
         ' A zero primary span clears the two main outputs and leaves every flag and array as it
         ' was from the previous run.
@@ -538,9 +538,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Me.GetMomentoMaxBox().Valore = ValoreMin
         Else
             Me.GetMomentoMaxBox().Valore = MaxSisma
-            ValoreTemp = Me.ValueBox01.Valore
-
-            Me.ValueBox01.Valore = -ValoreTemp
+            Me.ValueBox01.Valore = -Me.ValueBox01.Valore
         End If
 
 
