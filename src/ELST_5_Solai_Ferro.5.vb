@@ -9,8 +9,8 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     ''' </summary>
     Private Function ComputeChecks() As Boolean
 
-        Dim Dir_X_Max, Dir_Y_Max, ValoreMin, ValoreMax As Double
-        Dim MaxSisma As Double
+        Dim LeftMomentMax, RightMomentMax, ValoreMin, ValoreMax As Double
+        Dim EndMomentMax As Double
 
         ' A zero primary span clears the two main outputs and leaves every flag and array as it
         ' was from the previous run.
@@ -527,17 +527,17 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         Me.ValueBox03.Valore = Math.Max(Formatting.NumberFormatter.GetMaximum(_calcArray05), Formatting.NumberFormatter.GetPeak(_calcArray07))
 
         Call Formatting.NumberFormatter.FindExtremes(_calcArray09, ValoreMin, 0, 0, 0, False)
-        Call Formatting.NumberFormatter.FindExtremes(_calcArray06, 0, Dir_X_Max, 0, 0, False)
-        Call Formatting.NumberFormatter.FindExtremes(_calcArray08, 0, Dir_Y_Max, 0, 0, False)
+        Call Formatting.NumberFormatter.FindExtremes(_calcArray06, 0, LeftMomentMax, 0, 0, False)
+        Call Formatting.NumberFormatter.FindExtremes(_calcArray08, 0, RightMomentMax, 0, 0, False)
 
-        MaxSisma = Math.Max(Dir_X_Max, Dir_Y_Max)
+        EndMomentMax = Math.Max(LeftMomentMax, RightMomentMax)
 
-        ' The larger magnitude wins. When the seismic value wins, the sign of ValueBox01 is
+        ' The larger magnitude wins. When the end moment wins, the sign of ValueBox01 is
         ' flipped to match.
-        If ValoreMin >= Abs(MaxSisma) Then
+        If ValoreMin >= Abs(EndMomentMax) Then
             Me.GetMomentoMaxBox().Valore = ValoreMin
         Else
-            Me.GetMomentoMaxBox().Valore = MaxSisma
+            Me.GetMomentoMaxBox().Valore = EndMomentMax
             Me.ValueBox01.Valore = -Me.ValueBox01.Valore
         End If
 
