@@ -3,20 +3,20 @@ Partial Public Class SolaiUNIC_SLU
     Inherits System.Windows.Forms.Form
 
     Private Sub InitializeDefaults(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
-        PrimaryBoxes(1) = GetPrimaryBox1()
-        PrimaryBoxes(2) = GetPrimaryBox2()
-        PrimaryBoxes(3) = GetPrimaryBox3()
-        PrimaryBoxes(4) = GetPrimaryBox4()
-        PrimaryBoxes(5) = GetPrimaryBox5()
-        PrimaryBoxes(6) = GetPrimaryBox6()
+        SpanLengthBoxes(1) = GetPrimaryBox1()
+        SpanLengthBoxes(2) = GetPrimaryBox2()
+        SpanLengthBoxes(3) = GetPrimaryBox3()
+        SpanLengthBoxes(4) = GetPrimaryBox4()
+        SpanLengthBoxes(5) = GetPrimaryBox5()
+        SpanLengthBoxes(6) = GetPrimaryBox6()
 
-        SecondaryBoxes(1) = GetSecondaryBox1()
-        SecondaryBoxes(2) = GetSecondaryBox2()
-        SecondaryBoxes(3) = GetSecondaryBox3()
-        SecondaryBoxes(4) = GetSecondaryBox4()
-        SecondaryBoxes(5) = GetSecondaryBox5()
-        SecondaryBoxes(6) = GetSecondaryBox6()
-        SecondaryBoxes(7) = GetSecondaryBox7()
+        SupportWidthBoxes(1) = GetSecondaryBox1()
+        SupportWidthBoxes(2) = GetSecondaryBox2()
+        SupportWidthBoxes(3) = GetSecondaryBox3()
+        SupportWidthBoxes(4) = GetSecondaryBox4()
+        SupportWidthBoxes(5) = GetSecondaryBox5()
+        SupportWidthBoxes(6) = GetSecondaryBox6()
+        SupportWidthBoxes(7) = GetSecondaryBox7()
 
         _ncLabels(1) = NcLabel1
         _ncLabels(2) = NcLabel2
@@ -25,20 +25,20 @@ Partial Public Class SolaiUNIC_SLU
         _ncLabels(5) = NcLabel5
         _ncLabels(6) = NcLabel6
 
-        _supportBoxes(1) = GetResultBox1()
-        _supportBoxes(2) = GetResultBox2()
-        _supportBoxes(3) = GetResultBox3()
-        _supportBoxes(4) = GetResultBox4()
+        _loadBoxes(1) = GetResultBox1()
+        _loadBoxes(2) = GetResultBox2()
+        _loadBoxes(3) = GetResultBox3()
+        _loadBoxes(4) = GetResultBox4()
 
-        _tileBoxes(1) = GetStepBox1()
-        _tileBoxes(2) = GetStepBox2()
-        _tileBoxes(3) = GetStepBox3()
-        _tileBoxes(4) = GetStepBox4()
+        _leftCantileverBoxes(1) = GetStepBox1()
+        _leftCantileverBoxes(2) = GetStepBox2()
+        _leftCantileverBoxes(3) = GetStepBox3()
+        _leftCantileverBoxes(4) = GetStepBox4()
 
-        _beamBoxes(1) = GetDecimalBox1()
-        _beamBoxes(2) = GetDecimalBox2()
-        _beamBoxes(3) = GetDecimalBox3()
-        _beamBoxes(4) = GetDecimalBox4()
+        _rightCantileverBoxes(1) = GetDecimalBox1()
+        _rightCantileverBoxes(2) = GetDecimalBox2()
+        _rightCantileverBoxes(3) = GetDecimalBox3()
+        _rightCantileverBoxes(4) = GetDecimalBox4()
 
         '#### INIZIALIZZAZIONE
         cboTipoDiCls.SelectedIndex = 1
@@ -53,7 +53,7 @@ Partial Public Class SolaiUNIC_SLU
         GetOptionRadio().Checked = True
         ' Same section-weight computation as RecalculateValue. Keep the two calls in step so the
         ' default matches later recalculations.
-        _supportBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
 
         ' _deadLoadsB is a second instance of the permanent-loads dialog. It keeps only the third
         ' tab and load box 5, while _deadLoadsA hides exactly those, so the two split the load
@@ -87,35 +87,35 @@ Partial Public Class SolaiUNIC_SLU
 
         ' Read the dialog totals only after their defaults above are set, so the boxes show the
         ' configured values.
-        _supportBoxes(2).Valore = _deadLoadsA.carico
-        _supportBoxes(3).Valore = _deadLoadsB.carico
-        _supportBoxes(4).Valore = _accidentalLoads.carico
+        _loadBoxes(2).Valore = _deadLoadsA.carico
+        _loadBoxes(3).Valore = _deadLoadsB.carico
+        _loadBoxes(4).Valore = _accidentalLoads.carico
         GetSpanCountBox().Valore = 1
 
         ValidateInputs()
     End Sub
     Private Sub UpdateBoxVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NumericField1.TextChanged
         ' Event handlers can run before InitializeDefaults fills the arrays; skip until then.
-        If PrimaryBoxes(1) Is Nothing Then Exit Sub
+        If SpanLengthBoxes(1) Is Nothing Then Exit Sub
 
         Dim I As Short
         For I = 1 To 6
-            PrimaryBoxes(I).Visible = True
-            SecondaryBoxes(I + 1).Visible = True
+            SpanLengthBoxes(I).Visible = True
+            SupportWidthBoxes(I + 1).Visible = True
             _ncLabels(I).Visible = True
         Next
-        SecondaryBoxes(1).Visible = True
+        SupportWidthBoxes(1).Visible = True
 
         ' Hides spans above the count. With a count of 3 it hides spans 6, 5 and 4; with 6 or more
         ' the loop does not run.
         For I = 6 To GetSpanCountBox().Valore + 1 Step -1
             _ncLabels(I).Visible = False
-            PrimaryBoxes(I).Visible = False
-            SecondaryBoxes(I + 1).Visible = False
+            SpanLengthBoxes(I).Visible = False
+            SupportWidthBoxes(I + 1).Visible = False
         Next
 
-        ' With no spans, the first secondary box goes as well, since it is not tied to any span.
-        If GetSpanCountBox().Valore = 0 Then SecondaryBoxes(1).Visible = False
+        ' With no spans, the first support width box goes as well, since it is not tied to any span.
+        If GetSpanCountBox().Valore = 0 Then SupportWidthBoxes(1).Visible = False
 
         ValidateInputs()
     End Sub
@@ -124,9 +124,9 @@ Partial Public Class SolaiUNIC_SLU
         ' SelectedIndexChanged also fires while controls are created and when defaults are
         ' assigned, before the boxes exist.
         If cboSolettina Is Nothing Then Exit Sub
-        If _supportBoxes(1) Is Nothing Then Exit Sub
+        If _loadBoxes(1) Is Nothing Then Exit Sub
 
-        _supportBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
         ValidateInputs()
     End Sub
 
@@ -163,15 +163,15 @@ Partial Public Class SolaiUNIC_SLU
         ' The dialog is modal, so the load is read back only after it closes. The same instance is
         ' reused, so its values carry over between openings.
         _deadLoadsA.ShowDialog()
-        _supportBoxes(2).Valore = _deadLoadsA.carico
+        _loadBoxes(2).Valore = _deadLoadsA.carico
     End Sub
     Private Sub OpenDeadLoadsBDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ThirdButton.Click
         _deadLoadsB.ShowDialog()
-        _supportBoxes(3).Valore = _deadLoadsB.carico
+        _loadBoxes(3).Valore = _deadLoadsB.carico
     End Sub
     Private Sub OpenLiveLoadsDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FourthButton.Click
         _accidentalLoads.ShowDialog()
-        _supportBoxes(4).Valore = _accidentalLoads.carico
+        _loadBoxes(4).Valore = _accidentalLoads.carico
     End Sub
     Private Sub OpenSeismicDialog(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FirstButton.Click
         ' The seismic load has no summary box to refresh.

@@ -47,20 +47,20 @@ Partial Public Class SolaiUNIC_SLU
         loadCaseCount = 3 + innerSupports
         ApplyReduction = CType(GetReductionOption(), RadioButton).Checked
         For span = 1 To LeftRowCount
-            spanLength(span) = PrimaryBoxes(span).Valore
-            supportWidth(span) = SecondaryBoxes(span).Valore
+            spanLength(span) = SpanLengthBoxes(span).Valore
+            supportWidth(span) = SupportWidthBoxes(span).Valore
             ' Support widths are in centimetres, and faces are in metres from the left support
             ' centre. A 5 m span between 30 and 40 supports has faces at 0.15 and 4.80 and a
             ' clear span of 4.65.
-            leftFace(span) = SecondaryBoxes(span).Valore / 2 / 100
-            rightFace(span) = spanLength(span) - SecondaryBoxes(span + 1).Valore / 2 / 100
+            leftFace(span) = SupportWidthBoxes(span).Valore / 2 / 100
+            rightFace(span) = spanLength(span) - SupportWidthBoxes(span + 1).Valore / 2 / 100
             clearSpan(span) = rightFace(span) - leftFace(span)
         Next
         For span = 1 To LeftRowCount
             ' Zero spans are rejected before anything divides by span length.
             If spanLength(span) = 0 Then MsgBox(StringTable.StringTable.GetString(391828), MsgBoxStyle.Exclamation, StringTable.StringTable.GetString(391942)) : Exit Sub
         Next
-        supportWidth(LeftRowCount + 1) = SecondaryBoxes(LeftRowCount + 1).Valore
+        supportWidth(LeftRowCount + 1) = SupportWidthBoxes(LeftRowCount + 1).Valore
         ' Stiffness is the same everywhere, so the three-moment coefficients reduce to span
         ' lengths.
         For span = 1 To LeftRowCount : stiffness(span) = 1 : Next
@@ -68,39 +68,39 @@ Partial Public Class SolaiUNIC_SLU
             For span = 1 To LeftRowCount
                 ' Every span in every case carries boxes 1 and 2. Boxes 3 and 4 are added only
                 ' where the pattern loads the span.
-                load(span, loadCase) = _supportBoxes(1).Valore + _supportBoxes(2).Valore
+                load(span, loadCase) = _loadBoxes(1).Valore + _loadBoxes(2).Valore
             Next
         Next
         For span = 1 To LeftRowCount
-            load(span, 1) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
+            load(span, 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
         For span = 1 To LeftRowCount Step 2
-            load(span, 2) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
+            load(span, 2) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
         For span = 2 To LeftRowCount Step 2
-            load(span, 3) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
+            load(span, 3) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
         ' Case loadCase + 2 loads both spans next to inner support node, plus every second
         ' span beyond them on each side. With 4 spans, support 2 loads spans 1, 2 and 4.
         For loadCase = 2 To RightRowCount - 1
             node = loadCase
-            load(node - 1, 3 + loadCase - 1) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
-            load(node, 3 + loadCase - 1) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
+            load(node - 1, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
+            load(node, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             For k = node + 2 To RightRowCount - 1 Step 2
-                load(k, 3 + loadCase - 1) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
+                load(k, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             Next
             For k = node - 3 To 1 Step -2
-                load(k, 3 + loadCase - 1) = _supportBoxes(1).Valore + _supportBoxes(2).Valore + _supportBoxes(3).Valore + _supportBoxes(4).Valore
+                load(k, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             Next
         Next
-        cantileverLength(1) = _tileBoxes(1).Valore
-        cantileverLength(2) = _beamBoxes(1).Valore
-        cantileverDeadLoad(1) = _tileBoxes(2).Valore
-        cantileverDeadLoad(2) = _beamBoxes(2).Valore
-        cantileverLiveLoad(1) = _tileBoxes(3).Valore
-        cantileverLiveLoad(2) = _beamBoxes(3).Valore
-        cantileverEndLoad(1) = _tileBoxes(4).Valore
-        cantileverEndLoad(2) = _beamBoxes(4).Valore
+        cantileverLength(1) = _leftCantileverBoxes(1).Valore
+        cantileverLength(2) = _rightCantileverBoxes(1).Valore
+        cantileverDeadLoad(1) = _leftCantileverBoxes(2).Valore
+        cantileverDeadLoad(2) = _rightCantileverBoxes(2).Valore
+        cantileverLiveLoad(1) = _leftCantileverBoxes(3).Valore
+        cantileverLiveLoad(2) = _rightCantileverBoxes(3).Valore
+        cantileverEndLoad(1) = _leftCantileverBoxes(4).Valore
+        cantileverEndLoad(2) = _rightCantileverBoxes(4).Valore
         ' The combo text must end in two digits, which give the tile height; totalHeight is
         ' read the same way.
         cantileverTileHeight(1) = CDbl(cboTavellone_Sbalzo_S.Text.Substring(cboTavellone_Sbalzo_S.Text.Length - 2, 2))
@@ -215,17 +215,17 @@ Partial Public Class SolaiUNIC_SLU
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(393740))
         Print(OutputFileNumber, StringTable.StringTable.GetString(393804))
         For span = 1 To LeftRowCount
-            row(span) = _supportBoxes(1).Valore + _supportBoxes(2).Valore
+            row(span) = _loadBoxes(1).Valore + _loadBoxes(2).Valore
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(393884))
         For span = 1 To LeftRowCount
-            row(span) = _supportBoxes(3).Valore
+            row(span) = _loadBoxes(3).Valore
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(393964))
         For span = 1 To LeftRowCount
-            row(span) = _supportBoxes(4).Valore
+            row(span) = _loadBoxes(4).Valore
         Next
         PrintValuesRow(row, 0, 0)
         For loadCase = 1 To loadCaseCount

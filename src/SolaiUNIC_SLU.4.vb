@@ -130,9 +130,9 @@ Partial Public Class SolaiUNIC_SLU
     End Function
 
     ''' <summary>
-    ''' Calculation is enabled only when SecondaryBoxes(1) is non-zero and, for each of the first ag
-    ''' spans, PrimaryBoxes(o) and SecondaryBoxes(o + 1) are non-zero. The arrays are used from
-    ''' index 1.
+    ''' Calculation is enabled only when SupportWidthBoxes(1) is non-zero and, for each of the first
+    ''' ag spans, SpanLengthBoxes(o) and SupportWidthBoxes(o + 1) are non-zero. The arrays are used
+    ''' from index 1.
     ''' </summary>
     Private Sub ValidateInputs()
         'abilita o disabilita pulsante di calcolo
@@ -144,21 +144,21 @@ Partial Public Class SolaiUNIC_SLU
 
         ' While any box is still Nothing, the button and the note are left unchanged.
         For o = 1 To 6
-            If PrimaryBoxes(o) Is Nothing Then Exit Sub
+            If SpanLengthBoxes(o) Is Nothing Then Exit Sub
         Next
         For o = 1 To 7
-            If SecondaryBoxes(o) Is Nothing Then Exit Sub
+            If SupportWidthBoxes(o) Is Nothing Then Exit Sub
         Next
 
         e = True
 
-        If SecondaryBoxes(1).Valore = 0 Then e = False
+        If SupportWidthBoxes(1).Valore = 0 Then e = False
 
         ag = CInt(GetSpanCountBox().Valore)
         For o = 1 To ag
 
-            If PrimaryBoxes(o).Valore = 0 Then e = False
-            If SecondaryBoxes(o + 1).Valore = 0 Then e = False
+            If SpanLengthBoxes(o).Valore = 0 Then e = False
+            If SupportWidthBoxes(o + 1).Valore = 0 Then e = False
         Next
 
         If e Then

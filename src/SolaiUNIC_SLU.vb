@@ -81,15 +81,15 @@ Partial Public Class SolaiUNIC_SLU
     Private OutputFileNumber As Integer
     ''' <summary>
     ''' In Visual Basic the bound is the upper index, not the count, so this array has seven slots,
-    ''' 0 to 6. The same rule applies to the arrays below: SecondaryBoxes has eight slots, and the
-    ''' others have five or seven.
+    ''' 0 to 6. The same rule applies to the arrays below: SupportWidthBoxes has eight slots, and
+    ''' the others have five or seven.
     ''' </summary>
-    Private PrimaryBoxes(6) As BoxNumerico.BoxNumerico
-    Private SecondaryBoxes(7) As BoxNumerico.BoxNumerico
-    Private _tileBoxes(4) As BoxNumerico.BoxNumerico
-    Private _beamBoxes(4) As BoxNumerico.BoxNumerico
+    Private SpanLengthBoxes(6) As BoxNumerico.BoxNumerico
+    Private SupportWidthBoxes(7) As BoxNumerico.BoxNumerico
+    Private _leftCantileverBoxes(4) As BoxNumerico.BoxNumerico
+    Private _rightCantileverBoxes(4) As BoxNumerico.BoxNumerico
     Private _ncLabels(6) As System.Windows.Forms.Label
-    Private _supportBoxes(4) As BoxNumerico.BoxNumerico
+    Private _loadBoxes(4) As BoxNumerico.BoxNumerico
     ''' <summary>
     ''' These load objects are created once for each form instance, so their values last as long as
     ''' the window is open. _deadLoadsA and _deadLoadsB are separate instances of one type, so
