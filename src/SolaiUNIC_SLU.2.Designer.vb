@@ -12,8 +12,8 @@ Partial Class SolaiUNIC_SLU
     Friend WithEvents StepBox4 As BoxNumerico.BoxNumerico
     Friend WithEvents StepBox3 As BoxNumerico.BoxNumerico
     Friend WithEvents StepBox1 As BoxNumerico.BoxNumerico
-    Friend WithEvents ResultBox3 As BoxNumerico.BoxNumerico
-    Friend WithEvents ResultBox4 As BoxNumerico.BoxNumerico
+    Friend WithEvents DeadLoadsBBox As BoxNumerico.BoxNumerico
+    Friend WithEvents LiveLoadsBox As BoxNumerico.BoxNumerico
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents NoteLabel As System.Windows.Forms.Label

@@ -25,10 +25,10 @@ Partial Public Class SolaiUNIC_SLU
         _ncLabels(5) = NcLabel5
         _ncLabels(6) = NcLabel6
 
-        _loadBoxes(1) = GetResultBox1()
-        _loadBoxes(2) = GetResultBox2()
-        _loadBoxes(3) = GetResultBox3()
-        _loadBoxes(4) = GetResultBox4()
+        _loadBoxes(1) = SelfWeightBox
+        _loadBoxes(2) = DeadLoadsABox
+        _loadBoxes(3) = DeadLoadsBBox
+        _loadBoxes(4) = LiveLoadsBox
 
         _leftCantileverBoxes(1) = GetStepBox1()
         _leftCantileverBoxes(2) = GetStepBox2()
@@ -132,9 +132,9 @@ Partial Public Class SolaiUNIC_SLU
 
     Private Sub ToggleRadioVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RadioOptionA.CheckedChanged, RadioOptionB.CheckedChanged
         If GetOptionRadio().Checked Then
-            GetOptionalBox().Visible = True
+            FirstButton.Visible = True
         Else
-            GetOptionalBox().Visible = False
+            FirstButton.Visible = False
         End If
         ValidateInputs()
     End Sub

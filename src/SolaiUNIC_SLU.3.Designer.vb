@@ -61,18 +61,18 @@ Partial Class SolaiUNIC_SLU
         Me.fraCARICHI = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.fraDISLOCAZIONE = New System.Windows.Forms.GroupBox()
-        Me.ResultBox3 = New BoxNumerico.BoxNumerico()
+        Me.DeadLoadsBBox = New BoxNumerico.BoxNumerico()
         Me.ThirdButton = New System.Windows.Forms.Button()
-        Me.CoverLabel4 = New System.Windows.Forms.Label()
-        Me.ResultBox4 = New BoxNumerico.BoxNumerico()
+        Me.LoadLabel4 = New System.Windows.Forms.Label()
+        Me.LiveLoadsBox = New BoxNumerico.BoxNumerico()
         Me.FourthButton = New System.Windows.Forms.Button()
-        Me.CoverLabel3 = New System.Windows.Forms.Label()
+        Me.LoadLabel3 = New System.Windows.Forms.Label()
         Me.fraCARICHIRIPARTITI = New System.Windows.Forms.GroupBox()
-        Me.ResultBox1 = New BoxNumerico.BoxNumerico()
-        Me.ResultBox2 = New BoxNumerico.BoxNumerico()
-        Me.CoverLabel2 = New System.Windows.Forms.Label()
+        Me.DeadLoadsABox = New BoxNumerico.BoxNumerico()
+        Me.SelfWeightBox = New BoxNumerico.BoxNumerico()
+        Me.LoadLabel2 = New System.Windows.Forms.Label()
         Me.SecondButton = New System.Windows.Forms.Button()
-        Me.CoverLabel1 = New System.Windows.Forms.Label()
+        Me.LoadLabel1 = New System.Windows.Forms.Label()
         Me.fraMATERIALI = New System.Windows.Forms.GroupBox()
         Me.cboTipoDiCls = New System.Windows.Forms.ComboBox()
         Me.cboTavellone = New System.Windows.Forms.ComboBox()
@@ -1042,12 +1042,12 @@ Partial Class SolaiUNIC_SLU
         'fraDISLOCAZIONE
         '
         Me.fraDISLOCAZIONE.BackColor = System.Drawing.Color.Transparent
-        Me.fraDISLOCAZIONE.Controls.Add(Me.ResultBox3)
+        Me.fraDISLOCAZIONE.Controls.Add(Me.DeadLoadsBBox)
         Me.fraDISLOCAZIONE.Controls.Add(Me.ThirdButton)
-        Me.fraDISLOCAZIONE.Controls.Add(Me.CoverLabel4)
-        Me.fraDISLOCAZIONE.Controls.Add(Me.ResultBox4)
+        Me.fraDISLOCAZIONE.Controls.Add(Me.LoadLabel4)
+        Me.fraDISLOCAZIONE.Controls.Add(Me.LiveLoadsBox)
         Me.fraDISLOCAZIONE.Controls.Add(Me.FourthButton)
-        Me.fraDISLOCAZIONE.Controls.Add(Me.CoverLabel3)
+        Me.fraDISLOCAZIONE.Controls.Add(Me.LoadLabel3)
         Me.fraDISLOCAZIONE.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraDISLOCAZIONE.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.fraDISLOCAZIONE.Location = New System.Drawing.Point(8, 96)
@@ -1058,25 +1058,25 @@ Partial Class SolaiUNIC_SLU
         Me.fraDISLOCAZIONE.TabStop = False
         Me.fraDISLOCAZIONE.Text = "Dislocazione carichi (m)"
         '
-        'ResultBox3
+        'DeadLoadsBBox
         '
-        Me.ResultBox3.BackColor = System.Drawing.Color.Chartreuse
-        Me.ResultBox3.ColoreFocus = System.Drawing.Color.Ivory
-        Me.ResultBox3.ConsentiZero = True
-        Me.ResultBox3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResultBox3.Location = New System.Drawing.Point(100, 16)
-        Me.ResultBox3.MantieniColore = False
-        Me.ResultBox3.Name = "ResultBox3"
-        Me.ResultBox3.NumeroCifreDecimali = 2
-        Me.ResultBox3.ReadOnly = True
-        Me.ResultBox3.SempreDecimali = False
-        Me.ResultBox3.Size = New System.Drawing.Size(80, 23)
-        Me.ResultBox3.TabIndex = 114
-        Me.ResultBox3.Text = "0,00"
-        Me.ResultBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ResultBox3.Valore = 0R
-        Me.ResultBox3.ValoreMassimo = 10000.0R
-        Me.ResultBox3.ValoreMinimo = 0R
+        Me.DeadLoadsBBox.BackColor = System.Drawing.Color.Chartreuse
+        Me.DeadLoadsBBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.DeadLoadsBBox.ConsentiZero = True
+        Me.DeadLoadsBBox.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DeadLoadsBBox.Location = New System.Drawing.Point(100, 16)
+        Me.DeadLoadsBBox.MantieniColore = False
+        Me.DeadLoadsBBox.Name = "DeadLoadsBBox"
+        Me.DeadLoadsBBox.NumeroCifreDecimali = 2
+        Me.DeadLoadsBBox.ReadOnly = True
+        Me.DeadLoadsBBox.SempreDecimali = False
+        Me.DeadLoadsBBox.Size = New System.Drawing.Size(80, 23)
+        Me.DeadLoadsBBox.TabIndex = 114
+        Me.DeadLoadsBBox.Text = "0,00"
+        Me.DeadLoadsBBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.DeadLoadsBBox.Valore = 0R
+        Me.DeadLoadsBBox.ValoreMassimo = 10000.0R
+        Me.DeadLoadsBBox.ValoreMinimo = 0R
         '
         'ThirdButton
         '
@@ -1090,39 +1090,39 @@ Partial Class SolaiUNIC_SLU
         Me.ThirdButton.TabIndex = 113
         Me.ThirdButton.UseVisualStyleBackColor = False
         '
-        'CoverLabel4
+        'LoadLabel4
         '
-        Me.CoverLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.CoverLabel4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoverLabel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoverLabel4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoverLabel4.Location = New System.Drawing.Point(4, 16)
-        Me.CoverLabel4.Name = "CoverLabel4"
-        Me.CoverLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoverLabel4.Size = New System.Drawing.Size(85, 23)
-        Me.CoverLabel4.TabIndex = 12
-        Me.CoverLabel4.Text = "Ingombro COR"
-        Me.CoverLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LoadLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel4.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel4.Location = New System.Drawing.Point(4, 16)
+        Me.LoadLabel4.Name = "LoadLabel4"
+        Me.LoadLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel4.Size = New System.Drawing.Size(85, 23)
+        Me.LoadLabel4.TabIndex = 12
+        Me.LoadLabel4.Text = "Ingombro COR"
+        Me.LoadLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ResultBox4
+        'LiveLoadsBox
         '
-        Me.ResultBox4.BackColor = System.Drawing.Color.Chartreuse
-        Me.ResultBox4.ColoreFocus = System.Drawing.Color.Ivory
-        Me.ResultBox4.ConsentiZero = True
-        Me.ResultBox4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResultBox4.Location = New System.Drawing.Point(100, 40)
-        Me.ResultBox4.MantieniColore = False
-        Me.ResultBox4.Name = "ResultBox4"
-        Me.ResultBox4.NumeroCifreDecimali = 2
-        Me.ResultBox4.ReadOnly = True
-        Me.ResultBox4.SempreDecimali = False
-        Me.ResultBox4.Size = New System.Drawing.Size(80, 23)
-        Me.ResultBox4.TabIndex = 112
-        Me.ResultBox4.Text = "0,00"
-        Me.ResultBox4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ResultBox4.Valore = 0R
-        Me.ResultBox4.ValoreMassimo = 10000.0R
-        Me.ResultBox4.ValoreMinimo = 0R
+        Me.LiveLoadsBox.BackColor = System.Drawing.Color.Chartreuse
+        Me.LiveLoadsBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.LiveLoadsBox.ConsentiZero = True
+        Me.LiveLoadsBox.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LiveLoadsBox.Location = New System.Drawing.Point(100, 40)
+        Me.LiveLoadsBox.MantieniColore = False
+        Me.LiveLoadsBox.Name = "LiveLoadsBox"
+        Me.LiveLoadsBox.NumeroCifreDecimali = 2
+        Me.LiveLoadsBox.ReadOnly = True
+        Me.LiveLoadsBox.SempreDecimali = False
+        Me.LiveLoadsBox.Size = New System.Drawing.Size(80, 23)
+        Me.LiveLoadsBox.TabIndex = 112
+        Me.LiveLoadsBox.Text = "0,00"
+        Me.LiveLoadsBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.LiveLoadsBox.Valore = 0R
+        Me.LiveLoadsBox.ValoreMassimo = 10000.0R
+        Me.LiveLoadsBox.ValoreMinimo = 0R
         '
         'FourthButton
         '
@@ -1136,28 +1136,28 @@ Partial Class SolaiUNIC_SLU
         Me.FourthButton.TabIndex = 109
         Me.FourthButton.UseVisualStyleBackColor = False
         '
-        'CoverLabel3
+        'LoadLabel3
         '
-        Me.CoverLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.CoverLabel3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoverLabel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoverLabel3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoverLabel3.Location = New System.Drawing.Point(8, 40)
-        Me.CoverLabel3.Name = "CoverLabel3"
-        Me.CoverLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoverLabel3.Size = New System.Drawing.Size(85, 23)
-        Me.CoverLabel3.TabIndex = 107
-        Me.CoverLabel3.Text = "Ingombro concio"
-        Me.CoverLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LoadLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel3.Location = New System.Drawing.Point(8, 40)
+        Me.LoadLabel3.Name = "LoadLabel3"
+        Me.LoadLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel3.Size = New System.Drawing.Size(85, 23)
+        Me.LoadLabel3.TabIndex = 107
+        Me.LoadLabel3.Text = "Ingombro concio"
+        Me.LoadLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'fraCARICHIRIPARTITI
         '
         Me.fraCARICHIRIPARTITI.BackColor = System.Drawing.Color.Transparent
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.ResultBox1)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.ResultBox2)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoverLabel2)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.DeadLoadsABox)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.SelfWeightBox)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel2)
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.SecondButton)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoverLabel1)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel1)
         Me.fraCARICHIRIPARTITI.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraCARICHIRIPARTITI.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.fraCARICHIRIPARTITI.Location = New System.Drawing.Point(8, 17)
@@ -1168,59 +1168,59 @@ Partial Class SolaiUNIC_SLU
         Me.fraCARICHIRIPARTITI.TabStop = False
         Me.fraCARICHIRIPARTITI.Text = "Carichi ripartiti (daN/m²)"
         '
-        'ResultBox1
+        'DeadLoadsABox
         '
-        Me.ResultBox1.BackColor = System.Drawing.Color.Chartreuse
-        Me.ResultBox1.ColoreFocus = System.Drawing.Color.Ivory
-        Me.ResultBox1.ConsentiZero = True
-        Me.ResultBox1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResultBox1.Location = New System.Drawing.Point(100, 39)
-        Me.ResultBox1.MantieniColore = False
-        Me.ResultBox1.Name = "ResultBox1"
-        Me.ResultBox1.NumeroCifreDecimali = 2
-        Me.ResultBox1.ReadOnly = True
-        Me.ResultBox1.SempreDecimali = False
-        Me.ResultBox1.Size = New System.Drawing.Size(80, 23)
-        Me.ResultBox1.TabIndex = 111
-        Me.ResultBox1.Text = "0,00"
-        Me.ResultBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ResultBox1.Valore = 0R
-        Me.ResultBox1.ValoreMassimo = 10000.0R
-        Me.ResultBox1.ValoreMinimo = 0R
+        Me.DeadLoadsABox.BackColor = System.Drawing.Color.Chartreuse
+        Me.DeadLoadsABox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.DeadLoadsABox.ConsentiZero = True
+        Me.DeadLoadsABox.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DeadLoadsABox.Location = New System.Drawing.Point(100, 39)
+        Me.DeadLoadsABox.MantieniColore = False
+        Me.DeadLoadsABox.Name = "DeadLoadsABox"
+        Me.DeadLoadsABox.NumeroCifreDecimali = 2
+        Me.DeadLoadsABox.ReadOnly = True
+        Me.DeadLoadsABox.SempreDecimali = False
+        Me.DeadLoadsABox.Size = New System.Drawing.Size(80, 23)
+        Me.DeadLoadsABox.TabIndex = 111
+        Me.DeadLoadsABox.Text = "0,00"
+        Me.DeadLoadsABox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.DeadLoadsABox.Valore = 0R
+        Me.DeadLoadsABox.ValoreMassimo = 10000.0R
+        Me.DeadLoadsABox.ValoreMinimo = 0R
         '
-        'ResultBox2
+        'SelfWeightBox
         '
-        Me.ResultBox2.BackColor = System.Drawing.Color.Gold
-        Me.ResultBox2.ColoreFocus = System.Drawing.Color.Ivory
-        Me.ResultBox2.ConsentiZero = True
-        Me.ResultBox2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResultBox2.Location = New System.Drawing.Point(100, 16)
-        Me.ResultBox2.MantieniColore = False
-        Me.ResultBox2.Name = "ResultBox2"
-        Me.ResultBox2.NumeroCifreDecimali = 2
-        Me.ResultBox2.ReadOnly = True
-        Me.ResultBox2.SempreDecimali = False
-        Me.ResultBox2.Size = New System.Drawing.Size(80, 23)
-        Me.ResultBox2.TabIndex = 110
-        Me.ResultBox2.Text = "0,00"
-        Me.ResultBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ResultBox2.Valore = 0R
-        Me.ResultBox2.ValoreMassimo = 10000.0R
-        Me.ResultBox2.ValoreMinimo = 0R
+        Me.SelfWeightBox.BackColor = System.Drawing.Color.Gold
+        Me.SelfWeightBox.ColoreFocus = System.Drawing.Color.Ivory
+        Me.SelfWeightBox.ConsentiZero = True
+        Me.SelfWeightBox.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SelfWeightBox.Location = New System.Drawing.Point(100, 16)
+        Me.SelfWeightBox.MantieniColore = False
+        Me.SelfWeightBox.Name = "SelfWeightBox"
+        Me.SelfWeightBox.NumeroCifreDecimali = 2
+        Me.SelfWeightBox.ReadOnly = True
+        Me.SelfWeightBox.SempreDecimali = False
+        Me.SelfWeightBox.Size = New System.Drawing.Size(80, 23)
+        Me.SelfWeightBox.TabIndex = 110
+        Me.SelfWeightBox.Text = "0,00"
+        Me.SelfWeightBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.SelfWeightBox.Valore = 0R
+        Me.SelfWeightBox.ValoreMassimo = 10000.0R
+        Me.SelfWeightBox.ValoreMinimo = 0R
         '
-        'CoverLabel2
+        'LoadLabel2
         '
-        Me.CoverLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.CoverLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoverLabel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoverLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoverLabel2.Location = New System.Drawing.Point(8, 39)
-        Me.CoverLabel2.Name = "CoverLabel2"
-        Me.CoverLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoverLabel2.Size = New System.Drawing.Size(75, 23)
-        Me.CoverLabel2.TabIndex = 106
-        Me.CoverLabel2.Text = "Peso proprio"
-        Me.CoverLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel2.Location = New System.Drawing.Point(8, 39)
+        Me.LoadLabel2.Name = "LoadLabel2"
+        Me.LoadLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel2.Size = New System.Drawing.Size(75, 23)
+        Me.LoadLabel2.TabIndex = 106
+        Me.LoadLabel2.Text = "Peso proprio"
+        Me.LoadLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'SecondButton
         '
@@ -1234,19 +1234,19 @@ Partial Class SolaiUNIC_SLU
         Me.SecondButton.TabIndex = 108
         Me.SecondButton.UseVisualStyleBackColor = False
         '
-        'CoverLabel1
+        'LoadLabel1
         '
-        Me.CoverLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.CoverLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoverLabel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoverLabel1.ForeColor = System.Drawing.Color.Black
-        Me.CoverLabel1.Location = New System.Drawing.Point(8, 16)
-        Me.CoverLabel1.Name = "CoverLabel1"
-        Me.CoverLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoverLabel1.Size = New System.Drawing.Size(75, 23)
-        Me.CoverLabel1.TabIndex = 105
-        Me.CoverLabel1.Text = "Accidentale"
-        Me.CoverLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel1.ForeColor = System.Drawing.Color.Black
+        Me.LoadLabel1.Location = New System.Drawing.Point(8, 16)
+        Me.LoadLabel1.Name = "LoadLabel1"
+        Me.LoadLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel1.Size = New System.Drawing.Size(75, 23)
+        Me.LoadLabel1.TabIndex = 105
+        Me.LoadLabel1.Text = "Accidentale"
+        Me.LoadLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'fraMATERIALI
         '

@@ -33,10 +33,10 @@ Partial Class SolaiUNIC_SLU
     Friend WithEvents crBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents crBox1 As BoxNumerico.BoxNumerico
     Friend WithEvents extraButton As System.Windows.Forms.Button
-    Public WithEvents CoverLabel3 As System.Windows.Forms.Label
-    Public WithEvents CoverLabel1 As System.Windows.Forms.Label
-    Public WithEvents CoverLabel2 As System.Windows.Forms.Label
-    Public WithEvents CoverLabel4 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel3 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel1 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel2 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel4 As System.Windows.Forms.Label
     Public WithEvents MeasureLabel1 As System.Windows.Forms.Label
     Public WithEvents MeasureLabel3 As System.Windows.Forms.Label
     Public WithEvents MeasureLabel2 As System.Windows.Forms.Label

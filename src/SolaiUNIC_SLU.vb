@@ -57,8 +57,8 @@ Partial Public Class SolaiUNIC_SLU
     Friend WithEvents NumericField12 As BoxNumerico.BoxNumerico
     Friend WithEvents NumericField13 As BoxNumerico.BoxNumerico
     Friend WithEvents NumericField14 As BoxNumerico.BoxNumerico
-    Friend WithEvents ResultBox1 As BoxNumerico.BoxNumerico
-    Friend WithEvents ResultBox2 As BoxNumerico.BoxNumerico
+    Friend WithEvents DeadLoadsABox As BoxNumerico.BoxNumerico
+    Friend WithEvents SelfWeightBox As BoxNumerico.BoxNumerico
     Friend WithEvents SecondButton As System.Windows.Forms.Button
 
     Private _shortSetting1 As Short
@@ -122,8 +122,7 @@ Partial Public Class SolaiUNIC_SLU
     End Sub
 
     ' Gli accessori stanno per i controlli del designer: le luci 1..6 (da sinistra) sono
-    ' NumericField2, 6, 3, 7, 4, 5, gli appoggi 1..7 NumericField8..14; il peso proprio calcolato
-    ' e' ResultBox2 (senza pulsante), i permanenti ResultBox1, accanto al loro pulsante; IN (RadioOptionB) e' la
+    ' NumericField2, 6, 3, 7, 4, 5, gli appoggi 1..7 NumericField8..14; IN (RadioOptionB) e' la
     ' zona sismica, che applica la riduzione e mostra accanto a se' il pulsante del carico sismico.
     Private Function GetPrimaryBox1() As BoxNumerico.BoxNumerico
         Return NumericField2
@@ -164,18 +163,6 @@ Partial Public Class SolaiUNIC_SLU
     Private Function GetSecondaryBox7() As BoxNumerico.BoxNumerico
         Return NumericField14
     End Function
-    Private Function GetResultBox1() As BoxNumerico.BoxNumerico
-        Return ResultBox2
-    End Function
-    Private Function GetResultBox2() As BoxNumerico.BoxNumerico
-        Return ResultBox1
-    End Function
-    Private Function GetResultBox3() As BoxNumerico.BoxNumerico
-        Return ResultBox3
-    End Function
-    Private Function GetResultBox4() As BoxNumerico.BoxNumerico
-        Return ResultBox4
-    End Function
     Private Function GetStepBox1() As BoxNumerico.BoxNumerico
         Return StepBox1
     End Function
@@ -208,9 +195,6 @@ Partial Public Class SolaiUNIC_SLU
     End Function
     Private Function GetReductionOption() As Opzione.opzione
         Return RadioOptionB
-    End Function
-    Private Function GetOptionalBox() As System.Windows.Forms.Button
-        Return FirstButton
     End Function
     Private Function GetNoteLabel() As System.Windows.Forms.Label
         Return NoteLabel
