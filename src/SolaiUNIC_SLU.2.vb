@@ -51,8 +51,8 @@ Partial Public Class SolaiUNIC_SLU
         cboTavellone_Sbalzo_S.SelectedIndex = 2
 
         GetOptionRadio().Checked = True
-        ' Same section-weight computation as RecalculateValue. Keep the two calls in step so the
-        ' default matches later recalculations.
+        ' Same section-weight computation as RecalculateSelfWeight. Keep the two calls in step so
+        ' the default matches later recalculations.
         _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
 
         ' _deadLoadsB is a second instance of the permanent-loads dialog. It keeps only the third
@@ -120,7 +120,7 @@ Partial Public Class SolaiUNIC_SLU
         ValidateInputs()
     End Sub
 
-    Private Sub RecalculateValue(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboTavellone.SelectedIndexChanged, cboSolettina.SelectedIndexChanged
+    Private Sub RecalculateSelfWeight(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cboTavellone.SelectedIndexChanged, cboSolettina.SelectedIndexChanged
         ' SelectedIndexChanged also fires while controls are created and when defaults are
         ' assigned, before the boxes exist.
         If cboSolettina Is Nothing Then Exit Sub
@@ -130,7 +130,7 @@ Partial Public Class SolaiUNIC_SLU
         ValidateInputs()
     End Sub
 
-    Private Sub ToggleRadioVisibility(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RadioOptionA.CheckedChanged, RadioOptionB.CheckedChanged
+    Private Sub ToggleSeismicButton(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RadioOptionA.CheckedChanged, RadioOptionB.CheckedChanged
         If GetOptionRadio().Checked Then
             FirstButton.Visible = True
         Else
@@ -142,7 +142,7 @@ Partial Public Class SolaiUNIC_SLU
         ValidateInputs()
     End Sub
 
-    Private Sub ValidateInputField(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NoteLabel.TextChanged
+    Private Sub RecolorNoteLabel(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NoteLabel.TextChanged
         ' The If guards the Substring below, which needs at least one character.
         If GetNoteLabel().Text = "" Then
             GetNoteLabel().BackColor = Color.Moccasin
@@ -178,7 +178,7 @@ Partial Public Class SolaiUNIC_SLU
         _seismicLoad.ShowDialog()
     End Sub
 
-    Private Sub RefreshSettings(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdCalcola.Click
+    Private Sub OnCalculateClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdCalcola.Click
 
         CalculateDesign()
 

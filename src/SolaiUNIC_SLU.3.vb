@@ -31,22 +31,22 @@ Partial Public Class SolaiUNIC_SLU
         Dim leftZeros(,), rightZeros(,), load(,), supportMoment(,), leftShear(,), rightShear(,), spanMoment(,), secondBarPositions(,), topBarPositions(,), supportBarPositions(,), cantileverBarPositions(,) As Double
         Dim flexibility(,), loadVector(,), bentBarResistance(,), cantileverBarResistance(,) As Double
         ReDim leftZeros(6, 8), rightZeros(6, 8), leftZero(6), rightZero(6), spanLength(6), clearSpan(6), supportWidth(7), leftFace(6), rightFace(6), load(6, 8), cantileverDeadLoad(2), cantileverLiveLoad(2), cantileverEndLoad(2), supportMoment(7, 8), leftShear(6, 8), rightShear(6, 8), spanMoment(6, 8), negativeMoment(6), positiveMoment(6), mainBarDiameter(6), secondBarDiameter(6), topBarDiameter(6), supportBarDiameter(7), cantileverBarDiameter(2), bottomSteelArea(6), topSteelAreas(6), barLength(6), cantileverBarTotal(2), secondBarPositions(6, 4), topBarPositions(6, 2), supportBarPositions(7, 2), cantileverBarPositions(7, 2), bendSpread(6), shiftLength(6), leftBendPoint(6), rightBendPoint(6), bottomSteelStress(6), bottomConcreteStress(6), topSteelStress(6), topConcreteStress(6), leftFullBand(6), rightFullBand(6), leftHalfBand(6), rightHalfBand(6), cantileverLength(2), cantileverOffset(2), cantileverShift(2), cantileverMoment(2), cantileverSectionMoment(2), cantileverShear(2), sectionShear(2), cantileverShearStress(2), sectionShearStress(2), cantileverSteelArea(2), cantileverSteelStress(2), cantileverConcreteStress(2), sectionSteelStress(2), sectionConcreteStress(2), cantileverExtraDiameter(2), cantileverBarLength(2), flexibility(5, 5), loadVector(5, 8), stiffness(6), coefficient(6), topBarResistance(6), bentBarResistance(6, 2), cantileverBarResistance(6, 2), bandWidths(6), rightMaxShear(10), leftMaxShear(10), leftShearStress(10), leftBandShearStress(10), rightShearStress(10), rightBandShearStress(10), shearRow(10), cantileverTileHeight(2), cantileverTopping(2), nodeBottomArea(7), nodeSteelArea(7), nodeMoment(7), nodeExtraArea(7), nodeBarDiameter(7), nodeSteelStress(7), nodeConcreteStress(7), leftNodeBar(7), rightNodeBar(7), leftBandArea(7), leftBandMoment(6), leftHalfMoment(6), rightBandMoment(6), rightHalfMoment(6), leftBandSteel(6), leftBandConcrete(6), leftHalfSteel(6), leftHalfConcrete(6), rightBandSteel(6), rightBandConcrete(6), rightHalfSteel(6), rightHalfConcrete(6), leftHalfArea(7), rightBandArea(7), rightHalfArea(7)
-        ' These set the report's column layout; LineSpacing = 8 + 6 + 4 + 6 = 24.
-        ColumnWidthB = 10 : ColumnWidthC = 10 : BaseX = 40 : MarginLeft = 26 : ColumnOffsetA = 6 : ColumnOffsetB = 4 : ColumnOffsetC = 6 : ColumnWidthA = 8 : LineSpacing = ColumnWidthA + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC
+        ' These set the report's column layout; ColumnStep = 8 + 6 + 4 + 6 = 24.
+        ColumnWidthB = 10 : ColumnWidthC = 10 : BaseX = 40 : MarginLeft = 26 : ColumnOffsetA = 6 : ColumnOffsetB = 4 : ColumnOffsetC = 6 : ColumnWidthA = 8 : ColumnStep = ColumnWidthA + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC
         calcMode = StringTable.StringTable.GetString(391676)
         ribSpacing = 0.4
         ribWidth = 8
         cover = 2
-        LeftRowCount = CShort(GetSpanCountBox().Valore)
+        SpanCount = CShort(GetSpanCountBox().Valore)
         ' With no spans the method exits before the report file is opened.
-        If LeftRowCount = 0 Then MsgBox(StringTable.StringTable.GetString(391682), MsgBoxStyle.Exclamation, StringTable.StringTable.GetString(391792)) : Exit Sub
-        RightRowCount = LeftRowCount + 1
-        innerSupports = LeftRowCount - 1
+        If SpanCount = 0 Then MsgBox(StringTable.StringTable.GetString(391682), MsgBoxStyle.Exclamation, StringTable.StringTable.GetString(391792)) : Exit Sub
+        SupportCount = SpanCount + 1
+        innerSupports = SpanCount - 1
         ' Load case 1 loads every span, case 2 the odd spans, case 3 the even spans, and each
         ' further case one inner support. The arrays allow 6 spans and 8 cases (3 + 5).
         loadCaseCount = 3 + innerSupports
         ApplyReduction = CType(GetReductionOption(), RadioButton).Checked
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             spanLength(span) = SpanLengthBoxes(span).Valore
             supportWidth(span) = SupportWidthBoxes(span).Valore
             ' Support widths are in centimetres, and faces are in metres from the left support
@@ -56,37 +56,37 @@ Partial Public Class SolaiUNIC_SLU
             rightFace(span) = spanLength(span) - SupportWidthBoxes(span + 1).Valore / 2 / 100
             clearSpan(span) = rightFace(span) - leftFace(span)
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             ' Zero spans are rejected before anything divides by span length.
             If spanLength(span) = 0 Then MsgBox(StringTable.StringTable.GetString(391828), MsgBoxStyle.Exclamation, StringTable.StringTable.GetString(391942)) : Exit Sub
         Next
-        supportWidth(LeftRowCount + 1) = SupportWidthBoxes(LeftRowCount + 1).Valore
+        supportWidth(SpanCount + 1) = SupportWidthBoxes(SpanCount + 1).Valore
         ' Stiffness is the same everywhere, so the three-moment coefficients reduce to span
         ' lengths.
-        For span = 1 To LeftRowCount : stiffness(span) = 1 : Next
+        For span = 1 To SpanCount : stiffness(span) = 1 : Next
         For loadCase = 1 To loadCaseCount
-            For span = 1 To LeftRowCount
+            For span = 1 To SpanCount
                 ' Every span in every case carries boxes 1 and 2. Boxes 3 and 4 are added only
                 ' where the pattern loads the span.
                 load(span, loadCase) = _loadBoxes(1).Valore + _loadBoxes(2).Valore
             Next
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             load(span, 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
-        For span = 1 To LeftRowCount Step 2
+        For span = 1 To SpanCount Step 2
             load(span, 2) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
-        For span = 2 To LeftRowCount Step 2
+        For span = 2 To SpanCount Step 2
             load(span, 3) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
         ' Case loadCase + 2 loads both spans next to inner support node, plus every second
         ' span beyond them on each side. With 4 spans, support 2 loads spans 1, 2 and 4.
-        For loadCase = 2 To RightRowCount - 1
+        For loadCase = 2 To SupportCount - 1
             node = loadCase
             load(node - 1, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             load(node, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
-            For k = node + 2 To RightRowCount - 1 Step 2
+            For k = node + 2 To SupportCount - 1 Step 2
                 load(k, 3 + loadCase - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             Next
             For k = node - 3 To 1 Step -2
@@ -109,8 +109,8 @@ Partial Public Class SolaiUNIC_SLU
         cantileverTopping(2) = CDbl(cboSolettina_Sbalzo_D.Text)
         ' The cantilever forces come first because the continuous beam's end moments depend on
         ' them.
-        ComputeSupportForces(cantileverDeadLoad(1), cantileverLiveLoad(1), cantileverEndLoad(1), cantileverLength(1), cantileverMoment(1), cantileverShear(1), leftMomentMax, leftMomentMin)
-        ComputeSupportForces(cantileverDeadLoad(2), cantileverLiveLoad(2), cantileverEndLoad(2), cantileverLength(2), cantileverMoment(2), cantileverShear(2), rightMomentMax, rightMomentMin)
+        ComputeCantileverForces(cantileverDeadLoad(1), cantileverLiveLoad(1), cantileverEndLoad(1), cantileverLength(1), cantileverMoment(1), cantileverShear(1), leftMomentMax, leftMomentMin)
+        ComputeCantileverForces(cantileverDeadLoad(2), cantileverLiveLoad(2), cantileverEndLoad(2), cantileverLength(2), cantileverMoment(2), cantileverShear(2), rightMomentMax, rightMomentMin)
         shearLimit = Formatting.NumberFormatter.GetConcreteProperties(cboTipoDiCls.Text, 0).ShearLimit
         shearLimitMax = Formatting.NumberFormatter.GetConcreteProperties(cboTipoDiCls.Text, 0).ShearLimitMax
         allowableConcrete = Formatting.NumberFormatter.GetConcreteProperties(cboTipoDiCls.Text, 0).AllowableStress
@@ -125,10 +125,10 @@ Partial Public Class SolaiUNIC_SLU
             bondStress = 1.5 * Formatting.NumberFormatter.GetConcreteProperties(cboTipoDiCls.Text, 0).ShearLimit
         End If
         toppingThickness = CDbl(cboSolettina.Text)
-        ' VB turns True into -1, so each comparison adds 0 or its negated factor. DisplayMode
+        ' VB turns True into -1, so each comparison adds 0 or its negated factor. CantileverSides
         ' is 0 with no cantilevers, 1 with only the left one, 2 with only the right one and 3
         ' with both.
-        DisplayMode = -1 * (cantileverLength(1) <> 0) - 2 * (cantileverLength(2) <> 0)
+        CantileverSides = -1 * (cantileverLength(1) <> 0) - 2 * (cantileverLength(2) <> 0)
         runCount = runCount + 1
         If runCount = 1 Then
             OutputFileNumber = FreeFile()
@@ -156,26 +156,26 @@ Partial Public Class SolaiUNIC_SLU
         Print(OutputFileNumber, StringTable.StringTable.GetString(392412))
         PrintValuesRow(clearSpan, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(392492))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = ribSpacing * 100
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(392572))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = totalHeight - toppingThickness
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(392652))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = toppingThickness
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(392732))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = ribWidth
         Next
         PrintValuesRow(row, 0, 0)
-        If DisplayMode <> 0 Then
+        If CantileverSides <> 0 Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(392812), TAB(40), "")
             PrintModeLabels()
             Print(OutputFileNumber, StringTable.StringTable.GetString(392876))
@@ -214,30 +214,30 @@ Partial Public Class SolaiUNIC_SLU
         PrintRowLabels(False)
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(393740))
         Print(OutputFileNumber, StringTable.StringTable.GetString(393804))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = _loadBoxes(1).Valore + _loadBoxes(2).Valore
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(393884))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = _loadBoxes(3).Valore
         Next
         PrintValuesRow(row, 0, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(393964))
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             row(span) = _loadBoxes(4).Valore
         Next
         PrintValuesRow(row, 0, 0)
         For loadCase = 1 To loadCaseCount
             Print(OutputFileNumber, StringTable.StringTable.GetString(394044) & Str(loadCase) & StringTable.StringTable.GetString(394102))
-            For span = 1 To LeftRowCount
+            For span = 1 To SpanCount
                 row(span) = load(span, loadCase)
             Next
             PrintValuesRow(row, 0, 1)
             PrintLine(OutputFileNumber, "")
         Next
         PrintLine(OutputFileNumber, "")
-        Select Case LeftRowCount
+        Select Case SpanCount
             Case 1
                 ' A single span has no unknowns, so its ends take the cantilever moments
                 ' directly. Case 3 repeats case 1.
@@ -263,13 +263,13 @@ Partial Public Class SolaiUNIC_SLU
                     coefficient(i) = 0
                     For k = 1 To innerSupports : flexibility(i, k) = 0 : Next
                 Next
-                coefficient(LeftRowCount) = 0
+                coefficient(SpanCount) = 0
                 For loadCase = 1 To loadCaseCount
                     For i = 1 To innerSupports
                         loadVector(i, loadCase) = 0 : supportMoment(i, loadCase) = 0
                     Next
                 Next
-                For i = 1 To LeftRowCount
+                For i = 1 To SpanCount
                     coefficient(i) = spanLength(i) / stiffness(i)
                 Next
                 For i = 1 To innerSupports
@@ -279,13 +279,13 @@ Partial Public Class SolaiUNIC_SLU
                 Next
                 ' The upper off-diagonal c(i+1) couples support i with support i+1. The loop
                 ' after it copies this entry into the lower half, so the matrix is symmetric.
-                For i = 1 To LeftRowCount - 2
+                For i = 1 To SpanCount - 2
                     flexibility(i, i + 1) = coefficient(i + 1)
                 Next
                 For i = 2 To innerSupports
                     flexibility(i, i - 1) = flexibility(i - 1, i)
                 Next
-                For i = 1 To LeftRowCount
+                For i = 1 To SpanCount
                     ' coefficient is reused in place and now holds −c·L²/4, the load term per
                     ' unit load; L = 5 gives −31.25.
                     coefficient(i) = -coefficient(i) * 0.25 * spanLength(i) ^ 2
@@ -298,20 +298,20 @@ Partial Public Class SolaiUNIC_SLU
                 ' The end moments are already known, so their terms move to the right-hand
                 ' side of the first and last inner equations.
                 loadVector(1, 1) = loadVector(1, 1) - spanLength(1) / stiffness(1) * leftMomentMax
-                loadVector(innerSupports, 1) = loadVector(innerSupports, 1) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMax
+                loadVector(innerSupports, 1) = loadVector(innerSupports, 1) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMax
                 loadVector(1, 2) = loadVector(1, 2) - spanLength(1) / stiffness(1) * leftMomentMin
                 ' An odd span count loads the last span in case 2 and unloads it in case 3.
                 ' From case 2 on, a loaded end span is paired with the Min cantilever moment
                 ' and an unloaded one with Max, while case 1 takes Max at both ends. The end
                 ' moments stored after the solve must repeat the same choice.
-                If LeftRowCount <> Int(LeftRowCount / 2) * 2 Then loadVector(innerSupports, 2) = loadVector(innerSupports, 2) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMin Else loadVector(innerSupports, 2) = loadVector(innerSupports, 2) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMax
+                If SpanCount <> Int(SpanCount / 2) * 2 Then loadVector(innerSupports, 2) = loadVector(innerSupports, 2) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMin Else loadVector(innerSupports, 2) = loadVector(innerSupports, 2) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMax
                 loadVector(1, 3) = loadVector(1, 3) - spanLength(1) / stiffness(1) * leftMomentMax
-                If LeftRowCount <> Int(LeftRowCount / 2) * 2 Then loadVector(innerSupports, 3) = loadVector(innerSupports, 3) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMax Else loadVector(innerSupports, 3) = loadVector(innerSupports, 3) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMin
+                If SpanCount <> Int(SpanCount / 2) * 2 Then loadVector(innerSupports, 3) = loadVector(innerSupports, 3) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMax Else loadVector(innerSupports, 3) = loadVector(innerSupports, 3) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMin
                 For loadCase = 4 To loadCaseCount
                     ' In cases 4 and up, an end span counts as loaded when its load equals the
                     ' case 1 load.
                     If load(1, loadCase) <> load(1, 1) Then loadVector(1, loadCase) = loadVector(1, loadCase) - spanLength(1) / stiffness(1) * leftMomentMax Else loadVector(1, loadCase) = loadVector(1, loadCase) - spanLength(1) / stiffness(1) * leftMomentMin
-                    If load(LeftRowCount, loadCase) <> load(LeftRowCount, 1) Then loadVector(innerSupports, loadCase) = loadVector(innerSupports, loadCase) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMax Else loadVector(innerSupports, loadCase) = loadVector(innerSupports, loadCase) - spanLength(LeftRowCount) / stiffness(LeftRowCount) * rightMomentMin
+                    If load(SpanCount, loadCase) <> load(SpanCount, 1) Then loadVector(innerSupports, loadCase) = loadVector(innerSupports, loadCase) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMax Else loadVector(innerSupports, loadCase) = loadVector(innerSupports, loadCase) - spanLength(SpanCount) / stiffness(SpanCount) * rightMomentMin
                 Next
                 ' The multiply right after this reads flexibility, so InvertMatrix has to
                 ' leave the inverse in it.
@@ -330,16 +330,16 @@ Partial Public Class SolaiUNIC_SLU
                 supportMoment(1, 1) = leftMomentMax
                 supportMoment(innerSupports + 2, 1) = rightMomentMax
                 supportMoment(1, 2) = leftMomentMin
-                If LeftRowCount <> Int(LeftRowCount / 2) * 2 Then supportMoment(innerSupports + 2, 2) = rightMomentMin Else supportMoment(innerSupports + 2, 2) = rightMomentMax
+                If SpanCount <> Int(SpanCount / 2) * 2 Then supportMoment(innerSupports + 2, 2) = rightMomentMin Else supportMoment(innerSupports + 2, 2) = rightMomentMax
                 supportMoment(1, 3) = leftMomentMax
-                If LeftRowCount <> Int(LeftRowCount / 2) * 2 Then supportMoment(innerSupports + 2, 3) = rightMomentMax Else supportMoment(innerSupports + 2, 3) = rightMomentMin
+                If SpanCount <> Int(SpanCount / 2) * 2 Then supportMoment(innerSupports + 2, 3) = rightMomentMax Else supportMoment(innerSupports + 2, 3) = rightMomentMin
                 For loadCase = 4 To loadCaseCount
                     If load(1, loadCase) <> load(1, 1) Then supportMoment(1, loadCase) = leftMomentMax Else supportMoment(1, loadCase) = leftMomentMin
-                    If load(LeftRowCount, loadCase) <> load(LeftRowCount, 1) Then supportMoment(innerSupports + 2, loadCase) = rightMomentMax Else supportMoment(innerSupports + 2, loadCase) = rightMomentMin
+                    If load(SpanCount, loadCase) <> load(SpanCount, 1) Then supportMoment(innerSupports + 2, loadCase) = rightMomentMax Else supportMoment(innerSupports + 2, loadCase) = rightMomentMin
                 Next
         End Select
         For loadCase = 1 To loadCaseCount
-            For span = 1 To LeftRowCount
+            For span = 1 To SpanCount
                 value = load(span, loadCase)
                 ' The left shear follows from statics as q·L/2 minus the moment difference
                 ' over L. With q 6, L 5 and moments −10 and −15, that is 15 − 5/5 = 14, and
@@ -364,7 +364,7 @@ Partial Public Class SolaiUNIC_SLU
                 End Select
             Next
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             For loadCase = 1 To loadCaseCount
                 row(loadCase) = spanMoment(span, loadCase)
             Next
@@ -375,7 +375,7 @@ Partial Public Class SolaiUNIC_SLU
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(394164))
         For loadCase = 1 To loadCaseCount
             Print(OutputFileNumber, StringTable.StringTable.GetString(394228) & Str(loadCase) & StringTable.StringTable.GetString(394286))
-            For node = 1 To RightRowCount
+            For node = 1 To SupportCount
                 row(node) = supportMoment(node, loadCase)
             Next
             PrintNodeValues(row, -1)
@@ -386,7 +386,7 @@ Partial Public Class SolaiUNIC_SLU
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(394354))
         For loadCase = 1 To loadCaseCount
             Print(OutputFileNumber, StringTable.StringTable.GetString(394418) & Str(loadCase) & StringTable.StringTable.GetString(394476))
-            For span = 1 To LeftRowCount
+            For span = 1 To SpanCount
                 row(span) = leftShear(span, loadCase)
             Next
             PrintValuesRow(row, -1, 0)
@@ -397,7 +397,7 @@ Partial Public Class SolaiUNIC_SLU
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(394544))
         For loadCase = 1 To loadCaseCount
             Print(OutputFileNumber, StringTable.StringTable.GetString(394608) & Str(loadCase) & StringTable.StringTable.GetString(394666))
-            For span = 1 To LeftRowCount
+            For span = 1 To SpanCount
                 row(span) = rightShear(span, loadCase)
             Next
             PrintValuesRow(row, -1, 0)
@@ -408,7 +408,7 @@ Partial Public Class SolaiUNIC_SLU
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(394758))
         For loadCase = 1 To loadCaseCount
             Print(OutputFileNumber, StringTable.StringTable.GetString(394822) & Str(loadCase) & StringTable.StringTable.GetString(394880))
-            For span = 1 To LeftRowCount
+            For span = 1 To SpanCount
                 row(span) = spanMoment(span, loadCase)
             Next
             PrintValuesRow(row, -1, 0)
@@ -416,7 +416,7 @@ Partial Public Class SolaiUNIC_SLU
         ' The support moments are cut to 0.85 of their value for a support up to 50 wide, or
         ' 0.75 for a wider one, before the peak is found. The design moment is never below
         ' q·L² / GetTableValue(L). End spans divide by one less, so their floor is higher.
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             If supportWidth(span) <= 50 Then leftReduction = 0.85 Else leftReduction = 0.75
             If supportWidth(span + 1) <= 50 Then rightReduction = 0.85 Else rightReduction = 0.75
             For loadCase = 1 To loadCaseCount
@@ -426,7 +426,7 @@ Partial Public Class SolaiUNIC_SLU
                 maxMomentPosition = leftReaction / load(span, loadCase)
                 If maxMomentPosition > 0 And maxMomentPosition < spanLength(span) Then
                     spanMomentPeak = leftReaction ^ 2 / (2 * load(span, loadCase)) + leftReduction * supportMoment(span, loadCase)
-                    If span = 1 Or span = LeftRowCount Then spanMomentMin = load(span, loadCase) * spanLength(span) ^ 2 / (GetTableValue(spanLength(span)) - 1) Else spanMomentMin = load(span, loadCase) * spanLength(span) ^ 2 / GetTableValue(spanLength(span))
+                    If span = 1 Or span = SpanCount Then spanMomentMin = load(span, loadCase) * spanLength(span) ^ 2 / (GetTableValue(spanLength(span)) - 1) Else spanMomentMin = load(span, loadCase) * spanLength(span) ^ 2 / GetTableValue(spanLength(span))
                     If spanMomentPeak > spanMomentMin Then
                         designMoment(span, loadCase) = spanMomentPeak
                     Else
@@ -434,7 +434,7 @@ Partial Public Class SolaiUNIC_SLU
                         maxMomentPosition = spanLength(span) / 2
                     End If
                 Else
-                    If span = 1 Or span = LeftRowCount Then designMoment(span, loadCase) = load(span, loadCase) * spanLength(span) ^ 2 / (GetTableValue(spanLength(span)) - 1) Else designMoment(span, loadCase) = load(span, loadCase) * spanLength(span) ^ 2 / GetTableValue(spanLength(span))
+                    If span = 1 Or span = SpanCount Then designMoment(span, loadCase) = load(span, loadCase) * spanLength(span) ^ 2 / (GetTableValue(spanLength(span)) - 1) Else designMoment(span, loadCase) = load(span, loadCase) * spanLength(span) ^ 2 / GetTableValue(spanLength(span))
                     maxMomentPosition = spanLength(span) / 2
                 End If
             Next
@@ -490,7 +490,7 @@ Partial Public Class SolaiUNIC_SLU
                     rightBendPoint(span) = Formatting.NumberFormatter.RoundUp(rightBendPoint(span), 5, 2, 1)
             End Select
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             If negativeMoment(span) = 0 Then
                 topSteelAreas(span) = 0 : topSteelStress(span) = 0 : topConcreteStress(span) = 0 : topBarDiameter(span) = 0
             Else
@@ -519,7 +519,7 @@ Partial Public Class SolaiUNIC_SLU
                 topBarResistance(span) = topBarResistance(span) / (100 * ribSpacing)
             End If
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             leftHalfBand(span) = 0
             iteration = 0
             ' Half of the clear span's remainder over whole 0.25 steps goes to each solid
@@ -587,7 +587,7 @@ Partial Public Class SolaiUNIC_SLU
             Loop
             If rightHalfBand(span) <> 0 And leftHalfBand(span) = 0 Then leftHalfBand(span) = 0.125
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
 ' Both band edges are re-checked with half the edge moment. Where a half band exists the section
 ' widens to (40 − 8)/2 + 8 = 24. Any failure widens that side and restarts the check for the same
 ' span from this label.
@@ -637,7 +637,7 @@ checkBands:
         Next
         ' The shear sections use a rib widened by 1.1, which is 9.1.
         widenedWidth = ribWidth + 1.1
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             ' This runs twice so that a half band added only for pairing at the end of the
             ' first pass is in the stresses of the second.
             For k = 1 To 2
@@ -730,7 +730,7 @@ checkBands:
             requiredArea = 0
             secondaryArea = 0
             If cantileverLength(side) <> 0 Then
-                ComputeSupportForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), cantileverLength(side), cantileverMoment(side), cantileverShear(side), dummy, dummy)
+                ComputeCantileverForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), cantileverLength(side), cantileverMoment(side), cantileverShear(side), dummy, dummy)
                 cantileverMoment(side) = cantileverMoment(side) * ribSpacing
                 cantileverShear(side) = cantileverShear(side) * ribSpacing
                 ComputeCubicSection(ribSpacing * 100, ribSpacing * 100, cantileverHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, steelStress, allowableConcrete, cantileverMoment(side) * 100, requiredArea, secondaryArea)
@@ -739,7 +739,7 @@ checkBands:
                 ' and of the last span for the right side, and squaring drops the sign. The
                 ' sum of d² × π / 400 turns millimetre diameters into square centimetres; for
                 ' example, a 12 and an 8 give (144 + 64) × π / 400 ≈ 1.63.
-                value = ((-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2 + (-topBarDiameter(1) * (side = 1)) ^ 2 + (-topBarDiameter(LeftRowCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400
+                value = ((-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(SpanCount) * (side = 2)) ^ 2 + (-topBarDiameter(1) * (side = 1)) ^ 2 + (-topBarDiameter(SpanCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400
                 ' Only the area the end span's bars do not already give is left for the
                 ' cantilever bars to cover.
                 secondaryArea = secondaryArea - value
@@ -798,12 +798,12 @@ checkBands:
                 ComputeSectionResponse(ribSpacing * 100, ribSpacing * 100, cantileverHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, requiredArea, secondaryArea, cantileverMoment(side) * 100, cantileverSteelStress(side), cantileverConcreteStress(side), neutralAxis)
                 cantileverSteelArea(side) = secondaryArea
                 cantileverShearStress(side) = cantileverShear(side) / (ribSpacing * 100 * (2 * cantileverHeight / 3 - cover + neutralAxis / 3))
-                ' The index expression gives support 1 on the left and support RightRowCount
+                ' The index expression gives support 1 on the left and support SupportCount
                 ' on the right. Dividing by 200 turns half the support width from centimetres
                 ' into metres. The offset is the part of (length − 0.1 − half support) that
                 ' does not fill whole 0.25 steps. For example, 1.60 with a 30 support gives
                 ' 1.35, so the offset is 0.10.
-                value = cantileverLength(side) - 0.1 - supportWidth(-1 * (side = 1) - RightRowCount * (side = 2)) / 200
+                value = cantileverLength(side) - 0.1 - supportWidth(-1 * (side = 1) - SupportCount * (side = 2)) / 200
                 cantileverOffset(side) = value - Int(value / 0.25) * 0.25
                 shiftCount = 0
                 requiredArea = Area(cantileverBarDiameter(side))
@@ -812,8 +812,8 @@ checkBands:
                 ' cantileverOffset. The loop leaves only when the rib section (ribWidth) is
                 ' under allowableConcrete.
                 Do
-                    position = cantileverLength(side) - supportWidth(-1 * (side = 1) - RightRowCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
-                    ComputeSupportForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
+                    position = cantileverLength(side) - supportWidth(-1 * (side = 1) - SupportCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
+                    ComputeCantileverForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
                     cantileverSectionMoment(side) = cantileverSectionMoment(side) * ribSpacing
                     ' This check uses ribWidth, the ribbed section just past the solid zone,
                     ' but carries the root steel areas.
@@ -829,8 +829,8 @@ checkBands:
                 ' This loop steps the section the same way for shear. shiftCount carries over
                 ' from the moment loop, so both loops share at most three shift steps.
                 Do
-                    position = cantileverLength(side) - supportWidth(-1 * (side = 1) - RightRowCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
-                    ComputeSupportForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
+                    position = cantileverLength(side) - supportWidth(-1 * (side = 1) - SupportCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
+                    ComputeCantileverForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
                     cantileverSectionMoment(side) = cantileverSectionMoment(side) * ribSpacing
                     sectionShear(side) = sectionShear(side) * ribSpacing
                     ComputeSectionResponse(ribWidth, ribSpacing * 100, cantileverHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, requiredArea, secondaryArea, cantileverSectionMoment(side) * 100, sectionSteelStress(side), sectionConcreteStress(side), neutralAxis)
@@ -846,8 +846,8 @@ checkBands:
                 ' The section is recomputed at the final position because either loop may have
                 ' moved it. The report then shows moment, shear and stresses for the section
                 ' actually chosen.
-                position = cantileverLength(side) - supportWidth(-1 * (side = 1) - RightRowCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
-                ComputeSupportForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
+                position = cantileverLength(side) - supportWidth(-1 * (side = 1) - SupportCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
+                ComputeCantileverForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
                 cantileverSectionMoment(side) = cantileverSectionMoment(side) * ribSpacing
                 sectionShear(side) = sectionShear(side) * ribSpacing
                 ComputeSectionResponse(ribWidth, ribSpacing * 100, cantileverHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, requiredArea, secondaryArea, cantileverSectionMoment(side) * 100, sectionSteelStress(side), sectionConcreteStress(side), neutralAxis)
@@ -855,12 +855,12 @@ checkBands:
         Next
         ' The bottom steel at a support is the smaller of the two adjacent spans' main bars;
         ' an end support uses its own span.
-        For node = 1 To LeftRowCount + 1
+        For node = 1 To SpanCount + 1
             Select Case node
                 Case 1
                     nodeBottomArea(node) = Area(mainBarDiameter(1))
-                Case LeftRowCount + 1
-                    nodeBottomArea(node) = Area(mainBarDiameter(LeftRowCount))
+                Case SpanCount + 1
+                    nodeBottomArea(node) = Area(mainBarDiameter(SpanCount))
                 Case Else
                     If mainBarDiameter(node - 1) >= mainBarDiameter(node) Then
                         nodeBottomArea(node) = Area(mainBarDiameter(node))
@@ -869,7 +869,7 @@ checkBands:
                     End If
             End Select
         Next
-        For node = 1 To LeftRowCount + 1
+        For node = 1 To SpanCount + 1
             For loadCase = 1 To loadCaseCount
                 row(loadCase) = supportMoment(node, loadCase)
             Next
@@ -881,7 +881,7 @@ checkBands:
                 Select Case node
                     Case 1
                         nodeMoment(node) = -spanLength(node) ^ 2 * load(node, 1) * ribSpacing / 14
-                    Case LeftRowCount + 1
+                    Case SpanCount + 1
                         nodeMoment(node) = -spanLength(node - 1) ^ 2 * load(node - 1, 1) * ribSpacing / 14
                 End Select
             End If
@@ -891,11 +891,11 @@ checkBands:
         ' This is the area still needed at each support after the bars already crossing it.
         ' Inner supports count the second and top bars from both sides; end supports count the
         ' end span's bars plus the cantilever bars.
-        For node = 1 To LeftRowCount + 1
+        For node = 1 To SpanCount + 1
             Select Case node
                 Case 1
                     nodeExtraArea(node) = nodeSteelArea(node) - (secondBarDiameter(node) ^ 2 + cantileverBarDiameter(1) ^ 2 + cantileverExtraDiameter(1) ^ 2 + topBarDiameter(node) ^ 2) * 3.141592653589793 / 400
-                Case LeftRowCount + 1
+                Case SpanCount + 1
                     nodeExtraArea(node) = nodeSteelArea(node) - (secondBarDiameter(node - 1) ^ 2 + cantileverBarDiameter(2) ^ 2 + cantileverExtraDiameter(2) ^ 2 + topBarDiameter(node - 1) ^ 2) * 3.141592653589793 / 400
                 Case Else
                     nodeExtraArea(node) = nodeSteelArea(node) - (secondBarDiameter(node - 1) ^ 2 + secondBarDiameter(node) ^ 2 + topBarDiameter(node - 1) ^ 2 + topBarDiameter(node) ^ 2) * 3.141592653589793 / 400
@@ -904,7 +904,7 @@ checkBands:
         ' The extra support bar is none when nothing is missing and 10 under 0.79. Otherwise
         ' it is the next even diameter: 1.2 gives √152.8 ≈ 12.4, then 12, then 14.
         ' nodeExtraArea then becomes that bar's area.
-        For node = 1 To RightRowCount
+        For node = 1 To SupportCount
             Select Case nodeExtraArea(node)
                 Case Is <= 0
                     nodeBarDiameter(node) = 0
@@ -924,30 +924,30 @@ checkBands:
         ' An end support with no extra bar takes the cantilever's extra bar, or 10 when there
         ' is no cantilever.
         If nodeBarDiameter(1) = 0 And cantileverLength(1) <> 0 Then nodeBarDiameter(1) = cantileverExtraDiameter(1)
-        If nodeBarDiameter(LeftRowCount + 1) = 0 And cantileverLength(2) <> 0 Then nodeBarDiameter(LeftRowCount + 1) = cantileverExtraDiameter(2)
+        If nodeBarDiameter(SpanCount + 1) = 0 And cantileverLength(2) <> 0 Then nodeBarDiameter(SpanCount + 1) = cantileverExtraDiameter(2)
         If nodeBarDiameter(1) = 0 And cantileverLength(1) = 0 Then nodeBarDiameter(1) = 10
-        If nodeBarDiameter(LeftRowCount + 1) = 0 And cantileverLength(2) = 0 Then nodeBarDiameter(LeftRowCount + 1) = 10
-        For node = 1 To LeftRowCount + 1
+        If nodeBarDiameter(SpanCount + 1) = 0 And cantileverLength(2) = 0 Then nodeBarDiameter(SpanCount + 1) = 10
+        For node = 1 To SpanCount + 1
             Select Case node
                 Case 1
                     nodeSteelArea(node) = (cantileverBarDiameter(1) ^ 2 + secondBarDiameter(node) ^ 2 + nodeBarDiameter(node) ^ 2 + topBarDiameter(node) ^ 2) * 3.141592653589793 / 400
-                Case LeftRowCount + 1
+                Case SpanCount + 1
                     nodeSteelArea(node) = (cantileverBarDiameter(2) ^ 2 + secondBarDiameter(node - 1) ^ 2 + nodeBarDiameter(node) ^ 2 + topBarDiameter(node - 1) ^ 2) * 3.141592653589793 / 400
                 Case Else
                     nodeSteelArea(node) = (secondBarDiameter(node) ^ 2 + secondBarDiameter(node - 1) ^ 2 + nodeBarDiameter(node) ^ 2 + topBarDiameter(node - 1) ^ 2 + topBarDiameter(node) ^ 2) * 3.141592653589793 / 400
             End Select
         Next
-        For node = 1 To LeftRowCount + 1
+        For node = 1 To SpanCount + 1
             ComputeSectionResponse(ribSpacing * 100, ribSpacing * 100, totalHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, nodeBottomArea(node), nodeSteelArea(node), nodeMoment(node) * 100, nodeSteelStress(node), nodeConcreteStress(node), neutralAxis)
         Next
         ' Each inner support appears twice: as rightNodeBar of the span before and leftNodeBar
         ' of the span after. The two copies grow separately and are merged to the larger
         ' afterwards.
-        For node = 1 To LeftRowCount
+        For node = 1 To SpanCount
             leftNodeBar(node) = nodeBarDiameter(node)
             rightNodeBar(node) = nodeBarDiameter(node + 1)
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
 ' The band edge and half-band edge near the left support are checked. A failure adds 2 to the
 ' support bar (at least 8) and restarts this span from the label.
 checkLeftBar:
@@ -1002,7 +1002,7 @@ checkLeftBar:
                 GoTo checkLeftBar
             End If
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
 checkRightBar:
             position = rightFace(span) - rightFullBand(span)
             If rightHalfBand(span) = 0 Then
@@ -1010,7 +1010,7 @@ checkRightBar:
             Else
                 bandWidth = (ribSpacing * 100 - ribWidth) / 2 + ribWidth
             End If
-            If span = LeftRowCount Then
+            If span = SpanCount Then
                 rightBandArea(span) = (cantileverBarDiameter(2) ^ 2 + rightNodeBar(span) ^ 2 + topBarDiameter(span) ^ 2) * 3.141592653589793 / 400
             Else
                 rightBandArea(span) = (secondBarDiameter(span + 1) ^ 2 + rightNodeBar(span) ^ 2 + topBarDiameter(span) ^ 2 + topBarDiameter(span + 1) ^ 2) * 3.141592653589793 / 400
@@ -1029,7 +1029,7 @@ checkRightBar:
                 GoTo checkRightBar
             End If
             position = rightFace(span) - rightFullBand(span) - rightHalfBand(span)
-            If span = LeftRowCount Then
+            If span = SpanCount Then
                 rightHalfArea(span) = (cantileverBarDiameter(2) ^ 2 + rightNodeBar(span) ^ 2 + topBarDiameter(span) ^ 2) * 3.141592653589793 / 400
             Else
                 rightHalfArea(span) = (secondBarDiameter(span + 1) ^ 2 + rightNodeBar(span) ^ 2 + topBarDiameter(span) ^ 2 + topBarDiameter(span + 1) ^ 2) * 3.141592653589793 / 400
@@ -1044,7 +1044,7 @@ checkRightBar:
             ComputeSectionResponse(ribWidth, ribSpacing * 100, totalHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, nodeBottomArea(span), rightHalfArea(span), rightHalfMoment(span) * 100, rightHalfSteel(span), rightHalfConcrete(span), neutralAxis)
             If rightHalfSteel(span) < steelStress And rightHalfConcrete(span) < allowableConcrete Then
                 bentBarResistance(span, 2) = steelStress * Area(secondBarDiameter(span)) * (2 * totalHeight / 3 - cover + neutralAxis / 3) / (100 * ribSpacing)
-                If span = LeftRowCount Then cantileverBarResistance(LeftRowCount, 2) = steelStress * Area(cantileverBarDiameter(2)) * (2 * totalHeight / 3 - cover + neutralAxis / 3)
+                If span = SpanCount Then cantileverBarResistance(SpanCount, 2) = steelStress * Area(cantileverBarDiameter(2)) * (2 * totalHeight / 3 - cover + neutralAxis / 3)
             Else
                 rightNodeBar(span) = rightNodeBar(span) + 2
                 If rightNodeBar(span) < 8 Then rightNodeBar(span) = 8
@@ -1052,35 +1052,35 @@ checkRightBar:
             End If
         Next
         ' Both copies of each inner support bar are merged to the larger diameter.
-        For span = 2 To LeftRowCount
+        For span = 2 To SpanCount
             If rightNodeBar(span - 1) <> leftNodeBar(span) Then
                 If rightNodeBar(span - 1) > leftNodeBar(span) Then leftNodeBar(span) = rightNodeBar(span - 1) Else rightNodeBar(span - 1) = leftNodeBar(span)
             End If
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             supportBarDiameter(span) = leftNodeBar(span)
         Next
-        supportBarDiameter(LeftRowCount + 1) = rightNodeBar(LeftRowCount)
+        supportBarDiameter(SpanCount + 1) = rightNodeBar(SpanCount)
         ' Support areas and stresses are recomputed with the merged bars; these are the
         ' printed values.
-        For node = 1 To RightRowCount
+        For node = 1 To SupportCount
             Select Case node
                 Case 1
                     nodeSteelArea(node) = (cantileverBarDiameter(1) ^ 2 + secondBarDiameter(node) ^ 2 + supportBarDiameter(node) ^ 2 + topBarDiameter(node) ^ 2) * 3.141592653589793 / 400
-                Case RightRowCount
+                Case SupportCount
                     nodeSteelArea(node) = (cantileverBarDiameter(2) ^ 2 + secondBarDiameter(node - 1) ^ 2 + supportBarDiameter(node) ^ 2 + topBarDiameter(node - 1) ^ 2) * 3.141592653589793 / 400
                 Case Else
                     nodeSteelArea(node) = (secondBarDiameter(node) ^ 2 + secondBarDiameter(node - 1) ^ 2 + supportBarDiameter(node) ^ 2 + topBarDiameter(node - 1) ^ 2 + topBarDiameter(node) ^ 2) * 3.141592653589793 / 400
             End Select
         Next
-        For node = 1 To RightRowCount
+        For node = 1 To SupportCount
             For loadCase = 1 To loadCaseCount
                 row(loadCase) = supportMoment(node, loadCase)
             Next
             Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, dummy, value, _shortSetting1, _shortSetting1)
             nodeMoment(node) = value * ribSpacing
             If nodeMoment(node) = 0 And node = 1 Then nodeMoment(node) = -spanLength(node) ^ 2 * load(node, 1) * ribSpacing / 14
-            If nodeMoment(node) = 0 And node = LeftRowCount + 1 Then nodeMoment(node) = -spanLength(node - 1) ^ 2 * load(node - 1, 1) * ribSpacing / 14
+            If nodeMoment(node) = 0 And node = SpanCount + 1 Then nodeMoment(node) = -spanLength(node - 1) ^ 2 * load(node - 1, 1) * ribSpacing / 14
             ComputeSectionResponse(ribSpacing * 100, ribSpacing * 100, totalHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, nodeBottomArea(node), nodeSteelArea(node), nodeMoment(node) * 100, nodeSteelStress(node), nodeConcreteStress(node), neutralAxis)
         Next
         For side = 1 To 2
@@ -1089,19 +1089,19 @@ checkRightBar:
                 requiredArea = Area(cantileverBarDiameter(side))
                 ' The final root area is the end span's second and top bars, plus the
                 ' cantilever bar, plus the end support bar.
-                secondaryArea = ((-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2 + (-topBarDiameter(1) * (side = 1)) ^ 2 + (-topBarDiameter(LeftRowCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 + cantileverBarDiameter(side) ^ 2 * 3.141592653589793 / 400 + supportBarDiameter(-1 * (side = 1) - RightRowCount * (side = 2)) ^ 2 * 3.141592653589793 / 400
+                secondaryArea = ((-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(SpanCount) * (side = 2)) ^ 2 + (-topBarDiameter(1) * (side = 1)) ^ 2 + (-topBarDiameter(SpanCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 + cantileverBarDiameter(side) ^ 2 * 3.141592653589793 / 400 + supportBarDiameter(-1 * (side = 1) - SupportCount * (side = 2)) ^ 2 * 3.141592653589793 / 400
                 ComputeSectionResponse(ribSpacing * 100, ribSpacing * 100, cantileverHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, requiredArea, secondaryArea, cantileverMoment(side) * 100, cantileverSteelStress(side), cantileverConcreteStress(side), neutralAxis)
                 cantileverSteelArea(side) = secondaryArea
-                position = cantileverLength(side) - supportWidth(-1 * (side = 1) - RightRowCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
-                ComputeSupportForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
+                position = cantileverLength(side) - supportWidth(-1 * (side = 1) - SupportCount * (side = 2)) / 200 - cantileverOffset(side) - cantileverShift(side)
+                ComputeCantileverForces(cantileverDeadLoad(side), cantileverLiveLoad(side), cantileverEndLoad(side), position, cantileverSectionMoment(side), sectionShear(side), dummy, dummy)
                 cantileverSectionMoment(side) = cantileverSectionMoment(side) * ribSpacing
                 sectionShear(side) = sectionShear(side) * ribSpacing
                 ComputeSectionResponse(ribWidth, ribSpacing * 100, cantileverHeight, cover, toppingThickness, Formatting.NumberFormatter.HomogenizationFactor, requiredArea, secondaryArea, cantileverSectionMoment(side) * 100, sectionSteelStress(side), sectionConcreteStress(side), neutralAxis)
                 ' The lever arm comes from the last section response, the one at the shifted
                 ' section.
                 leverArm = 2 * cantileverHeight / 3 - cover + neutralAxis / 3
-                If -secondBarDiameter(1) * (side = 1) + -secondBarDiameter(LeftRowCount) * (side = 2) = 0 Then
-                    secondBarPositions(-(side = 1) - LeftRowCount * (side = 2), side) = 0
+                If -secondBarDiameter(1) * (side = 1) + -secondBarDiameter(SpanCount) * (side = 2) = 0 Then
+                    secondBarPositions(-(side = 1) - SpanCount * (side = 2), side) = 0
                 Else
                     If ApplyReduction Then
                         ' value is the root of the cantilever moment set equal to what the
@@ -1113,41 +1113,41 @@ checkRightBar:
                     End If
                     ' The second bar runs 0.15 past the computed point and never ends inside
                     ' the solid zone (offset + shift).
-                    secondBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 4 * (side = 2)) = cantileverLength(side) - value + 0.15
-                    If secondBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 4 * (side = 2)) < cantileverOffset(side) + cantileverShift(side) Then
-                        secondBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 4 * (side = 2)) = cantileverOffset(side) + cantileverShift(side) + 0.15
+                    secondBarPositions(-(side = 1) - SpanCount * (side = 2), -(side = 1) - 4 * (side = 2)) = cantileverLength(side) - value + 0.15
+                    If secondBarPositions(-(side = 1) - SpanCount * (side = 2), -(side = 1) - 4 * (side = 2)) < cantileverOffset(side) + cantileverShift(side) Then
+                        secondBarPositions(-(side = 1) - SpanCount * (side = 2), -(side = 1) - 4 * (side = 2)) = cantileverOffset(side) + cantileverShift(side) + 0.15
                     End If
                 End If
                 ' From here cantileverExtraDiameter holds the final end support bar, not the
                 ' one picked from the area table.
-                cantileverExtraDiameter(side) = supportBarDiameter(-1 * (side = 1) - RightRowCount * (side = 2))
+                cantileverExtraDiameter(side) = supportBarDiameter(-1 * (side = 1) - SupportCount * (side = 2))
                 If cantileverExtraDiameter(side) = 0 Then
                     cantileverBarLength(side) = 0
                 Else
                     If ApplyReduction Then
-                        SolveQuadratic((cantileverDeadLoad(side) + cantileverLiveLoad(side) + 0.4 * (cantileverDeadLoad(side) + 0.33 * cantileverLiveLoad(side))) * 0.5, cantileverEndLoad(side) + 0.4 * cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
+                        SolveQuadratic((cantileverDeadLoad(side) + cantileverLiveLoad(side) + 0.4 * (cantileverDeadLoad(side) + 0.33 * cantileverLiveLoad(side))) * 0.5, cantileverEndLoad(side) + 0.4 * cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(SpanCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
                     Else
-                        SolveQuadratic(cantileverDeadLoad(side) + cantileverLiveLoad(side), cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
+                        SolveQuadratic(cantileverDeadLoad(side) + cantileverLiveLoad(side), cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(SpanCount) * (side = 2)) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
                     End If
                     cantileverBarLength(side) = cantileverLength(side) - value
                     If cantileverBarLength(side) < cantileverOffset(side) + cantileverShift(side) Then cantileverBarLength(side) = cantileverOffset(side) + cantileverShift(side)
                 End If
-                If -topBarDiameter(1) * (side = 1) + -topBarDiameter(LeftRowCount) * (side = 2) = 0 Then
-                    topBarPositions(-(side = 1) - LeftRowCount * (side = 2), side) = 0
+                If -topBarDiameter(1) * (side = 1) + -topBarDiameter(SpanCount) * (side = 2) = 0 Then
+                    topBarPositions(-(side = 1) - SpanCount * (side = 2), side) = 0
                 Else
                     If ApplyReduction Then
-                        SolveQuadratic((cantileverDeadLoad(side) + cantileverLiveLoad(side) + 0.4 * (cantileverDeadLoad(side) + 0.33 * cantileverLiveLoad(side))) * 0.5, cantileverEndLoad(side) + 0.4 * cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2 + cantileverExtraDiameter(side) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
+                        SolveQuadratic((cantileverDeadLoad(side) + cantileverLiveLoad(side) + 0.4 * (cantileverDeadLoad(side) + 0.33 * cantileverLiveLoad(side))) * 0.5, cantileverEndLoad(side) + 0.4 * cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(SpanCount) * (side = 2)) ^ 2 + cantileverExtraDiameter(side) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
                     Else
-                        SolveQuadratic(cantileverDeadLoad(side) + cantileverLiveLoad(side), cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(LeftRowCount) * (side = 2)) ^ 2 + cantileverExtraDiameter(side) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
+                        SolveQuadratic(cantileverDeadLoad(side) + cantileverLiveLoad(side), cantileverEndLoad(side), -steelStress * leverArm * (cantileverBarDiameter(side) ^ 2 + (-secondBarDiameter(1) * (side = 1)) ^ 2 + (-secondBarDiameter(SpanCount) * (side = 2)) ^ 2 + cantileverExtraDiameter(side) ^ 2) * 3.141592653589793 / 400 / 100 * (1 / ribSpacing), dummy, value)
                     End If
-                    topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverLength(side) - value
-                    If topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) < cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - RightRowCount * (side = 2)) / 200 Then
-                        topBarPositions(-(side = 1) - LeftRowCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - RightRowCount * (side = 2)) / 200
+                    topBarPositions(-(side = 1) - SpanCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverLength(side) - value
+                    If topBarPositions(-(side = 1) - SpanCount * (side = 2), -(side = 1) - 2 * (side = 2)) < cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - SupportCount * (side = 2)) / 200 Then
+                        topBarPositions(-(side = 1) - SpanCount * (side = 2), -(side = 1) - 2 * (side = 2)) = cantileverOffset(side) + cantileverShift(side) + supportWidth(-(side = 1) - SupportCount * (side = 2)) / 200
                     End If
                 End If
             End If
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             For loadCase = 1 To loadCaseCount
                 ' The top bar's cut-off is where −q·x²/2 + V_left·x + M_left +
                 ' topBarResistance = 0, meaning the hogging moment has fallen to what the top
@@ -1170,18 +1170,18 @@ checkRightBar:
         Next
         ' Ends 1 and 4 of the second bar reach the cut-off points in the neighbouring spans;
         ' ends 2 and 3 are the bend points.
-        For span = 2 To LeftRowCount - 1
+        For span = 2 To SpanCount - 1
             secondBarPositions(span, 1) = rightZero(span - 1)
             secondBarPositions(span, 4) = leftZero(span + 1)
         Next
-        If LeftRowCount > 1 Then secondBarPositions(1, 4) = leftZero(2)
-        If LeftRowCount > 1 Then secondBarPositions(LeftRowCount, 1) = rightZero(LeftRowCount - 1)
-        For span = 1 To LeftRowCount
+        If SpanCount > 1 Then secondBarPositions(1, 4) = leftZero(2)
+        If SpanCount > 1 Then secondBarPositions(SpanCount, 1) = rightZero(SpanCount - 1)
+        For span = 1 To SpanCount
             Select Case span
                 Case 1
                     secondBarPositions(span, 2) = leftBendPoint(span)
                     secondBarPositions(span, 3) = rightBendPoint(span)
-                Case LeftRowCount
+                Case SpanCount
                     secondBarPositions(span, 2) = leftBendPoint(span)
                     secondBarPositions(span, 3) = rightBendPoint(span)
                 Case Else
@@ -1189,29 +1189,29 @@ checkRightBar:
                     secondBarPositions(span, 3) = rightBendPoint(span)
             End Select
         Next
-        For span = 2 To LeftRowCount - 1
+        For span = 2 To SpanCount - 1
             ' Ends 1 and 4 are never shorter than the neighbouring span's full and half bands
             ' plus half the support width.
             If secondBarPositions(span, 1) < rightFullBand(span - 1) + rightHalfBand(span - 1) + supportWidth(span) / 200 Then secondBarPositions(span, 1) = rightFullBand(span - 1) + rightHalfBand(span - 1) + supportWidth(span) / 200
             If secondBarPositions(span, 4) < leftFullBand(span + 1) + leftHalfBand(span + 1) + supportWidth(span + 1) / 200 Then secondBarPositions(span, 4) = leftFullBand(span + 1) + leftHalfBand(span + 1) + supportWidth(span + 1) / 200
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             ' Since True is -1, this adds 10·d/100 for diameters over 15 and 0.15 otherwise;
             ' 12 adds 0.15 and 16 adds 1.6.
             secondBarPositions(span, 1) = secondBarPositions(span, 1) + (-10 * secondBarDiameter(span) * (secondBarDiameter(span) > 15) - 15 * (secondBarDiameter(span) <= 15)) / 100
             secondBarPositions(span, 4) = secondBarPositions(span, 4) + (-10 * secondBarDiameter(span) * (secondBarDiameter(span) > 15) - 15 * (secondBarDiameter(span) <= 15)) / 100
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             secondBarPositions(span, 1) = Formatting.NumberFormatter.RoundUp(secondBarPositions(span, 1), 5, 2, 1)
             secondBarPositions(span, 2) = Formatting.NumberFormatter.RoundUp(secondBarPositions(span, 2), 5, 2, 1)
             secondBarPositions(span, 3) = Formatting.NumberFormatter.RoundUp(secondBarPositions(span, 3), 5, 2, 1)
             secondBarPositions(span, 4) = Formatting.NumberFormatter.RoundUp(secondBarPositions(span, 4), 5, 2, 1)
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             topBarPositions(span, 1) = Formatting.NumberFormatter.RoundUp(topBarPositions(span, 1), 5, 2, 1)
             topBarPositions(span, 2) = Formatting.NumberFormatter.RoundUp(topBarPositions(span, 2), 5, 2, 1)
         Next
-        For span = 2 To LeftRowCount
+        For span = 2 To SpanCount
             For loadCase = 1 To loadCaseCount
                 ' The top bar reaches into the next span until the moment falls to the top bar
                 ' plus the previous span's bent bar resistance.
@@ -1224,10 +1224,10 @@ checkRightBar:
             Next
             Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, leftZero(span), dummy, _shortSetting1, _shortSetting1)
         Next
-        For span = 2 To LeftRowCount
+        For span = 2 To SpanCount
             If topBarDiameter(span - 1) <> 0 Then topBarPositions(span - 1, 2) = leftZero(span) Else topBarPositions(span - 1, 2) = 0
         Next
-        For span = 1 To LeftRowCount - 1
+        For span = 1 To SpanCount - 1
             For loadCase = 1 To loadCaseCount
                 SolveQuadratic(-load(span, loadCase) / 2, leftShear(span, loadCase), supportMoment(span, loadCase) + topBarResistance(span) + bentBarResistance(span + 1, 2), leftZeros(span, loadCase), rightZeros(span, loadCase))
                 If rightZeros(span, loadCase) > spanLength(span) Then rightZeros(span, loadCase) = spanLength(span)
@@ -1238,20 +1238,20 @@ checkRightBar:
             Next
             Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, rightZero(span), dummy, _shortSetting1, _shortSetting1)
         Next
-        For span = 1 To LeftRowCount - 1
+        For span = 1 To SpanCount - 1
             If topBarDiameter(span + 1) <> 0 Then topBarPositions(span + 1, 1) = rightZero(span) Else topBarPositions(span + 1, 1) = 0
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             ' The anchorage is d·σ/(4·τ), divided by 1000. A 12 bar with σ 2200 and τ 18 adds
             ' 12·2200/72/1000 ≈ 0.37.
             topBarPositions(span, 1) = topBarPositions(span, 1) + topBarDiameter(span) * steelStress / (4 * bondStress) / 1000
             topBarPositions(span, 2) = topBarPositions(span, 2) + topBarDiameter(span) * steelStress / (4 * bondStress) / 1000
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             topBarPositions(span, 1) = Formatting.NumberFormatter.RoundUp(topBarPositions(span, 1), 5, 2, 1)
             topBarPositions(span, 2) = Formatting.NumberFormatter.RoundUp(topBarPositions(span, 2), 5, 2, 1)
         Next
-        For span = 1 To LeftRowCount
+        For span = 1 To SpanCount
             ' A main bar is the span plus half of each support width, converted from
             ' centimetres. A 5 m span between 30 and 40 supports gives 5.35.
             If mainBarDiameter(span) <> 0 Then barLength(span) = spanLength(span) + 0.5 * (supportWidth(span) + supportWidth(span + 1)) / 100 Else barLength(span) = 0
@@ -1273,32 +1273,32 @@ checkRightBar:
         Else
             cantileverBarPositions(1, 2) = 0
         End If
-        If cantileverLength(2) <> 0 Then cantileverBarPositions(RightRowCount, 2) = cantileverLength(2) - 0.02 Else cantileverBarPositions(RightRowCount, 2) = 0
+        If cantileverLength(2) <> 0 Then cantileverBarPositions(SupportCount, 2) = cantileverLength(2) - 0.02 Else cantileverBarPositions(SupportCount, 2) = 0
         If cantileverLength(2) <> 0 Then
             For loadCase = 1 To loadCaseCount
-                SolveQuadratic(-load(RightRowCount - 1, loadCase) / 2, leftShear(RightRowCount - 1, loadCase), supportMoment(RightRowCount - 1, loadCase) + topBarResistance(RightRowCount - 1), leftZeros(RightRowCount - 1, loadCase), rightZeros(RightRowCount - 1, loadCase))
-                If rightZeros(RightRowCount - 1, loadCase) > spanLength(RightRowCount - 1) Then rightZeros(RightRowCount - 1, loadCase) = spanLength(RightRowCount - 1)
-                If rightZeros(RightRowCount - 1, loadCase) <= 0 Then rightZeros(RightRowCount - 1, loadCase) = 0
+                SolveQuadratic(-load(SupportCount - 1, loadCase) / 2, leftShear(SupportCount - 1, loadCase), supportMoment(SupportCount - 1, loadCase) + topBarResistance(SupportCount - 1), leftZeros(SupportCount - 1, loadCase), rightZeros(SupportCount - 1, loadCase))
+                If rightZeros(SupportCount - 1, loadCase) > spanLength(SupportCount - 1) Then rightZeros(SupportCount - 1, loadCase) = spanLength(SupportCount - 1)
+                If rightZeros(SupportCount - 1, loadCase) <= 0 Then rightZeros(SupportCount - 1, loadCase) = 0
             Next
             For loadCase = 1 To loadCaseCount
-                row(loadCase) = spanLength(RightRowCount - 1) - rightZeros(RightRowCount - 1, loadCase)
+                row(loadCase) = spanLength(SupportCount - 1) - rightZeros(SupportCount - 1, loadCase)
             Next
-            Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, cantileverBarPositions(RightRowCount, 1), dummy, _shortSetting1, _shortSetting1)
-            If cantileverBarPositions(RightRowCount, 1) < rightFullBand(RightRowCount - 1) + rightHalfBand(RightRowCount - 1) Then cantileverBarPositions(RightRowCount, 1) = rightFullBand(RightRowCount - 1) + rightHalfBand(RightRowCount - 1)
+            Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, cantileverBarPositions(SupportCount, 1), dummy, _shortSetting1, _shortSetting1)
+            If cantileverBarPositions(SupportCount, 1) < rightFullBand(SupportCount - 1) + rightHalfBand(SupportCount - 1) Then cantileverBarPositions(SupportCount, 1) = rightFullBand(SupportCount - 1) + rightHalfBand(SupportCount - 1)
         Else
-            cantileverBarPositions(RightRowCount, 1) = 0
+            cantileverBarPositions(SupportCount, 1) = 0
         End If
         If cantileverBarPositions(1, 2) <> 0 Then cantileverBarPositions(1, 2) = cantileverBarPositions(1, 2) + (-10 * cantileverBarDiameter(1) * (cantileverBarDiameter(1) > 15) - 15 * (cantileverBarDiameter(1) <= 15)) / 100
-        If cantileverBarPositions(RightRowCount, 1) <> 0 Then cantileverBarPositions(RightRowCount, 1) = cantileverBarPositions(RightRowCount, 1) + (-10 * cantileverBarDiameter(2) * (cantileverBarDiameter(2) > 15) - 15 * (cantileverBarDiameter(2) <= 15)) / 100
+        If cantileverBarPositions(SupportCount, 1) <> 0 Then cantileverBarPositions(SupportCount, 1) = cantileverBarPositions(SupportCount, 1) + (-10 * cantileverBarDiameter(2) * (cantileverBarDiameter(2) > 15) - 15 * (cantileverBarDiameter(2) <= 15)) / 100
         If cantileverBarPositions(1, 2) <> 0 Then cantileverBarPositions(1, 2) = Formatting.NumberFormatter.RoundUp(cantileverBarPositions(1, 2), 5, 2, 1)
-        If cantileverBarPositions(RightRowCount, 1) <> 0 Then cantileverBarPositions(RightRowCount, 1) = Formatting.NumberFormatter.RoundUp(cantileverBarPositions(RightRowCount, 1), 5, 2, 1)
+        If cantileverBarPositions(SupportCount, 1) <> 0 Then cantileverBarPositions(SupportCount, 1) = Formatting.NumberFormatter.RoundUp(cantileverBarPositions(SupportCount, 1), 5, 2, 1)
         ' The total adds the two runs, the outer run again less the full support width plus
         ' 0.1, and (depth − 0.06) / 100.
         cantileverBarTotal(1) = cantileverBarPositions(1, 1) + cantileverBarPositions(1, 2) + (cantileverBarPositions(1, 1) - supportWidth(1) / 100 + 0.1) + (cantileverTileHeight(1) + cantileverTopping(1) - 0.03 - 0.03) / 100
-        cantileverBarTotal(2) = cantileverBarPositions(RightRowCount, 2) + cantileverBarPositions(RightRowCount, 1) + (cantileverBarPositions(RightRowCount, 2) - supportWidth(RightRowCount) / 100 + 0.1) + (cantileverTileHeight(2) + cantileverTopping(2) - 0.03 - 0.03) / 100
+        cantileverBarTotal(2) = cantileverBarPositions(SupportCount, 2) + cantileverBarPositions(SupportCount, 1) + (cantileverBarPositions(SupportCount, 2) - supportWidth(SupportCount) / 100 + 0.1) + (cantileverTileHeight(2) + cantileverTopping(2) - 0.03 - 0.03) / 100
         cantileverBarTotal(1) = Formatting.NumberFormatter.RoundUp(cantileverBarTotal(1), 5, 2, 1)
         cantileverBarTotal(2) = Formatting.NumberFormatter.RoundUp(cantileverBarTotal(2), 5, 2, 1)
-        For span = 2 To LeftRowCount
+        For span = 2 To SpanCount
             For loadCase = 1 To loadCaseCount
                 SolveQuadratic(-load(span, loadCase) / 2, leftShear(span, loadCase), supportMoment(span, loadCase) + topBarResistance(span) + bentBarResistance(span, 1), leftZeros(span, loadCase), rightZeros(span, loadCase))
                 If leftZeros(span, loadCase) < 0 Then leftZeros(span, loadCase) = 0
@@ -1309,10 +1309,10 @@ checkRightBar:
             Next
             Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, leftZero(span), dummy, _shortSetting1, _shortSetting1)
         Next
-        For node = 2 To RightRowCount - 1
+        For node = 2 To SupportCount - 1
             If supportBarDiameter(node) <> 0 Then supportBarPositions(node, 2) = leftZero(node) Else supportBarPositions(node, 2) = 0
         Next
-        For span = 1 To LeftRowCount - 1
+        For span = 1 To SpanCount - 1
             For loadCase = 1 To loadCaseCount
                 SolveQuadratic(-load(span, loadCase) / 2, leftShear(span, loadCase), supportMoment(span, loadCase) + topBarResistance(span) + bentBarResistance(span, 2), leftZeros(span, loadCase), rightZeros(span, loadCase))
                 If rightZeros(span, loadCase) > spanLength(span) Then rightZeros(span, loadCase) = spanLength(span)
@@ -1323,7 +1323,7 @@ checkRightBar:
             Next
             Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, rightZero(span), dummy, _shortSetting1, _shortSetting1)
         Next
-        For node = 2 To RightRowCount - 1
+        For node = 2 To SupportCount - 1
             If supportBarDiameter(node) <> 0 Then supportBarPositions(node, 1) = rightZero(node - 1) Else supportBarPositions(node, 1) = 0
         Next
         ' At the left end the outward length is the cantilever bar length. The inward length
@@ -1346,23 +1346,23 @@ checkRightBar:
             supportBarPositions(1, 1) = 0
             supportBarPositions(1, 1) = 0
         End If
-        If supportBarDiameter(RightRowCount) <> 0 Then
+        If supportBarDiameter(SupportCount) <> 0 Then
             For loadCase = 1 To loadCaseCount
-                SolveQuadratic(-load(RightRowCount - 1, loadCase) / 2, leftShear(RightRowCount - 1, loadCase), supportMoment(RightRowCount - 1, loadCase) + topBarResistance(RightRowCount - 1) + cantileverBarResistance(RightRowCount - 1, 2) / 100 * 1 / ribSpacing, leftZeros(RightRowCount - 1, loadCase), rightZeros(RightRowCount - 1, loadCase))
-                If rightZeros(RightRowCount - 1, loadCase) > spanLength(RightRowCount - 1) Then rightZeros(RightRowCount - 1, loadCase) = spanLength(RightRowCount - 1)
-                If rightZeros(RightRowCount - 1, loadCase) < 0 Then rightZeros(RightRowCount - 1, loadCase) = 0
+                SolveQuadratic(-load(SupportCount - 1, loadCase) / 2, leftShear(SupportCount - 1, loadCase), supportMoment(SupportCount - 1, loadCase) + topBarResistance(SupportCount - 1) + cantileverBarResistance(SupportCount - 1, 2) / 100 * 1 / ribSpacing, leftZeros(SupportCount - 1, loadCase), rightZeros(SupportCount - 1, loadCase))
+                If rightZeros(SupportCount - 1, loadCase) > spanLength(SupportCount - 1) Then rightZeros(SupportCount - 1, loadCase) = spanLength(SupportCount - 1)
+                If rightZeros(SupportCount - 1, loadCase) < 0 Then rightZeros(SupportCount - 1, loadCase) = 0
             Next
             For loadCase = 1 To loadCaseCount
-                row(loadCase) = spanLength(RightRowCount - 1) - rightZeros(RightRowCount - 1, loadCase)
+                row(loadCase) = spanLength(SupportCount - 1) - rightZeros(SupportCount - 1, loadCase)
             Next
-            Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, rightZero(RightRowCount - 1), dummy, _shortSetting1, _shortSetting1)
-            supportBarPositions(RightRowCount, 1) = rightZero(RightRowCount - 1)
-            supportBarPositions(RightRowCount, 2) = cantileverBarLength(2)
+            Formatting.NumberFormatter.GetEnvelope(row, loadCaseCount, rightZero(SupportCount - 1), dummy, _shortSetting1, _shortSetting1)
+            supportBarPositions(SupportCount, 1) = rightZero(SupportCount - 1)
+            supportBarPositions(SupportCount, 2) = cantileverBarLength(2)
         Else
-            supportBarPositions(RightRowCount, 1) = 0
-            supportBarPositions(RightRowCount, 1) = 0
+            supportBarPositions(SupportCount, 1) = 0
+            supportBarPositions(SupportCount, 1) = 0
         End If
-        For node = 1 To RightRowCount
+        For node = 1 To SupportCount
             If supportBarDiameter(node) <> 0 Then
                 ' This is the same d·σ/(4·τ) anchorage as for the top bars.
                 supportBarPositions(node, 1) = supportBarPositions(node, 1) + supportBarDiameter(node) * steelStress / (4 * bondStress) / 1000
@@ -1373,7 +1373,7 @@ checkRightBar:
                 supportBarPositions(node, 2) = 0
             End If
         Next
-        For node = 1 To RightRowCount
+        For node = 1 To SupportCount
             If supportBarDiameter(node) <> 0 Then
                 supportBarPositions(node, 1) = Formatting.NumberFormatter.RoundUp(supportBarPositions(node, 1), 5, 2, 1)
                 supportBarPositions(node, 2) = Formatting.NumberFormatter.RoundUp(supportBarPositions(node, 2), 5, 2, 1)
@@ -1387,124 +1387,124 @@ checkRightBar:
         PrintRowLabels(False)
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(394962))
         Print(OutputFileNumber, StringTable.StringTable.GetString(395026))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = positiveMoment(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395106))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = bottomSteelArea(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395186))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = bottomSteelStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395266))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = bottomConcreteStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         PrintLine(OutputFileNumber, "")
         ' AllZero drops a block whose values are all zero, such as when no span has hogging.
-        If Not AllZero(LeftRowCount, negativeMoment) Then
+        If Not AllZero(SpanCount, negativeMoment) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(395346))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = negativeMoment(i)
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(395426))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = topSteelAreas(i)
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(395506))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = topSteelStress(i)
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(395586))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = topConcreteStress(i)
             Next
             PrintValuesRow(row, -2, 0)
             PrintLine(OutputFileNumber, "")
         End If
         Print(OutputFileNumber, StringTable.StringTable.GetString(395666))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftMaxShear(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395746))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftBandShearStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395826))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftShearStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395906))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightMaxShear(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(395986))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightBandShearStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396066))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightShearStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         PrintLine(OutputFileNumber, "")
         Print(OutputFileNumber, StringTable.StringTable.GetString(396146))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeMoment(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396226))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeSteelArea(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396306))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeSteelStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396386))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeConcreteStress(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396466))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftBandMoment(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396546))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftBandArea(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396626))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftBandSteel(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(396706))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftBandConcrete(i)
         Next
         PrintValuesRow(row, -2, 0)
-        If Not AllZero(LeftRowCount, leftHalfBand) Then
+        If Not AllZero(SpanCount, leftHalfBand) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(396786))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 ' Where the half-band moment equals the band moment, the row prints 0.
                 If leftBandMoment(i) <> leftHalfMoment(i) Then
                     row(i) = leftHalfMoment(i)
@@ -1514,7 +1514,7 @@ checkRightBar:
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(396866))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 If leftBandMoment(i) <> leftHalfMoment(i) Then
                     row(i) = leftHalfArea(i)
                 Else
@@ -1523,7 +1523,7 @@ checkRightBar:
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(396946))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 If leftBandMoment(i) <> leftHalfMoment(i) Then
                     row(i) = leftHalfSteel(i)
                 Else
@@ -1532,7 +1532,7 @@ checkRightBar:
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(397026))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 If leftBandMoment(i) <> leftHalfMoment(i) Then
                     row(i) = leftHalfConcrete(i)
                 Else
@@ -1543,63 +1543,63 @@ checkRightBar:
         End If
         PrintLine(OutputFileNumber, "")
         Print(OutputFileNumber, StringTable.StringTable.GetString(397106))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeMoment(i + 1)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397186))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeSteelArea(i + 1)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397266))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeSteelStress(i + 1)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397346))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = nodeConcreteStress(i + 1)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397426))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightBandMoment(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397506))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightBandArea(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397586))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightBandSteel(i)
         Next
         PrintValuesRow(row, -2, 0)
         Print(OutputFileNumber, StringTable.StringTable.GetString(397666))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = rightBandConcrete(i)
         Next
         PrintValuesRow(row, -2, 0)
-        If Not AllZero(LeftRowCount, rightHalfBand) Then
+        If Not AllZero(SpanCount, rightHalfBand) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(397746))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = rightHalfMoment(i)
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(397826))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = rightHalfArea(i)
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(397906))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = rightHalfSteel(i)
             Next
             PrintValuesRow(row, -2, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(397986))
-            For i = 1 To LeftRowCount
+            For i = 1 To SpanCount
                 row(i) = rightHalfConcrete(i)
             Next
             PrintValuesRow(row, -2, 0)
@@ -1608,22 +1608,22 @@ checkRightBar:
         Print(OutputFileNumber, StringTable.StringTable.GetString(398066), TAB(40), "")
         PrintRowLabels(False)
         PrintLine(OutputFileNumber, StringTable.StringTable.GetString(398120))
-        For i = 1 To LeftRowCount
+        For i = 1 To SpanCount
             row(i) = leftFullBand(i) * 100
         Next
-        If Not AllZero(LeftRowCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398184)) : PrintValuesRow(row, -2, 0)
-        For i = 1 To LeftRowCount
+        If Not AllZero(SpanCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398184)) : PrintValuesRow(row, -2, 0)
+        For i = 1 To SpanCount
             row(i) = leftHalfBand(i) * 100
         Next
-        If Not AllZero(LeftRowCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398264)) : PrintValuesRow(row, -2, 0)
-        For i = 1 To LeftRowCount
+        If Not AllZero(SpanCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398264)) : PrintValuesRow(row, -2, 0)
+        For i = 1 To SpanCount
             row(i) = rightHalfBand(i) * 100
         Next
-        If Not AllZero(LeftRowCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398344)) : PrintValuesRow(row, -2, 0)
-        For i = 1 To LeftRowCount
+        If Not AllZero(SpanCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398344)) : PrintValuesRow(row, -2, 0)
+        For i = 1 To SpanCount
             row(i) = rightFullBand(i) * 100
         Next
-        If Not AllZero(LeftRowCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398424)) : PrintValuesRow(row, -2, 0)
+        If Not AllZero(SpanCount, row) Then Print(OutputFileNumber, StringTable.StringTable.GetString(398424)) : PrintValuesRow(row, -2, 0)
         PrintLine(OutputFileNumber, "")
         Print(OutputFileNumber, StringTable.StringTable.GetString(398504), TAB(40), "")
         PrintRowLabels(True)
@@ -1631,34 +1631,34 @@ checkRightBar:
         PrintColumnLabels(True)
         ' The separator width is the margin, plus the offsets per support, plus one column per
         ' span. Two spans give 26 + 16·3 + 8·2 = 90.
-        PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
-        If Not AllZero(RightRowCount, supportBarDiameter) Then
+        PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
+        If Not AllZero(SupportCount, supportBarDiameter) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(398574))
             PrintTrimmedValues(supportBarDiameter, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(398624))
             PrintSummaryTable(supportBarPositions, 0)
-            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
+            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
         End If
-        If Not AllZero(LeftRowCount, topBarDiameter) Then
+        If Not AllZero(SpanCount, topBarDiameter) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(398674))
             PrintStackedValues(topBarDiameter, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(398724))
             PrintPairTable(topBarPositions, 0)
-            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
+            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
         End If
-        If Not AllZero(LeftRowCount, secondBarDiameter) Then
+        If Not AllZero(SpanCount, secondBarDiameter) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(398774))
             PrintStackedValues(secondBarDiameter, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(398824))
             PrintCombinedTable(secondBarPositions, 0)
-            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
+            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
         End If
-        If Not AllZero(LeftRowCount, mainBarDiameter) Then
+        If Not AllZero(SpanCount, mainBarDiameter) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(398874))
             PrintStackedValues(mainBarDiameter, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(398924))
             PrintLoadValues(barLength, -2)
-            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
+            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
         End If
         If Not AllZero(2, cantileverBarDiameter) Then
             Print(OutputFileNumber, StringTable.StringTable.GetString(398974))
@@ -1667,13 +1667,13 @@ checkRightBar:
             PrintStressTable(cantileverBarPositions, 0)
             Print(OutputFileNumber, StringTable.StringTable.GetString(399074))
             PrintSupportValues(cantileverBarTotal, -2)
-            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
+            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
         End If
         If cantileverLength(1) + cantileverLength(2) > 0 Then
             PrintLine(OutputFileNumber, "")
             Print(OutputFileNumber, StringTable.StringTable.GetString(399124))
             PrintModeLabels()
-            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * RightRowCount + ColumnWidthA * LeftRowCount))
+            PrintLine(OutputFileNumber, New String("-"c, MarginLeft + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC) * SupportCount + ColumnWidthA * SpanCount))
             Print(OutputFileNumber, StringTable.StringTable.GetString(399186))
             For side = 1 To 2
                 row(side) = cantileverOffset(side) * 100

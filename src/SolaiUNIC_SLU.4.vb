@@ -39,14 +39,14 @@ Partial Public Class SolaiUNIC_SLU
         ag = 1 - ah
 
         'carico dovuto al massetto:
-        ah = ag * aj * ComputeBendingLoss(Round(aj * 100))
+        ah = ag * aj * ComputeBrickWeight(Round(aj * 100))
 
         'carichi totali
         ComputeSectionLoad = an + al + ah
 
     End Function
 
-    Private Shared Function ComputeBendingLoss(ByVal e As Double) As Double
+    Private Shared Function ComputeBrickWeight(ByVal e As Double) As Double
         Dim o As Double
         Dim ag As Double
         ' A value between 12 and 24 that is not listed, such as 13, matches no case and leaves o
@@ -70,7 +70,7 @@ Partial Public Class SolaiUNIC_SLU
                 o = 0.75
         End Select
         ag = 1800 * (1 - o)
-        ComputeBendingLoss = ag
+        ComputeBrickWeight = ag
     End Function
 
     Private Function ParseThirdField(ByVal e As String) As Double
@@ -89,7 +89,7 @@ Partial Public Class SolaiUNIC_SLU
     ''' The reduction adds 0.4 of a load using o / 3 to ai and aj, and takes 0.4 of the e and ag
     ''' terms off al.
     ''' </summary>
-    Private Sub ComputeSupportForces(ByVal e As Double, ByVal o As Double, ByVal ag As Double, ByVal ah As Double, ByRef ai As Double, ByRef aj As Double, ByRef ak As Double, ByRef al As Double)
+    Private Sub ComputeCantileverForces(ByVal e As Double, ByVal o As Double, ByVal ag As Double, ByVal ah As Double, ByRef ai As Double, ByRef aj As Double, ByRef ak As Double, ByRef al As Double)
         If ApplyReduction Then
             ai = (e + o) * Pow(ah, 2) / 2 + ag * ah
             ai = ai + 0.4 * (e + o / 3) * Pow(ah, 2) / 2 + 0.4 * ag * ah
@@ -177,12 +177,12 @@ Partial Public Class SolaiUNIC_SLU
         Dim o As Short
         Dim ag As String
 
-        For o = 1 To LeftRowCount
+        For o = 1 To SpanCount
             ag = StringTable.StringTable.GetString(400314) & Str(o)
             If e Then
                 ' Labels are centred at the column centre minus half the label length. The True
-                ' layout steps by LineSpacing, the other by ColumnWidthB + ColumnWidthC.
-                Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + CShort(ColumnWidthA / 2) + LineSpacing * (o - 1) - CShort(ag.Length / 2)), ag)
+                ' layout steps by ColumnStep, the other by ColumnWidthB + ColumnWidthC.
+                Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + CShort(ColumnWidthA / 2) + ColumnStep * (o - 1) - CShort(ag.Length / 2)), ag)
             Else
                 Print(OutputFileNumber, TAB(BaseX + ColumnWidthB + CShort(ColumnWidthC / 2) + (ColumnWidthB + ColumnWidthC) * (o - 1) - CShort(ag.Length / 2)), ag)
             End If
@@ -195,10 +195,10 @@ Partial Public Class SolaiUNIC_SLU
         Dim o As Short
         Dim ag As String
 
-        For o = 1 To RightRowCount
+        For o = 1 To SupportCount
             ag = StringTable.StringTable.GetString(400332) & Str(o)
             If e Then
-                Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + CShort(ColumnOffsetB / 2) + LineSpacing * (o - 1) - CShort(ag.Length / 2)), ag)
+                Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + CShort(ColumnOffsetB / 2) + ColumnStep * (o - 1) - CShort(ag.Length / 2)), ag)
             Else
                 Print(OutputFileNumber, TAB(BaseX + CShort(ColumnWidthB / 2) + (ColumnWidthB + ColumnWidthC) * (o - 1) - CShort(ag.Length / 2)), ag)
             End If
@@ -211,7 +211,7 @@ Partial Public Class SolaiUNIC_SLU
     Private Sub PrintValuesRow(ByRef e() As Double, ByVal o As Short, ByVal ag As Short)
         Dim ah As String
         Dim ai As Short
-        For ai = 1 To LeftRowCount
+        For ai = 1 To SpanCount
             ah = Formatting.NumberFormatter.FormatValue(e(ai), o)
             ' The start column is the right edge minus the text length, so every value ends on the
             ' same column.
@@ -224,7 +224,7 @@ Partial Public Class SolaiUNIC_SLU
     Private Sub PrintNodeValues(ByRef e() As Double, ByVal o As Short)
         Dim ah As String
         Dim ag As Short
-        For ag = 1 To RightRowCount
+        For ag = 1 To SupportCount
             ah = Formatting.NumberFormatter.FormatValue(e(ag), o)
             Print(OutputFileNumber, TAB(BaseX + ColumnWidthB - 1 + (ColumnWidthB + ColumnWidthC) * (ag - 1) - ah.Length), ah)
         Next
@@ -232,15 +232,15 @@ Partial Public Class SolaiUNIC_SLU
     End Sub
 
     Private Sub PrintModeLabels()
-        If DisplayMode = 0 Then Exit Sub
+        If CantileverSides = 0 Then Exit Sub
         Dim o As Short
         Dim ag As String
-        For o = 1 To RightRowCount
-            ' DisplayMode 1 marks the first column, 2 the last and 3 both. Mode 0 prints nothing,
-            ' not even a line end. With a single column, the first-column branch wins.
-            If o = 1 And (DisplayMode = 1 Or DisplayMode = 3) Then
+        For o = 1 To SupportCount
+            ' CantileverSides 1 marks the first column, 2 the last and 3 both. Value 0 prints
+            ' nothing, not even a line end. With a single column, the first-column branch wins.
+            If o = 1 And (CantileverSides = 1 Or CantileverSides = 3) Then
                 ag = StringTable.StringTable.GetString(400352)
-            ElseIf o = RightRowCount And (DisplayMode = 2 Or DisplayMode = 3) Then
+            ElseIf o = SupportCount And (CantileverSides = 2 Or CantileverSides = 3) Then
                 ag = StringTable.StringTable.GetString(400382)
             Else
                 ag = StringTable.StringTable.GetString(400412)
@@ -251,13 +251,13 @@ Partial Public Class SolaiUNIC_SLU
     End Sub
 
     Private Sub PrintModeValues(ByRef e() As Double, ByVal o As Short)
-        If DisplayMode = 0 Then Exit Sub
+        If CantileverSides = 0 Then Exit Sub
         Dim ah As Short
         Dim ag As String
-        For ah = 1 To RightRowCount
-            If ah = 1 And (DisplayMode = 1 Or DisplayMode = 3) Then
+        For ah = 1 To SupportCount
+            If ah = 1 And (CantileverSides = 1 Or CantileverSides = 3) Then
                 ag = Formatting.NumberFormatter.FormatValue(e(1), o)
-            ElseIf ah = RightRowCount And (DisplayMode = 2 Or DisplayMode = 3) Then
+            ElseIf ah = SupportCount And (CantileverSides = 2 Or CantileverSides = 3) Then
                 ag = Formatting.NumberFormatter.FormatValue(e(2), o)
             Else
                 ag = StringTable.StringTable.GetString(400418)
@@ -271,7 +271,7 @@ Partial Public Class SolaiUNIC_SLU
     Private Sub PrintTrimmedValues(ByRef e() As Double, ByVal o As Short)
         Dim ag As Short
         Dim ah As String
-        For ag = 1 To RightRowCount
+        For ag = 1 To SupportCount
             ' A zero prints as blank instead of a formatted zero, but keeps its column position.
             If e(ag) = 0 Then
                 ah = ""
@@ -280,7 +280,7 @@ Partial Public Class SolaiUNIC_SLU
             End If
 
             ah = Trim(ah)
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + LineSpacing * (ag - 1) - ah.Length), ah)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + ColumnStep * (ag - 1) - ah.Length), ah)
         Next
         PrintLine(OutputFileNumber, "")
     End Sub
@@ -288,14 +288,14 @@ Partial Public Class SolaiUNIC_SLU
     Private Sub PrintStackedValues(ByRef e() As Double, ByVal o As Short)
         Dim ag As Short
         Dim ah As String
-        For ag = 1 To LeftRowCount
+        For ag = 1 To SpanCount
             If e(ag) = 0 Then
                 ah = ""
             Else
                 ah = Formatting.NumberFormatter.FormatValue(e(ag), o)
             End If
 
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + LineSpacing * (ag - 1) - ah.Length), ah)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + ColumnStep * (ag - 1) - ah.Length), ah)
         Next
         PrintLine(OutputFileNumber, "")
     End Sub
@@ -303,22 +303,22 @@ Partial Public Class SolaiUNIC_SLU
     Private Sub PrintSupportValues(ByRef e() As Double, ByVal o As Short)
         Dim ag As Short
         Dim ah As String
-        For ag = 1 To RightRowCount
+        For ag = 1 To SupportCount
             ' Only the first and last columns show e(1) and e(2). With one column, Case 1 matches
             ' first and e(2) is not printed. Middle columns get an empty string so that TAB still
             ' moves across.
             Select Case ag
                 Case 1
                     ah = Formatting.NumberFormatter.FormatValue(e(1), o)
-                    Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + LineSpacing * (ag - 1) - ah.Length), ah)
+                    Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + ColumnStep * (ag - 1) - ah.Length), ah)
 
-                Case RightRowCount
+                Case SupportCount
                     ah = Formatting.NumberFormatter.FormatValue(e(2), o)
-                    Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + LineSpacing * (ag - 1) - ah.Length), ah)
+                    Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + ColumnStep * (ag - 1) - ah.Length), ah)
 
                 Case Else
                     ah = ""
-                    Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + LineSpacing * (ag - 1) - ah.Length), ah)
+                    Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + ColumnStep * (ag - 1) - ah.Length), ah)
             End Select
 
         Next
@@ -328,14 +328,14 @@ Partial Public Class SolaiUNIC_SLU
     Private Sub PrintLoadValues(ByRef e() As Double, ByVal o As Short)
         Dim ag As Short
         Dim ah As String
-        For ag = 1 To LeftRowCount
+        For ag = 1 To SpanCount
             If e(ag) = 0 Then
                 ah = ""
             Else
                 ah = Formatting.NumberFormatter.FormatValue(e(ag), o)
             End If
 
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + LineSpacing * (ag - 1) - ah.Length), ah)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + ColumnStep * (ag - 1) - ah.Length), ah)
         Next
         PrintLine(OutputFileNumber, "")
 
@@ -345,7 +345,7 @@ Partial Public Class SolaiUNIC_SLU
         Dim ag As Short
         Dim ah, ai, aj, ak As String
 
-        For ag = 1 To LeftRowCount
+        For ag = 1 To SpanCount
 
             ah = Formatting.NumberFormatter.FormatValue(e(ag, 1) * 100, o)
             If ah = StringTable.StringTable.GetString(400424) Then ah = StringTable.StringTable.GetString(400430)
@@ -362,7 +362,7 @@ Partial Public Class SolaiUNIC_SLU
             aj = ah & StringTable.StringTable.GetString(400482) & ai
             ' Only the first percentage and the separator count toward the position. So the first
             ' value ends on the same column in every row, and the second part trails to its right.
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + LineSpacing * (ag - 1) - (ah & StringTable.StringTable.GetString(400490)).Length), aj)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + ColumnStep * (ag - 1) - (ah & StringTable.StringTable.GetString(400490)).Length), aj)
 
 
         Next

@@ -14,11 +14,11 @@ Partial Public Class SolaiUNIC_SLU
         Dim Diametro As Double
 
 
-        For Riga = 1 To RightRowCount
+        For Riga = 1 To SupportCount
 
             CoppiaDiFerri = Riga
 
-            ' Select Case takes the first match, so when RightRowCount is 1 only Case 1 runs.
+            ' Select Case takes the first match, so when SupportCount is 1 only Case 1 runs.
             Select Case CoppiaDiFerri
                 Case 1
                     Diametro = MatriceFerri(Riga, 1) * 100
@@ -36,7 +36,7 @@ Partial Public Class SolaiUNIC_SLU
                     ' CShort rounds halves to even, so ColumnOffsetC = 5 adds 2 and 7 adds 4.
                     Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA - 1 + ColumnOffsetB + CShort(ColumnOffsetC / 2) + (ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA) * (Riga - 1) - stringa.Length), stringa)
 
-                Case RightRowCount
+                Case SupportCount
 
                     Diametro = MatriceFerri(Riga, 1) * 100
                     stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
@@ -65,13 +65,13 @@ Partial Public Class SolaiUNIC_SLU
     End Sub
     ''' <summary>
     ''' Each row joins four values into two pairs and prints them with a single Print. The row's
-    ''' column moves by LineSpacing per row, and all rows share one line ended by PrintLine.
+    ''' column moves by ColumnStep per row, and all rows share one line ended by PrintLine.
     ''' </summary>
     Private Sub PrintCombinedTable(ByRef MatriceFerri(,) As Double, ByVal CoeffCopri As Short)
         Dim Riga As Short
         Dim stringa, stringasup, stringainf As String
         Dim Diametro As Double
-        For Riga = 1 To LeftRowCount
+        For Riga = 1 To SpanCount
             Diametro = MatriceFerri(Riga, 1) * 100
 
             stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
@@ -95,7 +95,7 @@ Partial Public Class SolaiUNIC_SLU
             stringasup = stringa & StringTable.StringTable.GetString(400654) & stringainf
             ' The start column is shifted left by the length of the first pair plus a separator,
             ' so a longer first pair starts further left.
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + (LineSpacing * (Riga - 1)) - (stringa & StringTable.StringTable.GetString(400662)).Length), stringasup)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB + ColumnOffsetC + ColumnWidthA - 3 + (ColumnStep * (Riga - 1)) - (stringa & StringTable.StringTable.GetString(400662)).Length), stringasup)
 
         Next Riga
         PrintLine(OutputFileNumber, "")
@@ -108,7 +108,7 @@ Partial Public Class SolaiUNIC_SLU
         Dim Riga As Short
         Dim stringa, Stringadisup As String
         Dim Diametro As Double
-        For Riga = 1 To RightRowCount
+        For Riga = 1 To SupportCount
             Diametro = MatriceFerri(Riga, 1) * 100
             stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
 
@@ -124,7 +124,7 @@ Partial Public Class SolaiUNIC_SLU
 
             If Stringadisup = StringTable.StringTable.GetString(400704) Then Stringadisup = StringTable.StringTable.GetString(400710)
 
-            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + (LineSpacing * (Riga - 1)) - (stringa.Length + 1)), Stringadisup)
+            Print(OutputFileNumber, TAB(MarginLeft + ColumnOffsetA + ColumnOffsetB - 2 + (ColumnStep * (Riga - 1)) - (stringa.Length + 1)), Stringadisup)
         Next Riga
         PrintLine(OutputFileNumber, "")
 

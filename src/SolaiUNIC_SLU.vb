@@ -65,9 +65,9 @@ Partial Public Class SolaiUNIC_SLU
     Private _doubleValue1 As Double
     Private _doubleValue2 As Double
     Private _doubleValue3 As Double
-    Private LeftRowCount As Short
-    Private RightRowCount As Short
-    Private DisplayMode As Short
+    Private SpanCount As Short
+    Private SupportCount As Short
+    Private CantileverSides As Short
     Private ApplyReduction As Boolean
     Private ColumnWidthC As Short
     Private ColumnWidthB As Short
@@ -77,7 +77,7 @@ Partial Public Class SolaiUNIC_SLU
     Private ColumnOffsetB As Short
     Private ColumnOffsetC As Short
     Private ColumnWidthA As Short
-    Private LineSpacing As Short
+    Private ColumnStep As Short
     Private OutputFileNumber As Integer
     ''' <summary>
     ''' In Visual Basic the bound is the upper index, not the count, so this array has seven slots,
