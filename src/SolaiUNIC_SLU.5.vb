@@ -9,17 +9,14 @@ Partial Public Class SolaiUNIC_SLU
     ''' </summary>
     Private Sub PrintStressTable(ByRef MatriceFerri(,) As Double, ByVal CoeffCopri As Short)
         Dim Riga As Short
-        Dim CoppiaDiFerri As Short
         Dim stringa As String
         Dim Diametro As Double
 
 
         For Riga = 1 To SupportCount
 
-            CoppiaDiFerri = Riga
-
             ' Select Case takes the first match, so when SupportCount is 1 only Case 1 runs.
-            Select Case CoppiaDiFerri
+            Select Case Riga
                 Case 1
                     Diametro = MatriceFerri(Riga, 1) * 100
                     stringa = Formatting.NumberFormatter.Tronca_S(Diametro, CoeffCopri)
