@@ -70,7 +70,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.SetNumericField15(New BoxNumerico.BoxNumerico())
         Me.SetNumericField16(New BoxNumerico.BoxNumerico())
         Me.SectionLabel2 = New System.Windows.Forms.Label()
-        Me.SetConfirmButton(New System.Windows.Forms.Button())
+        Me.SetButton2(New System.Windows.Forms.Button())
         Me.SectionLabel1 = New System.Windows.Forms.Label()
         Me.fraMATERIALI = New System.Windows.Forms.GroupBox()
         Me.cboTipoDiCls = New System.Windows.Forms.ComboBox()
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.lblAltezzaSolettina = New System.Windows.Forms.Label()
         Me.fraPOSIZIONE = New System.Windows.Forms.GroupBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.SetCancelButton(New System.Windows.Forms.Button())
+        Me.SetButton0(New System.Windows.Forms.Button())
         Me.SetRadioOptionA(New Opzione.opzione())
         Me.SetRadioOptionB(New Opzione.opzione())
         Me.SetNoteLabel(New System.Windows.Forms.Label())
@@ -1064,7 +1064,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         '
         Me.fraDISLOCAZIONE.BackColor = System.Drawing.Color.Transparent
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetCr3())
-        Me.fraDISLOCAZIONE.Controls.Add(Me.GetExtraButton())
+        Me.fraDISLOCAZIONE.Controls.Add(Me.GetButton3())
         Me.fraDISLOCAZIONE.Controls.Add(Me.SectionLabel4)
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetCr4())
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetButton4())
@@ -1100,17 +1100,17 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.GetCr3().ValoreMassimo = 10000.0R
         Me.GetCr3().ValoreMinimo = 0.0R
         '
-        'ExtraButton
+        'Button3
         '
-        Me.GetExtraButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetExtraButton().Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetExtraButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetExtraButton().Image = CType(resources.GetObject("ZnshUhyrIYppF0.Image"), System.Drawing.Image)
-        Me.GetExtraButton().Location = New System.Drawing.Point(176, 16)
-        Me.GetExtraButton().Name = "ZnshUhyrIYppF0"
-        Me.GetExtraButton().Size = New System.Drawing.Size(24, 21)
-        Me.GetExtraButton().TabIndex = 113
-        Me.GetExtraButton().UseVisualStyleBackColor = False
+        Me.GetButton3().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetButton3().Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetButton3().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetButton3().Image = CType(resources.GetObject("ZnshUhyrIYppF0.Image"), System.Drawing.Image)
+        Me.GetButton3().Location = New System.Drawing.Point(176, 16)
+        Me.GetButton3().Name = "ZnshUhyrIYppF0"
+        Me.GetButton3().Size = New System.Drawing.Size(24, 21)
+        Me.GetButton3().TabIndex = 113
+        Me.GetButton3().UseVisualStyleBackColor = False
         '
         'SectionLabel4
         '
@@ -1179,7 +1179,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetNumericField15())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetNumericField16())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.SectionLabel2)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetConfirmButton())
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetButton2())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.SectionLabel1)
         Me.fraCARICHIRIPARTITI.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraCARICHIRIPARTITI.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -1247,17 +1247,17 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.SectionLabel2.Text = "H[chˆ"
         Me.SectionLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'ConfirmButton
+        'Button2
         '
-        Me.GetConfirmButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetConfirmButton().Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetConfirmButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetConfirmButton().Image = CType(resources.GetObject("rwONobfgCr1H8s.Image"), System.Drawing.Image)
-        Me.GetConfirmButton().Location = New System.Drawing.Point(176, 39)
-        Me.GetConfirmButton().Name = "rwONobfgCr1H8s"
-        Me.GetConfirmButton().Size = New System.Drawing.Size(24, 21)
-        Me.GetConfirmButton().TabIndex = 108
-        Me.GetConfirmButton().UseVisualStyleBackColor = False
+        Me.GetButton2().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetButton2().Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetButton2().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetButton2().Image = CType(resources.GetObject("rwONobfgCr1H8s.Image"), System.Drawing.Image)
+        Me.GetButton2().Location = New System.Drawing.Point(176, 39)
+        Me.GetButton2().Name = "rwONobfgCr1H8s"
+        Me.GetButton2().Size = New System.Drawing.Size(24, 21)
+        Me.GetButton2().TabIndex = 108
+        Me.GetButton2().UseVisualStyleBackColor = False
         '
         'SectionLabel1
         '
@@ -1426,7 +1426,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         '
         Me.fraPOSIZIONE.BackColor = System.Drawing.Color.WhiteSmoke
         Me.fraPOSIZIONE.Controls.Add(Me.Label2)
-        Me.fraPOSIZIONE.Controls.Add(Me.GetCancelButton())
+        Me.fraPOSIZIONE.Controls.Add(Me.GetButton0())
         Me.fraPOSIZIONE.Controls.Add(Me.GetRadioOptionA())
         Me.fraPOSIZIONE.Controls.Add(Me.GetRadioOptionB())
         Me.fraPOSIZIONE.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1452,17 +1452,17 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.Label2.Text = "DwB6 5iOiLtaXvsEfu29 v3G5ufhGq"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'CancelButton
+        'Button0
         '
-        Me.GetCancelButton().BackColor = System.Drawing.Color.Chartreuse
-        Me.GetCancelButton().Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetCancelButton().ForeColor = System.Drawing.Color.ForestGreen
-        Me.GetCancelButton().Image = CType(resources.GetObject("iA6eLiMeBImu5Y4lXevX.Image"), System.Drawing.Image)
-        Me.GetCancelButton().Location = New System.Drawing.Point(48, 16)
-        Me.GetCancelButton().Name = "iA6eLiMeBImu5Y4lXevX"
-        Me.GetCancelButton().Size = New System.Drawing.Size(24, 23)
-        Me.GetCancelButton().TabIndex = 76
-        Me.GetCancelButton().UseVisualStyleBackColor = False
+        Me.GetButton0().BackColor = System.Drawing.Color.Chartreuse
+        Me.GetButton0().Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GetButton0().ForeColor = System.Drawing.Color.ForestGreen
+        Me.GetButton0().Image = CType(resources.GetObject("iA6eLiMeBImu5Y4lXevX.Image"), System.Drawing.Image)
+        Me.GetButton0().Location = New System.Drawing.Point(48, 16)
+        Me.GetButton0().Name = "iA6eLiMeBImu5Y4lXevX"
+        Me.GetButton0().Size = New System.Drawing.Size(24, 23)
+        Me.GetButton0().TabIndex = 76
+        Me.GetButton0().UseVisualStyleBackColor = False
         '
         'RadioOptionA
         '

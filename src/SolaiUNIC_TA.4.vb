@@ -92,10 +92,10 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Private Sub SetButton4(ByVal c As System.Windows.Forms.Button)
         Button4 = c
     End Sub
-    Private Sub SetConfirmButton(ByVal c As System.Windows.Forms.Button)
+    Private Sub SetButton2(ByVal c As System.Windows.Forms.Button)
         button2 = c
     End Sub
-    Private Sub SetCancelButton(ByVal c As System.Windows.Forms.Button)
+    Private Sub SetButton0(ByVal c As System.Windows.Forms.Button)
         button0 = c
     End Sub
     Private Sub SetRadioOptionA(ByVal c As Opzione.opzione)
@@ -186,16 +186,16 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Private Function GetBoxSs4() As BoxNumerico.BoxNumerico
         Return BoxSS4
     End Function
-    Private Function GetExtraButton() As System.Windows.Forms.Button
+    Private Function GetButton3() As System.Windows.Forms.Button
         Return button3
     End Function
     Private Function GetButton4() As System.Windows.Forms.Button
         Return Button4
     End Function
-    Private Function GetConfirmButton() As System.Windows.Forms.Button
+    Private Function GetButton2() As System.Windows.Forms.Button
         Return button2
     End Function
-    Private Function GetCancelButton() As System.Windows.Forms.Button
+    Private Function GetButton0() As System.Windows.Forms.Button
         Return button0
     End Function
     Private Function GetRadioOptionA() As Opzione.opzione
