@@ -75,9 +75,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Dim DMuS As Double
         Dim mResCls As Double
 
-        _tileIndex = 10
-        _slabIndex = 10
-        _joistIndex = 40
+        _cellWidth = 10
+        _cellGap = 10
+        _baseX = 40
         MarginLeft = 26
         ColumnWidth = 6
         ColumnGap = 4
@@ -94,24 +94,24 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         eta = 2
 
         ' Many arrays are sized for at most 6 spans (lng(6), dN(7, 8), p(5, 8)). n3 =
-        ' ItemCount + 2 must not exceed 8. A larger count goes out of array bounds.
-        ItemCount = CShort(GetNumericField1().Valore)
-        If ItemCount = 0 Then
+        ' SpanCount + 2 must not exceed 8. A larger count goes out of array bounds.
+        SpanCount = CShort(GetNumericField1().Valore)
+        If SpanCount = 0 Then
             MsgBox(StringTable.StringTable.GetString(376870), MsgBoxStyle.Exclamation, StringTable.StringTable.GetString(376980))
             Exit Sub
         End If
-        ' RowCount is the number of supports, n_esamina_max the number of interior supports,
+        ' SupportCount is the number of supports, n_esamina_max the number of interior supports,
         ' and n3 the number of load cases (three patterns plus one per interior support). For
-        ' example, ItemCount = 3 gives 4 supports, 2 unknown moments and 5 cases.
-        RowCount = ItemCount + 1
-        n_esamina_max = ItemCount - 1
+        ' example, SpanCount = 3 gives 4 supports, 2 unknown moments and 5 cases.
+        SupportCount = SpanCount + 1
+        n_esamina_max = SpanCount - 1
         n3 = 3 + n_esamina_max
-        _isCalculated = CType(GetRadioOptionB(), RadioButton).Checked
+        _seismicZone = CType(GetRadioOptionB(), RadioButton).Checked
 
-        ' Support widths are in cm, and _widthBoxes must hold ItemCount + 1 entries. Lengths
+        ' Support widths are in cm, and _widthBoxes must hold SpanCount + 1 entries. Lengths
         ' are in m. For example, L = 5 with supports of 30 and 40 gives lng_efficaC = 4.8 and
         ' luceNetta = 4.65.
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             lng(j) = _lengthBoxes(j).Valore
             ixq(j) = _widthBoxes(j).Valore
             mezza_pignaT(j) = _widthBoxes(j).Valore / 2 / 100
@@ -119,17 +119,17 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             luceNetta(j) = lng_efficaC(j) - mezza_pignaT(j)
         Next
         ' The zero-length check comes before any division by lng(j).
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             If lng(j) = 0 Then
                 MsgBox(StringTable.StringTable.GetString(377016), MsgBoxStyle.Exclamation, StringTable.StringTable.GetString(377130))
                 Exit Sub
             End If
         Next
-        ixq(ItemCount + 1) = _widthBoxes(ItemCount + 1).Valore
+        ixq(SpanCount + 1) = _widthBoxes(SpanCount + 1).Valore
 
         ' With gam all equal to 1, every span has the same stiffness, and Area_Ct reduces to
         ' the span length.
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             gam(j) = 1
         Next
 
@@ -137,31 +137,31 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         ' the sum of the first two fields. Spans loaded in a case get all four fields. Case 1
         ' loads every span, case 2 the odd spans, case 3 the even spans.
         For i = 1 To n3
-            For j = 1 To ItemCount
-                arE(j, i) = _crossBoxes(1).Valore + _crossBoxes(2).Valore
+            For j = 1 To SpanCount
+                arE(j, i) = _loadBoxes(1).Valore + _loadBoxes(2).Valore
             Next
         Next
-        For j = 1 To ItemCount
-            arE(j, 1) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
+        For j = 1 To SpanCount
+            arE(j, 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
-        For j = 1 To ItemCount Step 2
-            arE(j, 2) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
+        For j = 1 To SpanCount Step 2
+            arE(j, 2) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
-        For j = 2 To ItemCount Step 2
-            arE(j, 3) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
+        For j = 2 To SpanCount Step 2
+            arE(j, 3) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
         Next
         ' Case 3 + i - 1 belongs to interior support i. It loads both spans next to that
-        ' support and every second span beyond them on each side. For example, with ItemCount
+        ' support and every second span beyond them on each side. For example, with SpanCount
         ' = 4, case 4 (support 2) loads spans 1, 2 and 4.
-        For i = 2 To RowCount - 1
+        For i = 2 To SupportCount - 1
             k = i
-            arE(k - 1, 3 + i - 1) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
-            arE(k, 3 + i - 1) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
-            For kk = k + 2 To RowCount - 1 Step 2
-                arE(kk, 3 + i - 1) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
+            arE(k - 1, 3 + i - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
+            arE(k, 3 + i - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
+            For kk = k + 2 To SupportCount - 1 Step 2
+                arE(kk, 3 + i - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             Next
             For kk = k - 3 To 1 Step -2
-                arE(kk, 3 + i - 1) = _crossBoxes(1).Valore + _crossBoxes(2).Valore + _crossBoxes(3).Valore + _crossBoxes(4).Valore
+                arE(kk, 3 + i - 1) = _loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore
             Next
         Next
 
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 
         ' CShort(True) is -1, so this is 1 when only the first cantilever exists, 2 when only
         ' the second exists, 3 for both and 0 for none.
-        _cantileverIndexC = CShort(-1 * CShort(pE(1) <> 0) - 2 * CShort(pE(2) <> 0))
+        _cantileverSides = CShort(-1 * CShort(pE(1) <> 0) - 2 * CShort(pE(2) <> 0))
 
         runCount += 1
         If runCount = 1 Then
@@ -236,30 +236,30 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintRow(luceNetta, -2, 0)
 
         Print(OutputFile, StringTable.StringTable.GetString(377680))
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             vet(j) = x0 * 100
         Next
         PrintRow(vet, 0, 0)
 
         Print(OutputFile, StringTable.StringTable.GetString(377760))
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             vet(j) = t_Tot - s
         Next
         PrintRow(vet, 0, 0)
 
         Print(OutputFile, StringTable.StringTable.GetString(377840))
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             vet(j) = s
         Next
         PrintRow(vet, 0, 0)
 
         Print(OutputFile, StringTable.StringTable.GetString(377920))
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             vet(j) = x6
         Next
         PrintRow(vet, 0, 0)
 
-        If _cantileverIndexC <> 0 Then
+        If _cantileverSides <> 0 Then
             Print(OutputFile, StringTable.StringTable.GetString(378000), TAB(40), "")
             PrintCantileverHeader()
 
@@ -306,26 +306,26 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, StringTable.StringTable.GetString(378928))
 
         Print(OutputFile, StringTable.StringTable.GetString(378992))
-        For j = 1 To ItemCount
-            vet(j) = _crossBoxes(1).Valore + _crossBoxes(2).Valore
+        For j = 1 To SpanCount
+            vet(j) = _loadBoxes(1).Valore + _loadBoxes(2).Valore
         Next
         PrintRow(vet, 0, 0)
 
         Print(OutputFile, StringTable.StringTable.GetString(379072))
-        For j = 1 To ItemCount
-            vet(j) = _crossBoxes(3).Valore
+        For j = 1 To SpanCount
+            vet(j) = _loadBoxes(3).Valore
         Next
         PrintRow(vet, 0, 0)
 
         Print(OutputFile, StringTable.StringTable.GetString(379152))
-        For j = 1 To ItemCount
-            vet(j) = _crossBoxes(4).Valore
+        For j = 1 To SpanCount
+            vet(j) = _loadBoxes(4).Valore
         Next
         PrintRow(vet, 0, 0)
 
         For i = 1 To n3
             Print(OutputFile, StringTable.StringTable.GetString(379232) & Str(i) & StringTable.StringTable.GetString(379290))
-            For j = 1 To ItemCount
+            For j = 1 To SpanCount
                 vet(j) = arE(j, i)
             Next
             PrintRow(vet, 0, 1)
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 
         ' A single span has no unknowns. Both end moments come from the cantilevers, and any
         ' end moment that is zero is set to -qL²/16. For example, q = 6 and L = 4 give -6.
-        Select Case ItemCount
+        Select Case SpanCount
             Case 1
                 dN(1, 1) = kv_t
                 dN(2, 1) = kv_c
@@ -357,7 +357,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                         Rot_Ct(m, kk) = 0
                     Next
                 Next
-                Area_Ct(ItemCount) = 0
+                Area_Ct(SpanCount) = 0
 
                 For i = 1 To n3
                     For m = 1 To n_esamina_max
@@ -365,19 +365,19 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                         dN(m, i) = 0
                     Next
                 Next
-                For m = 1 To ItemCount
+                For m = 1 To SpanCount
                     Area_Ct(m) = lng(m) / gam(m)
                 Next
                 For m = 1 To n_esamina_max
                     Rot_Ct(m, m) = 2 * (Area_Ct(m) + Area_Ct(m + 1))
                 Next
-                For m = 1 To ItemCount - 2
+                For m = 1 To SpanCount - 2
                     Rot_Ct(m, m + 1) = Area_Ct(m + 1)
                 Next
                 For m = 2 To n_esamina_max
                     Rot_Ct(m, m - 1) = Rot_Ct(m - 1, m)
                 Next
-                For m = 1 To ItemCount
+                For m = 1 To SpanCount
                     Area_Ct(m) = -Area_Ct(m) * 0.25 * lng(m) ^ 2
                 Next
                 For i = 1 To n3
@@ -390,20 +390,20 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 ' this case, and kv when it does not. Case 1 is the exception: it uses kv at
                 ' both ends even though every span is loaded.
                 p(1, 1) -= lng(1) / gam(1) * kv_t
-                p(n_esamina_max, 1) -= lng(ItemCount) / gam(ItemCount) * kv_c
+                p(n_esamina_max, 1) -= lng(SpanCount) / gam(SpanCount) * kv_c
                 p(1, 2) -= lng(1) / gam(1) * kh_t
-                ' An odd ItemCount means the last span is odd-numbered, so case 2 loads it
+                ' An odd SpanCount means the last span is odd-numbered, so case 2 loads it
                 ' fully and case 3 leaves it unloaded.
-                If ItemCount <> Int(ItemCount / 2) * 2 Then
-                    p(n_esamina_max, 2) -= lng(ItemCount) / gam(ItemCount) * kh_c
+                If SpanCount <> Int(SpanCount / 2) * 2 Then
+                    p(n_esamina_max, 2) -= lng(SpanCount) / gam(SpanCount) * kh_c
                 Else
-                    p(n_esamina_max, 2) -= lng(ItemCount) / gam(ItemCount) * kv_c
+                    p(n_esamina_max, 2) -= lng(SpanCount) / gam(SpanCount) * kv_c
                 End If
                 p(1, 3) -= lng(1) / gam(1) * kv_t
-                If ItemCount <> Int(ItemCount / 2) * 2 Then
-                    p(n_esamina_max, 3) -= lng(ItemCount) / gam(ItemCount) * kv_c
+                If SpanCount <> Int(SpanCount / 2) * 2 Then
+                    p(n_esamina_max, 3) -= lng(SpanCount) / gam(SpanCount) * kv_c
                 Else
-                    p(n_esamina_max, 3) -= lng(ItemCount) / gam(ItemCount) * kh_c
+                    p(n_esamina_max, 3) -= lng(SpanCount) / gam(SpanCount) * kh_c
                 End If
                 For i = 4 To n3
                     If arE(1, i) <> arE(1, 1) Then
@@ -411,10 +411,10 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     Else
                         p(1, i) -= lng(1) / gam(1) * kh_t
                     End If
-                    If arE(ItemCount, i) <> arE(ItemCount, 1) Then
-                        p(n_esamina_max, i) -= lng(ItemCount) / gam(ItemCount) * kv_c
+                    If arE(SpanCount, i) <> arE(SpanCount, 1) Then
+                        p(n_esamina_max, i) -= lng(SpanCount) / gam(SpanCount) * kv_c
                     Else
-                        p(n_esamina_max, i) -= lng(ItemCount) / gam(ItemCount) * kh_c
+                        p(n_esamina_max, i) -= lng(SpanCount) / gam(SpanCount) * kh_c
                     End If
                 Next
                 ' Rot_Ct is the tridiagonal matrix of the three-moment equations: 2(L_m +
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 MultiplyMatrices(n_esamina_max, n_esamina_max, n3, Rot_Ct, p, dN)
 
                 ' This shifts the solved moments down one row so that dN(k, i) becomes the
-                ' moment at support k, for k = 1 to RowCount. Row 1 is then free for the left
+                ' moment at support k, for k = 1 to SupportCount. Row 1 is then free for the left
                 ' end. The loop runs from the top down so that no value is overwritten before
                 ' it is copied.
                 For i = 1 To n3
@@ -441,13 +441,13 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 dN(1, 1) = kv_t
                 dN(n_esamina_max + 2, 1) = kv_c
                 dN(1, 2) = kh_t
-                If ItemCount <> Int(ItemCount / 2) * 2 Then
+                If SpanCount <> Int(SpanCount / 2) * 2 Then
                     dN(n_esamina_max + 2, 2) = kh_c
                 Else
                     dN(n_esamina_max + 2, 2) = kv_c
                 End If
                 dN(1, 3) = kv_t
-                If ItemCount <> Int(ItemCount / 2) * 2 Then
+                If SpanCount <> Int(SpanCount / 2) * 2 Then
                     dN(n_esamina_max + 2, 3) = kv_c
                 Else
                     dN(n_esamina_max + 2, 3) = kh_c
@@ -458,7 +458,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     Else
                         dN(1, i) = kh_t
                     End If
-                    If arE(ItemCount, i) <> arE(ItemCount, 1) Then
+                    If arE(SpanCount, i) <> arE(SpanCount, 1) Then
                         dN(n_esamina_max + 2, i) = kv_c
                     Else
                         dN(n_esamina_max + 2, i) = kh_c
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         End Select
 
         For i = 1 To n3
-            For j = 1 To ItemCount
+            For j = 1 To SpanCount
                 tmp = arE(j, i)
                 ' m4 is the shear at the left end of the span, qL/2 - (M_left - M_right)/L.
                 ' m4Dx is the shear at the right end, m4 - qL. Hogging support moments are
@@ -496,7 +496,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 End Select
             Next
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             For i = 1 To n3
                 vet(i) = mzeV4_rito(j, i)
             Next
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, StringTable.StringTable.GetString(379352))
         For i = 1 To n3
             Print(OutputFile, StringTable.StringTable.GetString(379416) & Str(i) & StringTable.StringTable.GetString(379474))
-            For k = 1 To RowCount
+            For k = 1 To SupportCount
                 vet(k) = dN(k, i)
             Next
             PrintSupportRow(vet, -1)
@@ -520,7 +520,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, StringTable.StringTable.GetString(379542))
         For i = 1 To n3
             Print(OutputFile, StringTable.StringTable.GetString(379606) & Str(i) & StringTable.StringTable.GetString(379664))
-            For j = 1 To ItemCount
+            For j = 1 To SpanCount
                 vet(j) = m4(j, i)
             Next
             PrintRow(vet, -1, 0)
@@ -532,7 +532,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, StringTable.StringTable.GetString(379732))
         For i = 1 To n3
             Print(OutputFile, StringTable.StringTable.GetString(379796) & Str(i) & StringTable.StringTable.GetString(379854))
-            For j = 1 To ItemCount
+            For j = 1 To SpanCount
                 vet(j) = m4Dx(j, i)
             Next
             PrintRow(vet, -1, 0)
@@ -544,13 +544,13 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, StringTable.StringTable.GetString(379946))
         For i = 1 To n3
             Print(OutputFile, StringTable.StringTable.GetString(380010) & Str(i) & StringTable.StringTable.GetString(380068))
-            For j = 1 To ItemCount
+            For j = 1 To SpanCount
                 vet(j) = mzeV4_rito(j, i)
             Next
             PrintRow(vet, -1, 0)
         Next
 
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             If ixq(j) <= 50 Then
                 Eta_SN = 0.85
             Else
@@ -572,7 +572,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Xx_AN = Ro_App_L / arE(j, i)
                 If Xx_AN > 0 AndAlso Xx_AN < lng(j) Then
                     mEd_1 = Ro_App_L ^ 2 / (2 * arE(j, i)) + Eta_SN * dN(j, i)
-                    If j = 1 OrElse j = ItemCount Then
+                    If j = 1 OrElse j = SpanCount Then
                         mCls_Max = arE(j, i) * lng(j) ^ 2 / (MomentCoefficient(lng(j)) - 1)
                     Else
                         mCls_Max = arE(j, i) * lng(j) ^ 2 / MomentCoefficient(lng(j))
@@ -587,7 +587,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                         Xx_AN = lng(j) / 2
                     End If
                 Else
-                    If j = 1 OrElse j = ItemCount Then
+                    If j = 1 OrElse j = SpanCount Then
                         mR_AlC_Bil(j, i) = arE(j, i) * lng(j) ^ 2 / (MomentCoefficient(lng(j)) - 1)
                     Else
                         mR_AlC_Bil(j, i) = arE(j, i) * lng(j) ^ 2 / MomentCoefficient(lng(j))
@@ -608,7 +608,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Else
                 tmp = sig_c
             End If
-            ComputeLoadCurve(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, tmp, mMax(j) * 100, areaA, areaB)
+            ComputeCubicSection(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, tmp, mMax(j) * 100, areaA, areaB)
             ' When testo equals string 380090, no bar is chosen and diam1, diam2 and areaFerro
             ' stay zero for this span. Only when testo equals string 380096 are v5 and u5
             ' computed. Otherwise they stay zero.
@@ -617,7 +617,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 DIAMETRI(areaA, diam1(j), diam2(j), areaFerro(j))
             End If
 
-            ComputeSectionForces(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaFerro(j), areaB, mMax(j) * 100, sigF(j), sigC(j), xCls)
+            ComputeSectionResponse(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaFerro(j), areaB, mMax(j) * 100, sigF(j), sigC(j), xCls)
             ' This is the length of a parabola qL²/8 that reaches mMax. The factors 100 and x0
             ' cancel those applied to mMax. For example, mMax = 2.4 (6 before x0) with q = 6
             ' gives sqrt(8·240/2.4) = sqrt(800) = 28.28.
@@ -651,7 +651,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             End Select
         Next
 
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             ' A span whose value here is zero gets no lower bars and no stresses.
             Select Case mMaxPos(j)
                 Case 0
@@ -661,7 +661,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     diamInf(j) = 0
                 Case Else
                     mMaxPos(j) *= x0
-                    ComputeLoadCurve(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mMaxPos(j) * 100, areaA0, areaB0)
+                    ComputeCubicSection(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mMaxPos(j) * 100, areaA0, areaB0)
                     Select Case areaB0
                         Case Is < 0.5
                             diamInf(j) = 8
@@ -679,7 +679,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                             End If
                             areaInf(j) = Area(diamInf(j))
                     End Select
-                    ComputeSectionForces(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaFerro(j), areaInf(j), mMaxPos(j) * 100, sigFInf(j), sigCInf(j), xCls)
+                    ComputeSectionResponse(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaFerro(j), areaInf(j), mMaxPos(j) * 100, sigFInf(j), sigCInf(j), xCls)
                     mCampata(j) = Raper * areaInf(j) * (2 * t_Tot / 3 - eta + xCls / 3)
                     ' The resisting moment of the lower bars is divided by 100·x0. This puts
                     ' it in the same units as dN and m4, as the cut-point equations below
@@ -688,7 +688,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             End Select
         Next
 
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             WDT5(j) = 0
             nTent = 0
             ' This is half of what remains of the net span after whole 0.25 steps. For
@@ -707,7 +707,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             If mFlett = 0 Then
                 mFlett = -lng(j) ^ 2 * arE(j, 1) * 40 / 14
             End If
-            ComputeLoadCurve(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaSx)
+            ComputeCubicSection(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaSx)
             areaBase = Area(diam1(j))
             ' 0.79 is about the area of one 10 mm bar, π·1.0²/4 = 0.785 cm². This is the
             ' smallest top area the zone check uses.
@@ -726,7 +726,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Next
                 NumberFormatter.FindExtremes(vet, n3, dummy, mFlett, _zoneCode, _zoneCode)
                 mFlett *= x0
-                ComputeSectionForces(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaSx, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                ComputeSectionResponse(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaSx, mFlett * 100, _loadValueB, _loadValueA, xCls)
                 If _loadValueA < sig_c Then
                     Exit Do
                 End If
@@ -751,7 +751,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             If Math.Abs(mFlett) < 0.01 Then
                 mFlett = -lng(j) ^ 2 * arE(j, 1) * 2.86
             End If
-            ComputeLoadCurve(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaDx)
+            ComputeCubicSection(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaDx)
             If areaDx < 0.79 Then
                 areaDx = 0.79
             End If
@@ -763,7 +763,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Next
                 NumberFormatter.FindExtremes(vet, n3, dummy, mFlett, _zoneCode, _zoneCode)
                 mFlett *= x0
-                ComputeSectionForces(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaDx, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                ComputeSectionResponse(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaDx, mFlett * 100, _loadValueB, _loadValueA, xCls)
                 If _loadValueA < sig_c Then
                     Exit Do
                 End If
@@ -783,7 +783,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         ' Both ends are rechecked together, using sigLim as the section width when a zone has
         ' been widened. Either failing end is widened again in steps of 0.25, up to 0.375, and
         ' after that its zone start moves by 0.25.
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             Do
                 n_P = 0
                 n_M = 0
@@ -799,7 +799,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     sigLim = (x0 * 100 - x6) / 2 + x6
                 End If
                 mFlett *= x0
-                ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaSx, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                ComputeSectionResponse(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaSx, mFlett * 100, _loadValueB, _loadValueA, xCls)
                 If _loadValueA > sig_c Then
                     n_P = 1
                 End If
@@ -815,7 +815,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     sigLim = (x0 * 100 - x6) / 2 + x6
                 End If
                 mFlett *= x0
-                ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaDx, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                ComputeSectionResponse(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaDx, mFlett * 100, _loadValueB, _loadValueA, xCls)
                 If Not (_loadValueA < sig_c) OrElse n_P <> 0 Then
                     If _loadValueA > sig_c Then
                         n_M = 1
@@ -856,7 +856,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         ' with lever arm z = 2·t_Tot/3 - eta + xCls/3. The widening order is the same as
         ' above: 0.125, then 0.375, then steps of 0.25 in y0E.
         t1 = x6 + 1.1
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             ' Both sides are run twice. On the second pass, each side starts from the widening
             ' the other side forced at the end of the first pass.
             For kk = 1 To 2
@@ -877,8 +877,8 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     End If
                     NumberFormatter.FindExtremes(Kx_Max, n3, tMax, tMin, _zoneCode, _zoneCode)
                     vSx(j) = tMax * x0
-                    ComputeLoadCurve(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaB)
-                    ComputeSectionForces(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                    ComputeCubicSection(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaB)
+                    ComputeSectionResponse(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
                     tauSx(j) = vSx(j) / (t1 * (2 * t_Tot / 3 - eta + xCls / 3))
                     If tauSx(j) < tauAdm Then
                         Exit Do
@@ -898,7 +898,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     ' is used: (40 - 8)/2 + 8 = 24.
                     sigLim = (x0 * 100 - x6) / 2 + x6
                 End If
-                ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                ComputeSectionResponse(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
                 tauSxBil(j) = vSx(j) / (sigLim * (2 * t_Tot / 3 - eta + xCls / 3))
                 Do
                     y1 = lng_efficaC(j) - ripDx(j) - W5BW(j)
@@ -913,8 +913,8 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     End If
                     NumberFormatter.FindExtremes(Kx_Max, n3, tMax, tMin, _zoneCode, _zoneCode)
                     vDx(j) = tMax * x0
-                    ComputeLoadCurve(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaB)
-                    ComputeSectionForces(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                    ComputeCubicSection(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mFlett * 100, areaA, areaB)
+                    ComputeSectionResponse(t1, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
                     tauDx(j) = vDx(j) / (t1 * (2 * t_Tot / 3 - eta + xCls / 3))
                     If tauDx(j) < tauAdm Then
                         Exit Do
@@ -932,7 +932,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Else
                     sigLim = (x0 * 100 - x6) / 2 + x6
                 End If
-                ComputeSectionForces(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
+                ComputeSectionResponse(sigLim, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaBase, areaB, mFlett * 100, _loadValueB, _loadValueA, xCls)
                 tauDxBil(j) = vDx(j) / (sigLim * (2 * t_Tot / 3 - eta + xCls / 3))
                 If WDT5(j) <> 0 AndAlso W5BW(j) = 0 Then
                     W5BW(j) = 0.125
@@ -968,12 +968,12 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 ComputeCantilever(hE(idxS), poE(idxS), reE(idxS), pE(idxS), PmE(idxS), PtE(idxS), dummy, dummy)
                 PmE(idxS) *= x0
                 PtE(idxS) *= x0
-                ComputeLoadCurve(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, PmE(idxS) * 100, areaA, areaB)
+                ComputeCubicSection(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, PmE(idxS) * 100, areaA, areaB)
                 ' CShort(True) is -1, so -d·CShort(idxS = 1) is d for the side being processed
                 ' and 0 for the other. This picks the span-1 bars for side 1 and the last-span
                 ' bars for side 2. d²·π/400 is the area in cm² of a bar d mm across; for
                 ' example, 12 mm gives 1.131.
-                tmp = ((-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + (-diamInf(1) * CShort(idxS = 1)) ^ 2 + (-diamInf(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400
+                tmp = ((-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(SpanCount) * CShort(idxS = 2)) ^ 2 + (-diamInf(1) * CShort(idxS = 1)) ^ 2 + (-diamInf(SpanCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400
                 areaB -= tmp
                 ' Each threshold is the area of the pair of bars it assigns. 2.26 = 2×12, 2.67
                 ' = 14 + 12, 3.08 = 2×14, 3.55 = 16 + 14 and 4.02 = 2×16 (in mm). Up to 2.01
@@ -1021,12 +1021,12 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                         diamSbalzo2(idxS) = y3
                 End Select
                 areaB = tmp + Area(diamSbalzo2(idxS)) + Area(diamSbalzo1(idxS))
-                ComputeSectionForces(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, PmE(idxS) * 100, sigFSbalzo(idxS), sigCSbalzo(idxS), xCls)
+                ComputeSectionResponse(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, PmE(idxS) * 100, sigFSbalzo(idxS), sigCSbalzo(idxS), xCls)
                 areaSbalzo(idxS) = areaB
                 tauSbalzo(idxS) = PtE(idxS) / (x0 * 100 * (2 * hSbalzo / 3 - eta + xCls / 3))
-                ' -1·CShort(idxS = 1) - RowCount·CShort(idxS = 2) gives 1 for side 1 and
-                ' RowCount for side 2, which selects that end support's width.
-                tmp = pE(idxS) - 0.1 - ixq(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200
+                ' -1·CShort(idxS = 1) - SupportCount·CShort(idxS = 2) gives 1 for side 1 and
+                ' SupportCount for side 2, which selects that end support's width.
+                tmp = pE(idxS) - 0.1 - ixq(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200
                 resSbalzo(idxS) = tmp - Int(tmp / 0.25) * 0.25
                 y4 = 0
                 areaA = Area(diamSbalzo1(idxS))
@@ -1035,10 +1035,10 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 ' into resSbalzo. y4 is shared with the shear loop below, so that loop
                 ' continues the same count.
                 Do
-                    y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
+                    y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
                     ComputeCantilever(hE(idxS), poE(idxS), reE(idxS), y1, mSbalzo(idxS), vSbalzo(idxS), dummy, dummy)
                     mSbalzo(idxS) *= x0
-                    ComputeSectionForces(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
+                    ComputeSectionResponse(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
                     If sigCSbalzo2(idxS) < sig_c Then
                         Exit Do
                     End If
@@ -1050,11 +1050,11 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     End If
                 Loop
                 Do
-                    y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
+                    y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
                     ComputeCantilever(hE(idxS), poE(idxS), reE(idxS), y1, mSbalzo(idxS), vSbalzo(idxS), dummy, dummy)
                     mSbalzo(idxS) *= x0
                     vSbalzo(idxS) *= x0
-                    ComputeSectionForces(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
+                    ComputeSectionResponse(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
                     tauSbalzo2(idxS) = vSbalzo(idxS) / (x6 * (2 * hSbalzo / 3 - eta + xCls / 3))
                     If tauSbalzo2(idxS) < tauAdm Then
                         Exit Do
@@ -1066,22 +1066,22 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                         resSbalzo(idxS) += 0.25
                     End If
                 Loop
-                y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
+                y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
                 ComputeCantilever(hE(idxS), poE(idxS), reE(idxS), y1, mSbalzo(idxS), vSbalzo(idxS), dummy, dummy)
                 mSbalzo(idxS) *= x0
                 vSbalzo(idxS) *= x0
-                ComputeSectionForces(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
+                ComputeSectionResponse(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
             End If
         Next
 
         ' The continuous bottom area at a support is the smaller diam1 of the two spans next
         ' to it. At an end support, it is the diam1 of the only span it belongs to.
-        For k = 1 To ItemCount + 1
+        For k = 1 To SpanCount + 1
             Select Case k
                 Case 1
                     areaNodo(k) = Area(diam1(1))
-                Case ItemCount + 1
-                    areaNodo(k) = Area(diam1(ItemCount))
+                Case SpanCount + 1
+                    areaNodo(k) = Area(diam1(SpanCount))
                 Case Else
                     If diam1(k - 1) >= diam1(k) Then
                         areaNodo(k) = Area(diam1(k))
@@ -1090,7 +1090,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     End If
             End Select
         Next
-        For k = 1 To ItemCount + 1
+        For k = 1 To SpanCount + 1
             For i = 1 To n3
                 vet(i) = dN(k, i)
             Next
@@ -1101,29 +1101,29 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     Select Case k
                         Case 1
                             mNodo(k) = -lng(k) ^ 2 * arE(k, 1) * x0 / 14
-                        Case ItemCount + 1
+                        Case SpanCount + 1
                             mNodo(k) = -lng(k - 1) ^ 2 * arE(k - 1, 1) * x0 / 14
                     End Select
             End Select
-            ' ComputeLoadCurve is given a copy of areaNodo(k), so areaNodo(k) is kept out of
+            ' ComputeCubicSection is given a copy of areaNodo(k), so areaNodo(k) is kept out of
             ' the call. areaTot(k) receives the required top area.
             areaTmp = areaNodo(k)
-            ComputeLoadCurve(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mNodo(k) * 100, areaTmp, areaTot(k))
+            ComputeCubicSection(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, Raper, sig_c, mNodo(k) * 100, areaTmp, areaTot(k))
         Next
         ' areaMancante is the top area still needed at each support. It is the required area
         ' minus the cranked diam2 bars and the diamInf bars of the neighbouring spans, or
         ' minus the cantilever bars at an end.
-        For k = 1 To ItemCount + 1
+        For k = 1 To SpanCount + 1
             Select Case k
                 Case 1
                     areaMancante(k) = areaTot(k) - (diam2(k) ^ 2 + diamSbalzo1(1) ^ 2 + diamSbalzo2(1) ^ 2 + diamInf(k) ^ 2) * Math.PI / 400
-                Case ItemCount + 1
+                Case SpanCount + 1
                     areaMancante(k) = areaTot(k) - (diam2(k - 1) ^ 2 + diamSbalzo1(2) ^ 2 + diamSbalzo2(2) ^ 2 + diamInf(k - 1) ^ 2) * Math.PI / 400
                 Case Else
                     areaMancante(k) = areaTot(k) - (diam2(k - 1) ^ 2 + diam2(k) ^ 2 + diamInf(k - 1) ^ 2 + diamInf(k) ^ 2) * Math.PI / 400
             End Select
         Next
-        For k = 1 To RowCount
+        For k = 1 To SupportCount
             Select Case areaMancante(k)
                 Case Is <= 0
                     diamNodo(k) = 0
@@ -1148,34 +1148,34 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         If diamNodo(1) = 0 AndAlso pE(1) <> 0 Then
             diamNodo(1) = diamSbalzo2(1)
         End If
-        If diamNodo(ItemCount + 1) = 0 AndAlso pE(2) <> 0 Then
-            diamNodo(ItemCount + 1) = diamSbalzo2(2)
+        If diamNodo(SpanCount + 1) = 0 AndAlso pE(2) <> 0 Then
+            diamNodo(SpanCount + 1) = diamSbalzo2(2)
         End If
         If diamNodo(1) = 0 AndAlso pE(1) = 0 Then
             diamNodo(1) = 10
         End If
-        If diamNodo(ItemCount + 1) = 0 AndAlso pE(2) = 0 Then
-            diamNodo(ItemCount + 1) = 10
+        If diamNodo(SpanCount + 1) = 0 AndAlso pE(2) = 0 Then
+            diamNodo(SpanCount + 1) = 10
         End If
-        For k = 1 To ItemCount + 1
+        For k = 1 To SpanCount + 1
             Select Case k
                 Case 1
                     areaTot(k) = (diamSbalzo1(1) ^ 2 + diam2(k) ^ 2 + diamNodo(k) ^ 2 + diamInf(k) ^ 2) * Math.PI / 400
-                Case ItemCount + 1
+                Case SpanCount + 1
                     areaTot(k) = (diamSbalzo1(2) ^ 2 + diam2(k - 1) ^ 2 + diamNodo(k) ^ 2 + diamInf(k - 1) ^ 2) * Math.PI / 400
                 Case Else
                     areaTot(k) = (diam2(k) ^ 2 + diam2(k - 1) ^ 2 + diamNodo(k) ^ 2 + diamInf(k - 1) ^ 2 + diamInf(k) ^ 2) * Math.PI / 400
             End Select
         Next
-        For k = 1 To ItemCount + 1
-            ComputeSectionForces(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(k), areaTot(k), mNodo(k) * 100, sigFNodo(k), sigCNodo(k), xCls)
+        For k = 1 To SpanCount + 1
+            ComputeSectionResponse(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(k), areaTot(k), mNodo(k) * 100, sigFNodo(k), sigCNodo(k), xCls)
         Next
-        For k = 1 To ItemCount
+        For k = 1 To SpanCount
             diamSx(k) = diamNodo(k)
             diamDx(k) = diamNodo(k + 1)
         Next
 
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             Do
                 y1 = mezza_pignaT(j) + y0E(j)
                 If WDT5(j) = 0 Then
@@ -1201,7 +1201,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 If mAppSx1(j) = 0 Then
                     mAppSx1(j) = -luceNetta(j) ^ 2 * arE(j, 1) * x0 / 14
                 End If
-                ComputeSectionForces(sigLim2, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), V8(j), mAppSx1(j) * 100, sigFSx1(j), sigCSx1(j), xCls)
+                ComputeSectionResponse(sigLim2, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), V8(j), mAppSx1(j) * 100, sigFSx1(j), sigCSx1(j), xCls)
                 If sigFSx1(j) < Raper AndAlso sigCSx1(j) < sig_c Then
                 Else
                     diamSx(j) += 2
@@ -1230,7 +1230,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 If mAppSx2(j) = 0 Then
                     mAppSx2(j) = -luceNetta(j) ^ 2 * arE(j, 1) * x0 / 14
                 End If
-                ComputeSectionForces(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), V9(j), mAppSx2(j) * 100, sigFSx2(j), sigCSx2(j), xCls)
+                ComputeSectionResponse(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), V9(j), mAppSx2(j) * 100, sigFSx2(j), sigCSx2(j), xCls)
                 If sigFSx2(j) < Raper AndAlso sigCSx2(j) < sig_c Then
                     ' mResist is divided by 100·x0 to match dN. mResistSbalzo is not divided
                     ' here; it is divided at its point of use.
@@ -1249,7 +1249,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Loop
         Next
 
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             Do
                 y1 = lng_efficaC(j) - ripDx(j)
                 If W5BW(j) = 0 Then
@@ -1257,7 +1257,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Else
                     sigLim2 = (x0 * 100 - x6) / 2 + x6
                 End If
-                If j = ItemCount Then
+                If j = SpanCount Then
                     V4C(j) = (diamSbalzo1(2) ^ 2 + diamDx(j) ^ 2 + diamInf(j) ^ 2) * Math.PI / 400
                 Else
                     V4C(j) = (diam2(j + 1) ^ 2 + diamDx(j) ^ 2 + diamInf(j) ^ 2 + diamInf(j + 1) ^ 2) * Math.PI / 400
@@ -1273,7 +1273,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 If mAppDx1(j) = 0 Then
                     mAppDx1(j) = -luceNetta(j) ^ 2 * arE(j, 1) * x0 / 14
                 End If
-                ComputeSectionForces(sigLim2, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), V4C(j), mAppDx1(j) * 100, sigFDx1(j), sigCDx1(j), xCls)
+                ComputeSectionResponse(sigLim2, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), V4C(j), mAppDx1(j) * 100, sigFDx1(j), sigCDx1(j), xCls)
                 If sigFDx1(j) < Raper AndAlso sigCDx1(j) < sig_c Then
                 Else
                     diamDx(j) += 2
@@ -1283,7 +1283,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     Continue Do
                 End If
                 y1 = lng_efficaC(j) - ripDx(j) - W5BW(j)
-                If j = ItemCount Then
+                If j = SpanCount Then
                     Rbal_TA(j) = (diamSbalzo1(2) ^ 2 + diamDx(j) ^ 2 + diamInf(j) ^ 2) * Math.PI / 400
                 Else
                     Rbal_TA(j) = (diam2(j + 1) ^ 2 + diamDx(j) ^ 2 + diamInf(j) ^ 2 + diamInf(j + 1) ^ 2) * Math.PI / 400
@@ -1299,11 +1299,11 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 If mAppDx2(j) = 0 Then
                     mAppDx2(j) = -luceNetta(j) ^ 2 * arE(j, 1) * x0 / 14
                 End If
-                ComputeSectionForces(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), Rbal_TA(j), mAppDx2(j) * 100, sigFDx2(j), sigCDx2(j), xCls)
+                ComputeSectionResponse(x6, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(j), Rbal_TA(j), mAppDx2(j) * 100, sigFDx2(j), sigCDx2(j), xCls)
                 If sigFDx2(j) < Raper AndAlso sigCDx2(j) < sig_c Then
                     mResist(j, 2) = Raper * Area(diam2(j)) * (2 * t_Tot / 3 - eta + xCls / 3) / (100 * x0)
-                    If j = ItemCount Then
-                        mResistSbalzo(ItemCount, 2) = Raper * Area(diamSbalzo1(2)) * (2 * t_Tot / 3 - eta + xCls / 3)
+                    If j = SpanCount Then
+                        mResistSbalzo(SpanCount, 2) = Raper * Area(diamSbalzo1(2)) * (2 * t_Tot / 3 - eta + xCls / 3)
                     End If
                 Else
                     diamDx(j) += 2
@@ -1318,7 +1318,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 
         ' Both sides of a support are given the larger of their two diameters, so that one bar
         ' size crosses the support.
-        For j = 2 To ItemCount
+        For j = 2 To SpanCount
             If diamDx(j - 1) = diamSx(j) Then
                 Continue For
             End If
@@ -1328,15 +1328,15 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 diamDx(j - 1) = diamSx(j)
             End If
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             diamNodoFin(j) = diamSx(j)
         Next
-        diamNodoFin(ItemCount + 1) = diamDx(ItemCount)
-        For k = 1 To RowCount
+        diamNodoFin(SpanCount + 1) = diamDx(SpanCount)
+        For k = 1 To SupportCount
             Select Case k
                 Case 1
                     areaTot(k) = (diamSbalzo1(1) ^ 2 + diam2(k) ^ 2 + diamNodoFin(k) ^ 2 + diamInf(k) ^ 2) * Math.PI / 400
-                Case RowCount
+                Case SupportCount
                     areaTot(k) = (diamSbalzo1(2) ^ 2 + diam2(k - 1) ^ 2 + diamNodoFin(k) ^ 2 + diamInf(k - 1) ^ 2) * Math.PI / 400
                 Case Else
                     areaTot(k) = (diam2(k) ^ 2 + diam2(k - 1) ^ 2 + diamNodoFin(k) ^ 2 + diamInf(k - 1) ^ 2 + diamInf(k) ^ 2) * Math.PI / 400
@@ -1344,7 +1344,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Next
         ' Support moments are recomputed with the final top areas, so the stresses printed
         ' match the bars chosen.
-        For k = 1 To RowCount
+        For k = 1 To SupportCount
             For i = 1 To n3
                 vet(i) = dN(k, i)
             Next
@@ -1353,29 +1353,29 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             If mNodo(k) = 0 AndAlso k = 1 Then
                 mNodo(k) = -lng(k) ^ 2 * arE(k, 1) * x0 / 14
             End If
-            If mNodo(k) = 0 AndAlso k = ItemCount + 1 Then
+            If mNodo(k) = 0 AndAlso k = SpanCount + 1 Then
                 mNodo(k) = -lng(k - 1) ^ 2 * arE(k - 1, 1) * x0 / 14
             End If
-            ComputeSectionForces(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(k), areaTot(k), mNodo(k) * 100, sigFNodo(k), sigCNodo(k), xCls)
+            ComputeSectionResponse(x0 * 100, x0 * 100, t_Tot, eta, s, NumberFormatter.ModularRatio, areaNodo(k), areaTot(k), mNodo(k) * 100, sigFNodo(k), sigCNodo(k), xCls)
         Next
 
         For idxS = 1 To 2
             If pE(idxS) <> 0 Then
                 hSbalzo = snE(idxS) + ssE(idxS)
                 areaA = Area(diamSbalzo1(idxS))
-                areaB = ((-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + (-diamInf(1) * CShort(idxS = 1)) ^ 2 + (-diamInf(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 + diamSbalzo1(idxS) ^ 2 * Math.PI / 400 + diamNodoFin(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) ^ 2 * Math.PI / 400
-                ComputeSectionForces(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, PmE(idxS) * 100, sigFSbalzo(idxS), sigCSbalzo(idxS), xCls)
+                areaB = ((-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(SpanCount) * CShort(idxS = 2)) ^ 2 + (-diamInf(1) * CShort(idxS = 1)) ^ 2 + (-diamInf(SpanCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 + diamSbalzo1(idxS) ^ 2 * Math.PI / 400 + diamNodoFin(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) ^ 2 * Math.PI / 400
+                ComputeSectionResponse(x0 * 100, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, PmE(idxS) * 100, sigFSbalzo(idxS), sigCSbalzo(idxS), xCls)
                 areaSbalzo(idxS) = areaB
-                y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
+                y1 = pE(idxS) - ixq(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200 - resSbalzo(idxS) - incrSbalzo(idxS)
                 ComputeCantilever(hE(idxS), poE(idxS), reE(idxS), y1, mSbalzo(idxS), vSbalzo(idxS), dummy, dummy)
                 mSbalzo(idxS) *= x0
                 vSbalzo(idxS) *= x0
-                ComputeSectionForces(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
+                ComputeSectionResponse(x6, x0 * 100, hSbalzo, eta, s, NumberFormatter.ModularRatio, areaA, areaB, mSbalzo(idxS) * 100, sigFSbalzo2(idxS), sigCSbalzo2(idxS), xCls)
                 DMuS = 2 * hSbalzo / 3 - eta + xCls / 3
-                If -diam2(1) * CShort(idxS = 1) + -diam2(ItemCount) * CShort(idxS = 2) = 0 Then
-                    lungFerri(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), idxS) = 0
+                If -diam2(1) * CShort(idxS = 1) + -diam2(SpanCount) * CShort(idxS = 2) = 0 Then
+                    lungFerri(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), idxS) = 0
                 Else
-                    If _isCalculated Then
+                    If _seismicZone Then
                         ' The cut point on the cantilever is where its moment equals the
                         ' resistance of diamSbalzo1. tmp is the root, and pE - tmp + 0.15 is
                         ' the bar length. That length is never shorter than the checked
@@ -1384,45 +1384,45 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     Else
                         SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * diamSbalzo1(idxS) ^ 2 * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     End If
-                    ' The column is 1 for side 1 and 4 for side 2; the row is 1 or ItemCount.
-                    lungFerri(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 4 * CShort(idxS = 2)) = pE(idxS) - tmp + 0.15
-                    If lungFerri(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 4 * CShort(idxS = 2)) < resSbalzo(idxS) + incrSbalzo(idxS) Then
-                        lungFerri(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 4 * CShort(idxS = 2)) = resSbalzo(idxS) + incrSbalzo(idxS) + 0.15
+                    ' The column is 1 for side 1 and 4 for side 2; the row is 1 or SpanCount.
+                    lungFerri(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), -CShort(idxS = 1) - 4 * CShort(idxS = 2)) = pE(idxS) - tmp + 0.15
+                    If lungFerri(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), -CShort(idxS = 1) - 4 * CShort(idxS = 2)) < resSbalzo(idxS) + incrSbalzo(idxS) Then
+                        lungFerri(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), -CShort(idxS = 1) - 4 * CShort(idxS = 2)) = resSbalzo(idxS) + incrSbalzo(idxS) + 0.15
                     End If
                 End If
-                diamSbalzo2(idxS) = diamNodoFin(-1 * CShort(idxS = 1) - RowCount * CShort(idxS = 2))
+                diamSbalzo2(idxS) = diamNodoFin(-1 * CShort(idxS = 1) - SupportCount * CShort(idxS = 2))
                 If diamSbalzo2(idxS) = 0 Then
                     lungSbalzo2(idxS) = 0
                 Else
-                    If _isCalculated Then
-                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                    If _seismicZone Then
+                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(SpanCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     Else
-                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(SpanCount) * CShort(idxS = 2)) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     End If
                     lungSbalzo2(idxS) = pE(idxS) - tmp
                     If lungSbalzo2(idxS) < resSbalzo(idxS) + incrSbalzo(idxS) Then
                         lungSbalzo2(idxS) = resSbalzo(idxS) + incrSbalzo(idxS)
                     End If
                 End If
-                If -diamInf(1) * CShort(idxS = 1) + -diamInf(ItemCount) * CShort(idxS = 2) = 0 Then
-                    lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), idxS) = 0
+                If -diamInf(1) * CShort(idxS = 1) + -diamInf(SpanCount) * CShort(idxS = 2) = 0 Then
+                    lungFerriInf(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), idxS) = 0
                 Else
-                    If _isCalculated Then
-                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                    If _seismicZone Then
+                        SolveQuadratic((hE(idxS) + poE(idxS) + 0.4 * (hE(idxS) + 0.33 * poE(idxS))) * 0.5, reE(idxS) + 0.4 * reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(SpanCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     Else
-                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(ItemCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
+                        SolveQuadratic(hE(idxS) + poE(idxS), reE(idxS), -Raper * DMuS * (diamSbalzo1(idxS) ^ 2 + (-diam2(1) * CShort(idxS = 1)) ^ 2 + (-diam2(SpanCount) * CShort(idxS = 2)) ^ 2 + diamSbalzo2(idxS) ^ 2) * Math.PI / 400 / 100 * (1 / x0), dummy, tmp)
                     End If
-                    lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = pE(idxS) - tmp
-                    If lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) < resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200 Then
-                        lungFerriInf(-CShort(idxS = 1) - ItemCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - RowCount * CShort(idxS = 2)) / 200
+                    lungFerriInf(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = pE(idxS) - tmp
+                    If lungFerriInf(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) < resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200 Then
+                        lungFerriInf(-CShort(idxS = 1) - SpanCount * CShort(idxS = 2), -CShort(idxS = 1) - 2 * CShort(idxS = 2)) = resSbalzo(idxS) + incrSbalzo(idxS) + ixq(-CShort(idxS = 1) - SupportCount * CShort(idxS = 2)) / 200
                     End If
                 End If
             End If
         Next
 
-        ReDim xSx(ItemCount, n3)
-        ReDim xDx(ItemCount, n3)
-        For j = 1 To ItemCount
+        ReDim xSx(SpanCount, n3)
+        ReDim xDx(SpanCount, n3)
+        For j = 1 To SpanCount
             For i = 1 To n3
                 ' The roots solve M_left + V·x - q·x²/2 = -mCampata, giving the points where
                 ' the span moment equals -mCampata. They are clamped to the range 0 to L. For
@@ -1454,22 +1454,22 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         ' The top bars over support j take their lengths from the neighbouring spans. The left
         ' part comes from the right end of span j - 1, and the right part from the left end of
         ' span j + 1.
-        For j = 2 To ItemCount - 1
+        For j = 2 To SpanCount - 1
             lungFerri(j, 1) = lDx(j - 1)
             lungFerri(j, 4) = lSx(j + 1)
         Next
-        If ItemCount > 1 Then
+        If SpanCount > 1 Then
             lungFerri(1, 4) = lSx(2)
         End If
-        If ItemCount > 1 Then
-            lungFerri(ItemCount, 1) = lDx(ItemCount - 1)
+        If SpanCount > 1 Then
+            lungFerri(SpanCount, 1) = lDx(SpanCount - 1)
         End If
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             Select Case j
                 Case 1
                     lungFerri(j, 2) = v5(j)
                     lungFerri(j, 3) = u5(j)
-                Case ItemCount
+                Case SpanCount
                     lungFerri(j, 2) = v5(j)
                     lungFerri(j, 3) = u5(j)
                 Case Else
@@ -1477,7 +1477,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     lungFerri(j, 3) = u5(j)
             End Select
         Next
-        For j = 2 To ItemCount - 1
+        For j = 2 To SpanCount - 1
             ' A top bar never ends before the edge of the widened zone plus half the support
             ' width.
             If lungFerri(j, 1) < ripDx(j - 1) + W5BW(j - 1) + ixq(j) / 200 Then
@@ -1487,24 +1487,24 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 lungFerri(j, 4) = y0E(j + 1) + WDT5(j + 1) + ixq(j + 1) / 200
             End If
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             ' CShort(True) is -1. A bar wider than 15 mm gains 10·d/100 (16 mm adds 1.6). A
             ' thinner bar gains 15/100 = 0.15.
             lungFerri(j, 1) += (-10 * diam2(j) * CShort(diam2(j) > 15) - 15 * CShort(diam2(j) <= 15)) / 100
             lungFerri(j, 4) += (-10 * diam2(j) * CShort(diam2(j) > 15) - 15 * CShort(diam2(j) <= 15)) / 100
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             lungFerri(j, 1) = NumberFormatter.RoundUp(lungFerri(j, 1), 5, 2, 1)
             lungFerri(j, 2) = NumberFormatter.RoundUp(lungFerri(j, 2), 5, 2, 1)
             lungFerri(j, 3) = NumberFormatter.RoundUp(lungFerri(j, 3), 5, 2, 1)
             lungFerri(j, 4) = NumberFormatter.RoundUp(lungFerri(j, 4), 5, 2, 1)
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             lungFerriInf(j, 1) = NumberFormatter.RoundUp(lungFerriInf(j, 1), 5, 2, 1)
             lungFerriInf(j, 2) = NumberFormatter.RoundUp(lungFerriInf(j, 2), 5, 2, 1)
         Next
 
-        For j = 2 To ItemCount
+        For j = 2 To SpanCount
             For i = 1 To n3
                 ' Adding the diam2 resistance of the span to the left shifts the cut point to
                 ' where the lower bars and those bars together no longer suffice.
@@ -1521,7 +1521,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             NumberFormatter.FindExtremes(vet, n3, lSx(j), dummy, _zoneCode, _zoneCode)
         Next
-        For j = 2 To ItemCount
+        For j = 2 To SpanCount
             If diamInf(j - 1) <> 0 Then
                 lungFerriInf(j - 1, 2) = lSx(j)
             Else
@@ -1529,7 +1529,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             End If
         Next
 
-        For j = 1 To ItemCount - 1
+        For j = 1 To SpanCount - 1
             For i = 1 To n3
                 SolveQuadratic(-arE(j, i) / 2, m4(j, i), dN(j, i) + mCampata(j) + mResist(j + 1, 2), xSx(j, i), xDx(j, i))
                 If xDx(j, i) > lng(j) Then
@@ -1544,7 +1544,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             NumberFormatter.FindExtremes(vet, n3, lDx(j), dummy, _zoneCode, _zoneCode)
         Next
-        For j = 1 To ItemCount - 1
+        For j = 1 To SpanCount - 1
             If diamInf(j + 1) <> 0 Then
                 lungFerriInf(j + 1, 1) = lDx(j)
             Else
@@ -1552,17 +1552,17 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             End If
         Next
 
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             ' This is the bond length d·σ/(4·τ), converted from mm to m. For example, d = 12,
             ' Raper = 2000 and T_adm_Max_TA = 12 give 0.5.
             lungFerriInf(j, 1) += diamInf(j) * Raper / (4 * T_adm_Max_TA) / 1000
             lungFerriInf(j, 2) += diamInf(j) * Raper / (4 * T_adm_Max_TA) / 1000
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             lungFerriInf(j, 1) = NumberFormatter.RoundUp(lungFerriInf(j, 1), 5, 2, 1)
             lungFerriInf(j, 2) = NumberFormatter.RoundUp(lungFerriInf(j, 2), 5, 2, 1)
         Next
-        For j = 1 To ItemCount
+        For j = 1 To SpanCount
             If diam1(j) <> 0 Then
                 ' The design span is the axis length plus half of each support width in m. It
                 ' is zero where the span has no diam1 bar.
@@ -1599,51 +1599,51 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             lungFerriEstr(1, 2) = 0
         End If
         If pE(2) <> 0 Then
-            lungFerriEstr(RowCount, 2) = pE(2) - 0.02
+            lungFerriEstr(SupportCount, 2) = pE(2) - 0.02
         Else
-            lungFerriEstr(RowCount, 2) = 0
+            lungFerriEstr(SupportCount, 2) = 0
         End If
         If pE(2) <> 0 Then
             For i = 1 To n3
-                SolveQuadratic(-arE(RowCount - 1, i) / 2, m4(RowCount - 1, i), dN(RowCount - 1, i) + mCampata(RowCount - 1), xSx(RowCount - 1, i), xDx(RowCount - 1, i))
-                If xDx(RowCount - 1, i) > lng(RowCount - 1) Then
-                    xDx(RowCount - 1, i) = lng(RowCount - 1)
+                SolveQuadratic(-arE(SupportCount - 1, i) / 2, m4(SupportCount - 1, i), dN(SupportCount - 1, i) + mCampata(SupportCount - 1), xSx(SupportCount - 1, i), xDx(SupportCount - 1, i))
+                If xDx(SupportCount - 1, i) > lng(SupportCount - 1) Then
+                    xDx(SupportCount - 1, i) = lng(SupportCount - 1)
                 End If
-                If xDx(RowCount - 1, i) <= 0 Then
-                    xDx(RowCount - 1, i) = 0
+                If xDx(SupportCount - 1, i) <= 0 Then
+                    xDx(SupportCount - 1, i) = 0
                 End If
             Next
             For i = 1 To n3
-                vet(i) = lng(RowCount - 1) - xDx(RowCount - 1, i)
+                vet(i) = lng(SupportCount - 1) - xDx(SupportCount - 1, i)
             Next
-            NumberFormatter.FindExtremes(vet, n3, lungFerriEstr(RowCount, 1), dummy, _zoneCode, _zoneCode)
-            If lungFerriEstr(RowCount, 1) < ripDx(RowCount - 1) + W5BW(RowCount - 1) Then
-                lungFerriEstr(RowCount, 1) = ripDx(RowCount - 1) + W5BW(RowCount - 1)
+            NumberFormatter.FindExtremes(vet, n3, lungFerriEstr(SupportCount, 1), dummy, _zoneCode, _zoneCode)
+            If lungFerriEstr(SupportCount, 1) < ripDx(SupportCount - 1) + W5BW(SupportCount - 1) Then
+                lungFerriEstr(SupportCount, 1) = ripDx(SupportCount - 1) + W5BW(SupportCount - 1)
             End If
         Else
-            lungFerriEstr(RowCount, 1) = 0
+            lungFerriEstr(SupportCount, 1) = 0
         End If
         If lungFerriEstr(1, 2) <> 0 Then
             lungFerriEstr(1, 2) = lungFerriEstr(1, 2) + (-10 * diamSbalzo1(1) * CShort(diamSbalzo1(1) > 15) - 15 * CShort(diamSbalzo1(1) <= 15)) / 100
         End If
-        If lungFerriEstr(RowCount, 1) <> 0 Then
-            lungFerriEstr(RowCount, 1) = lungFerriEstr(RowCount, 1) + (-10 * diamSbalzo1(2) * CShort(diamSbalzo1(2) > 15) - 15 * CShort(diamSbalzo1(2) <= 15)) / 100
+        If lungFerriEstr(SupportCount, 1) <> 0 Then
+            lungFerriEstr(SupportCount, 1) = lungFerriEstr(SupportCount, 1) + (-10 * diamSbalzo1(2) * CShort(diamSbalzo1(2) > 15) - 15 * CShort(diamSbalzo1(2) <= 15)) / 100
         End If
         If lungFerriEstr(1, 2) <> 0 Then
             lungFerriEstr(1, 2) = NumberFormatter.RoundUp(lungFerriEstr(1, 2), 5, 2, 1)
         End If
-        If lungFerriEstr(RowCount, 1) <> 0 Then
-            lungFerriEstr(RowCount, 1) = NumberFormatter.RoundUp(lungFerriEstr(RowCount, 1), 5, 2, 1)
+        If lungFerriEstr(SupportCount, 1) <> 0 Then
+            lungFerriEstr(SupportCount, 1) = NumberFormatter.RoundUp(lungFerriEstr(SupportCount, 1), 5, 2, 1)
         End If
         ' This is the total cantilever bar length: the outward leg, the inward leg, a return
         ' leg of outward length minus support width plus 0.1, and the slab depth less 0.03
         ' twice, converted from cm.
         lungFerroSbalzo(1) = lungFerriEstr(1, 1) + lungFerriEstr(1, 2) + (lungFerriEstr(1, 1) - ixq(1) / 100 + 0.1) + (snE(1) + ssE(1) - 0.03 - 0.03) / 100
-        lungFerroSbalzo(2) = lungFerriEstr(RowCount, 2) + lungFerriEstr(RowCount, 1) + (lungFerriEstr(RowCount, 2) - ixq(RowCount) / 100 + 0.1) + (snE(2) + ssE(2) - 0.03 - 0.03) / 100
+        lungFerroSbalzo(2) = lungFerriEstr(SupportCount, 2) + lungFerriEstr(SupportCount, 1) + (lungFerriEstr(SupportCount, 2) - ixq(SupportCount) / 100 + 0.1) + (snE(2) + ssE(2) - 0.03 - 0.03) / 100
         lungFerroSbalzo(1) = NumberFormatter.RoundUp(lungFerroSbalzo(1), 5, 2, 1)
         lungFerroSbalzo(2) = NumberFormatter.RoundUp(lungFerroSbalzo(2), 5, 2, 1)
 
-        For j = 2 To ItemCount
+        For j = 2 To SpanCount
             For i = 1 To n3
                 SolveQuadratic(-arE(j, i) / 2, m4(j, i), dN(j, i) + mCampata(j) + mResist(j, 1), xSx(j, i), xDx(j, i))
                 If xSx(j, i) < 0 Then
@@ -1658,7 +1658,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             NumberFormatter.FindExtremes(vet, n3, lSx(j), dummy, _zoneCode, _zoneCode)
         Next
-        For k = 2 To RowCount - 1
+        For k = 2 To SupportCount - 1
             If diamNodoFin(k) <> 0 Then
                 lungFerriNodo(k, 2) = lSx(k)
             Else
@@ -1666,7 +1666,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             End If
         Next
 
-        For j = 1 To ItemCount - 1
+        For j = 1 To SpanCount - 1
             For i = 1 To n3
                 SolveQuadratic(-arE(j, i) / 2, m4(j, i), dN(j, i) + mCampata(j) + mResist(j, 2), xSx(j, i), xDx(j, i))
                 If xDx(j, i) > lng(j) Then
@@ -1681,7 +1681,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             NumberFormatter.FindExtremes(vet, n3, lDx(j), dummy, _zoneCode, _zoneCode)
         Next
-        For k = 2 To RowCount - 1
+        For k = 2 To SupportCount - 1
             If diamNodoFin(k) <> 0 Then
                 lungFerriNodo(k, 1) = lDx(k - 1)
             Else
@@ -1711,28 +1711,28 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             lungFerriNodo(1, 1) = 0
             lungFerriNodo(1, 1) = 0
         End If
-        If diamNodoFin(RowCount) <> 0 Then
+        If diamNodoFin(SupportCount) <> 0 Then
             For i = 1 To n3
-                SolveQuadratic(-arE(RowCount - 1, i) / 2, m4(RowCount - 1, i), dN(RowCount - 1, i) + mCampata(RowCount - 1) + mResistSbalzo(RowCount - 1, 2) / 100 * 1 / x0, xSx(RowCount - 1, i), xDx(RowCount - 1, i))
-                If xDx(RowCount - 1, i) > lng(RowCount - 1) Then
-                    xDx(RowCount - 1, i) = lng(RowCount - 1)
+                SolveQuadratic(-arE(SupportCount - 1, i) / 2, m4(SupportCount - 1, i), dN(SupportCount - 1, i) + mCampata(SupportCount - 1) + mResistSbalzo(SupportCount - 1, 2) / 100 * 1 / x0, xSx(SupportCount - 1, i), xDx(SupportCount - 1, i))
+                If xDx(SupportCount - 1, i) > lng(SupportCount - 1) Then
+                    xDx(SupportCount - 1, i) = lng(SupportCount - 1)
                 End If
-                If xDx(RowCount - 1, i) < 0 Then
-                    xDx(RowCount - 1, i) = 0
+                If xDx(SupportCount - 1, i) < 0 Then
+                    xDx(SupportCount - 1, i) = 0
                 End If
             Next
             For i = 1 To n3
-                vet(i) = lng(RowCount - 1) - xDx(RowCount - 1, i)
+                vet(i) = lng(SupportCount - 1) - xDx(SupportCount - 1, i)
             Next
-            NumberFormatter.FindExtremes(vet, n3, lDx(RowCount - 1), dummy, _zoneCode, _zoneCode)
-            lungFerriNodo(RowCount, 1) = lDx(RowCount - 1)
-            lungFerriNodo(RowCount, 2) = lungSbalzo2(2)
+            NumberFormatter.FindExtremes(vet, n3, lDx(SupportCount - 1), dummy, _zoneCode, _zoneCode)
+            lungFerriNodo(SupportCount, 1) = lDx(SupportCount - 1)
+            lungFerriNodo(SupportCount, 2) = lungSbalzo2(2)
         Else
-            lungFerriNodo(RowCount, 1) = 0
-            lungFerriNodo(RowCount, 1) = 0
+            lungFerriNodo(SupportCount, 1) = 0
+            lungFerriNodo(SupportCount, 1) = 0
         End If
 
-        For k = 1 To RowCount
+        For k = 1 To SupportCount
             If diamNodoFin(k) <> 0 Then
                 lungFerriNodo(k, 1) += diamNodoFin(k) * Raper / (4 * T_adm_Max_TA) / 1000
                 lungFerriNodo(k, 2) += diamNodoFin(k) * Raper / (4 * T_adm_Max_TA) / 1000
@@ -1741,7 +1741,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 lungFerriNodo(k, 2) = 0
             End If
         Next
-        For k = 1 To RowCount
+        For k = 1 To SupportCount
             If diamNodoFin(k) <> 0 Then
                 lungFerriNodo(k, 1) = NumberFormatter.RoundUp(lungFerriNodo(k, 1), 5, 2, 1)
                 lungFerriNodo(k, 2) = NumberFormatter.RoundUp(lungFerriNodo(k, 2), 5, 2, 1)
@@ -1757,46 +1757,46 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, StringTable.StringTable.GetString(380150))
 
         Print(OutputFile, StringTable.StringTable.GetString(380214))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = mMax(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(380294))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = areaFerro(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(380374))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigF(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(380454))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigC(m)
         Next
         PrintRow(vet, -2, 0)
         PrintLine(OutputFile, "")
 
         ' Each block of the report is written only when its values are not all zero.
-        If Not AllZero(ItemCount, mMaxPos) Then
+        If Not AllZero(SpanCount, mMaxPos) Then
             Print(OutputFile, StringTable.StringTable.GetString(380534))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = mMaxPos(m)
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(380614))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = areaInf(m)
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(380694))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = sigFInf(m)
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(380774))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = sigCInf(m)
             Next
             PrintRow(vet, -2, 0)
@@ -1804,81 +1804,81 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         End If
 
         Print(OutputFile, StringTable.StringTable.GetString(380854))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = vSx(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(380934))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = tauSxBil(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381014))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = tauSx(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381094))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = vDx(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381174))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = tauDxBil(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381254))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = tauDx(m)
         Next
         PrintRow(vet, -2, 0)
         PrintLine(OutputFile, "")
 
         Print(OutputFile, StringTable.StringTable.GetString(381334))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = mNodo(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381414))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = areaTot(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381494))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigFNodo(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381574))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigCNodo(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381654))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = mAppSx1(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381734))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = V8(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381814))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigFSx1(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(381894))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigCSx1(m)
         Next
         PrintRow(vet, -2, 0)
 
-        If Not AllZero(ItemCount, WDT5) Then
+        If Not AllZero(SpanCount, WDT5) Then
             Print(OutputFile, StringTable.StringTable.GetString(381974))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 ' The second section is printed only where its moment differs from the first;
                 ' elsewhere it is shown as 0.
                 If mAppSx1(m) <> mAppSx2(m) Then
@@ -1889,7 +1889,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(382054))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 If mAppSx1(m) <> mAppSx2(m) Then
                     vet(m) = V9(m)
                 Else
@@ -1898,7 +1898,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(382134))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 If mAppSx1(m) <> mAppSx2(m) Then
                     vet(m) = sigFSx2(m)
                 Else
@@ -1907,7 +1907,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(382214))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 If mAppSx1(m) <> mAppSx2(m) Then
                     vet(m) = sigCSx2(m)
                 Else
@@ -1919,64 +1919,64 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintLine(OutputFile, "")
 
         Print(OutputFile, StringTable.StringTable.GetString(382294))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = mNodo(m + 1)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382374))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = areaTot(m + 1)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382454))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigFNodo(m + 1)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382534))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigCNodo(m + 1)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382614))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = mAppDx1(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382694))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = V4C(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382774))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigFDx1(m)
         Next
         PrintRow(vet, -2, 0)
         Print(OutputFile, StringTable.StringTable.GetString(382854))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = sigCDx1(m)
         Next
         PrintRow(vet, -2, 0)
 
-        If Not AllZero(ItemCount, W5BW) Then
+        If Not AllZero(SpanCount, W5BW) Then
             Print(OutputFile, StringTable.StringTable.GetString(382934))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = mAppDx2(m)
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(383014))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = Rbal_TA(m)
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(383094))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = sigFDx2(m)
             Next
             PrintRow(vet, -2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(383174))
-            For m = 1 To ItemCount
+            For m = 1 To SpanCount
                 vet(m) = sigCDx2(m)
             Next
             PrintRow(vet, -2, 0)
@@ -1986,31 +1986,31 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Print(OutputFile, StringTable.StringTable.GetString(383254), TAB(40), "")
         PrintHeader(False)
         PrintLine(OutputFile, StringTable.StringTable.GetString(383308))
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = y0E(m) * 100
         Next
-        If Not AllZero(ItemCount, vet) Then
+        If Not AllZero(SpanCount, vet) Then
             Print(OutputFile, StringTable.StringTable.GetString(383372))
             PrintRow(vet, -2, 0)
         End If
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = WDT5(m) * 100
         Next
-        If Not AllZero(ItemCount, vet) Then
+        If Not AllZero(SpanCount, vet) Then
             Print(OutputFile, StringTable.StringTable.GetString(383452))
             PrintRow(vet, -2, 0)
         End If
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = W5BW(m) * 100
         Next
-        If Not AllZero(ItemCount, vet) Then
+        If Not AllZero(SpanCount, vet) Then
             Print(OutputFile, StringTable.StringTable.GetString(383532))
             PrintRow(vet, -2, 0)
         End If
-        For m = 1 To ItemCount
+        For m = 1 To SpanCount
             vet(m) = ripDx(m) * 100
         Next
-        If Not AllZero(ItemCount, vet) Then
+        If Not AllZero(SpanCount, vet) Then
             Print(OutputFile, StringTable.StringTable.GetString(383612))
             PrintRow(vet, -2, 0)
         End If
@@ -2020,37 +2020,37 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         PrintHeader(True)
         Print(OutputFile, StringTable.StringTable.GetString(383718))
         PrintColumnTitles(True)
-        ' The separator spans every column. For ItemCount = 3: 26 + 16·4 + 8·3 = 114
+        ' The separator spans every column. For SpanCount = 3: 26 + 16·4 + 8·3 = 114
         ' characters.
-        PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+        PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
 
-        If Not AllZero(RowCount, diamNodoFin) Then
+        If Not AllZero(SupportCount, diamNodoFin) Then
             Print(OutputFile, StringTable.StringTable.GetString(383762))
             PrintSupportValues(diamNodoFin, 0)
             Print(OutputFile, StringTable.StringTable.GetString(383812))
             PrintThreeValueRows(lungFerriNodo, 0)
-            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
         End If
-        If Not AllZero(ItemCount, diamInf) Then
+        If Not AllZero(SpanCount, diamInf) Then
             Print(OutputFile, StringTable.StringTable.GetString(383862))
             PrintSpanValues(diamInf, 0)
             Print(OutputFile, StringTable.StringTable.GetString(383912))
             PrintSpanTwoValueRows(lungFerriInf, 0)
-            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
         End If
-        If Not AllZero(ItemCount, diam2) Then
+        If Not AllZero(SpanCount, diam2) Then
             Print(OutputFile, StringTable.StringTable.GetString(383962))
             PrintSpanValues(diam2, 0)
             Print(OutputFile, StringTable.StringTable.GetString(384012))
             PrintFourValueRows(lungFerri, 0)
-            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
         End If
-        If Not AllZero(ItemCount, diam1) Then
+        If Not AllZero(SpanCount, diam1) Then
             Print(OutputFile, StringTable.StringTable.GetString(384062))
             PrintSpanValues(diam1, 0)
             Print(OutputFile, StringTable.StringTable.GetString(384112))
             PrintSpanLengths(luceCalcolo, -2)
-            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
         End If
         If Not AllZero(2, diamSbalzo1) Then
             Print(OutputFile, StringTable.StringTable.GetString(384162))
@@ -2059,14 +2059,14 @@ Partial Public NotInheritable Class SolaiUNIC_TA
             PrintTwoValueRows(lungFerriEstr, 0)
             Print(OutputFile, StringTable.StringTable.GetString(384262))
             PrintCantileverValues(lungFerroSbalzo, -2)
-            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
         End If
 
         If pE(1) + pE(2) > 0 Then
             PrintLine(OutputFile, "")
             Print(OutputFile, StringTable.StringTable.GetString(384312))
             PrintCantileverHeader()
-            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * RowCount + RowOffset * ItemCount))
+            PrintLine(OutputFile, New String("-"c, MarginLeft + (ColumnWidth + ColumnGap + CellPadding) * SupportCount + RowOffset * SpanCount))
             Print(OutputFile, StringTable.StringTable.GetString(384374))
             For idxS = 1 To 2
                 vet(idxS) = resSbalzo(idxS) * 100

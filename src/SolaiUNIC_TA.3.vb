@@ -14,7 +14,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         ' RITORNA:
         '   Nothing
         Dim I As Short, Valore As String
-        For I = 1 To RowCount
+        For I = 1 To SupportCount
             Select Case I
                 Case 1
                     ' Values are scaled by 100 before formatting. One formatted result is replaced
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + ColumnGap + CShort(CellPadding / 2) + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
                 ' Only the first and last rows print values. Middle rows print empty strings,
                 ' which keeps the tab positions.
-                Case RowCount
+                Case SupportCount
                     Valore = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
                     If Valore = StringTable.StringTable.GetString(385722) Then Valore = StringTable.StringTable.GetString(385728)
                     Print(OutputFile, TAB(MarginLeft + ColumnWidth - 1 + (ColumnWidth + ColumnGap + CellPadding + RowOffset) * (I - 1) - Valore.Length), Valore)
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
                 Ris2 As String, _
                 Ris3 As String, _
          Ris4 As String
-        For I = 1 To ItemCount
+        For I = 1 To SpanCount
             Ris1 = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
             If Ris1 = StringTable.StringTable.GetString(385758) Then Ris1 = StringTable.StringTable.GetString(385764)
             Ris2 = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         ' RITORNA:
         '   Nothing
         Dim I As Short, Ris1 As String, Ris2 As String
-        For I = 1 To RowCount
+        For I = 1 To SupportCount
             Ris1 = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
             If Ris1 = StringTable.StringTable.GetString(385858) Then Ris1 = StringTable.StringTable.GetString(385864)
             Ris2 = Formatting.NumberFormatter.Tronca_S(Risul(I, 2) * 100, NDec)
@@ -261,7 +261,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Next I
         Return Nullo
     End Function
-    Private Sub ComputeLoadCurve(ByVal Bw As Double, ByVal Bf As Double, ByVal H As Double, ByVal Copri As Double, ByVal Sf As Double, ByVal CoeffN As Double, ByVal SigmaF As Double, ByVal SigmaC As Double, ByVal Mom As Double, ByRef Af As Double, ByRef Af1 As Double)
+    Private Sub ComputeCubicSection(ByVal Bw As Double, ByVal Bf As Double, ByVal H As Double, ByVal Copri As Double, ByVal Sf As Double, ByVal CoeffN As Double, ByVal SigmaF As Double, ByVal SigmaC As Double, ByVal Mom As Double, ByRef Af As Double, ByRef Af1 As Double)
         Dim BfSalva, Inverti, Temp As Double
         Dim DeltaAf, DeltaAf1, C3, P, T, DiffB, C2, Q, C1, C0, FMed, FMin, Hu, Inerzia, RisAla, RisAnima, MomRes, SigmaInf, SigmaCls, SigmaComp As Double
         Dim Phi, X, XMin, XMax, YBar, Den As Double
@@ -454,7 +454,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         D2 = D2Vero
     End Sub
 
-    Private Sub ComputeSectionForces(ByVal Bw As Double, ByVal Bf As Double, ByVal H As Double, ByVal Copri As Double, ByVal Sf As Double, ByVal CoeffN As Double, ByVal SigmaF As Double, _
+    Private Sub ComputeSectionResponse(ByVal Bw As Double, ByVal Bf As Double, ByVal H As Double, ByVal Copri As Double, ByVal Sf As Double, ByVal CoeffN As Double, ByVal SigmaF As Double, _
              ByVal SigmaC As Double, ByVal Mom As Double, ByRef Af As Double, ByRef Af1 As Double, ByRef Xn As Double)
         Dim Dati(25), MD(15) As Double
         Dati(1) = Bf

@@ -212,7 +212,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
 #Region "Gestione form"
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' The arrays are used from index 1; they must be filled before the combos below raise
-        ' RecalculateValue.
+        ' RecalculateSelfWeight.
         _lengthBoxes(1) = BoxL1
         _lengthBoxes(2) = BoxL2
         _lengthBoxes(3) = BoxL3
@@ -234,10 +234,10 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         _ssBoxes(2) = BoxSS2
         _ssBoxes(3) = BoxSS3
         _ssBoxes(4) = BoxSS4
-        _crossBoxes(1) = CR1
-        _crossBoxes(2) = CR2
-        _crossBoxes(3) = CR3
-        _crossBoxes(4) = CR4
+        _loadBoxes(1) = CR1
+        _loadBoxes(2) = CR2
+        _loadBoxes(3) = CR3
+        _loadBoxes(4) = CR4
 
         cboTipoDiCls.SelectedIndex = 1
         cboTipoDiFerro.SelectedIndex = 3
@@ -249,29 +249,29 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         cboTavellone_Sbalzo_S.SelectedIndex = 2
         GetRadioOptionA().Checked = True
 
-        _crossBoxes(2).Valore = _deadLoadsA.carico
-        _crossBoxes(3).Valore = _deadLoadsB.carico
-        _crossBoxes(4).Valore = _liveLoadsLegacy.carico
+        _loadBoxes(2).Valore = _deadLoadsA.carico
+        _loadBoxes(3).Valore = _deadLoadsB.carico
+        _loadBoxes(4).Valore = _liveLoadsLegacy.carico
         GetNumericField1().Valore = 1
     End Sub
 
     ' Peso proprio del solaio (CR1) dal tavellone e dalla soletta scelti.
-    Private Sub RecalculateValue(ByVal sender As Object, ByVal e As EventArgs) Handles cboTavellone.SelectedIndexChanged, cboSolettina.SelectedIndexChanged
-        If _crossBoxes(1) Is Nothing Then Exit Sub
-        _crossBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(SolaiUNIC_SLU.ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
+    Private Sub RecalculateSelfWeight(ByVal sender As Object, ByVal e As EventArgs) Handles cboTavellone.SelectedIndexChanged, cboSolettina.SelectedIndexChanged
+        If _loadBoxes(1) Is Nothing Then Exit Sub
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(SolaiUNIC_SLU.ComputeSectionLoad(cboTavellone.Text, cboSolettina.Text), 5, 0, 1)
     End Sub
 
     Private Sub OpenDeadLoadsADialog(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
         _deadLoadsA.ShowDialog()
-        _crossBoxes(2).Valore = _deadLoadsA.carico
+        _loadBoxes(2).Valore = _deadLoadsA.carico
     End Sub
     Private Sub OpenDeadLoadsBDialog(ByVal sender As Object, ByVal e As EventArgs) Handles button3.Click
         _deadLoadsB.ShowDialog()
-        _crossBoxes(3).Valore = _deadLoadsB.carico
+        _loadBoxes(3).Valore = _deadLoadsB.carico
     End Sub
     Private Sub OpenLiveLoadsDialog(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         _liveLoadsLegacy.ShowDialog()
-        _crossBoxes(4).Valore = _liveLoadsLegacy.carico
+        _loadBoxes(4).Valore = _liveLoadsLegacy.carico
     End Sub
     Private Sub OpenCommonDataDialog(ByVal sender As Object, ByVal e As EventArgs) Handles button0.Click
         _commonLoads.ShowDialog()
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' accidentale q e carico d'estremità P; Mv e Mh sono il momento con e senza l'accidentale.
     ' In zona sismica si aggiungono 0.4 dei carichi verticali (l'accidentale per un terzo).
     Private Sub ComputeCantilever(ByVal g As Double, ByVal q As Double, ByVal P As Double, ByVal L As Double, ByRef M As Double, ByRef T As Double, ByRef Mv As Double, ByRef Mh As Double)
-        If _isCalculated Then
+        If _seismicZone Then
             M = (g + q) * Pow(L, 2) / 2 + P * L
             M = M + 0.4 * (g + q / 3) * Pow(L, 2) / 2 + 0.4 * P * L
             M = -M : Mv = M
@@ -318,12 +318,12 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Titoli delle campate; True per la tabella dei ferri.
     Private Sub PrintHeader(ByVal ferri As Boolean)
         Dim I As Short, Titolo As String
-        For I = 1 To ItemCount
+        For I = 1 To SpanCount
             Titolo = StringTable.StringTable.GetString(400314) & Str(I)
             If ferri Then
                 Print(OutputFile, TAB(MarginLeft + ColumnWidth + ColumnGap + CellPadding + CShort(RowOffset / 2) + ColumnStep * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
             Else
-                Print(OutputFile, TAB(_joistIndex + _tileIndex + CShort(_slabIndex / 2) + (_tileIndex + _slabIndex) * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
+                Print(OutputFile, TAB(_baseX + _cellWidth + CShort(_cellGap / 2) + (_cellWidth + _cellGap) * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
             End If
         Next I
         PrintLine(OutputFile, "")
@@ -332,12 +332,12 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Titoli degli appoggi.
     Private Sub PrintColumnTitles(ByVal ferri As Boolean)
         Dim I As Short, Titolo As String
-        For I = 1 To RowCount
+        For I = 1 To SupportCount
             Titolo = StringTable.StringTable.GetString(400332) & Str(I)
             If ferri Then
                 Print(OutputFile, TAB(MarginLeft + ColumnWidth + CShort(ColumnGap / 2) + ColumnStep * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
             Else
-                Print(OutputFile, TAB(_joistIndex + CShort(_tileIndex / 2) + (_tileIndex + _slabIndex) * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
+                Print(OutputFile, TAB(_baseX + CShort(_cellWidth / 2) + (_cellWidth + _cellGap) * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
             End If
         Next I
         PrintLine(OutputFile, "")
@@ -346,9 +346,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Un valore per campata; con aCapo <> 0 la riga resta aperta.
     Private Sub PrintRow(ByRef Valori() As Double, ByVal NDec As Short, ByVal aCapo As Short)
         Dim I As Short, Valore As String
-        For I = 1 To ItemCount
+        For I = 1 To SpanCount
             Valore = Formatting.NumberFormatter.Tronca_S(Valori(I), NDec)
-            Print(OutputFile, TAB(_joistIndex + _tileIndex + _slabIndex - 1 + (_tileIndex + _slabIndex) * (I - 1) - Valore.Length), Valore)
+            Print(OutputFile, TAB(_baseX + _cellWidth + _cellGap - 1 + (_cellWidth + _cellGap) * (I - 1) - Valore.Length), Valore)
         Next I
         If aCapo = 0 Then PrintLine(OutputFile, "")
     End Sub
@@ -356,43 +356,43 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Un valore per appoggio.
     Private Sub PrintSupportRow(ByRef Valori() As Double, ByVal NDec As Short)
         Dim I As Short, Valore As String
-        For I = 1 To RowCount
+        For I = 1 To SupportCount
             Valore = Formatting.NumberFormatter.Tronca_S(Valori(I), NDec)
-            Print(OutputFile, TAB(_joistIndex + _tileIndex - 1 + (_tileIndex + _slabIndex) * (I - 1) - Valore.Length), Valore)
+            Print(OutputFile, TAB(_baseX + _cellWidth - 1 + (_cellWidth + _cellGap) * (I - 1) - Valore.Length), Valore)
         Next I
         PrintLine(OutputFile, "")
     End Sub
 
     ' Titoli degli sbalzi: sul primo appoggio (1), sull'ultimo (2) o su entrambi (3).
     Private Sub PrintCantileverHeader()
-        If _cantileverIndexC = 0 Then Exit Sub
+        If _cantileverSides = 0 Then Exit Sub
         Dim I As Short, Titolo As String
-        For I = 1 To RowCount
-            If I = 1 And (_cantileverIndexC = 1 Or _cantileverIndexC = 3) Then
+        For I = 1 To SupportCount
+            If I = 1 And (_cantileverSides = 1 Or _cantileverSides = 3) Then
                 Titolo = StringTable.StringTable.GetString(400352)
-            ElseIf I = RowCount And (_cantileverIndexC = 2 Or _cantileverIndexC = 3) Then
+            ElseIf I = SupportCount And (_cantileverSides = 2 Or _cantileverSides = 3) Then
                 Titolo = StringTable.StringTable.GetString(400382)
             Else
                 Titolo = StringTable.StringTable.GetString(400412)
             End If
-            Print(OutputFile, TAB(_joistIndex + CShort(_tileIndex / 2) + (_tileIndex + _slabIndex) * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
+            Print(OutputFile, TAB(_baseX + CShort(_cellWidth / 2) + (_cellWidth + _cellGap) * (I - 1) - CShort(Titolo.Length / 2)), Titolo)
         Next I
         PrintLine(OutputFile, "")
     End Sub
 
     ' Valori(1) e Valori(2) sotto i titoli degli sbalzi.
     Private Sub PrintCantileverRow(ByRef Valori() As Double, ByVal NDec As Short)
-        If _cantileverIndexC = 0 Then Exit Sub
+        If _cantileverSides = 0 Then Exit Sub
         Dim I As Short, Valore As String
-        For I = 1 To RowCount
-            If I = 1 And (_cantileverIndexC = 1 Or _cantileverIndexC = 3) Then
+        For I = 1 To SupportCount
+            If I = 1 And (_cantileverSides = 1 Or _cantileverSides = 3) Then
                 Valore = Formatting.NumberFormatter.Tronca_S(Valori(1), NDec)
-            ElseIf I = RowCount And (_cantileverIndexC = 2 Or _cantileverIndexC = 3) Then
+            ElseIf I = SupportCount And (_cantileverSides = 2 Or _cantileverSides = 3) Then
                 Valore = Formatting.NumberFormatter.Tronca_S(Valori(2), NDec)
             Else
                 Valore = StringTable.StringTable.GetString(400418)
             End If
-            Print(OutputFile, TAB(_joistIndex + _tileIndex - 2 + (_tileIndex + _slabIndex) * (I - 1) - Valore.Length), Valore)
+            Print(OutputFile, TAB(_baseX + _cellWidth - 2 + (_cellWidth + _cellGap) * (I - 1) - Valore.Length), Valore)
         Next I
         PrintLine(OutputFile, "")
     End Sub
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Tabella dei ferri: un valore per appoggio, vuoto se nullo.
     Private Sub PrintSupportValues(ByRef Valori() As Double, ByVal NDec As Short)
         Dim I As Short, Valore As String
-        For I = 1 To RowCount
+        For I = 1 To SupportCount
             If Valori(I) = 0 Then
                 Valore = ""
             Else
@@ -414,7 +414,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Tabella dei ferri: un valore per campata, vuoto se nullo.
     Private Sub PrintSpanValues(ByRef Valori() As Double, ByVal NDec As Short)
         Dim I As Short, Valore As String
-        For I = 1 To ItemCount
+        For I = 1 To SpanCount
             If Valori(I) = 0 Then
                 Valore = ""
             Else
@@ -432,7 +432,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Tabella dei ferri: le due lunghezze (m, stampate in cm) di ciascuna campata.
     Private Sub PrintSpanTwoValueRows(ByRef Risul As Double(,), ByVal NDec As Short)
         Dim I As Short, Ris1, Ris2, Ris3 As String
-        For I = 1 To ItemCount
+        For I = 1 To SpanCount
             Ris1 = Formatting.NumberFormatter.Tronca_S(Risul(I, 1) * 100, NDec)
             If Ris1 = StringTable.StringTable.GetString(400424) Then Ris1 = StringTable.StringTable.GetString(400430)
             Ris1 = Trim(Ris1) & StringTable.StringTable.GetString(400446) & StringTable.StringTable.GetString(400438)
@@ -448,11 +448,11 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ' Tabella dei ferri: Valori(1) sul primo appoggio, Valori(2) sull'ultimo.
     Private Sub PrintCantileverValues(ByRef Valori() As Double, ByVal NDec As Short)
         Dim I As Short, Valore As String
-        For I = 1 To RowCount
+        For I = 1 To SupportCount
             Select Case I
                 Case 1
                     Valore = Formatting.NumberFormatter.Tronca_S(Valori(1), NDec)
-                Case RowCount
+                Case SupportCount
                     Valore = Formatting.NumberFormatter.Tronca_S(Valori(2), NDec)
                 Case Else
                     Valore = ""

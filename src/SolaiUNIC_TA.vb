@@ -67,13 +67,13 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Private _spanLengthValue As Double
     Private _loadValueA As Double
     Private _loadValueB As Double
-    Private ItemCount As Short
-    Private RowCount As Short
-    Private _cantileverIndexC As Short
-    Private _isCalculated As Boolean
-    Private _slabIndex As Short
-    Private _tileIndex As Short
-    Private _joistIndex As Short
+    Private SpanCount As Short
+    Private SupportCount As Short
+    Private _cantileverSides As Short
+    Private _seismicZone As Boolean
+    Private _cellGap As Short
+    Private _cellWidth As Short
+    Private _baseX As Short
     Private MarginLeft As Short
     Private ColumnWidth As Short
     Private ColumnGap As Short
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     ''' <summary>
     ''' Five slots, 0 to 4, for CR1 to CR4.
     ''' </summary>
-    Private _crossBoxes(4) As BoxNumerico.BoxNumerico
+    Private _loadBoxes(4) As BoxNumerico.BoxNumerico
 
     ''' <summary>
     ''' Field initializers run before InitializeComponent in the constructor, so these objects
