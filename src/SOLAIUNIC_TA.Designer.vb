@@ -33,13 +33,13 @@ Partial Public NotInheritable Class SolaiUNIC_TA
     Friend WithEvents crossBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents crossBox1 As BoxNumerico.BoxNumerico
     Friend WithEvents button2 As System.Windows.Forms.Button
-    Public WithEvents SectionLabel3 As System.Windows.Forms.Label
-    Public WithEvents SectionLabel1 As System.Windows.Forms.Label
-    Public WithEvents SectionLabel2 As System.Windows.Forms.Label
-    Public WithEvents SectionLabel4 As System.Windows.Forms.Label
-    Public WithEvents MomentLabel1 As System.Windows.Forms.Label
-    Public WithEvents MomentLabel3 As System.Windows.Forms.Label
-    Public WithEvents MomentLabel2 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel3 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel1 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel2 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel4 As System.Windows.Forms.Label
+    Public WithEvents MaterialLabel1 As System.Windows.Forms.Label
+    Public WithEvents MaterialLabel3 As System.Windows.Forms.Label
+    Public WithEvents MaterialLabel2 As System.Windows.Forms.Label
     Public WithEvents lblAltezzaSolettina As System.Windows.Forms.Label
     Friend WithEvents button0 As System.Windows.Forms.Button
     Friend WithEvents button3 As System.Windows.Forms.Button

@@ -62,23 +62,23 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.fraDISLOCAZIONE = New System.Windows.Forms.GroupBox()
         Me.SetCr3(New BoxNumerico.BoxNumerico())
         Me.SetButton3(New System.Windows.Forms.Button())
-        Me.SectionLabel4 = New System.Windows.Forms.Label()
+        Me.LoadLabel4 = New System.Windows.Forms.Label()
         Me.SetCr4(New BoxNumerico.BoxNumerico())
         Me.SetButton4(New System.Windows.Forms.Button())
-        Me.SectionLabel3 = New System.Windows.Forms.Label()
+        Me.LoadLabel3 = New System.Windows.Forms.Label()
         Me.fraCARICHIRIPARTITI = New System.Windows.Forms.GroupBox()
         Me.SetNumericField15(New BoxNumerico.BoxNumerico())
         Me.SetNumericField16(New BoxNumerico.BoxNumerico())
-        Me.SectionLabel2 = New System.Windows.Forms.Label()
+        Me.LoadLabel2 = New System.Windows.Forms.Label()
         Me.SetButton2(New System.Windows.Forms.Button())
-        Me.SectionLabel1 = New System.Windows.Forms.Label()
+        Me.LoadLabel1 = New System.Windows.Forms.Label()
         Me.fraMATERIALI = New System.Windows.Forms.GroupBox()
         Me.cboTipoDiCls = New System.Windows.Forms.ComboBox()
         Me.cboTavellone = New System.Windows.Forms.ComboBox()
         Me.cboTipoDiFerro = New System.Windows.Forms.ComboBox()
-        Me.MomentLabel1 = New System.Windows.Forms.Label()
-        Me.MomentLabel3 = New System.Windows.Forms.Label()
-        Me.MomentLabel2 = New System.Windows.Forms.Label()
+        Me.MaterialLabel1 = New System.Windows.Forms.Label()
+        Me.MaterialLabel3 = New System.Windows.Forms.Label()
+        Me.MaterialLabel2 = New System.Windows.Forms.Label()
         Me.fraDATIGEO = New System.Windows.Forms.GroupBox()
         Me.cboSolettina = New System.Windows.Forms.ComboBox()
         Me.lblAltezzaSolettina = New System.Windows.Forms.Label()
@@ -1065,10 +1065,10 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.fraDISLOCAZIONE.BackColor = System.Drawing.Color.Transparent
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetCr3())
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetButton3())
-        Me.fraDISLOCAZIONE.Controls.Add(Me.SectionLabel4)
+        Me.fraDISLOCAZIONE.Controls.Add(Me.LoadLabel4)
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetCr4())
         Me.fraDISLOCAZIONE.Controls.Add(Me.GetButton4())
-        Me.fraDISLOCAZIONE.Controls.Add(Me.SectionLabel3)
+        Me.fraDISLOCAZIONE.Controls.Add(Me.LoadLabel3)
         Me.fraDISLOCAZIONE.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraDISLOCAZIONE.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.fraDISLOCAZIONE.Location = New System.Drawing.Point(8, 96)
@@ -1112,19 +1112,19 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.GetButton3().TabIndex = 113
         Me.GetButton3().UseVisualStyleBackColor = False
         '
-        'SectionLabel4
+        'LoadLabel4
         '
-        Me.SectionLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.SectionLabel4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SectionLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SectionLabel4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SectionLabel4.Location = New System.Drawing.Point(4, 16)
-        Me.SectionLabel4.Name = "sCR4"
-        Me.SectionLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SectionLabel4.Size = New System.Drawing.Size(85, 23)
-        Me.SectionLabel4.TabIndex = 12
-        Me.SectionLabel4.Text = "b[kŒ"
-        Me.SectionLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LoadLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel4.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel4.Location = New System.Drawing.Point(4, 16)
+        Me.LoadLabel4.Name = "sCR4"
+        Me.LoadLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel4.Size = New System.Drawing.Size(85, 23)
+        Me.LoadLabel4.TabIndex = 12
+        Me.LoadLabel4.Text = "b[kŒ"
+        Me.LoadLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Cr4
         '
@@ -1159,28 +1159,28 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.GetButton4().TabIndex = 109
         Me.GetButton4().UseVisualStyleBackColor = False
         '
-        'SectionLabel3
+        'LoadLabel3
         '
-        Me.SectionLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.SectionLabel3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SectionLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SectionLabel3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SectionLabel3.Location = New System.Drawing.Point(8, 40)
-        Me.SectionLabel3.Name = "sCR3"
-        Me.SectionLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SectionLabel3.Size = New System.Drawing.Size(85, 23)
-        Me.SectionLabel3.TabIndex = 107
-        Me.SectionLabel3.Text = "Cg2[Yê"
-        Me.SectionLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LoadLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel3.Location = New System.Drawing.Point(8, 40)
+        Me.LoadLabel3.Name = "sCR3"
+        Me.LoadLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel3.Size = New System.Drawing.Size(85, 23)
+        Me.LoadLabel3.TabIndex = 107
+        Me.LoadLabel3.Text = "Cg2[Yê"
+        Me.LoadLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'fraCARICHIRIPARTITI
         '
         Me.fraCARICHIRIPARTITI.BackColor = System.Drawing.Color.Transparent
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetNumericField15())
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetNumericField16())
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.SectionLabel2)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel2)
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.GetButton2())
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.SectionLabel1)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel1)
         Me.fraCARICHIRIPARTITI.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraCARICHIRIPARTITI.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.fraCARICHIRIPARTITI.Location = New System.Drawing.Point(8, 17)
@@ -1233,19 +1233,19 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.GetNumericField16().ValoreMassimo = 10000.0R
         Me.GetNumericField16().ValoreMinimo = 0.0R
         '
-        'SectionLabel2
+        'LoadLabel2
         '
-        Me.SectionLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.SectionLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SectionLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SectionLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SectionLabel2.Location = New System.Drawing.Point(8, 39)
-        Me.SectionLabel2.Name = "sCR2"
-        Me.SectionLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SectionLabel2.Size = New System.Drawing.Size(75, 23)
-        Me.SectionLabel2.TabIndex = 106
-        Me.SectionLabel2.Text = "H[chˆ"
-        Me.SectionLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel2.Location = New System.Drawing.Point(8, 39)
+        Me.LoadLabel2.Name = "sCR2"
+        Me.LoadLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel2.Size = New System.Drawing.Size(75, 23)
+        Me.LoadLabel2.TabIndex = 106
+        Me.LoadLabel2.Text = "H[chˆ"
+        Me.LoadLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Button2
         '
@@ -1259,19 +1259,19 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.GetButton2().TabIndex = 108
         Me.GetButton2().UseVisualStyleBackColor = False
         '
-        'SectionLabel1
+        'LoadLabel1
         '
-        Me.SectionLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.SectionLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SectionLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SectionLabel1.ForeColor = System.Drawing.Color.Black
-        Me.SectionLabel1.Location = New System.Drawing.Point(8, 16)
-        Me.SectionLabel1.Name = "sCR1"
-        Me.SectionLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SectionLabel1.Size = New System.Drawing.Size(75, 23)
-        Me.SectionLabel1.TabIndex = 105
-        Me.SectionLabel1.Text = "H [ch— "
-        Me.SectionLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel1.ForeColor = System.Drawing.Color.Black
+        Me.LoadLabel1.Location = New System.Drawing.Point(8, 16)
+        Me.LoadLabel1.Name = "sCR1"
+        Me.LoadLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel1.Size = New System.Drawing.Size(75, 23)
+        Me.LoadLabel1.TabIndex = 105
+        Me.LoadLabel1.Text = "H [ch— "
+        Me.LoadLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'fraMATERIALI
         '
@@ -1279,9 +1279,9 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.fraMATERIALI.Controls.Add(Me.cboTipoDiCls)
         Me.fraMATERIALI.Controls.Add(Me.cboTavellone)
         Me.fraMATERIALI.Controls.Add(Me.cboTipoDiFerro)
-        Me.fraMATERIALI.Controls.Add(Me.MomentLabel1)
-        Me.fraMATERIALI.Controls.Add(Me.MomentLabel3)
-        Me.fraMATERIALI.Controls.Add(Me.MomentLabel2)
+        Me.fraMATERIALI.Controls.Add(Me.MaterialLabel1)
+        Me.fraMATERIALI.Controls.Add(Me.MaterialLabel3)
+        Me.fraMATERIALI.Controls.Add(Me.MaterialLabel2)
         Me.fraMATERIALI.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraMATERIALI.ForeColor = System.Drawing.Color.Blue
         Me.fraMATERIALI.Location = New System.Drawing.Point(8, 4)
@@ -1334,50 +1334,50 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         Me.cboTipoDiFerro.Size = New System.Drawing.Size(94, 24)
         Me.cboTipoDiFerro.TabIndex = 4
         '
-        'MomentLabel1
+        'MaterialLabel1
         '
-        Me.MomentLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.MomentLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MomentLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MomentLabel1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MomentLabel1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MomentLabel1.Location = New System.Drawing.Point(16, 16)
-        Me.MomentLabel1.Name = "sM1"
-        Me.MomentLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MomentLabel1.Size = New System.Drawing.Size(107, 23)
-        Me.MomentLabel1.TabIndex = 1
-        Me.MomentLabel1.Text = "Calcestruzzo"
-        Me.MomentLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.MaterialLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MaterialLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaterialLabel1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MaterialLabel1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel1.Location = New System.Drawing.Point(16, 16)
+        Me.MaterialLabel1.Name = "sM1"
+        Me.MaterialLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MaterialLabel1.Size = New System.Drawing.Size(107, 23)
+        Me.MaterialLabel1.TabIndex = 1
+        Me.MaterialLabel1.Text = "Calcestruzzo"
+        Me.MaterialLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MomentLabel3
+        'MaterialLabel3
         '
-        Me.MomentLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.MomentLabel3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MomentLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MomentLabel3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MomentLabel3.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MomentLabel3.Location = New System.Drawing.Point(16, 62)
-        Me.MomentLabel3.Name = "sM3"
-        Me.MomentLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MomentLabel3.Size = New System.Drawing.Size(107, 23)
-        Me.MomentLabel3.TabIndex = 5
-        Me.MomentLabel3.Text = "Tipo tavellone"
-        Me.MomentLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.MaterialLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MaterialLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaterialLabel3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MaterialLabel3.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel3.Location = New System.Drawing.Point(16, 62)
+        Me.MaterialLabel3.Name = "sM3"
+        Me.MaterialLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MaterialLabel3.Size = New System.Drawing.Size(107, 23)
+        Me.MaterialLabel3.TabIndex = 5
+        Me.MaterialLabel3.Text = "Tipo tavellone"
+        Me.MaterialLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MomentLabel2
+        'MaterialLabel2
         '
-        Me.MomentLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.MomentLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MomentLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MomentLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MomentLabel2.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MomentLabel2.Location = New System.Drawing.Point(16, 39)
-        Me.MomentLabel2.Name = "sM2"
-        Me.MomentLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MomentLabel2.Size = New System.Drawing.Size(107, 23)
-        Me.MomentLabel2.TabIndex = 3
-        Me.MomentLabel2.Text = "Acciaio"
-        Me.MomentLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.MaterialLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MaterialLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaterialLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MaterialLabel2.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel2.Location = New System.Drawing.Point(16, 39)
+        Me.MaterialLabel2.Name = "sM2"
+        Me.MaterialLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MaterialLabel2.Size = New System.Drawing.Size(107, 23)
+        Me.MaterialLabel2.TabIndex = 3
+        Me.MaterialLabel2.Text = "Acciaio"
+        Me.MaterialLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'fraDATIGEO
         '
