@@ -77,9 +77,9 @@ Partial Class SolaiUNIC_SLU
         Me.cboTipoDiCls = New System.Windows.Forms.ComboBox()
         Me.cboTavellone = New System.Windows.Forms.ComboBox()
         Me.cboTipoDiFerro = New System.Windows.Forms.ComboBox()
-        Me.MeasureLabel1 = New System.Windows.Forms.Label()
-        Me.MeasureLabel3 = New System.Windows.Forms.Label()
-        Me.MeasureLabel2 = New System.Windows.Forms.Label()
+        Me.MaterialLabel1 = New System.Windows.Forms.Label()
+        Me.MaterialLabel3 = New System.Windows.Forms.Label()
+        Me.MaterialLabel2 = New System.Windows.Forms.Label()
         Me.fraDATIGEO = New System.Windows.Forms.GroupBox()
         Me.cboSolettina = New System.Windows.Forms.ComboBox()
         Me.lblAltezzaSolettina = New System.Windows.Forms.Label()
@@ -1254,9 +1254,9 @@ Partial Class SolaiUNIC_SLU
         Me.fraMATERIALI.Controls.Add(Me.cboTipoDiCls)
         Me.fraMATERIALI.Controls.Add(Me.cboTavellone)
         Me.fraMATERIALI.Controls.Add(Me.cboTipoDiFerro)
-        Me.fraMATERIALI.Controls.Add(Me.MeasureLabel1)
-        Me.fraMATERIALI.Controls.Add(Me.MeasureLabel3)
-        Me.fraMATERIALI.Controls.Add(Me.MeasureLabel2)
+        Me.fraMATERIALI.Controls.Add(Me.MaterialLabel1)
+        Me.fraMATERIALI.Controls.Add(Me.MaterialLabel3)
+        Me.fraMATERIALI.Controls.Add(Me.MaterialLabel2)
         Me.fraMATERIALI.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraMATERIALI.ForeColor = System.Drawing.Color.Blue
         Me.fraMATERIALI.Location = New System.Drawing.Point(8, 8)
@@ -1309,50 +1309,50 @@ Partial Class SolaiUNIC_SLU
         Me.cboTipoDiFerro.Size = New System.Drawing.Size(94, 24)
         Me.cboTipoDiFerro.TabIndex = 4
         '
-        'MeasureLabel1
+        'MaterialLabel1
         '
-        Me.MeasureLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.MeasureLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MeasureLabel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MeasureLabel1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MeasureLabel1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MeasureLabel1.Location = New System.Drawing.Point(16, 16)
-        Me.MeasureLabel1.Name = "MeasureLabel1"
-        Me.MeasureLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MeasureLabel1.Size = New System.Drawing.Size(107, 23)
-        Me.MeasureLabel1.TabIndex = 1
-        Me.MeasureLabel1.Text = "Tipo di Cls "
-        Me.MeasureLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.MaterialLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MaterialLabel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaterialLabel1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MaterialLabel1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel1.Location = New System.Drawing.Point(16, 16)
+        Me.MaterialLabel1.Name = "MaterialLabel1"
+        Me.MaterialLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MaterialLabel1.Size = New System.Drawing.Size(107, 23)
+        Me.MaterialLabel1.TabIndex = 1
+        Me.MaterialLabel1.Text = "Tipo di Cls "
+        Me.MaterialLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel3
+        'MaterialLabel3
         '
-        Me.MeasureLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.MeasureLabel3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MeasureLabel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MeasureLabel3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MeasureLabel3.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MeasureLabel3.Location = New System.Drawing.Point(16, 62)
-        Me.MeasureLabel3.Name = "MeasureLabel3"
-        Me.MeasureLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MeasureLabel3.Size = New System.Drawing.Size(107, 23)
-        Me.MeasureLabel3.TabIndex = 5
-        Me.MeasureLabel3.Text = "Piastra/ottesca "
-        Me.MeasureLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.MaterialLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MaterialLabel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaterialLabel3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MaterialLabel3.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel3.Location = New System.Drawing.Point(16, 62)
+        Me.MaterialLabel3.Name = "MaterialLabel3"
+        Me.MaterialLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MaterialLabel3.Size = New System.Drawing.Size(107, 23)
+        Me.MaterialLabel3.TabIndex = 5
+        Me.MaterialLabel3.Text = "Piastra/ottesca "
+        Me.MaterialLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel2
+        'MaterialLabel2
         '
-        Me.MeasureLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.MeasureLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MeasureLabel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MeasureLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MeasureLabel2.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MeasureLabel2.Location = New System.Drawing.Point(16, 39)
-        Me.MeasureLabel2.Name = "MeasureLabel2"
-        Me.MeasureLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MeasureLabel2.Size = New System.Drawing.Size(107, 23)
-        Me.MeasureLabel2.TabIndex = 3
-        Me.MeasureLabel2.Text = "Tipo di ferro "
-        Me.MeasureLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.MaterialLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MaterialLabel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaterialLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MaterialLabel2.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MaterialLabel2.Location = New System.Drawing.Point(16, 39)
+        Me.MaterialLabel2.Name = "MaterialLabel2"
+        Me.MaterialLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MaterialLabel2.Size = New System.Drawing.Size(107, 23)
+        Me.MaterialLabel2.TabIndex = 3
+        Me.MaterialLabel2.Text = "Tipo di ferro "
+        Me.MaterialLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'fraDATIGEO
         '

@@ -37,9 +37,9 @@ Partial Class SolaiUNIC_SLU
     Public WithEvents LoadLabel1 As System.Windows.Forms.Label
     Public WithEvents LoadLabel2 As System.Windows.Forms.Label
     Public WithEvents LoadLabel4 As System.Windows.Forms.Label
-    Public WithEvents MeasureLabel1 As System.Windows.Forms.Label
-    Public WithEvents MeasureLabel3 As System.Windows.Forms.Label
-    Public WithEvents MeasureLabel2 As System.Windows.Forms.Label
+    Public WithEvents MaterialLabel1 As System.Windows.Forms.Label
+    Public WithEvents MaterialLabel3 As System.Windows.Forms.Label
+    Public WithEvents MaterialLabel2 As System.Windows.Forms.Label
     Public WithEvents lblAltezzaSolettina As System.Windows.Forms.Label
     Friend WithEvents button0Button As System.Windows.Forms.Button
 End Class
