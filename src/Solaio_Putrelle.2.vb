@@ -12,19 +12,19 @@ Partial Public NotInheritable Class Solaio_Putrelle
         _loadBoxes(5) = GetSecondNumericBox()
         _loadBoxes(6) = GetFirstNumericBox()
 
-        _mainBeamLabels(1) = CoefficientLabel1
-        _mainBeamLabels(2) = CoefficientLabel2
-        _mainBeamLabels(3) = CoefficientLabel3
-        _mainBeamLabels(4) = CoefficientLabel4
-        _mainBeamLabels(5) = CoefficientLabel5
-        _mainBeamLabels(6) = CoefficientLabel6
+        _loadLabels(1) = LoadLabel1
+        _loadLabels(2) = LoadLabel2
+        _loadLabels(3) = LoadLabel3
+        _loadLabels(4) = LoadLabel4
+        _loadLabels(5) = LoadLabel5
+        _loadLabels(6) = LoadLabel6
 
         ' 1 is allowable sigma, 2 allowable tau, 3 the span/500 deflection limit and 4 span/1000.
         ' For a span of 500 the limits are 1.0 and 0.5.
-        _beamDetailValues(1) = GetNinthNumericInput()
-        _beamDetailValues(2) = GetTenthNumericInput()
-        _beamDetailValues(3) = GetThirdNumericInput()
-        _beamDetailValues(4) = GetSecondNumericInput()
+        _limitBoxes(1) = GetNinthNumericInput()
+        _limitBoxes(2) = GetTenthNumericInput()
+        _limitBoxes(3) = GetThirdNumericInput()
+        _limitBoxes(4) = GetSecondNumericInput()
 
         ' 1 is shear, 2 moment, 3 sigma, 4 tau, 5 Freccia1 and 6 Freccia2. UpdateWarningVisibility
         ' reads the same boxes through their getters.
@@ -35,26 +35,26 @@ Partial Public NotInheritable Class Solaio_Putrelle
         _resultBoxes(5) = GetFirstNumericInput()
         _resultBoxes(6) = GetFourthNumericInput()
         'rapporto
-        _beamInputLabels(1) = RatioLabel1
-        _beamInputLabels(2) = RatioLabel2
-        _beamInputLabels(3) = RatioLabel3
-        _beamInputLabels(4) = RatioLabel4
-        _beamInputLabels(5) = RatioLabel5
-        _beamInputLabels(6) = RatioLabel6
+        _resultLabels(1) = ResultLabel1
+        _resultLabels(2) = ResultLabel2
+        _resultLabels(3) = ResultLabel3
+        _resultLabels(4) = ResultLabel4
+        _resultLabels(5) = ResultLabel5
+        _resultLabels(6) = ResultLabel6
 
-        _secondaryBeamInputs(1) = GetEighthNumericBox()
-        _secondaryBeamInputs(2) = GetSeventhNumericBox()
-        _captionLabels(1) = Attenzione1
-        _captionLabels(2) = Attenzione2
-        _captionLabels(3) = Attenzione3
-        _captionLabels(4) = Attenzione4
+        _joistWeightBoxes(1) = GetEighthNumericBox()
+        _joistWeightBoxes(2) = GetSeventhNumericBox()
+        _warningLabels(1) = Attenzione1
+        _warningLabels(2) = Attenzione2
+        _warningLabels(3) = Attenzione3
+        _warningLabels(4) = Attenzione4
 
-        _noteLabels(1) = PositionLabel1
-        _noteLabels(2) = PositionLabel2
+        _joistWeightLabels(1) = JoistWeightLabel1
+        _joistWeightLabels(2) = JoistWeightLabel2
 
         GetPosition1Radio().Checked = True
         ' These setters raise SelectedIndexChanged. Those handlers use _loadBoxes,
-        ' _secondaryBeamInputs and _beamDetailValues, so the arrays must be filled first.
+        ' _joistWeightBoxes and _limitBoxes, so the arrays must be filled first.
         cboPutrella.SelectedIndex = 3
         cboTipoDiFerro.SelectedIndex = 1
         cboTavellone.SelectedIndex = 20
@@ -73,12 +73,12 @@ Partial Public NotInheritable Class Solaio_Putrelle
         _loadBoxes(5).Valore = _fillLoadDialog.Carico
 
 
-        _beamDetailValues(3).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 100 / 5, 4, "")
-        _beamDetailValues(4).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 100 / 10, 4, "")
+        _limitBoxes(3).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 100 / 5, 4, "")
+        _limitBoxes(4).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 100 / 10, 4, "")
 
 
         For i As Short = 1 To 4
-            _captionLabels(i).Visible = False
+            _warningLabels(i).Visible = False
         Next
 
         GetFixedEndBox().Valore = 16
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
 
 
     End Sub
-    Private Sub UpdateBoxThreeFromSpan(sender As System.Object, e As System.EventArgs) Handles NinthNumericBox.TextChanged
+    Private Sub UpdateSlabLoad(sender As System.Object, e As System.EventArgs) Handles NinthNumericBox.TextChanged
 
         ' Events can fire before OnFormLoad fills the array, so the handler exits while the slot
         ' is still empty.
@@ -96,18 +96,18 @@ Partial Public NotInheritable Class Solaio_Putrelle
         ' The slab load is 25 × thickness, so a thickness of 4 gives 100.
         _loadBoxes(3).Valore = 25 * GetNinthNumericBox().Valore
     End Sub
-    Private Sub CALCOLO_P1(sender As System.Object, e As System.EventArgs) Handles LengthBox.TextChanged
-        If _beamDetailValues(3) Is Nothing Then Exit Sub
-        If _beamDetailValues(4) Is Nothing Then Exit Sub
+    Private Sub UpdateDeflectionLimits(sender As System.Object, e As System.EventArgs) Handles LengthBox.TextChanged
+        If _limitBoxes(3) Is Nothing Then Exit Sub
+        If _limitBoxes(4) Is Nothing Then Exit Sub
         ' This must stay equal to the formulas used on load (Valore/100/5 and /100/10).
-        _beamDetailValues(3).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 500, 4, "")
-        _beamDetailValues(4).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 1000, 4, "")
+        _limitBoxes(3).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 500, 4, "")
+        _limitBoxes(4).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(GetLengthBox().Valore / 1000, 4, "")
     End Sub
     Private Sub ApplyIronTypeValues(sender As System.Object, e As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged
-        If _beamDetailValues(1) Is Nothing Then Exit Sub
-        If _beamDetailValues(2) Is Nothing Then Exit Sub
-        _beamDetailValues(1).Valore = Formatting.NumberFormatter.TrovaTipoFerro(cboTipoDiFerro.Text).SigmaAmmissibile
-        _beamDetailValues(2).Valore = Formatting.NumberFormatter.TrovaTipoFerro(cboTipoDiFerro.Text).TauAmmissibile
+        If _limitBoxes(1) Is Nothing Then Exit Sub
+        If _limitBoxes(2) Is Nothing Then Exit Sub
+        _limitBoxes(1).Valore = Formatting.NumberFormatter.TrovaTipoFerro(cboTipoDiFerro.Text).SigmaAmmissibile
+        _limitBoxes(2).Valore = Formatting.NumberFormatter.TrovaTipoFerro(cboTipoDiFerro.Text).TauAmmissibile
     End Sub
     Private Sub OnTavelloneChanged(sender As System.Object, e As System.EventArgs) Handles cboTavellone.SelectedIndexChanged
         _loadBoxes(4).Valore = Formatting.NumberFormatter.PesoTavellone(cboTavellone.Text)
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
         _loadBoxes(5).Valore = _fillLoadDialog.Carico
     End Sub
     Private Sub OnPutrellaChanged(sender As System.Object, e As System.EventArgs) Handles cboPutrella.SelectedIndexChanged
-        _secondaryBeamInputs(1).Valore = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).PesoProprio
+        _joistWeightBoxes(1).Valore = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).PesoProprio
         _fillLoadDialog.PutrellaUsataOLD = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text)
         _fillLoadDialog.TavelloneUsatoOld = cboTavellone.Text
         _loadBoxes(5).Valore = _fillLoadDialog.Carico
@@ -138,47 +138,47 @@ Partial Public NotInheritable Class Solaio_Putrelle
         End If
     End Sub
     Private Sub UpdateWarningVisibility(sender As System.Object, e As System.EventArgs) Handles SixthNumericInput.TextChanged, FifthNumericInput.TextChanged, FirstNumericInput.TextChanged, FourthNumericInput.TextChanged
-        If _captionLabels(1) Is Nothing Then Exit Sub
+        If _warningLabels(1) Is Nothing Then Exit Sub
         ' A value equal to its limit passes; only a strictly greater value shows the warning.
         If GetSixthNumericInput().Valore <= GetNinthNumericInput().Valore Then
 
 
-            _captionLabels(1).Visible = False
+            _warningLabels(1).Visible = False
         Else
 
 
-            _captionLabels(1).Visible = True
+            _warningLabels(1).Visible = True
         End If
         If GetFifthNumericInput().Valore <= GetTenthNumericInput().Valore Then
 
 
-            _captionLabels(2).Visible = False
+            _warningLabels(2).Visible = False
         Else
 
 
-            _captionLabels(2).Visible = True
+            _warningLabels(2).Visible = True
         End If
 
         If GetFirstNumericInput().Valore <= GetThirdNumericInput().Valore Then
 
 
-            _captionLabels(3).Visible = False
+            _warningLabels(3).Visible = False
         Else
 
 
-            _captionLabels(3).Visible = True
+            _warningLabels(3).Visible = True
         End If
         If GetFourthNumericInput().Valore <= GetSecondNumericInput().Valore Then
 
 
-            _captionLabels(4).Visible = False
+            _warningLabels(4).Visible = False
         Else
 
 
-            _captionLabels(4).Visible = True
+            _warningLabels(4).Visible = True
         End If
 
-        If _captionLabels(1).Visible = True OrElse _captionLabels(2).Visible = True OrElse _captionLabels(3).Visible = True OrElse _captionLabels(4).Visible = True Then
+        If _warningLabels(1).Visible = True OrElse _warningLabels(2).Visible = True OrElse _warningLabels(3).Visible = True OrElse _warningLabels(4).Visible = True Then
                 GetStatusLabel().Text = StringTable.StringTable.GetString(312712)
 
         Else
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
         End If
 
     End Sub
-    Private Sub Recolor_txtFreccia(sender As System.Object, e As System.EventArgs) Handles StatusLabel.TextChanged
+    Private Sub RecolorStatusLabel(sender As System.Object, e As System.EventArgs) Handles StatusLabel.TextChanged
         ' The empty case is tested first because Substring(Length − 1) would throw on an empty
         ' string.
         If GetStatusLabel().Text = "" Then
@@ -262,7 +262,7 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
 
 
 
-    Private Sub OnVerifyAndCalculateClick(sender As System.Object, e As System.EventArgs) Handles cmdSTAMPA.Click
+    Private Sub OnPrintClick(sender As System.Object, e As System.EventArgs) Handles cmdSTAMPA.Click
         If GetLengthBox().Valore / 100 = 0 Then
             Dialogs.MessageDialogs.ShowOptionMessage(1, 1)
             Exit Sub
@@ -270,7 +270,7 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
 
         ' Both branches run the check and write the report. A nonzero state only shows a message
         ' first.
-        If _confirmationState = 0 Then
+        If _reportCount = 0 Then
 
             RunStructuralCheck()
             WriteReport()
@@ -318,7 +318,7 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
 
         End If
         For k As Int16 = 1 To 4
-            _captionLabels(k).Visible = False
+            _warningLabels(k).Visible = False
         Next
 
         ' The live load is kept apart as Fx so that Freccia2 can leave it out. The area load is
@@ -331,7 +331,7 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
 
 
         FreccPrec = Carico + Fx
-        PesoPutrelle = _secondaryBeamInputs(1).Valore + _secondaryBeamInputs(2).Valore
+        PesoPutrelle = _joistWeightBoxes(1).Valore + _joistWeightBoxes(2).Valore
         GrandDiff = PesoPutrelle + FreccPrec
 
 
@@ -394,8 +394,8 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
         InerziaTotale = InerziaTrave + MomX + MomP + MomTrave
 
         ' Freccia1 uses the full load including live load and is checked against
-        ' _beamDetailValues(3). Freccia2 leaves out Fx and is checked against
-        ' _beamDetailValues(4). Dividing by 100 turns the per-metre load into per-centimetre.
+        ' _limitBoxes(3). Freccia2 leaves out Fx and is checked against
+        ' _limitBoxes(4). Dividing by 100 turns the per-metre load into per-centimetre.
         Freccia1 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(DiffX * (GrandDiff / 100) / InerziaTotale, 4, "")
         Freccia2 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(DiffX * ((Carico + PesoPutrelle) / 100) / InerziaTotale, 4, "")
         _resultBoxes(5).Valore = Freccia1

@@ -47,20 +47,20 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.Attenzione2 = New System.Windows.Forms.Label()
         Me.Attenzione1 = New System.Windows.Forms.Label()
         Me.lblCALCOLATI = New System.Windows.Forms.Label()
-        Me.RatioLabel6 = New System.Windows.Forms.Label()
-        Me.RatioLabel5 = New System.Windows.Forms.Label()
+        Me.ResultLabel6 = New System.Windows.Forms.Label()
+        Me.ResultLabel5 = New System.Windows.Forms.Label()
         Me.lblVALORIAMMESSI = New System.Windows.Forms.Label()
-        Me.RatioLabel3 = New System.Windows.Forms.Label()
-        Me.RatioLabel1 = New System.Windows.Forms.Label()
-        Me.RatioLabel2 = New System.Windows.Forms.Label()
-        Me.RatioLabel4 = New System.Windows.Forms.Label()
+        Me.ResultLabel3 = New System.Windows.Forms.Label()
+        Me.ResultLabel1 = New System.Windows.Forms.Label()
+        Me.ResultLabel2 = New System.Windows.Forms.Label()
+        Me.ResultLabel4 = New System.Windows.Forms.Label()
         Me.cmdEsci = New System.Windows.Forms.Button()
         Me.cmdSTAMPA = New System.Windows.Forms.Button()
         Me.cmdCalcola = New System.Windows.Forms.Button()
         Me.fraCARICHIDIRETTI = New System.Windows.Forms.GroupBox()
         Me.SeventhNumericBox = New BoxNumerico.BoxNumerico()
-        Me.PositionLabel1 = New System.Windows.Forms.Label()
-        Me.PositionLabel2 = New System.Windows.Forms.Label()
+        Me.JoistWeightLabel1 = New System.Windows.Forms.Label()
+        Me.JoistWeightLabel2 = New System.Windows.Forms.Label()
         Me.EighthNumericBox = New BoxNumerico.BoxNumerico()
         Me.fraCARICHIRIPARTITI = New System.Windows.Forms.GroupBox()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -73,12 +73,12 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.FourthNumericBox = New BoxNumerico.BoxNumerico()
         Me.FifthNumericBox = New BoxNumerico.BoxNumerico()
         Me.SixthNumericBox = New BoxNumerico.BoxNumerico()
-        Me.CoefficientLabel6 = New System.Windows.Forms.Label()
-        Me.CoefficientLabel5 = New System.Windows.Forms.Label()
-        Me.CoefficientLabel4 = New System.Windows.Forms.Label()
-        Me.CoefficientLabel3 = New System.Windows.Forms.Label()
-        Me.CoefficientLabel2 = New System.Windows.Forms.Label()
-        Me.CoefficientLabel1 = New System.Windows.Forms.Label()
+        Me.LoadLabel6 = New System.Windows.Forms.Label()
+        Me.LoadLabel5 = New System.Windows.Forms.Label()
+        Me.LoadLabel4 = New System.Windows.Forms.Label()
+        Me.LoadLabel3 = New System.Windows.Forms.Label()
+        Me.LoadLabel2 = New System.Windows.Forms.Label()
+        Me.LoadLabel1 = New System.Windows.Forms.Label()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.StatusLabel = New System.Windows.Forms.Label()
         Me.fraPOSIZIONE.SuspendLayout
@@ -492,13 +492,13 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.fraRISULTATI.Controls.Add(Me.Attenzione2)
         Me.fraRISULTATI.Controls.Add(Me.Attenzione1)
         Me.fraRISULTATI.Controls.Add(Me.lblCALCOLATI)
-        Me.fraRISULTATI.Controls.Add(Me.RatioLabel6)
-        Me.fraRISULTATI.Controls.Add(Me.RatioLabel5)
+        Me.fraRISULTATI.Controls.Add(Me.ResultLabel6)
+        Me.fraRISULTATI.Controls.Add(Me.ResultLabel5)
         Me.fraRISULTATI.Controls.Add(Me.lblVALORIAMMESSI)
-        Me.fraRISULTATI.Controls.Add(Me.RatioLabel3)
-        Me.fraRISULTATI.Controls.Add(Me.RatioLabel1)
-        Me.fraRISULTATI.Controls.Add(Me.RatioLabel2)
-        Me.fraRISULTATI.Controls.Add(Me.RatioLabel4)
+        Me.fraRISULTATI.Controls.Add(Me.ResultLabel3)
+        Me.fraRISULTATI.Controls.Add(Me.ResultLabel1)
+        Me.fraRISULTATI.Controls.Add(Me.ResultLabel2)
+        Me.fraRISULTATI.Controls.Add(Me.ResultLabel4)
         Me.fraRISULTATI.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraRISULTATI.ForeColor = System.Drawing.Color.Crimson
         Me.fraRISULTATI.Location = New System.Drawing.Point(8, 330)
@@ -789,33 +789,33 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.lblCALCOLATI.Text = "CALCOLATO"
         Me.lblCALCOLATI.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'RatioLabel6
+        'ResultLabel6
         '
-        Me.RatioLabel6.BackColor = System.Drawing.Color.Transparent
-        Me.RatioLabel6.Cursor = System.Windows.Forms.Cursors.Default
-        Me.RatioLabel6.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RatioLabel6.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RatioLabel6.Location = New System.Drawing.Point(40, 142)
-        Me.RatioLabel6.Name = "sR6"
-        Me.RatioLabel6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RatioLabel6.Size = New System.Drawing.Size(250, 22)
-        Me.RatioLabel6.TabIndex = 55
-        Me.RatioLabel6.Text = "momento di inerzia efficace"
-        Me.RatioLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ResultLabel6.BackColor = System.Drawing.Color.Transparent
+        Me.ResultLabel6.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ResultLabel6.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultLabel6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ResultLabel6.Location = New System.Drawing.Point(40, 142)
+        Me.ResultLabel6.Name = "sR6"
+        Me.ResultLabel6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ResultLabel6.Size = New System.Drawing.Size(250, 22)
+        Me.ResultLabel6.TabIndex = 55
+        Me.ResultLabel6.Text = "momento di inerzia efficace"
+        Me.ResultLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'RatioLabel5
+        'ResultLabel5
         '
-        Me.RatioLabel5.BackColor = System.Drawing.Color.Transparent
-        Me.RatioLabel5.Cursor = System.Windows.Forms.Cursors.Default
-        Me.RatioLabel5.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RatioLabel5.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RatioLabel5.Location = New System.Drawing.Point(40, 120)
-        Me.RatioLabel5.Name = "sR5"
-        Me.RatioLabel5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RatioLabel5.Size = New System.Drawing.Size(250, 22)
-        Me.RatioLabel5.TabIndex = 53
-        Me.RatioLabel5.Text = "area della sezione efficace"
-        Me.RatioLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ResultLabel5.BackColor = System.Drawing.Color.Transparent
+        Me.ResultLabel5.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ResultLabel5.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultLabel5.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ResultLabel5.Location = New System.Drawing.Point(40, 120)
+        Me.ResultLabel5.Name = "sR5"
+        Me.ResultLabel5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ResultLabel5.Size = New System.Drawing.Size(250, 22)
+        Me.ResultLabel5.TabIndex = 53
+        Me.ResultLabel5.Text = "area della sezione efficace"
+        Me.ResultLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblVALORIAMMESSI
         '
@@ -831,61 +831,61 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.lblVALORIAMMESSI.Text = "VALORE AMMISSIBILE"
         Me.lblVALORIAMMESSI.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'RatioLabel3
+        'ResultLabel3
         '
-        Me.RatioLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.RatioLabel3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.RatioLabel3.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RatioLabel3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RatioLabel3.Location = New System.Drawing.Point(40, 76)
-        Me.RatioLabel3.Name = "sR3"
-        Me.RatioLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RatioLabel3.Size = New System.Drawing.Size(250, 22)
-        Me.RatioLabel3.TabIndex = 49
-        Me.RatioLabel3.Text = "carico critico verifica intradosso"
-        Me.RatioLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ResultLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.ResultLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ResultLabel3.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultLabel3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ResultLabel3.Location = New System.Drawing.Point(40, 76)
+        Me.ResultLabel3.Name = "sR3"
+        Me.ResultLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ResultLabel3.Size = New System.Drawing.Size(250, 22)
+        Me.ResultLabel3.TabIndex = 49
+        Me.ResultLabel3.Text = "carico critico verifica intradosso"
+        Me.ResultLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'RatioLabel1
+        'ResultLabel1
         '
-        Me.RatioLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.RatioLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.RatioLabel1.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RatioLabel1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RatioLabel1.Location = New System.Drawing.Point(40, 32)
-        Me.RatioLabel1.Name = "sR1"
-        Me.RatioLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RatioLabel1.Size = New System.Drawing.Size(250, 22)
-        Me.RatioLabel1.TabIndex = 45
-        Me.RatioLabel1.Text = "carico di precompressione"
-        Me.RatioLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ResultLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.ResultLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ResultLabel1.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultLabel1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ResultLabel1.Location = New System.Drawing.Point(40, 32)
+        Me.ResultLabel1.Name = "sR1"
+        Me.ResultLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ResultLabel1.Size = New System.Drawing.Size(250, 22)
+        Me.ResultLabel1.TabIndex = 45
+        Me.ResultLabel1.Text = "carico di precompressione"
+        Me.ResultLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'RatioLabel2
+        'ResultLabel2
         '
-        Me.RatioLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.RatioLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.RatioLabel2.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RatioLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RatioLabel2.Location = New System.Drawing.Point(40, 56)
-        Me.RatioLabel2.Name = "sR2"
-        Me.RatioLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RatioLabel2.Size = New System.Drawing.Size(250, 22)
-        Me.RatioLabel2.TabIndex = 47
-        Me.RatioLabel2.Text = "carico critico verifica estradosso"
-        Me.RatioLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ResultLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.ResultLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ResultLabel2.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ResultLabel2.Location = New System.Drawing.Point(40, 56)
+        Me.ResultLabel2.Name = "sR2"
+        Me.ResultLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ResultLabel2.Size = New System.Drawing.Size(250, 22)
+        Me.ResultLabel2.TabIndex = 47
+        Me.ResultLabel2.Text = "carico critico verifica estradosso"
+        Me.ResultLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'RatioLabel4
+        'ResultLabel4
         '
-        Me.RatioLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.RatioLabel4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.RatioLabel4.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RatioLabel4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.RatioLabel4.Location = New System.Drawing.Point(40, 98)
-        Me.RatioLabel4.Name = "sR4"
-        Me.RatioLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.RatioLabel4.Size = New System.Drawing.Size(250, 22)
-        Me.RatioLabel4.TabIndex = 51
-        Me.RatioLabel4.Text = "carico critico verifica esercizio"
-        Me.RatioLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ResultLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.ResultLabel4.Cursor = System.Windows.Forms.Cursors.Default
+        Me.ResultLabel4.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultLabel4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ResultLabel4.Location = New System.Drawing.Point(40, 98)
+        Me.ResultLabel4.Name = "sR4"
+        Me.ResultLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ResultLabel4.Size = New System.Drawing.Size(250, 22)
+        Me.ResultLabel4.TabIndex = 51
+        Me.ResultLabel4.Text = "carico critico verifica esercizio"
+        Me.ResultLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmdEsci
         '
@@ -933,8 +933,8 @@ Partial Public NotInheritable Class Solaio_Putrelle
         '
         Me.fraCARICHIDIRETTI.BackColor = System.Drawing.Color.WhiteSmoke
         Me.fraCARICHIDIRETTI.Controls.Add(Me.SeventhNumericBox)
-        Me.fraCARICHIDIRETTI.Controls.Add(Me.PositionLabel1)
-        Me.fraCARICHIDIRETTI.Controls.Add(Me.PositionLabel2)
+        Me.fraCARICHIDIRETTI.Controls.Add(Me.JoistWeightLabel1)
+        Me.fraCARICHIDIRETTI.Controls.Add(Me.JoistWeightLabel2)
         Me.fraCARICHIDIRETTI.Controls.Add(Me.EighthNumericBox)
         Me.fraCARICHIDIRETTI.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraCARICHIDIRETTI.ForeColor = System.Drawing.Color.Navy
@@ -966,33 +966,33 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.SeventhNumericBox.ValoreMassimo = 1000R
         Me.SeventhNumericBox.ValoreMinimo = 0R
         '
-        'PositionLabel1
+        'JoistWeightLabel1
         '
-        Me.PositionLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.PositionLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.PositionLabel1.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PositionLabel1.ForeColor = System.Drawing.Color.Black
-        Me.PositionLabel1.Location = New System.Drawing.Point(8, 24)
-        Me.PositionLabel1.Name = "sCP1"
-        Me.PositionLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PositionLabel1.Size = New System.Drawing.Size(152, 22)
-        Me.PositionLabel1.TabIndex = 0
-        Me.PositionLabel1.Text = "Peso specifico materiale"
-        Me.PositionLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.JoistWeightLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.JoistWeightLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.JoistWeightLabel1.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JoistWeightLabel1.ForeColor = System.Drawing.Color.Black
+        Me.JoistWeightLabel1.Location = New System.Drawing.Point(8, 24)
+        Me.JoistWeightLabel1.Name = "sCP1"
+        Me.JoistWeightLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.JoistWeightLabel1.Size = New System.Drawing.Size(152, 22)
+        Me.JoistWeightLabel1.TabIndex = 0
+        Me.JoistWeightLabel1.Text = "Peso specifico materiale"
+        Me.JoistWeightLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'PositionLabel2
+        'JoistWeightLabel2
         '
-        Me.PositionLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.PositionLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.PositionLabel2.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PositionLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.PositionLabel2.Location = New System.Drawing.Point(8, 46)
-        Me.PositionLabel2.Name = "sCP2"
-        Me.PositionLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PositionLabel2.Size = New System.Drawing.Size(152, 22)
-        Me.PositionLabel2.TabIndex = 1
-        Me.PositionLabel2.Text = "incidenza controsoffitto"
-        Me.PositionLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.JoistWeightLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.JoistWeightLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.JoistWeightLabel2.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.JoistWeightLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.JoistWeightLabel2.Location = New System.Drawing.Point(8, 46)
+        Me.JoistWeightLabel2.Name = "sCP2"
+        Me.JoistWeightLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.JoistWeightLabel2.Size = New System.Drawing.Size(152, 22)
+        Me.JoistWeightLabel2.TabIndex = 1
+        Me.JoistWeightLabel2.Text = "incidenza controsoffitto"
+        Me.JoistWeightLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'EighthNumericBox
         '
@@ -1029,12 +1029,12 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.FourthNumericBox)
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.FifthNumericBox)
         Me.fraCARICHIRIPARTITI.Controls.Add(Me.SixthNumericBox)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoefficientLabel6)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoefficientLabel5)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoefficientLabel4)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoefficientLabel3)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoefficientLabel2)
-        Me.fraCARICHIRIPARTITI.Controls.Add(Me.CoefficientLabel1)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel6)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel5)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel4)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel3)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel2)
+        Me.fraCARICHIRIPARTITI.Controls.Add(Me.LoadLabel1)
         Me.fraCARICHIRIPARTITI.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraCARICHIRIPARTITI.ForeColor = System.Drawing.Color.Navy
         Me.fraCARICHIRIPARTITI.Location = New System.Drawing.Point(16, 24)
@@ -1221,89 +1221,89 @@ Partial Public NotInheritable Class Solaio_Putrelle
         Me.SixthNumericBox.ValoreMassimo = 1000R
         Me.SixthNumericBox.ValoreMinimo = 0R
         '
-        'CoefficientLabel6
+        'LoadLabel6
         '
-        Me.CoefficientLabel6.BackColor = System.Drawing.Color.Transparent
-        Me.CoefficientLabel6.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoefficientLabel6.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoefficientLabel6.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoefficientLabel6.Location = New System.Drawing.Point(16, 126)
-        Me.CoefficientLabel6.Name = "sCR6"
-        Me.CoefficientLabel6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoefficientLabel6.Size = New System.Drawing.Size(152, 22)
-        Me.CoefficientLabel6.TabIndex = 6
-        Me.CoefficientLabel6.Text = "cv rip solaio 15% [g5perc]"
-        Me.CoefficientLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel6.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel6.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel6.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel6.Location = New System.Drawing.Point(16, 126)
+        Me.LoadLabel6.Name = "sCR6"
+        Me.LoadLabel6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel6.Size = New System.Drawing.Size(152, 22)
+        Me.LoadLabel6.TabIndex = 6
+        Me.LoadLabel6.Text = "cv rip solaio 15% [g5perc]"
+        Me.LoadLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CoefficientLabel5
+        'LoadLabel5
         '
-        Me.CoefficientLabel5.BackColor = System.Drawing.Color.Transparent
-        Me.CoefficientLabel5.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoefficientLabel5.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoefficientLabel5.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoefficientLabel5.Location = New System.Drawing.Point(16, 104)
-        Me.CoefficientLabel5.Name = "sCR5"
-        Me.CoefficientLabel5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoefficientLabel5.Size = New System.Drawing.Size(152, 22)
-        Me.CoefficientLabel5.TabIndex = 5
-        Me.CoefficientLabel5.Text = "pp solaio [PP_SOLAIO]"
-        Me.CoefficientLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel5.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel5.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel5.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel5.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel5.Location = New System.Drawing.Point(16, 104)
+        Me.LoadLabel5.Name = "sCR5"
+        Me.LoadLabel5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel5.Size = New System.Drawing.Size(152, 22)
+        Me.LoadLabel5.TabIndex = 5
+        Me.LoadLabel5.Text = "pp solaio [PP_SOLAIO]"
+        Me.LoadLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CoefficientLabel4
+        'LoadLabel4
         '
-        Me.CoefficientLabel4.BackColor = System.Drawing.Color.Transparent
-        Me.CoefficientLabel4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoefficientLabel4.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoefficientLabel4.ForeColor = System.Drawing.Color.Black
-        Me.CoefficientLabel4.Location = New System.Drawing.Point(16, 82)
-        Me.CoefficientLabel4.Name = "sCR4"
-        Me.CoefficientLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoefficientLabel4.Size = New System.Drawing.Size(152, 22)
-        Me.CoefficientLabel4.TabIndex = 4
-        Me.CoefficientLabel4.Text = "interasse putrelle [FR_05]"
-        Me.CoefficientLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel4.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel4.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel4.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel4.ForeColor = System.Drawing.Color.Black
+        Me.LoadLabel4.Location = New System.Drawing.Point(16, 82)
+        Me.LoadLabel4.Name = "sCR4"
+        Me.LoadLabel4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel4.Size = New System.Drawing.Size(152, 22)
+        Me.LoadLabel4.TabIndex = 4
+        Me.LoadLabel4.Text = "interasse putrelle [FR_05]"
+        Me.LoadLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CoefficientLabel3
+        'LoadLabel3
         '
-        Me.CoefficientLabel3.BackColor = System.Drawing.Color.Transparent
-        Me.CoefficientLabel3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoefficientLabel3.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoefficientLabel3.ForeColor = System.Drawing.Color.Black
-        Me.CoefficientLabel3.Location = New System.Drawing.Point(16, 60)
-        Me.CoefficientLabel3.Name = "sCR3"
-        Me.CoefficientLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoefficientLabel3.Size = New System.Drawing.Size(152, 22)
-        Me.CoefficientLabel3.TabIndex = 3
-        Me.CoefficientLabel3.Text = "incidenza putrelle [FR_04]"
-        Me.CoefficientLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel3.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel3.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel3.ForeColor = System.Drawing.Color.Black
+        Me.LoadLabel3.Location = New System.Drawing.Point(16, 60)
+        Me.LoadLabel3.Name = "sCR3"
+        Me.LoadLabel3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel3.Size = New System.Drawing.Size(152, 22)
+        Me.LoadLabel3.TabIndex = 3
+        Me.LoadLabel3.Text = "incidenza putrelle [FR_04]"
+        Me.LoadLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CoefficientLabel2
+        'LoadLabel2
         '
-        Me.CoefficientLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.CoefficientLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoefficientLabel2.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoefficientLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoefficientLabel2.Location = New System.Drawing.Point(16, 38)
-        Me.CoefficientLabel2.Name = "sCR2"
-        Me.CoefficientLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoefficientLabel2.Size = New System.Drawing.Size(152, 22)
-        Me.CoefficientLabel2.TabIndex = 2
-        Me.CoefficientLabel2.Text = "perc.conduttura [QPERC]"
-        Me.CoefficientLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel2.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel2.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel2.Location = New System.Drawing.Point(16, 38)
+        Me.LoadLabel2.Name = "sCR2"
+        Me.LoadLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel2.Size = New System.Drawing.Size(152, 22)
+        Me.LoadLabel2.TabIndex = 2
+        Me.LoadLabel2.Text = "perc.conduttura [QPERC]"
+        Me.LoadLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CoefficientLabel1
+        'LoadLabel1
         '
-        Me.CoefficientLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.CoefficientLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CoefficientLabel1.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CoefficientLabel1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CoefficientLabel1.Location = New System.Drawing.Point(16, 16)
-        Me.CoefficientLabel1.Name = "sCR1"
-        Me.CoefficientLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CoefficientLabel1.Size = New System.Drawing.Size(152, 22)
-        Me.CoefficientLabel1.TabIndex = 1
-        Me.CoefficientLabel1.Text = "carichi ripart. solaio [Qrip_solaio]"
-        Me.CoefficientLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LoadLabel1.BackColor = System.Drawing.Color.Transparent
+        Me.LoadLabel1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.LoadLabel1.Font = New System.Drawing.Font("Times New Roman", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadLabel1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.LoadLabel1.Location = New System.Drawing.Point(16, 16)
+        Me.LoadLabel1.Name = "sCR1"
+        Me.LoadLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.LoadLabel1.Size = New System.Drawing.Size(152, 22)
+        Me.LoadLabel1.TabIndex = 1
+        Me.LoadLabel1.Text = "carichi ripart. solaio [Qrip_solaio]"
+        Me.LoadLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'GroupBox1
         '

@@ -16,20 +16,20 @@ Partial Public NotInheritable Class Solaio_Putrelle
     Friend WithEvents actionButton1 As System.Windows.Forms.Button
     Friend WithEvents actionButton2 As System.Windows.Forms.Button
     Friend WithEvents actionButton3 As System.Windows.Forms.Button
-    Public WithEvents CoefficientLabel6 As System.Windows.Forms.Label
-    Public WithEvents CoefficientLabel5 As System.Windows.Forms.Label
-    Public WithEvents CoefficientLabel4 As System.Windows.Forms.Label
-    Public WithEvents CoefficientLabel3 As System.Windows.Forms.Label
-    Public WithEvents CoefficientLabel2 As System.Windows.Forms.Label
-    Public WithEvents CoefficientLabel1 As System.Windows.Forms.Label
-    Public WithEvents PositionLabel1 As System.Windows.Forms.Label
-    Public WithEvents PositionLabel2 As System.Windows.Forms.Label
-    Public WithEvents RatioLabel6 As System.Windows.Forms.Label
-    Public WithEvents RatioLabel5 As System.Windows.Forms.Label
-    Public WithEvents RatioLabel3 As System.Windows.Forms.Label
-    Public WithEvents RatioLabel1 As System.Windows.Forms.Label
-    Public WithEvents RatioLabel2 As System.Windows.Forms.Label
-    Public WithEvents RatioLabel4 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel6 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel5 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel4 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel3 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel2 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel1 As System.Windows.Forms.Label
+    Public WithEvents JoistWeightLabel1 As System.Windows.Forms.Label
+    Public WithEvents JoistWeightLabel2 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel6 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel5 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel3 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel1 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel2 As System.Windows.Forms.Label
+    Public WithEvents ResultLabel4 As System.Windows.Forms.Label
     Public WithEvents GuideLabel2 As System.Windows.Forms.Label
     Public WithEvents GuideLabel1 As System.Windows.Forms.Label
     Friend WithEvents spanBox As BoxNumerico.BoxNumerico

@@ -88,10 +88,10 @@ Partial Public NotInheritable Class Solaio_Putrelle
     ''' A VB array bound is the top index, not a length: (4) gives 5 slots (0 to 4), (6) gives 7 and
     ''' (2) gives 3.
     ''' </summary>
-    Private _beamDetailValues(4) As BoxN.BoxN
+    Private _limitBoxes(4) As BoxN.BoxN
     Private _resultBoxes(6) As BoxN.BoxN
-    Private _secondaryBeamInputs(2) As BoxNumerico.BoxNumerico
-    Private _captionLabels(4) As Windows.Forms.Label
+    Private _joistWeightBoxes(2) As BoxNumerico.BoxNumerico
+    Private _warningLabels(4) As Windows.Forms.Label
 
     ''' <summary>
     ''' Each dialog object is built once per form instance and lives as long as the form unless the
@@ -104,14 +104,14 @@ Partial Public NotInheritable Class Solaio_Putrelle
     Private _fillLoadDialog As New ELST_00_Carichi_Riempimento        ' VARIABILE relativa al controllo delle caratteristiche del riempimento
 
     ''' <summary>
-    ''' Explicit 0 equals the Integer default; _currentStep also starts at 0.
+    ''' Explicit 0 equals the Integer default; _fileNumber also starts at 0.
     ''' </summary>
-    Private _confirmationState As Integer = 0
-    Private _mainBeamLabels(6) As Windows.Forms.Label
-    Private _noteLabels(2) As Windows.Forms.Label
-    Private _beamInputLabels(6) As Windows.Forms.Label
+    Private _reportCount As Integer = 0
+    Private _loadLabels(6) As Windows.Forms.Label
+    Private _joistWeightLabels(2) As Windows.Forms.Label
+    Private _resultLabels(6) As Windows.Forms.Label
 
-    Private _currentStep As Integer
+    Private _fileNumber As Integer
 
     ' Controlli della finestra sotto i nomi con cui il codice li chiama
     Private Function GetLengthBox() As BoxNumerico.BoxNumerico
