@@ -293,16 +293,16 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
 
     Private Sub RunStructuralCheck()
 
-        ' rf acts as the elastic modulus in the DiffX deflection term.
-        Dim rf As Double = 2100000
-        Dim aao As Double
-        Dim FreccPrec As Double
-        Dim Fx As Double
+        ' ModuloElastico is the elastic modulus in the CoeffFreccia deflection term.
+        Dim ModuloElastico As Double = 2100000
+        Dim SpessoreSoletta As Double
+        Dim CaricoSolaio As Double
+        Dim CaricoAccidentale As Double
         Dim Carico As Double
-        aao = GetNinthNumericBox().Valore
+        SpessoreSoletta = GetNinthNumericBox().Valore
 
-        Dim CpreX, DiffX, GrandDiff, PesoPutrelle, CoeffMomento, LuceCalcolo, Momento, Tau, Sigma As Double
-        Dim MomX, PasX, Fp, PasP, MomP, Spessore, InerziaTrave, MomTrave, InerziaTotale, Freccia1, Freccia2 As Double
+        Dim Taglio, CoeffFreccia, CaricoTotale, PesoPutrelle, CoeffMomento, LuceCalcolo, Momento, Tau, Sigma As Double
+        Dim InerziaSoletta, AreaSoletta, InterasseTav, Baricentro, TrasportoSoletta, Spessore, InerziaTrave, TrasportoTrave, InerziaTotale, Freccia1, Freccia2 As Double
 
         'geometriche trave
         Dim cp As Formatting.NumberFormatter.JoistRecord = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text)
@@ -310,7 +310,7 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
         ' Slab thickness plus joist height (Altezza/10) is compared with L/25. For L = 500 the
         ' limit is 20, so 4 + 120/10 = 16 triggers the question. Answering No stops before any
         ' result is changed.
-        If aao + cp.Altezza / 10 < GetLengthBox().Valore / 25 Then
+        If SpessoreSoletta + cp.Altezza / 10 < GetLengthBox().Valore / 25 Then
             If GetPosition1Radio().Checked = True Then
                 If Dialogs.MessageDialogs.AskYesNo(1) = Windows.Forms.DialogResult.No Then Exit Sub
             End If
@@ -321,26 +321,26 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
             _warningLabels(k).Visible = False
         Next
 
-        ' The live load is kept apart as Fx so that Freccia2 can leave it out. The area load is
-        ' scaled by the block spacing / 100, so 200 at spacing 100 gives 200.
-        Fx = (_loadBoxes(1).Valore * Formatting.NumberFormatter.InterasseTavellone(cboTavellone.Text) / 100)
+        ' The live load is kept apart as CaricoAccidentale so that Freccia2 can leave it out. The
+        ' area load is scaled by the block spacing / 100, so 200 at spacing 100 gives 200.
+        CaricoAccidentale = (_loadBoxes(1).Valore * Formatting.NumberFormatter.InterasseTavellone(cboTavellone.Text) / 100)
 
-        ' Indices 2–6 are the permanent loads. Index 1 is the live load and is handled in Fx
-        ' above.
+        ' Indices 2–6 are the permanent loads. Index 1 is the live load and is handled in
+        ' CaricoAccidentale above.
         Carico = (_loadBoxes(2).Valore + _loadBoxes(3).Valore + _loadBoxes(4).Valore + _loadBoxes(5).Valore + _loadBoxes(6).Valore) * Formatting.NumberFormatter.InterasseTavellone(cboTavellone.Text) / 100
 
 
-        FreccPrec = Carico + Fx
+        CaricoSolaio = Carico + CaricoAccidentale
         PesoPutrelle = _joistWeightBoxes(1).Valore + _joistWeightBoxes(2).Valore
-        GrandDiff = PesoPutrelle + FreccPrec
+        CaricoTotale = PesoPutrelle + CaricoSolaio
 
 
         ' Shear uses the nominal span, not LuceCalcolo. For 300 per metre over 500 cm this gives
         ' 0.5 · 300 · 5 = 750.
-        CpreX = 0.5 * GrandDiff * GetLengthBox().Valore / 100
+        Taglio = 0.5 * CaricoTotale * GetLengthBox().Valore / 100
 
 
-        _resultBoxes(1).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(CpreX, 2, "")
+        _resultBoxes(1).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(Taglio, 2, "")
 
         ' The smaller of the two denominators is used, giving the larger moment. With the defaults
         ' 16 and 10 it is 1/10.
@@ -356,12 +356,12 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
         Else
             LuceCalcolo = GetLengthBox().Valore / 100 + 0.2
         End If
-        Momento = CoeffMomento * GrandDiff * LuceCalcolo ^ 2
+        Momento = CoeffMomento * CaricoTotale * LuceCalcolo ^ 2
         _resultBoxes(2).Valore = Formatting.NumberFormatter.Arrotonda_Allo_STEP(Momento, 2, "")
 
         ' The average shear is taken over the web between the flanges: web thickness × (height − 2
         ' · flange thickness).
-        Tau = CpreX * 100 / (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).SpessoreAnima * (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza - 2 * Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).SpessoreAla))
+        Tau = Taglio * 100 / (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).SpessoreAnima * (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza - 2 * Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).SpessoreAla))
         ' The rounded tau is the value shown and compared against its limit.
         Tau = Formatting.NumberFormatter.Arrotonda_Allo_STEP(Tau, 2, "")
         _resultBoxes(4).Valore = Tau
@@ -369,35 +369,36 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
         Sigma = Formatting.NumberFormatter.Arrotonda_Allo_STEP(Sigma, 2, "")
         _resultBoxes(3).Valore = Sigma
 
-        ' DiffX is (48 − midspan coefficient)/384 · (span in cm)^4 / (coefficient · rf). With a
-        ' coefficient of 8 this gives 40/3072 = 5/384, the simply supported value. With the
-        ' default 10 it gives 38/3840.
-        DiffX = (48 - GetMidspanBox().Valore) / 384 * (LuceCalcolo * 100) ^ 4 / (GetMidspanBox().Valore * rf)
+        ' CoeffFreccia is (48 − midspan coefficient)/384 · (span in cm)^4 / (coefficient ·
+        ' ModuloElastico). With a coefficient of 8 this gives 40/3072 = 5/384, the simply supported
+        ' value. With the default 10 it gives 38/3840.
+        CoeffFreccia = (48 - GetMidspanBox().Valore) / 384 * (LuceCalcolo * 100) ^ 4 / (GetMidspanBox().Valore * ModuloElastico)
 
-        Fp = Formatting.NumberFormatter.InterasseTavellone(cboTavellone.Text)
+        InterasseTav = Formatting.NumberFormatter.InterasseTavellone(cboTavellone.Text)
         Spessore = GetNinthNumericBox().Valore
-        ' Dividing by 15 turns the slab strip (spacing × thickness) into an equivalent area. MomX
-        ' below is that strip's own b·h³/12, divided by 15 the same way.
-        PasX = Fp * Spessore / 15
+        ' Dividing by 15 turns the slab strip (spacing × thickness) into an equivalent area.
+        ' InerziaSoletta below is that strip's own b·h³/12, divided by 15 the same way.
+        AreaSoletta = InterasseTav * Spessore / 15
 
-        MomX = Fp * Spessore ^ 3 / 12 / 15
+        InerziaSoletta = InterasseTav * Spessore ^ 3 / 12 / 15
 
         ' This is the composite centroid measured from the slab top. The joist area sits at
         ' Spessore + Altezza/20, which is half of the Altezza/10 height used in the slenderness
         ' check. The strip sits at Spessore/2.
-        PasP = (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Area * (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza / 20 + Spessore) + PasX * Spessore / 2) / (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Area + PasX)
+        Baricentro = (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Area * (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza / 20 + Spessore) + AreaSoletta * Spessore / 2) / (Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Area + AreaSoletta)
 
-        ' The slab and joist parallel-axis terms both use PasP, so this must be computed after it.
-        MomP = PasX * (PasP - Spessore / 2) ^ 2
+        ' The slab and joist parallel-axis terms both use Baricentro, so this must be computed after
+        ' it.
+        TrasportoSoletta = AreaSoletta * (Baricentro - Spessore / 2) ^ 2
         InerziaTrave = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).MomentoInerzia
-        MomTrave = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Area * (Spessore + Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza / 20 - PasP) ^ 2
-        InerziaTotale = InerziaTrave + MomX + MomP + MomTrave
+        TrasportoTrave = Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Area * (Spessore + Formatting.NumberFormatter.TrovaTrave(cboPutrella.Text).Altezza / 20 - Baricentro) ^ 2
+        InerziaTotale = InerziaTrave + InerziaSoletta + TrasportoSoletta + TrasportoTrave
 
         ' Freccia1 uses the full load including live load and is checked against
-        ' _limitBoxes(3). Freccia2 leaves out Fx and is checked against
+        ' _limitBoxes(3). Freccia2 leaves out CaricoAccidentale and is checked against
         ' _limitBoxes(4). Dividing by 100 turns the per-metre load into per-centimetre.
-        Freccia1 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(DiffX * (GrandDiff / 100) / InerziaTotale, 4, "")
-        Freccia2 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(DiffX * ((Carico + PesoPutrelle) / 100) / InerziaTotale, 4, "")
+        Freccia1 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(CoeffFreccia * (CaricoTotale / 100) / InerziaTotale, 4, "")
+        Freccia2 = Formatting.NumberFormatter.Arrotonda_Allo_STEP(CoeffFreccia * ((Carico + PesoPutrelle) / 100) / InerziaTotale, 4, "")
         _resultBoxes(5).Valore = Freccia1
         _resultBoxes(6).Valore = Freccia2
         ' Results equal to the last ones raise no TextChanged: the warnings are set again here.
