@@ -203,7 +203,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
     End Sub
 
     Private Sub HandleSettingsChangeOne(sender As System.Object, e As System.EventArgs) Handles LengthBox.TextChanged, NinthNumericBox.TextChanged
-        ClearBeamInputs()
+        ClearResults()
 
         UpdateButtonStates()
 
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
     Private Sub HandleSettingsChangeTwo(sender As System.Object, e As System.EventArgs) Handles FixedEndBox.TextChanged, MidspanBox.TextChanged, _
 FirstNumericBox.TextChanged, SecondNumericBox.TextChanged, ThirdNumericBox.TextChanged, FourthNumericBox.TextChanged, _
 FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.TextChanged, EighthNumericBox.TextChanged
-        ClearBeamInputs()
+        ClearResults()
 
         UpdateButtonStates()
     End Sub
@@ -221,7 +221,7 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
     ''' This runs on every change of the three combos, in addition to their own handlers.
     ''' </summary>
     Private Sub HandleSettingsChangeThree(sender As System.Object, e As System.EventArgs) Handles cboTavellone.SelectedIndexChanged, cboTipoDiFerro.SelectedIndexChanged, cboPutrella.SelectedIndexChanged
-        ClearBeamInputs()
+        ClearResults()
 
         UpdateButtonStates()
 

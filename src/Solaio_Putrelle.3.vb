@@ -6,7 +6,7 @@ Partial Public NotInheritable Class Solaio_Putrelle
 
 #Region "ROUTINES APERTURA e CHIUSURA FORM"
 
-    Private Sub ClearBeamInputs()
+    Private Sub ClearResults()
 
         Dim I As Integer
         For I = 1 To 6
