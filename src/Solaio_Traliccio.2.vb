@@ -26,14 +26,14 @@ Partial Public NotInheritable Class Solaio_Traliccio
         ' tangential stress.
         _rateBoxes(3) = GetNumericBox04()
         _rateBoxes(5) = GetNumericBox02()
-        _rateBoxes(7) = GetFactorBox()
-        _rateBoxes(9) = GetHeightBox()
-        _rateBoxes(11) = GetLengthBox()
+        _rateBoxes(7) = Tad2
+        _rateBoxes(9) = Tad4
+        _rateBoxes(11) = Tam2
         _rateBoxes(2) = GetNumericBox05()
         _rateBoxes(4) = GetNumericBox03()
-        _rateBoxes(6) = GetRateBox6()
-        _rateBoxes(8) = GetLoadBox()
-        _rateBoxes(10) = GetWidthBox()
+        _rateBoxes(6) = Tad1
+        _rateBoxes(8) = Tad3
+        _rateBoxes(10) = Tam1
         _rateBoxes(1) = GetNumericBox06()
 
 
@@ -45,20 +45,20 @@ Partial Public NotInheritable Class Solaio_Traliccio
         _depthBoxes(6) = GetNumericBox17()
         _depthBoxes(7) = GetNumericBox16()
         _depthBoxes(8) = GetNumericBox15()
-        _depthBoxes(9) = GetDepthBox9()
+        _depthBoxes(9) = Tcs4
         _depthBoxes(10) = GetNumericBox13()
         _depthBoxes(11) = GetNumericBox12()
         _depthBoxes(12) = GetNumericBox11()
         _depthBoxes(13) = GetNumericBox10()
-        _depthBoxes(14) = GetDepthBox14()
+        _depthBoxes(14) = Tcm1
         _depthBoxes(15) = GetNumericBox08()
         _depthBoxes(16) = GetNumericBox33()
-        _depthBoxes(17) = GetDepthBox17()
+        _depthBoxes(17) = D2
         _depthBoxes(18) = GetNumericBox31()
         _depthBoxes(19) = GetNumericBox30()
         _depthBoxes(20) = GetNumericBox29()
         _depthBoxes(21) = GetNumericBox28()
-        _depthBoxes(22) = GetDepthBox22()
+        _depthBoxes(22) = D7
         _depthBoxes(23) = GetNumericBox24()
         _depthBoxes(24) = GetNumericBox23()
         _depthBoxes(25) = GetNumericBox22()

@@ -62,24 +62,6 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Function GetNumericBox02() As BoxNumerico.BoxNumerico
         Return Tas4
     End Function
-    Private Function GetRateBox6() As BoxNumerico.BoxNumerico
-        Return Tad1
-    End Function
-    Private Function GetFactorBox() As BoxNumerico.BoxNumerico
-        Return Tad2
-    End Function
-    Private Function GetLoadBox() As BoxNumerico.BoxNumerico
-        Return Tad3
-    End Function
-    Private Function GetHeightBox() As BoxNumerico.BoxNumerico
-        Return Tad4
-    End Function
-    Private Function GetWidthBox() As BoxNumerico.BoxNumerico
-        Return Tam1
-    End Function
-    Private Function GetLengthBox() As BoxNumerico.BoxNumerico
-        Return Tam2
-    End Function
 
     ' _depthBoxes 1-4: sollecitazioni
     Private Function GetNumericBox36() As BoxNumerico.BoxNumerico
@@ -107,9 +89,6 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Function GetNumericBox15() As BoxNumerico.BoxNumerico
         Return Tcs3
     End Function
-    Private Function GetDepthBox9() As BoxNumerico.BoxNumerico
-        Return Tcs4
-    End Function
     Private Function GetNumericBox13() As BoxNumerico.BoxNumerico
         Return Tcd1
     End Function
@@ -122,18 +101,12 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Function GetNumericBox10() As BoxNumerico.BoxNumerico
         Return Tcd4
     End Function
-    Private Function GetDepthBox14() As BoxNumerico.BoxNumerico
-        Return Tcm1
-    End Function
     Private Function GetNumericBox08() As BoxNumerico.BoxNumerico
         Return Tcm2
     End Function
     ' _depthBoxes 16-22: diametri; 23-31: lunghezze e fasce piene
     Private Function GetNumericBox33() As BoxNumerico.BoxNumerico
         Return D1
-    End Function
-    Private Function GetDepthBox17() As BoxNumerico.BoxNumerico
-        Return D2
     End Function
     Private Function GetNumericBox31() As BoxNumerico.BoxNumerico
         Return D3
@@ -146,9 +119,6 @@ Partial Public NotInheritable Class Solaio_Traliccio
     End Function
     Private Function GetNumericBox28() As BoxNumerico.BoxNumerico
         Return D6
-    End Function
-    Private Function GetDepthBox22() As BoxNumerico.BoxNumerico
-        Return D7
     End Function
     Private Function GetNumericBox24() As BoxNumerico.BoxNumerico
         Return L1
