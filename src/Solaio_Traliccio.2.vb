@@ -6,98 +6,98 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Sub OnFormLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' The arrays are 1-based and must be filled before any SelectedIndex is set below, because
         ' those assignments raise the SelectedIndexChanged handlers, which write through
-        ' _rateBoxes and _crBoxes.
-        _crBoxes(1) = GetCR1()
-        _crBoxes(2) = GetCR2()
-        _crBoxes(3) = GetCR3()
+        ' _allowableBoxes and _loadBoxes.
+        _loadBoxes(1) = GetCR1()
+        _loadBoxes(2) = GetCR2()
+        _loadBoxes(3) = GetCR3()
 
-        _sideLabels(1) = ConsumptionLabel1
-        _sideLabels(2) = sCR2
-        _sideLabels(3) = ConsumptionLabel3
+        _loadLabels(1) = ConsumptionLabel1
+        _loadLabels(2) = sCR2
+        _loadLabels(3) = ConsumptionLabel3
 
-        _comboBoxes(1) = DimensionSelector1
-        _comboBoxes(2) = BottomBarSize
-        _comboBoxes(3) = DimensionSelector3
-        _comboBoxes(4) = DimensionSelector4
-        _comboBoxes(5) = DimensionSelector5
+        _barDiameterCombos(1) = DimensionSelector1
+        _barDiameterCombos(2) = BottomBarSize
+        _barDiameterCombos(3) = DimensionSelector3
+        _barDiameterCombos(4) = DimensionSelector4
+        _barDiameterCombos(5) = DimensionSelector5
 
 
         ' Odd slots take concrete stresses and even slots take steel strength. Slot 1 takes the
         ' tangential stress.
-        _rateBoxes(3) = GetNumericBox04()
-        _rateBoxes(5) = GetNumericBox02()
-        _rateBoxes(7) = Tad2
-        _rateBoxes(9) = Tad4
-        _rateBoxes(11) = Tam2
-        _rateBoxes(2) = GetNumericBox05()
-        _rateBoxes(4) = GetNumericBox03()
-        _rateBoxes(6) = Tad1
-        _rateBoxes(8) = Tad3
-        _rateBoxes(10) = Tam1
-        _rateBoxes(1) = GetNumericBox06()
+        _allowableBoxes(3) = GetNumericBox04()
+        _allowableBoxes(5) = GetNumericBox02()
+        _allowableBoxes(7) = Tad2
+        _allowableBoxes(9) = Tad4
+        _allowableBoxes(11) = Tam2
+        _allowableBoxes(2) = GetNumericBox05()
+        _allowableBoxes(4) = GetNumericBox03()
+        _allowableBoxes(6) = Tad1
+        _allowableBoxes(8) = Tad3
+        _allowableBoxes(10) = Tam1
+        _allowableBoxes(1) = GetNumericBox06()
 
 
-        _depthBoxes(1) = GetNumericBox36()
-        _depthBoxes(2) = GetNumericBox37()
-        _depthBoxes(3) = GetNumericBox35()
-        _depthBoxes(4) = GetNumericBox34()
-        _depthBoxes(5) = GetNumericBox07()
-        _depthBoxes(6) = GetNumericBox17()
-        _depthBoxes(7) = GetNumericBox16()
-        _depthBoxes(8) = GetNumericBox15()
-        _depthBoxes(9) = Tcs4
-        _depthBoxes(10) = GetNumericBox13()
-        _depthBoxes(11) = GetNumericBox12()
-        _depthBoxes(12) = GetNumericBox11()
-        _depthBoxes(13) = GetNumericBox10()
-        _depthBoxes(14) = Tcm1
-        _depthBoxes(15) = GetNumericBox08()
-        _depthBoxes(16) = GetNumericBox33()
-        _depthBoxes(17) = D2
-        _depthBoxes(18) = GetNumericBox31()
-        _depthBoxes(19) = GetNumericBox30()
-        _depthBoxes(20) = GetNumericBox29()
-        _depthBoxes(21) = GetNumericBox28()
-        _depthBoxes(22) = D7
-        _depthBoxes(23) = GetNumericBox24()
-        _depthBoxes(24) = GetNumericBox23()
-        _depthBoxes(25) = GetNumericBox22()
-        _depthBoxes(26) = GetNumericBox21()
-        _depthBoxes(27) = GetNumericBox20()
-        _depthBoxes(28) = GetNumericBox19()
-        _depthBoxes(29) = GetNumericBox18()
-        _depthBoxes(30) = GetNumericBox26()
-        _depthBoxes(31) = GetNumericBox25()
-        ' Slots 23 to 29 of _depthLabels are never assigned here, so code indexing them must allow
+        _resultBoxes(1) = GetNumericBox36()
+        _resultBoxes(2) = GetNumericBox37()
+        _resultBoxes(3) = GetNumericBox35()
+        _resultBoxes(4) = GetNumericBox34()
+        _resultBoxes(5) = GetNumericBox07()
+        _resultBoxes(6) = GetNumericBox17()
+        _resultBoxes(7) = GetNumericBox16()
+        _resultBoxes(8) = GetNumericBox15()
+        _resultBoxes(9) = Tcs4
+        _resultBoxes(10) = GetNumericBox13()
+        _resultBoxes(11) = GetNumericBox12()
+        _resultBoxes(12) = GetNumericBox11()
+        _resultBoxes(13) = GetNumericBox10()
+        _resultBoxes(14) = Tcm1
+        _resultBoxes(15) = GetNumericBox08()
+        _resultBoxes(16) = GetNumericBox33()
+        _resultBoxes(17) = D2
+        _resultBoxes(18) = GetNumericBox31()
+        _resultBoxes(19) = GetNumericBox30()
+        _resultBoxes(20) = GetNumericBox29()
+        _resultBoxes(21) = GetNumericBox28()
+        _resultBoxes(22) = D7
+        _resultBoxes(23) = GetNumericBox24()
+        _resultBoxes(24) = GetNumericBox23()
+        _resultBoxes(25) = GetNumericBox22()
+        _resultBoxes(26) = GetNumericBox21()
+        _resultBoxes(27) = GetNumericBox20()
+        _resultBoxes(28) = GetNumericBox19()
+        _resultBoxes(29) = GetNumericBox18()
+        _resultBoxes(30) = GetNumericBox26()
+        _resultBoxes(31) = GetNumericBox25()
+        ' Slots 23 to 29 of _resultLabels are never assigned here, so code indexing them must allow
         ' for Nothing.
-        _depthLabels(1) = sS1
-        _depthLabels(2) = sS2
-        _depthLabels(3) = sS3
-        _depthLabels(4) = sS4
-        _depthLabels(5) = sT1
-        _depthLabels(6) = sT2
-        _depthLabels(7) = sT3
-        _depthLabels(8) = sT4
-        _depthLabels(9) = sT5
-        _depthLabels(10) = sT6
-        _depthLabels(11) = sT7
-        _depthLabels(12) = sT8
-        _depthLabels(13) = sT9
-        _depthLabels(14) = sT10
-        _depthLabels(15) = sT11
-        _depthLabels(16) = ReadingLabel1
-        _depthLabels(17) = ReadingLabel2
-        _depthLabels(18) = ReadingLabel3
-        _depthLabels(19) = ReadingLabel4
-        _depthLabels(20) = ReadingLabel5
-        _depthLabels(21) = ReadingLabel6
-        _depthLabels(22) = ReadingLabel7
-        _depthLabels(30) = ReadingLabel8
-        _depthLabels(31) = ReadingLabel9
-        _tensionLabels(1) = sS5
-        _tensionLabels(2) = sS6
-        _tensionLabels(3) = sS7
-        _tensionLabels(4) = sS8
+        _resultLabels(1) = sS1
+        _resultLabels(2) = sS2
+        _resultLabels(3) = sS3
+        _resultLabels(4) = sS4
+        _resultLabels(5) = sT1
+        _resultLabels(6) = sT2
+        _resultLabels(7) = sT3
+        _resultLabels(8) = sT4
+        _resultLabels(9) = sT5
+        _resultLabels(10) = sT6
+        _resultLabels(11) = sT7
+        _resultLabels(12) = sT8
+        _resultLabels(13) = sT9
+        _resultLabels(14) = sT10
+        _resultLabels(15) = sT11
+        _resultLabels(16) = ReadingLabel1
+        _resultLabels(17) = ReadingLabel2
+        _resultLabels(18) = ReadingLabel3
+        _resultLabels(19) = ReadingLabel4
+        _resultLabels(20) = ReadingLabel5
+        _resultLabels(21) = ReadingLabel6
+        _resultLabels(22) = ReadingLabel7
+        _resultLabels(30) = ReadingLabel8
+        _resultLabels(31) = ReadingLabel9
+        _unitLabels(1) = sS5
+        _unitLabels(2) = sS6
+        _unitLabels(3) = sS7
+        _unitLabels(4) = sS8
         Me.Size = New System.Drawing.Size(640, 760)
         Formatting.NumberFormatter.ApplyStandardFont(Me)
         _drawingGraphics = Lavagna.CreateGraphics()
@@ -111,33 +111,33 @@ Partial Public NotInheritable Class Solaio_Traliccio
         CableSectionSelector.SelectedIndex = 4
         CableDiameterSelector.SelectedIndex = 4
         CableTypeSelector.SelectedIndex = 2
-        _comboBoxes(1).SelectedIndex = 0
-        _comboBoxes(2).SelectedIndex = 0
-        _comboBoxes(3).SelectedIndex = 0
-        _comboBoxes(4).SelectedIndex = 0
-        _comboBoxes(5).SelectedIndex = 0
+        _barDiameterCombos(1).SelectedIndex = 0
+        _barDiameterCombos(2).SelectedIndex = 0
+        _barDiameterCombos(3).SelectedIndex = 0
+        _barDiameterCombos(4).SelectedIndex = 0
+        _barDiameterCombos(5).SelectedIndex = 0
         HeightCombo.SelectedIndex = 1
         GetOption1().Checked = True
         _accidentalLoads.GetOption1().Checked = True
         _permanentLoads.GetPercentBox().Valore = 100
-        _rateBoxes(2).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(4).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(6).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(8).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(10).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(1).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).TangentialStress
+        _allowableBoxes(2).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(4).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(6).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(8).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(10).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(1).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).TangentialStress
         If HeightCombo.Text = StringTable.StringTable.GetString(323074) Then
-            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
         Else
-            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
 
         End If
 
@@ -146,15 +146,15 @@ Partial Public NotInheritable Class Solaio_Traliccio
             ' Adds three terms. The last two are HeightCombo times 25 and the class's last two
             ' characters times 12 times 0.5. For height "4" and a class ending "20", they give 100
             ' + 120 = 220. The class text needs at least two characters, or Substring throws.
-            _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(GetCodeCoefficient(ClassCombo.Text) * 0.76 * Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) + CDbl(HeightCombo.Text) * 25 + 2 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2, 2)) * 12 * 0.25, 5, 0, 1)
+            _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(GetCodeCoefficient(ClassCombo.Text) * 0.76 * Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) + CDbl(HeightCombo.Text) * 25 + 2 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2, 2)) * 12 * 0.25, 5, 0, 1)
         Else
             ' Same sum with 0.52 in place of 0.76 and 30 in place of 12. For a class ending "20",
             ' the last term becomes 2*20*30*0.25 = 300.
-            _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(GetCodeCoefficient(ClassCombo.Text) * 0.52 * Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) + CDbl(HeightCombo.Text) * 25 + 2 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2, 2)) * 30 * 0.25, 5, 0, 1)
+            _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(GetCodeCoefficient(ClassCombo.Text) * 0.52 * Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) + CDbl(HeightCombo.Text) * 25 + 2 * CDbl(ClassCombo.Text.Substring(ClassCombo.Text.Length - 2, 2)) * 30 * 0.25, 5, 0, 1)
         End If
         ' These boxes take the dialogs' current values before either dialog has been opened.
-        _crBoxes(2).Valore = _permanentLoads.carico
-        _crBoxes(3).Valore = _accidentalLoads.carico
+        _loadBoxes(2).Valore = _permanentLoads.carico
+        _loadBoxes(3).Valore = _accidentalLoads.carico
         ' At start only the drawing board is visible. The other panels appear through ShowSection.
         fraSOLLECITAZIONI.Visible = False
         fraTENSIONI.Visible = False
@@ -207,14 +207,14 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Sub OnPickSecondLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
         _accidentalLoads.ShowDialog()
         ' The load is copied back however the dialog was closed.
-        _crBoxes(3).Valore = _accidentalLoads.carico
+        _loadBoxes(3).Valore = _accidentalLoads.carico
     End Sub
     Private Sub OnPickFirstLoadClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
 
 
         _permanentLoads.ShowDialog()
         ' The load is copied back however the dialog was closed.
-        _crBoxes(2).Valore = _permanentLoads.carico
+        _loadBoxes(2).Valore = _permanentLoads.carico
 
     End Sub
     Private Sub OnRefreshClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Posizione1.Click, Posizione2.Click
@@ -244,11 +244,11 @@ Partial Public NotInheritable Class Solaio_Traliccio
         ' The event also fires when the selection is cleared, leaving Text empty. Returning early
         ' avoids looking up steel data for an empty grade.
         If GradeSelector.Text = "" Then Exit Sub
-        _rateBoxes(2).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(4).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(6).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(8).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
-        _rateBoxes(10).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(2).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(4).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(6).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(8).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
+        _allowableBoxes(10).Valore = Formatting.NumberFormatter.GetSteelData(GradeSelector.Text).DesignStrength
         ' Any input change discards results and goes back to the verification view, so earlier
         ' results are not shown against new inputs.
         ResetValues()
@@ -259,20 +259,20 @@ Partial Public NotInheritable Class Solaio_Traliccio
         ' Returning early skips the concrete lookup when the selection is cleared.
         If GradeCombo.Text = "" Then Exit Sub
 
-        _rateBoxes(1).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).TangentialStress
+        _allowableBoxes(1).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).TangentialStress
 
         If HeightCombo.Text = StringTable.StringTable.GetString(323360) Then
-            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
-            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
+            _allowableBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).ReducedStress
         Else
-            _rateBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
-            _rateBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(3).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(5).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(7).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(9).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
+            _allowableBoxes(11).Valore = Formatting.NumberFormatter.GetConcreteData(GradeCombo.Text, 0).NormalStress
         End If
         ResetValues()
         UpdateButtonStates()
@@ -296,7 +296,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
             End If
         End If
         ' This runs whether or not the height warning was shown.
-        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
         ResetValues()
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Sub OnRecalculateDisplay(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opzione1.Click, Opzione2.Click
 
 
-        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
         ResetValues()
 
         GetRadioOption5().PerformClick()
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
                 End If
             End If
         End If
-        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
         ResetValues()
 
         GetRadioOption5().PerformClick()
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         If HeightCombo.Text = "" Then Exit Sub
         If ClassCombo.Text = "" Then Exit Sub
 
-        ' Same limit again. This handler does not recompute _crBoxes(1).
+        ' Same limit again. This handler does not recompute _loadBoxes(1).
         If CDbl(HeightCombo.Text) + Formatting.NumberFormatter.GetClassHeight(ClassCombo.Text) < GetLnetta().Valore * 100 * 1.05 / 25 Then
             If GetPosition1Option().Checked = True Then
                 Dialogs.MessageDialogs.ShowErrorDetail(4, 0)
@@ -446,7 +446,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Dim totalLoad As Double
         If HeightCombo.Text = "" Then Exit Sub
         If ClassCombo.Text = "" Then Exit Sub
-        ' With neither option checked, nothing is computed and _crBoxes(1) keeps its previous
+        ' With neither option checked, nothing is computed and _loadBoxes(1) keeps its previous
         ' value.
         If GetOption1().Checked = False AndAlso GetOption2().Checked = False Then Exit Sub
 
@@ -488,7 +488,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         '****** complessivo in N,
         totalLoad = supportLoad + totalLoad + tileLoad 'aggiunto peso tegola
 
-        _crBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(totalLoad, 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(totalLoad, 5, 0, 1)
     End Sub
 #End Region
 

@@ -56,18 +56,18 @@ Partial Public NotInheritable Class Solaio_Traliccio
         ' HeightCombo 4, and the second above 4.
         E15Z = -Rck0.SigmaCThin * CShort(CDbl(HeightCombo.Text) <= 4) - Rck1.SigmaC * CShort(CDbl(HeightCombo.Text) > 4)
         'Calcolo delle azioni
-        G2 = (_crBoxes(1).Valore + _crBoxes(2).Valore + _crBoxes(3).Valore) * E
+        G2 = (_loadBoxes(1).Valore + _loadBoxes(2).Valore + _loadBoxes(3).Valore) * E
         ' For example, G2=6 and G0=4 give 0.5·6·4.2 = 12.6.
         E17Z = 0.5 * G2 * (1.05 * G0)
-        _depthBoxes(1).Valore = NumberFormatter.RoundValue(E17Z, 2)
+        _resultBoxes(1).Valore = NumberFormatter.RoundValue(E17Z, 2)
         ' The divisor comes from the selector text. For example, G2=6, G0=4 and a divisor of
         ' 12 give 6·17.64/12 = 8.82.
         Bw03 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableSectionSelector.Text)
-        _depthBoxes(2).Valore = NumberFormatter.RoundValue(Bw03, 2)
+        _resultBoxes(2).Valore = NumberFormatter.RoundValue(Bw03, 2)
         Bw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableDiameterSelector.Text)
-        _depthBoxes(3).Valore = NumberFormatter.RoundValue(Bw11, 2)
+        _resultBoxes(3).Valore = NumberFormatter.RoundValue(Bw11, 2)
         Gw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableTypeSelector.Text)
-        _depthBoxes(4).Valore = NumberFormatter.RoundValue(Gw11, 2)
+        _resultBoxes(4).Valore = NumberFormatter.RoundValue(Gw11, 2)
         ju = 1
 VerificaArmatura:
         LoB0 = xO * RapP1 + xO * GetTopBarArea(ju) + xO * GetBottomBarArea(ju)
@@ -120,17 +120,17 @@ VerificaArmatura:
             GoTo VerificaArmatura
         End If
 ArmaturaVerificata:
-        _depthBoxes(15).Valore = NumberFormatter.RoundValue(Abs(E18(2)), 2)
-        _depthBoxes(14).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _resultBoxes(15).Valore = NumberFormatter.RoundValue(Abs(E18(2)), 2)
+        _resultBoxes(14).Valore = NumberFormatter.RoundValue(E18(12), 2)
         L1 = GetTopBarArea(ju)
         L2 = GetBottomBarArea(ju)
         dl = GetShearBarArea(ju)
         E5Z2 = GetBarDiameter(GetTopBarArea(ju))
         E7Z2 = GetBarDiameter(GetBottomBarArea(ju))
         E9Z2 = GetBarDiameter(GetShearBarArea(ju))
-        _depthBoxes(16).Valore = E5Z2
-        _depthBoxes(17).Valore = E7Z2
-        _depthBoxes(18).Valore = E9Z2
+        _resultBoxes(16).Valore = E5Z2
+        _resultBoxes(17).Valore = E7Z2
+        _resultBoxes(18).Valore = E9Z2
         Md = E17Z / Rck
         MpX11 = (8 * (1.05 * G0) ^ 2 / ParseSecondValue(CableTypeSelector.Text)) ^ 0.5
 
@@ -139,69 +139,69 @@ ArmaturaVerificata:
         ' eight combinations have a case.
         Select Case -1 * CShort(E5Z2 <> 0) - 10 * CShort(E7Z2 <> 0) - 20 * CShort(E9Z2 <> 0)
             Case 0
-                _depthBoxes(23).Valore = 0
-                _depthBoxes(24).Valore = 0
-                _depthBoxes(25).Valore = 0
+                _resultBoxes(23).Valore = 0
+                _resultBoxes(24).Valore = 0
+                _resultBoxes(25).Valore = 0
             Case 1
-                _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
-                _depthBoxes(24).Valore = 0
-                _depthBoxes(25).Valore = 0
+                _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                _resultBoxes(24).Valore = 0
+                _resultBoxes(25).Valore = 0
             Case 10
-                _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
-                _depthBoxes(23).Valore = 0
-                _depthBoxes(25).Valore = 0
+                _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
+                _resultBoxes(23).Valore = 0
+                _resultBoxes(25).Valore = 0
             Case 20
-                _depthBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + dl, E9Z2, E8Z2)
-                _depthBoxes(23).Valore = 0
-                _depthBoxes(24).Valore = 0
+                _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + dl, E9Z2, E8Z2)
+                _resultBoxes(23).Valore = 0
+                _resultBoxes(24).Valore = 0
             Case 11
-                _depthBoxes(25).Valore = 0
+                _resultBoxes(25).Valore = 0
                 ' The bars are split through ComputeCrackWidths only when the top group (with
                 ' RapP1) outweighs the other group and exceeds Md. Otherwise both boxes use
                 ' the summed area.
                 If xO * RapP1 + xO * L1 > xO * L2 AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, 0, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 Else
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
-                    _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
                 End If
             Case 21
-                _depthBoxes(24).Valore = 0
+                _resultBoxes(24).Valore = 0
                 If xO * RapP1 + xO * L1 > xO * dl AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, 0, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                    _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 Else
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E5Z2, E8Z2)
-                    _depthBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E9Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E5Z2, E8Z2)
+                    _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E9Z2, E8Z2)
                 End If
             Case 30
-                _depthBoxes(23).Valore = 0
+                _resultBoxes(23).Valore = 0
                 If xO * RapP1 + xO * L2 > xO * dl AndAlso xO * RapP1 + xO * L2 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
+                    _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
                 Else
-                    _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E7Z2, E8Z2)
-                    _depthBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E9Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E7Z2, E8Z2)
+                    _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E9Z2, E8Z2)
                 End If
             Case 31
                 If xO * RapP1 + xO * L1 > xO * L2 + xO * dl AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
-                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
+                    _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 ElseIf xO * RapP1 + xO * L1 + xO * L2 > xO * dl AndAlso xO * RapP1 + xO * L1 + xO * L2 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
-                    _depthBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
-                    _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
+                    _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
                 Else
-                    _depthBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E5Z2, E8Z2)
-                    _depthBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E7Z2, E8Z2)
-                    _depthBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E9Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E7Z2, E8Z2)
+                    _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E9Z2, E8Z2)
                 End If
         End Select
         ' This is half the remainder of G0 over a multiple of 0.25, so it is always below
@@ -209,8 +209,8 @@ ArmaturaVerificata:
         D = (G0 - Int(G0 / 0.25) * 0.25) / 2
         kCls = NumberFormatter.RoundValue(D, 3)
         Dalpha = NumberFormatter.RoundValue(D, 3)
-        LoB0 = xO * RapP1 - xO * GetTopBarArea(ju) * CShort(_depthBoxes(23).Valore > G0) - xO * GetBottomBarArea(ju) * CShort(_depthBoxes(24).Valore > G0)
-        LiB0 = -xO * GetShearBarArea(ju) * CShort(_depthBoxes(25).Valore > G0)
+        LoB0 = xO * RapP1 - xO * GetTopBarArea(ju) * CShort(_resultBoxes(23).Valore > G0) - xO * GetBottomBarArea(ju) * CShort(_resultBoxes(24).Valore > G0)
+        LiB0 = -xO * GetShearBarArea(ju) * CShort(_resultBoxes(25).Valore > G0)
 RipasseVerticale:
         ' This is the moment at distance kCls from the support: the support moment plus shear
         ' times distance minus the load term, with lengths scaled by 100. For example,
@@ -312,8 +312,8 @@ EsciSottoIlSole1:
         Ea1 = Ea
         E13Z2 = GetBarDiameter(GetSideBarArea(CS))
         E15Z2 = GetBarDiameter(GetStirrupBarArea(CS))
-        _depthBoxes(19).Valore = E13Z2
-        _depthBoxes(20).Valore = E15Z2
+        _resultBoxes(19).Valore = E13Z2
+        _resultBoxes(20).Valore = E15Z2
 RipasseVerticale2:
         Gys = -Bw11 * 100 - 0.5 * (G2 / 100) * (Dalpha * 100) ^ 2 + E17Z * (Dalpha * 100)
         EssonoMiseLo = 1
@@ -404,15 +404,15 @@ EsciSottoIlSole2:
         Ea2 = Ea
         E13Z22 = GetBarDiameter(GetSideBarArea(EssonoMiseLo))
         E15Z22 = GetBarDiameter(GetStirrupBarArea(EssonoMiseLo))
-        _depthBoxes(21).Valore = E13Z22
-        _depthBoxes(22).Valore = E15Z22
+        _resultBoxes(21).Valore = E13Z22
+        _resultBoxes(22).Valore = E15Z22
         G_2 = (E17Z - G2 * kCls / 2) / (TauO * (G7Z - RapP2 + 2 * (Lh - G7Z) / 3))
         G_3 = (E17Z - G2 * Dalpha / 2) / (TauO * (G8Z - RapP2 + 2 * (Lh - G8Z) / 3))
         If G_3 > G_2 Then Call NumberFormatter.Swap(G_2, G_3)
         ' Only G_2 is compared against the grade limit and written to box 5. On failure, the
         ' offsets advance by 0.125 until the limit passes or 0.5 is reached.
         If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).Tau0 Then
-            _depthBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
+            _resultBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
         Else
 RipasseVerticale1:
             kCls = kCls + 0.125
@@ -426,7 +426,7 @@ RipasseVerticale1:
             G_3 = (E17Z - G2 * Dalpha / 2) / (TauO * (G8Z - RapP2 + 2 * (Lh - G8Z) / 3))
             If G_3 > G_2 Then Call NumberFormatter.Swap(G_2, G_3)
             If G_2 <= NumberFormatter.GetClassProperties(GradeCombo.Text, 0).Tau0 Then
-                _depthBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
+                _resultBoxes(5).Valore = NumberFormatter.RoundValue(G_2, 2)
             Else
                 GoTo RipasseVerticale1
             End If
@@ -458,8 +458,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         Sigma1 = E18(12)
-        _depthBoxes(6).Valore = NumberFormatter.RoundValue(E18(12), 2)
-        _depthBoxes(7).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
+        _resultBoxes(6).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _resultBoxes(7).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         Bf(1) = V0
         Bf(2) = TauO
@@ -488,8 +488,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         G7Z = E18(1)
-        _depthBoxes(8).Valore = NumberFormatter.RoundValue(E18(12), 2)
-        _depthBoxes(9).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
+        _resultBoxes(8).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _resultBoxes(9).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         Bf(1) = V0
         Bf(2) = V0
@@ -518,8 +518,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         Sigma2 = E18(12)
-        _depthBoxes(10).Valore = NumberFormatter.RoundValue(E18(12), 2)
-        _depthBoxes(11).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
+        _resultBoxes(10).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _resultBoxes(11).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         Bf(1) = V0
         Bf(2) = TauO
@@ -548,8 +548,8 @@ RipasseVerticale1:
         Bf(25) = 0
         Call BeamSectionSolver.SolveCompositeSection(Bf, E18)
         G8Z = E18(1)
-        _depthBoxes(12).Valore = NumberFormatter.RoundValue(E18(12), 2)
-        _depthBoxes(13).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
+        _resultBoxes(12).Valore = NumberFormatter.RoundValue(E18(12), 2)
+        _resultBoxes(13).Valore = NumberFormatter.RoundValue(Abs(E18(3)), 2)
 
         ' This is the smaller root of G2·x²/2 − E17Z·x + Bw03 = 0. For example, E17Z=12.6,
         ' G2=6, Bw03=8.82 gives (12.6 − √52.92)/6 ≈ 0.888. If E17Z² < 2·G2·Bw03, Sqrt returns
@@ -582,8 +582,8 @@ RipasseVerticale1:
                 _cachedValue2 = ComputeBarSpacing(E13Z2, Sigma1, 0.5 * E8Z2)
                 DistInf = E9Z + _cachedValue2 + FiZ
         End Select
-        _depthBoxes(27).Valore = NumberFormatter.RoundValue(DistSup, 2)
-        _depthBoxes(26).Valore = NumberFormatter.RoundValue(DistInf, 2)
+        _resultBoxes(27).Valore = NumberFormatter.RoundValue(DistSup, 2)
+        _resultBoxes(26).Valore = NumberFormatter.RoundValue(DistInf, 2)
         E12Z = (E17Z - Sqrt(E17Z ^ 2 - 2 * G2 * Bw11)) / G2
         E12Z = NumberFormatter.RoundUp(E12Z, 5, 2, 1)
         DistSup = 0
@@ -612,15 +612,15 @@ RipasseVerticale1:
                 _cachedValue4 = ComputeBarSpacing(E13Z22, Sigma2, 0.5 * E8Z2)
                 DistInf = E9Z + _cachedValue4 + FiZ
         End Select
-        _depthBoxes(29).Valore = NumberFormatter.RoundValue(DistSup, 2)
-        _depthBoxes(28).Valore = NumberFormatter.RoundValue(DistInf, 2)
+        _resultBoxes(29).Valore = NumberFormatter.RoundValue(DistSup, 2)
+        _resultBoxes(28).Valore = NumberFormatter.RoundValue(DistInf, 2)
         ' When both offsets are zero, no rounding is needed and the raw values are shown.
         If kCls <> 0 OrElse Dalpha <> 0 Then
-            _depthBoxes(30).Valore = NumberFormatter.RoundValue(kCls, 3)
-            _depthBoxes(31).Valore = NumberFormatter.RoundValue(Dalpha, 3)
+            _resultBoxes(30).Valore = NumberFormatter.RoundValue(kCls, 3)
+            _resultBoxes(31).Valore = NumberFormatter.RoundValue(Dalpha, 3)
         Else
-            _depthBoxes(30).Valore = kCls
-            _depthBoxes(31).Valore = Dalpha
+            _resultBoxes(30).Valore = kCls
+            _resultBoxes(31).Valore = Dalpha
         End If
     End Sub
 End Class

@@ -59,15 +59,15 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Dim index As Short
         For index = 1 To 3
             ' Side rows whose value is zero are left out of the report.
-            If _crBoxes(index).Valore <> 0 Then
-                PrintLine(_fileNumber, Me._sideLabels(index).Text, TAB(45), CType(Me._crBoxes(index), TextBox).Text.PadLeft(10))
+            If _loadBoxes(index).Valore <> 0 Then
+                PrintLine(_fileNumber, Me._loadLabels(index).Text, TAB(45), CType(Me._loadBoxes(index), TextBox).Text.PadLeft(10))
             End If
         Next index
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, StringTable.StringTable.GetString(326224))
         For index = 1 To 4
             ' All four depth rows are always printed, even when zero.
-            PrintLine(_fileNumber, Me._depthLabels(index).Text, TAB(45), CType(Me._depthBoxes(index), TextBox).Text.PadLeft(10) & StringTable.StringTable.GetString(326286) & Me._tensionLabels(index).Text)
+            PrintLine(_fileNumber, Me._resultLabels(index).Text, TAB(45), CType(Me._resultBoxes(index), TextBox).Text.PadLeft(10) & StringTable.StringTable.GetString(326286) & Me._unitLabels(index).Text)
         Next index
 
         PrintLine(_fileNumber, "")
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         PrintLine(_fileNumber, "")
         For index = 5 To 5
             ' Depth boxes 5 to 15 pair with rate boxes 1 to 11, so rate index = depth index - 4.
-            PrintLine(_fileNumber, Me._depthLabels(index).Text, TAB(33), CType(Me._depthBoxes(index), TextBox).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326342) & CType(Me._rateBoxes(index - 4), TextBox).Text.PadLeft(8))
+            PrintLine(_fileNumber, Me._resultLabels(index).Text, TAB(33), CType(Me._resultBoxes(index), TextBox).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326342) & CType(Me._allowableBoxes(index - 4), TextBox).Text.PadLeft(8))
         Next index
         For index = 6 To 15
             ' Group headings come before depth rows 6, 10 and 14.
@@ -86,21 +86,21 @@ Partial Public NotInheritable Class Solaio_Traliccio
             ElseIf index = 14 Then
                 PrintLine(_fileNumber, StringTable.StringTable.GetString(326438))
             End If
-            PrintLine(_fileNumber, StringTable.StringTable.GetString(326464) & Me._depthLabels(index).Text, TAB(33), CType(Me._depthBoxes(index), TextBox).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326474) & CType(Me._rateBoxes(index - 4), TextBox).Text.PadLeft(8))
+            PrintLine(_fileNumber, StringTable.StringTable.GetString(326464) & Me._resultLabels(index).Text, TAB(33), CType(Me._resultBoxes(index), TextBox).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326474) & CType(Me._allowableBoxes(index - 4), TextBox).Text.PadLeft(8))
         Next
 
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, StringTable.StringTable.GetString(326498))
         For index = 16 To 18
-            If Me._depthBoxes(index).Valore <> 0 Then
+            If Me._resultBoxes(index).Valore <> 0 Then
                 ' Rows 16 to 18 pair with depth boxes 23 to 25 (index + 7).
-                PrintLine(_fileNumber, StringTable.StringTable.GetString(326530) & Me._depthLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326540) & CType(Me._depthBoxes(index), TextBox).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326554) & CType(Me._depthBoxes(index + 7), TextBox).Text.PadLeft(5) & StringTable.StringTable.GetString(326580))
+                PrintLine(_fileNumber, StringTable.StringTable.GetString(326530) & Me._resultLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326540) & CType(Me._resultBoxes(index), TextBox).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326554) & CType(Me._resultBoxes(index + 7), TextBox).Text.PadLeft(5) & StringTable.StringTable.GetString(326580))
             End If
         Next index
         For index = 19 To 22
-            If Me._depthBoxes(index).Valore <> 0 Then
+            If Me._resultBoxes(index).Valore <> 0 Then
                 ' Rows 19 to 22 pair with depth boxes 26 to 29 (index + 7).
-                PrintLine(_fileNumber, StringTable.StringTable.GetString(326590) & Me._depthLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326600) & CType(Me._depthBoxes(index), TextBox).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326614) & CType(Me._depthBoxes(index + 7), TextBox).Text.PadLeft(5) & StringTable.StringTable.GetString(326654))
+                PrintLine(_fileNumber, StringTable.StringTable.GetString(326590) & Me._resultLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326600) & CType(Me._resultBoxes(index), TextBox).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326614) & CType(Me._resultBoxes(index + 7), TextBox).Text.PadLeft(5) & StringTable.StringTable.GetString(326654))
                 Dim z1, z2 As Double
                 ' The pairing runs in reverse: row 19 uses the second cached value with box 21,
                 ' and row 22 uses the third with box 18. Example: a cached value of 0.5 and a box
@@ -126,11 +126,11 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Next
         ' The heading prints only if box 30 or box 31 is nonzero, and each of them prints only
         ' when nonzero.
-        If Me._depthBoxes(30).Valore <> 0 OrElse Me._depthBoxes(31).Valore <> 0 Then
+        If Me._resultBoxes(30).Valore <> 0 OrElse Me._resultBoxes(31).Valore <> 0 Then
             PrintLine(_fileNumber, StringTable.StringTable.GetString(326786))
             For index = 30 To 31
-                If Me._depthBoxes(index).Valore <> 0 Then
-                    PrintLine(_fileNumber, StringTable.StringTable.GetString(326822) & Me._depthLabels(index).Text, TAB(35), CStr(Me._depthBoxes(index).Valore * 100) & StringTable.StringTable.GetString(326832))
+                If Me._resultBoxes(index).Valore <> 0 Then
+                    PrintLine(_fileNumber, StringTable.StringTable.GetString(326822) & Me._resultLabels(index).Text, TAB(35), CStr(Me._resultBoxes(index).Valore * 100) & StringTable.StringTable.GetString(326832))
                 End If
             Next
 
@@ -179,8 +179,8 @@ Partial Public NotInheritable Class Solaio_Traliccio
         For index = 1 To 31
             ' The loop stops at the first missing box, so boxes after it keep their values. Side
             ' and rate boxes are never reset.
-            If _depthBoxes(index) Is Nothing Then Exit Sub
-            _depthBoxes(index).Valore = 0
+            If _resultBoxes(index) Is Nothing Then Exit Sub
+            _resultBoxes(index).Valore = 0
         Next
     End Sub
 

@@ -249,7 +249,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Me.Lavagna.BackColor = System.Drawing.Color.Gainsboro
         Me.Lavagna.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         '
-        'fraSOLLECITAZIONI: taglio e momenti (_depthBoxes 1-4)
+        'fraSOLLECITAZIONI: taglio e momenti (_resultBoxes 1-4)
         '
         Metti(Me.fraSOLLECITAZIONI, "fraSOLLECITAZIONI", "Sollecitazioni", 8, 420, 610, 240, Me)
         Metti(Me.sS1, "sS1", "Taglio all'appoggio", 16, 32, 220, 20, Me.fraSOLLECITAZIONI)
@@ -265,7 +265,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Metti(Me.S4, "S4", Nothing, 240, 114, 90, 22, Me.fraSOLLECITAZIONI)
         Metti(Me.sS8, "sS8", "daN m", 336, 116, 80, 20, Me.fraSOLLECITAZIONI)
         '
-        'fraTENSIONI: per ogni riga la tensione calcolata e l'ammissibile (_depthBoxes 5-15, _rateBoxes 1-11)
+        'fraTENSIONI: per ogni riga la tensione calcolata e l'ammissibile (_resultBoxes 5-15, _allowableBoxes 1-11)
         '
         Metti(Me.fraTENSIONI, "fraTENSIONI", "Tensioni (daN/cm²)", 8, 420, 610, 240, Me)
         Metti(Me.sT1, "sT1", "Tau", 16, 22, 90, 20, Me.fraTENSIONI)
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Metti(Me.Tcm2, "Tcm2", Nothing, 92, 48, 52, 22, Me.GroupBox3)
         Metti(Me.Tam2, "Tam2", Nothing, 144, 48, 50, 22, Me.GroupBox3)
         '
-        'fraFERRI: diametri (_depthBoxes 16-22) e lunghezze (_depthBoxes 23-31)
+        'fraFERRI: diametri (_resultBoxes 16-22) e lunghezze (_resultBoxes 23-31)
         '
         Metti(Me.fraFERRI, "fraFERRI", "Ferri longitudinali", 8, 420, 610, 240, Me)
         Metti(Me.Label13, "Label13", "fi (mm)", 150, 16, 54, 18, Me.fraFERRI)

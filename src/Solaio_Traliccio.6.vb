@@ -46,7 +46,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Return Visualizza5
     End Function
 
-    ' _rateBoxes 1-11: tensioni ammissibili
+    ' _allowableBoxes 1-11: tensioni ammissibili
     Private Function GetNumericBox06() As BoxNumerico.BoxNumerico
         Return Tataglio
     End Function
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Return Tas4
     End Function
 
-    ' _depthBoxes 1-4: sollecitazioni
+    ' _resultBoxes 1-4: sollecitazioni
     Private Function GetNumericBox36() As BoxNumerico.BoxNumerico
         Return S1
     End Function
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Function GetNumericBox34() As BoxNumerico.BoxNumerico
         Return S4
     End Function
-    ' _depthBoxes 5-15: tensioni calcolate
+    ' _resultBoxes 5-15: tensioni calcolate
     Private Function GetNumericBox07() As BoxNumerico.BoxNumerico
         Return TcTaglio
     End Function
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Function GetNumericBox08() As BoxNumerico.BoxNumerico
         Return Tcm2
     End Function
-    ' _depthBoxes 16-22: diametri; 23-31: lunghezze e fasce piene
+    ' _resultBoxes 16-22: diametri; 23-31: lunghezze e fasce piene
     Private Function GetNumericBox33() As BoxNumerico.BoxNumerico
         Return D1
     End Function
@@ -199,35 +199,35 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Private Sub DrawCalculationBoard(ByVal g As Graphics)
         g.Clear(Color.Gainsboro)
         Dim luce As Double = GetLnetta().Valore
-        If luce <= 0 OrElse _depthBoxes(23) Is Nothing Then Exit Sub
-        Dim estensione As Double = Math.Max(luce, Math.Max(_depthBoxes(23).Valore, Math.Max(_depthBoxes(24).Valore, _depthBoxes(25).Valore)))
+        If luce <= 0 OrElse _resultBoxes(23) Is Nothing Then Exit Sub
+        Dim estensione As Double = Math.Max(luce, Math.Max(_resultBoxes(23).Valore, Math.Max(_resultBoxes(24).Valore, _resultBoxes(25).Valore)))
         Dim px As Double = 520 / estensione
         Dim xs As Integer = CInt(305 - luce * px / 2)
         Dim xd As Integer = CInt(305 + luce * px / 2)
         Dim carattere As New Font("Arial", 8)
         Dim ferro As New Pen(Color.Red, 2)
         g.FillRectangle(Brushes.LightGray, xs, 70, xd - xs, 36)
-        g.FillRectangle(Brushes.DarkGray, xs, 70, CInt(_depthBoxes(30).Valore * px), 36)
-        g.FillRectangle(Brushes.DarkGray, xd - CInt(_depthBoxes(31).Valore * px), 70, CInt(_depthBoxes(31).Valore * px), 36)
+        g.FillRectangle(Brushes.DarkGray, xs, 70, CInt(_resultBoxes(30).Valore * px), 36)
+        g.FillRectangle(Brushes.DarkGray, xd - CInt(_resultBoxes(31).Valore * px), 70, CInt(_resultBoxes(31).Valore * px), 36)
         g.DrawRectangle(Pens.Black, xs, 70, xd - xs, 36)
         For Each xa As Integer In New Integer() {xs, xd}
             g.DrawPolygon(Pens.Black, New Point() {New Point(xa, 106), New Point(xa - 8, 120), New Point(xa + 8, 120)})
         Next
         ' ferri inferiori (16-18 con 23-25), centrati sulla luce
         For i As Integer = 0 To 2
-            If _depthBoxes(16 + i).Valore <> 0 Then
-                Dim mezzo As Integer = CInt(_depthBoxes(23 + i).Valore * px / 2)
+            If _resultBoxes(16 + i).Valore <> 0 Then
+                Dim mezzo As Integer = CInt(_resultBoxes(23 + i).Valore * px / 2)
                 Dim y As Integer = 134 + 22 * i
                 g.DrawLine(ferro, 305 - mezzo, y, 305 + mezzo, y)
-                g.DrawString("fi" & _depthBoxes(16 + i).Valore & "  L = " & _depthBoxes(23 + i).Text & " m", carattere, Brushes.Black, 305 - mezzo, y + 2)
+                g.DrawString("fi" & _resultBoxes(16 + i).Valore & "  L = " & _resultBoxes(23 + i).Text & " m", carattere, Brushes.Black, 305 - mezzo, y + 2)
             End If
         Next
         ' monconi: corto (19/21 con 26/28) e lungo (20/22 con 27/29), a sinistra e a destra
         For i As Integer = 0 To 3
-            If _depthBoxes(19 + i).Valore <> 0 Then
-                Dim lunghezza As Integer = CInt(_depthBoxes(26 + i).Valore * px)
+            If _resultBoxes(19 + i).Valore <> 0 Then
+                Dim lunghezza As Integer = CInt(_resultBoxes(26 + i).Valore * px)
                 Dim y As Integer = 58 - 24 * (i Mod 2)
-                Dim testo As String = "fi" & _depthBoxes(19 + i).Valore & "  L = " & _depthBoxes(26 + i).Text & " m"
+                Dim testo As String = "fi" & _resultBoxes(19 + i).Valore & "  L = " & _resultBoxes(26 + i).Text & " m"
                 If i < 2 Then
                     g.DrawLine(ferro, xs - 10, y, xs + lunghezza, y)
                     g.DrawString(testo, carattere, Brushes.Black, xs - 10, y - 14)

@@ -74,12 +74,12 @@ Partial Public NotInheritable Class Solaio_Traliccio
     ''' VB array bounds are upper indices, not counts, so this holds four boxes at indices 0 to 3.
     ''' Every element is Nothing until it is assigned.
     ''' </summary>
-    Dim _crBoxes(3) As BoxN.BoxN
+    Dim _loadBoxes(3) As BoxN.BoxN
     ''' <summary>
     ''' Six slots, indices 0 to 5. The next array holds 13 boxes, indices 0 to 12.
     ''' </summary>
-    Dim _comboBoxes(5) As ComboBox
-    Dim _rateBoxes(12) As BoxNumerico.BoxNumerico
+    Dim _barDiameterCombos(5) As ComboBox
+    Dim _allowableBoxes(12) As BoxNumerico.BoxNumerico
     ''' <summary>
     ''' Both load objects are created with the form, because field initializers run before the rest
     ''' of the constructor body. They therefore exist even before InitializeComponent.
@@ -87,11 +87,11 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Dim _permanentLoads As New CarichiPermanenti_TA
     Dim _accidentalLoads As New ELST_00_Carichi_Accidentali_OLD
     ''' <summary>
-    ''' This array and _depthLabels both have upper bound 31, so each has 32 slots. Any loop that
+    ''' This array and _resultLabels both have upper bound 31, so each has 32 slots. Any loop that
     ''' uses one index across both relies on the two bounds staying equal.
     ''' </summary>
-    Dim _depthBoxes(31) As BoxNumerico.BoxNumerico
-    Dim _depthLabels(31) As Label
+    Dim _resultBoxes(31) As BoxNumerico.BoxNumerico
+    Dim _resultLabels(31) As Label
     ''' <summary>
     ''' These four fields start at 0, so a read before any assignment yields zero rather than an
     ''' error.
@@ -103,8 +103,8 @@ Partial Public NotInheritable Class Solaio_Traliccio
     ''' <summary>
     ''' Four slots, indices 0 to 3. The tension array below holds five, indices 0 to 4.
     ''' </summary>
-    Dim _sideLabels(3) As Label
-    Dim _tensionLabels(4) As Label
+    Dim _loadLabels(3) As Label
+    Dim _unitLabels(4) As Label
     Dim _fileNumber As Integer
     Dim _layoutFlags As Short
 
