@@ -7,15 +7,15 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Friend WithEvents spanBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents spanBox1 As BoxNumerico.BoxNumerico
     Friend WithEvents cutBox As BoxNumerico.BoxNumerico
-    Public WithEvents ReadingLabel8 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel5 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel2 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel1 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel3 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel4 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel6 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel7 As System.Windows.Forms.Label
-    Public WithEvents ReadingLabel9 As System.Windows.Forms.Label
+    Public WithEvents BarLabel8 As System.Windows.Forms.Label
+    Public WithEvents BarLabel5 As System.Windows.Forms.Label
+    Public WithEvents BarLabel2 As System.Windows.Forms.Label
+    Public WithEvents BarLabel1 As System.Windows.Forms.Label
+    Public WithEvents BarLabel3 As System.Windows.Forms.Label
+    Public WithEvents BarLabel4 As System.Windows.Forms.Label
+    Public WithEvents BarLabel6 As System.Windows.Forms.Label
+    Public WithEvents BarLabel7 As System.Windows.Forms.Label
+    Public WithEvents BarLabel9 As System.Windows.Forms.Label
     Friend WithEvents tcCutBox As BoxNumerico.BoxNumerico
     Friend WithEvents tcm2Box As BoxNumerico.BoxNumerico
     Friend WithEvents tcm1Box As BoxNumerico.BoxNumerico
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Friend WithEvents s3Box As BoxNumerico.BoxNumerico
     Friend WithEvents s1Box As BoxNumerico.BoxNumerico
     Friend WithEvents s2Box As BoxNumerico.BoxNumerico
-    Public WithEvents ConsumptionLabel3 As System.Windows.Forms.Label
-    Public WithEvents ConsumptionLabel1 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel3 As System.Windows.Forms.Label
+    Public WithEvents LoadLabel1 As System.Windows.Forms.Label
 
 End Class

@@ -11,9 +11,9 @@ Partial Public NotInheritable Class Solaio_Traliccio
         _loadBoxes(2) = GetCR2()
         _loadBoxes(3) = GetCR3()
 
-        _loadLabels(1) = ConsumptionLabel1
+        _loadLabels(1) = LoadLabel1
         _loadLabels(2) = sCR2
-        _loadLabels(3) = ConsumptionLabel3
+        _loadLabels(3) = LoadLabel3
 
         _barDiameterCombos(1) = DimensionSelector1
         _barDiameterCombos(2) = BottomBarSize
@@ -85,15 +85,15 @@ Partial Public NotInheritable Class Solaio_Traliccio
         _resultLabels(13) = sT9
         _resultLabels(14) = sT10
         _resultLabels(15) = sT11
-        _resultLabels(16) = ReadingLabel1
-        _resultLabels(17) = ReadingLabel2
-        _resultLabels(18) = ReadingLabel3
-        _resultLabels(19) = ReadingLabel4
-        _resultLabels(20) = ReadingLabel5
-        _resultLabels(21) = ReadingLabel6
-        _resultLabels(22) = ReadingLabel7
-        _resultLabels(30) = ReadingLabel8
-        _resultLabels(31) = ReadingLabel9
+        _resultLabels(16) = BarLabel1
+        _resultLabels(17) = BarLabel2
+        _resultLabels(18) = BarLabel3
+        _resultLabels(19) = BarLabel4
+        _resultLabels(20) = BarLabel5
+        _resultLabels(21) = BarLabel6
+        _resultLabels(22) = BarLabel7
+        _resultLabels(30) = BarLabel8
+        _resultLabels(31) = BarLabel9
         _unitLabels(1) = sS5
         _unitLabels(2) = sS6
         _unitLabels(3) = sS7
@@ -108,9 +108,9 @@ Partial Public NotInheritable Class Solaio_Traliccio
         GradeCombo.SelectedIndex = 1
         GradeSelector.SelectedIndex = 1
         ClassCombo.SelectedIndex = 1
-        CableSectionSelector.SelectedIndex = 4
-        CableDiameterSelector.SelectedIndex = 4
-        CableTypeSelector.SelectedIndex = 2
+        LeftSupportCoeffCombo.SelectedIndex = 4
+        RightSupportCoeffCombo.SelectedIndex = 4
+        MidspanCoeffCombo.SelectedIndex = 2
         _barDiameterCombos(1).SelectedIndex = 0
         _barDiameterCombos(2).SelectedIndex = 0
         _barDiameterCombos(3).SelectedIndex = 0
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         GetRadioOption5().PerformClick()
 
     End Sub
-    Private Sub OnTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CableTypeSelector.SelectedIndexChanged, CableDiameterSelector.SelectedIndexChanged, CableSectionSelector.SelectedIndexChanged
+    Private Sub OnTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MidspanCoeffCombo.SelectedIndexChanged, RightSupportCoeffCombo.SelectedIndexChanged, LeftSupportCoeffCombo.SelectedIndexChanged
         ResetValues()
         UpdateButtonStates()
         GetRadioOption5().PerformClick()

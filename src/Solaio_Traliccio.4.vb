@@ -62,11 +62,11 @@ Partial Public NotInheritable Class Solaio_Traliccio
         _resultBoxes(1).Valore = NumberFormatter.RoundValue(E17Z, 2)
         ' The divisor comes from the selector text. For example, G2=6, G0=4 and a divisor of
         ' 12 give 6·17.64/12 = 8.82.
-        Bw03 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableSectionSelector.Text)
+        Bw03 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(LeftSupportCoeffCombo.Text)
         _resultBoxes(2).Valore = NumberFormatter.RoundValue(Bw03, 2)
-        Bw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableDiameterSelector.Text)
+        Bw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(RightSupportCoeffCombo.Text)
         _resultBoxes(3).Valore = NumberFormatter.RoundValue(Bw11, 2)
-        Gw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(CableTypeSelector.Text)
+        Gw11 = G2 * (1.05 * G0) ^ 2 / ParseSecondValue(MidspanCoeffCombo.Text)
         _resultBoxes(4).Valore = NumberFormatter.RoundValue(Gw11, 2)
         ju = 1
 VerificaArmatura:
@@ -132,7 +132,7 @@ ArmaturaVerificata:
         _resultBoxes(17).Valore = E7Z2
         _resultBoxes(18).Valore = E9Z2
         Md = E17Z / Rck
-        MpX11 = (8 * (1.05 * G0) ^ 2 / ParseSecondValue(CableTypeSelector.Text)) ^ 0.5
+        MpX11 = (8 * (1.05 * G0) ^ 2 / ParseSecondValue(MidspanCoeffCombo.Text)) ^ 0.5
 
         ' CShort(True) is -1, so the key adds 1 for a top diameter, 10 for a bottom diameter
         ' and 20 for a shear diameter. 30 means bottom plus shear, and 31 means all three. All

@@ -10,9 +10,9 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Public WithEvents GradeCombo As System.Windows.Forms.ComboBox
     Public WithEvents ClassCombo As System.Windows.Forms.ComboBox
     Public WithEvents GradeSelector As System.Windows.Forms.ComboBox
-    Public WithEvents CableTypeSelector As System.Windows.Forms.ComboBox
-    Public WithEvents CableDiameterSelector As System.Windows.Forms.ComboBox
-    Public WithEvents CableSectionSelector As System.Windows.Forms.ComboBox
+    Public WithEvents MidspanCoeffCombo As System.Windows.Forms.ComboBox
+    Public WithEvents RightSupportCoeffCombo As System.Windows.Forms.ComboBox
+    Public WithEvents LeftSupportCoeffCombo As System.Windows.Forms.ComboBox
     Public WithEvents DimensionSelector5 As System.Windows.Forms.ComboBox
     Public WithEvents DimensionSelector4 As System.Windows.Forms.ComboBox
     Public WithEvents DimensionSelector3 As System.Windows.Forms.ComboBox

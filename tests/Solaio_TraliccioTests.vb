@@ -137,7 +137,7 @@ Public Class Solaio_TraliccioTests
             ' fi12 with the lattice (0.39 + 1.13 cm²) is too little alone: the second bottom bar comes in.
             Assert.Equal(12.0, f.D1.Valore)
             Assert.NotEqual(0.0, f.D2.Valore)
-            f.CableTypeSelector.SelectedIndex = 0
+            f.MidspanCoeffCombo.SelectedIndex = 0
             Assert.Equal(0.0, f.S1.Valore)
             Assert.Equal(0.0, f.D1.Valore)
             Assert.True(f.Visualizza5.Checked)
