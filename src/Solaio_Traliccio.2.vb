@@ -172,7 +172,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Me.Close()
     End Sub
 
-    Private Sub OnVerifyClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSTAMPA.Click
+    Private Sub OnPrintClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSTAMPA.Click
         Dim isValid As Boolean
         '4/09/2013, messaggio errore
         If GetLnetta().Valore <> 0 Then
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         End If
 
     End Sub
-    Private Sub OnVerifyAndSelectClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcola.Click
+    Private Sub OnCalculateClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcola.Click
         Dim isValid As Boolean
 
         '4/09/2013, messaggio errore
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
 #Region "Variazioni sui controlli (tipo di acciaio e analogo sulle immagini, combo con le scelte)"
 
 
-    Private Sub OnSpanTextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GradeSelector.SelectedIndexChanged
+    Private Sub OnSteelGradeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GradeSelector.SelectedIndexChanged
 
         ' The event also fires when the selection is cleared, leaving Text empty. Returning early
         ' avoids looking up steel data for an empty grade.
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnSectionTextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GradeCombo.SelectedIndexChanged
+    Private Sub OnConcreteGradeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GradeCombo.SelectedIndexChanged
         ' Returning early skips the concrete lookup when the selection is cleared.
         If GradeCombo.Text = "" Then Exit Sub
 
@@ -278,7 +278,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnWidthCheckChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClassCombo.SelectedIndexChanged
+    Private Sub OnBlockClassChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClassCombo.SelectedIndexChanged
         If HeightCombo.Text <> "" Then
             If ClassCombo.Text <> "" Then
 
@@ -296,22 +296,22 @@ Partial Public NotInheritable Class Solaio_Traliccio
             End If
         End If
         ' This runs whether or not the height warning was shown.
-        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSlabWeight(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
         ResetValues()
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
 
     End Sub
 
-    Private Sub OnRecalculateDisplay(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opzione1.Click, Opzione2.Click
+    Private Sub OnJoistTypeClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Opzione1.Click, Opzione2.Click
 
 
-        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSlabWeight(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
         ResetValues()
 
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnDepthLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HeightCombo.SelectedIndexChanged
+    Private Sub OnSlabThicknessChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HeightCombo.SelectedIndexChanged
         If HeightCombo.Text <> "" Then
             If ClassCombo.Text <> "" Then
 
@@ -324,12 +324,12 @@ Partial Public NotInheritable Class Solaio_Traliccio
                 End If
             End If
         End If
-        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeDistributionLoss(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
+        _loadBoxes(1).Valore = Formatting.NumberFormatter.RoundValue(ComputeSlabWeight(ClassCombo.Text, HeightCombo.Text, GetOption1().Checked), 5, 0, 1)
         ResetValues()
 
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnHeightLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Lnetta.Leave
+    Private Sub OnSpanLeave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Lnetta.Leave
         If HeightCombo.Text = "" Then Exit Sub
         If ClassCombo.Text = "" Then Exit Sub
 
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         GetRadioOption5().PerformClick()
 
     End Sub
-    Private Sub OnTypeChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MidspanCoeffCombo.SelectedIndexChanged, RightSupportCoeffCombo.SelectedIndexChanged, LeftSupportCoeffCombo.SelectedIndexChanged
+    Private Sub OnMomentCoefficientChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MidspanCoeffCombo.SelectedIndexChanged, RightSupportCoeffCombo.SelectedIndexChanged, LeftSupportCoeffCombo.SelectedIndexChanged
         ResetValues()
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
@@ -356,7 +356,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         UpdateButtonStates()
         GetRadioOption5().PerformClick()
     End Sub
-    Private Sub OnHighlightEntry(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Nota.TextChanged
+    Private Sub RecolorNote(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Nota.TextChanged
         If GetNota().Text = "" Then
             GetNota().BackColor = System.Drawing.Color.Moccasin
             GetNota().ForeColor = System.Drawing.Color.Crimson
@@ -440,7 +440,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         ParseSecondValue = CDbl(parts(2))
     End Function
 
-    Private Sub CalculateStress()
+    Private Sub CalculateSelfWeight()
 
         Dim spacing, countPerMeter, unitFactor, tileLoad, supportLoad As Double
         Dim totalLoad As Double
@@ -473,7 +473,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         End If
 
         ' The tile term is added into the total below.
-        tileLoad = unitFactor * ComputeCopperLosses(ClassCombo.Text)  'resiste a interasse 25
+        tileLoad = unitFactor * ComputeBlockWeight(ClassCombo.Text)  'resiste a interasse 25
 
         '******  in N, sotto appoggio solaio
         If GetOption1().Checked = True Then

@@ -4,7 +4,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
     Inherits Form
 
 #Region "Funzioni"
-    Private Function ComputeCopperLosses(ByVal e As String) As Double
+    Private Function ComputeBlockWeight(ByVal e As String) As Double
 
         'calcola i kg per metro quadro di pignatte e soletta
 
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Return volume_pignatta * altezza_betoncino / 100 * (pignattaL + 2) / 100 * 0.25
 
     End Function
-    Private Function ComputeDistributionLoss(ByVal e As String, ByVal o As String, ByVal ag As Boolean) As Double
+    Private Function ComputeSlabWeight(ByVal e As String, ByVal o As String, ByVal ag As Boolean) As Double
 
         'trova i kg per metro quadro della soletta e stima i kg per metro quadro di una nervatura
 
@@ -68,14 +68,14 @@ Partial Public NotInheritable Class Solaio_Traliccio
         Dim peso_soletta_nervature As Double = percento_m2_nervature * spessore_soletta * 2500 'kg/m^3
         ' The ribs and the block zone together make up the whole square metre.
         Dim percento_m2_soletta As Double = 1 - percento_m2_nervature
-        Dim peso_solo_pignatte As Double = percento_m2_soletta * spessore_soletta * Me.ComputeResidualCapacity(CDbl(e.Substring(e.Length - 2)))
+        Dim peso_solo_pignatte As Double = percento_m2_soletta * spessore_soletta * Me.ComputeBlockUnitWeight(CDbl(e.Substring(e.Length - 2)))
         Return peso_soletta + peso_soletta_nervature + peso_solo_pignatte
 
     End Function
     ''' <summary>
-    ''' Uses the same table as ComputeCopperLosses, so the two must change together.
+    ''' Uses the same table as ComputeBlockWeight, so the two must change together.
     ''' </summary>
-    Private Function ComputeResidualCapacity(ByVal e As Double) As Double
+    Private Function ComputeBlockUnitWeight(ByVal e As Double) As Double
 
         Dim sezione_pignatta As Double
         Select Case e
@@ -337,7 +337,7 @@ ur:
         Return fi
 
     End Function
-    Private Function ComputeStressRatio(ByVal areaT As Double, ByVal h As Double, ByVal md As Double, ByVal s As Double) As Double
+    Private Function ComputeBarDistance(ByVal areaT As Double, ByVal h As Double, ByVal md As Double, ByVal s As Double) As Double
 
         'restituisce in cm il passo necessario a coprire un DM
         '1 diametro * luce netta / 10 passi = 1 diametro * luce libera / 40

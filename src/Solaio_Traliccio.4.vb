@@ -143,15 +143,15 @@ ArmaturaVerificata:
                 _resultBoxes(24).Valore = 0
                 _resultBoxes(25).Valore = 0
             Case 1
-                _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 _resultBoxes(24).Valore = 0
                 _resultBoxes(25).Valore = 0
             Case 10
-                _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
+                _resultBoxes(24).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
                 _resultBoxes(23).Valore = 0
                 _resultBoxes(25).Valore = 0
             Case 20
-                _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + dl, E9Z2, E8Z2)
+                _resultBoxes(25).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + dl, E9Z2, E8Z2)
                 _resultBoxes(23).Valore = 0
                 _resultBoxes(24).Valore = 0
             Case 11
@@ -162,46 +162,46 @@ ArmaturaVerificata:
                 If xO * RapP1 + xO * L1 > xO * L2 AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, 0, E18(12), MpX11, Ta, Tb)
                     _resultBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 Else
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
-                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
                 End If
             Case 21
                 _resultBoxes(24).Valore = 0
                 If xO * RapP1 + xO * L1 > xO * dl AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, 0, xO * dl, E18(12), MpX11, Ta, Tb)
                     _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 Else
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E5Z2, E8Z2)
-                    _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + dl, E9Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + dl, E5Z2, E8Z2)
+                    _resultBoxes(25).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + dl, E9Z2, E8Z2)
                 End If
             Case 30
                 _resultBoxes(23).Valore = 0
                 If xO * RapP1 + xO * L2 > xO * dl AndAlso xO * RapP1 + xO * L2 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
                     _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L2, E7Z2, E8Z2)
                 Else
-                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E7Z2, E8Z2)
-                    _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L2 + dl, E9Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L2 + dl, E7Z2, E8Z2)
+                    _resultBoxes(25).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L2 + dl, E9Z2, E8Z2)
                 End If
             Case 31
                 If xO * RapP1 + xO * L1 > xO * L2 + xO * dl AndAlso xO * RapP1 + xO * L1 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
                     _resultBoxes(24).Valore = NumberFormatter.RoundValue(Ta, 2)
                     _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1, E5Z2, E8Z2)
                 ElseIf xO * RapP1 + xO * L1 + xO * L2 > xO * dl AndAlso xO * RapP1 + xO * L1 + xO * L2 > Md Then
                     Call ComputeCrackWidths(E8Z2, Lh, RapP3, RapP4, xO * RapP1 + xO * L1, xO * L2, xO * dl, E18(12), MpX11, Ta, Tb)
                     _resultBoxes(25).Valore = NumberFormatter.RoundValue(Tb, 2)
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
-                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2, E7Z2, E8Z2)
                 Else
-                    _resultBoxes(23).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E5Z2, E8Z2)
-                    _resultBoxes(24).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E7Z2, E8Z2)
-                    _resultBoxes(25).Valore = G0 + 2 * ComputeStressRatio(E17Z, xO * RapP1 + L1 + L2 + dl, E9Z2, E8Z2)
+                    _resultBoxes(23).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2 + dl, E5Z2, E8Z2)
+                    _resultBoxes(24).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2 + dl, E7Z2, E8Z2)
+                    _resultBoxes(25).Valore = G0 + 2 * ComputeBarDistance(E17Z, xO * RapP1 + L1 + L2 + dl, E9Z2, E8Z2)
                 End If
         End Select
         ' This is half the remainder of G0 over a multiple of 0.25, so it is always below
