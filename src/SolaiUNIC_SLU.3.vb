@@ -45,7 +45,7 @@ Partial Public Class SolaiUNIC_SLU
         ' Load case 1 loads every span, case 2 the odd spans, case 3 the even spans, and each
         ' further case one inner support. The arrays allow 6 spans and 8 cases (3 + 5).
         loadCaseCount = 3 + innerSupports
-        ApplyReduction = CType(GetReductionOption(), RadioButton).Checked
+        ApplyReduction = GetReductionOption().Checked
         For span = 1 To SpanCount
             spanLength(span) = SpanLengthBoxes(span).Valore
             supportWidth(span) = SupportWidthBoxes(span).Valore

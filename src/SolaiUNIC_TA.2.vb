@@ -106,7 +106,7 @@ Partial Public NotInheritable Class SolaiUNIC_TA
         SupportCount = SpanCount + 1
         n_esamina_max = SpanCount - 1
         n3 = 3 + n_esamina_max
-        _seismicZone = CType(GetRadioOptionB(), RadioButton).Checked
+        _seismicZone = GetRadioOptionB().Checked
 
         ' Support widths are in cm, and _widthBoxes must hold SpanCount + 1 entries. Lengths
         ' are in m. For example, L = 5 with supports of 30 and 40 gives lng_efficaC = 4.8 and

@@ -30,9 +30,9 @@ Partial Public NotInheritable Class Solaio_Traliccio
         G0 = GetLnetta().Valore
         ' CInt(True) is -1, so V0 is 50 for option 1 and 62 for option 2. TauO (12/24) and xO
         ' (1/2) follow the same pattern. With neither option checked, all three are 0.
-        V0 = -50 * CInt(CType(GetOption1(), RadioButton).Checked) - 62 * CInt(CType(GetOption2(), RadioButton).Checked)
-        TauO = -12 * CInt(CType(GetOption1(), RadioButton).Checked) - 24 * CInt(CType(GetOption2(), RadioButton).Checked)
-        xO = -1 * CInt(CType(GetOption1(), RadioButton).Checked) - 2 * CInt(CType(GetOption2(), RadioButton).Checked)
+        V0 = -50 * CInt(GetOption1().Checked) - 62 * CInt(GetOption2().Checked)
+        TauO = -12 * CInt(GetOption1().Checked) - 24 * CInt(GetOption2().Checked)
+        xO = -1 * CInt(GetOption1().Checked) - 2 * CInt(GetOption2().Checked)
         E = V0 / 100
         luce = CDbl(HeightCombo.Text)
         lp = NumberFormatter.GetClassHeight(ClassCombo.Text)

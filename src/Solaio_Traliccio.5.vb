@@ -42,12 +42,12 @@ Partial Public NotInheritable Class Solaio_Traliccio
         End If
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, StringTable.StringTable.GetString(325494) & CStr(_layoutFlags))
-        If CType(GetOption1(), RadioButton).Checked Then
+        If GetOption1().Checked Then
             PrintLine(_fileNumber, StringTable.StringTable.GetString(325520))
         Else
             PrintLine(_fileNumber, StringTable.StringTable.GetString(325562))
         End If
-        PrintLine(_fileNumber, StringTable.StringTable.GetString(325600) & CType(GetLnetta(), TextBox).Text.PadLeft(13))
+        PrintLine(_fileNumber, StringTable.StringTable.GetString(325600) & GetLnetta().Text.PadLeft(13))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(325686) & Me.HeightCombo.Text.PadLeft(10))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(325772) & Me.GradeCombo.Text.PadLeft(10))
         PrintLine(_fileNumber, StringTable.StringTable.GetString(325858) & Me.GradeSelector.Text.PadLeft(10))
@@ -60,14 +60,14 @@ Partial Public NotInheritable Class Solaio_Traliccio
         For index = 1 To 3
             ' Side rows whose value is zero are left out of the report.
             If _loadBoxes(index).Valore <> 0 Then
-                PrintLine(_fileNumber, Me._loadLabels(index).Text, TAB(45), CType(Me._loadBoxes(index), TextBox).Text.PadLeft(10))
+                PrintLine(_fileNumber, Me._loadLabels(index).Text, TAB(45), Me._loadBoxes(index).Text.PadLeft(10))
             End If
         Next index
         PrintLine(_fileNumber, "")
         PrintLine(_fileNumber, StringTable.StringTable.GetString(326224))
         For index = 1 To 4
             ' All four depth rows are always printed, even when zero.
-            PrintLine(_fileNumber, Me._resultLabels(index).Text, TAB(45), CType(Me._resultBoxes(index), TextBox).Text.PadLeft(10) & StringTable.StringTable.GetString(326286) & Me._unitLabels(index).Text)
+            PrintLine(_fileNumber, Me._resultLabels(index).Text, TAB(45), Me._resultBoxes(index).Text.PadLeft(10) & StringTable.StringTable.GetString(326286) & Me._unitLabels(index).Text)
         Next index
 
         PrintLine(_fileNumber, "")
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         PrintLine(_fileNumber, "")
         For index = 5 To 5
             ' Depth boxes 5 to 15 pair with rate boxes 1 to 11, so rate index = depth index - 4.
-            PrintLine(_fileNumber, Me._resultLabels(index).Text, TAB(33), CType(Me._resultBoxes(index), TextBox).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326342) & CType(Me._allowableBoxes(index - 4), TextBox).Text.PadLeft(8))
+            PrintLine(_fileNumber, Me._resultLabels(index).Text, TAB(33), Me._resultBoxes(index).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326342) & Me._allowableBoxes(index - 4).Text.PadLeft(8))
         Next index
         For index = 6 To 15
             ' Group headings come before depth rows 6, 10 and 14.
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
             ElseIf index = 14 Then
                 PrintLine(_fileNumber, StringTable.StringTable.GetString(326438))
             End If
-            PrintLine(_fileNumber, StringTable.StringTable.GetString(326464) & Me._resultLabels(index).Text, TAB(33), CType(Me._resultBoxes(index), TextBox).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326474) & CType(Me._allowableBoxes(index - 4), TextBox).Text.PadLeft(8))
+            PrintLine(_fileNumber, StringTable.StringTable.GetString(326464) & Me._resultLabels(index).Text, TAB(33), Me._resultBoxes(index).Text.PadLeft(10), TAB(45), StringTable.StringTable.GetString(326474) & Me._allowableBoxes(index - 4).Text.PadLeft(8))
         Next
 
         PrintLine(_fileNumber, "")
@@ -94,13 +94,13 @@ Partial Public NotInheritable Class Solaio_Traliccio
         For index = 16 To 18
             If Me._resultBoxes(index).Valore <> 0 Then
                 ' Rows 16 to 18 pair with depth boxes 23 to 25 (index + 7).
-                PrintLine(_fileNumber, StringTable.StringTable.GetString(326530) & Me._resultLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326540) & CType(Me._resultBoxes(index), TextBox).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326554) & CType(Me._resultBoxes(index + 7), TextBox).Text.PadLeft(5) & StringTable.StringTable.GetString(326580))
+                PrintLine(_fileNumber, StringTable.StringTable.GetString(326530) & Me._resultLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326540) & Me._resultBoxes(index).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326554) & Me._resultBoxes(index + 7).Text.PadLeft(5) & StringTable.StringTable.GetString(326580))
             End If
         Next index
         For index = 19 To 22
             If Me._resultBoxes(index).Valore <> 0 Then
                 ' Rows 19 to 22 pair with depth boxes 26 to 29 (index + 7).
-                PrintLine(_fileNumber, StringTable.StringTable.GetString(326590) & Me._resultLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326600) & CType(Me._resultBoxes(index), TextBox).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326614) & CType(Me._resultBoxes(index + 7), TextBox).Text.PadLeft(5) & StringTable.StringTable.GetString(326654))
+                PrintLine(_fileNumber, StringTable.StringTable.GetString(326590) & Me._resultLabels(index).Text, TAB(37), StringTable.StringTable.GetString(326600) & Me._resultBoxes(index).Text.PadLeft(2), TAB(46), StringTable.StringTable.GetString(326614) & Me._resultBoxes(index + 7).Text.PadLeft(5) & StringTable.StringTable.GetString(326654))
                 Dim z1, z2 As Double
                 ' The pairing runs in reverse: row 19 uses the second cached value with box 21,
                 ' and row 22 uses the third with box 18. Example: a cached value of 0.5 and a box
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
             Next
 
         End If
-        If Not (CType(GetOption1(), RadioButton).Checked) Then
+        If Not (GetOption1().Checked) Then
             PrintLine(_fileNumber, StringTable.StringTable.GetString(326844))
             PrintLine(_fileNumber, StringTable.StringTable.GetString(326868))
         End If
