@@ -376,11 +376,12 @@ FifthNumericBox.TextChanged, SixthNumericBox.TextChanged, SeventhNumericBox.Text
 
         InterasseTav = Formatting.NumberFormatter.InterasseTavellone(cboTavellone.Text)
         Spessore = GetNinthNumericBox().Valore
-        ' Dividing by 15 turns the slab strip (spacing × thickness) into an equivalent area.
-        ' InerziaSoletta below is that strip's own b·h³/12, divided by 15 the same way.
-        AreaSoletta = InterasseTav * Spessore / 15
+        ' Dividing by ModularRatio (15) turns the slab strip (spacing × thickness) into an
+        ' equivalent area. InerziaSoletta below is that strip's own b·h³/12, divided by it the same
+        ' way.
+        AreaSoletta = InterasseTav * Spessore / Formatting.NumberFormatter.ModularRatio
 
-        InerziaSoletta = InterasseTav * Spessore ^ 3 / 12 / 15
+        InerziaSoletta = InterasseTav * Spessore ^ 3 / 12 / Formatting.NumberFormatter.ModularRatio
 
         ' This is the composite centroid measured from the slab top. The joist area sits at
         ' Spessore + Altezza/20, which is half of the Altezza/10 height used in the slenderness
