@@ -380,9 +380,6 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
     Private Function GetNotesBox() As RichTextBox
         Return FloorDescriptionBox
     End Function
-    Private Function GetSummaryLabel2() As Label
-        Return NoteLabel
-    End Function
     Private Function GetResultLabel() As Label
         Return LabelResistance
     End Function

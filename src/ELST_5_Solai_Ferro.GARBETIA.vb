@@ -385,7 +385,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' disables both buttons.
         If SpanCenterC.Valore = 0 OrElse ProfileSpacing.Valore = 0 Then
 
-            GetSummaryLabel2().Text = My.Resources.NON_CALCOLABILE
+            NoteLabel.Text = My.Resources.NON_CALCOLABILE
             CALCOLARE.BackColor = Color.WhiteSmoke
             CALCOLARE.Enabled = False
             STAMPARE.BackColor = Color.WhiteSmoke
@@ -393,7 +393,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         Else
 
-            GetSummaryLabel2().Text = My.Resources.CALCOLABILE
+            NoteLabel.Text = My.Resources.CALCOLABILE
             CALCOLARE.BackColor = Color.LemonChiffon
             CALCOLARE.Enabled = True
             STAMPARE.BackColor = Color.LemonChiffon
