@@ -19,8 +19,8 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             An = 0
             Sez1 = 1
             ' Row 0 is never written; the scan starts at row 1 with position 0.
-            Zu(Sez1, 0) = IntegrateExpectedLoss(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Zu(Sez1, 1) = ComputeWeightedPremium(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Zu(Sez1, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             ' Each layer adds 100 / SearchStep rows: the steps inside the layer plus its upper
             ' edge. For example, SearchStep 10 and LayerCount 3 fill rows 1 to 31, so Zu and Loa
             ' need at least that many rows.
@@ -28,25 +28,25 @@ Partial Public NotInheritable Class ELST_2_VerSezT
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
                     ' Because / gives a Double, j = 30 in layer i = 2 gives position 2.3.
-                    Zu(Sez1, 0) = IntegrateExpectedLoss(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Zu(Sez1, 1) = ComputeWeightedPremium(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Zu(Sez1, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                    Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
                 ' The layer edge i + 1 is written apart from the inner loop, which stops at 100 -
                 ' SearchStep.
-                Zu(Sez1, 0) = IntegrateExpectedLoss(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Zu(Sez1, 1) = ComputeWeightedPremium(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Zu(Sez1, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             'sezione fessaurata fase2
             'zuf rappresenta yn di partenza Momento d'inercia e area
             For i As Integer = 0 To 5
                 ' Rows 0 to 5 use whole positions 0 to 5; Iu and Au need at least 7 rows.
-                Iu(i, 0) = IntegrateExpectedLoss(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Iu(i, 1) = ComputeWeightedPremium(Iu(i, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Iu(i, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                Iu(i, 1) = ComputeMoment(Iu(i, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             ' Row 6 repeats position 5 with UnitWeight scaled by 0.8 in this call only.
-            Iu(6, 0) = IntegrateExpectedLoss(LayerData, LayerLimits, UnitWeight * 0.8, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Iu(6, 1) = ComputeWeightedPremium(Iu(6, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Iu(6, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight * 0.8, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Iu(6, 1) = ComputeMoment(Iu(6, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             'inversione della matrice di tensione per avere le posiizoni nello stesso ordine e poi unire
             Dim dZ2S(LayerData.GetUpperBound(0), 2) As Double
             Dim efefg As Double
@@ -88,25 +88,25 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             'parzializzata sezione fessaurata fase2
             'zuf rappresenta yn di partenza Momento d'inercia e area
             An = 0 : Sez1 = 1
-            Loa(Sez1, 0) = IntegrateExpectedLoss(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
             ' Loa and Au store the second result with its sign flipped, unlike Zu and Iu.
-            Loa(Sez1, 1) = -ComputeWeightedPremium(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             For i As Double = 0 To LayerCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    Loa(Sez1, 0) = IntegrateExpectedLoss(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Loa(Sez1, 1) = -ComputeWeightedPremium(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                    Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                Loa(Sez1, 0) = IntegrateExpectedLoss(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Loa(Sez1, 1) = -ComputeWeightedPremium(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             For i As Integer = 0 To 5
-                Au(i, 0) = IntegrateExpectedLoss(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Au(i, 1) = -ComputeWeightedPremium(Au(i, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Au(i, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                Au(i, 1) = -ComputeMoment(Au(i, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             Next
-            Au(6, 0) = IntegrateExpectedLoss(dZ2S, dy4L, UnitWeight * 0.8, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Au(6, 1) = -ComputeWeightedPremium(Au(6, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Au(6, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight * 0.8, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Au(6, 1) = -ComputeMoment(Au(6, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
 
         Else
             'scelte ad personam
@@ -118,17 +118,17 @@ Partial Public NotInheritable Class ELST_2_VerSezT
                 dy4LR(a, 1) = 0
             Next
             An = 0 : Sez1 = 1
-            Zu(Sez1, 0) = IntegrateExpectedLoss(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Zu(Sez1, 1) = ComputeWeightedPremium(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Zu(Sez1, 0) = ComputeAxialForce(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             For i As Double = 0 To LayerCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    Zu(Sez1, 0) = IntegrateExpectedLoss(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Zu(Sez1, 1) = ComputeWeightedPremium(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Zu(Sez1, 0) = ComputeAxialForce(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                    Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                Zu(Sez1, 0) = IntegrateExpectedLoss(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Zu(Sez1, 1) = ComputeWeightedPremium(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Zu(Sez1, 0) = ComputeAxialForce(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             'sezione compresa fase3
             'compressione sezione parzializzata 
@@ -141,17 +141,17 @@ Partial Public NotInheritable Class ELST_2_VerSezT
                 cT2 += 1
             Next
             An = 0 : Sez1 = 1
-            Loa(Sez1, 0) = IntegrateExpectedLoss(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Loa(Sez1, 1) = -ComputeWeightedPremium(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             For i As Double = 0 To LayerCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    Loa(Sez1, 0) = IntegrateExpectedLoss(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Loa(Sez1, 1) = -ComputeWeightedPremium(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                    Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                Loa(Sez1, 0) = IntegrateExpectedLoss(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Loa(Sez1, 1) = -ComputeWeightedPremium(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+                Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
             Next
 
         End If

@@ -3,50 +3,49 @@ Imports GARBETIA
 Namespace Global.Valuation.Engine
 Module PricingMath
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)> _
-    Public Function SolveForParameter(ByRef Cerrore As Integer, ByRef X3 As Double, _
-                                ByVal CampoTre1(,) As Double, ByVal CampoTre2(,) As Double, _
-                                ByVal k1 As Double, ByVal k2 As Double, ByVal eb As Double, ByVal eNodo As Double, ByVal dNodo As Double, _
-                                Optional ByVal SforzoAssiale As Double = 0.0, Optional ByVal Prec As Double = 0.01, _
-                                Optional ByVal DeltaULimElastico As Double = 0.0035, Optional ByVal DeltaULimite As Double = 0.002, _
-                                Optional ByVal Normalizzazione As Integer = 1, Optional ByVal TipoBarra As Integer = 1, _
-                                Optional ByVal IncrementoX As Double = 0.01, _
-                                Optional ByVal nMaxIteraz As Integer = 40) As Double
+    Public Function SolveForParameter(ByRef CausaErrore As Integer, ByRef Sultima As Double, _
+                                ByVal Trapezi(,) As Double, ByVal Armature(,) As Double, _
+                                ByVal Ms As Double, ByVal Ns As Double, ByVal sigmaC_max As Double, ByVal sigmaS_max As Double, ByVal ESmodulus As Double, _
+                                Optional ByVal ECmodulus As Double = 0.0, Optional ByVal epsSmax As Double = 0.01, _
+                                Optional ByVal epsCmax As Double = 0.0035, Optional ByVal epsCrif As Double = 0.002, _
+                                Optional ByVal formaC As Integer = 1, Optional ByVal formaS As Integer = 1, _
+                                Optional ByVal errore_su_N As Double = 0.01, _
+                                Optional ByVal nStriscie As Integer = 40) As Double
         Dim P As Double = 0.0
 
-        ' k1 = 0 integrates at a fixed end of the Dir range, and k1 > 0 solves for the level that
-        ' matches k2. k1 < 0, and k1 = 0 with k2 = 0, return 0.0 with Cerrore untouched.
-        Select Case k1
+        ' Ms = 0 integrates at a fixed end of the delta range, and Ms > 0 solves for the level that
+        ' matches Ns. Ms < 0, and Ms = 0 with Ns = 0, return 0.0 with CausaErrore untouched.
+        Select Case Ms
             Case 0.0
-                Select Case k2
+                Select Case Ns
                     Case Is < 0.0
-                        ' Only this branch scales eb (10 becomes 8) and uses Dir 5.
-                        eb = 0.8 * eb
-                        ' X3 is ByRef, so the caller keeps the undivided integral.
-                        X3 = IntegrateExpectedLoss(CampoTre1, CampoTre2, eb, eNodo, Normalizzazione, TipoBarra, 5, nMaxIteraz, _
-                                   SforzoAssiale, dNodo, Prec, DeltaULimElastico, DeltaULimite, Cerrore)
-                        If Cerrore = 0 Then
-                            Return X3 / k2
+                        ' Only this branch scales sigmaC_max (10 becomes 8) and uses delta 5.
+                        sigmaC_max = 0.8 * sigmaC_max
+                        ' Sultima is ByRef, so the caller keeps the undivided integral.
+                        Sultima = ComputeAxialForce(Trapezi, Armature, sigmaC_max, sigmaS_max, formaC, formaS, 5, nStriscie, _
+                                   ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif, CausaErrore)
+                        If CausaErrore = 0 Then
+                            Return Sultima / Ns
                         Else
                             Return 0.0
                         End If
                     Case Is > 0.0
-                        X3 = IntegrateExpectedLoss(CampoTre1, CampoTre2, eb, eNodo, Normalizzazione, TipoBarra, 0, nMaxIteraz, _
-                                   SforzoAssiale, dNodo, Prec, DeltaULimElastico, DeltaULimite, Cerrore)
-                        If Cerrore = 0 Then
-                            Return X3 / k2
+                        Sultima = ComputeAxialForce(Trapezi, Armature, sigmaC_max, sigmaS_max, formaC, formaS, 0, nStriscie, _
+                                   ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif, CausaErrore)
+                        If CausaErrore = 0 Then
+                            Return Sultima / Ns
                         Else
                             Return 0.0
                         End If
                 End Select
             Case Is < 0.0
             Case Is > 0.0
-                ' Arguments bind by position: IncrementoX becomes the bisection tolerance on the
-                ' result, and nMaxIteraz*2 becomes the number of strips per layer. The result is
-                ' scaled by 1/1000 before the division by k1.
-                X3 = BisectForLevel(k2, CampoTre1, CampoTre2, eb, eNodo, Normalizzazione, TipoBarra, SforzoAssiale, dNodo, Prec, _
-                                    DeltaULimElastico, DeltaULimite, IncrementoX, nMaxIteraz * 2, Cerrore) / 1000.0
-                If Cerrore = 0 Then
-                    Return X3 / k1
+                ' Twice as many strips are used for the moment. The result is scaled by 1/1000
+                ' before the division by Ms.
+                Sultima = BisectForLevel(Ns, Trapezi, Armature, sigmaC_max, sigmaS_max, formaC, formaS, ECmodulus, ESmodulus, epsSmax, _
+                                    epsCmax, epsCrif, errore_su_N, nStriscie * 2, CausaErrore) / 1000.0
+                If CausaErrore = 0 Then
+                    Return Sultima / Ms
                 Else
                     Return 0.0
                 End If
@@ -56,17 +55,17 @@ Module PricingMath
     End Function
 
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)> _
-    Public Function IntegrateExpectedLoss(ByVal CampoEn(,) As Double, ByVal CampoSig(,) As Double, _
-                              ByVal Eps As Double, ByVal ENodo As Double, ByVal Normalizzaz As Integer, _
-                              ByVal TipoBarr As Integer, _
-                              ByVal Dir As Double, ByVal NTransizioni As Integer, _
-                              Optional ByVal SfAssiale As Double = 0.0, Optional ByVal dNodo As Double = 0.0, _
-                              Optional ByVal Precisione As Double = 0.01, _
-                              Optional ByVal DeltaULimElastico As Double = 0.0035, Optional ByVal DeltaULimite As Double = 0.002, _
+    Public Function ComputeAxialForce(ByVal MatriceTrapezi(,) As Double, ByVal MatriceArmature(,) As Double, _
+                              ByVal sigmaC_max As Double, ByVal sigmaS_max As Double, ByVal formaC As Integer, _
+                              ByVal formaS As Integer, _
+                              ByVal delta As Double, ByVal nStriscie As Integer, _
+                              Optional ByVal ECmodulus As Double = 0.0, Optional ByVal ESmodulus As Double = 0.0, _
+                              Optional ByVal epsSmax As Double = 0.01, _
+                              Optional ByVal epsCmax As Double = 0.0035, Optional ByVal epsCrif As Double = 0.002, _
                               Optional ByRef Errore As Integer = 0) As Double
         Dim i As Integer
         Dim j As Integer
-        Dim nLayer As Integer
+        Dim nTrapezi As Integer
         '
         Dim iX3 As Integer
         '
@@ -74,32 +73,32 @@ Module PricingMath
         Dim b As Double
         Dim c As Double
         Dim d As Double
-        Dim EsitoIter As Double
+        Dim eps_y As Double
         Dim EpsBarra As Double
         Dim dFrazInc As Double
-        Dim x3 As Double
-        Dim x3Sig As Double
+        Dim sigmaCls As Double
+        Dim sigmaArm As Double
         Dim EE As Double
-        Dim CeppyMNoto As Double
-        Dim SommaAreaEns As Double
+        Dim Sm As Double
+        Dim Htot As Double
         Dim Continua As Boolean
         '
-        nLayer = CampoEn.GetUpperBound(0) + 1
+        nTrapezi = MatriceTrapezi.GetUpperBound(0) + 1
         '
         'ottengo area complessiva sezione
-        SommaAreaEns = 0.0
-        For i = 0 To nLayer - 1
-            SommaAreaEns += CampoEn(i, 2)    'areaEns
+        Htot = 0.0
+        For i = 0 To nTrapezi - 1
+            Htot += MatriceTrapezi(i, 2)    'areaEns
         Next
         '
         'massimo necking
         a = 0.0
         For j = 0 To 7
-            If CampoSig(j, 1) > a Then a = CampoSig(j, 1) 'dMaxNec
+            If MatriceArmature(j, 1) > a Then a = MatriceArmature(j, 1)
         Next j
         ' a is the distance from the deepest bar to the section bottom: thickness 500 with the
         ' deepest bar at 460 gives 40. A bar deeper than the section gives code 2.
-        a = SommaAreaEns - a
+        a = Htot - a
         '
         'a negative is an error!
         If a < 0 Then
@@ -110,69 +109,64 @@ Module PricingMath
         c = 0.0
         Continua = True
         d = 0.0
-        For i = 0 To nLayer - 1
-            If CampoEn(i, 2) = 0.0 Then 'areaEns
+        For i = 0 To nTrapezi - 1
+            If MatriceTrapezi(i, 2) = 0.0 Then 'areaEns
             Else
-                ' Midpoint rule: each layer splits into NTransizioni strips sampled at their
-                ' centres, and NTransizioni = 0 adds nothing.
-                dFrazInc = CampoEn(i, 2) / NTransizioni 'areaEns/n
-                For iX3 = 1 To NTransizioni
+                ' Midpoint rule: each layer splits into nStriscie strips sampled at their
+                ' centres, and nStriscie = 0 adds nothing.
+                dFrazInc = MatriceTrapezi(i, 2) / nStriscie 'areaEns/n
+                For iX3 = 1 To nStriscie
                     b = dFrazInc * (iX3 - 0.5)
-                    ' Arguments bind by position: Precisione fills DeltaUlimElastico, and the two
-                    ' limits fill DeltaUlimite and DeltaUltimo.
-                    EsitoIter = Eps_Delta(SommaAreaEns, a, b + d, Dir, Precisione, DeltaULimElastico, DeltaULimite)
+                    eps_y = Eps_Delta(Htot, a, b + d, delta, epsSmax, epsCmax, epsCrif)
                     ' The first strip with positive strain ends the whole layer integration, not
                     ' just this layer, and d stops advancing there too. Strain must therefore stay
                     ' non-positive from the top down to where it turns.
-                    If EsitoIter > 0.0 Then
+                    If eps_y > 0.0 Then
                         Continua = False
                         Exit For
                     End If
-                    ' Arguments bind by position: Eps fills M, SfAssiale fills Modulo, Precisione
-                    ' fills DeltaULimElastico, and the two limits fill DeltaULimite and
-                    ' DeltaUltimo.
-                    x3 = ComputePayoffLeg(EsitoIter, Eps, Normalizzaz, SfAssiale, Precisione, DeltaULimElastico, DeltaULimite)
+                    sigmaCls = ComputeConcreteStress(eps_y, sigmaC_max, formaC, ECmodulus, epsSmax, epsCmax, epsCrif)
                     ' Width interpolated at the strip centre: widths 300 and 200, thickness 100
                     ' and b = 25 give 275.
-                    EE = CampoEn(i, 0) + (CampoEn(i, 1) - CampoEn(i, 0)) * (b / CampoEn(i, 2))
-                    c += EE * dFrazInc * x3
+                    EE = MatriceTrapezi(i, 0) + (MatriceTrapezi(i, 1) - MatriceTrapezi(i, 0)) * (b / MatriceTrapezi(i, 2))
+                    c += EE * dFrazInc * sigmaCls
                 Next iX3
             End If
             If Not Continua Then Exit For
-            d += CampoEn(i, 2)
+            d += MatriceTrapezi(i, 2)
         Next i
         '
-        CeppyMNoto = 0.0
+        Sm = 0.0
         For j = 0 To 7
             ' Zero-area rows are skipped. Bars are not cut off by the positive-strain stop above.
-            If CampoSig(j, 0) = 0.0 Then
+            If MatriceArmature(j, 0) = 0.0 Then
             Else
-                EpsBarra = Eps_Delta(SommaAreaEns, a, CampoSig(j, 1), Dir, Precisione, DeltaULimElastico, DeltaULimite)
-                x3Sig = ComputeSimpleLeg(EpsBarra, ENodo, TipoBarr, dNodo, Precisione, DeltaULimElastico, DeltaULimite)
-                CeppyMNoto = CeppyMNoto + CampoSig(j, 0) * x3Sig
+                EpsBarra = Eps_Delta(Htot, a, MatriceArmature(j, 1), delta, epsSmax, epsCmax, epsCrif)
+                sigmaArm = ComputeSteelStress(EpsBarra, sigmaS_max, formaS, ESmodulus, epsSmax, epsCmax, epsCrif)
+                Sm = Sm + MatriceArmature(j, 0) * sigmaArm
             End If
         Next j
         '
-        IntegrateExpectedLoss = c + CeppyMNoto
+        ComputeAxialForce = c + Sm
         '
     End Function
 
     ''' <summary>
-    ''' Same integration as IntegrateExpectedLoss, with each force multiplied by its depth from the
-    ''' section top. A nonzero MuNoto moves the sum to the elastic centroid.
+    ''' Same integration as ComputeAxialForce, with each force multiplied by its depth from the
+    ''' section top. A nonzero Ndato moves the sum to the elastic centroid.
     ''' </summary>
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Public Function ComputeWeightedPremium(ByVal MuNoto As Double, ByVal CampoEn(,) As Double, ByVal CampoSig(,) As Double, _
-                             ByVal Eps As Double, ByVal ENodo As Double, ByVal Normalizzaz As Integer, _
-                             ByVal TipoBarr As Integer, _
-                             ByVal Dir As Double, ByVal NTransizioni As Integer, _
-                             Optional ByVal SfAssiale As Double = 0.0, _
-                             Optional ByVal dNodo As Double = 0.0, Optional ByVal Precisione As Double = 0.01, _
-                             Optional ByVal DeltaULimElastico As Double = 0.0035, Optional ByVal DeltaULimite As Double = 0.002,
+    Public Function ComputeMoment(ByVal Ndato As Double, ByVal MatriceTrapezi(,) As Double, ByVal MatriceArmature(,) As Double, _
+                             ByVal sigmaC_max As Double, ByVal sigmaS_max As Double, ByVal formaC As Integer, _
+                             ByVal formaS As Integer, _
+                             ByVal delta As Double, ByVal nStriscie As Integer, _
+                             Optional ByVal ECmodulus As Double = 0.0, _
+                             Optional ByVal ESmodulus As Double = 0.0, Optional ByVal epsSmax As Double = 0.01, _
+                             Optional ByVal epsCmax As Double = 0.0035, Optional ByVal epsCrif As Double = 0.002,
                              Optional ByRef Errore As Integer = 0) As Double
         Dim i As Integer
         Dim j As Integer
-        Dim nLayer As Integer
+        Dim nTrapezi As Integer
         '
         Dim iX3 As Integer
         '
@@ -181,37 +175,37 @@ Module PricingMath
         Dim c As Double
         Dim d As Double
         Dim r As Double
-        Dim EsitoIter As Double
+        Dim eps_y As Double
         Dim EpsBarra As Double
         Dim dFrazInc As Double
-        Dim x3 As Double
-        Dim x3Sig As Double
+        Dim sigmaCls As Double
+        Dim sigmaArm As Double
         Dim MCompr As Double
-        Dim CeppyMNoto As Double
-        Dim dMaxNec As Double
-        Dim YEpsMed As Double
+        Dim Sm As Double
+        Dim x As Double
+        Dim Cn As Double
         Dim YY As Double
         Dim HH As Double
-        Dim SommaAreaEns As Double
+        Dim Htot As Double
         Dim Continua As Boolean
         '
-        nLayer = CampoEn.GetUpperBound(0) + 1
+        nTrapezi = MatriceTrapezi.GetUpperBound(0) + 1
         '
         'ottengo area complessiva sezione
-        SommaAreaEns = 0.0
-        For i = 0 To nLayer - 1
-            SommaAreaEns += CampoEn(i, 2)    'areaEns
+        Htot = 0.0
+        For i = 0 To nTrapezi - 1
+            Htot += MatriceTrapezi(i, 2)    'areaEns
         Next
         '
         'massimo necking
-        dMaxNec = 0.0
+        x = 0.0
         For j = 0 To 7
-            If CampoSig(j, 1) > dMaxNec Then dMaxNec = CampoSig(j, 1) 'dMaxNec
+            If MatriceArmature(j, 1) > x Then x = MatriceArmature(j, 1)
         Next j
-        dMaxNec = SommaAreaEns - dMaxNec
+        x = Htot - x
         '
         'a negative is an error!
-        If dMaxNec < 0 Then
+        If x < 0 Then
             Errore = 2
             Return 0.0
         End If
@@ -219,263 +213,262 @@ Module PricingMath
         ' Inizio calcolo asse neutro sezione elastica
         a = 0.0
         b = 0.0
-        YEpsMed = 0.0
+        Cn = 0.0
         '
-        For i = 0 To nLayer - 1
-            a += (CampoEn(i, 0) + CampoEn(i, 1)) * CampoEn(i, 2) / 2.0
+        For i = 0 To nTrapezi - 1
+            a += (MatriceTrapezi(i, 0) + MatriceTrapezi(i, 1)) * MatriceTrapezi(i, 2) / 2.0
         Next
         '
-        For i = 0 To nLayer - 1
+        For i = 0 To nTrapezi - 1
             r = 0.0
             c = 0.0
-            r = (CampoEn(i, 0) + CampoEn(i, 1)) * CampoEn(i, 2) / 2.0
-            If CampoEn(i, 0) >= CampoEn(i, 1) Then
+            r = (MatriceTrapezi(i, 0) + MatriceTrapezi(i, 1)) * MatriceTrapezi(i, 2) / 2.0
+            If MatriceTrapezi(i, 0) >= MatriceTrapezi(i, 1) Then
                 ' Both branches give the trapezoid centroid depth h(w0+2w1)/(3(w0+w1)) from the
                 ' layer top: w0 = 300, w1 = 100, h = 60 gives 25. A layer with w0 + w1 = 0 makes
                 ' this NaN.
-                c = CampoEn(i, 2) * (CampoEn(i, 0) + 2.0 * CampoEn(i, 1)) / (3.0 * (CampoEn(i, 0) + CampoEn(i, 1)))
+                c = MatriceTrapezi(i, 2) * (MatriceTrapezi(i, 0) + 2.0 * MatriceTrapezi(i, 1)) / (3.0 * (MatriceTrapezi(i, 0) + MatriceTrapezi(i, 1)))
             Else
-                c = CampoEn(i, 2) - CampoEn(i, 2) * (CampoEn(i, 1) + 2.0 * CampoEn(i, 0)) / (3.0 * (CampoEn(i, 0) + CampoEn(i, 1)))
+                c = MatriceTrapezi(i, 2) - MatriceTrapezi(i, 2) * (MatriceTrapezi(i, 1) + 2.0 * MatriceTrapezi(i, 0)) / (3.0 * (MatriceTrapezi(i, 0) + MatriceTrapezi(i, 1)))
             End If
             b += r * (d + c)
-            d += CampoEn(i, 2)
+            d += MatriceTrapezi(i, 2)
         Next
-        ' A zero total area gives a non-finite YEpsMed.
-        YEpsMed = b / a
+        ' A zero total area gives a non-finite Cn.
+        Cn = b / a
         'Fine calcolo asse neutro.
         '
         MCompr = 0.0
         Continua = True
         ' Reset because the centroid loop left d at the total thickness.
         d = 0.0
-        For i = 0 To nLayer - 1
-            If CampoEn(i, 2) = 0.0 Then 'areaEns
+        For i = 0 To nTrapezi - 1
+            If MatriceTrapezi(i, 2) = 0.0 Then 'areaEns
             Else
-                dFrazInc = CampoEn(i, 2) / NTransizioni 'areaEns/n
-                For iX3 = 1 To NTransizioni
+                dFrazInc = MatriceTrapezi(i, 2) / nStriscie 'areaEns/n
+                For iX3 = 1 To nStriscie
                     YY = dFrazInc * (iX3 - 0.5)
-                    EsitoIter = Eps_Delta(SommaAreaEns, dMaxNec, YY + d, Dir, Precisione, DeltaULimElastico, DeltaULimite)
-                    If EsitoIter > 0.0 Then
+                    eps_y = Eps_Delta(Htot, x, YY + d, delta, epsSmax, epsCmax, epsCrif)
+                    If eps_y > 0.0 Then
                         Continua = False
                         Exit For
                     End If
-                    x3 = ComputePayoffLeg(EsitoIter, Eps, Normalizzaz, SfAssiale, Precisione, DeltaULimElastico, DeltaULimite)
-                    HH = CampoEn(i, 0) + (CampoEn(i, 1) - CampoEn(i, 0)) * (YY / CampoEn(i, 2))
-                    MCompr += (d + YY) * HH * dFrazInc * x3
+                    sigmaCls = ComputeConcreteStress(eps_y, sigmaC_max, formaC, ECmodulus, epsSmax, epsCmax, epsCrif)
+                    HH = MatriceTrapezi(i, 0) + (MatriceTrapezi(i, 1) - MatriceTrapezi(i, 0)) * (YY / MatriceTrapezi(i, 2))
+                    MCompr += (d + YY) * HH * dFrazInc * sigmaCls
                 Next iX3
             End If
             If Not Continua Then Exit For
-            d += CampoEn(i, 2)
+            d += MatriceTrapezi(i, 2)
         Next i
         '
-        CeppyMNoto = 0.0
+        Sm = 0.0
         For j = 0 To 7
-            If CampoSig(j, 0) = 0.0 Then
+            If MatriceArmature(j, 0) = 0.0 Then
             Else
-                EpsBarra = Eps_Delta(SommaAreaEns, dMaxNec, CampoSig(j, 1), Dir, Precisione, DeltaULimElastico, DeltaULimite)
-                x3Sig = ComputeSimpleLeg(EpsBarra, ENodo, TipoBarr, dNodo, Precisione, DeltaULimElastico, DeltaULimite)
-                CeppyMNoto += CampoSig(j, 0) * x3Sig * CampoSig(j, 1)
+                EpsBarra = Eps_Delta(Htot, x, MatriceArmature(j, 1), delta, epsSmax, epsCmax, epsCrif)
+                sigmaArm = ComputeSteelStress(EpsBarra, sigmaS_max, formaS, ESmodulus, epsSmax, epsCmax, epsCrif)
+                Sm += MatriceArmature(j, 0) * sigmaArm * MatriceArmature(j, 1)
             End If
         Next j
         '
-        If MuNoto <> 0.0 Then
-            ' Equals MCompr + CeppyMNoto - YEpsMed*MuNoto, e.g. 500 - 15*20 = 200.
-            ComputeWeightedPremium = ((MCompr + CeppyMNoto) / MuNoto - YEpsMed) * MuNoto
+        If Ndato <> 0.0 Then
+            ' Equals MCompr + Sm - Cn*Ndato, e.g. 500 - 15*20 = 200.
+            ComputeMoment = ((MCompr + Sm) / Ndato - Cn) * Ndato
         Else
-            ComputeWeightedPremium = MCompr + CeppyMNoto
+            ComputeMoment = MCompr + Sm
         End If
     End Function
 
 
     ''' <summary>
-    ''' Strain at depth YEns for level dEps in [0, 5], linear in depth at a fixed level. The pieces
+    ''' Strain at depth y for level Delta in [0, 5], linear in depth at a fixed level. The pieces
     ''' meet at 1, 2, 3 and 4, and a boundary value goes to the lower case. At 0 every depth gets
-    ''' DeltaUlimElastico; at 5 every depth gets -DeltaUltimo. Outside [0, 5] the result is 0.0.
+    ''' epsSmax; at 5 every depth gets -epsCrif. Outside [0, 5] the result is 0.0.
     ''' </summary>
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Private Function Eps_Delta(ByVal U As Double, ByVal eNec As Double, ByVal YEns As Double, ByVal dEps As Double, _
-                                       Optional ByVal DeltaUlimElastico As Double = 0.01, _
-                                       Optional ByVal DeltaUlimite As Double = 0.0035, _
-                                       Optional ByVal DeltaUltimo As Double = 0.002) As Double
+    Private Function Eps_Delta(ByVal H As Double, ByVal c As Double, ByVal y As Double, ByVal Delta As Double, _
+                                       Optional ByVal epsSmax As Double = 0.01, _
+                                       Optional ByVal epsCmax As Double = 0.0035, _
+                                       Optional ByVal epsCrif As Double = 0.002) As Double
         '
-        Select Case dEps
+        Select Case Delta
             Case 0.0 To 1.0
-                If U = eNec Then
-                    Eps_Delta = DeltaUlimElastico
+                If H = c Then
+                    Eps_Delta = epsSmax
                 Else
-                    Eps_Delta = DeltaUlimElastico - (U - eNec - YEns) / (U - eNec) * (DeltaUlimElastico * dEps)
+                    Eps_Delta = epsSmax - (H - c - y) / (H - c) * (epsSmax * Delta)
                 End If
             Case 1.0 To 2.0
-                If U = eNec Then
-                    Eps_Delta = DeltaUlimElastico
+                If H = c Then
+                    Eps_Delta = epsSmax
                 Else
-                    Eps_Delta = DeltaUlimElastico - (U - eNec - YEns) / (U - eNec) * (DeltaUlimElastico + DeltaUlimite * (dEps - 1))
+                    Eps_Delta = epsSmax - (H - c - y) / (H - c) * (epsSmax + epsCmax * (Delta - 1))
                 End If
             Case 2.0 To 3.0
-                If U = eNec Then
+                If H = c Then
                     Eps_Delta = 0.0
                 Else
-                    Eps_Delta = -DeltaUlimite + YEns / (U - eNec) * (DeltaUlimite + DeltaUlimElastico * (3.0 - dEps))
+                    Eps_Delta = -epsCmax + y / (H - c) * (epsCmax + epsSmax * (3.0 - Delta))
                 End If
             Case 3.0 To 4.0
-                If U = eNec Then
-                    ' At dEps = 3 exactly the case above matches first, so (dEps - 3) is never
+                If H = c Then
+                    ' At Delta = 3 exactly the case above matches first, so (Delta - 3) is never
                     ' zero here.
-                    Eps_Delta = -DeltaUlimite / ((dEps - 3.0) * U) * ((dEps - 3.0) * U - YEns)
+                    Eps_Delta = -epsCmax / ((Delta - 3.0) * H) * ((Delta - 3.0) * H - y)
                 Else
-                    Eps_Delta = -DeltaUlimite * (U - eNec - YEns) / (U - eNec) * (4.0 - dEps) - DeltaUlimite * (U - YEns) / U * (dEps - 3.0)
+                    Eps_Delta = -epsCmax * (H - c - y) / (H - c) * (4.0 - Delta) - epsCmax * (H - y) / H * (Delta - 3.0)
                 End If
             Case 4.0 To 5.0
-                ' Divides by U, DeltaUlimite and DeltaUltimo, so none may be zero. At dEps = 4
-                ' with U = 500, the strain is -DeltaUlimite at YEns = 0 and 0 at YEns = 500.
-                Eps_Delta = -DeltaUlimite * (U - YEns) / U + -DeltaUltimo * (YEns - U * (DeltaUlimite - DeltaUltimo) / DeltaUlimite) / (U * (1 - (DeltaUlimite - DeltaUltimo) / DeltaUlimite)) * (dEps - 4.0)
+                ' Divides by H, epsCmax and epsCrif, so none may be zero. At Delta = 4
+                ' with H = 500, the strain is -epsCmax at y = 0 and 0 at y = 500.
+                Eps_Delta = -epsCmax * (H - y) / H + -epsCrif * (y - H * (epsCmax - epsCrif) / epsCmax) / (H * (1 - (epsCmax - epsCrif) / epsCmax)) * (Delta - 4.0)
             Case Else
                 Return 0.0
         End Select
     End Function
 
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Public Function ComputePayoffLeg(ByVal ENotaFunSig As Double, ByVal M As Double, ByVal Cleu As Integer, _
-                           Optional ByVal Modulo As Double = 0.0, _
-                           Optional ByVal DeltaULimElastico As Double = 0.01, Optional ByVal DeltaULimite As Double = 0.0035, _
-                           Optional ByVal DeltaUltimo As Double = 0.002) As Double
+    Public Function ComputeConcreteStress(ByVal eps As Double, ByVal sigma_max As Double, ByVal forma As Integer, _
+                           Optional ByVal Emodulus As Double = 0.0, _
+                           Optional ByVal epsSmax As Double = 0.01, Optional ByVal epsCmax As Double = 0.0035, _
+                           Optional ByVal epsCrif As Double = 0.002) As Double
         'questa funzione restituisce il valore delle tensioni
-        Select Case Cleu
+        Select Case forma
             Case 1
-                Select Case ENotaFunSig
-                    Case -DeltaULimite To -DeltaUltimo
-                        ComputePayoffLeg = -M
-                    Case -DeltaUltimo To 0.0
-                        ' Meets the -M plateau at -0.002: 1000*0.002*(1 - 0.5) = 1, and at -0.001
-                        ' it gives -0.75*M. The fixed 250 and 1000 match the plateau only when
-                        ' DeltaUltimo = 0.002.
-                        ComputePayoffLeg = 1000.0 * Math.Abs(ENotaFunSig) * (250.0 * ENotaFunSig + 1.0) * (-M)
+                Select Case eps
+                    Case -epsCmax To -epsCrif
+                        ComputeConcreteStress = -sigma_max
+                    Case -epsCrif To 0.0
+                        ' Meets the -sigma_max plateau at -0.002: 1000*0.002*(1 - 0.5) = 1, and at
+                        ' -0.001 it gives -0.75*sigma_max. The fixed 250 and 1000 match the plateau
+                        ' only when epsCrif = 0.002.
+                        ComputeConcreteStress = 1000.0 * Math.Abs(eps) * (250.0 * eps + 1.0) * (-sigma_max)
                     Case Else
-                        ComputePayoffLeg = 0.0
+                        ComputeConcreteStress = 0.0
                 End Select
             Case 2
-                If ENotaFunSig < 0.0 Then
-                    ' Linear without a cap, so stress goes past -M beyond -DeltaULimite.
-                    ComputePayoffLeg = ENotaFunSig * (M / DeltaULimite)
+                If eps < 0.0 Then
+                    ' Linear without a cap, so stress goes past -sigma_max beyond -epsCmax.
+                    ComputeConcreteStress = eps * (sigma_max / epsCmax)
                 Else
-                    ComputePayoffLeg = 0.0
+                    ComputeConcreteStress = 0.0
                 End If
             Case 3
-                ' Callers pass SfAssiale as Modulo. When it is zero, the slope M/DeltaUltimo meets
-                ' the -M plateau at -DeltaUltimo.
-                If Modulo = 0.0 And DeltaUltimo <> 0.0 Then
-                    Modulo = M / DeltaUltimo
+                ' Callers pass ECmodulus as Emodulus. When it is zero, the slope
+                ' sigma_max/epsCrif meets the -sigma_max plateau at -epsCrif.
+                If Emodulus = 0.0 And epsCrif <> 0.0 Then
+                    Emodulus = sigma_max / epsCrif
                 End If
-                Select Case ENotaFunSig
-                    Case -DeltaULimite To -DeltaUltimo
-                        ComputePayoffLeg = -M
-                    Case -DeltaUltimo To 0.0
-                        ComputePayoffLeg = ENotaFunSig * Modulo
+                Select Case eps
+                    Case -epsCmax To -epsCrif
+                        ComputeConcreteStress = -sigma_max
+                    Case -epsCrif To 0.0
+                        ComputeConcreteStress = eps * Emodulus
                     Case Else
-                        ComputePayoffLeg = 0.0
+                        ComputeConcreteStress = 0.0
                 End Select
             Case Else
-                ComputePayoffLeg = 0.0
+                ComputeConcreteStress = 0.0
         End Select
     End Function
 
     ''' <summary>
-    ''' Bar stress. NormaM 1 is elastic up to Y = MA/DNodo, then ±MA up to ±CEpsY, then 0. NormaM 2
-    ''' is linear with no cap. MA = 400 and DNodo = 200000 give Y = 0.002, and ENota = 0.001 gives
-    ''' 200.
+    ''' Bar stress. forma 1 is elastic up to epssy = sigma_max/Emodulus, then ±sigma_max up to
+    ''' ±epsSmax, then 0. forma 2 is linear with no cap. sigma_max = 400 and Emodulus = 200000 give
+    ''' epssy = 0.002, and eps = 0.001 gives 200.
     ''' </summary>
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Public Function ComputeSimpleLeg(ByVal ENota As Double, ByVal MA As Double, ByVal NormaM As Integer, _
-                           Optional ByVal DNodo As Double = 0.0, _
-                           Optional ByVal CEpsY As Double = 0.01, Optional ByVal DeltaULimElastico As Double = 0.0035, _
-                           Optional ByVal DeltaULimite As Double = 0.002) As Double
+    Public Function ComputeSteelStress(ByVal eps As Double, ByVal sigma_max As Double, ByVal forma As Integer, _
+                           Optional ByVal Emodulus As Double = 0.0, _
+                           Optional ByVal epsSmax As Double = 0.01, Optional ByVal epsCmax As Double = 0.0035, _
+                           Optional ByVal epsCrif As Double = 0.002) As Double
         Dim X As Double
-        Dim Y As Double
+        Dim epssy As Double
         '
-        If DNodo = 0.0 Then
-            Y = 0.0
+        If Emodulus = 0.0 Then
+            epssy = 0.0
         Else
-            Y = MA / DNodo
+            epssy = sigma_max / Emodulus
         End If
-        Select Case NormaM
+        Select Case forma
             Case 1
-                Select Case ENota
-                    ' The first matching range wins. With DNodo = 0, Y is 0, so this case takes
-                    ' every strain in [-CEpsY, 0] and the law is rigid-plastic.
-                    Case -CEpsY To -Y
-                        X = -MA
-                    Case -Y To Y
-                        X = ENota * DNodo
-                    Case Y To CEpsY
-                        X = MA
+                Select Case eps
+                    ' The first matching range wins. With Emodulus = 0, epssy is 0, so this case
+                    ' takes every strain in [-epsSmax, 0] and the law is rigid-plastic.
+                    Case -epsSmax To -epssy
+                        X = -sigma_max
+                    Case -epssy To epssy
+                        X = eps * Emodulus
+                    Case epssy To epsSmax
+                        X = sigma_max
                     Case Else
                         X = 0.0
                 End Select
             Case 2
-                X = ENota * (MA / CEpsY)
+                X = eps * (sigma_max / epsSmax)
             Case Else
                 X = 0.0
         End Select
-        ComputeSimpleLeg = X
+        ComputeSteelStress = X
     End Function
 
     <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
-    Public Function BisectForLevel(ByVal Mu As Double, ByVal CampoEn(,) As Double, ByVal CampoSig(,) As Double, _
-                                ByVal Eps As Double, ByVal ENodo As Double, ByVal Normalizzaz As Integer, _
-                                ByVal TipoBarr As Integer, _
-                               Optional ByVal SfAssiale As Double = 0.0, Optional ByVal dNodo As Double = 0.0, _
-                               Optional ByVal Precisione As Double = 0.01, _
-                               Optional ByVal DeltaULimElastico As Double = 0.0035, Optional ByVal DeltaULimite As Double = 0.002, _
-                               Optional ByVal DeltaUPrec As Double = 0.01, _
-                               Optional ByVal nMaxIteraz As Integer = 20, Optional ByRef Errore As Integer = 0) As Double
-        Dim Eps1 As Double
-        Dim EpsB As Double
-        Dim EpsA As Double
+    Public Function BisectForLevel(ByVal Ndato As Double, ByVal MatriceTrapezi(,) As Double, ByVal MatriceArmature(,) As Double, _
+                                ByVal sigmaC_max As Double, ByVal sigmaS_max As Double, ByVal formaC As Integer, _
+                                ByVal formaS As Integer, _
+                               Optional ByVal ECmodulus As Double = 0.0, Optional ByVal ESmodulus As Double = 0.0, _
+                               Optional ByVal epsSmax As Double = 0.01, _
+                               Optional ByVal epsCmax As Double = 0.0035, Optional ByVal epsCrif As Double = 0.002, _
+                               Optional ByVal errore_su_N As Double = 0.01, _
+                               Optional ByVal nStriscie As Integer = 20, Optional ByRef Errore As Integer = 0) As Double
+        Dim delta As Double
+        Dim deltaB As Double
+        Dim deltaA As Double
         Dim Iter As Integer
-        Dim MuCorr As Double
-        Dim Mu1 As Double
-        Dim Mu0 As Double
+        Dim Nattuale As Double
+        Dim Na As Double
+        Dim Nu As Double
         Dim NMaxIterazioni As Integer = 10000
         '
-        Eps1 = 0.0
-        ' nMaxIteraz here is the strip count per layer (NTransizioni), not an iteration limit.
-        Mu0 = IntegrateExpectedLoss(CampoEn, CampoSig, Eps, ENodo, Normalizzaz, TipoBarr, Eps1, nMaxIteraz, SfAssiale, dNodo, Precisione, DeltaULimElastico, DeltaULimite)
-        EpsA = Eps1
-        Eps1 = 5.0
-        Mu1 = IntegrateExpectedLoss(CampoEn, CampoSig, Eps, ENodo, Normalizzaz, TipoBarr, Eps1, nMaxIteraz, SfAssiale, dNodo, Precisione, DeltaULimElastico, DeltaULimite)
-        EpsB = Eps1
-        ' Bisection needs the result to fall from Dir 0 to Dir 5, so Mu must lie in [Mu1, Mu0].
+        delta = 0.0
+        Nu = ComputeAxialForce(MatriceTrapezi, MatriceArmature, sigmaC_max, sigmaS_max, formaC, formaS, delta, nStriscie, ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif)
+        deltaA = delta
+        delta = 5.0
+        Na = ComputeAxialForce(MatriceTrapezi, MatriceArmature, sigmaC_max, sigmaS_max, formaC, formaS, delta, nStriscie, ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif)
+        deltaB = delta
+        ' Bisection needs the result to fall from delta 0 to delta 5, so Ndato must lie in [Na, Nu].
         ' Outside that range the code is 1.
-        If Mu > Mu0 Or Mu < Mu1 Then
+        If Ndato > Nu Or Ndato < Na Then
             'non ammissibile!!
             Errore = 1
             Return 0.0
         End If
         '
-        If dNodo = 0.0 Then
-            dNodo = 10000000000.0
+        If ESmodulus = 0.0 Then
+            ESmodulus = 10000000000.0
         End If
         Iter = 0
         Do
             Iter += 1
-            Eps1 = (EpsA + EpsB) / 2.0
-            MuCorr = IntegrateExpectedLoss(CampoEn, CampoSig, Eps, ENodo, Normalizzaz, TipoBarr, Eps1, nMaxIteraz, SfAssiale, dNodo, Precisione, DeltaULimElastico, DeltaULimite)
-            If MuCorr > Mu Then
-                EpsA = Eps1
-                Mu0 = MuCorr
+            delta = (deltaA + deltaB) / 2.0
+            Nattuale = ComputeAxialForce(MatriceTrapezi, MatriceArmature, sigmaC_max, sigmaS_max, formaC, formaS, delta, nStriscie, ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif)
+            If Nattuale > Ndato Then
+                deltaA = delta
+                Nu = Nattuale
             End If
-            If MuCorr < Mu Then
-                EpsB = Eps1
-                Mu1 = MuCorr
+            If Nattuale < Ndato Then
+                deltaB = delta
+                Na = Nattuale
             End If
-        Loop Until (Math.Abs(MuCorr - Mu) < Math.Abs(DeltaUPrec)) Or (Iter > NMaxIterazioni)
+        Loop Until (Math.Abs(Nattuale - Ndato) < Math.Abs(errore_su_N)) Or (Iter > NMaxIterazioni)
         If Iter > NMaxIterazioni Then
             Errore = 1
             Return 0.0
         End If
-        ' Rerun at the converged Eps1 with Mu as MuNoto, which gives the moment about the
+        ' Rerun at the converged delta with Ndato, which gives the moment about the
         ' centroid.
-        Return ComputeWeightedPremium(Mu, CampoEn, CampoSig, Eps, ENodo, Normalizzaz, TipoBarr, Eps1, nMaxIteraz, SfAssiale, dNodo, Precisione, DeltaULimElastico, DeltaULimite)
+        Return ComputeMoment(Ndato, MatriceTrapezi, MatriceArmature, sigmaC_max, sigmaS_max, formaC, formaS, delta, nStriscie, ECmodulus, ESmodulus, epsSmax, epsCmax, epsCrif)
     End Function
 
 End Module
