@@ -335,10 +335,10 @@ Partial Public Class ELST_2_VerSezT
         '-----------
         ' Calcola il coefficiente di sicurezza e disegna il dominio
         '-----------
-        Dim iterazioni As Integer = 0
+        Dim causaErrore As Integer = 0
         Dim g As Graphics
         Dim cds As Double
-        TargetValue = VisualizzaCds(iterazioni, cds)
+        TargetValue = VisualizzaCds(causaErrore, cds)
         _isCalculated = True
         _hasResults = False
         ' The three branches differ only in the message. The check passes only when cds is at
@@ -394,28 +394,28 @@ Partial Public Class ELST_2_VerSezT
         MainTabs.SelectedIndex = 1
     End Sub
 
-    Private Function VisualizzaCds(ByRef iterazioni As Integer, ByRef cds As Double) As Double
+    Private Function VisualizzaCds(ByRef causaErrore As Integer, ByRef cds As Double) As Double
         '---------------
         ' Routine di calcolo coeff. di sicurezza
         '---------------
-        Dim dummy, E_sy, E_cu2, Eu_max, TOL, fcd As Double
-        Dim camp_10, camp_20 As Integer
+        Dim dummy, E_cu2, E_c2, Eu_max, TOL, fcd As Double
+        Dim formaC, formaS As Integer
         Dim fyd, fyk As Double
         Dim i, j As Integer
         Dim M_a, N_a As Double
-        Dim AltezzaBarre As Integer
+        Dim nStriscie As Integer
         Dim A, risultato As Double
 
         '=== Impostazione geometria
         For i = 0 To 7
             ' All eight bar rows are always loaded, empty ones included. Area is scaled by 100 and
             ' depth by 10, so 2.5 and 4 become 250 and 40.
-            LayerLimits(i, 0) = _ferriBoxes(i).Area * 100       'converto area in mm
-            LayerLimits(i, 1) = _numericBoxes(i).Valore * 10    'converto in mm
+            BarData(i, 0) = _ferriBoxes(i).Area * 100       'converto area in mm
+            BarData(i, 1) = _numericBoxes(i).Valore * 10    'converto in mm
         Next i
 
         '=== GEOMETRIA STRATI
-        Dim limitiRibaltati As Double(,)
+        Dim barreRibaltate As Double(,)
         Dim altezzaTot As Double
         Dim stratiRibaltati As Double(,)
 
@@ -467,11 +467,11 @@ Partial Public Class ELST_2_VerSezT
         ' Example: A = 25 gives fcd = 0.7055 * 25 / 1.6 ≈ 11.02, stored divided by 1000 as
         ' about 0.0110.
         fcd = 0.7054999999999999 * A / 1.6
-        UnitWeight = fcd / 1000
+        ConcreteStrength = fcd / 1000
         fyk = LookupFactor(cboTipoDiFerro.Text)
-        ' Example: fyk = 450 gives fyd ≈ 391.3 and Cohesion ≈ 0.3913.
+        ' Example: fyk = 450 gives fyd ≈ 391.3 and SteelStrength ≈ 0.3913.
         fyd = fyk / 1.15
-        Cohesion = fyd / 1000
+        SteelStrength = fyd / 1000
         ' With both actions zero, the error is shown and 0 is returned. cds is left as the caller
         ' passed it, so RunCalculation reports a failed check.
         If M_a = 0 AndAlso N_a = 0 Then
@@ -480,21 +480,21 @@ Partial Public Class ELST_2_VerSezT
             '
             dummy = 0
             Eu_max = 0.01
-            E_sy = 0.0035
-            E_cu2 = 0.002
+            E_cu2 = 0.0035
+            E_c2 = 0.002
             '==========================================================================
             '                       IMPOSTAZIONE CAMPIONATURA
             '==========================================================================
-            camp_10 = 1
-            camp_20 = 1
+            formaC = 1
+            formaS = 1
             '
             TOL = 0.01              'tolleranza
             '
-            AltezzaBarre = 40
+            nStriscie = 40
             risultato = 0
             '==========================================================================
             If M_a >= 0 Then
-                cds = Valuation.Engine.PricingMath.SolveForParameter(iterazioni, risultato, LayerData, LayerLimits, M_a, N_a, UnitWeight, Cohesion, FrictionAngle, dummy, Eu_max, E_sy, E_cu2, camp_10, camp_20, TOL, AltezzaBarre)
+                cds = Valuation.Engine.PricingMath.SolveForParameter(causaErrore, risultato, LayerData, BarData, M_a, N_a, ConcreteStrength, SteelStrength, SteelModulus, dummy, Eu_max, E_cu2, E_c2, formaC, formaS, TOL, nStriscie)
             ElseIf M_a < 0 Then
                 '=== Momento negativo: sezione ribaltata
                 M_a = -M_a
@@ -514,24 +514,24 @@ Partial Public Class ELST_2_VerSezT
                 For i = 0 To LayerData.GetUpperBound(0)
                     altezzaTot = altezzaTot + LayerData(i, 2)
                 Next i
-                limitiRibaltati = New Double(7, 1) {}
+                barreRibaltate = New Double(7, 1) {}
                 j = 0
-                ' Bar rows are copied in reverse, so row 0 here comes from row 7 of LayerLimits.
+                ' Bar rows are copied in reverse, so row 0 here comes from row 7 of BarData.
                 For i = 7 To 0 Step -1
-                    limitiRibaltati(j, 0) = LayerLimits(i, 0)
+                    barreRibaltate(j, 0) = BarData(i, 0)
                     ' Depth is re-measured from the opposite face, so the solver sees the section
                     ' upside down. For example, with a total height of 500 mm, a bar at 40 mm
                     ' becomes 460 mm; areas are unchanged.
-                    limitiRibaltati(j, 1) = altezzaTot - LayerLimits(i, 1)
+                    barreRibaltate(j, 1) = altezzaTot - BarData(i, 1)
                     j = j + 1
                 Next i
                 ' Rows i and 7 - i are paired in both columns after the reversal above; the four
                 ' pairs cover each of the eight rows exactly once.
                 For i = 0 To 3
-                    Formatting.NumberFormatter.Swap(limitiRibaltati(i, 0), limitiRibaltati(7 - i, 0))
-                    Formatting.NumberFormatter.Swap(limitiRibaltati(i, 1), limitiRibaltati(7 - i, 1))
+                    Formatting.NumberFormatter.Swap(barreRibaltate(i, 0), barreRibaltate(7 - i, 0))
+                    Formatting.NumberFormatter.Swap(barreRibaltate(i, 1), barreRibaltate(7 - i, 1))
                 Next i
-                cds = Valuation.Engine.PricingMath.SolveForParameter(iterazioni, risultato, stratiRibaltati, limitiRibaltati, M_a, N_a, UnitWeight, Cohesion, FrictionAngle, dummy, Eu_max, E_sy, E_cu2, camp_10, camp_20, TOL, AltezzaBarre)
+                cds = Valuation.Engine.PricingMath.SolveForParameter(causaErrore, risultato, stratiRibaltati, barreRibaltate, M_a, N_a, ConcreteStrength, SteelStrength, SteelModulus, dummy, Eu_max, E_cu2, E_c2, formaC, formaS, TOL, nStriscie)
                 ' The solver worked on the flipped section with a positive moment, so the result
                 ' is negated to carry the sign of the original moment.
                 risultato = -risultato

@@ -19,8 +19,8 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             An = 0
             Sez1 = 1
             ' Row 0 is never written; the scan starts at row 1 with position 0.
-            Zu(Sez1, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Zu(Sez1, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+            Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             ' Each layer adds 100 / SearchStep rows: the steps inside the layer plus its upper
             ' edge. For example, SearchStep 10 and LayerCount 3 fill rows 1 to 31, so Zu and Loa
             ' need at least that many rows.
@@ -28,130 +28,130 @@ Partial Public NotInheritable Class ELST_2_VerSezT
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
                     ' Because / gives a Double, j = 30 in layer i = 2 gives position 2.3.
-                    Zu(Sez1, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Zu(Sez1, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                    Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
                 ' The layer edge i + 1 is written apart from the inner loop, which stops at 100 -
                 ' SearchStep.
-                Zu(Sez1, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Zu(Sez1, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             'sezione fessaurata fase2
             'zuf rappresenta yn di partenza Momento d'inercia e area
             For i As Integer = 0 To 5
                 ' Rows 0 to 5 use whole positions 0 to 5; Iu and Au need at least 7 rows.
-                Iu(i, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Iu(i, 1) = ComputeMoment(Iu(i, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Iu(i, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                Iu(i, 1) = ComputeMoment(Iu(i, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             Next
-            ' Row 6 repeats position 5 with UnitWeight scaled by 0.8 in this call only.
-            Iu(6, 0) = ComputeAxialForce(LayerData, LayerLimits, UnitWeight * 0.8, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Iu(6, 1) = ComputeMoment(Iu(6, 0), LayerData, LayerLimits, UnitWeight, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            ' Row 6 repeats position 5 with ConcreteStrength scaled by 0.8 in this call only.
+            Iu(6, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength * 0.8, SteelStrength, 1, 1, 5, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+            Iu(6, 1) = ComputeMoment(Iu(6, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, 5, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             'inversione della matrice di tensione per avere le posiizoni nello stesso ordine e poi unire
-            Dim dZ2S(LayerData.GetUpperBound(0), 2) As Double
-            Dim efefg As Double
-            Dim dT2 As Integer = 0
-            ' dZ2S holds the rows of LayerData in reverse order, so its row 0 is the last row of
-            ' LayerData.
+            Dim stratiRibaltati(LayerData.GetUpperBound(0), 2) As Double
+            Dim altezzaTot As Double
+            Dim k As Integer = 0
+            ' stratiRibaltati holds the rows of LayerData in reverse order, so its row 0 is the last
+            ' row of LayerData.
             For i As Integer = LayerData.GetUpperBound(0) To 0 Step -1
-                dZ2S(dT2, 0) = LayerData(i, 0)
-                dZ2S(dT2, 1) = LayerData(i, 1)
-                dZ2S(dT2, 2) = LayerData(i, 2)
-                dT2 += 1
+                stratiRibaltati(k, 0) = LayerData(i, 0)
+                stratiRibaltati(k, 1) = LayerData(i, 1)
+                stratiRibaltati(k, 2) = LayerData(i, 2)
+                k += 1
             Next
-            ' efefg is the total of column 2 over every row of LayerData.
-            efefg = 0
+            ' altezzaTot is the total of column 2 over every row of LayerData.
+            altezzaTot = 0
             'totale dell'area delle delle barre esterne all'area di calcolo
             For i As Integer = 0 To LayerData.GetUpperBound(0)
-                efefg += LayerData(i, 2)
+                altezzaTot += LayerData(i, 2)
             Next
             'creazione della matrice delle barre esterne
-            Dim dy4L(7, 1) As Double
-            dT2 = 0
-            ' LayerLimits must have at least 8 rows. A row whose column 0 is 0 gets 0 in column 1.
-            ' Otherwise column 1 holds the rest of the total: efefg 12 with limit 4 gives 8.
+            Dim barreRibaltate(7, 1) As Double
+            k = 0
+            ' BarData must have at least 8 rows. A row whose column 0 is 0 gets 0 in column 1.
+            ' Otherwise column 1 holds the rest of the total: altezzaTot 12 with depth 4 gives 8.
             For a As Integer = 7 To 0 Step -1
-                dy4L(dT2, 0) = LayerLimits(a, 0)
-                If dy4L(dT2, 0) <> 0 Then
-                    dy4L(dT2, 1) = efefg - LayerLimits(a, 1)
-                Else : dy4L(dT2, 1) = 0
+                barreRibaltate(k, 0) = BarData(a, 0)
+                If barreRibaltate(k, 0) <> 0 Then
+                    barreRibaltate(k, 1) = altezzaTot - BarData(a, 1)
+                Else : barreRibaltate(k, 1) = 0
                 End If
-                dT2 += 1
+                k += 1
             Next
-            ' This swap undoes the reversed fill, so row k of dy4L again matches row k of
-            ' LayerLimits.
+            ' This swap undoes the reversed fill, so each row of barreRibaltate again matches the
+            ' same row of BarData.
             For i As Integer = 0 To 3
-                NumberFormatter.Swap(dy4L(i, 0), dy4L(7 - i, 0))
-                NumberFormatter.Swap(dy4L(i, 1), dy4L(7 - i, 1))
+                NumberFormatter.Swap(barreRibaltate(i, 0), barreRibaltate(7 - i, 0))
+                NumberFormatter.Swap(barreRibaltate(i, 1), barreRibaltate(7 - i, 1))
             Next
 
             'parzializzata sezione fessaurata fase2
             'zuf rappresenta yn di partenza Momento d'inercia e area
             An = 0 : Sez1 = 1
-            Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
+            Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
             ' Loa and Au store the second result with its sign flipped, unlike Zu and Iu.
-            Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             For i As Double = 0 To LayerCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                    Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             For i As Integer = 0 To 5
-                Au(i, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Au(i, 1) = -ComputeMoment(Au(i, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, i, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Au(i, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                Au(i, 1) = -ComputeMoment(Au(i, 0), stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             Next
-            Au(6, 0) = ComputeAxialForce(dZ2S, dy4L, UnitWeight * 0.8, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Au(6, 1) = -ComputeMoment(Au(6, 0), dZ2S, dy4L, UnitWeight, Cohesion, 1, 1, 5, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Au(6, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength * 0.8, SteelStrength, 1, 1, 5, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+            Au(6, 1) = -ComputeMoment(Au(6, 0), stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, 5, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
 
         Else
             'scelte ad personam
             'sezione non fessurata fase 1
-            Dim dy4LR(7, 1) As Double
+            Dim barreNulle(7, 1) As Double
             'creazione della matrice delle barre esterne
             For a As Integer = 0 To 7
-                dy4LR(a, 0) = 0
-                dy4LR(a, 1) = 0
+                barreNulle(a, 0) = 0
+                barreNulle(a, 1) = 0
             Next
             An = 0 : Sez1 = 1
-            Zu(Sez1, 0) = ComputeAxialForce(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Zu(Sez1, 0) = ComputeAxialForce(LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+            Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             For i As Double = 0 To LayerCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    Zu(Sez1, 0) = ComputeAxialForce(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Zu(Sez1, 0) = ComputeAxialForce(LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                    Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                Zu(Sez1, 0) = ComputeAxialForce(LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Zu(Sez1, 0) = ComputeAxialForce(LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             Next
             'sezione compresa fase3
             'compressione sezione parzializzata 
-            Dim dZ2S(LayerData.GetUpperBound(0), 2) As Double
-            Dim cT2 As Integer = 0
+            Dim stratiRibaltati(LayerData.GetUpperBound(0), 2) As Double
+            Dim k As Integer = 0
             For i As Integer = LayerData.GetUpperBound(0) To 0 Step -1
-                dZ2S(cT2, 0) = LayerData(i, 0)
-                dZ2S(cT2, 1) = LayerData(i, 1)
-                dZ2S(cT2, 2) = LayerData(i, 2)
-                cT2 += 1
+                stratiRibaltati(k, 0) = LayerData(i, 0)
+                stratiRibaltati(k, 1) = LayerData(i, 1)
+                stratiRibaltati(k, 2) = LayerData(i, 2)
+                k += 1
             Next
             An = 0 : Sez1 = 1
-            Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-            Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, An, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+            Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+            Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             For i As Double = 0 To LayerCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                    Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + j / 100, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                    Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                    Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                Loa(Sez1, 0) = ComputeAxialForce(dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0)
-                Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), dZ2S, dy4LR, UnitWeight, Cohesion, 1, 1, i + 1, 80, 0, FrictionAngle, 0.01, 0.0035, 0.002, 0) / 1000
+                Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
+                Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
             Next
 
         End If

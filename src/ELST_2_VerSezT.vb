@@ -61,14 +61,14 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     Private _diagramBitmap4 As Bitmap
     Private _diagramBitmap5 As Bitmap
     Private _selectedType As String
-    Private UnitWeight As Double
-    Private Cohesion As Double
-    Private FrictionAngle As Double = 206
+    Private ConcreteStrength As Double
+    Private SteelStrength As Double
+    Private SteelModulus As Double = 206
     Private LayerData(2, 2) As Double
     ''' <summary>
     ''' Eight rows (0 to 7) by two columns (0 and 1).
     ''' </summary>
-    Private LayerLimits(7, 1) As Double
+    Private BarData(7, 1) As Double
     Private _isCalculated As Boolean = False
     Private _hasResults As Boolean = False
 
