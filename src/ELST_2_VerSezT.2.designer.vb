@@ -1,7 +1,7 @@
 Partial Class ELST_2_VerSezT
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ConfirmButton As System.Windows.Forms.Button
+    Friend WithEvents PrintButton As System.Windows.Forms.Button
     Friend WithEvents MainTabs As System.Windows.Forms.TabControl
     Friend WithEvents DetailTab As System.Windows.Forms.TabPage
     Friend WithEvents SectionPicture As System.Windows.Forms.PictureBox

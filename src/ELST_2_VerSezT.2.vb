@@ -23,8 +23,8 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     Public WithEvents fraSollecitazioni As System.Windows.Forms.GroupBox
     Friend WithEvents NoteInputBox1 As BoxNumerico.BoxNumerico
     Friend WithEvents NoteInputBox2 As BoxNumerico.BoxNumerico
-    Public WithEvents ShearLabel2 As System.Windows.Forms.Label
-    Public WithEvents ShearLabel1 As System.Windows.Forms.Label
+    Public WithEvents AxialForceLabel As System.Windows.Forms.Label
+    Public WithEvents MomentLabel As System.Windows.Forms.Label
     Friend WithEvents ResultsTab As System.Windows.Forms.TabPage
     Public WithEvents BoxDisegno_Dominio As System.Windows.Forms.PictureBox
     Public WithEvents fraRisultati As System.Windows.Forms.GroupBox
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         _numericBoxes(7) = NumericBoxA
 
         ' Setting SelectedIndex raises SelectedIndexChanged, so this also runs
-        ' RecalculateOnSelectionChange and clears the results at startup.
+        ' ClearResultsOnSelectionChange and clears the results at startup.
         cboTipoDiCls.SelectedIndex = 3
         cboTipoDiFerro.SelectedIndex = 3
 
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         NotaS.Text = ""
     End Sub
 
-    Private Sub RecalculateOnInputChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _
+    Private Sub ClearResultsOnInputChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _
         InputBox1.TextChanged, InputBox2.TextChanged, InputBox3.TextChanged, InputBox4.TextChanged, InputBox5.TextChanged, InputBox6.TextChanged, _
         NumericBoxA.TextChanged, NumericBoxB.TextChanged, NumericBoxC.TextChanged, NumericBoxD.TextChanged, _
         NumericBoxE.TextChanged, NumericBoxF.TextChanged, NumericBoxG.TextChanged, NumericBoxH.TextChanged, _
@@ -220,14 +220,14 @@ Partial Public NotInheritable Class ELST_2_VerSezT
 
     End Sub
 
-    Private Sub RecalculateOnTextChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _
+    Private Sub ClearResultsOnTextChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _
         SteelBoxA.TextChanged, SteelBoxB.TextChanged, SteelBoxC.TextChanged, SteelBoxD.TextChanged, _
         SteelBoxE.TextChanged, SteelBoxF.TextChanged, SteelBoxG.TextChanged, SteelBoxH.TextChanged
         _isCalculated = False
         Call ClearResults()
     End Sub
 
-    Private Sub RecalculateOnSelectionChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged, cboTipoDiCls.SelectedIndexChanged
+    Private Sub ClearResultsOnSelectionChange(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboTipoDiFerro.SelectedIndexChanged, cboTipoDiCls.SelectedIndexChanged
 
         _isCalculated = False
         Call ClearResults()

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     ''' Runs the calculation first so that the result box read further down holds values for the
     ''' current inputs, not for the previous run.
     ''' </summary>
-    Private Sub PrintReport(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ConfirmButton.Click
+    Private Sub PrintReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         Call RunCalculation()
         Dim reportBox As System.Windows.Forms.RichTextBox
         Dim textLength, fileNumber As Integer
@@ -112,9 +112,10 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         Printing.ReportPrinter.PrintText(fileNumber, StringTable.StringTable.GetString(157900))
         Printing.ReportPrinter.PrintIndentedLine(fileNumber, 0, StringTable.StringTable.GetString(157930), True)
         Printing.ReportPrinter.PrintText(fileNumber, StringTable.StringTable.GetString(157962))
-        ' Shear rows are printed with 2 as the sixth argument, where the input rows above use 1.
-        Printing.ReportPrinter.PrintTableRow(fileNumber, 0, ShearLabel1.Text, GetNoteInputBox2().Valore, StringTable.StringTable.GetString(157992), 30, 2, True)
-        Printing.ReportPrinter.PrintTableRow(fileNumber, 0, ShearLabel2.Text, GetNoteInputBox1().Valore, StringTable.StringTable.GetString(158004), 30, 2, True)
+        ' Moment and axial-force rows are printed with 2 as the sixth argument, where the input
+        ' rows above use 1.
+        Printing.ReportPrinter.PrintTableRow(fileNumber, 0, MomentLabel.Text, GetNoteInputBox2().Valore, StringTable.StringTable.GetString(157992), 30, 2, True)
+        Printing.ReportPrinter.PrintTableRow(fileNumber, 0, AxialForceLabel.Text, GetNoteInputBox1().Valore, StringTable.StringTable.GetString(158004), 30, 2, True)
 
         Printing.ReportPrinter.PrintBlankLines(fileNumber, 1)
         Printing.ReportPrinter.PrintText(fileNumber, StringTable.StringTable.GetString(158012))
@@ -155,7 +156,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
         Shell(Formatting.NumberFormatter.EditorPath & StringTable.StringTable.GetString(158294) & Formatting.NumberFormatter.WorkPath & StringTable.StringTable.GetString(158300), AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub OnCloseClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdEsci.Click
+    Private Sub OnCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEsci.Click
         Close()
     End Sub
 

@@ -6,7 +6,7 @@ Partial Class ELST_2_VerSezT
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ConfirmButton = New System.Windows.Forms.Button
+        Me.PrintButton = New System.Windows.Forms.Button
         Me.MainTabs = New System.Windows.Forms.TabControl
         Me.DetailTab = New System.Windows.Forms.TabPage
         Me.SectionPicture = New System.Windows.Forms.PictureBox
@@ -64,8 +64,8 @@ Partial Class ELST_2_VerSezT
         Me.NotaS = New System.Windows.Forms.Label
         Me.NoteInputBox1 = New BoxNumerico.BoxNumerico
         Me.NoteInputBox2 = New BoxNumerico.BoxNumerico
-        Me.ShearLabel2 = New System.Windows.Forms.Label
-        Me.ShearLabel1 = New System.Windows.Forms.Label
+        Me.AxialForceLabel = New System.Windows.Forms.Label
+        Me.MomentLabel = New System.Windows.Forms.Label
         Me.ResultsTab = New System.Windows.Forms.TabPage
         Me.BoxDisegno_Dominio = New System.Windows.Forms.PictureBox
         Me.fraRisultati = New System.Windows.Forms.GroupBox
@@ -88,16 +88,16 @@ Partial Class ELST_2_VerSezT
         Me.fraRisultati.SuspendLayout()
         Me.SuspendLayout()
         '
-        'ConfirmButton
+        'PrintButton
         '
-        Me.ConfirmButton.BackColor = System.Drawing.Color.BlanchedAlmond
-        Me.ConfirmButton.BackgroundImage = My.Resources.Resources.Printer
-        Me.ConfirmButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.ConfirmButton.Location = New System.Drawing.Point(952, 226)
-        Me.ConfirmButton.Name = "cmdStampare"
-        Me.ConfirmButton.Size = New System.Drawing.Size(64, 48)
-        Me.ConfirmButton.TabIndex = 7
-        Me.ConfirmButton.UseVisualStyleBackColor = False
+        Me.PrintButton.BackColor = System.Drawing.Color.BlanchedAlmond
+        Me.PrintButton.BackgroundImage = My.Resources.Resources.Printer
+        Me.PrintButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.PrintButton.Location = New System.Drawing.Point(952, 226)
+        Me.PrintButton.Name = "cmdStampare"
+        Me.PrintButton.Size = New System.Drawing.Size(64, 48)
+        Me.PrintButton.TabIndex = 7
+        Me.PrintButton.UseVisualStyleBackColor = False
         '
         'MainTabs
         '
@@ -992,8 +992,8 @@ Partial Class ELST_2_VerSezT
         Me.fraSollecitazioni.Controls.Add(Me.NotaS)
         Me.fraSollecitazioni.Controls.Add(Me.NoteInputBox1)
         Me.fraSollecitazioni.Controls.Add(Me.NoteInputBox2)
-        Me.fraSollecitazioni.Controls.Add(Me.ShearLabel2)
-        Me.fraSollecitazioni.Controls.Add(Me.ShearLabel1)
+        Me.fraSollecitazioni.Controls.Add(Me.AxialForceLabel)
+        Me.fraSollecitazioni.Controls.Add(Me.MomentLabel)
         Me.fraSollecitazioni.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fraSollecitazioni.ForeColor = System.Drawing.Color.Blue
         Me.fraSollecitazioni.Location = New System.Drawing.Point(489, 169)
@@ -1059,33 +1059,33 @@ Partial Class ELST_2_VerSezT
         Me.NoteInputBox2.ValoreMassimo = 100000000
         Me.NoteInputBox2.ValoreMinimo = -100000000
         '
-        'ShearLabel2
+        'AxialForceLabel
         '
-        Me.ShearLabel2.BackColor = System.Drawing.Color.Transparent
-        Me.ShearLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ShearLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShearLabel2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ShearLabel2.Location = New System.Drawing.Point(16, 44)
-        Me.ShearLabel2.Name = "sS2"
-        Me.ShearLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ShearLabel2.Size = New System.Drawing.Size(140, 18)
-        Me.ShearLabel2.TabIndex = 3
-        Me.ShearLabel2.Text = "Forza sollecitante N (N):"
-        Me.ShearLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.AxialForceLabel.BackColor = System.Drawing.Color.Transparent
+        Me.AxialForceLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.AxialForceLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AxialForceLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.AxialForceLabel.Location = New System.Drawing.Point(16, 44)
+        Me.AxialForceLabel.Name = "sS2"
+        Me.AxialForceLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.AxialForceLabel.Size = New System.Drawing.Size(140, 18)
+        Me.AxialForceLabel.TabIndex = 3
+        Me.AxialForceLabel.Text = "Forza sollecitante N (N):"
+        Me.AxialForceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'ShearLabel1
+        'MomentLabel
         '
-        Me.ShearLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.ShearLabel1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ShearLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShearLabel1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ShearLabel1.Location = New System.Drawing.Point(16, 20)
-        Me.ShearLabel1.Name = "sS1"
-        Me.ShearLabel1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.ShearLabel1.Size = New System.Drawing.Size(140, 18)
-        Me.ShearLabel1.TabIndex = 2
-        Me.ShearLabel1.Text = "Momento flettente M (Nm):"
-        Me.ShearLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MomentLabel.BackColor = System.Drawing.Color.Transparent
+        Me.MomentLabel.Cursor = System.Windows.Forms.Cursors.Default
+        Me.MomentLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MomentLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.MomentLabel.Location = New System.Drawing.Point(16, 20)
+        Me.MomentLabel.Name = "sS1"
+        Me.MomentLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MomentLabel.Size = New System.Drawing.Size(140, 18)
+        Me.MomentLabel.TabIndex = 2
+        Me.MomentLabel.Text = "Momento flettente M (Nm):"
+        Me.MomentLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'ResultsTab
         '
@@ -1224,7 +1224,7 @@ Partial Class ELST_2_VerSezT
         Me.ClientSize = New System.Drawing.Size(1028, 565)
         Me.ControlBox = False
         Me.Controls.Add(Me.NoteLabel2)
-        Me.Controls.Add(Me.ConfirmButton)
+        Me.Controls.Add(Me.PrintButton)
         Me.Controls.Add(Me.MainTabs)
         Me.Controls.Add(Me.cmdEsci)
         Me.Controls.Add(Me.cmdCalcola)

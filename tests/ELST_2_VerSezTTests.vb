@@ -130,7 +130,7 @@ Public Class ELST_2_VerSezTTests
                 Rettangolare(f)
                 f.NoteInputBox2.Valore = 10
                 f.NoteInputBox1.Valore = -400
-                Modali.Esegui(Sub() f.ConfirmButton.PerformClick())
+                Modali.Esegui(Sub() f.PrintButton.PerformClick())
                 Dim relazione As String = File.ReadAllText(cartella & "[156608]")
                 Assert.Contains("[156822]Rettangolare", relazione)
                 Assert.Matches("\[157562\]2F12 +4,0", relazione)
