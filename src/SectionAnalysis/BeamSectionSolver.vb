@@ -13,7 +13,7 @@ Namespace Global.SectionAnalysis
 
             ' values: 1 bottom width, 2 web width, 3 top width, 4 height, 5 bottom flange
             ' thickness, 6 top flange thickness, odd 7..21 bar areas, even 8..22 bar ordinates
-            ' from the bottom, 23 axisX, 24 axisY, 25 torsion. results: 1..3 neutral axis and
+            ' from the bottom, 23 moment, 24 axialForce, 25 shear. results: 1..3 neutral axis and
             ' offsets (or -1 and edge stresses), 4..11 bar stresses by slot, 12 and 13 extremes,
             ' 14 largest shear flow, 15 mean stress, so results must reach index 15. Error codes:
             ' 1 geometry, 4 negative bar area, 2 no steel, 3 bar too near an edge. The checks run
@@ -32,7 +32,7 @@ Namespace Global.SectionAnalysis
             Dim homogArea, homogStatic, homogCentroid, homogInertia As Double
             Dim barKernLower, barKernUpper, homogKernLower, homogKernUpper As Double
 
-            Dim axisX, axisY, torsion As Double
+            Dim moment, axialForce, shear As Double
             Dim rotated As Boolean
 
             Dim reactingStatic, reactingInertia, reducedInertia, reactingCentroid As Double
@@ -50,9 +50,9 @@ Namespace Global.SectionAnalysis
             Next i
 
 
-            axisX = values(23)      'Asse x
-            axisY = values(24)      'Asse y
-            torsion = values(25)    'Torsione
+            moment = values(23)      'Momento
+            axialForce = values(24)      'Sforzo normale
+            shear = values(25)    'Taglio
 
             bottomWidth = values(1)
             webWidth = values(2)        'spessore
@@ -164,7 +164,7 @@ Namespace Global.SectionAnalysis
             Next i
 
             '******************* CALCOLO SEMPLIFICATO *********************************
-            If (axisX = 0 And axisY = 0 And torsion = 0) Then
+            If (moment = 0 And axialForce = 0 And shear = 0) Then
                 ' Returns with results(0) = 0; results(15) is already 0 from the clearing loop.
                 results(1) = 0
                 results(2) = 0
@@ -233,31 +233,31 @@ Namespace Global.SectionAnalysis
             '*********************************************************************
             ' asse neutro al di sotto della sezione
             '*********************************************************************
-            If (axisY > 0 And axisX / axisY - (barCentroid - concreteCentroid) >= (-barKernLower) And axisX / axisY - (barCentroid - concreteCentroid) <= barKernUpper) Then
+            If (axialForce > 0 And moment / axialForce - (barCentroid - concreteCentroid) >= (-barKernLower) And moment / axialForce - (barCentroid - concreteCentroid) <= barKernUpper) Then
 
                 ' Whole bar group on one side: the eccentricity measured from the bar centroid,
-                ' axisX / axisY - (barCentroid - concreteCentroid), lies within [-barKernLower,
-                ' barKernUpper]. Only the bars resist here, so the edge stresses results(2),
-                ' results(3) and the mean stress results(15) are 0. results(1) = -1 marks a
-                ' neutral axis outside the section.
+                ' moment / axialForce - (barCentroid - concreteCentroid), lies within
+                ' [-barKernLower, barKernUpper]. Only the bars resist here, so the edge stresses
+                ' results(2), results(3) and the mean stress results(15) are 0. results(1) = -1
+                ' marks a neutral axis outside the section.
                 results(1) = -1        ' Asse x sempre considerato, solo y nullo
                 results(2) = 0
                 results(3) = 0
                 results(15) = 0
 
                 For i = 1 To 8
-                    ' Both arms evaluate the same line, axisY / totalBarArea + k * (barPos -
+                    ' Both arms evaluate the same line, axialForce / totalBarArea + k * (barPos -
                     ' barCentroid), because -k * (barCentroid - y) equals k * (y - barCentroid);
                     ' the comparison never changes the value. Slots with zero area report 0.
                     If (barPos(i) <= barCentroid) Then
                         If (barArea(i) <> 0) Then
-                            results(i + 3) = axisY / totalBarArea - axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - barPos(i))
+                            results(i + 3) = axialForce / totalBarArea - axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - barPos(i))
                         Else
                             results(i + 3) = 0
                         End If
                     Else
                         If (barArea(i) <> 0) Then
-                            results(i + 3) = axisY / totalBarArea + axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barPos(i) - barCentroid)
+                            results(i + 3) = axialForce / totalBarArea + axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barPos(i) - barCentroid)
                         Else
                             results(i + 3) = 0
                         End If
@@ -268,35 +268,35 @@ Namespace Global.SectionAnalysis
                     ' Stress at the ordinate returned by NumberFormatter.MinValue(barPos, 0, 0);
                     ' both arms give the same value. This branch returns before ExtremeValues, so
                     ' results(12) and results(13) are set only here.
-                    results(12) = axisY / totalBarArea - axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - NumberFormatter.MinValue(barPos, 0, 0))
+                    results(12) = axialForce / totalBarArea - axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - NumberFormatter.MinValue(barPos, 0, 0))
                 Else
-                    results(12) = axisY / totalBarArea + axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (NumberFormatter.MinValue(barPos, 0, 0) - barCentroid)
+                    results(12) = axialForce / totalBarArea + axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (NumberFormatter.MinValue(barPos, 0, 0) - barCentroid)
                 End If
                 '-------------
                 If (NumberFormatter.MaxValue(barPos) <= homogCentroid) Then
-                    results(13) = axisY / totalBarArea - axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - NumberFormatter.MaxValue(barPos))
+                    results(13) = axialForce / totalBarArea - axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - NumberFormatter.MaxValue(barPos))
                 Else
-                    results(13) = axisY / totalBarArea + axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (NumberFormatter.MaxValue(barPos) - barCentroid)
+                    results(13) = axialForce / totalBarArea + axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (NumberFormatter.MaxValue(barPos) - barCentroid)
                 End If
 
                 '----------------- calcolo tagli ----------------------------------
-                If (torsion <> 0) Then
+                If (shear <> 0) Then
                     ' Each part is sampled at 31 evenly spaced ordinates with both ends included;
-                    ' bottomThickness 10 gives 0, 0.333..., 10. Each flow is -torsion times the
+                    ' bottomThickness 10 gives 0, 0.333..., 10. Each flow is -shear times the
                     ' static moment below the ordinate, over the inertia times the width of the
                     ' part being sampled. In this branch only bars enter, through BarsStaticMoment
                     ' and barInertia, to match the bar-only stresses above.
                     For i = 1 To 31
                         ordinate = bottomThickness * (i - 1) / 30
-                        lowerFlow(i) = -torsion * BarsStaticMoment(barCentroid, ordinate, barArea, barPos) / (barInertia * bottomWidth)
+                        lowerFlow(i) = -shear * BarsStaticMoment(barCentroid, ordinate, barArea, barPos) / (barInertia * bottomWidth)
                     Next i
                     For i = 1 To 31
                         ordinate = bottomThickness + (height - bottomThickness - topThickness) * (i - 1) / 30
-                        webFlow(i) = -torsion * BarsStaticMoment(barCentroid, ordinate, barArea, barPos) / (barInertia * webWidth)
+                        webFlow(i) = -shear * BarsStaticMoment(barCentroid, ordinate, barArea, barPos) / (barInertia * webWidth)
                     Next i
                     For i = 1 To 31
                         ordinate = height - topThickness + topThickness * (i - 1) / 30
-                        upperFlow(i) = -torsion * BarsStaticMoment(barCentroid, ordinate, barArea, barPos) / (barInertia * topWidth)
+                        upperFlow(i) = -shear * BarsStaticMoment(barCentroid, ordinate, barArea, barPos) / (barInertia * topWidth)
                     Next i
                     Call NumberFormatter.FindMaximum(lowerFlow, 30, shearLower, temp, dummyIndex, dummyIndex)
                     Call NumberFormatter.FindMaximum(webFlow, 30, shearWeb, temp, dummyIndex, dummyIndex)
@@ -321,26 +321,26 @@ Namespace Global.SectionAnalysis
             '*********************************************************************
             ' asse neutro al di sopra della sezione
             '*********************************************************************
-            If (axisY < 0 And axisX / axisY - (homogCentroid - concreteCentroid) >= (-homogKernLower) And axisX / axisY - (homogCentroid - concreteCentroid) <= homogKernUpper) Then
+            If (axialForce < 0 And moment / axialForce - (homogCentroid - concreteCentroid) >= (-homogKernLower) And moment / axialForce - (homogCentroid - concreteCentroid) <= homogKernUpper) Then
                 ' Whole homogenized section reacting, with the eccentricity inside the homogenized
                 ' kern. results(2) is the stress at the bottom edge (distance homogCentroid below
                 ' the centroid), results(3) is the stress at the top edge, and results(15) is the
-                ' mean stress axisY / homogArea. Steel stresses are these concrete stresses times
-                ' ModularRatio.
+                ' mean stress axialForce / homogArea. Steel stresses are these concrete stresses
+                ' times ModularRatio.
                 results(1) = -1        ' Asse x sempre considerato, solo y nullo
-                results(2) = axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * homogCentroid  'distanza y1X
-                results(3) = axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (height - homogCentroid)  'distanza y2X
-                results(15) = axisY / homogArea
+                results(2) = axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * homogCentroid  'distanza y1X
+                results(3) = axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (height - homogCentroid)  'distanza y2X
+                results(15) = axialForce / homogArea
                 For i = 1 To 8
                     If (barPos(i) <= homogCentroid) Then
                         If (barArea(i) <> 0) Then
-                            results(i + 3) = NumberFormatter.ModularRatio * (axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - barPos(i)))
+                            results(i + 3) = NumberFormatter.ModularRatio * (axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - barPos(i)))
                         Else
                             results(i + 3) = 0
                         End If
                     Else
                         If (barArea(i) <> 0) Then
-                            results(i + 3) = NumberFormatter.ModularRatio * (axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (barPos(i) - homogCentroid))
+                            results(i + 3) = NumberFormatter.ModularRatio * (axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (barPos(i) - homogCentroid))
                         Else
                             results(i + 3) = 0
                         End If
@@ -348,33 +348,33 @@ Namespace Global.SectionAnalysis
                 Next i
                 '----------------------
                 If (NumberFormatter.MinValue(barPos, 0, 0) <= homogCentroid) Then
-                    results(12) = NumberFormatter.ModularRatio * (axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - NumberFormatter.MinValue(barPos, 0, 0)))
+                    results(12) = NumberFormatter.ModularRatio * (axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - NumberFormatter.MinValue(barPos, 0, 0)))
                 Else
-                    results(12) = NumberFormatter.ModularRatio * (axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (NumberFormatter.MinValue(barPos, 0, 0) - homogCentroid))
+                    results(12) = NumberFormatter.ModularRatio * (axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (NumberFormatter.MinValue(barPos, 0, 0) - homogCentroid))
                 End If
                 '----------------------
                 If (NumberFormatter.MaxValue(barPos) <= homogCentroid) Then
-                    results(13) = NumberFormatter.ModularRatio * (axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - NumberFormatter.MaxValue(barPos)))
+                    results(13) = NumberFormatter.ModularRatio * (axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - NumberFormatter.MaxValue(barPos)))
                 Else
-                    results(13) = NumberFormatter.ModularRatio * (axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (NumberFormatter.MaxValue(barPos) - homogCentroid))
+                    results(13) = NumberFormatter.ModularRatio * (axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (NumberFormatter.MaxValue(barPos) - homogCentroid))
                 End If
                 '-------------
 
                 '----------------- calcolo tagli ----------------------------------
-                If (torsion <> 0) Then
+                If (shear <> 0) Then
                     ' Same sampling as the bar-only branch, but the static moment includes
                     ' concrete and transformed bars and is divided by homogInertia.
                     For i = 1 To 31
                         ordinate = bottomThickness * (i - 1) / 30
-                        lowerFlow(i) = -torsion * ShearStaticMoment(homogCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (homogInertia * bottomWidth)
+                        lowerFlow(i) = -shear * ShearStaticMoment(homogCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (homogInertia * bottomWidth)
                     Next i
                     For i = 1 To 31
                         ordinate = bottomThickness + (height - bottomThickness - topThickness) * (i - 1) / 30
-                        webFlow(i) = -torsion * ShearStaticMoment(homogCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (homogInertia * webWidth)
+                        webFlow(i) = -shear * ShearStaticMoment(homogCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (homogInertia * webWidth)
                     Next i
                     For i = 1 To 31
                         ordinate = height - topThickness + topThickness * (i - 1) / 30
-                        upperFlow(i) = -torsion * ShearStaticMoment(homogCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (homogInertia * topWidth)
+                        upperFlow(i) = -shear * ShearStaticMoment(homogCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (homogInertia * topWidth)
                     Next i
                     Call NumberFormatter.FindMaximum(lowerFlow, 30, shearLower, temp, dummyIndex, dummyIndex)
                     Call NumberFormatter.FindMaximum(webFlow, 30, shearWeb, temp, dummyIndex, dummyIndex)
@@ -409,11 +409,11 @@ Namespace Global.SectionAnalysis
             rotated = False
             ' Large-eccentricity compression: the section is flipped upside down, so the solver
             ' below always grows the reacting zone upward from the bottom edge. The flanges swap,
-            ' slot i trades places with slot 9 - i and its ordinate becomes height - y, and axisX
+            ' slot i trades places with slot 9 - i and its ordinate becomes height - y, and moment
             ' changes sign. For example, with height 50, a bar at 5 in slot 1 ends up in slot 8 at
             ' 45. Concrete, bar and homogenized totals are then recomputed for the flipped shape;
             ' barInertia, homogInertia and the kern values keep their unflipped values.
-            If (axisY < 0 And axisX / axisY - (homogCentroid - concreteCentroid) > homogKernUpper) Then
+            If (axialForce < 0 And moment / axialForce - (homogCentroid - concreteCentroid) > homogKernUpper) Then
                 rotated = True
                 'rotazione
                 Call NumberFormatter.Swap(topWidth, bottomWidth)
@@ -424,7 +424,7 @@ Namespace Global.SectionAnalysis
                     barPos(i) = height - barPos(8 - i + 1)
                     barPos(8 - i + 1) = height - temp
                 Next i
-                axisX = -axisX
+                moment = -moment
                 '-------------------------
                 concreteStatic = bottomWidth * height ^ 2 / 2 - (bottomWidth - webWidth) * (height - bottomThickness - topThickness) * (height - topThickness + bottomThickness) / 2 - (bottomWidth - topWidth) * topThickness * (height - topThickness / 2)
                 concreteArea = bottomWidth * height - (bottomWidth - webWidth) * (height - topThickness - bottomThickness) - (bottomWidth - topWidth) * topThickness
@@ -448,10 +448,10 @@ Namespace Global.SectionAnalysis
             '-----
             'calcolo delle distanze complementari dal centroide della sezione reagente
             '-----
-            If (axisY > 0 And axisX / axisY - (barCentroid - concreteCentroid) < (-barKernLower)) Then
+            If (axialForce > 0 And moment / axialForce - (barCentroid - concreteCentroid) < (-barKernLower)) Then
                 ' Same flip, here for tension with an eccentricity beyond the lower bar kern. This
-                ' test needs axisY > 0 and the flip above needs axisY < 0, so at most one flip
-                ' runs.
+                ' test needs axialForce > 0 and the flip above needs axialForce < 0, so at most one
+                ' flip runs.
                 rotated = True
                 'rotazione
                 Call NumberFormatter.Swap(topWidth, bottomWidth)
@@ -462,7 +462,7 @@ Namespace Global.SectionAnalysis
                     barPos(i) = height - barPos(8 - i + 1)
                     barPos(8 - i + 1) = height - temp
                 Next i
-                axisX = -axisX
+                moment = -moment
                 '-------------------------
                 concreteStatic = bottomWidth * height ^ 2 / 2 - (bottomWidth - webWidth) * (height - bottomThickness - topThickness) * (height - topThickness + bottomThickness) / 2 - (bottomWidth - topWidth) * topThickness * (height - topThickness / 2)
                 concreteArea = bottomWidth * height - (bottomWidth - webWidth) * (height - topThickness - bottomThickness) - (bottomWidth - topWidth) * topThickness
@@ -489,14 +489,14 @@ Namespace Global.SectionAnalysis
 
             Do
                 midPoint = (lowerBound + upperBound) / 2
-                If ((axisX / axisY + concreteCentroid - midPoint) * ReactingStaticMoment(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) -
+                If ((moment / axialForce + concreteCentroid - midPoint) * ReactingStaticMoment(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) -
                    BeamSectionSolver.ReactingInertia(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) = 0 Or Math.Abs(upperBound - lowerBound) <= 0.0001) Then
                     neutralAxis = midPoint
                     Exit Do
                 End If
 
-                If ((axisX / axisY + concreteCentroid - midPoint) * ReactingStaticMoment(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) -
-                  BeamSectionSolver.ReactingInertia(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos)) * ((axisX / axisY + concreteCentroid - lowerBound) * ReactingStaticMoment(lowerBound, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) -
+                If ((moment / axialForce + concreteCentroid - midPoint) * ReactingStaticMoment(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) -
+                  BeamSectionSolver.ReactingInertia(midPoint, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos)) * ((moment / axialForce + concreteCentroid - lowerBound) * ReactingStaticMoment(lowerBound, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) -
                   BeamSectionSolver.ReactingInertia(lowerBound, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos)) > 0 Then
                     lowerBound = midPoint
                 Else
@@ -509,30 +509,30 @@ Namespace Global.SectionAnalysis
             reactingInertia = BeamSectionSolver.ReactingInertia(neutralAxis, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos)
 
             '******************** CALCOLO YFG *******************************************
-            If (Math.Abs(axisY) <> 1) Then
-                ' When axisY is exactly 1 or -1, the offset and the bar stresses are scaled by
-                ' axisX and reactingInertia instead of axisY and reactingStatic. results(15) is
-                ' axisY over the reacting area, including ModularRatio times all bar areas, and
-                ' only non-positive values are kept.
-                neutralOffset = axisY * (-neutralAxis) / reactingStatic
-                results(15) = axisY / ReactingArea(neutralAxis, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea)
+            If (Math.Abs(axialForce) <> 1) Then
+                ' When axialForce is exactly 1 or -1, the offset and the bar stresses are scaled
+                ' by moment and reactingInertia instead of axialForce and reactingStatic.
+                ' results(15) is axialForce over the reacting area, including ModularRatio times
+                ' all bar areas, and only non-positive values are kept.
+                neutralOffset = axialForce * (-neutralAxis) / reactingStatic
+                results(15) = axialForce / ReactingArea(neutralAxis, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea)
                 If (results(15) > 0) Then
                     results(15) = 0
                 End If
             Else
-                neutralOffset = axisX * (-neutralAxis) / reactingInertia
+                neutralOffset = moment * (-neutralAxis) / reactingInertia
                 results(15) = 0
             End If
 
             For i = 1 To 8
                 If (barArea(i) <> 0) Then
-                    If (Math.Abs(axisY) <> 1) Then
+                    If (Math.Abs(axialForce) <> 1) Then
                         ' Bar stress is linear in the distance from the neutral axis: it is zero
                         ' at y = neutralAxis, and bars on opposite sides have opposite signs.
-                        results(3 + i) = NumberFormatter.ModularRatio * axisY * (barPos(i) - neutralAxis) / reactingStatic
+                        results(3 + i) = NumberFormatter.ModularRatio * axialForce * (barPos(i) - neutralAxis) / reactingStatic
                         barStress(i) = results(3 + i)
                     Else
-                        results(3 + i) = NumberFormatter.ModularRatio * axisX * (barPos(i) - neutralAxis) / reactingInertia
+                        results(3 + i) = NumberFormatter.ModularRatio * moment * (barPos(i) - neutralAxis) / reactingInertia
                         barStress(i) = results(3 + i)
                     End If
                 Else
@@ -548,20 +548,20 @@ Namespace Global.SectionAnalysis
             reducedInertia = reactingInertia - ReactingArea(neutralAxis, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea) * (neutralAxis - reactingCentroid) ^ 2
 
             '----------------- calcolo Cf x,y----------------------------------
-            If (torsion <> 0) Then
+            If (shear <> 0) Then
                 ' The flows use PartialStaticMoment, where concrete beyond the neutral axis adds
                 ' nothing, and reducedInertia about the reacting zone's centroid.
                 For i = 1 To 31
                     ordinate = bottomThickness * (i - 1) / 30
-                    lowerFlow(i) = -torsion * PartialStaticMoment(neutralAxis, reactingCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (reducedInertia * bottomWidth)
+                    lowerFlow(i) = -shear * PartialStaticMoment(neutralAxis, reactingCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (reducedInertia * bottomWidth)
                 Next i
                 For i = 1 To 31
                     ordinate = bottomThickness + (height - bottomThickness - topThickness) * (i - 1) / 30
-                    webFlow(i) = -torsion * PartialStaticMoment(neutralAxis, reactingCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (reducedInertia * webWidth)
+                    webFlow(i) = -shear * PartialStaticMoment(neutralAxis, reactingCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (reducedInertia * webWidth)
                 Next i
                 For i = 1 To 31
                     ordinate = height - topThickness + topThickness * (i - 1) / 30
-                    upperFlow(i) = -torsion * PartialStaticMoment(neutralAxis, reactingCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (reducedInertia * topWidth)
+                    upperFlow(i) = -shear * PartialStaticMoment(neutralAxis, reactingCentroid, ordinate, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea, barPos) / (reducedInertia * topWidth)
                 Next i
                 Call NumberFormatter.FindMaximum(lowerFlow, 30, shearLower, temp, dummyIndex, dummyIndex)
                 Call NumberFormatter.FindMaximum(webFlow, 30, shearWeb, temp, dummyIndex, dummyIndex)
@@ -620,7 +620,7 @@ Namespace Global.SectionAnalysis
         Public Sub SolveAnnularSection(ByRef values() As Double, ByRef results() As Double)
 
             ' values: 1 diameter, 2 void diameter (0 for solid), 3 and 5 ring areas, 4 and 6 ring
-            ' diameters, 7..22 bars as in the flanged case, 23 axisX, 24 axisY. torsion is not
+            ' diameters, 7..22 bars as in the flanged case, 23 moment, 24 axialForce. shear is not
             ' read and stays 0. results: 0 error code (1 geometry, 3 ring or bar placement, 2 no
             ' steel), 1..3 neutral axis and offsets, ring point stresses, 8..15 bar stresses, 16
             ' and 17 extremes. Ring stresses go to slots 2..5 in the bars-only branch and to 4..7
@@ -635,7 +635,7 @@ Namespace Global.SectionAnalysis
             Dim homogArea, homogStatic, homogCentroid, homogInertia As Double
             Dim barKernLower, barKernUpper, homogKernLower, homogKernUpper As Double
 
-            Dim axisX, axisY, torsion As Double
+            Dim moment, axialForce, shear As Double
             Dim rotated As Boolean
             Dim temp As Double
 
@@ -674,8 +674,8 @@ Namespace Global.SectionAnalysis
             barPos(7) = values(20)
             barArea(8) = values(21)
             barPos(8) = values(22)
-            axisX = values(23)      'Asse x
-            axisY = values(24)      'Asse y
+            moment = values(23)      'Momento
+            axialForce = values(24)      'Sforzo normale
 
             '************************ CONTROLLO DATI ***********************************
             If (diameter <= 0) Then
@@ -819,8 +819,8 @@ Namespace Global.SectionAnalysis
                     barPos(i) = 0
                 End If
             Next i
-            'calcolo delle sollecitazioni dovute ad asse x, asse y, torsione se = 0
-            If (axisX = 0 And axisY = 0 And torsion = 0) Then
+            'calcolo delle sollecitazioni dovute a momento, sforzo normale, taglio se = 0
+            If (moment = 0 And axialForce = 0 And shear = 0) Then
                 ' Results 1..19 are zeroed, so results must reach index 19.
                 For i = 1 To 19
                     results(i) = 0
@@ -872,7 +872,7 @@ Namespace Global.SectionAnalysis
             '*********************************************************************
             ' asse neutro al di sotto della sezione
             '*********************************************************************
-            If (axisY > 0 And (axisX / axisY - (barCentroid - concreteCentroid)) >= (-barKernLower) And (axisX / axisY - (barCentroid - concreteCentroid)) <= barKernUpper) Then
+            If (axialForce > 0 And (moment / axialForce - (barCentroid - concreteCentroid)) >= (-barKernLower) And (moment / axialForce - (barCentroid - concreteCentroid)) <= barKernUpper) Then
                 ' Bars-only branch as in the flanged case. Each used ring reports stresses at its
                 ' lowest and highest points, (D - dr) / 2 and (D + dr) / 2, in slots 2i and 2i +
                 ' 1; ring 1 writes over the zeros just put in 2 and 3.
@@ -883,13 +883,13 @@ Namespace Global.SectionAnalysis
                 For i = 1 To 8
                     If (barPos(i) <= barCentroid) Then
                         If (barArea(i) <> 0) Then
-                            results(i + 7) = axisY / totalBarArea - axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - barPos(i))
+                            results(i + 7) = axialForce / totalBarArea - axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - barPos(i))
                         Else
                             results(i + 7) = 0
                         End If
                     Else
                         If (barArea(i) <> 0) Then
-                            results(i + 7) = axisY / totalBarArea + axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barPos(i) - barCentroid)
+                            results(i + 7) = axialForce / totalBarArea + axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barPos(i) - barCentroid)
                         Else
                             results(i + 7) = 0
                         End If
@@ -899,14 +899,14 @@ Namespace Global.SectionAnalysis
                 For i = 1 To 2
                     If (ringArea(i) <> 0) Then
                         If ((diameter / 2 - ringDiameter(i) / 2) <= barCentroid) Then
-                            results((2 * i)) = axisY / totalBarArea - axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - (diameter / 2 - ringDiameter(i) / 2))
+                            results((2 * i)) = axialForce / totalBarArea - axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - (diameter / 2 - ringDiameter(i) / 2))
                         Else
-                            results((2 * i)) = axisY / totalBarArea + axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * ((diameter / 2 - ringDiameter(i) / 2) - barCentroid)
+                            results((2 * i)) = axialForce / totalBarArea + axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * ((diameter / 2 - ringDiameter(i) / 2) - barCentroid)
                         End If
                         If ((diameter / 2 + ringDiameter(i) / 2) <= barCentroid) Then
-                            results((2 * i) + 1) = axisY / totalBarArea - axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - (diameter / 2 + ringDiameter(i) / 2))
+                            results((2 * i) + 1) = axialForce / totalBarArea - axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * (barCentroid - (diameter / 2 + ringDiameter(i) / 2))
                         Else
-                            results((2 * i) + 1) = axisY / totalBarArea + axisY * (axisX / axisY - (barCentroid - concreteCentroid)) / barInertia * ((diameter / 2 + ringDiameter(i) / 2) - barCentroid)
+                            results((2 * i) + 1) = axialForce / totalBarArea + axialForce * (moment / axialForce - (barCentroid - concreteCentroid)) / barInertia * ((diameter / 2 + ringDiameter(i) / 2) - barCentroid)
                         End If
                     Else
                         results((2 * i)) = 0
@@ -982,21 +982,21 @@ Namespace Global.SectionAnalysis
             '*********************************************************************
             ' asse neutro al di sopra della sezione
             '*********************************************************************
-            If (axisY < 0 And (axisX / axisY - (homogCentroid - concreteCentroid)) >= (-homogKernLower) And (axisX / axisY - (homogCentroid - concreteCentroid)) <= homogKernUpper) Then
+            If (axialForce < 0 And (moment / axialForce - (homogCentroid - concreteCentroid)) >= (-homogKernLower) And (moment / axialForce - (homogCentroid - concreteCentroid)) <= homogKernUpper) Then
                 ' Here results(2) and results(3) are edge stresses, and the rings use slots 4..7.
                 results(1) = -1        ' Asse x sempre considerato, solo y nullo
-                results(2) = axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * homogCentroid  'distanza y1X
-                results(3) = axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (diameter - homogCentroid)  'distanza y2X
+                results(2) = axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * homogCentroid  'distanza y1X
+                results(3) = axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (diameter - homogCentroid)  'distanza y2X
                 For i = 1 To 8
                     If (barPos(i) <= homogCentroid) Then
                         If (barArea(i) <> 0) Then
-                            results(i + 7) = NumberFormatter.ModularRatio * (axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - barPos(i)))
+                            results(i + 7) = NumberFormatter.ModularRatio * (axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - barPos(i)))
                         Else
                             results(i + 7) = 0
                         End If
                     Else
                         If (barArea(i) <> 0) Then
-                            results(i + 7) = NumberFormatter.ModularRatio * (axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (barPos(i) - homogCentroid))
+                            results(i + 7) = NumberFormatter.ModularRatio * (axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (barPos(i) - homogCentroid))
                         Else
                             results(i + 7) = 0
                         End If
@@ -1006,14 +1006,14 @@ Namespace Global.SectionAnalysis
                 For i = 1 To 2
                     If (ringArea(i) <> 0) Then
                         If ((diameter / 2 - ringDiameter(i) / 2) <= barCentroid) Then
-                            results((2 + 2 * i)) = NumberFormatter.ModularRatio * (axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - (diameter / 2 - ringDiameter(i) / 2)))
+                            results((2 + 2 * i)) = NumberFormatter.ModularRatio * (axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - (diameter / 2 - ringDiameter(i) / 2)))
                         Else
-                            results((2 + 2 * i)) = NumberFormatter.ModularRatio * (axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * ((diameter / 2 - ringDiameter(i) / 2) - homogCentroid))
+                            results((2 + 2 * i)) = NumberFormatter.ModularRatio * (axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * ((diameter / 2 - ringDiameter(i) / 2) - homogCentroid))
                         End If
                         If ((diameter / 2 + ringDiameter(i) / 2) <= barCentroid) Then
-                            results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * (axisY / homogArea - axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - (diameter / 2 + ringDiameter(i) / 2)))
+                            results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * (axialForce / homogArea - axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * (homogCentroid - (diameter / 2 + ringDiameter(i) / 2)))
                         Else
-                            results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * (axisY / homogArea + axisY * (axisX / axisY - (homogCentroid - concreteCentroid)) / homogInertia * ((diameter / 2 + ringDiameter(i) / 2) - homogCentroid))
+                            results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * (axialForce / homogArea + axialForce * (moment / axialForce - (homogCentroid - concreteCentroid)) / homogInertia * ((diameter / 2 + ringDiameter(i) / 2) - homogCentroid))
                         End If
                     Else
                         results((2 + 2 * i)) = 0
@@ -1077,7 +1077,7 @@ Namespace Global.SectionAnalysis
             ' The concrete and the rings are symmetric about D / 2, so only bar slots are mirrored
             ' and the concrete totals are reused. barInertia, homogInertia and the kern values are
             ' not recomputed.
-            If (axisY < 0 And (axisX / axisY - (homogCentroid - concreteCentroid)) > homogKernUpper) Then
+            If (axialForce < 0 And (moment / axialForce - (homogCentroid - concreteCentroid)) > homogKernUpper) Then
                 rotated = True
                 'rotazione
                 For i = 1 To 4
@@ -1086,7 +1086,7 @@ Namespace Global.SectionAnalysis
                     barPos(i) = diameter - barPos(8 - i + 1)
                     barPos(8 - i + 1) = diameter - temp
                 Next i
-                axisX = -axisX
+                moment = -moment
                 '*------------------*
                 totalBarArea = ringArea(1) + ringArea(2)
                 barStatic = ((ringArea(1) + ringArea(2)) * diameter / 2)
@@ -1102,9 +1102,9 @@ Namespace Global.SectionAnalysis
                 '---------------------------
                 homogCentroid = homogStatic / homogArea
             End If
-            ' This test needs the opposite sign of axisY to the flip above, so at most one flip
+            ' This test needs the opposite sign of axialForce to the flip above, so at most one flip
             ' runs.
-            If (axisY > 0 And (axisX / axisY - (barCentroid - concreteCentroid)) < (-barKernLower)) Then
+            If (axialForce > 0 And (moment / axialForce - (barCentroid - concreteCentroid)) < (-barKernLower)) Then
                 rotated = True
                 'rotazione
                 For i = 1 To 4
@@ -1113,7 +1113,7 @@ Namespace Global.SectionAnalysis
                     barPos(i) = diameter - barPos(8 - i + 1)
                     barPos(8 - i + 1) = diameter - temp
                 Next i
-                axisX = -axisX
+                moment = -moment
                 '*------------------*
                 totalBarArea = ringArea(1) + ringArea(2)
                 barStatic = ((ringArea(1) + ringArea(2)) * diameter / 2)
@@ -1139,14 +1139,14 @@ Namespace Global.SectionAnalysis
             upperBound = Math.PI
 
             'calcolo delle coordinate angolari x1 e x2'
-            If (Math.Abs(axisY) <> 1) Then
+            If (Math.Abs(axialForce) <> 1) Then
                 'calcolo della y (zeta poi divisa dallo 0 al 3.14) e quindi della inerzia (Gi') e area (X) reagenti
                 'si procede per tentativi in modo da determinare la y1 per la quale y1-Mi(y1)=0
                 Do
                     ' Same root condition and sign rule as the flanged search, with the depth
                     ' written as D * (1 - cos theta) / 2.
                     midAngle = (lowerBound + upperBound) / 2
-                    If ((((axisX / axisY) + concreteCentroid - (diameter * (1 - Math.Cos(midAngle)) / 2)) * CircularStaticMoment(midAngle, diameter, innerDiameter, ringArea, barArea, barPos) - CircularInertia(midAngle, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos)) = 0) Then
+                    If ((((moment / axialForce) + concreteCentroid - (diameter * (1 - Math.Cos(midAngle)) / 2)) * CircularStaticMoment(midAngle, diameter, innerDiameter, ringArea, barArea, barPos) - CircularInertia(midAngle, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos)) = 0) Then
                         neutralAxis = midAngle
                         Exit Do
                     End If
@@ -1154,15 +1154,15 @@ Namespace Global.SectionAnalysis
                         neutralAxis = midAngle
                         Exit Do
                     End If
-                    If (((((axisX / axisY) + concreteCentroid - (diameter * (1 - Math.Cos(midAngle)) / 2)) * CircularStaticMoment(midAngle, diameter, innerDiameter, ringArea, barArea, barPos) - CircularInertia(midAngle, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos)) * _
-                    (((axisX / axisY) + concreteCentroid - (diameter * (1 - Math.Cos(lowerBound)) / 2)) * CircularStaticMoment(lowerBound, diameter, innerDiameter, ringArea, barArea, barPos) - CircularInertia(lowerBound, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos))) > 0) Then
+                    If (((((moment / axialForce) + concreteCentroid - (diameter * (1 - Math.Cos(midAngle)) / 2)) * CircularStaticMoment(midAngle, diameter, innerDiameter, ringArea, barArea, barPos) - CircularInertia(midAngle, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos)) * _
+                    (((moment / axialForce) + concreteCentroid - (diameter * (1 - Math.Cos(lowerBound)) / 2)) * CircularStaticMoment(lowerBound, diameter, innerDiameter, ringArea, barArea, barPos) - CircularInertia(lowerBound, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos))) > 0) Then
                         lowerBound = midAngle
                     Else
                         upperBound = midAngle
                     End If
                 Loop
             Else
-                ' Taken only when axisY is exactly 1 or -1; then the root of
+                ' Taken only when axialForce is exactly 1 or -1; then the root of
                 ' CircularStaticMoment alone is sought.
                 Do
                     midAngle = (lowerBound + upperBound) / 2
@@ -1185,10 +1185,10 @@ Namespace Global.SectionAnalysis
             reactingInertia = CircularInertia(neutralAxis, diameter, innerDiameter, ringArea, ringDiameter, barArea, barPos)
             neutralAxis = diameter * (1 - Math.Cos(neutralAxis)) / 2
 
-            If (Math.Abs(axisY) <> 1) Then
-                neutralOffset = -axisY * neutralAxis / reactingStatic
+            If (Math.Abs(axialForce) <> 1) Then
+                neutralOffset = -axialForce * neutralAxis / reactingStatic
             Else
-                neutralOffset = -axisX * neutralAxis / reactingInertia
+                neutralOffset = -moment * neutralAxis / reactingInertia
             End If
             'calcola lo spostamento unitario del centroide delle parti reagenti
             ' per il trapezio non mi serve perchè quello lo imposto come condizione per escludere
@@ -1196,11 +1196,11 @@ Namespace Global.SectionAnalysis
             ' calcolo sollecitazione dovuta a spostamento
             For i = 1 To 8
                 If (barArea(i) <> 0) Then
-                    If (Math.Abs(axisY) <> 1) Then
-                        results(7 + i) = NumberFormatter.ModularRatio * axisY * (barPos(i) - neutralAxis) / reactingStatic
+                    If (Math.Abs(axialForce) <> 1) Then
+                        results(7 + i) = NumberFormatter.ModularRatio * axialForce * (barPos(i) - neutralAxis) / reactingStatic
                         stresses(i) = results(7 + i)
                     Else
-                        results(7 + i) = NumberFormatter.ModularRatio * axisX * (barPos(i) - neutralAxis) / reactingInertia
+                        results(7 + i) = NumberFormatter.ModularRatio * moment * (barPos(i) - neutralAxis) / reactingInertia
                         stresses(i) = results(7 + i)
                     End If
                 Else
@@ -1210,17 +1210,17 @@ Namespace Global.SectionAnalysis
             Next i
             For i = 1 To 2
                 If (ringArea(i) <> 0) Then
-                    If (Math.Abs(axisY) <> 1) Then
+                    If (Math.Abs(axialForce) <> 1) Then
                         'differenziazione x grafico
-                        results((2 + 2 * i)) = NumberFormatter.ModularRatio * axisY * (((diameter - ringDiameter(i)) / 2) - neutralAxis) / reactingStatic
+                        results((2 + 2 * i)) = NumberFormatter.ModularRatio * axialForce * (((diameter - ringDiameter(i)) / 2) - neutralAxis) / reactingStatic
                         stresses((7 + 2 * i)) = results((2 + 2 * i))
-                        results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * axisY * (((diameter + ringDiameter(i)) / 2) - neutralAxis) / reactingStatic
+                        results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * axialForce * (((diameter + ringDiameter(i)) / 2) - neutralAxis) / reactingStatic
                         stresses((7 + 2 * i) + 1) = results((2 + 2 * i) + 1)
                     Else
                         'differenziazione x grafico
-                        results((2 + 2 * i)) = NumberFormatter.ModularRatio * axisX * (((diameter - ringDiameter(i)) / 2) - neutralAxis) / reactingInertia
+                        results((2 + 2 * i)) = NumberFormatter.ModularRatio * moment * (((diameter - ringDiameter(i)) / 2) - neutralAxis) / reactingInertia
                         stresses((7 + 2 * i)) = results((2 + 2 * i))
-                        results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * axisX * (((diameter + ringDiameter(i)) / 2) - neutralAxis) / reactingInertia
+                        results((2 + 2 * i) + 1) = NumberFormatter.ModularRatio * moment * (((diameter + ringDiameter(i)) / 2) - neutralAxis) / reactingInertia
                         stresses((7 + 2 * i) + 1) = results((2 + 2 * i) + 1)
                     End If
                 Else
