@@ -14,8 +14,8 @@ Module ELST_Modulo_TA
     'Dati(5)=spessore ala superiore
     'Dati(6)=spessore ala inferiore
     'Dati(7)-Dati(22)=armature: area i, Yi i
-    'Dati(23)=NSd
-    'Dati(24)=MSd
+    'Dati(23)=MSd
+    'Dati(24)=NSd
     'Dati(25)=VSd
 
     'Risultati(0)=codice errore
@@ -38,7 +38,7 @@ Module ELST_Modulo_TA
         Dim Altezza As Double, SpessoreAlaSup As Double, SpessoreAlaInf As Double
         Dim ArmAreaInf(8) As Double
         Dim ArmYi(8) As Double
-        Dim NSd As Double, MSd As Double, VSd As Double
+        Dim MSd As Double, NSd As Double, VSd As Double
         '
         Dim DeltaNeutro As Double, DeltaNeutroIdeale As Double, Area As Double
         Dim AreaConst As Double, AreaIdeale As Double
@@ -59,8 +59,8 @@ Module ELST_Modulo_TA
         For i = 1 To UBound(Risultati) Step 1
             Risultati(i) = 0
         Next i
-        NSd = Dati(23)
-        MSd = Dati(24)
+        MSd = Dati(23)
+        NSd = Dati(24)
         VSd = Dati(25)
         LarghezzaAlaSup = Dati(1)
         LarghezzaNervatura = Dati(2)
@@ -175,7 +175,7 @@ Module ELST_Modulo_TA
             End If
         Next i
         'nessuna sollecitazione
-        If NSd = 0 And MSd = 0 And VSd = 0 Then
+        If MSd = 0 And NSd = 0 And VSd = 0 Then
             Risultati(1) = 0 'AsseNeutro
             Risultati(2) = 0 'sigmac sup
             Risultati(3) = 0 'sigmac inf
@@ -228,28 +228,28 @@ Module ELST_Modulo_TA
         'minima distanza delle fibre dalla asse neutro
         Dx1 = Jx / (AreaIdeale * DeltaNeutroIdeale)
 
-        ' MSd acts here as the axial force, since MSd/Area is a mean stress, and NSd/MSd acts
-        ' as its eccentricity. Shifting by (YgAree - DeltaNeutro) moves that eccentricity from
+        ' NSd is the axial force, so NSd/Area is a mean stress, and MSd/NSd is its
+        ' eccentricity. Shifting by (YgAree - DeltaNeutro) moves that eccentricity from
         ' the concrete centroid to the steel centroid. Inside the steel core [-Ycmax, Ycmin]
-        ' with MSd > 0, every bar stays in tension, so the concrete is ignored.
-        If MSd > 0 AndAlso NSd / MSd - (YgAree - DeltaNeutro) >= -Ycmax AndAlso NSd / MSd - (YgAree - DeltaNeutro) <= Ycmin Then
+        ' with NSd > 0, every bar stays in tension, so the concrete is ignored.
+        If NSd > 0 AndAlso MSd / NSd - (YgAree - DeltaNeutro) >= -Ycmax AndAlso MSd / NSd - (YgAree - DeltaNeutro) <= Ycmin Then
             'sezione interamente tesa: reagiscono solo le armature
             Risultati(1) = -1
             Risultati(2) = 0
             Risultati(3) = 0
             Risultati(15) = 0
             For i = 1 To 8 Step 1
-                ' Both branches give the same value, MSd/Area + MSd*e*(ArmYi - YgAree)/AAA.
+                ' Both branches give the same value, NSd/Area + NSd*e*(ArmYi - YgAree)/AAA.
                 ' The test only chooses which way the distance is written, so changing it
                 ' cannot change a result.
                 If ArmYi(i) <= YgAree Then
                     If ArmAreaInf(i) <> 0 Then
-                        Risultati(i + 3) = MSd / Area - MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArmYi(i))
+                        Risultati(i + 3) = NSd / Area - NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArmYi(i))
                     Else
                         Risultati(i + 3) = 0
                     End If
                 ElseIf ArmAreaInf(i) <> 0 Then
-                    Risultati(i + 3) = MSd / Area + MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (ArmYi(i) - YgAree)
+                    Risultati(i + 3) = NSd / Area + NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (ArmYi(i) - YgAree)
                 Else
                     Risultati(i + 3) = 0
                 End If
@@ -257,14 +257,14 @@ Module ELST_Modulo_TA
             ' The extreme-bar stresses use the same linear law at the depths returned by
             ' ArrayMin0 and ArrayMax. As above, the branch choice does not change the value.
             If ArrayMin0(ArmYi, 0, 0) <= DeltaNeutroIdeale Then
-                Risultati(12) = MSd / Area - MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArrayMin0(ArmYi, 0, 0))
+                Risultati(12) = NSd / Area - NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArrayMin0(ArmYi, 0, 0))
             Else
-                Risultati(12) = MSd / Area + MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (ArrayMin0(ArmYi, 0, 0) - YgAree)
+                Risultati(12) = NSd / Area + NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (ArrayMin0(ArmYi, 0, 0) - YgAree)
             End If
             If ArrayMax(ArmYi) <= DeltaNeutroIdeale Then
-                Risultati(13) = MSd / Area - MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArrayMax(ArmYi))
+                Risultati(13) = NSd / Area - NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArrayMax(ArmYi))
             Else
-                Risultati(13) = MSd / Area + MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (ArrayMax(ArmYi) - YgAree)
+                Risultati(13) = NSd / Area + NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (ArrayMax(ArmYi) - YgAree)
             End If
 
             'taglio
@@ -296,41 +296,41 @@ Module ELST_Modulo_TA
                 Risultati(14) = 0
             End If
 
-        ElseIf MSd < 0 AndAlso NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro) >= -Dx AndAlso NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro) <= Dx1 Then
+        ElseIf NSd < 0 AndAlso MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro) >= -Dx AndAlso MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro) <= Dx1 Then
             'sezione interamente compressa
             Risultati(1) = -1
-            ' Top and bottom concrete stresses: MSd/AreaIdeale plus the bending term at
+            ' Top and bottom concrete stresses: NSd/AreaIdeale plus the bending term at
             ' distances -DeltaNeutroIdeale and Altezza - DeltaNeutroIdeale.
-            Risultati(2) = MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * DeltaNeutroIdeale
-            Risultati(3) = MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (Altezza - DeltaNeutroIdeale)
+            Risultati(2) = NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * DeltaNeutroIdeale
+            Risultati(3) = NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (Altezza - DeltaNeutroIdeale)
             ' In the all-compressed case the mean stress is the axial value over the whole
             ' ideal area.
-            Risultati(15) = MSd / AreaIdeale
+            Risultati(15) = NSd / AreaIdeale
             For i = 1 To 8 Step 1
-                ' As in the tension case, both branches reduce to gdN*(MSd/AreaIdeale +
-                ' MSd*e*(ArmYi - DeltaNeutroIdeale)/Jx). Stresses are taken at the bar depth
+                ' As in the tension case, both branches reduce to gdN*(NSd/AreaIdeale +
+                ' NSd*e*(ArmYi - DeltaNeutroIdeale)/Jx). Stresses are taken at the bar depth
                 ' on the ideal section and then scaled by gdN.
                 If ArmYi(i) <= DeltaNeutroIdeale Then
                     If ArmAreaInf(i) <> 0 Then
-                        Risultati(i + 3) = gdN * (MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArmYi(i)))
+                        Risultati(i + 3) = gdN * (NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArmYi(i)))
                     Else
                         Risultati(i + 3) = 0
                     End If
                 ElseIf ArmAreaInf(i) <> 0 Then
-                    Risultati(i + 3) = gdN * (MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArmYi(i) - DeltaNeutroIdeale))
+                    Risultati(i + 3) = gdN * (NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArmYi(i) - DeltaNeutroIdeale))
                 Else
                     Risultati(i + 3) = 0
                 End If
             Next i
             If ArrayMin0(ArmYi, 0, 0) <= DeltaNeutroIdeale Then
-                Risultati(12) = gdN * (MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArrayMin0(ArmYi, 0, 0)))
+                Risultati(12) = gdN * (NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArrayMin0(ArmYi, 0, 0)))
             Else
-                Risultati(12) = gdN * (MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArrayMin0(ArmYi, 0, 0) - DeltaNeutroIdeale))
+                Risultati(12) = gdN * (NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArrayMin0(ArmYi, 0, 0) - DeltaNeutroIdeale))
             End If
             If ArrayMax(ArmYi) <= DeltaNeutroIdeale Then
-                Risultati(13) = gdN * (MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArrayMax(ArmYi)))
+                Risultati(13) = gdN * (NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArrayMax(ArmYi)))
             Else
-                Risultati(13) = gdN * (MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArrayMax(ArmYi) - DeltaNeutroIdeale))
+                Risultati(13) = gdN * (NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArrayMax(ArmYi) - DeltaNeutroIdeale))
             End If
 
             'taglio
@@ -367,22 +367,22 @@ Module ELST_Modulo_TA
             swap = False
             ' The section is mirrored top to bottom when the compressed zone would sit at the
             ' bottom, so the neutral-axis search always finds concrete compressed from y = 0
-            ' down. The two flips cannot both run, because this one needs MSd < 0 and the next
-            ' needs MSd > 0.
-            If MSd < 0 AndAlso NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro) > Dx1 Then
+            ' down. The two flips cannot both run, because this one needs NSd < 0 and the next
+            ' needs NSd > 0.
+            If NSd < 0 AndAlso MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro) > Dx1 Then
                 swap = True
                 Swappa(LarghezzaAlaInf, LarghezzaAlaSup)
                 Swappa(SpessoreAlaInf, SpessoreAlaSup)
                 For i = 1 To 4 Step 1
                     ' Bar order is reversed and each depth becomes Altezza - Yi, so slot i
-                    ' ends up holding the mirror of slot 9 - i. Negating NSd flips the sign of
+                    ' ends up holding the mirror of slot 9 - i. Negating MSd flips the sign of
                     ' the eccentricity to match the mirrored axis.
                     Swappa(ArmAreaInf(i), ArmAreaInf(8 - i + 1))
                     fd = ArmYi(i)
                     ArmYi(i) = Altezza - ArmYi(8 - i + 1)
                     ArmYi(8 - i + 1) = Altezza - fd
                 Next i
-                NSd = -NSd
+                MSd = -MSd
                 ' Every centroid quantity that depends on the flipped widths and bar depths is
                 ' rebuilt here, because the bisection below reads DeltaNeutro, Mi, Area and
                 ' DeltaNeutroIdeale.
@@ -402,7 +402,7 @@ Module ELST_Modulo_TA
 
             ' This is the all-tension counterpart: the eccentricity lies beyond the steel core
             ' on the top side, so the section is mirrored.
-            If MSd > 0 AndAlso NSd / MSd - (YgAree - DeltaNeutro) < -Ycmax Then
+            If NSd > 0 AndAlso MSd / NSd - (YgAree - DeltaNeutro) < -Ycmax Then
                 swap = True
                 Swappa(LarghezzaAlaInf, LarghezzaAlaSup)
                 Swappa(SpessoreAlaInf, SpessoreAlaSup)
@@ -412,7 +412,7 @@ Module ELST_Modulo_TA
                     ArmYi(i) = Altezza - ArmYi(8 - i + 1)
                     ArmYi(8 - i + 1) = Altezza - fd
                 Next i
-                NSd = -NSd
+                MSd = -MSd
                 MomentoConst = LarghezzaAlaSup * Altezza ^ 2 / 2 - (LarghezzaAlaSup - LarghezzaNervatura) * (Altezza - SpessoreAlaSup - SpessoreAlaInf) * (Altezza - SpessoreAlaInf + SpessoreAlaSup) / 2 - (LarghezzaAlaSup - LarghezzaAlaInf) * SpessoreAlaInf * (Altezza - SpessoreAlaInf / 2)
                 AreaConst = LarghezzaAlaSup * Altezza - (LarghezzaAlaSup - LarghezzaNervatura) * (Altezza - SpessoreAlaInf - SpessoreAlaSup) - (LarghezzaAlaSup - LarghezzaAlaInf) * SpessoreAlaInf
                 DeltaNeutro = MomentoConst / AreaConst
@@ -437,13 +437,13 @@ Module ELST_Modulo_TA
             aa = 0 : bb = Altezza
             Do
                 c = (aa + bb) / 2
-                If (NSd / MSd + DeltaNeutro - c) * MomentoStaticoSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) = 0 Then
+                If (MSd / NSd + DeltaNeutro - c) * MomentoStaticoSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) = 0 Then
                     JxDeltaNeutroTrova = c
                     Exit Do
                 ElseIf Math.Abs(bb - aa) <= 0.0001 Then 'tolleranza
                     JxDeltaNeutroTrova = c
                     Exit Do
-                ElseIf ((NSd / MSd + DeltaNeutro - c) * MomentoStaticoSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)) * ((NSd / MSd + DeltaNeutro - aa) * MomentoStaticoSezioneDoppioT(aa, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(aa, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)) > 0 Then
+                ElseIf ((MSd / NSd + DeltaNeutro - c) * MomentoStaticoSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)) * ((MSd / NSd + DeltaNeutro - aa) * MomentoStaticoSezioneDoppioT(aa, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(aa, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)) > 0 Then
                     aa = c
                 Else
                     bb = c
@@ -454,28 +454,28 @@ Module ELST_Modulo_TA
             MomentoSezZone3 = MomentoStaticoSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)
             AreaAssNeutroTrovato = MomentoInerziaSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)
 
-            ' Stresses are scaled by MSd over the first moment S. Only when the axial value is
-            ' exactly +1 or -1 does the code scale by NSd over the second moment instead.
-            If Math.Abs(MSd) <> 1 Then
-                Sigma_c2p = MSd * -JxDeltaNeutroTrova / MomentoSezZone3
-                Risultati(15) = MSd / AidSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf)
+            ' Stresses are scaled by NSd over the first moment S. Only when the axial value is
+            ' exactly +1 or -1 does the code scale by MSd over the second moment instead.
+            If Math.Abs(NSd) <> 1 Then
+                Sigma_c2p = NSd * -JxDeltaNeutroTrova / MomentoSezZone3
+                Risultati(15) = NSd / AidSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf)
                 ' The mean stress on the cracked section is kept at zero or below, so a
                 ' tensile mean value is never reported.
                 If Risultati(15) > 0 Then Risultati(15) = 0
             Else
-                Sigma_c2p = NSd * -JxDeltaNeutroTrova / AreaAssNeutroTrovato
+                Sigma_c2p = MSd * -JxDeltaNeutroTrova / AreaAssNeutroTrovato
                 Risultati(15) = 0
             End If
 
-            ' Bar stress is gdN*MSd*(y - x)/S, which is zero at the neutral axis and positive
+            ' Bar stress is gdN*NSd*(y - x)/S, which is zero at the neutral axis and positive
             ' below it. Empty slots report 0.
             For i = 1 To 8 Step 1
                 If ArmAreaInf(i) <> 0 Then
-                    If Math.Abs(MSd) <> 1 Then
-                        Risultati(3 + i) = gdN * MSd * (ArmYi(i) - JxDeltaNeutroTrova) / MomentoSezZone3
+                    If Math.Abs(NSd) <> 1 Then
+                        Risultati(3 + i) = gdN * NSd * (ArmYi(i) - JxDeltaNeutroTrova) / MomentoSezZone3
                         SigmaArm(i) = Risultati(3 + i)
                     Else
-                        Risultati(3 + i) = gdN * NSd * (ArmYi(i) - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(3 + i) = gdN * MSd * (ArmYi(i) - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
                         SigmaArm(i) = Risultati(3 + i)
                     End If
                 Else
@@ -703,8 +703,8 @@ Module ELST_Modulo_TA
     'Dati(5)=Ac2 armatura distribuita 2
     'Dati(6)=diametro armatura distribuita 2
     'Dati(7)-Dati(22)=armature concentrate: area i, Yi i
-    'Dati(23)=NSd
-    'Dati(24)=MSd
+    'Dati(23)=MSd
+    'Dati(24)=NSd
 
     'Risultati(0)=codice errore
     'Risultati(1)=asse neutro (-1 sezione interamente reagente)
@@ -721,7 +721,7 @@ Module ELST_Modulo_TA
         'dichiarazione usata come contatori 
         Dim i As Integer, cont As Integer
         'dati
-        Dim DiametroEsterno As Double, DiametroInterno As Double, Ac(2) As Double, Yiac(2) As Double, NSd As Double, MSd As Double, vsd As Double
+        Dim DiametroEsterno As Double, DiametroInterno As Double, Ac(2) As Double, Yiac(2) As Double, MSd As Double, NSd As Double, vsd As Double
         Dim ArmAreaInf(8) As Double
         Dim ArmYi(8) As Double
         Dim DeltaNeutro As Double, DeltaNeutroIdeale As Double, Area As Double
@@ -767,8 +767,8 @@ Module ELST_Modulo_TA
         ArmYi(7) = Dati(20)
         ArmAreaInf(8) = Dati(21)
         ArmYi(8) = Dati(22)
-        NSd = Dati(23)
-        MSd = Dati(24)
+        MSd = Dati(23)
+        NSd = Dati(24)
         '
         If DiametroEsterno <= 0 Then
             Risultati(0) = 1 : Exit Sub
@@ -864,7 +864,7 @@ Module ELST_Modulo_TA
             End If
         Next i
         'nessuna sollecitazione
-        If NSd = 0 And MSd = 0 And vsd = 0 Then
+        If MSd = 0 And NSd = 0 And vsd = 0 Then
             ' This path clears up to Risultati(19), further than the computed outputs reach.
             For i = 1 To 19
                 Risultati(i) = 0
@@ -910,7 +910,7 @@ Module ELST_Modulo_TA
         'minima distanza delle fibre dalla asse neutro
         Dx1 = Jx / (AreaIdeale * DeltaNeutroIdeale)
 
-        If MSd > 0 AndAlso NSd / MSd - (YgAree - DeltaNeutro) >= -Ycmax AndAlso NSd / MSd - (YgAree - DeltaNeutro) <= Ycmin Then
+        If NSd > 0 AndAlso MSd / NSd - (YgAree - DeltaNeutro) >= -Ycmax AndAlso MSd / NSd - (YgAree - DeltaNeutro) <= Ycmin Then
             'sezione interamente tesa: reagiscono solo le armature
             Risultati(1) = -1
             Risultati(2) = 0
@@ -918,12 +918,12 @@ Module ELST_Modulo_TA
             For i = 1 To 8 Step 1
                 If ArmYi(i) <= YgAree Then
                     If ArmAreaInf(i) <> 0 Then
-                        Risultati(i + 7) = MSd / Area - MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArmYi(i))
+                        Risultati(i + 7) = NSd / Area - NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - ArmYi(i))
                     Else
                         Risultati(i + 7) = 0
                     End If
                 ElseIf ArmAreaInf(i) <> 0 Then
-                    Risultati(i + 7) = MSd / Area + MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (ArmYi(i) - YgAree)
+                    Risultati(i + 7) = NSd / Area + NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (ArmYi(i) - YgAree)
                 Else
                     Risultati(i + 7) = 0
                 End If
@@ -934,14 +934,14 @@ Module ELST_Modulo_TA
             For i = 1 To 2 Step 1
                 If Ac(i) <> 0 Then
                     If DiametroEsterno / 2 - Yiac(i) / 2 <= YgAree Then
-                        Risultati(2 + 2 * i) = MSd / Area - MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - (DiametroEsterno / 2 - Yiac(i) / 2))
+                        Risultati(2 + 2 * i) = NSd / Area - NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - (DiametroEsterno / 2 - Yiac(i) / 2))
                     Else
-                        Risultati(2 + 2 * i) = MSd / Area + MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (DiametroEsterno / 2 - Yiac(i) / 2 - YgAree)
+                        Risultati(2 + 2 * i) = NSd / Area + NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (DiametroEsterno / 2 - Yiac(i) / 2 - YgAree)
                     End If
                     If DiametroEsterno / 2 + Yiac(i) / 2 <= YgAree Then
-                        Risultati(2 + 2 * i + 1) = MSd / Area - MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - (DiametroEsterno / 2 + Yiac(i) / 2))
+                        Risultati(2 + 2 * i + 1) = NSd / Area - NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (YgAree - (DiametroEsterno / 2 + Yiac(i) / 2))
                     Else
-                        Risultati(2 + 2 * i + 1) = MSd / Area + MSd * (NSd / MSd - (YgAree - DeltaNeutro)) / AAA * (DiametroEsterno / 2 + Yiac(i) / 2 - YgAree)
+                        Risultati(2 + 2 * i + 1) = NSd / Area + NSd * (MSd / NSd - (YgAree - DeltaNeutro)) / AAA * (DiametroEsterno / 2 + Yiac(i) / 2 - YgAree)
                     End If
                 Else
                     Risultati(2 + 2 * i) = 0
@@ -995,20 +995,20 @@ Module ELST_Modulo_TA
             Next i
             Risultati(17) = ArrayMin0(SigmaArm, 0, 0)
 
-        ElseIf MSd < 0 AndAlso NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro) >= -Dx AndAlso NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro) <= Dx1 Then
+        ElseIf NSd < 0 AndAlso MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro) >= -Dx AndAlso MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro) <= Dx1 Then
             'sezione interamente compressa
             Risultati(1) = -1
-            Risultati(2) = MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * DeltaNeutroIdeale
-            Risultati(3) = MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DiametroEsterno - DeltaNeutroIdeale)
+            Risultati(2) = NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * DeltaNeutroIdeale
+            Risultati(3) = NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DiametroEsterno - DeltaNeutroIdeale)
             For i = 1 To 8 Step 1
                 If ArmYi(i) <= DeltaNeutroIdeale Then
                     If ArmAreaInf(i) <> 0 Then
-                        Risultati(i + 7) = gdN * (MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArmYi(i)))
+                        Risultati(i + 7) = gdN * (NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - ArmYi(i)))
                     Else
                         Risultati(i + 7) = 0
                     End If
                 ElseIf ArmAreaInf(i) <> 0 Then
-                    Risultati(i + 7) = gdN * (MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArmYi(i) - DeltaNeutroIdeale))
+                    Risultati(i + 7) = gdN * (NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (ArmYi(i) - DeltaNeutroIdeale))
                 Else
                     Risultati(i + 7) = 0
                 End If
@@ -1018,14 +1018,14 @@ Module ELST_Modulo_TA
                     ' The branch chooses only how the distance is written. Both sides give the
                     ' same stress at depth D/2 ∓ Yiac/2.
                     If DiametroEsterno / 2 - Yiac(i) / 2 <= YgAree Then
-                        Risultati(2 + 2 * i) = gdN * (MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - (DiametroEsterno / 2 - Yiac(i) / 2)))
+                        Risultati(2 + 2 * i) = gdN * (NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - (DiametroEsterno / 2 - Yiac(i) / 2)))
                     Else
-                        Risultati(2 + 2 * i) = gdN * (MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DiametroEsterno / 2 - Yiac(i) / 2 - DeltaNeutroIdeale))
+                        Risultati(2 + 2 * i) = gdN * (NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DiametroEsterno / 2 - Yiac(i) / 2 - DeltaNeutroIdeale))
                     End If
                     If DiametroEsterno / 2 + Yiac(i) / 2 <= YgAree Then
-                        Risultati(2 + 2 * i + 1) = gdN * (MSd / AreaIdeale - MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - (DiametroEsterno / 2 + Yiac(i) / 2)))
+                        Risultati(2 + 2 * i + 1) = gdN * (NSd / AreaIdeale - NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DeltaNeutroIdeale - (DiametroEsterno / 2 + Yiac(i) / 2)))
                     Else
-                        Risultati(2 + 2 * i + 1) = gdN * (MSd / AreaIdeale + MSd * (NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DiametroEsterno / 2 + Yiac(i) / 2 - DeltaNeutroIdeale))
+                        Risultati(2 + 2 * i + 1) = gdN * (NSd / AreaIdeale + NSd * (MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro)) / Jx * (DiametroEsterno / 2 + Yiac(i) / 2 - DeltaNeutroIdeale))
                     End If
                 Else
                     Risultati(2 + 2 * i) = 0
@@ -1067,7 +1067,7 @@ Module ELST_Modulo_TA
             swap = False
             ' Only the concentrated bars are mirrored. The annulus and the rings are symmetric
             ' about D/2, so MomentoConst, AreaConst and DeltaNeutro stay valid.
-            If MSd < 0 AndAlso NSd / MSd - (DeltaNeutroIdeale - DeltaNeutro) > Dx1 Then
+            If NSd < 0 AndAlso MSd / NSd - (DeltaNeutroIdeale - DeltaNeutro) > Dx1 Then
                 swap = True
                 For i = 1 To 4 Step 1
                     Swappa(ArmAreaInf(i), ArmAreaInf(8 - i + 1))
@@ -1075,7 +1075,7 @@ Module ELST_Modulo_TA
                     ArmYi(i) = DiametroEsterno - ArmYi(8 - i + 1)
                     ArmYi(8 - i + 1) = DiametroEsterno - fd
                 Next i
-                NSd = -NSd
+                MSd = -MSd
                 Area = Ac(1) + Ac(2)
                 Mi = (Ac(1) + Ac(2)) * DiametroEsterno / 2
                 For i = 1 To 8 Step 1
@@ -1088,7 +1088,7 @@ Module ELST_Modulo_TA
                 DeltaNeutroIdeale = CCC / AreaIdeale
             End If
 
-            If MSd > 0 AndAlso NSd / MSd - (YgAree - DeltaNeutro) < -Ycmax Then
+            If NSd > 0 AndAlso MSd / NSd - (YgAree - DeltaNeutro) < -Ycmax Then
                 swap = True
                 For i = 1 To 4 Step 1
                     Swappa(ArmAreaInf(i), ArmAreaInf(8 - i + 1))
@@ -1096,7 +1096,7 @@ Module ELST_Modulo_TA
                     ArmYi(i) = DiametroEsterno - ArmYi(8 - i + 1)
                     ArmYi(8 - i + 1) = DiametroEsterno - fd
                 Next i
-                NSd = -NSd
+                MSd = -MSd
                 Area = Ac(1) + Ac(2)
                 Mi = (Ac(1) + Ac(2)) * DiametroEsterno / 2
                 For i = 1 To 8 Step 1
@@ -1118,18 +1118,18 @@ Module ELST_Modulo_TA
             'tutti i valori possibili dell'angolo tra 0 e pigreco
             aa = 0 : bb = Math.PI
             ' The unknown is the half-angle Teta of the compressed circular segment, and its
-            ' depth is D*(1 - cos Teta)/2. With D = 40, Teta = π/3 gives depth 10. When MSd is
+            ' depth is D*(1 - cos Teta)/2. With D = 40, Teta = π/3 gives depth 10. When NSd is
             ' exactly +1 or -1, only the zero of the first moment is sought.
-            If Math.Abs(MSd) <> 1 Then
+            If Math.Abs(NSd) <> 1 Then
                 Do
                     c = (aa + bb) / 2
-                    If (NSd / MSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi) = 0 Then
+                    If (MSd / NSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi) = 0 Then
                         JxDeltaNeutroTrova = c
                         Exit Do
                     ElseIf Math.Abs(bb - aa) <= 0.00001 Then 'tolleranza
                         JxDeltaNeutroTrova = c
                         Exit Do
-                    ElseIf ((NSd / MSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)) * ((NSd / MSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(aa)) / 2) * MomentoStaticoSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)) > 0 Then
+                    ElseIf ((MSd / NSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)) * ((MSd / NSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(aa)) / 2) * MomentoStaticoSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)) > 0 Then
                         aa = c
                     Else
                         bb = c
@@ -1157,19 +1157,19 @@ Module ELST_Modulo_TA
             AreaAssNeutroTrovato = MomentoInerziaSegmentoCircolare(JxDeltaNeutroTrova, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)
             'dall'angolo alla distanza dell'asse neutro
             JxDeltaNeutroTrova = DiametroEsterno * (1 - Math.Cos(JxDeltaNeutroTrova)) / 2
-            If Math.Abs(MSd) <> 1 Then
-                Sigma_c2p = -MSd * JxDeltaNeutroTrova / MomentoSezZone3
+            If Math.Abs(NSd) <> 1 Then
+                Sigma_c2p = -NSd * JxDeltaNeutroTrova / MomentoSezZone3
             Else
-                Sigma_c2p = -NSd * JxDeltaNeutroTrova / AreaAssNeutroTrovato
+                Sigma_c2p = -MSd * JxDeltaNeutroTrova / AreaAssNeutroTrovato
             End If
 
             For i = 1 To 8 Step 1
                 If ArmAreaInf(i) <> 0 Then
-                    If Math.Abs(MSd) <> 1 Then
-                        Risultati(7 + i) = gdN * MSd * (ArmYi(i) - JxDeltaNeutroTrova) / MomentoSezZone3
+                    If Math.Abs(NSd) <> 1 Then
+                        Risultati(7 + i) = gdN * NSd * (ArmYi(i) - JxDeltaNeutroTrova) / MomentoSezZone3
                         SigmaArm(i) = Risultati(7 + i)
                     Else
-                        Risultati(7 + i) = gdN * NSd * (ArmYi(i) - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(7 + i) = gdN * MSd * (ArmYi(i) - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
                         SigmaArm(i) = Risultati(7 + i)
                     End If
                 Else
@@ -1182,15 +1182,15 @@ Module ELST_Modulo_TA
             ' SUPERIOREINFERIORE receives both arrays together.
             For i = 1 To 2 Step 1
                 If Ac(i) <> 0 Then
-                    If Math.Abs(MSd) <> 1 Then
-                        Risultati(2 + 2 * i) = gdN * MSd * ((DiametroEsterno - Yiac(i)) / 2 - JxDeltaNeutroTrova) / MomentoSezZone3
+                    If Math.Abs(NSd) <> 1 Then
+                        Risultati(2 + 2 * i) = gdN * NSd * ((DiametroEsterno - Yiac(i)) / 2 - JxDeltaNeutroTrova) / MomentoSezZone3
                         SigmaArm(7 + 2 * i) = Risultati(2 + 2 * i)
-                        Risultati(2 + 2 * i + 1) = gdN * MSd * ((DiametroEsterno + Yiac(i)) / 2 - JxDeltaNeutroTrova) / MomentoSezZone3
+                        Risultati(2 + 2 * i + 1) = gdN * NSd * ((DiametroEsterno + Yiac(i)) / 2 - JxDeltaNeutroTrova) / MomentoSezZone3
                         SigmaArm(7 + 2 * i + 1) = Risultati(2 + 2 * i + 1)
                     Else
-                        Risultati(2 + 2 * i) = gdN * NSd * ((DiametroEsterno - Yiac(i)) / 2 - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(2 + 2 * i) = gdN * MSd * ((DiametroEsterno - Yiac(i)) / 2 - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
                         SigmaArm(7 + 2 * i) = Risultati(2 + 2 * i)
-                        Risultati(2 + 2 * i + 1) = gdN * NSd * ((DiametroEsterno + Yiac(i)) / 2 - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(2 + 2 * i + 1) = gdN * MSd * ((DiametroEsterno + Yiac(i)) / 2 - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
                         SigmaArm(7 + 2 * i + 1) = Risultati(2 + 2 * i + 1)
                     End If
                 Else
