@@ -175,7 +175,7 @@ Partial Public Class ELST_2_VerSezT
 
                 ' At offset (30,30) the 120 x 140 box spans x 30..150 and y 30..170. The dimension
                 ' lines below use those screen coordinates.
-                Formatting.NumberFormatter.ZoomingImageWithoutPictureBox(e, New Point(30, 30), pointCount, _
+                Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 30), pointCount, _
                                                                     rectangleShape, Color.White, 0, False)
 
                 'disegna l'asse neutro
@@ -201,7 +201,7 @@ Partial Public Class ELST_2_VerSezT
 
                 ' At offset (30,60) the top flange spans y 60..80 and the web spans x 75..105. The
                 ' flange-thickness and web-width dimensions below sit there.
-                Formatting.NumberFormatter.ZoomingImageWithoutPictureBox(e, New Point(30, 60), pointCount, _
+                Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 60), pointCount, _
                                                                     tShape, Color.White, 0, False)
                 e.DrawLines(outlinePen, tShape)
 
@@ -231,7 +231,7 @@ Partial Public Class ELST_2_VerSezT
 
                 ' At offset (30,30) the bottom flange spans y 150..170 and the web spans x
                 ' 75..105, where the dimensions below are placed.
-                Formatting.NumberFormatter.ZoomingImageWithoutPictureBox(e, New Point(30, 30), pointCount, _
+                Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 30), pointCount, _
                                                                     invertedTShape, Color.White, 0, False)
 
                 'disegna l'asse neutro
@@ -262,7 +262,7 @@ Partial Public Class ELST_2_VerSezT
 
                 ' At offset (30,40) the top flange spans y 40..60, the bottom flange y 160..180
                 ' and the web x 75..105.
-                Formatting.NumberFormatter.ZoomingImageWithoutPictureBox(e, New Point(30, 40), pointCount, _
+                Formatting.NumberFormatter.DisegnaSezione(e, New Point(30, 40), pointCount, _
                                                                     doubleTShape, Color.White, 0, False)
 
                 'disegna l'asse neutro

@@ -46,7 +46,7 @@ Partial Public Class ELST_T_TA
                 ' through the other.
                 puntiPiastra = puntiTestata
 
-                NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiPiastra, Color.White, 0, False)
+                NumberFormatter.DisegnaSezione(e, New Point(30, 60), NPuntiPiastra, puntiPiastra, Color.White, 0, False)
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
@@ -75,7 +75,7 @@ Partial Public Class ELST_T_TA
 
                 puntiMezzaPiastra = puntiTestata
 
-                NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
+                NumberFormatter.DisegnaSezione(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
 
                 e.DrawLines(blu, puntiMezzaPiastra)
 
@@ -112,7 +112,7 @@ Partial Public Class ELST_T_TA
 
                 puntiMezzaPiastra = puntiTestata
 
-                NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
+                NumberFormatter.DisegnaSezione(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
@@ -152,7 +152,7 @@ Partial Public Class ELST_T_TA
 
                 puntiMezzaPiastra = puntiTestata
 
-                NumberFormatter.Disegna_Sfondo_Orizzontale(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
+                NumberFormatter.DisegnaSezione(e, New Point(30, 60), NPuntiPiastra, puntiMezzaPiastra, Color.White, 0, False)
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 

@@ -20,13 +20,13 @@ Partial Public Class ELST_T_TA
         If _resultValues(1) = -1 Then
             Select Case _resultValues(2)
                 Case 0
-                    Formatting.NumberFormatter.DrawTrussOutline(e, _cornerPoints, _pixelScale)
+                    Formatting.NumberFormatter.DrawSection(e, _cornerPoints, _pixelScale)
                 Case Else
-                    Formatting.NumberFormatter.DrawFilledTruss(e, _cornerPoints, Color.White, _pixelScale, True)
+                    Formatting.NumberFormatter.DrawSectionColored(e, _cornerPoints, Color.White, _pixelScale, True)
             End Select
         Else
             If _resultValues(2) <> 0 Then ApprSolo = True Else ApprSolo = False
-            Formatting.NumberFormatter.DrawTrussWithRecall(e, _cornerPoints, _pixelScale, _resultValues(1), ApprSolo)
+            Formatting.NumberFormatter.DrawSectionWithAxis(e, _cornerPoints, _pixelScale, _resultValues(1), ApprSolo)
         End If
 
         ' Used as an x offset. For values 0.8 and 1.2 at scale 100 this gives 1.2 / 2 * 100 = 60
