@@ -12,10 +12,10 @@ Partial Public Class ELST_T_TA
     Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' sigma symbol
-        _separator = Convert.ToChar(963)
-        TitleLabel.Text = _separator.ToString
-        HeaderLabel.Text = _separator.ToString
-        FooterLabel.Text = _separator.ToString
+        _sigma = Convert.ToChar(963)
+        TitleLabel.Text = _sigma.ToString
+        HeaderLabel.Text = _sigma.ToString
+        FooterLabel.Text = _sigma.ToString
 
         'Create the graphics object.
         _boardGraphics = Lavagna.CreateGraphics()
@@ -135,7 +135,7 @@ Partial Public Class ELST_T_TA
         NotaS.Text = "MODIFICABILE ED UTILIZZATA IN TUTTE LE TEMATICHE"
 
     End Sub
-    Private Sub OnResetClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles YesZoneOption.Click, NoZoneOption.Click
+    Private Sub OnZoneChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles YesZoneOption.Click, NoZoneOption.Click
 
         _isDirty = False
         ShowResultFields()

@@ -8,7 +8,7 @@ Partial Public Class ELST_T_TA
     Private Sub DrawChart(ByVal e As System.Drawing.Graphics, ByVal s As Short)
         Dim ApprSolo As Boolean
         Dim Quota(8) As Integer
-        Dim Carichi(8) As Double
+        Dim Aree(8) As Double
 
         If s = 0 Then e.Clear(Color.Gainsboro) Else e.Clear(Color.LightGoldenrodYellow)
         e.TranslateTransform(Me._cursorPoint.X, Me._cursorPoint.Y)
@@ -31,25 +31,25 @@ Partial Public Class ELST_T_TA
 
         ' Used as an x offset. For values 0.8 and 1.2 at scale 100 this gives 1.2 / 2 * 100 = 60
         ' px.
-        Dim TopForcePictureY As Integer = Math.Max(_reinforcementValues(1), _reinforcementValues(3)) / 2 * _pixelScale
+        Dim centerX As Integer = Math.Max(_reinforcementValues(1), _reinforcementValues(3)) / 2 * _pixelScale
 
         'carichi orrizontale
         Dim k As Integer = 0
-        ' Eight load/level pairs: the load sits at odd index i and its level at i + 1, so i = 7
-        ' reads indices 7 and 8. Element 0 of Quota and Carichi stays unused.
+        ' Eight area/depth pairs: the area sits at odd index i and its depth at i + 1, so i = 7
+        ' reads indices 7 and 8. Element 0 of Quota and Aree stays unused.
         For i As Integer = 7 To 21 Step 2
             k += 1
             Quota(k) = _reinforcementValues(i + 1) * _pixelScale
-            Carichi(k) = _reinforcementValues(i)
+            Aree(k) = _reinforcementValues(i)
         Next i
 
         Dim ordCar As Integer = 1
         Do While ordCar <= 8
-            If Carichi(ordCar) <> 0 Then
+            If Aree(ordCar) <> 0 Then
                 Using LoadPen As New System.Drawing.Pen(Color.Black, 5.0F)
-                    e.DrawLine(LoadPen, TopForcePictureY - 10, Quota(ordCar), TopForcePictureY + 10, Quota(ordCar))
+                    e.DrawLine(LoadPen, centerX - 10, Quota(ordCar), centerX + 10, Quota(ordCar))
                 End Using
-                GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point(2 * TopForcePictureY + 10, Quota(ordCar)), New Point(TopForcePictureY, Quota(ordCar)), Carichi(ordCar).ToString(StringTable.StringTable.GetString(180132)), True, 10, True)
+                GraphAnnotations.DrawingHelpers.DrawArrowWithLabel(e, New Point(2 * centerX + 10, Quota(ordCar)), New Point(centerX, Quota(ordCar)), Aree(ordCar).ToString(StringTable.StringTable.GetString(180132)), True, 10, True)
             End If
             ordCar += 1
         Loop
@@ -123,11 +123,11 @@ Partial Public Class ELST_T_TA
                 ' _resultValues(4), the load _reinforcementValues(7) and its level
                 ' _reinforcementValues(8).
                 For i As Integer = 1 To 8
-                    ' With a reference level, a vertical load is drawn only when its result equals
-                    ' _axialValue exactly, and its colour is judged from _axialValue against
-                    ' _markerTolerance.
-                    If _resultValues(3 + i) = _axialValue Then
-                        If Math.Abs(_axialValue) <= _markerTolerance Then _
+                    ' With a reference level, a bar stress is drawn only when it equals
+                    ' _maxBarStress exactly, and its colour is judged from _maxBarStress against
+                    ' _steelStressLimit.
+                    If _resultValues(3 + i) = _maxBarStress Then
+                        If Math.Abs(_maxBarStress) <= _steelStressLimit Then _
                              PenAsta.Color = Color.Black Else PenAsta.Color = Color.Red
                         If _reinforcementValues(2 * i + 5) <> 0 Then
                             ' Drawn leftward by value times scalaBT, so a negative value extends
@@ -141,7 +141,7 @@ Partial Public Class ELST_T_TA
                 If _reinforcementValues(24) < 0 Then Exit Select
                 For i As Integer = 1 To 8
                     If _reinforcementValues(2 * i + 5) <> 0 Then
-                        If Math.Abs(_resultValues(3 + i)) <= _markerTolerance Then _
+                        If Math.Abs(_resultValues(3 + i)) <= _steelStressLimit Then _
                             PenAsta.Color = Color.Black Else PenAsta.Color = Color.Red
                         e.DrawLine(PenAsta, 500 - CInt(_resultValues(3 + i) * scalaBT), CInt(_reinforcementValues(2 * i + 6) * _pixelScale), 500, CInt(_reinforcementValues(2 * i + 6) * _pixelScale))
                         GraphAnnotations.DrawingHelpers.DrawHorizontalDimension(e, New Point(500 - CInt(_resultValues(3 + i) * scalaBT), _reinforcementValues(2 * i + 6) * _pixelScale), New Point(500, _reinforcementValues(2 * i + 6) * _pixelScale), _resultValues(3 + i).ToString(StringTable.StringTable.GetString(180260)), True, 9, False, StringTable.StringTable.GetString(180266))

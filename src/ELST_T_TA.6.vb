@@ -24,12 +24,12 @@ Partial Public Class ELST_T_TA
 #End Region
 
     Private Sub RunCheck(ByRef ValRit As Boolean, ByRef NumErr As Int16)
-        Dim eMeno As Double
-        Dim bdoc As Double
-        Dim FMerd As Double
-        Dim bTEff As Double
-        Dim ydocd As Double
-        Dim dcVal As Double
+        Dim coverLimit As Double
+        Dim totalSteelArea As Double
+        Dim tensionSteel As Double
+        Dim concreteArea As Double
+        Dim minDimension As Double
+        Dim reducedStrength As Double
 
         ValRit = False
         NumErr = 0
@@ -59,20 +59,21 @@ Partial Public Class ELST_T_TA
         _reinforcementValues(21) = _ferriBoxes(8).Area
         _reinforcementValues(22) = _valueBoxes(8).Valore
 
-        bdoc = _reinforcementValues(7) + _reinforcementValues(9) + _reinforcementValues(11) + _reinforcementValues(13) + _reinforcementValues(15) + _reinforcementValues(17) + _reinforcementValues(19) + _reinforcementValues(21)
+        totalSteelArea = _reinforcementValues(7) + _reinforcementValues(9) + _reinforcementValues(11) + _reinforcementValues(13) + _reinforcementValues(15) + _reinforcementValues(17) + _reinforcementValues(19) + _reinforcementValues(21)
 
         Select Case _calcMode
             Case SEZIONE_RETTANGOLARE
                 ' All three widths take the same box, so the section is a rectangle of that
-                ' width. Indices 5 and 6 are zeroed so no flange enters bTEff or the outline.
+                ' width. Indices 5 and 6 are zeroed so no flange enters concreteArea or the
+                ' outline.
                 _reinforcementValues(1) = GeometryBox2.Valore
                 _reinforcementValues(2) = GeometryBox2.Valore
                 _reinforcementValues(3) = GeometryBox2.Valore
                 _reinforcementValues(4) = GeometryBox4.Valore
                 _reinforcementValues(5) = 0
                 _reinforcementValues(6) = 0
-                bTEff = _reinforcementValues(1) * _reinforcementValues(4)
-                ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
+                concreteArea = _reinforcementValues(1) * _reinforcementValues(4)
+                minDimension = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
             Case SEZIONE_T_SEMPLICE
                 _reinforcementValues(1) = GeometryBox1.Valore
                 _reinforcementValues(2) = GeometryBox2.Valore
@@ -82,8 +83,8 @@ Partial Public Class ELST_T_TA
                 _reinforcementValues(6) = 0
                 ' Web width over the full height plus the flange overhang. Example: web 30,
                 ' height 60, flange 80 by 12 gives 1800 + 50*12 = 2400.
-                bTEff = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(1) - _reinforcementValues(2)) * _reinforcementValues(5)
-                ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
+                concreteArea = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(1) - _reinforcementValues(2)) * _reinforcementValues(5)
+                minDimension = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
             Case SEZIONE_TRAPEZIA_IN_BASSO
                 _reinforcementValues(1) = GeometryBox2.Valore
                 _reinforcementValues(2) = GeometryBox2.Valore
@@ -91,8 +92,8 @@ Partial Public Class ELST_T_TA
                 _reinforcementValues(4) = GeometryBox4.Valore
                 _reinforcementValues(5) = 0
                 _reinforcementValues(6) = FirstNumeric.Valore
-                bTEff = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(3) - _reinforcementValues(2)) * _reinforcementValues(6)
-                ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
+                concreteArea = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(3) - _reinforcementValues(2)) * _reinforcementValues(6)
+                minDimension = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
             Case SEZIONE_GENERICA_PREDEFINITA
                 _reinforcementValues(1) = GeometryBox1.Valore
                 _reinforcementValues(2) = GeometryBox2.Valore
@@ -100,8 +101,8 @@ Partial Public Class ELST_T_TA
                 _reinforcementValues(4) = GeometryBox4.Valore
                 _reinforcementValues(5) = GeometryBox5.Valore
                 _reinforcementValues(6) = FirstNumeric.Valore
-                bTEff = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(1) - _reinforcementValues(2)) * _reinforcementValues(5) + (_reinforcementValues(3) - _reinforcementValues(2)) * _reinforcementValues(6)
-                ydocd = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
+                concreteArea = _reinforcementValues(2) * _reinforcementValues(4) + (_reinforcementValues(1) - _reinforcementValues(2)) * _reinforcementValues(5) + (_reinforcementValues(3) - _reinforcementValues(2)) * _reinforcementValues(6)
+                minDimension = NumberFormatter.MinValue(_reinforcementValues, 1, 6)
         End Select
 
         ' Zero at both index 23 and index 24 shows a message and returns with ValRit False
@@ -110,36 +111,36 @@ Partial Public Class ELST_T_TA
             MessageDialogs.ShowTextMessage(10, CStr(1), "")
             Exit Sub
         ElseIf _reinforcementValues(24) = 1 Then
-            eMeno = 2.25
+            coverLimit = 2.25
         Else
-            eMeno = 3.2
+            coverLimit = 3.2
         End If
 
-        Dim innari As Int16
-        Dim yrib(8) As Double
-        For innari = 1 To 8
-            yrib(innari) = _reinforcementValues(6 + 2 * innari)
-        Next innari
+        Dim i As Int16
+        Dim barDepths(8) As Double
+        For i = 1 To 8
+            barDepths(i) = _reinforcementValues(6 + 2 * i)
+        Next i
 
-        ' A layer closer than eMeno to either face asks before going on; answering No abandons
-        ' the check.
-        If NumberFormatter.MinValue(yrib, 0, 0) < eMeno OrElse NumberFormatter.MaxValue(yrib) > _reinforcementValues(4) - eMeno Then
+        ' A layer closer than coverLimit to either face asks before going on; answering No
+        ' abandons the check.
+        If NumberFormatter.MinValue(barDepths, 0, 0) < coverLimit OrElse NumberFormatter.MaxValue(barDepths) > _reinforcementValues(4) - coverLimit Then
             If MessageDialogs.AskYesNo(11) = DialogResult.No Then
                 Exit Sub
             End If
         End If
 
-        ' _markerTolerance holds the Fyd of the chosen steel and _limitStress the Fcd of the
+        ' _steelStressLimit holds the Fyd of the chosen steel and _limitStress the Fcd of the
         ' chosen concrete class, both looked up from the combo text.
-        _markerTolerance = NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).Fyd
+        _steelStressLimit = NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).Fyd
 
         _limitStress = NumberFormatter.GetClassProperties(cboTipoDiCls.Text, Val(cboTipoDiCls.Text)).Fcd
-        dcVal = NumberFormatter.GetClassProperties(cboTipoDiCls.Text, Val(cboTipoDiCls.Text)).FcdAxial
+        reducedStrength = NumberFormatter.GetClassProperties(cboTipoDiCls.Text, Val(cboTipoDiCls.Text)).FcdAxial
 
         ' Only negative values at index 24 enter this check and the next. Example: -1000 with
         ' Fyk 4500 gives a minimum of 0.15*1000*1.15/4500, about 0.038.
         If _reinforcementValues(24) <> 1 AndAlso _reinforcementValues(24) < 0 Then
-            If bdoc < 0.15 * Math.Abs(_reinforcementValues(24)) * 1.15 / NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).Fyk Then
+            If totalSteelArea < 0.15 * Math.Abs(_reinforcementValues(24)) * 1.15 / NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).Fyk Then
                 If MessageDialogs.AskYesNo(5) = DialogResult.No Then
                     Exit Sub
                 End If
@@ -148,26 +149,26 @@ Partial Public Class ELST_T_TA
 
         If _reinforcementValues(24) <> 1 AndAlso _reinforcementValues(24) < 0 Then
             ' With the no-zone option checked the total area must lie between 0.3% and 6% of
-            ' bTEff, otherwise between 1% and 4%. Each bound only warns, and No abandons the
-            ' check.
+            ' concreteArea, otherwise between 1% and 4%. Each bound only warns, and No abandons
+            ' the check.
             If CType(NoZoneOption, RadioButton).Checked = True Then
-                If bdoc < 0.003 * bTEff Then
+                If totalSteelArea < 0.003 * concreteArea Then
                     If MessageDialogs.AskYesNo(6) = DialogResult.No Then
                         Exit Sub
                     End If
                 End If
-                If bdoc > 0.06 * bTEff Then
+                If totalSteelArea > 0.06 * concreteArea Then
                     If MessageDialogs.AskYesNo(7) = DialogResult.No Then
                         Exit Sub
                     End If
                 End If
             Else
-                If bdoc < 0.01 * bTEff Then
+                If totalSteelArea < 0.01 * concreteArea Then
                     If MessageDialogs.AskYesNo(8) = DialogResult.No Then
                         Exit Sub
                     End If
                 End If
-                If bdoc > 0.04 * bTEff Then
+                If totalSteelArea > 0.04 * concreteArea Then
                     If MessageDialogs.AskYesNo(9) = DialogResult.No Then
                         Exit Sub
                     End If
@@ -179,14 +180,14 @@ Partial Public Class ELST_T_TA
             ' _limitStress is still the unreduced Fcd here, because the 0.7 or 0.9 reduction
             ' comes further down. Moving that reduction above this check would change the
             ' bound.
-            If bdoc < 0.008 * Math.Abs(_reinforcementValues(23)) / _limitStress Then
+            If totalSteelArea < 0.008 * Math.Abs(_reinforcementValues(23)) / _limitStress Then
                 If MessageDialogs.AskYesNo(10) = DialogResult.No Then
                     Exit Sub
                 End If
             End If
         End If
 
-        InputBox13.Valore = NumberFormatter.RoundValue(_markerTolerance, 0, "")
+        InputBox13.Valore = NumberFormatter.RoundValue(_steelStressLimit, 0, "")
 
         ' When index 24 is 1, Fcd is cut to 0.7 where the flange thickness that applies is
         ' under 5, and to 0.9 otherwise. Rectangular and any other mode fall to Case Else,
@@ -221,20 +222,20 @@ Partial Public Class ELST_T_TA
                         End If
                 End Select
             Case Else
-                ' Below 25 the factor loses 3% per unit. With ydocd = 20, dcVal = 0.7 * Fcd *
-                ' 0.85 = 0.595 * Fcd. This replaces the FcdAxial read earlier, which is kept
-                ' only when index 24 is 1.
-                If ydocd < 25 Then
-                    dcVal = 0.7 * _limitStress * (1 - 0.03 * (25 - ydocd))
+                ' Below 25 the factor loses 3% per unit. With minDimension = 20,
+                ' reducedStrength = 0.7 * Fcd * 0.85 = 0.595 * Fcd. This replaces the FcdAxial
+                ' read earlier, which is kept only when index 24 is 1.
+                If minDimension < 25 Then
+                    reducedStrength = 0.7 * _limitStress * (1 - 0.03 * (25 - minDimension))
                 Else
-                    dcVal = 0.7 * _limitStress
+                    reducedStrength = 0.7 * _limitStress
                 End If
 
         End Select
 
         InputBox11.Valore = NumberFormatter.RoundValue(_limitStress, 2, "")
 
-        InputBox12.Valore = NumberFormatter.RoundValue(dcVal, 2, "")
+        InputBox12.Valore = NumberFormatter.RoundValue(reducedStrength, 2, "")
 
         'PARAMETRI CALCOLATI
         Call BeamSectionSolver.SolveCompositeSection(_reinforcementValues, _resultValues)
@@ -278,13 +279,13 @@ Partial Public Class ELST_T_TA
         ' The larger of results 12 and 13, floored at zero, is the value compared with Fyd
         ' below.
         If _resultValues(12) >= _resultValues(13) Then
-            _axialValue = _resultValues(12)
+            _maxBarStress = _resultValues(12)
         Else
-            _axialValue = _resultValues(13)
+            _maxBarStress = _resultValues(13)
         End If
 
-        If _axialValue < 0 Then
-            _axialValue = 0
+        If _maxBarStress < 0 Then
+            _maxBarStress = 0
         End If
 
         ' Each check below overwrites NumErr, so the last failing one wins: 3 over 2 over 1
@@ -292,7 +293,7 @@ Partial Public Class ELST_T_TA
         ' the verdict shown.
         NumErr = 0
         If _reinforcementValues(24) <> 1 Then
-            If Math.Abs(_resultValues(15)) > dcVal Then
+            If Math.Abs(_resultValues(15)) > reducedStrength Then
                 NumErr = 4
             End If
         End If
@@ -301,37 +302,37 @@ Partial Public Class ELST_T_TA
 
         If Math.Abs(_resultValues(3)) > _limitStress Then NumErr = 2
 
-        If Math.Abs(_axialValue) > _markerTolerance Then NumErr = 3
+        If Math.Abs(_maxBarStress) > _steelStressLimit Then NumErr = 3
 
         If NumErr = 4 Then
-            InputBox12.Valore = NumberFormatter.RoundValue(dcVal, 2, "")
+            InputBox12.Valore = NumberFormatter.RoundValue(reducedStrength, 2, "")
         End If
 
         If _reinforcementValues(24) = 1 Then
-            FMerd = 0
+            tensionSteel = 0
             If _reinforcementValues(23) >= 0 Then
                 ' Even indices 8 to 22 hold layer depths and the index just below each holds
                 ' that layer's area. With a non-negative value at index 23 the areas at depths
                 ' not less than result 1 are summed; otherwise the areas
                 ' above it.
-                For innari = 8 To 22 Step 2
-                    If _reinforcementValues(innari) >= _resultValues(1) Then
-                        FMerd = FMerd + _reinforcementValues(innari - 1)
+                For i = 8 To 22 Step 2
+                    If _reinforcementValues(i) >= _resultValues(1) Then
+                        tensionSteel = tensionSteel + _reinforcementValues(i - 1)
                     End If
                 Next
             Else
-                For innari = 8 To 22 Step 2
-                    If _reinforcementValues(innari) < _resultValues(1) Then
-                        FMerd = FMerd + _reinforcementValues(innari - 1)
+                For i = 8 To 22 Step 2
+                    If _reinforcementValues(i) < _resultValues(1) Then
+                        tensionSteel = tensionSteel + _reinforcementValues(i - 1)
                     End If
                 Next
             End If
 
             ' CShort(True) is -1 and CShort(False) is 0, so only one term survives and the
-            ' bound is 0.0025*bTEff when Fyd is below 1900 and 0.0015*bTEff otherwise. With
-            ' bTEff = 1500 that is 3.75 or 2.25, and NumErr 16 is set when FMerd falls below
-            ' it.
-            If FMerd < -0.0025 * bTEff * CShort(_markerTolerance < 1900) - 0.0015 * bTEff * CShort(_markerTolerance >= 1900) Then NumErr = 16
+            ' bound is 0.0025*concreteArea when Fyd is below 1900 and 0.0015*concreteArea
+            ' otherwise. With concreteArea = 1500 that is 3.75 or 2.25, and NumErr 16 is set when
+            ' tensionSteel falls below it.
+            If tensionSteel < -0.0025 * concreteArea * CShort(_steelStressLimit < 1900) - 0.0015 * concreteArea * CShort(_steelStressLimit >= 1900) Then NumErr = 16
         End If
         Select Case NumErr
             Case 1, 2

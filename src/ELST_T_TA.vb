@@ -85,7 +85,7 @@ Partial Public Class ELST_T_TA
     ''' <summary>
     ''' A Char field starts as Chr(0) until it is set.
     ''' </summary>
-    Private _separator As Char
+    Private _sigma As Char
     Private _calcMode As String
 
     '---  Dichiarazione variabili  ------------------------  S  ---
@@ -101,8 +101,8 @@ Partial Public Class ELST_T_TA
     ''' Numeric fields start at 0 until assigned.
     ''' </summary>
     Private _limitStress As Double
-    Private _markerTolerance As Double
-    Private _axialValue As Double
+    Private _steelStressLimit As Double
+    Private _maxBarStress As Double
     ''' <summary>
     ''' Integer, so any value stored here is rounded to a whole number.
     ''' </summary>

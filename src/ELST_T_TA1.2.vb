@@ -1,15 +1,15 @@
 Partial Public NotInheritable Class ELST_T_TA1
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnFormLoad(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ATTENZIONE: NON mettere pippe come Ridim() qui, perchè ad ogni modifica manuale
         ' del dimensionamento in IDE la prima volta che si ricompila,
         ' qui dentro vengono qualche volta cancellate
 
-        _inputChar = Convert.ToChar(963)
-        SectionLabel.Text = _inputChar.ToString
-        HeaderLabel.Text = _inputChar.ToString
-        FooterLabel.Text = _inputChar.ToString
+        _sigma = Convert.ToChar(963)
+        SectionLabel.Text = _sigma.ToString
+        HeaderLabel.Text = _sigma.ToString
+        FooterLabel.Text = _sigma.ToString
 
 
         ' This Graphics is kept for the form's lifetime and is used for drawing after a type
@@ -63,10 +63,10 @@ Partial Public NotInheritable Class ELST_T_TA1
     End Sub
 
 
-    Private Sub OnTypeChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles FirstOptionButton.Click, SecondOptionButton.Click, ThirdOptionButton.Click, FourthOptionButton.Click
+    Private Sub OnTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstOptionButton.Click, SecondOptionButton.Click, ThirdOptionButton.Click, FourthOptionButton.Click
 
         ' The sender must be an Opzione.opzione, or CType throws InvalidCastException.
-        Dim w As String = CType(e, Opzione.opzione).Name
+        Dim w As String = CType(sender, Opzione.opzione).Name
         ' A name matching no case leaves _sectionTypeCode and the title as they were, but the
         ' fields and presets are still reloaded for that old code.
         Select Case w
@@ -98,9 +98,9 @@ Partial Public NotInheritable Class ELST_T_TA1
 
     Private _resultMode As Short
 
-    Private Sub OnCanvasPaint(ByVal e As System.Object, ByVal o As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
+    Private Sub OnCanvasPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
 
-        Dim g As Graphics = o.Graphics
+        Dim g As Graphics = e.Graphics
         If Not _hasResult Then
             PaintShape(g)
         Else
@@ -109,11 +109,11 @@ Partial Public NotInheritable Class ELST_T_TA1
 
     End Sub
 
-    Private Sub OnClassChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ValueBox.Click, TotalBox.Click, ResultBox.Click
+    Private Sub OnValueBoxClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueBox.Click, TotalBox.Click, ResultBox.Click
 
         ' The sender must be a BoxNumerico.BoxNumerico. A name matching no case leaves NotaS
         ' unchanged.
-        Select Case CType(e, BoxNumerico.BoxNumerico).Name
+        Select Case CType(sender, BoxNumerico.BoxNumerico).Name
             Case StringTable.StringTable.GetString(168382)
                 NotaS.Text = StringTable.StringTable.GetString(168390)
             Case StringTable.StringTable.GetString(168468)
@@ -123,13 +123,13 @@ Partial Public NotInheritable Class ELST_T_TA1
         End Select
 
     End Sub
-    Private Sub ShowDefaultNote(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ValueBox.Leave, TotalBox.Leave, ResultBox.Leave
+    Private Sub ShowDefaultNote(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueBox.Leave, TotalBox.Leave, ResultBox.Leave
 
         NotaS.Text = StringTable.StringTable.GetString(168568)
 
     End Sub
 
-    Private Sub OnFirstInputChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ZonaSi.Click, ZonaNo.Click
+    Private Sub OnZoneChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZonaSi.Click, ZonaNo.Click
 
         ' Any input edit drops the previous result, so stale values are never shown beside changed
         ' inputs. The next Paint can then draw the shape again.
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class ELST_T_TA1
 
     End Sub
 
-    Private Sub OnComboSelectionChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnComboSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' Same rule as an input edit: a new combo selection clears the previous result.
         _hasResult = False
@@ -146,22 +146,22 @@ Partial Public NotInheritable Class ELST_T_TA1
 
     End Sub
 
-    Private Sub OnDrawClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdCalcola.Click
+    Private Sub OnCalculateClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcola.Click
 
-        ' The result is marked and drawn only if ErrLieve is True after RunSectionCheck. Otherwise
+        ' The result is marked and drawn only if success is True after RunSectionCheck. Otherwise
         ' _hasResult stays False and the canvas is not touched here.
-        Dim ErrLieve As Boolean = False
-        Dim personalizzato As Short
-        RunSectionCheck(ErrLieve, personalizzato)
-        If ErrLieve Then
+        Dim success As Boolean = False
+        Dim failureCode As Short
+        RunSectionCheck(success, failureCode)
+        If success Then
             _hasResult = True
-            _resultMode = personalizzato
-            RenderFrame(_canvasGraphics, personalizzato)
+            _resultMode = failureCode
+            RenderFrame(_canvasGraphics, failureCode)
         End If
 
     End Sub
 
-    Private Sub OnExitClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdEsci.Click
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEsci.Click
         Me.Close()
     End Sub
 

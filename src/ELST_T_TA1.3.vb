@@ -299,9 +299,9 @@ Partial Public NotInheritable Class ELST_T_TA1
     ''' Runs three steps in order: set the scale, build the outline, draw the chart.
     ''' </summary>
     Private Sub RenderFrame(ByVal e As System.Drawing.Graphics, ByVal o As Short)
-        ' _currentIndex is assigned before BuildOutline and DrawChart are called, so both run
+        ' _pixelScale is assigned before BuildOutline and DrawChart are called, so both run
         ' after this frame's value is stored.
-        _currentIndex = ComputeScale()
+        _pixelScale = ComputeScale()
         BuildOutline()
         DrawChart(e, o)
     End Sub

@@ -28,7 +28,7 @@ Partial Public NotInheritable Class ELST_T_TA1
         Dim coverLimit As Double
         Dim minDimension As Double
         Dim i As Short
-        Dim phiValues(8) As Double
+        Dim barDepths(8) As Double
         Dim reducedStrength As Double
 
         success = False
@@ -111,16 +111,16 @@ Partial Public NotInheritable Class ELST_T_TA1
         End If
         ' Tondini Traversali, ogni bigatto deve avere almeno 1 tondino
         For i = 1 To 8
-            ' i = 1..8 maps to slots 8, 10 … 22. Index 0 of phiValues stays 0.
-            phiValues(i) = _sectionData(6 + 2 * i)
+            ' i = 1..8 maps to slots 8, 10 … 22. Index 0 of barDepths stays 0.
+            barDepths(i) = _sectionData(6 + 2 * i)
         Next
         ' Example: h = 30 with a limit of 3.2 flags any value above 26.8. Answering Yes continues
         ' the check and No aborts it.
-        If Formatting.NumberFormatter.MinNonZero(phiValues, 0, 0) < coverLimit OrElse Formatting.NumberFormatter.MaxValue(phiValues) > (_sectionData(4) - coverLimit) Then
+        If Formatting.NumberFormatter.MinNonZero(barDepths, 0, 0) < coverLimit OrElse Formatting.NumberFormatter.MaxValue(barDepths) > (_sectionData(4) - coverLimit) Then
             If Dialogs.MessageDialogs.AskYesNo(11) = DialogResult.No Then Exit Sub
         End If
         ' riassegna resistenze materiali
-        _boundTolerance = Formatting.NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).DesignYield          'fyd
+        _steelStressLimit = Formatting.NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).DesignYield          'fyd
         ' _classStressLimit is reloaded on every run, so the scaling below never accumulates
         ' across repeated checks. Val takes only the leading numeric part of the text and returns
         ' 0 if there is none.
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class ELST_T_TA1
             End If
         End If
         ' riporta
-        ResultBox.Valore = Formatting.NumberFormatter.RoundValue(_boundTolerance, 0, "")
+        ResultBox.Valore = Formatting.NumberFormatter.RoundValue(_steelStressLimit, 0, "")
         ' When the value is 1, reducedStrength keeps the table value read above. Otherwise it is
         ' recomputed from the already-scaled _classStressLimit.
         Select Case _sectionData(24)
@@ -231,18 +231,18 @@ Partial Public NotInheritable Class ELST_T_TA1
         _outputBoxes(7).Valore = _readings(15) 'SLE verifica Sn soggezione Trazione f.Ats  min(0,N14,N16,N17)>-1,2f.Ats
         ' rigo VERIFICA per riportare nomi
         If _readings(12) >= _readings(13) Then
-            _effectiveDepth = _readings(12) 'Max N4,N5,N7
+            _maxBarStress = _readings(12) 'Max N4,N5,N7
         Else
-            _effectiveDepth = _readings(13) 'Max N8,N9,N11
+            _maxBarStress = _readings(13) 'Max N8,N9,N11
         End If
-        If _effectiveDepth < 0 Then _effectiveDepth = 0
+        If _maxBarStress < 0 Then _maxBarStress = 0
         failureCode = 0
         ' These checks run in sequence, and a later one overwrites an earlier code. Precedence is
         ' therefore 3 over 2 over 1 over 4.
         If _sectionData(24) <> 1 AndAlso Math.Abs(_readings(15)) > reducedStrength Then failureCode = 4
         If Math.Abs(_readings(2)) > _classStressLimit Then failureCode = 1  'compressione semplice
         If Math.Abs(_readings(3)) > _classStressLimit Then failureCode = 2  'compressione semplice
-        If Math.Abs(_effectiveDepth) > _boundTolerance Then failureCode = 3     'sn con normale
+        If Math.Abs(_maxBarStress) > _steelStressLimit Then failureCode = 3     'sn con normale
         If failureCode = 4 Then
             TotalBox.Valore = Formatting.NumberFormatter.RoundValue(reducedStrength, 2, "")
         End If
@@ -262,10 +262,10 @@ Partial Public NotInheritable Class ELST_T_TA1
                 Next
             End If
             ' CShort(True) is -1 and CShort(False) is 0, so the threshold is 0.0025*Ac when
-            ' _boundTolerance is below 1900 and 0.0015*Ac otherwise. With Ac = 1200 that gives 3.0
+            ' _steelStressLimit is below 1900 and 0.0015*Ac otherwise. With Ac = 1200 that gives 3.0
             ' or 1.8. Code 16 overrides every earlier code, and the Select below then leaves the
             ' title empty.
-            If tensionSteel < -0.0025 * concreteArea * CShort(_boundTolerance < 1900) - 0.0015 * concreteArea * CShort(_boundTolerance >= 1900) Then failureCode = 16
+            If tensionSteel < -0.0025 * concreteArea * CShort(_steelStressLimit < 1900) - 0.0015 * concreteArea * CShort(_steelStressLimit >= 1900) Then failureCode = 16
         End If
         Select Case failureCode
             Case 1, 2

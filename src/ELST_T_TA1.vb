@@ -87,7 +87,7 @@ Partial Public NotInheritable Class ELST_T_TA1
     ''' <summary>
     ''' A Char field starts as the null character, not a space or a digit.
     ''' </summary>
-    Private _inputChar As Char
+    Private _sigma As Char
     Private _sectionTypeCode As String
     ''' <summary>
     ''' Arrays declared this way start as Nothing, not as empty arrays. Reading Length or an element
@@ -100,9 +100,9 @@ Partial Public NotInheritable Class ELST_T_TA1
     ''' rather than an exception, and that value then flows silently into later results.
     ''' </summary>
     Private _classStressLimit As Double
-    Private _boundTolerance As Double
-    Private _effectiveDepth As Double
-    Private _currentIndex As Integer
+    Private _steelStressLimit As Double
+    Private _maxBarStress As Double
+    Private _pixelScale As Integer
     Private _areaBoxes() As FerriBox.ferribox
     Private _valueBoxes() As BoxNumerico.BoxNumerico
     Private _inputBoxes() As BoxNumerico.BoxNumerico
