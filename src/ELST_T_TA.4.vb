@@ -50,9 +50,9 @@ Partial Public Class ELST_T_TA
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, VTP_T(VP2_T(16)))  ' distanza pasta 1
-                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 60), New Point(170, 200), "wpt", True, 11, True, VTP_T(VP2_T(13))) ' lato piastra meoo
-                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, VTP_T(VP2_T(17))) ' profondità da disegnare
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, T(16))  ' distanza pasta 1
+                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 60), New Point(170, 200), "wpt", True, 11, True, T(13)) ' lato piastra meoo
+                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, T(17)) ' profondità da disegnare
 
             Case NOME_T1_1
 
@@ -81,15 +81,15 @@ Partial Public Class ELST_T_TA
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, VTP_T(VP2_T(16)))  ' distanza pasta 1
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, T(16))  ' distanza pasta 1
                 ' The "d" dimension spans 75..105, which is the stem's x 45..75 plus the 30
                 ' offset.
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", VTP_T(VP2_T(14)), 11, True, VTP_T(VP2_T(14)))  ' larghezza dente
-                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, VTP_T(VP2_T(13))) ' lato piastra meoo
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", T(14), 11, True, T(14))  ' larghezza dente
+                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, T(13)) ' lato piastra meoo
 
                 ' The "i*" dimension spans 60..80, which is the 20-high flange plus the 60 offset.
-                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 60), New Point(120, 80), "i*", True, 11, True, VTP_T(VP2_T(16)))
-                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, VTP_T(VP2_T(17)))
+                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 60), New Point(120, 80), "i*", True, 11, True, T(16))
+                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, T(17))
 
             Case NOME_T10_1
 
@@ -116,14 +116,14 @@ Partial Public Class ELST_T_TA
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 210), New Point(150, 210), "b", VTP_T(VP2_T(15)), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", VTP_T(VP2_T(14)), 11, True, NOME_VARIABILE_K)  ' larghezza dente
-                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, VTP_T(VP2_T(13))) ' lato piastra meoo
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 210), New Point(150, 210), "b", T(15), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", T(14), 11, True, NOME_VARIABILE_K)  ' larghezza dente
+                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, T(13)) ' lato piastra meoo
 
                 ' The "i**" dimension spans 180..200, which is the base at y 120..140 plus the 60
                 ' offset.
-                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 180), New Point(120, 200), "i**", True, 11, True, VTP_T(VP2_T(16)))
-                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, VTP_T(VP2_T(17)))
+                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 180), New Point(120, 200), "i**", True, 11, True, T(16))
+                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, T(17))
 
             Case NOME_T1_2
 
@@ -156,16 +156,16 @@ Partial Public Class ELST_T_TA
 
                 e.DrawLine(spessa, 80, 100, 100, 100)  ' tavola su cui poggia la mezza piastra
 
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, VTP_T(VP2_T(16)))  ' distanza pasta 1
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(30, 40), New Point(150, 40), "i", True, 11, True, T(16))  ' distanza pasta 1
 
                 ' The bottom flange spans x 20..100; shifted by 30 that gives 50..130.
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(50, 210), New Point(130, 210), "b", VTP_T(VP2_T(15)), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
-                DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", VTP_T(VP2_T(14)), 11, True, NOME_VARIABILE_K)  ' larghezza dente
-                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, VTP_T(VP2_T(13))) ' lato piastra meoo
-                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 180), New Point(120, 200), "i**", True, 11, True, VTP_T(VP2_T(16)))
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(50, 210), New Point(130, 210), "b", T(15), 11, True, NOME_VARIABILE_K)  ' larghezza dente ai fini del calcolo
+                DrawingHelpers.DrawHorizontalDimension(e, New Point(75, 150), New Point(105, 150), "d", T(14), 11, True, NOME_VARIABILE_K)  ' larghezza dente
+                DrawingHelpers.DrawVerticalDimension(e, New Point(170, 200), New Point(170, 60), "wpt", True, 11, True, T(13)) ' lato piastra meoo
+                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 180), New Point(120, 200), "i**", True, 11, True, T(16))
 
-                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 60), New Point(120, 80), "i*", True, 11, True, VTP_T(VP2_T(16)))
-                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, VTP_T(VP2_T(17)))
+                DrawingHelpers.DrawVerticalDimension(e, New Point(120, 60), New Point(120, 80), "i*", True, 11, True, T(16))
+                DrawingHelpers.DrawArrowWithLabel(e, New Point(60, 120), New Point(90, 100), "D0", False, 10, T(17))
 
         End Select
 

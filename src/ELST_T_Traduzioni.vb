@@ -5,12 +5,4 @@ Module ELST_T_Traduzioni
         Return StringTable.StringTable.GetString(id)
     End Function
 
-    Public Function VP2_T(ByVal id As Integer) As Integer
-        Return id
-    End Function
-
-    Public Function VTP_T(ByVal id As Integer) As String
-        Return T(id)
-    End Function
-
 End Module
