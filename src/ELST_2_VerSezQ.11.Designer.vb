@@ -36,26 +36,26 @@ Partial Class ELST_2_VerSezQ
         Me.totalBox = New BoxNumerico.BoxNumerico
         Me.coordinateCalcButton = New System.Windows.Forms.Button
         Me.fraGeometria = New System.Windows.Forms.GroupBox
-        Me.WidthBox = New BoxNumerico.BoxNumerico
-        Me.PressureBox = New BoxNumerico.BoxNumerico
-        Me.TemperatureBox = New BoxNumerico.BoxNumerico
-        Me.WeightBox = New BoxNumerico.BoxNumerico
-        Me.DensityBox = New BoxNumerico.BoxNumerico
-        Me.MassBox = New BoxNumerico.BoxNumerico
-        Me.ApexBox = New BoxNumerico.BoxNumerico
-        Me.SlantBox = New BoxNumerico.BoxNumerico
-        Me.ChordBox = New BoxNumerico.BoxNumerico
-        Me.ApothemBox = New BoxNumerico.BoxNumerico
-        Me.SurfaceBox = New BoxNumerico.BoxNumerico
-        Me.VolumeBox = New BoxNumerico.BoxNumerico
-        Me.AngleBox = New BoxNumerico.BoxNumerico
-        Me.CircumferenceBox = New BoxNumerico.BoxNumerico
-        Me.DiameterBox = New BoxNumerico.BoxNumerico
-        Me.SideBox = New BoxNumerico.BoxNumerico
-        Me.BaseBox = New BoxNumerico.BoxNumerico
-        Me.RadiusBox = New BoxNumerico.BoxNumerico
-        Me.PerimeterBox = New BoxNumerico.BoxNumerico
-        Me.AreaBox = New BoxNumerico.BoxNumerico
+        Me.vertexX1 = New BoxNumerico.BoxNumerico
+        Me.vertexY1 = New BoxNumerico.BoxNumerico
+        Me.vertexX2 = New BoxNumerico.BoxNumerico
+        Me.vertexY2 = New BoxNumerico.BoxNumerico
+        Me.vertexX3 = New BoxNumerico.BoxNumerico
+        Me.vertexY3 = New BoxNumerico.BoxNumerico
+        Me.vertexX4 = New BoxNumerico.BoxNumerico
+        Me.vertexY4 = New BoxNumerico.BoxNumerico
+        Me.vertexX5 = New BoxNumerico.BoxNumerico
+        Me.vertexY5 = New BoxNumerico.BoxNumerico
+        Me.vertexX6 = New BoxNumerico.BoxNumerico
+        Me.vertexY6 = New BoxNumerico.BoxNumerico
+        Me.vertexX7 = New BoxNumerico.BoxNumerico
+        Me.vertexY7 = New BoxNumerico.BoxNumerico
+        Me.vertexX8 = New BoxNumerico.BoxNumerico
+        Me.vertexY8 = New BoxNumerico.BoxNumerico
+        Me.vertexX9 = New BoxNumerico.BoxNumerico
+        Me.vertexY9 = New BoxNumerico.BoxNumerico
+        Me.vertexX10 = New BoxNumerico.BoxNumerico
+        Me.vertexY10 = New BoxNumerico.BoxNumerico
         Me.vertexX11 = New BoxNumerico.BoxNumerico
         Me.vertexY11 = New BoxNumerico.BoxNumerico
         Me.vertexX12 = New BoxNumerico.BoxNumerico
@@ -103,19 +103,19 @@ Partial Class ELST_2_VerSezQ
         Me._vertexX33 = New BoxNumerico.BoxNumerico
         Me._vertexY33 = New BoxNumerico.BoxNumerico
         Me._vertexX34 = New BoxNumerico.BoxNumerico
-        Me.OffsetBox = New BoxNumerico.BoxNumerico
-        Me.FactorBox = New BoxNumerico.BoxNumerico
-        Me.MassRatioBox = New BoxNumerico.BoxNumerico
-        Me.CurrentBox = New BoxNumerico.BoxNumerico
-        Me.VoltageBox = New BoxNumerico.BoxNumerico
-        Me.FrequencyBox = New BoxNumerico.BoxNumerico
-        Me.PowerBox = New BoxNumerico.BoxNumerico
-        Me.EnergyBox = New BoxNumerico.BoxNumerico
-        Me.ForceBox = New BoxNumerico.BoxNumerico
-        Me.MomentBox = New BoxNumerico.BoxNumerico
-        Me.DistanceBox = New BoxNumerico.BoxNumerico
-        Me.TimeBox = New BoxNumerico.BoxNumerico
-        Me.SpeedBox = New BoxNumerico.BoxNumerico
+        Me._vertexY34 = New BoxNumerico.BoxNumerico
+        Me.vertexX35 = New BoxNumerico.BoxNumerico
+        Me.vertexY35 = New BoxNumerico.BoxNumerico
+        Me.vertexX36 = New BoxNumerico.BoxNumerico
+        Me.vertexY36 = New BoxNumerico.BoxNumerico
+        Me.vertexX37 = New BoxNumerico.BoxNumerico
+        Me.vertexY37 = New BoxNumerico.BoxNumerico
+        Me.vertexX38 = New BoxNumerico.BoxNumerico
+        Me.vertexY38 = New BoxNumerico.BoxNumerico
+        Me.vertexX39 = New BoxNumerico.BoxNumerico
+        Me.vertexY39 = New BoxNumerico.BoxNumerico
+        Me.vertexX40 = New BoxNumerico.BoxNumerico
+        Me.vertexY40 = New BoxNumerico.BoxNumerico
         Me.fraArmature = New System.Windows.Forms.GroupBox
         Me.ironBox1 = New FerriBox.ferribox
         Me.barX1 = New BoxNumerico.BoxNumerico
@@ -310,11 +310,11 @@ Partial Class ELST_2_VerSezQ
         Me.sMateriali2 = New System.Windows.Forms.Label
         Me.cbAcciaio = New System.Windows.Forms.ComboBox
         Me.Label8 = New System.Windows.Forms.Label
-        Me.CountComboBox = New System.Windows.Forms.ComboBox
+        Me.modularRatioComboBox = New System.Windows.Forms.ComboBox
         Me.Lavagna = New System.Windows.Forms.PictureBox
         Me.fraRisultati = New System.Windows.Forms.GroupBox
         Me.ResultLabel = New System.Windows.Forms.Label
-        Me.HeightBox = New BoxNumerico.BoxNumerico
+        Me.resultBox1 = New BoxNumerico.BoxNumerico
         Me.HeaderLabel = New System.Windows.Forms.Label
         Me.resultBox6 = New BoxNumerico.BoxNumerico
         Me.SecondCaptionLabel = New System.Windows.Forms.Label
@@ -425,7 +425,7 @@ Partial Class ELST_2_VerSezQ
         Me.vertexCountBox.TabIndex = 7
         Me.vertexCountBox.NumeroCifreDecimali = 0
         Me.vertexCountBox.ValoreMinimo = 0
-        Me.vertexCountBox.ValoreMassimo = LowerLimit
+        Me.vertexCountBox.ValoreMassimo = MaxVertexCount
         '
         'Label7
         '
@@ -442,7 +442,7 @@ Partial Class ELST_2_VerSezQ
         Me.barCountBox.TabIndex = 8
         Me.barCountBox.NumeroCifreDecimali = 0
         Me.barCountBox.ValoreMinimo = 0
-        Me.barCountBox.ValoreMassimo = UpperLimit
+        Me.barCountBox.ValoreMassimo = MaxBarCount
         '
         'Label10
         '
@@ -629,26 +629,26 @@ Partial Class ELST_2_VerSezQ
         '
         'fraGeometria
         '
-        Me.fraGeometria.Controls.Add(Me.WidthBox)
-        Me.fraGeometria.Controls.Add(Me.PressureBox)
-        Me.fraGeometria.Controls.Add(Me.TemperatureBox)
-        Me.fraGeometria.Controls.Add(Me.WeightBox)
-        Me.fraGeometria.Controls.Add(Me.DensityBox)
-        Me.fraGeometria.Controls.Add(Me.MassBox)
-        Me.fraGeometria.Controls.Add(Me.ApexBox)
-        Me.fraGeometria.Controls.Add(Me.SlantBox)
-        Me.fraGeometria.Controls.Add(Me.ChordBox)
-        Me.fraGeometria.Controls.Add(Me.ApothemBox)
-        Me.fraGeometria.Controls.Add(Me.SurfaceBox)
-        Me.fraGeometria.Controls.Add(Me.VolumeBox)
-        Me.fraGeometria.Controls.Add(Me.AngleBox)
-        Me.fraGeometria.Controls.Add(Me.CircumferenceBox)
-        Me.fraGeometria.Controls.Add(Me.DiameterBox)
-        Me.fraGeometria.Controls.Add(Me.SideBox)
-        Me.fraGeometria.Controls.Add(Me.BaseBox)
-        Me.fraGeometria.Controls.Add(Me.RadiusBox)
-        Me.fraGeometria.Controls.Add(Me.PerimeterBox)
-        Me.fraGeometria.Controls.Add(Me.AreaBox)
+        Me.fraGeometria.Controls.Add(Me.vertexX1)
+        Me.fraGeometria.Controls.Add(Me.vertexY1)
+        Me.fraGeometria.Controls.Add(Me.vertexX2)
+        Me.fraGeometria.Controls.Add(Me.vertexY2)
+        Me.fraGeometria.Controls.Add(Me.vertexX3)
+        Me.fraGeometria.Controls.Add(Me.vertexY3)
+        Me.fraGeometria.Controls.Add(Me.vertexX4)
+        Me.fraGeometria.Controls.Add(Me.vertexY4)
+        Me.fraGeometria.Controls.Add(Me.vertexX5)
+        Me.fraGeometria.Controls.Add(Me.vertexY5)
+        Me.fraGeometria.Controls.Add(Me.vertexX6)
+        Me.fraGeometria.Controls.Add(Me.vertexY6)
+        Me.fraGeometria.Controls.Add(Me.vertexX7)
+        Me.fraGeometria.Controls.Add(Me.vertexY7)
+        Me.fraGeometria.Controls.Add(Me.vertexX8)
+        Me.fraGeometria.Controls.Add(Me.vertexY8)
+        Me.fraGeometria.Controls.Add(Me.vertexX9)
+        Me.fraGeometria.Controls.Add(Me.vertexY9)
+        Me.fraGeometria.Controls.Add(Me.vertexX10)
+        Me.fraGeometria.Controls.Add(Me.vertexY10)
         Me.fraGeometria.Controls.Add(Me.vertexX11)
         Me.fraGeometria.Controls.Add(Me.vertexY11)
         Me.fraGeometria.Controls.Add(Me.vertexX12)
@@ -696,19 +696,19 @@ Partial Class ELST_2_VerSezQ
         Me.fraGeometria.Controls.Add(Me._vertexX33)
         Me.fraGeometria.Controls.Add(Me._vertexY33)
         Me.fraGeometria.Controls.Add(Me._vertexX34)
-        Me.fraGeometria.Controls.Add(Me.OffsetBox)
-        Me.fraGeometria.Controls.Add(Me.FactorBox)
-        Me.fraGeometria.Controls.Add(Me.MassRatioBox)
-        Me.fraGeometria.Controls.Add(Me.CurrentBox)
-        Me.fraGeometria.Controls.Add(Me.VoltageBox)
-        Me.fraGeometria.Controls.Add(Me.FrequencyBox)
-        Me.fraGeometria.Controls.Add(Me.PowerBox)
-        Me.fraGeometria.Controls.Add(Me.EnergyBox)
-        Me.fraGeometria.Controls.Add(Me.ForceBox)
-        Me.fraGeometria.Controls.Add(Me.MomentBox)
-        Me.fraGeometria.Controls.Add(Me.DistanceBox)
-        Me.fraGeometria.Controls.Add(Me.TimeBox)
-        Me.fraGeometria.Controls.Add(Me.SpeedBox)
+        Me.fraGeometria.Controls.Add(Me._vertexY34)
+        Me.fraGeometria.Controls.Add(Me.vertexX35)
+        Me.fraGeometria.Controls.Add(Me.vertexY35)
+        Me.fraGeometria.Controls.Add(Me.vertexX36)
+        Me.fraGeometria.Controls.Add(Me.vertexY36)
+        Me.fraGeometria.Controls.Add(Me.vertexX37)
+        Me.fraGeometria.Controls.Add(Me.vertexY37)
+        Me.fraGeometria.Controls.Add(Me.vertexX38)
+        Me.fraGeometria.Controls.Add(Me.vertexY38)
+        Me.fraGeometria.Controls.Add(Me.vertexX39)
+        Me.fraGeometria.Controls.Add(Me.vertexY39)
+        Me.fraGeometria.Controls.Add(Me.vertexX40)
+        Me.fraGeometria.Controls.Add(Me.vertexY40)
         Me.fraGeometria.Location = New System.Drawing.Point(262, 6)
         Me.fraGeometria.Name = "fraGeometria"
         Me.fraGeometria.Size = New System.Drawing.Size(612, 486)
@@ -724,86 +724,86 @@ Partial Class ELST_2_VerSezQ
             Me.fraGeometria.Controls.Add(New System.Windows.Forms.Label With {.Text = i.ToString, .AutoSize = True, .Location = New System.Drawing.Point(10 + 150 * ((i - 1) \ 10), 46 + 28 * ((i - 1) Mod 10))})
         Next
         ' caselle delle righe: X e Y dei vertici
-        Me.WidthBox.Location = New System.Drawing.Point(38, 42)
-        Me.WidthBox.Name = "WidthBox"
-        Me.WidthBox.Size = New System.Drawing.Size(50, 20)
-        Me.WidthBox.TabIndex = 25
-        Me.PressureBox.Location = New System.Drawing.Point(94, 42)
-        Me.PressureBox.Name = "PressureBox"
-        Me.PressureBox.Size = New System.Drawing.Size(50, 20)
-        Me.PressureBox.TabIndex = 26
-        Me.TemperatureBox.Location = New System.Drawing.Point(38, 70)
-        Me.TemperatureBox.Name = "TemperatureBox"
-        Me.TemperatureBox.Size = New System.Drawing.Size(50, 20)
-        Me.TemperatureBox.TabIndex = 27
-        Me.WeightBox.Location = New System.Drawing.Point(94, 70)
-        Me.WeightBox.Name = "WeightBox"
-        Me.WeightBox.Size = New System.Drawing.Size(50, 20)
-        Me.WeightBox.TabIndex = 28
-        Me.DensityBox.Location = New System.Drawing.Point(38, 98)
-        Me.DensityBox.Name = "DensityBox"
-        Me.DensityBox.Size = New System.Drawing.Size(50, 20)
-        Me.DensityBox.TabIndex = 29
-        Me.MassBox.Location = New System.Drawing.Point(94, 98)
-        Me.MassBox.Name = "MassBox"
-        Me.MassBox.Size = New System.Drawing.Size(50, 20)
-        Me.MassBox.TabIndex = 30
-        Me.ApexBox.Location = New System.Drawing.Point(38, 126)
-        Me.ApexBox.Name = "ApexBox"
-        Me.ApexBox.Size = New System.Drawing.Size(50, 20)
-        Me.ApexBox.TabIndex = 31
-        Me.SlantBox.Location = New System.Drawing.Point(94, 126)
-        Me.SlantBox.Name = "SlantBox"
-        Me.SlantBox.Size = New System.Drawing.Size(50, 20)
-        Me.SlantBox.TabIndex = 32
-        Me.ChordBox.Location = New System.Drawing.Point(38, 154)
-        Me.ChordBox.Name = "ChordBox"
-        Me.ChordBox.Size = New System.Drawing.Size(50, 20)
-        Me.ChordBox.TabIndex = 33
-        Me.ApothemBox.Location = New System.Drawing.Point(94, 154)
-        Me.ApothemBox.Name = "ApothemBox"
-        Me.ApothemBox.Size = New System.Drawing.Size(50, 20)
-        Me.ApothemBox.TabIndex = 34
-        Me.SurfaceBox.Location = New System.Drawing.Point(38, 182)
-        Me.SurfaceBox.Name = "SurfaceBox"
-        Me.SurfaceBox.Size = New System.Drawing.Size(50, 20)
-        Me.SurfaceBox.TabIndex = 35
-        Me.VolumeBox.Location = New System.Drawing.Point(94, 182)
-        Me.VolumeBox.Name = "VolumeBox"
-        Me.VolumeBox.Size = New System.Drawing.Size(50, 20)
-        Me.VolumeBox.TabIndex = 36
-        Me.AngleBox.Location = New System.Drawing.Point(38, 210)
-        Me.AngleBox.Name = "AngleBox"
-        Me.AngleBox.Size = New System.Drawing.Size(50, 20)
-        Me.AngleBox.TabIndex = 37
-        Me.CircumferenceBox.Location = New System.Drawing.Point(94, 210)
-        Me.CircumferenceBox.Name = "CircumferenceBox"
-        Me.CircumferenceBox.Size = New System.Drawing.Size(50, 20)
-        Me.CircumferenceBox.TabIndex = 38
-        Me.DiameterBox.Location = New System.Drawing.Point(38, 238)
-        Me.DiameterBox.Name = "DiameterBox"
-        Me.DiameterBox.Size = New System.Drawing.Size(50, 20)
-        Me.DiameterBox.TabIndex = 39
-        Me.SideBox.Location = New System.Drawing.Point(94, 238)
-        Me.SideBox.Name = "SideBox"
-        Me.SideBox.Size = New System.Drawing.Size(50, 20)
-        Me.SideBox.TabIndex = 40
-        Me.BaseBox.Location = New System.Drawing.Point(38, 266)
-        Me.BaseBox.Name = "BaseBox"
-        Me.BaseBox.Size = New System.Drawing.Size(50, 20)
-        Me.BaseBox.TabIndex = 41
-        Me.RadiusBox.Location = New System.Drawing.Point(94, 266)
-        Me.RadiusBox.Name = "RadiusBox"
-        Me.RadiusBox.Size = New System.Drawing.Size(50, 20)
-        Me.RadiusBox.TabIndex = 42
-        Me.PerimeterBox.Location = New System.Drawing.Point(38, 294)
-        Me.PerimeterBox.Name = "PerimeterBox"
-        Me.PerimeterBox.Size = New System.Drawing.Size(50, 20)
-        Me.PerimeterBox.TabIndex = 43
-        Me.AreaBox.Location = New System.Drawing.Point(94, 294)
-        Me.AreaBox.Name = "AreaBox"
-        Me.AreaBox.Size = New System.Drawing.Size(50, 20)
-        Me.AreaBox.TabIndex = 44
+        Me.vertexX1.Location = New System.Drawing.Point(38, 42)
+        Me.vertexX1.Name = "WidthBox"
+        Me.vertexX1.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX1.TabIndex = 25
+        Me.vertexY1.Location = New System.Drawing.Point(94, 42)
+        Me.vertexY1.Name = "PressureBox"
+        Me.vertexY1.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY1.TabIndex = 26
+        Me.vertexX2.Location = New System.Drawing.Point(38, 70)
+        Me.vertexX2.Name = "TemperatureBox"
+        Me.vertexX2.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX2.TabIndex = 27
+        Me.vertexY2.Location = New System.Drawing.Point(94, 70)
+        Me.vertexY2.Name = "WeightBox"
+        Me.vertexY2.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY2.TabIndex = 28
+        Me.vertexX3.Location = New System.Drawing.Point(38, 98)
+        Me.vertexX3.Name = "DensityBox"
+        Me.vertexX3.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX3.TabIndex = 29
+        Me.vertexY3.Location = New System.Drawing.Point(94, 98)
+        Me.vertexY3.Name = "MassBox"
+        Me.vertexY3.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY3.TabIndex = 30
+        Me.vertexX4.Location = New System.Drawing.Point(38, 126)
+        Me.vertexX4.Name = "ApexBox"
+        Me.vertexX4.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX4.TabIndex = 31
+        Me.vertexY4.Location = New System.Drawing.Point(94, 126)
+        Me.vertexY4.Name = "SlantBox"
+        Me.vertexY4.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY4.TabIndex = 32
+        Me.vertexX5.Location = New System.Drawing.Point(38, 154)
+        Me.vertexX5.Name = "ChordBox"
+        Me.vertexX5.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX5.TabIndex = 33
+        Me.vertexY5.Location = New System.Drawing.Point(94, 154)
+        Me.vertexY5.Name = "ApothemBox"
+        Me.vertexY5.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY5.TabIndex = 34
+        Me.vertexX6.Location = New System.Drawing.Point(38, 182)
+        Me.vertexX6.Name = "SurfaceBox"
+        Me.vertexX6.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX6.TabIndex = 35
+        Me.vertexY6.Location = New System.Drawing.Point(94, 182)
+        Me.vertexY6.Name = "VolumeBox"
+        Me.vertexY6.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY6.TabIndex = 36
+        Me.vertexX7.Location = New System.Drawing.Point(38, 210)
+        Me.vertexX7.Name = "AngleBox"
+        Me.vertexX7.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX7.TabIndex = 37
+        Me.vertexY7.Location = New System.Drawing.Point(94, 210)
+        Me.vertexY7.Name = "CircumferenceBox"
+        Me.vertexY7.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY7.TabIndex = 38
+        Me.vertexX8.Location = New System.Drawing.Point(38, 238)
+        Me.vertexX8.Name = "DiameterBox"
+        Me.vertexX8.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX8.TabIndex = 39
+        Me.vertexY8.Location = New System.Drawing.Point(94, 238)
+        Me.vertexY8.Name = "SideBox"
+        Me.vertexY8.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY8.TabIndex = 40
+        Me.vertexX9.Location = New System.Drawing.Point(38, 266)
+        Me.vertexX9.Name = "BaseBox"
+        Me.vertexX9.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX9.TabIndex = 41
+        Me.vertexY9.Location = New System.Drawing.Point(94, 266)
+        Me.vertexY9.Name = "RadiusBox"
+        Me.vertexY9.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY9.TabIndex = 42
+        Me.vertexX10.Location = New System.Drawing.Point(38, 294)
+        Me.vertexX10.Name = "PerimeterBox"
+        Me.vertexX10.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX10.TabIndex = 43
+        Me.vertexY10.Location = New System.Drawing.Point(94, 294)
+        Me.vertexY10.Name = "AreaBox"
+        Me.vertexY10.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY10.TabIndex = 44
         Me.vertexX11.Location = New System.Drawing.Point(188, 42)
         Me.vertexX11.Name = "vertexX11"
         Me.vertexX11.Size = New System.Drawing.Size(50, 20)
@@ -992,58 +992,58 @@ Partial Class ELST_2_VerSezQ
         Me._vertexX34.Name = "_vertexX34"
         Me._vertexX34.Size = New System.Drawing.Size(50, 20)
         Me._vertexX34.TabIndex = 91
-        Me.OffsetBox.Location = New System.Drawing.Point(544, 126)
-        Me.OffsetBox.Name = "OffsetBox"
-        Me.OffsetBox.Size = New System.Drawing.Size(50, 20)
-        Me.OffsetBox.TabIndex = 92
-        Me.FactorBox.Location = New System.Drawing.Point(488, 154)
-        Me.FactorBox.Name = "FactorBox"
-        Me.FactorBox.Size = New System.Drawing.Size(50, 20)
-        Me.FactorBox.TabIndex = 93
-        Me.MassRatioBox.Location = New System.Drawing.Point(544, 154)
-        Me.MassRatioBox.Name = "MassRatioBox"
-        Me.MassRatioBox.Size = New System.Drawing.Size(50, 20)
-        Me.MassRatioBox.TabIndex = 94
-        Me.CurrentBox.Location = New System.Drawing.Point(488, 182)
-        Me.CurrentBox.Name = "CurrentBox"
-        Me.CurrentBox.Size = New System.Drawing.Size(50, 20)
-        Me.CurrentBox.TabIndex = 95
-        Me.VoltageBox.Location = New System.Drawing.Point(544, 182)
-        Me.VoltageBox.Name = "VoltageBox"
-        Me.VoltageBox.Size = New System.Drawing.Size(50, 20)
-        Me.VoltageBox.TabIndex = 96
-        Me.FrequencyBox.Location = New System.Drawing.Point(488, 210)
-        Me.FrequencyBox.Name = "FrequencyBox"
-        Me.FrequencyBox.Size = New System.Drawing.Size(50, 20)
-        Me.FrequencyBox.TabIndex = 97
-        Me.PowerBox.Location = New System.Drawing.Point(544, 210)
-        Me.PowerBox.Name = "PowerBox"
-        Me.PowerBox.Size = New System.Drawing.Size(50, 20)
-        Me.PowerBox.TabIndex = 98
-        Me.EnergyBox.Location = New System.Drawing.Point(488, 238)
-        Me.EnergyBox.Name = "EnergyBox"
-        Me.EnergyBox.Size = New System.Drawing.Size(50, 20)
-        Me.EnergyBox.TabIndex = 99
-        Me.ForceBox.Location = New System.Drawing.Point(544, 238)
-        Me.ForceBox.Name = "ForceBox"
-        Me.ForceBox.Size = New System.Drawing.Size(50, 20)
-        Me.ForceBox.TabIndex = 100
-        Me.MomentBox.Location = New System.Drawing.Point(488, 266)
-        Me.MomentBox.Name = "MomentBox"
-        Me.MomentBox.Size = New System.Drawing.Size(50, 20)
-        Me.MomentBox.TabIndex = 101
-        Me.DistanceBox.Location = New System.Drawing.Point(544, 266)
-        Me.DistanceBox.Name = "DistanceBox"
-        Me.DistanceBox.Size = New System.Drawing.Size(50, 20)
-        Me.DistanceBox.TabIndex = 102
-        Me.TimeBox.Location = New System.Drawing.Point(488, 294)
-        Me.TimeBox.Name = "TimeBox"
-        Me.TimeBox.Size = New System.Drawing.Size(50, 20)
-        Me.TimeBox.TabIndex = 103
-        Me.SpeedBox.Location = New System.Drawing.Point(544, 294)
-        Me.SpeedBox.Name = "SpeedBox"
-        Me.SpeedBox.Size = New System.Drawing.Size(50, 20)
-        Me.SpeedBox.TabIndex = 104
+        Me._vertexY34.Location = New System.Drawing.Point(544, 126)
+        Me._vertexY34.Name = "OffsetBox"
+        Me._vertexY34.Size = New System.Drawing.Size(50, 20)
+        Me._vertexY34.TabIndex = 92
+        Me.vertexX35.Location = New System.Drawing.Point(488, 154)
+        Me.vertexX35.Name = "FactorBox"
+        Me.vertexX35.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX35.TabIndex = 93
+        Me.vertexY35.Location = New System.Drawing.Point(544, 154)
+        Me.vertexY35.Name = "MassRatioBox"
+        Me.vertexY35.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY35.TabIndex = 94
+        Me.vertexX36.Location = New System.Drawing.Point(488, 182)
+        Me.vertexX36.Name = "CurrentBox"
+        Me.vertexX36.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX36.TabIndex = 95
+        Me.vertexY36.Location = New System.Drawing.Point(544, 182)
+        Me.vertexY36.Name = "VoltageBox"
+        Me.vertexY36.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY36.TabIndex = 96
+        Me.vertexX37.Location = New System.Drawing.Point(488, 210)
+        Me.vertexX37.Name = "FrequencyBox"
+        Me.vertexX37.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX37.TabIndex = 97
+        Me.vertexY37.Location = New System.Drawing.Point(544, 210)
+        Me.vertexY37.Name = "PowerBox"
+        Me.vertexY37.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY37.TabIndex = 98
+        Me.vertexX38.Location = New System.Drawing.Point(488, 238)
+        Me.vertexX38.Name = "EnergyBox"
+        Me.vertexX38.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX38.TabIndex = 99
+        Me.vertexY38.Location = New System.Drawing.Point(544, 238)
+        Me.vertexY38.Name = "ForceBox"
+        Me.vertexY38.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY38.TabIndex = 100
+        Me.vertexX39.Location = New System.Drawing.Point(488, 266)
+        Me.vertexX39.Name = "MomentBox"
+        Me.vertexX39.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX39.TabIndex = 101
+        Me.vertexY39.Location = New System.Drawing.Point(544, 266)
+        Me.vertexY39.Name = "DistanceBox"
+        Me.vertexY39.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY39.TabIndex = 102
+        Me.vertexX40.Location = New System.Drawing.Point(488, 294)
+        Me.vertexX40.Name = "TimeBox"
+        Me.vertexX40.Size = New System.Drawing.Size(50, 20)
+        Me.vertexX40.TabIndex = 103
+        Me.vertexY40.Location = New System.Drawing.Point(544, 294)
+        Me.vertexY40.Name = "SpeedBox"
+        Me.vertexY40.Size = New System.Drawing.Size(50, 20)
+        Me.vertexY40.TabIndex = 104
         '
         'fraArmature
         '
@@ -2027,7 +2027,7 @@ Partial Class ELST_2_VerSezQ
         Me.fraMateriali.Controls.Add(Me.sMateriali2)
         Me.fraMateriali.Controls.Add(Me.cbAcciaio)
         Me.fraMateriali.Controls.Add(Me.Label8)
-        Me.fraMateriali.Controls.Add(Me.CountComboBox)
+        Me.fraMateriali.Controls.Add(Me.modularRatioComboBox)
         Me.fraMateriali.Location = New System.Drawing.Point(6, 132)
         Me.fraMateriali.Name = "fraMateriali"
         Me.fraMateriali.Size = New System.Drawing.Size(320, 120)
@@ -2073,14 +2073,14 @@ Partial Class ELST_2_VerSezQ
         Me.Label8.AutoSize = True
         Me.Label8.Text = "Coefficiente n"
         '
-        'CountComboBox
+        'modularRatioComboBox
         '
-        Me.CountComboBox.Location = New System.Drawing.Point(150, 78)
-        Me.CountComboBox.Name = "CountComboBox"
-        Me.CountComboBox.Size = New System.Drawing.Size(150, 21)
-        Me.CountComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.CountComboBox.Items.AddRange(New Object() {"15", "10"})
-        Me.CountComboBox.TabIndex = 293
+        Me.modularRatioComboBox.Location = New System.Drawing.Point(150, 78)
+        Me.modularRatioComboBox.Name = "CountComboBox"
+        Me.modularRatioComboBox.Size = New System.Drawing.Size(150, 21)
+        Me.modularRatioComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.modularRatioComboBox.Items.AddRange(New Object() {"15", "10"})
+        Me.modularRatioComboBox.TabIndex = 293
         '
         'Lavagna
         '
@@ -2094,7 +2094,7 @@ Partial Class ELST_2_VerSezQ
         'fraRisultati
         '
         Me.fraRisultati.Controls.Add(Me.ResultLabel)
-        Me.fraRisultati.Controls.Add(Me.HeightBox)
+        Me.fraRisultati.Controls.Add(Me.resultBox1)
         Me.fraRisultati.Controls.Add(Me.HeaderLabel)
         Me.fraRisultati.Controls.Add(Me.resultBox6)
         Me.fraRisultati.Controls.Add(Me.SecondCaptionLabel)
@@ -2119,13 +2119,13 @@ Partial Class ELST_2_VerSezQ
         Me.ResultLabel.AutoSize = True
         Me.ResultLabel.Text = "Sigma cls massima (daN/cm2)"
         '
-        'HeightBox
+        'resultBox1
         '
-        Me.HeightBox.Location = New System.Drawing.Point(226, 22)
-        Me.HeightBox.Name = "HeightBox"
-        Me.HeightBox.Size = New System.Drawing.Size(86, 20)
-        Me.HeightBox.ReadOnly = True
-        Me.HeightBox.TabStop = False
+        Me.resultBox1.Location = New System.Drawing.Point(226, 22)
+        Me.resultBox1.Name = "HeightBox"
+        Me.resultBox1.Size = New System.Drawing.Size(86, 20)
+        Me.resultBox1.ReadOnly = True
+        Me.resultBox1.TabStop = False
         '
         'HeaderLabel
         '

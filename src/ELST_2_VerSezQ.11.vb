@@ -81,8 +81,8 @@ Partial Public Class ELST_2_VerSezQ
     End Function
 
     ' vertici: Y9, poi X e Y dall'undicesimo
-    Private Function GetOffsetBox() As BoxNumerico.BoxNumerico
-        Return RadiusBox
+    Private Function GetVertexY9Box() As BoxNumerico.BoxNumerico
+        Return vertexY9
     End Function
     Private Function GetNumericBox4() As BoxNumerico.BoxNumerico
         Return vertexX11

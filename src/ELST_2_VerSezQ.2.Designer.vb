@@ -1,7 +1,6 @@
 Partial Class ELST_2_VerSezQ
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents _vertexY34 As BoxNumerico.BoxNumerico
     Friend WithEvents _vertexX34 As BoxNumerico.BoxNumerico
     Friend WithEvents _vertexY33 As BoxNumerico.BoxNumerico
     Friend WithEvents _vertexX33 As BoxNumerico.BoxNumerico

@@ -4,11 +4,11 @@ Partial Public Class ELST_2_VerSezQ
     'Richiesto da Progettazione Windows Form
 
     'Necessarie per creazione GRAFICO
-    Private _upperNumericBoxes(0 To 40) As BoxNumerico.BoxNumerico
-    Private _barBoxes(0 To 40) As BoxNumerico.BoxNumerico
+    Private _vertexXBoxes(0 To 40) As BoxNumerico.BoxNumerico
+    Private _vertexYBoxes(0 To 40) As BoxNumerico.BoxNumerico
     Private _ferriBoxes(0 To 60) As FerriBox.ferribox
-    Private _coordinateBoxes(0 To 60) As BoxNumerico.BoxNumerico
-    Private _lastNumericBoxes(0 To 60) As BoxNumerico.BoxNumerico
+    Private _barXBoxes(0 To 60) As BoxNumerico.BoxNumerico
+    Private _barYBoxes(0 To 60) As BoxNumerico.BoxNumerico
 
     'Necessarie per creazione DBmatrix 1D output -> tensioni in CLS e nelle bare
     Private _contourX(0 To 41) As Double

@@ -36,7 +36,7 @@ Partial Class ELST_2_VerSezQ
     Friend WithEvents barY1 As BoxNumerico.BoxNumerico
     Friend WithEvents barX1 As BoxNumerico.BoxNumerico
     Friend WithEvents ironBox1 As FerriBox.ferribox
-    Public WithEvents CountComboBox As System.Windows.Forms.ComboBox
+    Public WithEvents modularRatioComboBox As System.Windows.Forms.ComboBox
     Public WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents resultBox3 As BoxNumerico.BoxNumerico

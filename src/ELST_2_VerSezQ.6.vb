@@ -18,14 +18,14 @@ Partial Public Class ELST_2_VerSezQ
         Dim i As Integer
         ' 40 vertex rows and 60 bar rows, indexed from 1, so each row array needs index 40 or 60.
         For i = 1 To 40
-            _upperNumericBoxes(i).Valore = 0
-            _barBoxes(i).Valore = 0
+            _vertexXBoxes(i).Valore = 0
+            _vertexYBoxes(i).Valore = 0
         Next
 
         For i = 1 To 60
             _ferriBoxes(i).Testo = StringTable.StringTable.rString(143568)
-            _coordinateBoxes(i).Valore = 0
-            _lastNumericBoxes(i).Valore = 0
+            _barXBoxes(i).Valore = 0
+            _barYBoxes(i).Valore = 0
         Next
 
         UpdateVertexRows()
@@ -95,7 +95,7 @@ Partial Public Class ELST_2_VerSezQ
         End If
     End Sub
 
-    Private Sub OnCountReset(ByVal sender As Object, ByVal e As EventArgs) Handles cbAcciaio.SelectedIndexChanged, cbClasse.SelectedIndexChanged, CountComboBox.SelectedIndexChanged
+    Private Sub OnMaterialChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbAcciaio.SelectedIndexChanged, cbClasse.SelectedIndexChanged, modularRatioComboBox.SelectedIndexChanged
 
         ' Any change to these selections invalidates results computed with the old choice.
         ClearResults()
@@ -104,7 +104,7 @@ Partial Public Class ELST_2_VerSezQ
         UpdateCalculateState()
     End Sub
 
-    Private Sub optFerro_click(ByVal sender As Object, ByVal e As EventArgs) Handles option1.Click, option2.Click, option3.Click, option4.Click
+    Private Sub OnSectionTypeClick(ByVal sender As Object, ByVal e As EventArgs) Handles option1.Click, option2.Click, option3.Click, option4.Click
 
         Dim FC As String = ""
         Select Case CType(sender, Opzione.opzione).Name
@@ -134,107 +134,107 @@ Partial Public Class ELST_2_VerSezQ
         ' Temperature copies Width, so moving a copy above its source would copy the old value.
         Select Case sez
             Case StringTable.StringTable.rString(144038)
-                WidthBox.Valore = 0
-                PressureBox.Valore = 0
-                TemperatureBox.Valore = 0
-                WeightBox.Valore = GetRateBox().Valore
-                DensityBox.Valore = GetMinBox().Valore
-                MassBox.Valore = GetRateBox().Valore
-                ApexBox.Valore = GetMinBox().Valore
-                SlantBox.Valore = 0
+                vertexX1.Valore = 0
+                vertexY1.Valore = 0
+                vertexX2.Valore = 0
+                vertexY2.Valore = GetRateBox().Valore
+                vertexX3.Valore = GetMinBox().Valore
+                vertexY3.Valore = GetRateBox().Valore
+                vertexX4.Valore = GetMinBox().Valore
+                vertexY4.Valore = 0
             Case StringTable.StringTable.rString(144066)
                 ' Half-difference and half-sum of the two dimensions. With Max 60 and Min 30,
                 ' Width is 15 and Angle is 45.
-                WidthBox.Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
-                PressureBox.Valore = 0
-                TemperatureBox.Valore = WidthBox.Valore
-                WeightBox.Valore = GetRateBox().Valore - GetUnitBox().Valore
-                DensityBox.Valore = 0
-                MassBox.Valore = WeightBox.Valore
-                ApexBox.Valore = 0
-                SlantBox.Valore = GetRateBox().Valore
-                ChordBox.Valore = GetMaxBox().Valore
-                ApothemBox.Valore = GetRateBox().Valore
-                SurfaceBox.Valore = GetMaxBox().Valore
-                VolumeBox.Valore = WeightBox.Valore
-                AngleBox.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
-                CircumferenceBox.Valore = WeightBox.Valore
-                DiameterBox.Valore = AngleBox.Valore
-                SideBox.Valore = 0
+                vertexX1.Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
+                vertexY1.Valore = 0
+                vertexX2.Valore = vertexX1.Valore
+                vertexY2.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                vertexX3.Valore = 0
+                vertexY3.Valore = vertexY2.Valore
+                vertexX4.Valore = 0
+                vertexY4.Valore = GetRateBox().Valore
+                vertexX5.Valore = GetMaxBox().Valore
+                vertexY5.Valore = GetRateBox().Valore
+                vertexX6.Valore = GetMaxBox().Valore
+                vertexY6.Valore = vertexY2.Valore
+                vertexX7.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                vertexY7.Valore = vertexY2.Valore
+                vertexX8.Valore = vertexX7.Valore
+                vertexY8.Valore = 0
             Case StringTable.StringTable.rString(144074)
-                WidthBox.Valore = 0
-                PressureBox.Valore = 0
-                TemperatureBox.Valore = 0
-                WeightBox.Valore = GetTotalBox().Valore
-                DensityBox.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
-                MassBox.Valore = WeightBox.Valore
-                ApexBox.Valore = DensityBox.Valore
-                SlantBox.Valore = GetRateBox().Valore
-                ChordBox.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
-                ApothemBox.Valore = SlantBox.Valore
-                SurfaceBox.Valore = ChordBox.Valore
-                VolumeBox.Valore = WeightBox.Valore
-                AngleBox.Valore = GetDiscountBox().Valore
-                CircumferenceBox.Valore = WeightBox.Valore
-                DiameterBox.Valore = AngleBox.Valore
-                SideBox.Valore = 0
+                vertexX1.Valore = 0
+                vertexY1.Valore = 0
+                vertexX2.Valore = 0
+                vertexY2.Valore = GetTotalBox().Valore
+                vertexX3.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                vertexY3.Valore = vertexY2.Valore
+                vertexX4.Valore = vertexX3.Valore
+                vertexY4.Valore = GetRateBox().Valore
+                vertexX5.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                vertexY5.Valore = vertexY4.Valore
+                vertexX6.Valore = vertexX5.Valore
+                vertexY6.Valore = vertexY2.Valore
+                vertexX7.Valore = GetDiscountBox().Valore
+                vertexY7.Valore = vertexY2.Valore
+                vertexX8.Valore = vertexX7.Valore
+                vertexY8.Valore = 0
 
             Case StringTable.StringTable.rString(144098)
                 ' The branch is chosen so that the half-difference of Max and Discount is never
                 ' negative. With Max 40 and Discount 30, Base is 5. With Max 30 and Discount 40,
                 ' Chord is 5.
                 If GetMaxBox().Valore >= GetDiscountBox().Valore Then
-                    WidthBox.Valore = 0
-                    PressureBox.Valore = GetRateBox().Valore - GetUnitBox().Valore
-                    TemperatureBox.Valore = 0
-                    WeightBox.Valore = GetRateBox().Valore
-                    DensityBox.Valore = GetMaxBox().Valore
-                    MassBox.Valore = WeightBox.Valore
-                    ApexBox.Valore = DensityBox.Valore
-                    SlantBox.Valore = PressureBox.Valore
-                    ChordBox.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
-                    ApothemBox.Valore = SlantBox.Valore
-                    SurfaceBox.Valore = ChordBox.Valore
-                    VolumeBox.Valore = GetTotalBox().Valore
-                    AngleBox.Valore = GetMaxBox().Valore / 2 + GetDiscountBox().Valore / 2
-                    CircumferenceBox.Valore = VolumeBox.Valore
-                    DiameterBox.Valore = AngleBox.Valore
-                    SideBox.Valore = 0
+                    vertexX1.Valore = 0
+                    vertexY1.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    vertexX2.Valore = 0
+                    vertexY2.Valore = GetRateBox().Valore
+                    vertexX3.Valore = GetMaxBox().Valore
+                    vertexY3.Valore = vertexY2.Valore
+                    vertexX4.Valore = vertexX3.Valore
+                    vertexY4.Valore = vertexY1.Valore
+                    vertexX5.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                    vertexY5.Valore = vertexY4.Valore
+                    vertexX6.Valore = vertexX5.Valore
+                    vertexY6.Valore = GetTotalBox().Valore
+                    vertexX7.Valore = GetMaxBox().Valore / 2 + GetDiscountBox().Valore / 2
+                    vertexY7.Valore = vertexY6.Valore
+                    vertexX8.Valore = vertexX7.Valore
+                    vertexY8.Valore = 0
 
-                    BaseBox.Valore = GetMaxBox().Valore / 2 - GetDiscountBox().Valore / 2
-                    GetOffsetBox().Valore = 0
-                    PerimeterBox.Valore = BaseBox.Valore
+                    vertexX9.Valore = GetMaxBox().Valore / 2 - GetDiscountBox().Valore / 2
+                    GetVertexY9Box().Valore = 0
+                    vertexX10.Valore = vertexX9.Valore
 
-                    AreaBox.Valore = VolumeBox.Valore
+                    vertexY10.Valore = vertexY6.Valore
                     GetNumericBox4().Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
-                    GetNumericBox3().Valore = VolumeBox.Valore
+                    GetNumericBox3().Valore = vertexY6.Valore
                     GetNumericBox2().Valore = GetNumericBox4().Valore
-                    GetNumericBox15().Valore = PressureBox.Valore
+                    GetNumericBox15().Valore = vertexY1.Valore
                 Else
-                    WidthBox.Valore = 0
-                    PressureBox.Valore = 0
-                    TemperatureBox.Valore = 0
-                    WeightBox.Valore = GetTotalBox().Valore
-                    DensityBox.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
-                    MassBox.Valore = WeightBox.Valore
-                    ApexBox.Valore = DensityBox.Valore
-                    SlantBox.Valore = GetRateBox().Valore - GetUnitBox().Valore
-                    ChordBox.Valore = GetDiscountBox().Valore / 2 - GetMaxBox().Valore / 2
-                    ApothemBox.Valore = SlantBox.Valore
-                    SurfaceBox.Valore = ChordBox.Valore
-                    VolumeBox.Valore = GetRateBox().Valore
-                    AngleBox.Valore = GetDiscountBox().Valore / 2 + GetMaxBox().Valore / 2
-                    CircumferenceBox.Valore = VolumeBox.Valore
-                    DiameterBox.Valore = AngleBox.Valore
-                    SideBox.Valore = SlantBox.Valore
+                    vertexX1.Valore = 0
+                    vertexY1.Valore = 0
+                    vertexX2.Valore = 0
+                    vertexY2.Valore = GetTotalBox().Valore
+                    vertexX3.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                    vertexY3.Valore = vertexY2.Valore
+                    vertexX4.Valore = vertexX3.Valore
+                    vertexY4.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    vertexX5.Valore = GetDiscountBox().Valore / 2 - GetMaxBox().Valore / 2
+                    vertexY5.Valore = vertexY4.Valore
+                    vertexX6.Valore = vertexX5.Valore
+                    vertexY6.Valore = GetRateBox().Valore
+                    vertexX7.Valore = GetDiscountBox().Valore / 2 + GetMaxBox().Valore / 2
+                    vertexY7.Valore = vertexY6.Valore
+                    vertexX8.Valore = vertexX7.Valore
+                    vertexY8.Valore = vertexY4.Valore
 
-                    BaseBox.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
-                    GetOffsetBox().Valore = SlantBox.Valore
-                    PerimeterBox.Valore = BaseBox.Valore
+                    vertexX9.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                    GetVertexY9Box().Valore = vertexY4.Valore
+                    vertexX10.Valore = vertexX9.Valore
 
-                    AreaBox.Valore = WeightBox.Valore
+                    vertexY10.Valore = vertexY2.Valore
                     GetNumericBox4().Valore = GetDiscountBox().Valore
-                    GetNumericBox3().Valore = WeightBox.Valore
+                    GetNumericBox3().Valore = vertexY2.Valore
                     GetNumericBox2().Valore = GetNumericBox4().Valore
                     GetNumericBox15().Valore = 0
                 End If
@@ -293,7 +293,7 @@ Partial Public Class ELST_2_VerSezQ
     'Utilizzo delle routine
     Private Sub ClearResults()
         Label1.Text = ""
-        HeightBox.Valore = 0
+        resultBox1.Valore = 0
         GetNumericBox72().Valore = 0
         GetNumericBox70().Valore = 0
     End Sub
@@ -301,13 +301,13 @@ Partial Public Class ELST_2_VerSezQ
         Dim i As Integer
         ' The row loops assume the vertex count is at most 40, the number of vertex rows.
         For i = 1 To GetNumericBox9().ValoreIntero
-            _upperNumericBoxes(i).Visible = True
-            _barBoxes(i).Visible = True
+            _vertexXBoxes(i).Visible = True
+            _vertexYBoxes(i).Visible = True
         Next
 
         For i = (GetNumericBox9().ValoreIntero + 1) To 40
-            _upperNumericBoxes(i).Visible = False
-            _barBoxes(i).Visible = False
+            _vertexXBoxes(i).Visible = False
+            _vertexYBoxes(i).Visible = False
         Next
 
         ' Only 4, 8 or 12 vertices enable the layout options. PerformClick raises the option's
@@ -348,14 +348,14 @@ Partial Public Class ELST_2_VerSezQ
         Dim i As Integer
         For i = 1 To GetNumericBox8().ValoreIntero
             _ferriBoxes(i).Visible = True
-            _coordinateBoxes(i).Visible = True
-            _lastNumericBoxes(i).Visible = True
+            _barXBoxes(i).Visible = True
+            _barYBoxes(i).Visible = True
         Next
 
         For i = (GetNumericBox8().ValoreIntero + 1) To 60
             _ferriBoxes(i).Visible = False
-            _coordinateBoxes(i).Visible = False
-            _lastNumericBoxes(i).Visible = False
+            _barXBoxes(i).Visible = False
+            _barYBoxes(i).Visible = False
         Next
     End Sub
     Private Sub UpdateCalculateState()
@@ -379,7 +379,7 @@ Partial Public Class ELST_2_VerSezQ
 
 #Region " CALCOLA "
 
-    Private Sub ValidateOnLeave(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCalcola.Click
+    Private Sub OnCalculateClick(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCalcola.Click
 
         ' RunVerification runs only if the geometry checks pass. Each geometry check shows its own
         ' message, so only a verification failure shows message 8 here.
@@ -393,7 +393,7 @@ Partial Public Class ELST_2_VerSezQ
         End If
     End Sub
 
-    Private Sub CalculateOrValidate(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton.Click
+    Private Sub OnReportClick(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton.Click
         ' A result already computed is reused for the report without running the verification
         ' again.
         If _isCalculated = True Then
@@ -423,8 +423,8 @@ Partial Public Class ELST_2_VerSezQ
 
         'Dimensioni archi sezione
         For i = 1 To _barCount
-            _contourX(i) = _upperNumericBoxes(i).Valore
-            _contourY(i) = _barBoxes(i).Valore
+            _contourX(i) = _vertexXBoxes(i).Valore
+            _contourY(i) = _vertexYBoxes(i).Valore
         Next
 
         ' _barCount holds the vertex count and _nodeCount the bar count. The loops below fill the
@@ -434,8 +434,8 @@ Partial Public Class ELST_2_VerSezQ
         'Caratteristiche e numero armatura elastica
         For i = 1 To _nodeCount
             _fiberArea(i) = _ferriBoxes(i).Area
-            _markerX(i) = _coordinateBoxes(i).Valore
-            _areaValues(i) = _lastNumericBoxes(i).Valore
+            _markerX(i) = _barXBoxes(i).Valore
+            _areaValues(i) = _barYBoxes(i).Valore
         Next
 
         'Caratteristiche di sollecitazione
@@ -447,7 +447,7 @@ Partial Public Class ELST_2_VerSezQ
 
         ' CDbl uses the current culture and throws InvalidCastException if the combo text is not
         ' numeric.
-        _neutralAxisDepth = CDbl(CountComboBox.Text)
+        _neutralAxisDepth = CDbl(modularRatioComboBox.Text)
         _coverDepth = GetAmountBox().Valore
         '----------------------------------------------------
 

@@ -269,7 +269,7 @@ Partial Public Class ELST_2_VerSezQ
         If _constraintC = 0 And _constraintB = 0 Then
             If _targetForces(0) < 0 Then
                 _sectionWidth = PlaneValue(_constraintA, _constraintB, _constraintC, _centroidX, _centroidY)
-                HeightBox.Valore = _sectionWidth
+                resultBox1.Valore = _sectionWidth
                 AcciaioTeso = 0
                 _drawMode = 1
             Else
@@ -302,7 +302,7 @@ Partial Public Class ELST_2_VerSezQ
                 _sectionWidth = 0
             End If
 
-            HeightBox.Valore = _sectionWidth
+            resultBox1.Valore = _sectionWidth
 
             ' Calcola la distanza massima dell'asse neutro dai vertici
             Select Case _targetForces(0)

@@ -187,11 +187,11 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintBlankLines(t, 1)
         ReportPrinter.PrintIndentedLine(t, 7, Label1.Text.ToUpper, False)
         ReportPrinter.PrintBlankLines(t, 1)
-        ReportPrinter.PrintTableRow(t, 7, ResultLabel.Text.Trim, HeightBox.Valore, StringTable.StringTable.GetString(150102), 55, 1, False)
+        ReportPrinter.PrintTableRow(t, 7, ResultLabel.Text.Trim, resultBox1.Valore, StringTable.StringTable.GetString(150102), 55, 1, False)
         ' The check compares the absolute value against the limit, and a value equal to the
         ' limit passes. The limits are looked up again on every call, using Val of the class
         ' text, which gives 0 for text that is not numeric.
-        If Math.Abs(HeightBox.Valore) <= NumberFormatter.GetClassLimits(cbClasse.Text, Val(cbClasse.Text)).PrimaryLimit Then
+        If Math.Abs(resultBox1.Valore) <= NumberFormatter.GetClassLimits(cbClasse.Text, Val(cbClasse.Text)).PrimaryLimit Then
             Y = StringTable.StringTable.GetString(150118)
         Else
             Y = StringTable.StringTable.GetString(150126)

@@ -5,45 +5,45 @@ Partial Class ELST_2_VerSezQ
     Friend WithEvents TabsControl As System.Windows.Forms.TabControl
     Friend WithEvents InputTab As System.Windows.Forms.TabPage
     Public WithEvents fraGeometria As System.Windows.Forms.GroupBox
-    Friend WithEvents WidthBox As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX1 As BoxNumerico.BoxNumerico
     Friend WithEvents ResultsTab As System.Windows.Forms.TabPage
     Public WithEvents Lavagna As System.Windows.Forms.PictureBox
     Public WithEvents fraRisultati As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents HeightBox As BoxNumerico.BoxNumerico
+    Friend WithEvents resultBox1 As BoxNumerico.BoxNumerico
     Public WithEvents ResultLabel As System.Windows.Forms.Label
     Public WithEvents cmdEsci As System.Windows.Forms.Button
     Public WithEvents cmdCalcola As System.Windows.Forms.Button
-    Friend WithEvents AreaBox As BoxNumerico.BoxNumerico
-    Friend WithEvents PerimeterBox As BoxNumerico.BoxNumerico
-    Friend WithEvents RadiusBox As BoxNumerico.BoxNumerico
-    Friend WithEvents BaseBox As BoxNumerico.BoxNumerico
-    Friend WithEvents SideBox As BoxNumerico.BoxNumerico
-    Friend WithEvents DiameterBox As BoxNumerico.BoxNumerico
-    Friend WithEvents CircumferenceBox As BoxNumerico.BoxNumerico
-    Friend WithEvents AngleBox As BoxNumerico.BoxNumerico
-    Friend WithEvents VolumeBox As BoxNumerico.BoxNumerico
-    Friend WithEvents SurfaceBox As BoxNumerico.BoxNumerico
-    Friend WithEvents ApothemBox As BoxNumerico.BoxNumerico
-    Friend WithEvents ChordBox As BoxNumerico.BoxNumerico
-    Friend WithEvents SlantBox As BoxNumerico.BoxNumerico
-    Friend WithEvents ApexBox As BoxNumerico.BoxNumerico
-    Friend WithEvents MassBox As BoxNumerico.BoxNumerico
-    Friend WithEvents DensityBox As BoxNumerico.BoxNumerico
-    Friend WithEvents WeightBox As BoxNumerico.BoxNumerico
-    Friend WithEvents TemperatureBox As BoxNumerico.BoxNumerico
-    Friend WithEvents PressureBox As BoxNumerico.BoxNumerico
-    Friend WithEvents SpeedBox As BoxNumerico.BoxNumerico
-    Friend WithEvents TimeBox As BoxNumerico.BoxNumerico
-    Friend WithEvents DistanceBox As BoxNumerico.BoxNumerico
-    Friend WithEvents MomentBox As BoxNumerico.BoxNumerico
-    Friend WithEvents ForceBox As BoxNumerico.BoxNumerico
-    Friend WithEvents EnergyBox As BoxNumerico.BoxNumerico
-    Friend WithEvents PowerBox As BoxNumerico.BoxNumerico
-    Friend WithEvents FrequencyBox As BoxNumerico.BoxNumerico
-    Friend WithEvents VoltageBox As BoxNumerico.BoxNumerico
-    Friend WithEvents CurrentBox As BoxNumerico.BoxNumerico
-    Friend WithEvents MassRatioBox As BoxNumerico.BoxNumerico
-    Friend WithEvents FactorBox As BoxNumerico.BoxNumerico
-    Friend WithEvents OffsetBox As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY10 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX10 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY9 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX9 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY8 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX8 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY7 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX7 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY6 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX6 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY5 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX5 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY4 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX4 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY3 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX3 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY2 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX2 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY1 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY40 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX40 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY39 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX39 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY38 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX38 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY37 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX37 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY36 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX36 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexY35 As BoxNumerico.BoxNumerico
+    Friend WithEvents vertexX35 As BoxNumerico.BoxNumerico
+    Friend WithEvents _vertexY34 As BoxNumerico.BoxNumerico
 End Class

@@ -367,8 +367,8 @@ Partial Public Class ELST_2_VerSezQ
     ''' declares 40 vertex coordinate pairs (XV1 to XV40, YV1 to YV40) and 60 bar rows (AX, AY, AA
     ''' from 1 to 60), the same two numbers as these limits.
     ''' </summary>
-    Private Const LowerLimit As Byte = 40
-    Private Const UpperLimit As Byte = 60
+    Private Const MaxVertexCount As Byte = 40
+    Private Const MaxBarCount As Byte = 60
 #End Region
 
     ''' <summary>

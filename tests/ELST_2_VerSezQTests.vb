@@ -25,10 +25,10 @@ Public Class ELST_2_VerSezQTests
     ' 30 x 50 rectangle listed clockwise; 2F16 at the top (y = 46), 2F12 at the bottom (y = 4).
     Private Shared Sub Rettangolo(ByVal f As ELST_2_VerSezQ)
         f.vertexCountBox.Valore = 4
-        f.WidthBox.Valore = 0 : f.PressureBox.Valore = 0
-        f.TemperatureBox.Valore = 0 : f.WeightBox.Valore = 50
-        f.DensityBox.Valore = 30 : f.MassBox.Valore = 50
-        f.ApexBox.Valore = 30 : f.SlantBox.Valore = 0
+        f.vertexX1.Valore = 0 : f.vertexY1.Valore = 0
+        f.vertexX2.Valore = 0 : f.vertexY2.Valore = 50
+        f.vertexX3.Valore = 30 : f.vertexY3.Valore = 50
+        f.vertexX4.Valore = 30 : f.vertexY4.Valore = 0
         f.barCountBox.Valore = 4
         f.ironBox1.Testo = "1F16" : f.barX1.Valore = 5 : f.barY1.Valore = 46
         f.ironBox2.Testo = "1F16" : f.barX2.Valore = 25 : f.barY2.Valore = 46
@@ -51,7 +51,7 @@ Public Class ELST_2_VerSezQTests
             Assert.Equal(70.0, f.resultBox4.Valore, 6)
             Assert.Equal(10.0, f.resultBox5.Valore, 6)
             ' Concrete edge, compressed and tensile bars, N / reacting area (the plane balances N, Mx, My).
-            Circa(-64.84, f.HeightBox.Valore, 0.005)
+            Circa(-64.84, f.resultBox1.Valore, 0.005)
             Circa(-897.7, f.resultBox2.Valore, 0.005)
             Circa(414.6, f.resultBox3.Valore, 0.005)
             Circa(-30.3, f.resultBox6.Valore, 0.005)
@@ -72,7 +72,7 @@ Public Class ELST_2_VerSezQTests
             Rettangolo(f)
             f.stressBox1.Valore = 0 : f.stressBox2.Valore = 300000 : f.stressBox3.Valore = 0
             Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
-            Circa(-37.604, f.HeightBox.Valore)
+            Circa(-37.604, f.resultBox1.Valore)
             Circa(1765.59, f.resultBox3.Valore)
             Circa(-361.48, f.resultBox2.Valore)
             Assert.Equal(0.0, f.resultBox6.Valore)
@@ -87,7 +87,7 @@ Public Class ELST_2_VerSezQTests
             FerriDiPartenza(f)
             f.stressBox2.Valore = 0 : f.stressBox3.Valore = 0
             Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
-            Circa(-20.481, f.HeightBox.Valore)
+            Circa(-20.481, f.resultBox1.Valore)
             Circa(-20.481, f.resultBox6.Valore)
             Assert.Equal("[144550]", f.FirstCaptionLabel.Text)
             Assert.False(f.resultBox3.Visible)
@@ -116,11 +116,11 @@ Public Class ELST_2_VerSezQTests
             f.stressBox1.Valore = -1000 : f.stressBox2.Valore = 0 : f.stressBox3.Valore = 0
             Select Case caso
                 Case "antiorario"
-                    f.TemperatureBox.Valore = 30 : f.WeightBox.Valore = 0
-                    f.ApexBox.Valore = 0 : f.SlantBox.Valore = 50
+                    f.vertexX2.Valore = 30 : f.vertexY2.Valore = 0
+                    f.vertexX4.Valore = 0 : f.vertexY4.Valore = 50
                 Case "intrecciato"
-                    f.DensityBox.Valore = 30 : f.MassBox.Valore = 0
-                    f.ApexBox.Valore = 30 : f.SlantBox.Valore = 50
+                    f.vertexX3.Valore = 30 : f.vertexY3.Valore = 0
+                    f.vertexX4.Valore = 30 : f.vertexY4.Valore = 50
                 Case "fuori"
                     f.barX1.Valore = 35
                 Case "vicina"
@@ -157,8 +157,8 @@ Public Class ELST_2_VerSezQTests
         Try
             FerriDiPartenza(f)
             f.barCountBox.Valore = 4
-            Dim x = CType(GetType(ELST_2_VerSezQ).GetField("_upperNumericBoxes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BoxNumerico.BoxNumerico())
-            Dim y = CType(GetType(ELST_2_VerSezQ).GetField("_barBoxes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BoxNumerico.BoxNumerico())
+            Dim x = CType(GetType(ELST_2_VerSezQ).GetField("_vertexXBoxes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BoxNumerico.BoxNumerico())
+            Dim y = CType(GetType(ELST_2_VerSezQ).GetField("_vertexYBoxes", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BoxNumerico.BoxNumerico())
             f.vertexCountBox.Valore = 24
             For i = 1 To 24
                 x(i).Valore = contorno(2 * i - 2) : y(i).Valore = contorno(2 * i - 1)
@@ -179,11 +179,11 @@ Public Class ELST_2_VerSezQTests
             Lascia(f.vertexCountBox)
             Assert.False(f.cmdCalcola.Enabled)
             Assert.False(f.ActionButton.Enabled)
-            Assert.False(f.AngleBox.Visible)
+            Assert.False(f.vertexX7.Visible)
             f.vertexCountBox.Valore = 16
             Lascia(f.vertexCountBox)
             Assert.True(f.cmdCalcola.Enabled)
-            Assert.True(f.AngleBox.Visible)
+            Assert.True(f.vertexX7.Visible)
 
             ' A result goes as soon as a load box is left.
             Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
@@ -191,7 +191,7 @@ Public Class ELST_2_VerSezQTests
             f.stressBox1.Valore = 0 : f.stressBox2.Valore = 0 : f.stressBox3.Valore = 0
             Lascia(f.stressBox1)
             Assert.Equal("", f.Label1.Text)
-            Assert.Equal(0.0, f.HeightBox.Valore)
+            Assert.Equal(0.0, f.resultBox1.Valore)
             Assert.False(f.cmdCalcola.Enabled)
 
             ' Bar rows follow the number of bars; a new case empties everything.
@@ -202,8 +202,8 @@ Public Class ELST_2_VerSezQTests
             Assert.False(f.barX4.Visible)
             f.TabsControl.SelectedIndex = 0
             f.newCaseButton.PerformClick()
-            Assert.Equal(0.0, f.WidthBox.Valore)
-            Assert.False(f.WidthBox.Visible)
+            Assert.Equal(0.0, f.vertexX1.Valore)
+            Assert.False(f.vertexX1.Visible)
             Assert.Equal("[143568]", f.ironBox1.Testo)
             Assert.False(f.cmdCalcola.Enabled)
         Finally
@@ -218,8 +218,8 @@ Public Class ELST_2_VerSezQTests
             Try
                 ' The rectangle listed counterclockwise, as in the case "antiorario" above.
                 Rettangolo(f)
-                f.TemperatureBox.Valore = 30 : f.WeightBox.Valore = 0
-                f.ApexBox.Valore = 0 : f.SlantBox.Valore = 50
+                f.vertexX2.Valore = 30 : f.vertexY2.Valore = 0
+                f.vertexX4.Valore = 0 : f.vertexY4.Valore = 50
                 Assert.Contains("[412340]", Assert.Single(Modali.Esegui(Sub() f.ActionButton.PerformClick())))
                 Assert.False(File.Exists(cartella & "[145310]"))
             Finally
