@@ -17,17 +17,17 @@ Partial Public Class ELST_2_VerSezQ
     ''' the same bound.
     ''' </summary>
     Private _contourY(0 To 41) As Double
-    Private _barXValues(0 To 41) As Double
-    Private _barYValues(0 To 41) As Double
+    Private _vertexU(0 To 41) As Double
+    Private _vertexV(0 To 41) As Double
     Private _clipX(0 To 41) As Double
     Private _clipY(0 To 41) As Double
 
     'Necessarie per dimensionare la DBmatrix output -> tensioni nell'acciaio
-    Private _fiberArea(0 To 60) As Double
-    Private _markerX(0 To 60) As Double
-    Private _areaValues(0 To 60) As Double
-    Private _inertiaValues(0 To 60) As Double
-    Private _axialValues(0 To 60) As Double
+    Private _barArea(0 To 60) As Double
+    Private _barX(0 To 60) As Double
+    Private _barY(0 To 60) As Double
+    Private _barU(0 To 60) As Double
+    Private _barV(0 To 60) As Double
 
     'Array monodimensionale rappresentante la medesima informazione presente su boxN! x3
     Private _boxNValues(0 To 2) As Double

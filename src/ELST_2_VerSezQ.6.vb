@@ -419,23 +419,22 @@ Partial Public Class ELST_2_VerSezQ
         Dim i As Integer
 
         'Numero punti
-        _barCount = GetNumericBox9().ValoreIntero
+        _vertexCount = GetNumericBox9().ValoreIntero
 
         'Dimensioni archi sezione
-        For i = 1 To _barCount
+        For i = 1 To _vertexCount
             _contourX(i) = _vertexXBoxes(i).Valore
             _contourY(i) = _vertexYBoxes(i).Valore
         Next
 
-        ' _barCount holds the vertex count and _nodeCount the bar count. The loops below fill the
-        ' 1-based arrays up to those counts.
-        _nodeCount = GetNumericBox8().ValoreIntero
+        ' The loops below fill the 1-based arrays up to the vertex count and the bar count.
+        _barCount = GetNumericBox8().ValoreIntero
 
         'Caratteristiche e numero armatura elastica
-        For i = 1 To _nodeCount
-            _fiberArea(i) = _ferriBoxes(i).Area
-            _markerX(i) = _barXBoxes(i).Valore
-            _areaValues(i) = _barYBoxes(i).Valore
+        For i = 1 To _barCount
+            _barArea(i) = _ferriBoxes(i).Area
+            _barX(i) = _barXBoxes(i).Valore
+            _barY(i) = _barYBoxes(i).Valore
         Next
 
         'Caratteristiche di sollecitazione
@@ -447,18 +446,18 @@ Partial Public Class ELST_2_VerSezQ
 
         ' CDbl uses the current culture and throws InvalidCastException if the combo text is not
         ' numeric.
-        _neutralAxisDepth = CDbl(modularRatioComboBox.Text)
+        _modularRatio = CDbl(modularRatioComboBox.Text)
         _coverDepth = GetAmountBox().Valore
         '----------------------------------------------------
 
         ' creazione array punti per il poligono chiuso
-        _contourX(_barCount + 1) = _contourX(1)
-        _contourY(_barCount + 1) = _contourY(1)
+        _contourX(_vertexCount + 1) = _contourX(1)
+        _contourY(_vertexCount + 1) = _contourY(1)
         ' geoPolygon takes a 0-based array of the distinct vertices only, without the closing
         ' copy.
-        Dim Poly(0 To _barCount - 1) As geoPoint
+        Dim Poly(0 To _vertexCount - 1) As geoPoint
         Dim j As Integer
-        For j = 0 To _barCount - 1
+        For j = 0 To _vertexCount - 1
             Poly(j) = New geoPoint(_contourX(j + 1), _contourY(j + 1))
         Next j
         ' definizione poligono
@@ -509,10 +508,10 @@ Partial Public Class ELST_2_VerSezQ
         Dim i As Integer
         Dim pt As geoPoint
         ' With no bars the loop does not run and the check passes.
-        For i = 1 To _nodeCount
-            ' A bar's position is taken from _markerX and _areaValues, the same pair used in
+        For i = 1 To _barCount
+            ' A bar's position is taken from _barX and _barY, the same pair used in
             ' PointsClearOfEdges.
-            pt = New geoPoint(_markerX(i), _areaValues(i))
+            pt = New geoPoint(_barX(i), _barY(i))
             If Not poly.PtInPolygon(pt, True) Then
                 Return False
             End If
@@ -523,13 +522,13 @@ Partial Public Class ELST_2_VerSezQ
     Private Function PointsClearOfEdges() As Boolean
         Dim i, j As Integer
         Dim pt As geoPoint
-        For i = 1 To _nodeCount
-            pt = New geoPoint(_markerX(i), _areaValues(i))
-            For j = 1 To _barCount
+        For i = 1 To _barCount
+            pt = New geoPoint(_barX(i), _barY(i))
+            For j = 1 To _vertexCount
                 ' A bar closer than 3 coordinate units to an edge fails, and exactly 3 passes.
                 ' Edges for which ContainsEdge returns True are not tested. CInt rounds half to
                 ' even, so 2.5 becomes 2 when passed to ContainsEdge.
-                If Not ContainsEdge(CInt(_contourX(j)), CInt(_contourY(j)), CInt(_contourX(j + 1)), CInt(_contourY(j + 1)), _barCount, _contourX, _contourY) AndAlso DistToSegment(_markerX(i), _areaValues(i), _contourX(j), _contourY(j), _contourX(j + 1), _contourY(j + 1)) < 3 Then
+                If Not ContainsEdge(CInt(_contourX(j)), CInt(_contourY(j)), CInt(_contourX(j + 1)), CInt(_contourY(j + 1)), _vertexCount, _contourX, _contourY) AndAlso DistToSegment(_barX(i), _barY(i), _contourX(j), _contourY(j), _contourX(j + 1), _contourY(j + 1)) < 3 Then
                     Return False
                 End If
             Next

@@ -35,19 +35,19 @@ Partial Public Class ELST_2_VerSezQ
         _centroidY = _boundaryPolygon.Baricentro.Y
 
         ' Dimensiona gli array
-        ReDim _barXValues(_barCount + 1), _barYValues(_barCount + 1), _inertiaValues(_nodeCount), _axialValues(_nodeCount)
+        ReDim _vertexU(_vertexCount + 1), _vertexV(_vertexCount + 1), _barU(_barCount), _barV(_barCount)
 
         ' Calcola le coordinate dei vertici u,v nella fase I
-        For ii = 1 To _nodeCount
-            _inertiaValues(ii) = _markerX(ii) - _centroidX
-            _axialValues(ii) = _areaValues(ii) - _centroidY
+        For ii = 1 To _barCount
+            _barU(ii) = _barX(ii) - _centroidX
+            _barV(ii) = _barY(ii) - _centroidY
         Next ii
 
-        ' _barCount + 1 includes the closing vertex, which repeats the first so that each edge ii
-        ' runs to ii + 1.
-        For ii = 1 To _barCount + 1 ' nel calcolo coinvolto anche il vertice iniziale della spezzata
-            _barXValues(ii) = _contourX(ii) - _centroidX
-            _barYValues(ii) = _contourY(ii) - _centroidY
+        ' _vertexCount + 1 includes the closing vertex, which repeats the first so that each edge
+        ' ii runs to ii + 1.
+        For ii = 1 To _vertexCount + 1 ' nel calcolo coinvolto anche il vertice iniziale della spezzata
+            _vertexU(ii) = _contourX(ii) - _centroidX
+            _vertexV(ii) = _contourY(ii) - _centroidY
         Next ii
 
         ' Calcola l'intercetta e la pendenza di un asse ausiliario che passa per l'origine del sist. I
@@ -83,14 +83,14 @@ Partial Public Class ELST_2_VerSezQ
 
         ' The node sums do not depend on the plane, so they are built once and added to each
         ' iteration's matrix. They hold area, first moments in v and u and second moments, each
-        ' weighted by _neutralAxisDepth, in the layout of ComputeSectionMatrix.
-        For ii = 1 To _nodeCount
-            Fu += _neutralAxisDepth * _fiberArea(ii)
-            Fv += _neutralAxisDepth * _fiberArea(ii) * _axialValues(ii)
-            Seno += _neutralAxisDepth * _fiberArea(ii) * _inertiaValues(ii)
-            secante += _neutralAxisDepth * _fiberArea(ii) * Pow(_axialValues(ii), 2)
-            atansecante += _neutralAxisDepth * _fiberArea(ii) * Pow(_inertiaValues(ii), 2)
-            teta_r += _neutralAxisDepth * _fiberArea(ii) * _inertiaValues(ii) * _axialValues(ii)
+        ' weighted by _modularRatio, in the layout of ComputeSectionMatrix.
+        For ii = 1 To _barCount
+            Fu += _modularRatio * _barArea(ii)
+            Fv += _modularRatio * _barArea(ii) * _barV(ii)
+            Seno += _modularRatio * _barArea(ii) * _barU(ii)
+            secante += _modularRatio * _barArea(ii) * Pow(_barV(ii), 2)
+            atansecante += _modularRatio * _barArea(ii) * Pow(_barU(ii), 2)
+            teta_r += _modularRatio * _barArea(ii) * _barU(ii) * _barV(ii)
         Next
 
         ' With no node area and only a positive axial target there is nothing to balance it, so
@@ -104,9 +104,9 @@ Partial Public Class ELST_2_VerSezQ
 
         ' Calcola l'asse neutro iniziale
         ReDim M(2, 2), ErrV(2), Err(2)
-        _constraintA = -1
-        _constraintB = 0
-        _constraintC = 0
+        _planeA = -1
+        _planeB = 0
+        _planeC = 0
         Dim int_v, Aux As Double
         ' This is a fixed-point loop: the kept region depends on the plane, and the matrix depends
         ' on the region. It ends only on convergence, on a singular matrix (returns False with no
@@ -114,37 +114,37 @@ Partial Public Class ELST_2_VerSezQ
         Do
             Try
                 ' The first pass (A = -1, B = C = 0) uses the whole contour.
-                If _constraintB = 0 And _constraintC = 0 Then
-                    For ii = 1 To _barCount + 1
-                        _clipX(ii) = _barXValues(ii)
-                        _clipY(ii) = _barYValues(ii)
+                If _planeB = 0 And _planeC = 0 Then
+                    For ii = 1 To _vertexCount + 1
+                        _clipX(ii) = _vertexU(ii)
+                        _clipY(ii) = _vertexV(ii)
                     Next ii
-                    _clipVertexCount = _barCount
+                    _clipVertexCount = _vertexCount
                 Else
                     _clipVertexCount = 0
                     ' segnoV is the side of the zero line of the plane on which the reference
                     ' point (pend, interc) lies. It decides which part of the contour is kept.
-                    segnoV = Sign(PlaneValue(_constraintA, _constraintB, _constraintC, pend, interc))
+                    segnoV = Sign(PlaneValue(_planeA, _planeB, _planeC, pend, interc))
                     Select Case _targetForces(0)
                         Case Is <= 0
-                            For ii = 1 To _barCount
-                                nXO = Sign(PlaneValue(_constraintA, _constraintB, _constraintC, _barXValues(ii), _barYValues(ii)))
-                                nXN = Sign(PlaneValue(_constraintA, _constraintB, _constraintC, _barXValues(ii + 1), _barYValues(ii + 1)))
+                            For ii = 1 To _vertexCount
+                                nXO = Sign(PlaneValue(_planeA, _planeB, _planeC, _vertexU(ii), _vertexV(ii)))
+                                nXN = Sign(PlaneValue(_planeA, _planeB, _planeC, _vertexU(ii + 1), _vertexV(ii + 1)))
                                 ' The crossing point solves the edge line and the zero line
                                 ' together. Aux is zero only for an edge parallel to the zero
                                 ' line, and such an edge cannot change sign.
                                 If nXO <> nXN Then ' Interseca il segmento di concio
-                                    intX2 = _barXValues(ii + 1) - _barXValues(ii)
-                                    intY2 = _barYValues(ii + 1) - _barYValues(ii)
-                                    int_v = intX2 * _barYValues(ii) - intY2 * _barXValues(ii)
-                                    Aux = _constraintB * intY2 - intX2 * _constraintC
-                                    intY1 = (-_constraintA * intY2 - int_v * _constraintC) / Aux
-                                    intX1 = (-int_v * _constraintB - intX2 * _constraintA) / Aux
+                                    intX2 = _vertexU(ii + 1) - _vertexU(ii)
+                                    intY2 = _vertexV(ii + 1) - _vertexV(ii)
+                                    int_v = intX2 * _vertexV(ii) - intY2 * _vertexU(ii)
+                                    Aux = _planeB * intY2 - intX2 * _planeC
+                                    intY1 = (-_planeA * intY2 - int_v * _planeC) / Aux
+                                    intX1 = (-int_v * _planeB - intX2 * _planeA) / Aux
                                     If _targetForces(0) < 0 And nXO = segnoV Then
                                         ' Verso dell'asse opposto al vincolo
                                         _clipVertexCount += 1
-                                        _clipX(_clipVertexCount) = _barXValues(ii)
-                                        _clipY(_clipVertexCount) = _barYValues(ii)
+                                        _clipX(_clipVertexCount) = _vertexU(ii)
+                                        _clipY(_clipVertexCount) = _vertexV(ii)
                                         _clipVertexCount += 1
                                         _clipX(_clipVertexCount) = intX1
                                         _clipY(_clipVertexCount) = intY1
@@ -157,26 +157,26 @@ Partial Public Class ELST_2_VerSezQ
                                 ElseIf nXO = segnoV Then
                                     ' Punto da selezionare!
                                     _clipVertexCount += 1
-                                    _clipX(_clipVertexCount) = _barXValues(ii)
-                                    _clipY(_clipVertexCount) = _barYValues(ii)
+                                    _clipX(_clipVertexCount) = _vertexU(ii)
+                                    _clipY(_clipVertexCount) = _vertexV(ii)
                                 End If
                             Next ii
                         Case Else ' Intersezione tra le coppie di vertici
-                            For ii = 1 To _barCount
-                                nXO = Sign(PlaneValue(_constraintA, _constraintB, _constraintC, _barXValues(ii), _barYValues(ii)))
-                                nXN = Sign(PlaneValue(_constraintA, _constraintB, _constraintC, _barXValues(ii + 1), _barYValues(ii + 1)))
+                            For ii = 1 To _vertexCount
+                                nXO = Sign(PlaneValue(_planeA, _planeB, _planeC, _vertexU(ii), _vertexV(ii)))
+                                nXN = Sign(PlaneValue(_planeA, _planeB, _planeC, _vertexU(ii + 1), _vertexV(ii + 1)))
                                 If nXO <> nXN Then ' Interseca il segmento di concio
-                                    intX2 = _barXValues(ii + 1) - _barXValues(ii)
-                                    intY2 = _barYValues(ii + 1) - _barYValues(ii)
-                                    int_v = intX2 * _barYValues(ii) - intY2 * _barXValues(ii)
-                                    Aux = _constraintB * intY2 - intX2 * _constraintC
-                                    intY1 = (-_constraintA * intY2 - int_v * _constraintC) / Aux
-                                    intX1 = (-int_v * _constraintB - intX2 * _constraintA) / Aux
+                                    intX2 = _vertexU(ii + 1) - _vertexU(ii)
+                                    intY2 = _vertexV(ii + 1) - _vertexV(ii)
+                                    int_v = intX2 * _vertexV(ii) - intY2 * _vertexU(ii)
+                                    Aux = _planeB * intY2 - intX2 * _planeC
+                                    intY1 = (-_planeA * intY2 - int_v * _planeC) / Aux
+                                    intX1 = (-int_v * _planeB - intX2 * _planeA) / Aux
                                     If nXO <> segnoV Then
                                         ' Verso dell'asse opposto al vincolo
                                         _clipVertexCount += 1
-                                        _clipX(_clipVertexCount) = _barXValues(ii)
-                                        _clipY(_clipVertexCount) = _barYValues(ii)
+                                        _clipX(_clipVertexCount) = _vertexU(ii)
+                                        _clipY(_clipVertexCount) = _vertexV(ii)
                                         _clipVertexCount += 1
                                         _clipX(_clipVertexCount) = intX1
                                         _clipY(_clipVertexCount) = intY1
@@ -187,10 +187,10 @@ Partial Public Class ELST_2_VerSezQ
                                         _clipY(_clipVertexCount) = intY1
                                     End If
                                 Else ' non Interseca il segmento di concio
-                                    If nXO <> Sign(PlaneValue(_constraintA, _constraintB, _constraintC, pend, interc)) Then
+                                    If nXO <> Sign(PlaneValue(_planeA, _planeB, _planeC, pend, interc)) Then
                                         _clipVertexCount += 1
-                                        _clipX(_clipVertexCount) = _barXValues(ii)
-                                        _clipY(_clipVertexCount) = _barYValues(ii)
+                                        _clipX(_clipVertexCount) = _vertexU(ii)
+                                        _clipY(_clipVertexCount) = _vertexV(ii)
                                     End If
                                 End If
                             Next ii
@@ -220,9 +220,9 @@ Partial Public Class ELST_2_VerSezQ
                 A00 = M(0, 0)
 
                 ' Calcola la correzzione della matrice
-                SegnoG(0) = _constraintA
-                SegnoG(1) = _constraintB
-                SegnoG(2) = _constraintC
+                SegnoG(0) = _planeA
+                SegnoG(1) = _planeB
+                SegnoG(2) = _planeC
                 MatrixMath.MatrixOps.MultiplyMatrixVector(M, SegnoG, ErrV)
                 Err(0) = ErrV(0) - _targetForces(0)
                 Err(1) = ErrV(1) - _targetForces(1)
@@ -241,9 +241,9 @@ Partial Public Class ELST_2_VerSezQ
                 MatrixMath.MatrixOps.MultiplyMatrixVector(M, _targetForces, SegnoG)
 
                 ' Assegna la correzzione
-                _constraintA = SegnoG(0)
-                _constraintB = SegnoG(1)
-                _constraintC = SegnoG(2)
+                _planeA = SegnoG(0)
+                _planeB = SegnoG(1)
+                _planeC = SegnoG(2)
 
             Catch ex As Exception
                 _isCalculated = False
@@ -254,27 +254,27 @@ Partial Public Class ELST_2_VerSezQ
 
         ' Coefficients under 0.00001 are zeroed only once the plane has converged: zeroing them
         ' inside the loop would keep a small moment on a large section from ever converging.
-        If Abs(_constraintA) < 0.00001 Then _constraintA = 0
-        If Abs(_constraintB) < 0.00001 Then _constraintB = 0
-        If Abs(_constraintC) < 0.00001 Then _constraintC = 0
+        If Abs(_planeA) < 0.00001 Then _planeA = 0
+        If Abs(_planeB) < 0.00001 Then _planeB = 0
+        If Abs(_planeC) < 0.00001 Then _planeC = 0
 
         ' Calcola il momento resist. trasf. secondo il sistema di riferim iniziale
-        _axialLoad = _constraintA + _constraintC * _centroidX - _constraintB * _centroidY
+        _planeA0 = _planeA + _planeC * _centroidX - _planeB * _centroidY
 
         ' Calcola il momento resistente e il corrispondente asse neutro nella fase I
         AcciaioTeso = 0
 
         ' B = C = 0 means a uniform plane: the whole section lies on one side, and no distance to
         ' a zero line exists.
-        If _constraintC = 0 And _constraintB = 0 Then
+        If _planeC = 0 And _planeB = 0 Then
             If _targetForces(0) < 0 Then
-                _sectionWidth = PlaneValue(_constraintA, _constraintB, _constraintC, _centroidX, _centroidY)
-                resultBox1.Valore = _sectionWidth
+                _concreteStress = PlaneValue(_planeA, _planeB, _planeC, _centroidX, _centroidY)
+                resultBox1.Valore = _concreteStress
                 AcciaioTeso = 0
                 _drawMode = 1
             Else
-                _sectionWidth = 0
-                _edgeStress = _neutralAxisDepth * PlaneValue(_constraintA, _constraintB, _constraintC, _inertiaValues(1), _axialValues(1))
+                _concreteStress = 0
+                _tensileBarStress = _modularRatio * PlaneValue(_planeA, _planeB, _planeC, _barU(1), _barV(1))
                 AcciaioTeso = 1
                 _drawMode = 2
             End If
@@ -286,7 +286,7 @@ Partial Public Class ELST_2_VerSezQ
             For ii = 1 To _clipVertexCount ' considero solo i vertici
                 ' Distance to the zero line is |plane| / Sqrt(B^2 + C^2). With B = 3 and C = 4, a
                 ' value of -4 lies 0.8 away. B and C are never both zero in this branch.
-                ParVar = Abs(PlaneValue(_constraintA, _constraintB, _constraintC, _clipX(ii), _clipY(ii)) / Sqrt(Pow(_constraintC, 2) + Pow(_constraintB, 2)))
+                ParVar = Abs(PlaneValue(_planeA, _planeB, _planeC, _clipX(ii), _clipY(ii)) / Sqrt(Pow(_planeC, 2) + Pow(_planeB, 2)))
                 If ParVar > DistMax Then
                     ' Salva il punto di distanza massima
                     DistMax = ParVar
@@ -296,53 +296,53 @@ Partial Public Class ELST_2_VerSezQ
             Next ii
 
             ' Assegna la distanza del bordo compresso dal baricentro
-            _sectionWidth = PlaneValue(_constraintA, _constraintB, _constraintC, XMax, YMax)
+            _concreteStress = PlaneValue(_planeA, _planeB, _planeC, XMax, YMax)
 
-            If _targetForces(0) > 0 And Sign(PlaneValue(_constraintA, _constraintB, _constraintC, XMax, YMax)) = Sign(PlaneValue(_constraintA, _constraintB, _constraintC, pend, interc)) Then
-                _sectionWidth = 0
+            If _targetForces(0) > 0 And Sign(PlaneValue(_planeA, _planeB, _planeC, XMax, YMax)) = Sign(PlaneValue(_planeA, _planeB, _planeC, pend, interc)) Then
+                _concreteStress = 0
             End If
 
-            resultBox1.Valore = _sectionWidth
+            resultBox1.Valore = _concreteStress
 
             ' Calcola la distanza massima dell'asse neutro dai vertici
             Select Case _targetForces(0)
                 Case Is <= 0
-                    For ii = 1 To _nodeCount
-                        Ym = PlaneValue(_constraintA, _constraintB, _constraintC, _inertiaValues(ii), _axialValues(ii))
-                        ParVar = Abs(Ym / Sqrt(Pow(_constraintC, 2) + Pow(_constraintB, 2)))
+                    For ii = 1 To _barCount
+                        Ym = PlaneValue(_planeA, _planeB, _planeC, _barU(ii), _barV(ii))
+                        ParVar = Abs(Ym / Sqrt(Pow(_planeC, 2) + Pow(_planeB, 2)))
                         ' segnoV comes from the last clipping pass, which ran because B or C is
                         ' nonzero in this branch. Nodes go to the XCompr set from the same side
                         ' the clipping kept: segnoV's side when F0 <= 0, the other side otherwise.
                         If Sign(Ym) = segnoV Then
                             If ParVar > DistCompr Then
                                 DistCompr = ParVar
-                                XCompr = _inertiaValues(ii)
-                                YCompr = _axialValues(ii)
+                                XCompr = _barU(ii)
+                                YCompr = _barV(ii)
                             End If
                         Else
                             If ParVar > DistTesa Then
                                 DistTesa = ParVar
-                                XTeso = _inertiaValues(ii)
-                                YTeso = _axialValues(ii)
+                                XTeso = _barU(ii)
+                                YTeso = _barV(ii)
                             End If
                         End If
                     Next
 
                 Case Else
-                    For ii = 1 To _nodeCount
-                        Ym = PlaneValue(_constraintA, _constraintB, _constraintC, _inertiaValues(ii), _axialValues(ii))
-                        ParVar = Abs(Ym / Sqrt(Pow(_constraintC, 2) + Pow(_constraintB, 2)))
+                    For ii = 1 To _barCount
+                        Ym = PlaneValue(_planeA, _planeB, _planeC, _barU(ii), _barV(ii))
+                        ParVar = Abs(Ym / Sqrt(Pow(_planeC, 2) + Pow(_planeB, 2)))
                         If Sign(Ym) <> segnoV Then
                             If ParVar > DistCompr Then
                                 DistCompr = ParVar
-                                XCompr = _inertiaValues(ii)
-                                YCompr = _axialValues(ii)
+                                XCompr = _barU(ii)
+                                YCompr = _barV(ii)
                             End If
                         Else
                             If ParVar > DistTesa Then
                                 DistTesa = ParVar
-                                XTeso = _inertiaValues(ii)
-                                YTeso = _axialValues(ii)
+                                XTeso = _barU(ii)
+                                YTeso = _barV(ii)
                             End If
                         End If
                     Next
@@ -356,10 +356,10 @@ Partial Public Class ELST_2_VerSezQ
                 AcciaioTeso = 1
             End If
 
-            _bottomStrain = _neutralAxisDepth * PlaneValue(_constraintA, _constraintB, _constraintC, XCompr, YCompr)
-            GetNumericBox72().Valore = _bottomStrain
+            _compressedBarStress = _modularRatio * PlaneValue(_planeA, _planeB, _planeC, XCompr, YCompr)
+            GetNumericBox72().Valore = _compressedBarStress
             ' Multiplying by AcciaioTeso gives 0 when no node lies on the other side.
-            _edgeStress = _neutralAxisDepth * PlaneValue(_constraintA, _constraintB, _constraintC, XTeso, YTeso) * AcciaioTeso
+            _tensileBarStress = _modularRatio * PlaneValue(_planeA, _planeB, _planeC, XTeso, YTeso) * AcciaioTeso
 
         End If
 
@@ -367,7 +367,7 @@ Partial Public Class ELST_2_VerSezQ
         If AcciaioTeso = 1 Then
             FirstCaptionLabel.Text = StringTable.StringTable.GetString(144478)
             CType(Me.GetNumericBox70(), Control).Visible = True
-            GetNumericBox70().Valore = _edgeStress
+            GetNumericBox70().Valore = _tensileBarStress
         Else
             FirstCaptionLabel.Text = StringTable.StringTable.GetString(144550)
             CType(Me.GetNumericBox70(), Control).Visible = False
@@ -378,17 +378,17 @@ Partial Public Class ELST_2_VerSezQ
             ' Zero cannot reach here because it was replaced by 1, so only a negative F0 gives a
             ' nonzero ratio.
             Case Is >= 0
-                _axialRatio = 0
+                _meanStress = 0
             Case Is < 0
-                _axialRatio = _targetForces(0) / A00
+                _meanStress = _targetForces(0) / A00
         End Select
-        GetNumericBox78().Valore = _axialRatio
+        GetNumericBox78().Valore = _meanStress
         ' All four limits must hold, strictly, for message 144600; any single failure gives
         ' 144640. The negated values let the negative side be compared with positive limits.
-        If -_sectionWidth < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).DesignStrength Then
-            If _edgeStress < Formatting.NumberFormatter.GetSteel(cbAcciaio.Text).DesignStress Then
-                If -_bottomStrain < Formatting.NumberFormatter.GetSteel(cbAcciaio.Text).DesignStress Then
-                    If -_axialRatio < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).StrainLimit Then
+        If -_concreteStress < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).DesignStrength Then
+            If _tensileBarStress < Formatting.NumberFormatter.GetSteel(cbAcciaio.Text).DesignStress Then
+                If -_compressedBarStress < Formatting.NumberFormatter.GetSteel(cbAcciaio.Text).DesignStress Then
+                    If -_meanStress < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).StrainLimit Then
                         Label1.Text = StringTable.StringTable.GetString(144600)
                     Else
                         Label1.Text = StringTable.StringTable.GetString(144640)

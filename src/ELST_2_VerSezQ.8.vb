@@ -61,10 +61,10 @@ Partial Public Class ELST_2_VerSezQ
             PenLinea1.DashStyle = Drawing2D.DashStyle.Dash
         End If
         'Disegna profilo sezione attenuato
-        For i = 1 To _barCount
-            ' Reading index i+1 means the contour arrays are 1-based and need _barCount+1 entries,
-            ' with the last one closing the outline.
-            If Not ContainsEdge(_contourX(i), _contourY(i), _contourX(i + 1), _contourY(i + 1), _barCount, _contourX, _contourY) Then
+        For i = 1 To _vertexCount
+            ' Reading index i+1 means the contour arrays are 1-based and need _vertexCount+1
+            ' entries, with the last one closing the outline.
+            If Not ContainsEdge(_contourX(i), _contourY(i), _contourX(i + 1), _contourY(i + 1), _vertexCount, _contourX, _contourY) Then
                 e.DrawLine(PenLinea1, CSng(_contourX(i) * ZoomFactor), CSng(_contourY(i) * ZoomFactor), CSng(_contourX(i + 1) * ZoomFactor), CSng(_contourY(i + 1) * ZoomFactor))
             End If
         Next
@@ -146,12 +146,12 @@ Partial Public Class ELST_2_VerSezQ
         PenLinea4.Dispose()
         PenLinea5 = New Pen(Color.Black, 3)
         PenLinea6 = New Pen(Color.Red, 3)
-        For i = 1 To _nodeCount
+        For i = 1 To _barCount
             ' A negative product colours the node black. Zero or positive colours it red.
-            If _neutralAxisDepth * PlaneValue(_constraintA, _constraintB, _constraintC, _inertiaValues(i), _axialValues(i)) < 0 Then
-                e.DrawEllipse(PenLinea5, CSng(_markerX(i) * ZoomFactor), CSng(_areaValues(i) * ZoomFactor), 3, 3)
+            If _modularRatio * PlaneValue(_planeA, _planeB, _planeC, _barU(i), _barV(i)) < 0 Then
+                e.DrawEllipse(PenLinea5, CSng(_barX(i) * ZoomFactor), CSng(_barY(i) * ZoomFactor), 3, 3)
             Else
-                e.DrawEllipse(PenLinea6, CSng(_markerX(i) * ZoomFactor), CSng(_areaValues(i) * ZoomFactor), 3, 3)
+                e.DrawEllipse(PenLinea6, CSng(_barX(i) * ZoomFactor), CSng(_barY(i) * ZoomFactor), 3, 3)
             End If
         Next
         PenLinea5.Dispose()
@@ -160,10 +160,10 @@ Partial Public Class ELST_2_VerSezQ
         PenLinea7.DashStyle = Drawing2D.DashStyle.Dash
         ReDim Q(0 To 4)
         'Determinazione del segno della funzione che descrive l'azione della corrente in termine della quota di monte
-        If (Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, 0, 0)) <> Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, 0, Ymax))) Then Q(1) = 1
-        If (Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, 0, Ymax)) <> Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, Ymax, Ymax))) Then Q(2) = 1
-        If (Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, Ymax, Ymax)) <> Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, Ymax, 0))) Then Q(3) = 1
-        If (Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, Ymax, 0)) <> Sign(PlaneValue(_axialLoad, _constraintB, _constraintC, 0, 0))) Then Q(4) = 1
+        If (Sign(PlaneValue(_planeA0, _planeB, _planeC, 0, 0)) <> Sign(PlaneValue(_planeA0, _planeB, _planeC, 0, Ymax))) Then Q(1) = 1
+        If (Sign(PlaneValue(_planeA0, _planeB, _planeC, 0, Ymax)) <> Sign(PlaneValue(_planeA0, _planeB, _planeC, Ymax, Ymax))) Then Q(2) = 1
+        If (Sign(PlaneValue(_planeA0, _planeB, _planeC, Ymax, Ymax)) <> Sign(PlaneValue(_planeA0, _planeB, _planeC, Ymax, 0))) Then Q(3) = 1
+        If (Sign(PlaneValue(_planeA0, _planeB, _planeC, Ymax, 0)) <> Sign(PlaneValue(_planeA0, _planeB, _planeC, 0, 0))) Then Q(4) = 1
         Q34 = Q(1) + Q(2) + Q(3) + Q(4)
         ReDim MQ(2)
         ReDim MQY(2)
@@ -180,15 +180,15 @@ Partial Public Class ELST_2_VerSezQ
                         Select Case i
                             Case 1
                                 MQ(Base) = 0
-                                MQY(Base) = (-_axialLoad) / _constraintB
+                                MQY(Base) = (-_planeA0) / _planeB
                             Case 2
-                                MQ(Base) = (_axialLoad + _constraintB * Ymax) / _constraintC
+                                MQ(Base) = (_planeA0 + _planeB * Ymax) / _planeC
                                 MQY(Base) = Ymax
                             Case 3
                                 MQ(Base) = Ymax
-                                MQY(Base) = (-_axialLoad + _constraintC * Ymax) / _constraintB
+                                MQY(Base) = (-_planeA0 + _planeC * Ymax) / _planeB
                             Case 4
-                                MQ(Base) = (_axialLoad) / _constraintC
+                                MQ(Base) = (_planeA0) / _planeC
                                 MQY(Base) = 0
                         End Select
                     End If

@@ -42,7 +42,7 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintBlankLines(t, 1)
         ReportPrinter.PrintText(t, StringTable.StringTable.GetString(145608))
         ReportPrinter.PrintIndentedLine(t, 0, StringTable.StringTable.GetString(145638), True)
-        ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(145710) & _neutralAxisDepth.ToString(StringTable.StringTable.GetString(145788)), False)
+        ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(145710) & _modularRatio.ToString(StringTable.StringTable.GetString(145788)), False)
         ' CDbl throws when the class text is not numeric. The checks further down parse the
         ' same text with Val instead, which does not throw.
         ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(145796), CDbl(cbClasse.Text), StringTable.StringTable.GetString(145874), 45, 0, True)
@@ -59,9 +59,9 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(146712), False)
         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(146784), False)
         ReportPrinter.PrintBlankLines(t, 1)
-        ' The arrays are read from index 1 to _barCount. _contourX and _contourY therefore
-        ' need at least _barCount + 1 elements.
-        For k = 1 To _barCount
+        ' The arrays are read from index 1 to _vertexCount. _contourX and _contourY therefore
+        ' need at least _vertexCount + 1 elements.
+        For k = 1 To _vertexCount
             ReportPrinter.PrintColumns(t, 3, 5, 13, k, 0, _contourX(k), 1, _contourY(k), 1, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2)
         Next
         ReportPrinter.PrintBlankLines(t, 1)
@@ -76,9 +76,9 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(147138), False)
         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(147230), False)
         ReportPrinter.PrintBlankLines(t, 1)
-        ' Same 1-based rule: the fibre arrays need at least _nodeCount + 1 elements.
-        For k = 1 To _nodeCount
-            ReportPrinter.PrintColumns(t, 4, 5, 11, k, 0, _fiberArea(k), 2, _markerX(k), 1, _areaValues(k), 1, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2)
+        ' Same 1-based rule: the fibre arrays need at least _barCount + 1 elements.
+        For k = 1 To _barCount
+            ReportPrinter.PrintColumns(t, 4, 5, 11, k, 0, _barArea(k), 2, _barX(k), 1, _barY(k), 1, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2)
         Next
         ReportPrinter.PrintBlankLines(t, 1)
         ReportPrinter.PrintText(t, StringTable.StringTable.GetString(147322))
@@ -102,8 +102,8 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintText(t, StringTable.StringTable.GetString(148262))
         ReportPrinter.PrintFormattedValues(t, 5, StringTable.StringTable.GetString(148292), 800, False)
         ReportPrinter.PrintBlankLines(t, 1)
-        ' C is passed negated, while B and the axial load are passed as they are.
-        ReportPrinter.PrintIndentedLine(t, 5, FormatCoefficients(-_constraintC, _constraintB, _axialLoad), False)
+        ' C is passed negated, while B and _planeA0 are passed as they are.
+        ReportPrinter.PrintIndentedLine(t, 5, FormatCoefficients(-_planeC, _planeB, _planeA0), False)
         ReportPrinter.PrintBlankLines(t, 1)
         ReportPrinter.PrintText(t, StringTable.StringTable.GetString(148424))
         ReportPrinter.PrintIndentedLine(t, 0, StringTable.StringTable.GetString(148454), True)
@@ -112,15 +112,15 @@ Partial Public Class ELST_2_VerSezQ
         ' The product is exactly zero when either coefficient is exactly zero. That picks the
         ' branch, so no division below ever has a zero divisor. Very small non-zero values
         ' still divide and give very large intercepts.
-        d = _constraintC * _constraintB
+        d = _planeC * _planeB
 
         Select Case d
             Case 0
-                Select Case _constraintC
+                Select Case _planeC
                     Case 0
                         ' Both coefficients are zero, so no intercept can be computed. Only
                         ' the sign of _momentValues(0) decides which text is printed.
-                        If _constraintB = 0 Then
+                        If _planeB = 0 Then
                             ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(148614), False)
                             If _momentValues(0) < 0 Then
                                 ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(148836), True)
@@ -130,18 +130,18 @@ Partial Public Class ELST_2_VerSezQ
                         Else
                             ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(148912), False)
                             ' Only B is non-zero here, so only this intercept is defined.
-                            ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(148984), -_axialLoad / _constraintB, StringTable.StringTable.GetString(149024), 30, 2, True)
+                            ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(148984), -_planeA0 / _planeB, StringTable.StringTable.GetString(149024), 30, 2, True)
                         End If
                     Case Else
                         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(149032), False)
                         ' Only C is non-zero here, so only this intercept is defined.
-                        ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(149104), _axialLoad / _constraintC, StringTable.StringTable.GetString(149142), 30, 2, True)
+                        ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(149104), _planeA0 / _planeC, StringTable.StringTable.GetString(149142), 30, 2, True)
                 End Select
             Case Else
-                ' Both coefficients are non-zero. For example, with an axial load of 10, C = 2
-                ' and B = -5, this prints 10/2 = 5 and the next line prints -10/-5 = 2.
-                ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(149150), _axialLoad / _constraintC, StringTable.StringTable.GetString(149190), 30, 2, True)
-                ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(149198), -_axialLoad / _constraintB, StringTable.StringTable.GetString(149238), 30, 2, True)
+                ' Both coefficients are non-zero. For example, with _planeA0 = 10, C = 2 and
+                ' B = -5, this prints 10/2 = 5 and the next line prints -10/-5 = 2.
+                ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(149150), _planeA0 / _planeC, StringTable.StringTable.GetString(149190), 30, 2, True)
+                ReportPrinter.PrintTableRow(t, 5, StringTable.StringTable.GetString(149198), -_planeA0 / _planeB, StringTable.StringTable.GetString(149238), 30, 2, True)
         End Select
 
         ReportPrinter.PrintBlankLines(t, 1)
@@ -154,10 +154,10 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(149594), False)
         ReportPrinter.PrintBlankLines(t, 1)
 
-        For k = 1 To _barCount
+        For k = 1 To _vertexCount
             ' Positive plane values are printed as 0, so this column never shows a positive
-            ' bar value. For example, 3.2 becomes 0 and -4.1 stays -4.1.
-            g = PlaneValue(_constraintA, _constraintB, _constraintC, _barXValues(k), _barYValues(k))
+            ' vertex value. For example, 3.2 becomes 0 and -4.1 stays -4.1.
+            g = PlaneValue(_planeA, _planeB, _planeC, _vertexU(k), _vertexV(k))
             If g > 0 Then
                 g = 0
             End If
@@ -173,11 +173,10 @@ Partial Public Class ELST_2_VerSezQ
         ReportPrinter.PrintIndentedLine(t, 5, StringTable.StringTable.GetString(149960), False)
         ReportPrinter.PrintBlankLines(t, 1)
 
-        For k = 1 To _nodeCount
-            ' Unlike the bar loop, values are not clamped here. Each value is scaled by
-            ' _neutralAxisDepth, with _inertiaValues and _axialValues passed as the point
-            ' coordinates.
-            g = _neutralAxisDepth * PlaneValue(_constraintA, _constraintB, _constraintC, _inertiaValues(k), _axialValues(k))
+        For k = 1 To _barCount
+            ' Unlike the vertex loop, values are not clamped here. Each value is scaled by
+            ' _modularRatio, with _barU and _barV passed as the point coordinates.
+            g = _modularRatio * PlaneValue(_planeA, _planeB, _planeC, _barU(k), _barV(k))
             ReportPrinter.PrintColumns(t, 2, 5, 13, k, 0, g, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2, 0, 2)
         Next
         ReportPrinter.PrintBlankLines(t, 1)

@@ -375,8 +375,8 @@ Partial Public Class ELST_2_VerSezQ
     ''' Both counts start at 0 until assigned. Code that sizes arrays or bounds loops with them must
     ''' allow for the empty case.
     ''' </summary>
+    Private _vertexCount As Integer
     Private _barCount As Integer
-    Private _nodeCount As Integer
 
 
     Private _centroidX As Double
@@ -384,16 +384,16 @@ Partial Public Class ELST_2_VerSezQ
     Private _clipVertexCount As Integer
     Private _boundaryPolygon As geoPolygon
     Private _coverDepth As Double
-    Private _neutralAxisDepth As Double
+    Private _modularRatio As Double
     Private _strainValues() As Double
-    Private _constraintA As Double
-    Private _constraintB As Double
-    Private _constraintC As Double
-    Private _axialLoad As Double
-    Private _sectionWidth As Double
-    Private _bottomStrain As Double
-    Private _edgeStress As Double
-    Private _axialRatio As Double
+    Private _planeA As Double
+    Private _planeB As Double
+    Private _planeC As Double
+    Private _planeA0 As Double
+    Private _concreteStress As Double
+    Private _compressedBarStress As Double
+    Private _tensileBarStress As Double
+    Private _meanStress As Double
     ''' <summary>
     ''' Starts at 0 until assigned.
     ''' </summary>
