@@ -16,7 +16,7 @@ Partial Public Class ELST_2_VerSezQ
     ''' Fills the window with a complete starting example. The box arrays must be filled before any
     ''' default is written, because the defaults are reached through the arrays.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal e As Object, ByVal o As System.EventArgs) Handles MyBase.Load
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Centres the window title before any values are shown. The label is emptied so that it
         ' starts blank over the form background.
