@@ -155,7 +155,7 @@ Partial Public NotInheritable Class ELST_C
         Return NumericBoxThirteenth
     End Function
     ' tensione ridotta u, accanto alla tensione del calcestruzzo e a quella dell'acciaio
-    Private Function GetShearStressBox() As BoxNumerico.BoxNumerico
+    Private Function GetReducedStressBox() As BoxNumerico.BoxNumerico
         Return NumericBoxTwelfth
     End Function
     ' diametro esterno e diametro interno (fraGeometria)

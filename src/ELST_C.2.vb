@@ -39,13 +39,13 @@ Partial Public Class ELST_C
 		_numericBoxesSetC(2) = GetNumericBoxSecond()
 		_numericBoxesSetC(3) = GetNumericBoxThird()
 
-		_fluxBoxes(1) = GetNumericBoxFourth()
-		_fluxBoxes(2) = GetNumericBoxSeventh()
-		_fluxBoxes(3) = GetNumericBoxEighth()
-		_fluxBoxes(4) = GetNumericBoxNinth()
-		_fluxBoxes(5) = GetNumericBoxTenth()
-		_fluxBoxes(6) = GetNumericBoxFifth()
-		_fluxBoxes(7) = GetNumericBoxSixth()
+		_resultBoxes(1) = GetNumericBoxFourth()
+		_resultBoxes(2) = GetNumericBoxSeventh()
+		_resultBoxes(3) = GetNumericBoxEighth()
+		_resultBoxes(4) = GetNumericBoxNinth()
+		_resultBoxes(5) = GetNumericBoxTenth()
+		_resultBoxes(6) = GetNumericBoxFifth()
+		_resultBoxes(7) = GetNumericBoxSixth()
 
 		_ferroTextBoxes(1) = GetFerribox9()
 		_ferroTextBoxes(2) = GetFerribox10()
@@ -67,12 +67,12 @@ Partial Public Class ELST_C
 		Dim Indice As String = CType(eventSender, Opzione.opzione).Name
 
 		Select Case Indice
-			Case CreoOpzSx()
-				_currentMode = CreoTipoCo()
-				Me.Text = CreoTextSx()
-			Case CreoOpzDx()
-				_currentMode = CreoTipoCo11()
-				Me.Text = CreoText11()
+			Case SolidOptionName()
+				_currentMode = SolidType()
+				Me.Text = SolidTitle()
+			Case AnnularOptionName()
+				_currentMode = AnnularType()
+				Me.Text = AnnularTitle()
 		End Select
 
 		' _currentMode is set above this line because the calls below all branch on it. Clearing
@@ -95,23 +95,23 @@ Partial Public Class ELST_C
 
 
 	End Sub
-	Private Sub OnSelectionChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumericBoxEleventh.Enter, NumericBoxTwelfth.Enter, NumericBoxThirteenth.Enter
+	Private Sub OnValueBoxEnter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumericBoxEleventh.Enter, NumericBoxTwelfth.Enter, NumericBoxThirteenth.Enter
 		Dim Indice As String = CType(eventSender, BoxNumerico.BoxNumerico).Name
 
 		Select Case Indice
 			Case GetNumericBoxEleventh().Name
-				NotaS.Text = CreoDtaToS
+				NotaS.Text = ConcreteLimitNote
 			Case GetNumericBoxTwelfth().Name
-				NotaS.Text = CreoDtaD2S
+				NotaS.Text = ReducedStressNote
 			Case GetNumericBoxThirteenth().Name
 
-				NotaS.Text = CreoDtaP1S
+				NotaS.Text = SteelLimitNote
 		End Select
 
 	End Sub
 
 	Private Sub OnNoteReset(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NumericBoxEleventh.Leave, NumericBoxTwelfth.Leave, NumericBoxThirteenth.Leave
-		NotaS.Text = CreandoNLamiere
+		NotaS.Text = DefaultNote
 	End Sub
 
 
@@ -124,15 +124,15 @@ Partial Public Class ELST_C
 		ResetResults()
 	End Sub
 	Private Sub OnCalculate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcola.Click
-		Dim zp As Boolean = False
-		Dim zS As Short
-		CalculateSection(zp, zS)
-		If zp Then
+		Dim isValid As Boolean = False
+		Dim failureCode As Short
+		CalculateSection(isValid, failureCode)
+		If isValid Then
 			' The flag is raised before drawing, so a repaint that comes during or after the chart
 			' does not clear it.
 			_resultDrawn = True
 
-			ComputeAndDraw(_graphics, zS)
+			ComputeAndDraw(_graphics, failureCode)
 		End If
 	End Sub
 
@@ -149,16 +149,16 @@ Partial Public Class ELST_C
 		' Both controls are made visible first; a mode that matches neither case leaves them
 		' shown.
 		Select Case _currentMode
-			Case CreoTipoCo11()
+			Case AnnularType()
 				SecondaryLabel.Visible = True
 				GetInnerSizeBox().Visible = True
 
-				PrimaryLabel.Text = CreoSG11()
-			Case CreoTipoCo()
+				PrimaryLabel.Text = AnnularDiameterCaption()
+			Case SolidType()
 				SecondaryLabel.Visible = False
 				GetInnerSizeBox().Visible = False
 
-				PrimaryLabel.Text = CreoSG111()
+				PrimaryLabel.Text = SolidDiameterCaption()
 
 		End Select
 	End Sub
@@ -179,14 +179,14 @@ Partial Public Class ELST_C
 
 	Private Sub LoadPresetValues()
 		Select Case _currentMode
-			Case CreoTipoCo()
+			Case SolidType()
 				_numericBoxesSetC(1).Valore = 47000
 				_numericBoxesSetC(2).Valore = -127000
 				GetOuterSizeBox().Valore = 100
 				GetInnerSizeBox().Valore = 0#
 				_ferroTextBoxes(1).Testo = "3xø20"
 				_numericBoxesSetB(1).Valore = 90
-			Case CreoTipoCo11()
+			Case AnnularType()
 				_numericBoxesSetC(1).Valore = 250000
 				' This is −200000.
 				_numericBoxesSetC(2).Valore = -2 * 100000
@@ -201,9 +201,9 @@ Partial Public Class ELST_C
 	Private Sub ResetResults()
 		Dim Qual As Short
 		ResultLabel.Visible = True
-		_fluxBoxes(1).Visible = True
+		_resultBoxes(1).Visible = True
 		For Qual = 1 To 7
-			_fluxBoxes(Qual).Valore = 0
+			_resultBoxes(Qual).Valore = 0
 		Next Qual
 
 		GetNumericBoxEleventh().Visible = True
@@ -226,7 +226,7 @@ Partial Public Class ELST_C
 		Dim oPen As New System.Drawing.Pen(System.Drawing.Color.Black, 2)
 
 		Select Case _currentMode
-			Case CreoTipoCo()
+			Case SolidType()
 				Ro = 100
 				' The centre is at (175,120) and Ro = 100, so the outline spans x 75–275 and y
 				' 20–220.
@@ -249,7 +249,7 @@ Partial Public Class ELST_C
 				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 - Ro + 40)), New Point(175, (120 - Ro + 40)), "P/3", "h/e", 10, "")
 
 				DrawingHelpers.DrawArrowWithLabel(oG, New Point(350, (120 + Ro - 10)), New Point(175, (120 + Ro - 10)), "P/3", "h/e", 10, "")
-			Case CreoTipoCo11()
+			Case AnnularType()
 				Ro = 100
 				Ir = 70
 
@@ -281,53 +281,53 @@ Partial Public Class ELST_C
 	Private Sub ComputeAndDraw(ByVal oG As System.Drawing.Graphics, ByVal Ix As Short)
 
 
-		' 200 px is the drawn diameter (2 × Ro). For example, Samples(1) = 100 gives 2 px per
-		' unit. If Samples(1) is 0, Double division gives Infinity and does not throw.
-		PixelScale = 200 / Samples(1)
+		' 200 px is the drawn diameter (2 × Ro). For example, SectionData(1) = 100 gives 2 px per
+		' unit. If SectionData(1) is 0, Double division gives Infinity and does not throw.
+		PixelScale = 200 / SectionData(1)
 
 		DrawChart(oG, Ix)
 	End Sub
 
 	' nomi dei due tipi di sezione (fraTipoDiSezione), come li dà InitializeComponent
-	Private Function CreoOpzSx() As String
+	Private Function SolidOptionName() As String
 		Return "Option"
 	End Function
-	Private Function CreoOpzDx() As String
+	Private Function AnnularOptionName() As String
 		Return "Option2"
 	End Function
 
 	' tipo di sezione: "A-A" piena, "L-T" anulare (il calcolo legge il diametro interno solo per "L-T")
-	Private Function CreoTipoCo() As String
+	Private Function SolidType() As String
 		Return "A-A"
 	End Function
-	Private Function CreoTipoCo11() As String
+	Private Function AnnularType() As String
 		Return "L-T"
 	End Function
 
-	Private Function CreoTextSx() As String
+	Private Function SolidTitle() As String
 		Return "ELST: SEZIONE CIRCOLARE PIENA IN C.A."
 	End Function
-	Private Function CreoText11() As String
+	Private Function AnnularTitle() As String
 		Return "ELST: SEZIONE CIRCOLARE ANULARE IN C.A."
 	End Function
-	Private Function CreoSG111() As String
+	Private Function SolidDiameterCaption() As String
 		Return "Diametro (cm)"
 	End Function
-	Private Function CreoSG11() As String
+	Private Function AnnularDiameterCaption() As String
 		Return "Diametro esterno (cm)"
 	End Function
 
 	' note delle tre tensioni ammissibili (GroupBox1), come in ELST_T_TA
-	Private Function CreoDtaToS() As String
+	Private Function ConcreteLimitNote() As String
 		Return "PROVENIENTI DA GEN-PRE"
 	End Function
-	Private Function CreoDtaD2S() As String
+	Private Function ReducedStressNote() As String
 		Return "PROVENIENTI DA GEN-PRE"
 	End Function
-	Private Function CreoDtaP1S() As String
+	Private Function SteelLimitNote() As String
 		Return "PROVENIENTE DA GEN-PRE"
 	End Function
-	Private Function CreandoNLamiere() As String
+	Private Function DefaultNote() As String
 		Return "MODIFICABILE ED UTILIZZATA IN TUTTE LE TEMATICHE"
 	End Function
 End Class

@@ -6,24 +6,24 @@ Partial Public NotInheritable Class ELST_C
     Inherits System.Windows.Forms.Form
 
     Private Results() As Double
-    Private ValueThreshold As Double
+    Private ConcreteStressLimit As Double
     Private DrawOrigin As Point
 
 
     ''' <summary>
-    ''' Draws the cross-section, its dimensions, the level line and the flow and area bars. A mode
-    ''' of 0 gives a Gainsboro background; any other mode gives LightGoldenrodYellow.
+    ''' Draws the cross-section, its dimensions, the level line and the concrete and steel stress
+    ''' bars. A mode of 0 gives a Gainsboro background; any other mode gives LightGoldenrodYellow.
     ''' </summary>
     Private Sub DrawChart(ByVal e As System.Drawing.Graphics, ByVal mode As Short)
 
         Dim labelValues(8) As Double, labelY(8) As Integer
         Dim p1 As Point, p2 As Point
         Dim i As Integer, j As Integer, centerX As Integer, linePen As Pen, halfSize As Integer
-        Dim qScale As Double, areaScale As Double, closedSection As Boolean, radiusB As Integer, radiusL As Integer
-        Dim levelPen As Pen, areaY As Double
+        Dim concreteScale As Double, steelScale As Double, topEdgeStressed As Boolean, radiusB As Integer, radiusL As Integer
+        Dim levelPen As Pen, steelDepth As Double
 
         'Imposta origine della canalina al centro del disegno
-        halfSize = Samples(1) / 2 * PixelScale
+        halfSize = SectionData(1) / 2 * PixelScale
 
         'sfonda tutto
         If mode = 0 Then
@@ -37,9 +37,9 @@ Partial Public NotInheritable Class ELST_C
 
         '----- Separatore ------------------------------
         linePen = New Pen(Drawing.Color.Brown, 1)
-        ' Separator at x = 500. The flow bars start here and go right, and the area bar ends here
-        ' from the left. Its height is the section width in pixels, e.g. Samples(1)=200 at
-        ' PixelScale 1.5 gives 300.
+        ' Separator at x = 500. The concrete stress bars start here and go right, and the steel
+        ' stress bar ends here from the left. Its height is the section width in pixels, e.g.
+        ' SectionData(1)=200 at PixelScale 1.5 gives 300.
         e.DrawLine(linePen, 500, 0, 500, halfSize * 2)
         '-----------------------------------------------
 
@@ -50,31 +50,31 @@ Partial Public NotInheritable Class ELST_C
             If Results(2) <> 0.0# Then
                 ' A Results(1) of -1 means there is no level, and the section is drawn as a
                 ' rectangular box.
-                NumberFormatter.BoxRettangoloPieno(e, Samples(1), Samples(2), Drawing.Color.White, PixelScale, True)
+                NumberFormatter.BoxRettangoloPieno(e, SectionData(1), SectionData(2), Drawing.Color.White, PixelScale, True)
             End If
         Else
             If Results(2) <> 0.0# Then
-                ' A nonzero Results(2) marks the section as closed. This flag later chooses
-                ' between Results(2) and Results(3) for the flow bar.
-                closedSection = True
+                ' A nonzero Results(2) marks the top edge as stressed. This flag later chooses
+                ' between Results(2) and Results(3) for the concrete stress bar.
+                topEdgeStressed = True
             Else
-                closedSection = False
+                topEdgeStressed = False
             End If
-            NumberFormatter.BoxPoligono(e, Samples(1), Samples(2), PixelScale, Results(1), closedSection)
+            NumberFormatter.BoxPoligono(e, SectionData(1), SectionData(2), PixelScale, Results(1), topEdgeStressed)
         End If
         '----------------------------------------------
 
         'imposta  origine
-        centerX = Samples(1) / 2 * PixelScale
+        centerX = SectionData(1) / 2 * PixelScale
 
         '--- porta in array locali 7 quote y e una x poco significative ------
         j = 0
-        ' Eight pairs from Samples(7..22): odd indices hold the values and even indices hold their
-        ' y positions. j runs 1..8, so slot 0 of the local arrays is never used.
+        ' Eight pairs from SectionData(7..22): odd indices hold the values and even indices hold
+        ' their y positions. j runs 1..8, so slot 0 of the local arrays is never used.
         For i = 7 To 21 Step 2
             j = j + 1
-            labelY(j) = Samples(i + 1) * PixelScale
-            labelValues(j) = Samples(i)
+            labelY(j) = SectionData(i + 1) * PixelScale
+            labelValues(j) = SectionData(i)
         Next
 
         'quote --------------------------------------------
@@ -92,8 +92,8 @@ Partial Public NotInheritable Class ELST_C
         '------------------------------------------------------
 
         'lato b (ad P6)---------------------------------------------
-        If Samples(3) <> 0.0# Then
-            radiusB = Samples(4) / 2 * PixelScale
+        If SectionData(3) <> 0.0# Then
+            radiusB = SectionData(4) / 2 * PixelScale
             linePen.Color = Drawing.Color.Blue
             linePen.Width = 3
             linePen.DashStyle = DashStyle.Dot
@@ -102,17 +102,17 @@ Partial Public NotInheritable Class ELST_C
             e.DrawEllipse(linePen, halfSize - radiusB, halfSize - radiusB, 2 * radiusB, 2 * radiusB)
             linePen.Color = Drawing.Color.Black
             linePen.Width = 2
-            ' Put the pen back to solid. The flow bars after this reuse linePen without setting
+            ' Put the pen back to solid. The stress bars after this reuse linePen without setting
             ' its dash style.
             linePen.DashStyle = DashStyle.Solid
             p1 = New Point(centerX + 125, halfSize + radiusB)
             p2 = New Point(centerX, halfSize + radiusB)
-            DrawingHelpers.DrawArrowWithLabel(e, p1, p2, Samples(3).ToString("0.00"), "", 10, "")
+            DrawingHelpers.DrawArrowWithLabel(e, p1, p2, SectionData(3).ToString("0.00"), "", 10, "")
         End If
         '------------------------------------------------------
 
-        If Samples(5) <> 0.0# Then 'Lato L interno
-            radiusL = Samples(6) / 2 * PixelScale
+        If SectionData(5) <> 0.0# Then 'Lato L interno
+            radiusL = SectionData(6) / 2 * PixelScale
             linePen.Color = Drawing.Color.Blue
             linePen.Width = 3
             linePen.DashStyle = DashStyle.Dot
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class ELST_C
             linePen.DashStyle = DashStyle.Solid
             p1 = New Point(centerX + 125, halfSize + radiusL)
             p2 = New Point(centerX, halfSize + radiusL)
-            DrawingHelpers.DrawArrowWithLabel(e, p1, p2, Samples(5).ToString("0.00"), "", 10, "")
+            DrawingHelpers.DrawArrowWithLabel(e, p1, p2, SectionData(5).ToString("0.00"), "", 10, "")
         End If
 
         'linea di livello----------------------------------------------------------
@@ -139,131 +139,132 @@ Partial Public NotInheritable Class ELST_C
         End If
 
         'VISUALIZZAZIONE Q e Delta -------------------------------
-        qScale = 150 / System.Math.Max(System.Math.Abs(Results(2)), System.Math.Abs(Results(3)))
-        ' Results(17) * areaScale is always 150. The area bar therefore has a fixed length, and
-        ' only its colour and label show the value.
-        areaScale = 150 / Results(17)
+        concreteScale = 150 / System.Math.Max(System.Math.Abs(Results(2)), System.Math.Abs(Results(3)))
+        ' Results(17) * steelScale is always 150. The steel stress bar therefore has a fixed length,
+        ' and only its colour and label show the value.
+        steelScale = 150 / Results(17)
         If Results(1) >= 0.0# Then
             linePen.Width = 2
-            If closedSection = True Then
-                If System.Math.Abs(Results(2)) <= ValueThreshold Then
+            If topEdgeStressed = True Then
+                If System.Math.Abs(Results(2)) <= ConcreteStressLimit Then
                     linePen.Color = System.Drawing.Color.Black
                 Else
                     linePen.Color = System.Drawing.Color.Red
                 End If
-                e.DrawLine(linePen, 500, 0, 500 + CInt(System.Math.Abs(Results(2)) * qScale), 0)
+                e.DrawLine(linePen, 500, 0, 500 + CInt(System.Math.Abs(Results(2)) * concreteScale), 0)
                 linePen.Color = System.Drawing.Color.Blue
                 linePen.Width = 2
                 linePen.DashStyle = DashStyle.Dash
-                ' A dashed link joins the tip of the flow bar to the level height on the
+                ' A dashed link joins the tip of the concrete stress bar to the level height on the
                 ' separator.
-                e.DrawLine(linePen, 500 + CInt(System.Math.Abs(Results(2)) * qScale), 0, 500, CInt(Results(1) * PixelScale))
+                e.DrawLine(linePen, 500 + CInt(System.Math.Abs(Results(2)) * concreteScale), 0, 500, CInt(Results(1) * PixelScale))
                 p1 = New Point(500, 0)
-                p2 = New Point(500 + CInt(System.Math.Abs(Results(2)) * qScale), 0)
+                p2 = New Point(500 + CInt(System.Math.Abs(Results(2)) * concreteScale), 0)
                 DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(2).ToString("0.000"), "0.000", 9, False, "")
             Else
-                If System.Math.Abs(Results(3)) <= ValueThreshold Then
+                If System.Math.Abs(Results(3)) <= ConcreteStressLimit Then
                     linePen.Color = System.Drawing.Color.Black
                 Else
                     linePen.Color = System.Drawing.Color.Red
                 End If
-                e.DrawLine(linePen, 500, CInt(Samples(4) * PixelScale), 500 + CInt(System.Math.Abs(Results(3)) * qScale), CInt(Samples(4) * PixelScale))
+                e.DrawLine(linePen, 500, CInt(SectionData(4) * PixelScale), 500 + CInt(System.Math.Abs(Results(3)) * concreteScale), CInt(SectionData(4) * PixelScale))
                 linePen.Color = System.Drawing.Color.Blue
                 linePen.Width = 2
                 linePen.DashStyle = DashStyle.Dash
-                e.DrawLine(linePen, 500 + CInt(System.Math.Abs(Results(3)) * qScale), CInt(Samples(4) * PixelScale), 500, CInt(Results(1) * PixelScale))
-                p1 = New Point(500, CInt(Samples(4) * PixelScale))
-                p2 = New Point(500 + CInt(System.Math.Abs(Results(3)) * qScale), CInt(Samples(4) * PixelScale))
+                e.DrawLine(linePen, 500 + CInt(System.Math.Abs(Results(3)) * concreteScale), CInt(SectionData(4) * PixelScale), 500, CInt(Results(1) * PixelScale))
+                p1 = New Point(500, CInt(SectionData(4) * PixelScale))
+                p2 = New Point(500 + CInt(System.Math.Abs(Results(3)) * concreteScale), CInt(SectionData(4) * PixelScale))
                 DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(3).ToString("0.000"), "-0.000", 9, False, "")
             End If
         Else
-            ' With no level, the flow bars appear only when Samples(24) is negative. The area bar
-            ' appears only when it is not negative, so the two are never shown together.
-            If Samples(24) < 0.0# Then
+            ' With no level, the concrete stress bars appear only when SectionData(24) is negative.
+            ' The steel stress bar appears only when it is not negative, so the two are never shown
+            ' together.
+            If SectionData(24) < 0.0# Then
                 linePen.Width = 2
-                If System.Math.Abs(Results(2)) <= ValueThreshold Then
+                If System.Math.Abs(Results(2)) <= ConcreteStressLimit Then
                     linePen.Color = System.Drawing.Color.Black
                 Else
                     linePen.Color = System.Drawing.Color.Red
                 End If
-                e.DrawLine(linePen, 500, 0, 500 + CInt(System.Math.Abs(Results(2)) * qScale), 0)
-                If System.Math.Abs(Results(3)) <= ValueThreshold Then
+                e.DrawLine(linePen, 500, 0, 500 + CInt(System.Math.Abs(Results(2)) * concreteScale), 0)
+                If System.Math.Abs(Results(3)) <= ConcreteStressLimit Then
                     linePen.Color = System.Drawing.Color.Black
                 Else
                     linePen.Color = System.Drawing.Color.Red
                 End If
-                e.DrawLine(linePen, 500, CInt(Samples(4) * PixelScale), 500 + CInt(System.Math.Abs(Results(3)) * qScale), CInt(Samples(4) * PixelScale))
+                e.DrawLine(linePen, 500, CInt(SectionData(4) * PixelScale), 500 + CInt(System.Math.Abs(Results(3)) * concreteScale), CInt(SectionData(4) * PixelScale))
                 linePen.Color = System.Drawing.Color.Blue
                 linePen.Width = 2
                 linePen.DashStyle = DashStyle.Dash
-                e.DrawLine(linePen, 500 + CInt(System.Math.Abs(Results(3)) * qScale), CInt(Samples(4) * PixelScale), 500 + CInt(System.Math.Abs(Results(2)) * qScale), 0)
+                e.DrawLine(linePen, 500 + CInt(System.Math.Abs(Results(3)) * concreteScale), CInt(SectionData(4) * PixelScale), 500 + CInt(System.Math.Abs(Results(2)) * concreteScale), 0)
                 If Results(2) <> 0.0# Then
                     p1 = New Point(500, 0)
-                    p2 = New Point(500 + CInt(System.Math.Abs(Results(2)) * qScale), 0)
+                    p2 = New Point(500 + CInt(System.Math.Abs(Results(2)) * concreteScale), 0)
                     DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(2).ToString("0.000"), "0.000", 9, False, "")
                 End If
                 If Results(3) <> 0.0# Then
-                    p1 = New Point(500, CInt(Samples(4) * PixelScale))
-                    p2 = New Point(500 + CInt(System.Math.Abs(Results(3)) * qScale), CInt(Samples(4) * PixelScale))
+                    p1 = New Point(500, CInt(SectionData(4) * PixelScale))
+                    p2 = New Point(500 + CInt(System.Math.Abs(Results(3)) * concreteScale), CInt(SectionData(4) * PixelScale))
                     DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(3).ToString("0.000"), "0.000", 9, False, "")
                 End If
             End If
         End If
-        ' Clear the dash left by the link lines, so the area bar is drawn solid.
+        ' Clear the dash left by the link lines, so the steel stress bar is drawn solid.
         linePen.DashStyle = DashStyle.Solid
 
         'VISUALIZZAZIONE Area e Delta A-------------------------
         If Results(1) >= 0.0# Then
-            Dim areaPoints(12) As Double
+            Dim depths(12) As Double
             For i = 1 To 8
-                areaPoints(i) = Samples(6 + 2 * i)
+                depths(i) = SectionData(6 + 2 * i)
             Next
-            ' These are the edge x positions of the width Samples(4) centred in Samples(1). For
-            ' example, 200 and 80 give 60 and 140.
-            areaPoints(9) = (Samples(1) - Samples(4)) / 2
-            areaPoints(10) = (Samples(1) + Samples(4)) / 2
-            areaPoints(11) = (Samples(1) - Samples(6)) / 2
-            areaPoints(12) = (Samples(1) + Samples(6)) / 2
-            If closedSection = False Then
-                areaY = NumberFormatter.AreaPoligonoAperto(areaPoints, 0, 0)
+            ' These are the edge x positions of the width SectionData(4) centred in SectionData(1).
+            ' For example, 200 and 80 give 60 and 140.
+            depths(9) = (SectionData(1) - SectionData(4)) / 2
+            depths(10) = (SectionData(1) + SectionData(4)) / 2
+            depths(11) = (SectionData(1) - SectionData(6)) / 2
+            depths(12) = (SectionData(1) + SectionData(6)) / 2
+            If topEdgeStressed = False Then
+                steelDepth = NumberFormatter.MinValue(depths, 0, 0)
             Else
-                areaY = NumberFormatter.AreaPoligonoChiuso(areaPoints)
+                steelDepth = NumberFormatter.MaxValue(depths)
             End If
-            ' The area bar is checked against ScaleThreshold, while the flow bars use
-            ' ValueThreshold.
-            If System.Math.Abs(Results(17)) <= ScaleThreshold Then
+            ' The steel stress bar is checked against SteelStressLimit, while the concrete stress
+            ' bars use ConcreteStressLimit.
+            If System.Math.Abs(Results(17)) <= SteelStressLimit Then
                 linePen.Color = System.Drawing.Color.Black
             Else
                 linePen.Color = System.Drawing.Color.Red
             End If
-            e.DrawLine(linePen, 500 - CInt(Results(17) * areaScale), CInt(areaY * PixelScale), 500, CInt(areaY * PixelScale))
-            p1 = New Point(500 - CInt(Results(17) * areaScale), CInt(areaY * PixelScale))
-            p2 = New Point(500, CInt(areaY * PixelScale))
+            e.DrawLine(linePen, 500 - CInt(Results(17) * steelScale), CInt(steelDepth * PixelScale), 500, CInt(steelDepth * PixelScale))
+            p1 = New Point(500 - CInt(Results(17) * steelScale), CInt(steelDepth * PixelScale))
+            p2 = New Point(500, CInt(steelDepth * PixelScale))
             DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(17).ToString("0.000"), "0.000", 11, True, "")
-        ElseIf Samples(24) >= 0.0# Then
-            Dim areaPoints(12) As Double
+        ElseIf SectionData(24) >= 0.0# Then
+            Dim depths(12) As Double
             For i = 1 To 8
-                areaPoints(i) = Samples(6 + 2 * i)
+                depths(i) = SectionData(6 + 2 * i)
             Next
-            areaPoints(9) = (Samples(1) - Samples(4)) / 2
-            areaPoints(10) = (Samples(1) + Samples(4)) / 2
-            areaPoints(11) = (Samples(1) - Samples(6)) / 2
-            areaPoints(12) = (Samples(1) + Samples(6)) / 2
-            ' Without a level, Samples(23) decides between the open and closed area calculation,
-            ' instead of closedSection.
-            If Samples(23) > 0.0# Then 'sezione V aperta
-                areaY = NumberFormatter.AreaPoligonoAperto(areaPoints, 0, 0)
+            depths(9) = (SectionData(1) - SectionData(4)) / 2
+            depths(10) = (SectionData(1) + SectionData(4)) / 2
+            depths(11) = (SectionData(1) - SectionData(6)) / 2
+            depths(12) = (SectionData(1) + SectionData(6)) / 2
+            ' Without a level, SectionData(23) decides between the smallest and the largest depth,
+            ' instead of topEdgeStressed.
+            If SectionData(23) > 0.0# Then 'sezione V aperta
+                steelDepth = NumberFormatter.MinValue(depths, 0, 0)
             Else
-                areaY = NumberFormatter.AreaPoligonoChiuso(areaPoints)
+                steelDepth = NumberFormatter.MaxValue(depths)
             End If
-            If System.Math.Abs(Results(17)) <= ScaleThreshold Then
+            If System.Math.Abs(Results(17)) <= SteelStressLimit Then
                 linePen.Color = System.Drawing.Color.Black
             Else
                 linePen.Color = System.Drawing.Color.Red
             End If
-            e.DrawLine(linePen, 500 - CInt(Results(17) * areaScale), CInt(areaY * PixelScale), 500, CInt(areaY * PixelScale))
-            p1 = New Point(500 - CInt(Results(17) * areaScale), CInt(areaY * PixelScale))
-            p2 = New Point(500, CInt(areaY * PixelScale))
+            e.DrawLine(linePen, 500 - CInt(Results(17) * steelScale), CInt(steelDepth * PixelScale), 500, CInt(steelDepth * PixelScale))
+            p1 = New Point(500 - CInt(Results(17) * steelScale), CInt(steelDepth * PixelScale))
+            p2 = New Point(500, CInt(steelDepth * PixelScale))
             DrawingHelpers.DrawHorizontalDimension(e, p1, p2, Results(17).ToString("0.000"), "0.000", 9, False, "")
         End If
 

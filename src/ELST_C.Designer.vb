@@ -2,9 +2,10 @@ Partial NotInheritable Class ELST_C
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
-        ' gli indici partono da 1, come in OnFormLoad e nel calcolo; Results e _results sono lo stesso vettore
-        ReDim _ferroBoxes(8), _numericBoxesSetA(8), _numericBoxesSetB(2), _numericBoxesSetC(3), _fluxBoxes(7), _ferroTextBoxes(2)
-        ReDim Samples(25), _savedInputs(25), _results(19)
+        ' gli indici partono da 1, come in OnFormLoad e nel calcolo; Results e _results sono lo
+        ' stesso vettore
+        ReDim _ferroBoxes(8), _numericBoxesSetA(8), _numericBoxesSetB(2), _numericBoxesSetC(3), _resultBoxes(7), _ferroTextBoxes(2)
+        ReDim SectionData(25), _savedInputs(25), _results(19)
         Results = _results
         InitializeComponent()
     End Sub
@@ -109,19 +110,19 @@ Partial NotInheritable Class ELST_C
     Private _graphics As System.Drawing.Graphics
     Private _sigma As Char
     Private _currentMode As String
-    Private Samples As Double()
+    Private SectionData As Double()
     Private _values As Double()
     Private _savedInputs As Double()
     Private _baseValue As Double
-    Private ScaleThreshold As Double
-    Private _maxResult As Double
+    Private SteelStressLimit As Double
+    Private _maxBarStress As Double
     Private PixelScale As Double
     Private _ferroBoxes As FerriBox.ferribox()
     Private _ferroTextBoxes As FerriBox.ferribox()
     Private _numericBoxesSetA As BoxNumerico.BoxNumerico()
     Private _numericBoxesSetB As BoxNumerico.BoxNumerico()
     Private _numericBoxesSetC As BoxNumerico.BoxNumerico()
-    Private _fluxBoxes As BoxNumerico.BoxNumerico()
+    Private _resultBoxes As BoxNumerico.BoxNumerico()
     Private _resultDrawn As Boolean
     Private _lastPoint As System.Drawing.Point
 End Class
