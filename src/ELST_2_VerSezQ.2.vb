@@ -4,11 +4,11 @@ Partial Public Class ELST_2_VerSezQ
     'Richiesto da Progettazione Windows Form
 
     'Necessarie per creazione GRAFICO
-    Private _vertexXBoxes(0 To 40) As BoxNumerico.BoxNumerico
-    Private _vertexYBoxes(0 To 40) As BoxNumerico.BoxNumerico
-    Private _ferriBoxes(0 To 60) As FerriBox.ferribox
-    Private _barXBoxes(0 To 60) As BoxNumerico.BoxNumerico
-    Private _barYBoxes(0 To 60) As BoxNumerico.BoxNumerico
+    Private _vertexXBoxes(0 To MaxVertexCount) As BoxNumerico.BoxNumerico
+    Private _vertexYBoxes(0 To MaxVertexCount) As BoxNumerico.BoxNumerico
+    Private _ferriBoxes(0 To MaxBarCount) As FerriBox.ferribox
+    Private _barXBoxes(0 To MaxBarCount) As BoxNumerico.BoxNumerico
+    Private _barYBoxes(0 To MaxBarCount) As BoxNumerico.BoxNumerico
 
     'Necessarie per creazione DBmatrix 1D output -> tensioni in CLS e nelle bare
     Private _contourX(0 To 41) As Double
@@ -23,11 +23,11 @@ Partial Public Class ELST_2_VerSezQ
     Private _clipY(0 To 41) As Double
 
     'Necessarie per dimensionare la DBmatrix output -> tensioni nell'acciaio
-    Private _barArea(0 To 60) As Double
-    Private _barX(0 To 60) As Double
-    Private _barY(0 To 60) As Double
-    Private _barU(0 To 60) As Double
-    Private _barV(0 To 60) As Double
+    Private _barArea(0 To MaxBarCount) As Double
+    Private _barX(0 To MaxBarCount) As Double
+    Private _barY(0 To MaxBarCount) As Double
+    Private _barU(0 To MaxBarCount) As Double
+    Private _barV(0 To MaxBarCount) As Double
 
     'Array monodimensionale rappresentante la medesima informazione presente su boxN! x3
     Private _boxNValues(0 To 2) As Double

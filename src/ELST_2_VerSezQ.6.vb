@@ -17,12 +17,12 @@ Partial Public Class ELST_2_VerSezQ
 
         Dim i As Integer
         ' 40 vertex rows and 60 bar rows, indexed from 1, so each row array needs index 40 or 60.
-        For i = 1 To 40
+        For i = 1 To MaxVertexCount
             _vertexXBoxes(i).Valore = 0
             _vertexYBoxes(i).Valore = 0
         Next
 
-        For i = 1 To 60
+        For i = 1 To MaxBarCount
             _ferriBoxes(i).Testo = StringTable.StringTable.rString(143568)
             _barXBoxes(i).Valore = 0
             _barYBoxes(i).Valore = 0
@@ -305,7 +305,7 @@ Partial Public Class ELST_2_VerSezQ
             _vertexYBoxes(i).Visible = True
         Next
 
-        For i = (GetNumericBox9().ValoreIntero + 1) To 40
+        For i = (GetNumericBox9().ValoreIntero + 1) To MaxVertexCount
             _vertexXBoxes(i).Visible = False
             _vertexYBoxes(i).Visible = False
         Next
@@ -352,7 +352,7 @@ Partial Public Class ELST_2_VerSezQ
             _barYBoxes(i).Visible = True
         Next
 
-        For i = (GetNumericBox8().ValoreIntero + 1) To 60
+        For i = (GetNumericBox8().ValoreIntero + 1) To MaxBarCount
             _ferriBoxes(i).Visible = False
             _barXBoxes(i).Visible = False
             _barYBoxes(i).Visible = False
