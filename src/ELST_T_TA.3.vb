@@ -68,31 +68,31 @@ Partial Public Class ELST_T_TA
     End Sub
     Private Sub OnTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionA.Click, OptionB.Click, OptionC.Click, OptionD.Click
 
-        ' A name not listed below leaves _calcMode unchanged. The rest of this handler then still
-        ' runs with the previous mode.
+        ' A name not listed below leaves _sectionTypeCode unchanged. The rest of this handler then
+        ' still runs with the previous mode.
         Dim nome As String = CType(sender, Opzione.opzione).Name
 
         Select Case nome
             Case "rtnG_Comune"
-                _calcMode = "Comune"
+                _sectionTypeCode = "Comune"
                 Me.Text = "ELST: SEZIONI IN C.A., C.A.P. E ACCIAIO IN SOLO TAGLIO"
 
             Case "rtnG_SoloTensioni"
-                _calcMode = "SoloTensioni"
+                _sectionTypeCode = "SoloTensioni"
                 Me.Text = "ELST: SEZIONI IN C.A., C.A.P. E ACCIAIO IN SOLO TAGLIO"
 
             Case "RadioButton5"
-                _calcMode = SEZIONE_GENERICA_PREDEFINITA
+                _sectionTypeCode = SEZIONE_GENERICA_PREDEFINITA
                 Me.Text = "ELST: SEZIONI IN C.A., C.A.P. E ACCIAIO IN SOLO TAGLIO"
 
             Case "rtnG_SoloDef"
-                _calcMode = "SoloDeformazioni"
+                _sectionTypeCode = "SoloDeformazioni"
                 Me.Text = "ELST: SEZIONI IN C.A., C.A.P. E ACCIAIO IN SOLO TAGLIO"
 
         End Select
 
-        ' _calcMode must be set before the calls below, because each of them switches on it.
-        _isDirty = False
+        ' _sectionTypeCode must be set before the calls below, because each of them switches on it.
+        _hasResult = False
         ShowFieldsForType()
 
         DrawSelectedShape(_boardGraphics)
@@ -106,9 +106,9 @@ Partial Public Class ELST_T_TA
     Private Sub OnCanvasPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Lavagna.Paint
 
         Dim GRAFICO As Drawing.Graphics = e.Graphics
-        ' _isDirty True means a result diagram is on the board. The diagram is then redrawn
+        ' _hasResult True means a result diagram is on the board. The diagram is then redrawn
         ' instead of the shape.
-        If _isDirty = False Then
+        If _hasResult = False Then
             DrawSelectedShape(GRAFICO)
         Else
             PaintDiagram(GRAFICO, _diagramMode)
@@ -137,13 +137,13 @@ Partial Public Class ELST_T_TA
     End Sub
     Private Sub OnZoneChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles YesZoneOption.Click, NoZoneOption.Click
 
-        _isDirty = False
+        _hasResult = False
         ShowResultFields()
 
     End Sub
-    Private Sub OnCalcTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnComboSelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        _isDirty = False
+        _hasResult = False
         ShowResultFields()
 
     End Sub
@@ -156,7 +156,7 @@ Partial Public Class ELST_T_TA
 
         RunCheck(retval, modalita)
         If retval = True Then
-            _isDirty = True
+            _hasResult = True
             _diagramMode = modalita
             PaintDiagram(_boardGraphics, modalita)
         End If
@@ -183,7 +183,7 @@ Partial Public Class ELST_T_TA
         FieldLabel6.Visible = True
         FirstNumeric.Visible = True
 
-        Select Case _calcMode
+        Select Case _sectionTypeCode
             Case "Comune"
                 FieldLabel1.Visible = False
                 GeometryBox1.Visible = False
@@ -241,7 +241,7 @@ Partial Public Class ELST_T_TA
         GeometryBox5.Valore = 80
         _valueBoxes(1).Valore = 3
 
-        Select Case _calcMode
+        Select Case _sectionTypeCode
             Case "Comune"
                 _forceBoxes(1).Valore = 6000
                 _forceBoxes(2).Valore = -155000
@@ -289,8 +289,8 @@ Partial Public Class ELST_T_TA
                 _valueBoxes(3).Valore = 68
                 _ferriBoxes(4).Testo = "D"
                 _valueBoxes(4).Valore = 77
-            ' This branch also runs when _calcMode matches no mode, for instance before any mode
-            ' has been chosen. It is the only branch that sets all eight slots.
+            ' This branch also runs when _sectionTypeCode matches no mode, for instance before any
+            ' mode has been chosen. It is the only branch that sets all eight slots.
             Case Else
                 _forceBoxes(1).Valore = 40000
                 _forceBoxes(2).Valore = -100000

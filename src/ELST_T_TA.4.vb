@@ -12,7 +12,7 @@ Partial Public Class ELST_T_TA
 
         ' With no mode selected the method returns before clearing, so not even the grey
         ' background is drawn.
-        If _calcMode = "" Then Exit Sub
+        If _sectionTypeCode = "" Then Exit Sub
 
         e.Clear(Color.Gainsboro)
         Dim puntiMezzaPiastra As Point()
@@ -24,7 +24,7 @@ Partial Public Class ELST_T_TA
         Dim blu As New Pen(Color.Black, 2)
         Dim spessa As New Pen(Color.Black, 5)
 
-        Select Case _calcMode
+        Select Case _sectionTypeCode
 
             ' The outline coordinates are local, and the dimension endpoints assume they are
             ' shifted by (30, 60): x 0..120 lands on 30..150 and y 0..140 on 60..200.

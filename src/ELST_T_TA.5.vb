@@ -11,7 +11,7 @@ Partial Public Class ELST_T_TA
         Dim Aree(8) As Double
 
         If s = 0 Then e.Clear(Color.Gainsboro) Else e.Clear(Color.LightGoldenrodYellow)
-        e.TranslateTransform(Me._cursorPoint.X, Me._cursorPoint.Y)
+        e.TranslateTransform(Me._drawOrigin.X, Me._drawOrigin.Y)
 
         'asta mistura
         Dim PenAsta As New System.Drawing.Pen(Color.Brown, 1.0F)

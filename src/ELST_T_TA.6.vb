@@ -61,7 +61,7 @@ Partial Public Class ELST_T_TA
 
         totalSteelArea = _reinforcementValues(7) + _reinforcementValues(9) + _reinforcementValues(11) + _reinforcementValues(13) + _reinforcementValues(15) + _reinforcementValues(17) + _reinforcementValues(19) + _reinforcementValues(21)
 
-        Select Case _calcMode
+        Select Case _sectionTypeCode
             Case SEZIONE_RETTANGOLARE
                 ' All three widths take the same box, so the section is a rectangle of that
                 ' width. Indices 5 and 6 are zeroed so no flange enters concreteArea or the
@@ -194,7 +194,7 @@ Partial Public Class ELST_T_TA
         ' where only a height under 5 reduces it and Fcd is otherwise kept.
         Select Case _reinforcementValues(24)
             Case 1
-                Select Case _calcMode
+                Select Case _sectionTypeCode
                     Case SEZIONE_T_SEMPLICE
                         If _reinforcementValues(5) < 5 Then
                             _limitStress = 0.7 * _limitStress
@@ -380,7 +380,7 @@ Partial Public Class ELST_T_TA
     ''' </summary>
     Private Sub BuildOutline()
         Dim NumeroDiVertici As Integer
-        Select Case _calcMode
+        Select Case _sectionTypeCode
             Case SEZIONE_RETTANGOLARE
                 NumeroDiVertici = 4
                 ReDim _cornerPoints(NumeroDiVertici)

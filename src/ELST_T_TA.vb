@@ -86,7 +86,7 @@ Partial Public Class ELST_T_TA
     ''' A Char field starts as Chr(0) until it is set.
     ''' </summary>
     Private _sigma As Char
-    Private _calcMode As String
+    Private _sectionTypeCode As String
 
     '---  Dichiarazione variabili  ------------------------  S  ---
 
@@ -126,11 +126,11 @@ Partial Public Class ELST_T_TA
     ''' <summary>
     ''' Starts False.
     ''' </summary>
-    Private _isDirty As Boolean
+    Private _hasResult As Boolean
     ''' <summary>
     ''' Point is a structure, so this starts at (0, 0) rather than Nothing.
     ''' </summary>
-    Private _cursorPoint As Point
+    Private _drawOrigin As Point
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -156,8 +156,8 @@ Partial Public Class ELST_T_TA
         ReDim _reinforcementValues(25)
         ReDim _resultValues(15)
         ' dopo BuildControls, che imposta il testo di cboTipoDiCls prima che i vettori siano pieni
-        AddHandler cboTipoDiCls.SelectedIndexChanged, AddressOf OnCalcTypeChanged
-        AddHandler cboTipoDiFerro.SelectedIndexChanged, AddressOf OnCalcTypeChanged
+        AddHandler cboTipoDiCls.SelectedIndexChanged, AddressOf OnComboSelectionChanged
+        AddHandler cboTipoDiFerro.SelectedIndexChanged, AddressOf OnComboSelectionChanged
     End Sub
 
 End Class
