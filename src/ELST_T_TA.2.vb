@@ -69,10 +69,10 @@ Partial Public Class ELST_T_TA
         Me.Ferribox7 = New FerriBox.ferribox()
         Me.Ferribox6 = New FerriBox.ferribox()
         Me.Ferribox5 = New FerriBox.ferribox()
-        Me.SlotPanel4 = New FerriBox.ferribox()
-        Me.SlotPanel3 = New FerriBox.ferribox()
-        Me.SlotPanel2 = New FerriBox.ferribox()
-        Me.SlotPanel1 = New FerriBox.ferribox()
+        Me.Ferribox4 = New FerriBox.ferribox()
+        Me.Ferribox3 = New FerriBox.ferribox()
+        Me.Ferribox2 = New FerriBox.ferribox()
+        Me.Ferribox1 = New FerriBox.ferribox()
         Me.lblArmature05 = New System.Windows.Forms.Label()
         Me.lblArmature06 = New System.Windows.Forms.Label()
         Me.lblArmature07 = New System.Windows.Forms.Label()
@@ -872,10 +872,10 @@ Partial Public Class ELST_T_TA
         Me.fraArmature.Controls.Add(Me.Ferribox7)
         Me.fraArmature.Controls.Add(Me.Ferribox6)
         Me.fraArmature.Controls.Add(Me.Ferribox5)
-        Me.fraArmature.Controls.Add(Me.SlotPanel4)
-        Me.fraArmature.Controls.Add(Me.SlotPanel3)
-        Me.fraArmature.Controls.Add(Me.SlotPanel2)
-        Me.fraArmature.Controls.Add(Me.SlotPanel1)
+        Me.fraArmature.Controls.Add(Me.Ferribox4)
+        Me.fraArmature.Controls.Add(Me.Ferribox3)
+        Me.fraArmature.Controls.Add(Me.Ferribox2)
+        Me.fraArmature.Controls.Add(Me.Ferribox1)
         Me.fraArmature.Controls.Add(Me.lblArmature05)
         Me.fraArmature.Controls.Add(Me.lblArmature06)
         Me.fraArmature.Controls.Add(Me.lblArmature07)
@@ -1137,7 +1137,7 @@ Partial Public Class ELST_T_TA
         Me.Ferribox8.MantieniColore = False
         Me.Ferribox8.Multiline = True
         ' The bar-box keys run ArmS4, ArmS5, ArmP0, ArmP1 down the left column
-        ' (SlotPanel1–SlotPanel4) and ArmP2 to ArmP5 down the right (Ferribox5–Ferribox8). The S
+        ' (Ferribox1–Ferribox4) and ArmP2 to ArmP5 down the right (Ferribox5–Ferribox8). The S
         ' or P in a key therefore does not tell which column the box sits in.
         Me.Ferribox8.Name = "ArmP5"
         Me.Ferribox8.Size = New System.Drawing.Size(120, 22)
@@ -1194,69 +1194,69 @@ Partial Public Class ELST_T_TA
         Me.Ferribox5.Text = ""
         Me.Ferribox5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'SlotPanel4
+        'Ferribox4
         '
-        Me.SlotPanel4.BackColor = System.Drawing.Color.DarkSeaGreen
-        Me.SlotPanel4.ColoreFocus = System.Drawing.Color.Aquamarine
-        Me.SlotPanel4.Diametri = "360"
-        Me.SlotPanel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SlotPanel4.Location = New System.Drawing.Point(40, 114)
-        Me.SlotPanel4.MantieniColore = False
-        Me.SlotPanel4.Multiline = True
-        Me.SlotPanel4.Name = "ArmP1"
-        Me.SlotPanel4.Size = New System.Drawing.Size(120, 22)
-        Me.SlotPanel4.TabIndex = 50
-        Me.SlotPanel4.Testo = "1ø18"
-        Me.SlotPanel4.Text = ""
-        Me.SlotPanel4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Ferribox4.BackColor = System.Drawing.Color.DarkSeaGreen
+        Me.Ferribox4.ColoreFocus = System.Drawing.Color.Aquamarine
+        Me.Ferribox4.Diametri = "360"
+        Me.Ferribox4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Ferribox4.Location = New System.Drawing.Point(40, 114)
+        Me.Ferribox4.MantieniColore = False
+        Me.Ferribox4.Multiline = True
+        Me.Ferribox4.Name = "ArmP1"
+        Me.Ferribox4.Size = New System.Drawing.Size(120, 22)
+        Me.Ferribox4.TabIndex = 50
+        Me.Ferribox4.Testo = "1ø18"
+        Me.Ferribox4.Text = ""
+        Me.Ferribox4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'SlotPanel3
+        'Ferribox3
         '
-        Me.SlotPanel3.BackColor = System.Drawing.Color.DarkSeaGreen
-        Me.SlotPanel3.ColoreFocus = System.Drawing.Color.Aquamarine
-        Me.SlotPanel3.Diametri = "360"
-        Me.SlotPanel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SlotPanel3.Location = New System.Drawing.Point(40, 92)
-        Me.SlotPanel3.MantieniColore = False
-        Me.SlotPanel3.Multiline = True
-        Me.SlotPanel3.Name = "ArmP0"
-        Me.SlotPanel3.Size = New System.Drawing.Size(120, 22)
-        Me.SlotPanel3.TabIndex = 49
-        Me.SlotPanel3.Testo = "1ø18"
-        Me.SlotPanel3.Text = ""
-        Me.SlotPanel3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Ferribox3.BackColor = System.Drawing.Color.DarkSeaGreen
+        Me.Ferribox3.ColoreFocus = System.Drawing.Color.Aquamarine
+        Me.Ferribox3.Diametri = "360"
+        Me.Ferribox3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Ferribox3.Location = New System.Drawing.Point(40, 92)
+        Me.Ferribox3.MantieniColore = False
+        Me.Ferribox3.Multiline = True
+        Me.Ferribox3.Name = "ArmP0"
+        Me.Ferribox3.Size = New System.Drawing.Size(120, 22)
+        Me.Ferribox3.TabIndex = 49
+        Me.Ferribox3.Testo = "1ø18"
+        Me.Ferribox3.Text = ""
+        Me.Ferribox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'SlotPanel2
+        'Ferribox2
         '
-        Me.SlotPanel2.BackColor = System.Drawing.Color.DarkSeaGreen
-        Me.SlotPanel2.ColoreFocus = System.Drawing.Color.Aquamarine
-        Me.SlotPanel2.Diametri = "360"
-        Me.SlotPanel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SlotPanel2.Location = New System.Drawing.Point(40, 70)
-        Me.SlotPanel2.MantieniColore = False
-        Me.SlotPanel2.Multiline = True
-        Me.SlotPanel2.Name = "ArmS5"
-        Me.SlotPanel2.Size = New System.Drawing.Size(120, 22)
-        Me.SlotPanel2.TabIndex = 48
-        Me.SlotPanel2.Testo = "1ø18"
-        Me.SlotPanel2.Text = ""
-        Me.SlotPanel2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Ferribox2.BackColor = System.Drawing.Color.DarkSeaGreen
+        Me.Ferribox2.ColoreFocus = System.Drawing.Color.Aquamarine
+        Me.Ferribox2.Diametri = "360"
+        Me.Ferribox2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Ferribox2.Location = New System.Drawing.Point(40, 70)
+        Me.Ferribox2.MantieniColore = False
+        Me.Ferribox2.Multiline = True
+        Me.Ferribox2.Name = "ArmS5"
+        Me.Ferribox2.Size = New System.Drawing.Size(120, 22)
+        Me.Ferribox2.TabIndex = 48
+        Me.Ferribox2.Testo = "1ø18"
+        Me.Ferribox2.Text = ""
+        Me.Ferribox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'SlotPanel1
+        'Ferribox1
         '
-        Me.SlotPanel1.BackColor = System.Drawing.Color.DarkSeaGreen
-        Me.SlotPanel1.ColoreFocus = System.Drawing.Color.Aquamarine
-        Me.SlotPanel1.Diametri = "360"
-        Me.SlotPanel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SlotPanel1.Location = New System.Drawing.Point(40, 48)
-        Me.SlotPanel1.MantieniColore = False
-        Me.SlotPanel1.Multiline = True
-        Me.SlotPanel1.Name = "ArmS4"
-        Me.SlotPanel1.Size = New System.Drawing.Size(120, 22)
-        Me.SlotPanel1.TabIndex = 47
-        Me.SlotPanel1.Testo = "1ø18"
-        Me.SlotPanel1.Text = ""
-        Me.SlotPanel1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Ferribox1.BackColor = System.Drawing.Color.DarkSeaGreen
+        Me.Ferribox1.ColoreFocus = System.Drawing.Color.Aquamarine
+        Me.Ferribox1.Diametri = "360"
+        Me.Ferribox1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Ferribox1.Location = New System.Drawing.Point(40, 48)
+        Me.Ferribox1.MantieniColore = False
+        Me.Ferribox1.Multiline = True
+        Me.Ferribox1.Name = "ArmS4"
+        Me.Ferribox1.Size = New System.Drawing.Size(120, 22)
+        Me.Ferribox1.TabIndex = 47
+        Me.Ferribox1.Testo = "1ø18"
+        Me.Ferribox1.Text = ""
+        Me.Ferribox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'lblArmature05
         '

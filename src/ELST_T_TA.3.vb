@@ -24,10 +24,10 @@ Partial Public Class ELST_T_TA
 
         ' Fill the arrays before the option click below. If that click reaches OnTypeChanged,
         ' ClearValues and LoadDefaultValues will index these slots.
-        _ferriBoxes(1) = SlotPanel1
-        _ferriBoxes(2) = SlotPanel2
-        _ferriBoxes(3) = SlotPanel3
-        _ferriBoxes(4) = SlotPanel4
+        _ferriBoxes(1) = Ferribox1
+        _ferriBoxes(2) = Ferribox2
+        _ferriBoxes(3) = Ferribox3
+        _ferriBoxes(4) = Ferribox4
         _ferriBoxes(5) = Ferribox5
         _ferriBoxes(6) = Ferribox6
         _ferriBoxes(7) = Ferribox7

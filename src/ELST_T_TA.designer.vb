@@ -41,8 +41,8 @@ Partial Class ELST_T_TA
     Friend WithEvents taBox1 As BoxNumerico.BoxNumerico
     Friend WithEvents taBox2 As BoxNumerico.BoxNumerico
     Friend WithEvents taBox3 As BoxNumerico.BoxNumerico
-    Friend WithEvents SlotPanel1 As FerriBox.ferribox
-    Friend WithEvents SlotPanel2 As FerriBox.ferribox
-    Friend WithEvents SlotPanel3 As FerriBox.ferribox
-    Friend WithEvents SlotPanel4 As FerriBox.ferribox
+    Friend WithEvents Ferribox1 As FerriBox.ferribox
+    Friend WithEvents Ferribox2 As FerriBox.ferribox
+    Friend WithEvents Ferribox3 As FerriBox.ferribox
+    Friend WithEvents Ferribox4 As FerriBox.ferribox
 End Class

@@ -16,8 +16,8 @@ Public Class ELST_T_TATests
         f.GeometryBox4.Valore = 60
         f.InputBox1.Valore = momento
         f.InputBox2.Valore = normale
-        f.SlotPanel1.Testo = "2ø20" : f.AD1.Valore = 4
-        f.SlotPanel4.Testo = "2ø20" : f.AD4.Valore = 56
+        f.Ferribox1.Testo = "2ø20" : f.AD1.Valore = 4
+        f.Ferribox4.Testo = "2ø20" : f.AD4.Valore = 56
     End Sub
 
     Private Shared Function Calcola(ByVal f As ELST_T_TA, ByVal risposta As DialogResult) As List(Of String)
@@ -107,7 +107,7 @@ Public Class ELST_T_TATests
             f.OptionD.PerformClick()
             Assert.True(f.GeometryBox1.Visible)
             Assert.Equal(70.0, f.GeometryBox1.Valore)
-            f.SlotPanel4.Testo = "4ø16"
+            f.Ferribox4.Testo = "4ø16"
             Calcola(f, DialogResult.Yes)
             ' misura minima 20 < 25: 0.7 * 22.5 * (1 - 0.03 * 5) = 13.3875
             Assert.Equal(13.39, f.InputBox12.Valore)
@@ -149,7 +149,7 @@ Public Class ELST_T_TATests
         Try
             ' sforzo normale 1: conta l'armatura tesa sotto l'asse neutro, 2ø12 = 2.26 < 0.0015 * 1800
             Rettangolo(f, 1000, 1)
-            f.SlotPanel4.Testo = "2ø12"
+            f.Ferribox4.Testo = "2ø12"
             f.cboTipoDiFerro.SelectedItem = "Fe-430"
             Calcola(f, DialogResult.Yes)
             Assert.Equal(Color.LightGoldenrodYellow.ToArgb(), Fondo(f))
