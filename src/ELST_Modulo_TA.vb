@@ -49,8 +49,8 @@ Module ELST_Modulo_TA
         Dim swap As Boolean 'serve per scambiare la sezione sopra/sotto
         Dim fd As Double
         Dim aa As Double, bb As Double, c As Double
-        Dim MomentoSezZone3 As Double, AreaAssNeutroTrovato As Double, JxDeltaNeutroTrova As Double
-        Dim SigmacMax As Double, Ycompress As Double, Sigma_c2p As Double
+        Dim MomentoSezZone3 As Double, JxAsseNeutroTrovato As Double, AsseNeutroTrovato As Double
+        Dim YgReagente As Double, JxRidotto As Double, Sigma_c2p As Double
         Dim SigmaArm(8) As Double
         Dim Sigmaf1(31) As Double, Sigmaf2(31) As Double, Sigmaf3(31) As Double
         Dim smax As Double, smax2 As Double, smax3 As Double, dY As Double
@@ -438,10 +438,10 @@ Module ELST_Modulo_TA
             Do
                 c = (aa + bb) / 2
                 If (MSd / NSd + DeltaNeutro - c) * MomentoStaticoSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) = 0 Then
-                    JxDeltaNeutroTrova = c
+                    AsseNeutroTrovato = c
                     Exit Do
                 ElseIf Math.Abs(bb - aa) <= 0.0001 Then 'tolleranza
-                    JxDeltaNeutroTrova = c
+                    AsseNeutroTrovato = c
                     Exit Do
                 ElseIf ((MSd / NSd + DeltaNeutro - c) * MomentoStaticoSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(c, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)) * ((MSd / NSd + DeltaNeutro - aa) * MomentoStaticoSezioneDoppioT(aa, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) - MomentoInerziaSezioneDoppioT(aa, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)) > 0 Then
                     aa = c
@@ -451,19 +451,19 @@ Module ELST_Modulo_TA
             Loop
             ' Both moments are evaluated again at the final depth, because c may not be the
             ' last point at which they were computed.
-            MomentoSezZone3 = MomentoStaticoSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)
-            AreaAssNeutroTrovato = MomentoInerziaSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)
+            MomentoSezZone3 = MomentoStaticoSezioneDoppioT(AsseNeutroTrovato, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)
+            JxAsseNeutroTrovato = MomentoInerziaSezioneDoppioT(AsseNeutroTrovato, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi)
 
             ' Stresses are scaled by NSd over the first moment S. Only when the axial value is
             ' exactly +1 or -1 does the code scale by MSd over the second moment instead.
             If Math.Abs(NSd) <> 1 Then
-                Sigma_c2p = NSd * -JxDeltaNeutroTrova / MomentoSezZone3
-                Risultati(15) = NSd / AidSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf)
+                Sigma_c2p = NSd * -AsseNeutroTrovato / MomentoSezZone3
+                Risultati(15) = NSd / AidSezioneDoppioT(AsseNeutroTrovato, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf)
                 ' The mean stress on the cracked section is kept at zero or below, so a
                 ' tensile mean value is never reported.
                 If Risultati(15) > 0 Then Risultati(15) = 0
             Else
-                Sigma_c2p = MSd * -JxDeltaNeutroTrova / AreaAssNeutroTrovato
+                Sigma_c2p = MSd * -AsseNeutroTrovato / JxAsseNeutroTrovato
                 Risultati(15) = 0
             End If
 
@@ -472,10 +472,10 @@ Module ELST_Modulo_TA
             For i = 1 To 8 Step 1
                 If ArmAreaInf(i) <> 0 Then
                     If Math.Abs(NSd) <> 1 Then
-                        Risultati(3 + i) = gdN * NSd * (ArmYi(i) - JxDeltaNeutroTrova) / MomentoSezZone3
+                        Risultati(3 + i) = gdN * NSd * (ArmYi(i) - AsseNeutroTrovato) / MomentoSezZone3
                         SigmaArm(i) = Risultati(3 + i)
                     Else
-                        Risultati(3 + i) = gdN * MSd * (ArmYi(i) - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(3 + i) = gdN * MSd * (ArmYi(i) - AsseNeutroTrovato) / JxAsseNeutroTrovato
                         SigmaArm(i) = Risultati(3 + i)
                     End If
                 Else
@@ -484,10 +484,10 @@ Module ELST_Modulo_TA
                 End If
             Next i
 
-            ' Despite its name, SigmacMax holds a depth. S = Aid*(ybar - x), so x + S/Aid is
-            ' the centroid depth of the cracked ideal section.
-            SigmacMax = JxDeltaNeutroTrova + MomentoSezZone3 / AidSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf)
-            Ycompress = AreaAssNeutroTrovato - AidSezioneDoppioT(JxDeltaNeutroTrova, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf) * (JxDeltaNeutroTrova - SigmacMax) ^ 2
+            ' S = Aid*(ybar - x), so x + S/Aid is the centroid depth of the cracked ideal
+            ' section.
+            YgReagente = AsseNeutroTrovato + MomentoSezZone3 / AidSezioneDoppioT(AsseNeutroTrovato, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf)
+            JxRidotto = JxAsseNeutroTrovato - AidSezioneDoppioT(AsseNeutroTrovato, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf) * (AsseNeutroTrovato - YgReagente) ^ 2
 
             'taglio
             If VSd <> 0 Then
@@ -496,15 +496,15 @@ Module ELST_Modulo_TA
                     ' Shear is sampled at 31 equally spaced chords in each part: top flange,
                     ' web, bottom flange. Each part divides by its own width, so a narrow web
                     ' gives a higher tau for the same S'.
-                    Sigmaf1(i) = -VSd * MomentoStaticoSezioneDoppioTAsseBar_ParteSopraCorda_SezParzializzata(JxDeltaNeutroTrova, SigmacMax, dY, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) / (Ycompress * LarghezzaAlaSup)
+                    Sigmaf1(i) = -VSd * MomentoStaticoSezioneDoppioTAsseBar_ParteSopraCorda_SezParzializzata(AsseNeutroTrovato, YgReagente, dY, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) / (JxRidotto * LarghezzaAlaSup)
                 Next i
                 For i = 1 To 31 Step 1
                     dY = SpessoreAlaSup + (Altezza - SpessoreAlaSup - SpessoreAlaInf) * (i - 1) / 30
-                    Sigmaf2(i) = -VSd * MomentoStaticoSezioneDoppioTAsseBar_ParteSopraCorda_SezParzializzata(JxDeltaNeutroTrova, SigmacMax, dY, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) / (Ycompress * LarghezzaNervatura)
+                    Sigmaf2(i) = -VSd * MomentoStaticoSezioneDoppioTAsseBar_ParteSopraCorda_SezParzializzata(AsseNeutroTrovato, YgReagente, dY, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) / (JxRidotto * LarghezzaNervatura)
                 Next i
                 For i = 1 To 31 Step 1
                     dY = Altezza - SpessoreAlaInf + SpessoreAlaInf * (i - 1) / 30
-                    Sigmaf3(i) = -VSd * MomentoStaticoSezioneDoppioTAsseBar_ParteSopraCorda_SezParzializzata(JxDeltaNeutroTrova, SigmacMax, dY, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) / (Ycompress * LarghezzaAlaInf)
+                    Sigmaf3(i) = -VSd * MomentoStaticoSezioneDoppioTAsseBar_ParteSopraCorda_SezParzializzata(AsseNeutroTrovato, YgReagente, dY, LarghezzaAlaSup, LarghezzaNervatura, LarghezzaAlaInf, Altezza, SpessoreAlaSup, SpessoreAlaInf, ArmAreaInf, ArmYi) / (JxRidotto * LarghezzaAlaInf)
                 Next i
                 Max(Sigmaf1, 30, smax, fd, cont, cont)
                 Max(Sigmaf2, 30, smax2, fd, cont, cont)
@@ -539,11 +539,11 @@ Module ELST_Modulo_TA
                 ' In a mirrored solution the compressed fibre is the bottom one. The depth is
                 ' therefore reported from the top as Altezza minus the found depth, and the
                 ' concrete stress goes in Risultati(3).
-                Risultati(1) = Altezza - JxDeltaNeutroTrova
+                Risultati(1) = Altezza - AsseNeutroTrovato
                 Risultati(2) = 0
                 Risultati(3) = Sigma_c2p
             Else
-                Risultati(1) = JxDeltaNeutroTrova
+                Risultati(1) = AsseNeutroTrovato
                 Risultati(2) = Sigma_c2p
                 Risultati(3) = 0
             End If
@@ -733,7 +733,7 @@ Module ELST_Modulo_TA
         Dim swap As Boolean 'serve per scambiare la sezione sopra/sotto
         Dim fd As Double
         Dim aa As Double, bb As Double, c As Double
-        Dim MomentoSezZone3 As Double, AreaAssNeutroTrovato As Double, JxDeltaNeutroTrova As Double
+        Dim MomentoSezZone3 As Double, JxAsseNeutroTrovato As Double, AsseNeutroTrovato As Double
         Dim Sigma_c2p As Double
         Dim SigmaArm(12) As Double
         Dim YBarraImportant(12) As Double
@@ -1124,10 +1124,10 @@ Module ELST_Modulo_TA
                 Do
                     c = (aa + bb) / 2
                     If (MSd / NSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi) = 0 Then
-                        JxDeltaNeutroTrova = c
+                        AsseNeutroTrovato = c
                         Exit Do
                     ElseIf Math.Abs(bb - aa) <= 0.00001 Then 'tolleranza
-                        JxDeltaNeutroTrova = c
+                        AsseNeutroTrovato = c
                         Exit Do
                     ElseIf ((MSd / NSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(c)) / 2) * MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)) * ((MSd / NSd + DeltaNeutro - DiametroEsterno * (1 - Math.Cos(aa)) / 2) * MomentoStaticoSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) - MomentoInerziaSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)) > 0 Then
                         aa = c
@@ -1139,10 +1139,10 @@ Module ELST_Modulo_TA
                 Do
                     c = (aa + bb) / 2
                     If MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) = 0 Then
-                        JxDeltaNeutroTrova = c
+                        AsseNeutroTrovato = c
                         Exit Do
                     ElseIf Math.Abs(bb - aa) <= 0.00001 Then 'tolleranza
-                        JxDeltaNeutroTrova = c
+                        AsseNeutroTrovato = c
                         Exit Do
                     ElseIf MomentoStaticoSegmentoCircolare(c, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) * MomentoStaticoSegmentoCircolare(aa, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi) > 0 Then
                         aa = c
@@ -1153,23 +1153,23 @@ Module ELST_Modulo_TA
             End If
             ' Both moment functions take the angle, so they must be evaluated before it is
             ' converted to a depth on the next line.
-            MomentoSezZone3 = MomentoStaticoSegmentoCircolare(JxDeltaNeutroTrova, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi)
-            AreaAssNeutroTrovato = MomentoInerziaSegmentoCircolare(JxDeltaNeutroTrova, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)
+            MomentoSezZone3 = MomentoStaticoSegmentoCircolare(AsseNeutroTrovato, DiametroEsterno, DiametroInterno, Ac, ArmAreaInf, ArmYi)
+            JxAsseNeutroTrovato = MomentoInerziaSegmentoCircolare(AsseNeutroTrovato, DiametroEsterno, DiametroInterno, Ac, Yiac, ArmAreaInf, ArmYi)
             'dall'angolo alla distanza dell'asse neutro
-            JxDeltaNeutroTrova = DiametroEsterno * (1 - Math.Cos(JxDeltaNeutroTrova)) / 2
+            AsseNeutroTrovato = DiametroEsterno * (1 - Math.Cos(AsseNeutroTrovato)) / 2
             If Math.Abs(NSd) <> 1 Then
-                Sigma_c2p = -NSd * JxDeltaNeutroTrova / MomentoSezZone3
+                Sigma_c2p = -NSd * AsseNeutroTrovato / MomentoSezZone3
             Else
-                Sigma_c2p = -MSd * JxDeltaNeutroTrova / AreaAssNeutroTrovato
+                Sigma_c2p = -MSd * AsseNeutroTrovato / JxAsseNeutroTrovato
             End If
 
             For i = 1 To 8 Step 1
                 If ArmAreaInf(i) <> 0 Then
                     If Math.Abs(NSd) <> 1 Then
-                        Risultati(7 + i) = gdN * NSd * (ArmYi(i) - JxDeltaNeutroTrova) / MomentoSezZone3
+                        Risultati(7 + i) = gdN * NSd * (ArmYi(i) - AsseNeutroTrovato) / MomentoSezZone3
                         SigmaArm(i) = Risultati(7 + i)
                     Else
-                        Risultati(7 + i) = gdN * MSd * (ArmYi(i) - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(7 + i) = gdN * MSd * (ArmYi(i) - AsseNeutroTrovato) / JxAsseNeutroTrovato
                         SigmaArm(i) = Risultati(7 + i)
                     End If
                 Else
@@ -1183,14 +1183,14 @@ Module ELST_Modulo_TA
             For i = 1 To 2 Step 1
                 If Ac(i) <> 0 Then
                     If Math.Abs(NSd) <> 1 Then
-                        Risultati(2 + 2 * i) = gdN * NSd * ((DiametroEsterno - Yiac(i)) / 2 - JxDeltaNeutroTrova) / MomentoSezZone3
+                        Risultati(2 + 2 * i) = gdN * NSd * ((DiametroEsterno - Yiac(i)) / 2 - AsseNeutroTrovato) / MomentoSezZone3
                         SigmaArm(7 + 2 * i) = Risultati(2 + 2 * i)
-                        Risultati(2 + 2 * i + 1) = gdN * NSd * ((DiametroEsterno + Yiac(i)) / 2 - JxDeltaNeutroTrova) / MomentoSezZone3
+                        Risultati(2 + 2 * i + 1) = gdN * NSd * ((DiametroEsterno + Yiac(i)) / 2 - AsseNeutroTrovato) / MomentoSezZone3
                         SigmaArm(7 + 2 * i + 1) = Risultati(2 + 2 * i + 1)
                     Else
-                        Risultati(2 + 2 * i) = gdN * MSd * ((DiametroEsterno - Yiac(i)) / 2 - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(2 + 2 * i) = gdN * MSd * ((DiametroEsterno - Yiac(i)) / 2 - AsseNeutroTrovato) / JxAsseNeutroTrovato
                         SigmaArm(7 + 2 * i) = Risultati(2 + 2 * i)
-                        Risultati(2 + 2 * i + 1) = gdN * MSd * ((DiametroEsterno + Yiac(i)) / 2 - JxDeltaNeutroTrova) / AreaAssNeutroTrovato
+                        Risultati(2 + 2 * i + 1) = gdN * MSd * ((DiametroEsterno + Yiac(i)) / 2 - AsseNeutroTrovato) / JxAsseNeutroTrovato
                         SigmaArm(7 + 2 * i + 1) = Risultati(2 + 2 * i + 1)
                     End If
                 Else
@@ -1230,11 +1230,11 @@ Module ELST_Modulo_TA
             If swap = True Then
                 ' In a mirrored solution the depth is reported from the top and the concrete
                 ' stress goes to the lower fibre.
-                Risultati(1) = DiametroEsterno - JxDeltaNeutroTrova
+                Risultati(1) = DiametroEsterno - AsseNeutroTrovato
                 Risultati(2) = 0
                 Risultati(3) = Sigma_c2p
             Else
-                Risultati(1) = JxDeltaNeutroTrova
+                Risultati(1) = AsseNeutroTrovato
                 Risultati(2) = Sigma_c2p
                 Risultati(3) = 0
             End If
