@@ -260,7 +260,7 @@ Module ELST_Modulo_SLU
         'Se NON è definito N, Ndato=0 , calcola solo il momento a sforzo normale nullo
         'se definito N, calcola il momento per lo sforzo normale Ndato
 
-        Dim Nu, Ny, Area_reagente As Double
+        Dim AreaCls, MomStatCls, Area_reagente As Double
         Dim s, Kh, eps_y, Htot, sumH, x, Cn, Sn, Sm, sigmaArm, sigmaCls, bx, xs As Double
         Dim i, ii As Integer
         Dim go_ahead As Boolean
@@ -296,14 +296,14 @@ Module ELST_Modulo_SLU
         End If
 
 
-        'Calcola l'area del calcestruzzo Nu
-        Nu = 0
-        Ny = 0
+        'Calcola l'area del calcestruzzo AreaCls
+        AreaCls = 0
+        MomStatCls = 0
         Cn = 0
 
         For i = 0 To nTrapezi - 1
 
-            Nu = Nu + (MatriceTrapezi(i, 0) + MatriceTrapezi(i, 1)) * MatriceTrapezi(i, 2) / 2
+            AreaCls = AreaCls + (MatriceTrapezi(i, 0) + MatriceTrapezi(i, 1)) * MatriceTrapezi(i, 2) / 2
 
         Next
 
@@ -331,15 +331,14 @@ Module ELST_Modulo_SLU
 
             ' sumH starts at 0 from its declaration and places each trapezoid below the ones above
             ' it.
-            Ny = Ny + bx * (sumH + xs)
+            MomStatCls = MomStatCls + bx * (sumH + xs)
 
             sumH = sumH + MatriceTrapezi(i, 2)
 
         Next
 
-        ' Nu here is the gross concrete area, not a force, so Cn is the centroid depth from the
-        ' top edge.
-        Cn = Ny / Nu 'distanza del baricentro del CLS dalla sommità del calcestruzzo
+        ' AreaCls is the gross concrete area, so Cn is the centroid depth from the top edge.
+        Cn = MomStatCls / AreaCls 'distanza del baricentro del CLS dalla sommità del calcestruzzo
 
         'Calcola il momento degli sforzi di compressione del Calcestruzzo
 
