@@ -67,7 +67,7 @@ Module PricingMath
         Dim j As Integer
         Dim nTrapezi As Integer
         '
-        Dim iX3 As Integer
+        Dim ii As Integer
         '
         Dim a As Double
         Dim b As Double
@@ -115,8 +115,8 @@ Module PricingMath
                 ' Midpoint rule: each layer splits into nStriscie strips sampled at their
                 ' centres, and nStriscie = 0 adds nothing.
                 dFrazInc = MatriceTrapezi(i, 2) / nStriscie 'areaEns/n
-                For iX3 = 1 To nStriscie
-                    b = dFrazInc * (iX3 - 0.5)
+                For ii = 1 To nStriscie
+                    b = dFrazInc * (ii - 0.5)
                     eps_y = Eps_Delta(Htot, a, b + d, delta, epsSmax, epsCmax, epsCrif)
                     ' The first strip with positive strain ends the whole layer integration, not
                     ' just this layer, and d stops advancing there too. Strain must therefore stay
@@ -130,7 +130,7 @@ Module PricingMath
                     ' and b = 25 give 275.
                     EE = MatriceTrapezi(i, 0) + (MatriceTrapezi(i, 1) - MatriceTrapezi(i, 0)) * (b / MatriceTrapezi(i, 2))
                     c += EE * dFrazInc * sigmaCls
-                Next iX3
+                Next ii
             End If
             If Not Continua Then Exit For
             d += MatriceTrapezi(i, 2)
@@ -168,7 +168,7 @@ Module PricingMath
         Dim j As Integer
         Dim nTrapezi As Integer
         '
-        Dim iX3 As Integer
+        Dim ii As Integer
         '
         Dim a As Double
         Dim b As Double
@@ -246,8 +246,8 @@ Module PricingMath
             If MatriceTrapezi(i, 2) = 0.0 Then 'areaEns
             Else
                 dFrazInc = MatriceTrapezi(i, 2) / nStriscie 'areaEns/n
-                For iX3 = 1 To nStriscie
-                    YY = dFrazInc * (iX3 - 0.5)
+                For ii = 1 To nStriscie
+                    YY = dFrazInc * (ii - 0.5)
                     eps_y = Eps_Delta(Htot, x, YY + d, delta, epsSmax, epsCmax, epsCrif)
                     If eps_y > 0.0 Then
                         Continua = False
@@ -256,7 +256,7 @@ Module PricingMath
                     sigmaCls = ComputeConcreteStress(eps_y, sigmaC_max, formaC, ECmodulus, epsSmax, epsCmax, epsCrif)
                     HH = MatriceTrapezi(i, 0) + (MatriceTrapezi(i, 1) - MatriceTrapezi(i, 0)) * (YY / MatriceTrapezi(i, 2))
                     MCompr += (d + YY) * HH * dFrazInc * sigmaCls
-                Next iX3
+                Next ii
             End If
             If Not Continua Then Exit For
             d += MatriceTrapezi(i, 2)
