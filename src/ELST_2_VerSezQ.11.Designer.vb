@@ -33,7 +33,7 @@ Partial Class ELST_2_VerSezQ
         Me.DimensionLabel5 = New System.Windows.Forms.Label
         Me.groupValue5 = New BoxNumerico.BoxNumerico
         Me.DimensionLabel6 = New System.Windows.Forms.Label
-        Me.totalBox = New BoxNumerico.BoxNumerico
+        Me.groupValue6 = New BoxNumerico.BoxNumerico
         Me.coordinateCalcButton = New System.Windows.Forms.Button
         Me.fraGeometria = New System.Windows.Forms.GroupBox
         Me.vertexX1 = New BoxNumerico.BoxNumerico
@@ -527,7 +527,7 @@ Partial Class ELST_2_VerSezQ
         Me.GroupBox1.Controls.Add(Me.DimensionLabel5)
         Me.GroupBox1.Controls.Add(Me.groupValue5)
         Me.GroupBox1.Controls.Add(Me.DimensionLabel6)
-        Me.GroupBox1.Controls.Add(Me.totalBox)
+        Me.GroupBox1.Controls.Add(Me.groupValue6)
         Me.GroupBox1.Location = New System.Drawing.Point(8, 132)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(234, 190)
@@ -611,12 +611,12 @@ Partial Class ELST_2_VerSezQ
         Me.DimensionLabel6.AutoSize = True
         Me.DimensionLabel6.Text = "Spessore ala inferiore"
         '
-        'totalBox
+        'groupValue6
         '
-        Me.totalBox.Location = New System.Drawing.Point(160, 160)
-        Me.totalBox.Name = "totalBox"
-        Me.totalBox.Size = New System.Drawing.Size(60, 20)
-        Me.totalBox.TabIndex = 22
+        Me.groupValue6.Location = New System.Drawing.Point(160, 160)
+        Me.groupValue6.Name = "totalBox"
+        Me.groupValue6.Size = New System.Drawing.Size(60, 20)
+        Me.groupValue6.TabIndex = 22
         '
         'coordinateCalcButton
         '

@@ -61,23 +61,23 @@ Partial Public Class ELST_2_VerSezQ
     Private Function GetTypeOptionA() As Opzione.opzione
         Return option4
     End Function
-    Private Function GetMaxBox() As BoxNumerico.BoxNumerico
+    Private Function GetTopWidthBox() As BoxNumerico.BoxNumerico
         Return groupValue1
     End Function
-    Private Function GetMinBox() As BoxNumerico.BoxNumerico
+    Private Function GetWebWidthBox() As BoxNumerico.BoxNumerico
         Return groupValue2
     End Function
-    Private Function GetDiscountBox() As BoxNumerico.BoxNumerico
+    Private Function GetBottomWidthBox() As BoxNumerico.BoxNumerico
         Return groupValue3
     End Function
-    Private Function GetRateBox() As BoxNumerico.BoxNumerico
+    Private Function GetHeightBox() As BoxNumerico.BoxNumerico
         Return groupValue4
     End Function
-    Private Function GetUnitBox() As BoxNumerico.BoxNumerico
+    Private Function GetTopThicknessBox() As BoxNumerico.BoxNumerico
         Return groupValue5
     End Function
-    Private Function GetTotalBox() As BoxNumerico.BoxNumerico
-        Return totalBox
+    Private Function GetBottomThicknessBox() As BoxNumerico.BoxNumerico
+        Return groupValue6
     End Function
 
     ' vertici: Y9, poi X e Y dall'undicesimo

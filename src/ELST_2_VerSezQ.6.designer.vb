@@ -11,7 +11,7 @@ Partial Class ELST_2_VerSezQ
     Friend WithEvents option3 As Opzione.opzione
     Friend WithEvents option2 As Opzione.opzione
     Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents totalBox As BoxNumerico.BoxNumerico
+    Friend WithEvents groupValue6 As BoxNumerico.BoxNumerico
     Friend WithEvents groupValue5 As BoxNumerico.BoxNumerico
     Friend WithEvents groupValue4 As BoxNumerico.BoxNumerico
     Friend WithEvents groupValue3 As BoxNumerico.BoxNumerico

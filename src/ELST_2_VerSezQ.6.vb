@@ -131,33 +131,33 @@ Partial Public Class ELST_2_VerSezQ
         If GetTypeOptionA().Checked Then sez = StringTable.StringTable.rString(144020)
 
         ' Boxes that copy another box are set after that box in each case. For example,
-        ' Temperature copies Width, so moving a copy above its source would copy the old value.
+        ' vertexX2 copies vertexX1, so moving a copy above its source would copy the old value.
         Select Case sez
             Case StringTable.StringTable.rString(144038)
                 vertexX1.Valore = 0
                 vertexY1.Valore = 0
                 vertexX2.Valore = 0
-                vertexY2.Valore = GetRateBox().Valore
-                vertexX3.Valore = GetMinBox().Valore
-                vertexY3.Valore = GetRateBox().Valore
-                vertexX4.Valore = GetMinBox().Valore
+                vertexY2.Valore = GetHeightBox().Valore
+                vertexX3.Valore = GetWebWidthBox().Valore
+                vertexY3.Valore = GetHeightBox().Valore
+                vertexX4.Valore = GetWebWidthBox().Valore
                 vertexY4.Valore = 0
             Case StringTable.StringTable.rString(144066)
-                ' Half-difference and half-sum of the two dimensions. With Max 60 and Min 30,
-                ' Width is 15 and Angle is 45.
-                vertexX1.Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
+                ' Half-difference and half-sum of the two widths. With top width 60 and web width
+                ' 30, vertexX1 is 15 and vertexX7 is 45.
+                vertexX1.Valore = GetTopWidthBox().Valore / 2 - GetWebWidthBox().Valore / 2
                 vertexY1.Valore = 0
                 vertexX2.Valore = vertexX1.Valore
-                vertexY2.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                vertexY2.Valore = GetHeightBox().Valore - GetTopThicknessBox().Valore
                 vertexX3.Valore = 0
                 vertexY3.Valore = vertexY2.Valore
                 vertexX4.Valore = 0
-                vertexY4.Valore = GetRateBox().Valore
-                vertexX5.Valore = GetMaxBox().Valore
-                vertexY5.Valore = GetRateBox().Valore
-                vertexX6.Valore = GetMaxBox().Valore
+                vertexY4.Valore = GetHeightBox().Valore
+                vertexX5.Valore = GetTopWidthBox().Valore
+                vertexY5.Valore = GetHeightBox().Valore
+                vertexX6.Valore = GetTopWidthBox().Valore
                 vertexY6.Valore = vertexY2.Valore
-                vertexX7.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                vertexX7.Valore = GetTopWidthBox().Valore / 2 + GetWebWidthBox().Valore / 2
                 vertexY7.Valore = vertexY2.Valore
                 vertexX8.Valore = vertexX7.Valore
                 vertexY8.Valore = 0
@@ -165,48 +165,48 @@ Partial Public Class ELST_2_VerSezQ
                 vertexX1.Valore = 0
                 vertexY1.Valore = 0
                 vertexX2.Valore = 0
-                vertexY2.Valore = GetTotalBox().Valore
-                vertexX3.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                vertexY2.Valore = GetBottomThicknessBox().Valore
+                vertexX3.Valore = GetBottomWidthBox().Valore / 2 - GetWebWidthBox().Valore / 2
                 vertexY3.Valore = vertexY2.Valore
                 vertexX4.Valore = vertexX3.Valore
-                vertexY4.Valore = GetRateBox().Valore
-                vertexX5.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                vertexY4.Valore = GetHeightBox().Valore
+                vertexX5.Valore = GetBottomWidthBox().Valore / 2 + GetWebWidthBox().Valore / 2
                 vertexY5.Valore = vertexY4.Valore
                 vertexX6.Valore = vertexX5.Valore
                 vertexY6.Valore = vertexY2.Valore
-                vertexX7.Valore = GetDiscountBox().Valore
+                vertexX7.Valore = GetBottomWidthBox().Valore
                 vertexY7.Valore = vertexY2.Valore
                 vertexX8.Valore = vertexX7.Valore
                 vertexY8.Valore = 0
 
             Case StringTable.StringTable.rString(144098)
-                ' The branch is chosen so that the half-difference of Max and Discount is never
-                ' negative. With Max 40 and Discount 30, Base is 5. With Max 30 and Discount 40,
-                ' Chord is 5.
-                If GetMaxBox().Valore >= GetDiscountBox().Valore Then
+                ' The branch is chosen so that the half-difference of the top and bottom widths is
+                ' never negative. With top 40 and bottom 30, vertexX9 is 5. With top 30 and bottom
+                ' 40, vertexX5 is 5.
+                If GetTopWidthBox().Valore >= GetBottomWidthBox().Valore Then
                     vertexX1.Valore = 0
-                    vertexY1.Valore = GetRateBox().Valore - GetUnitBox().Valore
+                    vertexY1.Valore = GetHeightBox().Valore - GetTopThicknessBox().Valore
                     vertexX2.Valore = 0
-                    vertexY2.Valore = GetRateBox().Valore
-                    vertexX3.Valore = GetMaxBox().Valore
+                    vertexY2.Valore = GetHeightBox().Valore
+                    vertexX3.Valore = GetTopWidthBox().Valore
                     vertexY3.Valore = vertexY2.Valore
                     vertexX4.Valore = vertexX3.Valore
                     vertexY4.Valore = vertexY1.Valore
-                    vertexX5.Valore = GetMaxBox().Valore / 2 + GetMinBox().Valore / 2
+                    vertexX5.Valore = GetTopWidthBox().Valore / 2 + GetWebWidthBox().Valore / 2
                     vertexY5.Valore = vertexY4.Valore
                     vertexX6.Valore = vertexX5.Valore
-                    vertexY6.Valore = GetTotalBox().Valore
-                    vertexX7.Valore = GetMaxBox().Valore / 2 + GetDiscountBox().Valore / 2
+                    vertexY6.Valore = GetBottomThicknessBox().Valore
+                    vertexX7.Valore = GetTopWidthBox().Valore / 2 + GetBottomWidthBox().Valore / 2
                     vertexY7.Valore = vertexY6.Valore
                     vertexX8.Valore = vertexX7.Valore
                     vertexY8.Valore = 0
 
-                    vertexX9.Valore = GetMaxBox().Valore / 2 - GetDiscountBox().Valore / 2
+                    vertexX9.Valore = GetTopWidthBox().Valore / 2 - GetBottomWidthBox().Valore / 2
                     GetVertexY9Box().Valore = 0
                     vertexX10.Valore = vertexX9.Valore
 
                     vertexY10.Valore = vertexY6.Valore
-                    GetNumericBox4().Valore = GetMaxBox().Valore / 2 - GetMinBox().Valore / 2
+                    GetNumericBox4().Valore = GetTopWidthBox().Valore / 2 - GetWebWidthBox().Valore / 2
                     GetNumericBox3().Valore = vertexY6.Valore
                     GetNumericBox2().Valore = GetNumericBox4().Valore
                     GetNumericBox15().Valore = vertexY1.Valore
@@ -214,26 +214,26 @@ Partial Public Class ELST_2_VerSezQ
                     vertexX1.Valore = 0
                     vertexY1.Valore = 0
                     vertexX2.Valore = 0
-                    vertexY2.Valore = GetTotalBox().Valore
-                    vertexX3.Valore = GetDiscountBox().Valore / 2 - GetMinBox().Valore / 2
+                    vertexY2.Valore = GetBottomThicknessBox().Valore
+                    vertexX3.Valore = GetBottomWidthBox().Valore / 2 - GetWebWidthBox().Valore / 2
                     vertexY3.Valore = vertexY2.Valore
                     vertexX4.Valore = vertexX3.Valore
-                    vertexY4.Valore = GetRateBox().Valore - GetUnitBox().Valore
-                    vertexX5.Valore = GetDiscountBox().Valore / 2 - GetMaxBox().Valore / 2
+                    vertexY4.Valore = GetHeightBox().Valore - GetTopThicknessBox().Valore
+                    vertexX5.Valore = GetBottomWidthBox().Valore / 2 - GetTopWidthBox().Valore / 2
                     vertexY5.Valore = vertexY4.Valore
                     vertexX6.Valore = vertexX5.Valore
-                    vertexY6.Valore = GetRateBox().Valore
-                    vertexX7.Valore = GetDiscountBox().Valore / 2 + GetMaxBox().Valore / 2
+                    vertexY6.Valore = GetHeightBox().Valore
+                    vertexX7.Valore = GetBottomWidthBox().Valore / 2 + GetTopWidthBox().Valore / 2
                     vertexY7.Valore = vertexY6.Valore
                     vertexX8.Valore = vertexX7.Valore
                     vertexY8.Valore = vertexY4.Valore
 
-                    vertexX9.Valore = GetDiscountBox().Valore / 2 + GetMinBox().Valore / 2
+                    vertexX9.Valore = GetBottomWidthBox().Valore / 2 + GetWebWidthBox().Valore / 2
                     GetVertexY9Box().Valore = vertexY4.Valore
                     vertexX10.Valore = vertexX9.Valore
 
                     vertexY10.Valore = vertexY2.Valore
-                    GetNumericBox4().Valore = GetDiscountBox().Valore
+                    GetNumericBox4().Valore = GetBottomWidthBox().Valore
                     GetNumericBox3().Valore = vertexY2.Valore
                     GetNumericBox2().Valore = GetNumericBox4().Valore
                     GetNumericBox15().Valore = 0
@@ -244,42 +244,42 @@ Partial Public Class ELST_2_VerSezQ
         ' Everything is shown first and then each case hides its own rows, so rows hidden for an
         ' earlier layout never stay hidden.
         DimensionLabel1.Visible = True
-        GetMaxBox().Visible = True
+        GetTopWidthBox().Visible = True
         DimensionLabel2.Visible = True
-        GetMinBox().Visible = True
+        GetWebWidthBox().Visible = True
         DimensionLabel3.Visible = True
-        GetDiscountBox().Visible = True
+        GetBottomWidthBox().Visible = True
         DimensionLabel4.Visible = True
-        GetRateBox().Visible = True
+        GetHeightBox().Visible = True
         DimensionLabel5.Visible = True
-        GetUnitBox().Visible = True
+        GetTopThicknessBox().Visible = True
         DimensionLabel6.Visible = True
-        GetTotalBox().Visible = True
+        GetBottomThicknessBox().Visible = True
 
         Select Case e
             Case StringTable.StringTable.rString(144116)
                 DimensionLabel1.Visible = False
-                GetMaxBox().Visible = False
+                GetTopWidthBox().Visible = False
                 DimensionLabel3.Visible = False
-                GetDiscountBox().Visible = False
+                GetBottomWidthBox().Visible = False
                 DimensionLabel5.Visible = False
-                GetUnitBox().Visible = False
+                GetTopThicknessBox().Visible = False
                 DimensionLabel6.Visible = False
-                GetTotalBox().Visible = False
+                GetBottomThicknessBox().Visible = False
                 DimensionLabel2.Text = StringTable.StringTable.rString(144144)
                 DimensionLabel4.Text = StringTable.StringTable.rString(144166)
             Case StringTable.StringTable.rString(144194)
                 DimensionLabel3.Visible = False
-                GetDiscountBox().Visible = False
+                GetBottomWidthBox().Visible = False
                 DimensionLabel6.Visible = False
-                GetTotalBox().Visible = False
+                GetBottomThicknessBox().Visible = False
                 DimensionLabel2.Text = StringTable.StringTable.rString(144202)
                 DimensionLabel4.Text = StringTable.StringTable.rString(144244)
             Case StringTable.StringTable.rString(144286)
                 DimensionLabel1.Visible = False
-                GetMaxBox().Visible = False
+                GetTopWidthBox().Visible = False
                 DimensionLabel5.Visible = False
-                GetUnitBox().Visible = False
+                GetTopThicknessBox().Visible = False
                 DimensionLabel2.Text = StringTable.StringTable.rString(144310)
                 DimensionLabel4.Text = StringTable.StringTable.rString(144352)
             Case Else
