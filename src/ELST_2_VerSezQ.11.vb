@@ -13,7 +13,7 @@ Partial Public Class ELST_2_VerSezQ
     Private Function GetNumericBox8() As BoxNumerico.BoxNumerico
         Return barCountBox
     End Function
-    Private Function GetAmountBox() As BoxNumerico.BoxNumerico
+    Private Function GetCoverBox() As BoxNumerico.BoxNumerico
         Return coverBox
     End Function
 

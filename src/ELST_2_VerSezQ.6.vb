@@ -447,7 +447,7 @@ Partial Public Class ELST_2_VerSezQ
         ' CDbl uses the current culture and throws InvalidCastException if the combo text is not
         ' numeric.
         _modularRatio = CDbl(modularRatioComboBox.Text)
-        _coverDepth = GetAmountBox().Valore
+        _coverDepth = GetCoverBox().Valore
         '----------------------------------------------------
 
         ' creazione array punti per il poligono chiuso
