@@ -21,18 +21,18 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             ' Row 0 is never written; the scan starts at row 1 with position 0.
             Zu(Sez1, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
             Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
-            ' Each layer adds 100 / SearchStep rows: the steps inside the layer plus its upper
-            ' edge. For example, SearchStep 10 and LayerCount 3 fill rows 1 to 31, so Zu and Loa
-            ' need at least that many rows.
-            For i As Double = 0 To LayerCount - 1
+            ' Each range adds 100 / SearchStep rows: the steps inside the range plus its upper edge.
+            ' For example, SearchStep 10 and DeltaRangeCount 3 fill rows 1 to 31, so Zu and Loa need
+            ' at least that many rows.
+            For i As Double = 0 To DeltaRangeCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
-                    ' Because / gives a Double, j = 30 in layer i = 2 gives position 2.3.
+                    ' Because / gives a Double, j = 30 in range i = 2 gives position 2.3.
                     Zu(Sez1, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
                     Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
                 Next
                 Sez1 = Sez1 + 1
-                ' The layer edge i + 1 is written apart from the inner loop, which stops at 100 -
+                ' The range edge i + 1 is written apart from the inner loop, which stops at 100 -
                 ' SearchStep.
                 Zu(Sez1, 0) = ComputeAxialForce(LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
                 Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, BarData, ConcreteStrength, SteelStrength, 1, 1, i + 1, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
             ' Loa and Au store the second result with its sign flipped, unlike Zu and Iu.
             Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
-            For i As Double = 0 To LayerCount - 1
+            For i As Double = 0 To DeltaRangeCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
                     Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreRibaltate, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             An = 0 : Sez1 = 1
             Zu(Sez1, 0) = ComputeAxialForce(LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
             Zu(Sez1, 1) = ComputeMoment(Zu(Sez1, 0), LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
-            For i As Double = 0 To LayerCount - 1
+            For i As Double = 0 To DeltaRangeCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
                     Zu(Sez1, 0) = ComputeAxialForce(LayerData, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
@@ -143,7 +143,7 @@ Partial Public NotInheritable Class ELST_2_VerSezT
             An = 0 : Sez1 = 1
             Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)
             Loa(Sez1, 1) = -ComputeMoment(Loa(Sez1, 0), stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, An, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0) / 1000
-            For i As Double = 0 To LayerCount - 1
+            For i As Double = 0 To DeltaRangeCount - 1
                 For j As Integer = 0 + SearchStep To 100 - SearchStep Step SearchStep
                     Sez1 = Sez1 + 1
                     Loa(Sez1, 0) = ComputeAxialForce(stratiRibaltati, barreNulle, ConcreteStrength, SteelStrength, 1, 1, i + j / 100, 80, 0, SteelModulus, 0.01, 0.0035, 0.002, 0)

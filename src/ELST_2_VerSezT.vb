@@ -76,19 +76,19 @@ Partial Public NotInheritable Class ELST_2_VerSezT
     ''' The curve tables below are sized from these values when the form is built. Changing them
     ''' later does not resize the tables.
     ''' </summary>
-    Private LayerCount As Integer = 5
-    Private _pointsPerSection As Integer = 20
+    Private DeltaRangeCount As Integer = 5
+    Private _pointsPerRange As Integer = 20
     Private SearchStep As Integer = 5
 
     ''' <summary>
-    ''' VB runs field initializers in declaration order, so LayerCount and _pointsPerSection must
+    ''' VB runs field initializers in declaration order, so DeltaRangeCount and _pointsPerRange must
     ''' stay declared above these arrays. Otherwise they would still be 0 here. With 5 and 20 the
     ''' upper bound is 5 * 20 + 1 = 101, giving 102 rows by two columns.
     ''' </summary>
-    Private _curveTable1(LayerCount * _pointsPerSection + 1, 1) As Double
-    Private _curveTable2(LayerCount * _pointsPerSection + 1, 1) As Double
-    Private _curveTable3(LayerCount * _pointsPerSection + 1, 1) As Double
-    Private _curveTable4(LayerCount * _pointsPerSection + 1, 1) As Double
+    Private _curveTable1(DeltaRangeCount * _pointsPerRange + 1, 1) As Double
+    Private _curveTable2(DeltaRangeCount * _pointsPerRange + 1, 1) As Double
+    Private _curveTable3(DeltaRangeCount * _pointsPerRange + 1, 1) As Double
+    Private _curveTable4(DeltaRangeCount * _pointsPerRange + 1, 1) As Double
 
     ''' <summary>
     ''' Seven rows (0 to 6) by two columns.
