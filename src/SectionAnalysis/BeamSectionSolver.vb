@@ -13,8 +13,8 @@ Namespace Global.SectionAnalysis
 
             ' values: 1 bottom width, 2 web width, 3 top width, 4 height, 5 bottom flange
             ' thickness, 6 top flange thickness, odd 7..21 bar areas, even 8..22 bar ordinates
-            ' from the bottom, 23 moment, 24 axialForce, 25 shear. results: 1..3 neutral axis and
-            ' offsets (or -1 and edge stresses), 4..11 bar stresses by slot, 12 and 13 extremes,
+            ' from the bottom, 23 moment, 24 axialForce, 25 shear. results: 1..3 neutral axis (or
+            ' -1) and edge stresses, 4..11 bar stresses by slot, 12 and 13 extremes,
             ' 14 largest shear flow, 15 mean stress, so results must reach index 15. Error codes:
             ' 1 geometry, 4 negative bar area, 2 no steel, 3 bar too near an edge. The checks run
             ' in that order and the first failure wins.
@@ -36,7 +36,7 @@ Namespace Global.SectionAnalysis
             Dim rotated As Boolean
 
             Dim reactingStatic, reactingInertia, reducedInertia, reactingCentroid As Double
-            Dim neutralOffset As Double
+            Dim edgeStress As Double
             Dim lowerBound, upperBound, midPoint, neutralAxis, ordinate As Double
 
             Dim shearLower, shearWeb, shearUpper As Double
@@ -510,17 +510,17 @@ Namespace Global.SectionAnalysis
 
             '******************** CALCOLO YFG *******************************************
             If (Math.Abs(axialForce) <> 1) Then
-                ' When axialForce is exactly 1 or -1, the offset and the bar stresses are scaled
-                ' by moment and reactingInertia instead of axialForce and reactingStatic.
-                ' results(15) is axialForce over the reacting area, including ModularRatio times
-                ' all bar areas, and only non-positive values are kept.
-                neutralOffset = axialForce * (-neutralAxis) / reactingStatic
+                ' When axialForce is exactly 1 or -1, the edge stress and the bar stresses are
+                ' scaled by moment and reactingInertia instead of axialForce and reactingStatic.
+                ' results(15) is axialForce over the reacting area, including ModularRatio times all
+                ' bar areas, and only non-positive values are kept.
+                edgeStress = axialForce * (-neutralAxis) / reactingStatic
                 results(15) = axialForce / ReactingArea(neutralAxis, bottomWidth, webWidth, topWidth, height, bottomThickness, topThickness, barArea)
                 If (results(15) > 0) Then
                     results(15) = 0
                 End If
             Else
-                neutralOffset = moment * (-neutralAxis) / reactingInertia
+                edgeStress = moment * (-neutralAxis) / reactingInertia
                 results(15) = 0
             End If
 
@@ -600,15 +600,15 @@ Namespace Global.SectionAnalysis
             NumberFormatter.ExtremeValues(barPos, barStress, results(12), results(13))
 
             ' After a flip, the depth found was measured from the original top, so height -
-            ' neutralAxis turns it back into a distance from the bottom, and the offset is
+            ' neutralAxis turns it back into a distance from the bottom, and the edge stress is
             ' reported in results(3) instead of results(2).
             If (rotated) Then
                 results(1) = height - neutralAxis
                 results(2) = 0
-                results(3) = neutralOffset
+                results(3) = edgeStress
             Else
                 results(1) = neutralAxis
-                results(2) = neutralOffset
+                results(2) = edgeStress
                 results(3) = 0
             End If
 
@@ -622,7 +622,7 @@ Namespace Global.SectionAnalysis
             ' values: 1 diameter, 2 void diameter (0 for solid), 3 and 5 ring areas, 4 and 6 ring
             ' diameters, 7..22 bars as in the flanged case, 23 moment, 24 axialForce. shear is not
             ' read and stays 0. results: 0 error code (1 geometry, 3 ring or bar placement, 2 no
-            ' steel), 1..3 neutral axis and offsets, ring point stresses, 8..15 bar stresses, 16
+            ' steel), 1..3 neutral axis and edge stress, ring point stresses, 8..15 bar stresses, 16
             ' and 17 extremes. Ring stresses go to slots 2..5 in the bars-only branch and to 4..7
             ' otherwise.
             Dim i, count As Integer
@@ -640,7 +640,7 @@ Namespace Global.SectionAnalysis
             Dim temp As Double
 
             Dim lowerBound, upperBound, midAngle, neutralAxis As Double
-            Dim reactingStatic, reactingInertia, neutralOffset As Double
+            Dim reactingStatic, reactingInertia, edgeStress As Double
 
             Dim stresses(12), ordinates(12) As Double
 
@@ -1186,9 +1186,9 @@ Namespace Global.SectionAnalysis
             neutralAxis = diameter * (1 - Math.Cos(neutralAxis)) / 2
 
             If (Math.Abs(axialForce) <> 1) Then
-                neutralOffset = -axialForce * neutralAxis / reactingStatic
+                edgeStress = -axialForce * neutralAxis / reactingStatic
             Else
-                neutralOffset = -moment * neutralAxis / reactingInertia
+                edgeStress = -moment * neutralAxis / reactingInertia
             End If
             'calcola lo spostamento unitario del centroide delle parti reagenti
             ' per il trapezio non mi serve perchè quello lo imposto come condizione per escludere
@@ -1270,13 +1270,13 @@ Namespace Global.SectionAnalysis
 
             If (rotated) Then
                 ' As in the flanged case, a flipped depth is turned back into a distance from the
-                ' bottom and the offset moves to results(3).
+                ' bottom and the edge stress moves to results(3).
                 results(1) = diameter - neutralAxis
                 results(2) = 0
-                results(3) = neutralOffset
+                results(3) = edgeStress
             Else
                 results(1) = neutralAxis
-                results(2) = neutralOffset
+                results(2) = edgeStress
                 results(3) = 0
             End If
 
