@@ -388,7 +388,7 @@ Partial Public Class ELST_2_VerSezQ
         If -_concreteStress < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).DesignStrength Then
             If _tensileBarStress < Formatting.NumberFormatter.GetSteel(cbAcciaio.Text).DesignStress Then
                 If -_compressedBarStress < Formatting.NumberFormatter.GetSteel(cbAcciaio.Text).DesignStress Then
-                    If -_meanStress < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).StrainLimit Then
+                    If -_meanStress < Formatting.NumberFormatter.GetConcrete(cbClasse.Text, Val(cbClasse.Text)).ReducedStrength Then
                         Label1.Text = StringTable.StringTable.GetString(144600)
                     Else
                         Label1.Text = StringTable.StringTable.GetString(144640)

@@ -112,7 +112,7 @@ Partial Public NotInheritable Class ELST_C
 
         SteelStressLimit = NumberFormatter.GetIronProperties(cboTipoDiFerro.Text).AllowableStress
         _concreteLimit = NumberFormatter.GetClassProperties(cboTipoDiCls.Text, Val(cboTipoDiCls.Text)).AllowableStress
-        u = NumberFormatter.GetClassProperties(cboTipoDiCls.Text, Val(cboTipoDiCls.Text)).ShearStress
+        u = NumberFormatter.GetClassProperties(cboTipoDiCls.Text, Val(cboTipoDiCls.Text)).ReducedStrength
 
         If SectionData(24) <> 1 AndAlso SectionData(24) < 0 Then
             ' Minimum steel area from the magnitude of SectionData(24) and the bar yield strength.
