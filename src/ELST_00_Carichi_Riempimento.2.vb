@@ -45,12 +45,12 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
 
     Public WriteOnly Property PutrellaUsata() As String
         Set(ByVal value As String)
-            ' SetDesignation must run first, so that Altezza and GetSectionArea read the new
+            ' SetDesignation must run first, so that Altezza and GetFlangeThickness read the new
             ' section when the thickness below is computed.
             _profile.SetDesignation(value)
             objPannello = _profile
             ' Worked example: Altezza 120 and section area 15 give 120/10 - 2*15/10 = 12 - 3 = 9.
-            _thicknessValue = _profile.Altezza / 10 - 2 * _profile.GetSectionArea() / 10
+            _thicknessValue = _profile.Altezza / 10 - 2 * _profile.GetFlangeThickness() / 10
             ' Throws if value is Nothing or shorter than 3 characters. By then the profile and
             ' _thicknessValue are already updated, but _rowPrefix keeps its previous value.
             _rowPrefix = value.Substring(0, 3)

@@ -109,10 +109,10 @@ Partial Public Class ELST_00_Carichi_Riempimento
                     Select Case _rowPrefix
                         Case ""
                             ' A block is listed only if its width lies in a window. Example:
-                            ' spacing 0.8 gives 800. With GetSectionInertia() = 50 the upper bound
-                            ' is 800 - 150 = 650. With GetSectionLength() = 200 the lower bound is
+                            ' spacing 0.8 gives 800. With GetWebThickness() = 50 the upper bound
+                            ' is 800 - 150 = 650. With GetFlangeWidth() = 200 the lower bound is
                             ' 800 - 200 + 30 = 630.
-                            If larghezza <= _joistSpacing * 1000 - _profile.GetSectionInertia() - 2 * _profile.GetSectionInertia() AndAlso larghezza >= _joistSpacing * 1000 - _profile.GetSectionLength() + 30 Then
+                            If larghezza <= _joistSpacing * 1000 - _profile.GetWebThickness() - 2 * _profile.GetWebThickness() AndAlso larghezza >= _joistSpacing * 1000 - _profile.GetFlangeWidth() + 30 Then
                                 cbTavelloneUnico.Items.Add(_resourceStrings(conta))
                                 cbTavellone1.Items.Add(_resourceStrings(conta))
                             End If
@@ -135,7 +135,7 @@ Partial Public Class ELST_00_Carichi_Riempimento
                                 Case 550, 600
                                     spessoreAla = 24
                             End Select
-                            If larghezza <= _joistSpacing * 1000 - _profile.GetSectionInertia() - 2 * spessoreAla AndAlso larghezza >= _joistSpacing * 1000 - _profile.GetSectionLength() + 30 Then
+                            If larghezza <= _joistSpacing * 1000 - _profile.GetWebThickness() - 2 * spessoreAla AndAlso larghezza >= _joistSpacing * 1000 - _profile.GetFlangeWidth() + 30 Then
                                 cbTavelloneUnico.Items.Add(_resourceStrings(conta))
                                 cbTavellone1.Items.Add(_resourceStrings(conta))
                             End If

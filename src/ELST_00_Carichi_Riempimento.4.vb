@@ -122,7 +122,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
             If GetFifthOption().Checked Then
                 TavTot = New SteelCatalog.SectionCatalog.ProfileSeries
                 TavTot.SetSeriesCode(Me.cbTavelloneUnico.Text)
-                dbl_h_stesa = objPannello.Altezza / 1000 - objPannello.GetSectionArea() / 1000 - TavTot.Altezza / 100
+                dbl_h_stesa = objPannello.Altezza / 1000 - objPannello.GetFlangeThickness() / 1000 - TavTot.Altezza / 100
 
                 ' CDbl(True) is -1 and CDbl(False) is 0, so each term adds its box value only when
                 ' its option is checked. For example, with 5 in the checked box and 8 in an
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
                              - GetFirstTextBox().Valore * CDbl(GetFirstOption().Checked) _
                              - GetSecondTextBox().Valore * CDbl(GetThirdOption().Checked)
 
-                dblPesoTavelloni = TavTot.GetThicknessRatio() + DblCoeffVar * dbl_h_stesa   ' solo spessore tavelloni speciali
+                dblPesoTavelloni = TavTot.GetWeightPerSquareMetre() + DblCoeffVar * dbl_h_stesa   ' solo spessore tavelloni speciali
             End If
 
 
@@ -142,18 +142,18 @@ Partial Public NotInheritable Class ELST_00_Carichi_Riempimento
                 PnSupp = New SteelCatalog.SectionCatalog.ProfileSeries
 
                 PnInf.SetSeriesCode(Me.cbTavellone1.Text)
-                dblPesoTavelloni = PnInf.GetThicknessRatio()
+                dblPesoTavelloni = PnInf.GetWeightPerSquareMetre()
 
                 If GetSixthOption().Checked Then
                     PnSupp.SetSeriesCode(Me.cbTavellone2.Text)
-                    dblPesoTavelloni = dblPesoTavelloni + PnSupp.GetThicknessRatio()
+                    dblPesoTavelloni = dblPesoTavelloni + PnSupp.GetWeightPerSquareMetre()
                 End If
 
                 If GetTenthOption().Checked Then
                     dblPesoTavelloni = dblPesoTavelloni + GetThirdTextBox().Valore / 100 * GetBoxSlabUnitWeight().Valore
                 End If
 
-                dbl_h_stesa = objPannello.Altezza / 1000 - objPannello.GetSectionArea() / 1000 - PnInf.Altezza / 100
+                dbl_h_stesa = objPannello.Altezza / 1000 - objPannello.GetFlangeThickness() / 1000 - PnInf.Altezza / 100
                 If GetSixthOption().Checked Then
                     dbl_h_stesa -= PnSupp.Altezza / 100 + GetBoxCavitySpacing().Valore / 100
                     ' Clamped so that a second layer taller than the remaining height gives zero,

@@ -197,7 +197,7 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
             FrequentDeflectionBox().Valore = frequentDeflection
 
             ' un profilato che il catalogo delle sezioni non conosce da' freccia NaN (GetRelativeRatio,
-            ' GetSectionModulus nulli): come per la freccia nulla non c'e' rapporto luce/freccia (qui e sotto)
+            ' GetInertia nulli): come per la freccia nulla non c'e' rapporto luce/freccia (qui e sotto)
             If QuasiPermanentDeflectionBox().Valore = 0 OrElse Double.IsNaN(QuasiPermanentDeflectionBox().Valore) Then
                 FirstResultLabel.Text = ""
             Else
@@ -249,13 +249,13 @@ Partial NotInheritable Class ELST_4_1_Balconi_Ferro
 
         section.SetDesignation(cboPutrella.Text)
 
-        Sp = Fl * section.GetSectionModulus()
+        Sp = Fl * section.GetInertia()
         ' The bending part adds the terms for the end moment Fe, the end load Qpar over 3 and the
         ' uniform load Q over 8, all divided by the stiffness Sp.
         Fb = Fe * 100 * (B * 100) ^ 2 / (2 * Sp) + Qpar * (B * 100) ^ 3 / (3 * Sp) + (Q / 100 * (B * 100) ^ 4) / (8 * Sp)
         ' The shear part grows with the end shear times length plus half the uniform load times
         ' length squared. It is scaled by the section's ratio over its perimeter.
-        Fst = section.GetRelativeRatio() / (Mfi * section.GetSectionPerimeter()) * (0.5 * (Q / 100) * ((B * 100) ^ 2) + Qpar * (B * 100))
+        Fst = section.GetRelativeRatio() / (Mfi * section.GetArea()) * (0.5 * (Q / 100) * ((B * 100) ^ 2) + Qpar * (B * 100))
 
         ' Returns bending plus shear deflection.
         Return Fb + Fst

@@ -28,7 +28,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
         End Select
 
         ' E.g. radius 10 with NTC_08 gives 10 * 35.5 / 1.05 / 100 = 3.381.
-        CalculateSectionLoadA = sezione.GetSectionRadius() * dKsi / 1.05 / 100
+        CalculateSectionLoadA = sezione.GetPlasticModulus() * dKsi / 1.05 / 100
 
 
     End Function
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
                 dKsi = 35.5
         End Select
 
-        CalcolaKsi_Balc_Fe = sezione.GetSectionThickness() * dKsi / 1.5143620488227787
+        CalcolaKsi_Balc_Fe = sezione.GetShearArea() * dKsi / 1.5143620488227787
 
     End Function
 
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class ELST_4_1_Balconi_Ferro
 
         Dim sezione As SteelCatalog.SectionCatalog.ProfileSection = New SteelCatalog.SectionCatalog.ProfileSection
         sezione.SetDesignation(cboPutrella.Text)
-        E_FERRO = 21000 * sezione.GetSectionModulus()
+        E_FERRO = 21000 * sezione.GetInertia()
         ' Dividing by gravity turns weight per length into mass per length.
         delta = q / 100 / 980.6
         w = coeffK / (L.Valore * 100) ^ 2 * Math.Sqrt(E_FERRO / delta)

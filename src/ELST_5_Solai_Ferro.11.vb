@@ -56,7 +56,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Case "Fe B 50k" : yieldStrength = 35.5
         End Select
 
-        Return (section.GetSectionRadius() * yieldStrength) / 1.05 / 100
+        Return (section.GetPlasticModulus() * yieldStrength) / 1.05 / 100
     End Function
 
     Private Function ComputeResistingShear(ByVal e As String, ByVal o As String) As Double
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
             Case "Fe B 44k" : yieldStrength = 27.5
             Case "Fe B 50k" : yieldStrength = 35.5
         End Select
-        Return (section.GetSectionThickness() * yieldStrength) / 1.5143620488227787
+        Return (section.GetShearArea() * yieldStrength) / 1.5143620488227787
     End Function
 
     Private Function CalculatePeriod(ByVal distributedLoad As Double, ByVal concentratedLoad As Double, ByVal span As Double) As Double
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' depends on the current form selection.
         Call section.SetDesignation(cboPutrella.Text)
 
-        rigidity = 21000 * section.GetSectionModulus()
+        rigidity = 21000 * section.GetInertia()
         mass = (distributedLoad / 100) / 980.6
 
         period = period * Math.Sqrt(mass / rigidity)

@@ -438,17 +438,17 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         section.SetDesignation(cboPutrella.Text)
 
-        stiffness = elasticModulus * section.GetSectionModulus()
+        stiffness = elasticModulus * section.GetInertia()
 
         ' With both moments zero, a 4 m span and distributedLoad 10, the loads enter as 400 and 10
         ' / 100 = 0.1. The three terms are the end-moment, point-load PL^3/(3EI) and uniform-load
         ' qL^4/(8EI) deflection terms. Stiffness here is elasticModulus times whatever
-        ' GetSectionModulus returns.
+        ' GetInertia returns.
         flexuralDeflection = endMoment * 100 * (length * 100) / (2 * stiffness) + pointLoad * (length * 100) ^ 3 / (3 * stiffness) + distributedLoad / 100 * (length * 100) ^ 4 / (8 * stiffness)
         ' The shear term scales the same loads by GetRelativeRatio / (shearModulus *
-        ' GetSectionPerimeter). Because it is added to the flexural term, both must share the same
+        ' GetArea). Because it is added to the flexural term, both must share the same
         ' units.
-        shearDeflection = section.GetRelativeRatio() / (shearModulus * section.GetSectionPerimeter()) * (0.5 * (distributedLoad / 100) * (length * 100) ^ 2 + pointLoad * (length * 100))
+        shearDeflection = section.GetRelativeRatio() / (shearModulus * section.GetArea()) * (0.5 * (distributedLoad / 100) * (length * 100) ^ 2 + pointLoad * (length * 100))
 
         Return flexuralDeflection + shearDeflection
 

@@ -69,7 +69,7 @@ Public Class ProfileSection
     ''' <summary>
     ''' Returns 0 for an unlisted or unset designation.
     ''' </summary>
-    Public Function GetSectionArea() As Double
+    Public Function GetFlangeThickness() As Double
         Dim fb_cm As Double = 0
         Select Case _designation
             Case "406" : fb_cm = 5.9
@@ -117,7 +117,7 @@ Public Class ProfileSection
     ''' Returns 0 for an unlisted designation. GetRelativeRatio divides by this value, so a miss
     ''' there gives a non-finite result, not an exception.
     ''' </summary>
-    Public Function GetSectionInertia() As Double
+    Public Function GetWebThickness() As Double
         Dim fb As Double = 0
         Select Case _designation
             Case "406" : fb = 3.9
@@ -177,7 +177,7 @@ Public Class ProfileSection
     ''' Returns 0 for an unlisted designation. Values are as tabulated, so no relation to the other
     ''' tables is enforced here.
     ''' </summary>
-    Public Function GetSectionModulus() As Double
+    Public Function GetInertia() As Double
         Dim gc As Double = 0
         Select Case _designation
             Case "406" : gc = 77.8
@@ -224,7 +224,7 @@ Public Class ProfileSection
     ''' <summary>
     ''' Returns 0 for an unlisted designation.
     ''' </summary>
-    Public Function GetSectionRadius() As Double
+    Public Function GetPlasticModulus() As Double
         Dim Hg As Double = 0
         Select Case _designation
             Case "406" : Hg = 22.8
@@ -271,7 +271,7 @@ Public Class ProfileSection
     ''' <summary>
     ''' Returns 0 for an unlisted designation. This value is the numerator in GetRelativeRatio.
     ''' </summary>
-    Public Function GetSectionPerimeter() As Double
+    Public Function GetArea() As Double
         Dim VhOkk As Double = 0
         Select Case _designation
             Case "406" : VhOkk = 7.58
@@ -318,7 +318,7 @@ Public Class ProfileSection
     ''' <summary>
     ''' Returns 0 for an unlisted designation.
     ''' </summary>
-    Public Function GetSectionThickness() As Double
+    Public Function GetShearArea() As Double
         Dim Hf As Double = 0
         Select Case _designation
             Case "406" : Hf = 3.41
@@ -366,7 +366,7 @@ Public Class ProfileSection
     ''' Returns 0 for an unlisted designation. Values rise with the code within each of the 4xx and
     ''' 5xx groups.
     ''' </summary>
-    Public Function GetSectionLength() As Double
+    Public Function GetFlangeWidth() As Double
         Dim L5 As Double = 0
         Select Case _designation
             Case "406" : L5 = 42
@@ -411,14 +411,14 @@ Public Class ProfileSection
     End Function
 
     ''' <summary>
-    ''' Perimeter times 100, divided by inertia times Altezza. For "406": 7.58 * 100 / (3.9 * 406) =
+    ''' Area times 100, divided by web thickness times Altezza. For "406": 7.58 * 100 / (3.9 * 406) =
     ''' 758 / 1583.4 ≈ 0.479.
     ''' </summary>
     Public Function GetRelativeRatio() As Double
         ' Double division does not raise on zero. An unlisted three-character code makes numerator
         ' and denominator both 0 and returns NaN, so callers must test the result rather than rely
         ' on an exception. A designation shorter than three characters still throws, from Altezza.
-        Return GetSectionPerimeter() * 100 / (GetSectionInertia() * Me.Altezza)
+        Return GetArea() * 100 / (GetWebThickness() * Me.Altezza)
     End Function
 
 End Class

@@ -2,7 +2,7 @@ Imports GARBETIA
 Namespace Global.SteelCatalog
 Partial Module SectionCatalog
 ''' <summary>
-''' Maps a series code to a fixed ratio. The code is stored as given and is only read by the members
+''' Maps a series code to its weight per square metre. The code is stored as given and is only read by the members
 ''' below.
 ''' </summary>
 Public Class ProfileSeries
@@ -14,12 +14,12 @@ Public Class ProfileSeries
 
     ''' <summary>
     ''' Any code not listed, including an unset one, returns 0. A result of 0 therefore means "not
-    ''' found" rather than a real ratio.
+    ''' found" rather than a real weight.
     ''' </summary>
-    Public Function GetThicknessRatio() As Double
+    Public Function GetWeightPerSquareMetre() As Double
         Dim Lnet As Double = 0
         ' A case is taken only when the whole stored code equals its label. Several codes share a
-        ' value, so the ratio alone cannot tell you the series.
+        ' value, so the weight alone cannot tell you the series.
         Select Case _seriesCode
             Case "NUMVE1415N22"
                 Lnet = 0.244
