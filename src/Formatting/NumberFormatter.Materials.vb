@@ -23,7 +23,7 @@ Namespace Global.Formatting
             ' tensione normale ammissibile
             Public AllowableStress, Fcd, DesignStrength, PrimaryLimit As Double
             ' compressione semplice (0.7 della generica)
-            Public ShearStress, FcdAxial, ReducedStrength, StrainLimit, SecondaryLimit As Double
+            Public FcdAxial, ReducedStrength, SecondaryLimit As Double
             ' travi con soletta di 5 cm e oltre
             Public SigmaC, NormalStress As Double
             ' travi con soletta sotto 5 cm
@@ -36,7 +36,7 @@ Namespace Global.Formatting
 
             Friend Sub New(c As StruttureModuloRutine.Calcestruzzo)
                 AllowableStress = c.TensAmmissibileGenerica : Fcd = AllowableStress : DesignStrength = AllowableStress : PrimaryLimit = AllowableStress
-                ShearStress = c.TensAmmissibileCompressioneSemplice : FcdAxial = ShearStress : ReducedStrength = ShearStress : StrainLimit = ShearStress : SecondaryLimit = ShearStress
+                FcdAxial = c.TensAmmissibileCompressioneSemplice : ReducedStrength = FcdAxial : SecondaryLimit = FcdAxial
                 SigmaC = c.TensAmmissibileTraviConSolettaMaggiore5 : NormalStress = SigmaC
                 SigmaCThin = c.TensAmmissibileTraviConSolettaMinore5 : ReducedStress = SigmaCThin
                 Tau0 = c.TauB0 : TangentialStress = Tau0
