@@ -33,12 +33,12 @@ Public NotInheritable Class ELST_0_Main
             MessageDialogs.MostraMessaggiBox(2, MessageBoxIcon.Error, MessageBoxButtons.OK)
         End If
 
-        NumberFormatter.culture = ReportPrinter.GetVersionString()
+        NumberFormatter.versione = ReportPrinter.GetVersionString()
         Dim fileProgrammaPresentazione As System.IO.FileInfo = New System.IO.FileInfo(NumberFormatter.directoryPgm & "ELST_15_Presentazione.dll")
         ' The build date of the presentation DLL goes into the window title below, after the text
         ' returned by GetVersionString.
         NumberFormatter.LastWrite_ELST_Presentazione = LastWriteFile(fileProgrammaPresentazione)
-        Me.Text = "GARBETIA" & NumberFormatter.culture & " " & NumberFormatter.LastWrite_ELST_Presentazione & ""
+        Me.Text = "GARBETIA" & NumberFormatter.versione & " " & NumberFormatter.LastWrite_ELST_Presentazione & ""
 
         'Mostra il Quadro Iniziale
         ReportPrinter.CenterTitle(Me, 4.9)

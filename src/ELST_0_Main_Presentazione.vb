@@ -9,7 +9,7 @@ Public Class ELST_0_Main_Presentazione
     Public Property Uscire As Boolean
 
     Private Sub ELST_0_Main_Presentazione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblVersione.Text = "GARBETIA" & Formatting.NumberFormatter.culture
+        lblVersione.Text = "GARBETIA" & Formatting.NumberFormatter.versione
         cmdSi.Visible = Not QuadroIniziale
         cmdNo.Visible = Not QuadroIniziale
         lblDomanda.Visible = Not QuadroIniziale

@@ -43,7 +43,7 @@ Partial Public Class ELST_2_VerSezQ
         'Disegna bordino mappa
         e.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         e.Clear(Color.Gainsboro)
-        Global.Formatting.NumberFormatter.DrawBorder(e, LarghezzaDisegno, AltezzaDisegno, MX_Orig, MY_Orig, MargineGeneraleBordi, ZoomFactor)
+        Global.Formatting.NumberFormatter.DisegnaTerna(e, LarghezzaDisegno, AltezzaDisegno, MX_Orig, MY_Orig, MargineGeneraleBordi, ZoomFactor)
         'Matrice attiva per le trasformazioni
         RapportoXY = New Drawing.Drawing2D.Matrix(1, 0, 0, -1, 0, 0)
         'Trasformazione al pixel

@@ -50,7 +50,7 @@ Partial Public NotInheritable Class ELST_C
             If Results(2) <> 0.0# Then
                 ' A Results(1) of -1 means there is no level, and the section is drawn as a
                 ' rectangular box.
-                NumberFormatter.BoxRettangoloPieno(e, SectionData(1), SectionData(2), Drawing.Color.White, PixelScale, True)
+                NumberFormatter.DisegnaAnulare(e, SectionData(1), SectionData(2), Drawing.Color.White, PixelScale, True)
             End If
         Else
             If Results(2) <> 0.0# Then
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class ELST_C
             Else
                 topEdgeStressed = False
             End If
-            NumberFormatter.BoxPoligono(e, SectionData(1), SectionData(2), PixelScale, Results(1), topEdgeStressed)
+            NumberFormatter.DisegnaStressBlockAnulare(e, SectionData(1), SectionData(2), PixelScale, Results(1), topEdgeStressed)
         End If
         '----------------------------------------------
 

@@ -99,7 +99,7 @@ Partial Public NotInheritable Class Solaio_Traliccio
         _unitLabels(3) = sS7
         _unitLabels(4) = sS8
         Me.Size = New System.Drawing.Size(640, 760)
-        Formatting.NumberFormatter.ApplyStandardFont(Me)
+        Formatting.NumberFormatter.Centreform(Me)
         _drawingGraphics = Lavagna.CreateGraphics()
         Lavagna.Size = New System.Drawing.Size(610, 240)
         _drawingGraphics.Clear(System.Drawing.Color.Gainsboro)

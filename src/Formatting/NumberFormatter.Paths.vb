@@ -14,7 +14,7 @@ Namespace Global.Formatting
         Public Shared directoryPgm As String = ""
 
         ''' <summary>Stringa della versione (ReportPrinter.GetVersionString) posta nel titolo.</summary>
-        Public Shared culture As String = ""
+        Public Shared versione As String = ""
 
         ''' <summary>Data di ultima scrittura di ELST_15_Presentazione.dll posta nel titolo.</summary>
         Public Shared LastWrite_ELST_Presentazione As String = ""
