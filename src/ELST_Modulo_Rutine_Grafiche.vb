@@ -64,10 +64,10 @@ Module ELST_Modulo_Rutine_Grafiche
             g.FillEllipse(Brushes.Red, M2.X - 2, M2.Y - 2, 4, 4)
         End If
 
-        ' Any value other than "destra" ends the text 5 px left of M1.X.
-        If Dove = "destra" Then StartX = M1.X + 5 Else StartX = M1.X - 5 - g.MeasureString(Stringa, Carattere).Width
-
         Dimensione = g.MeasureString(Stringa, Carattere)
+        ' Any value other than "destra" ends the text 5 px left of M1.X.
+        If Dove = "destra" Then StartX = M1.X + 5 Else StartX = M1.X - 5 - Dimensione.Width
+
         ' This centres the text vertically on the span. For Y from 100 to 200 and a 14 px text
         ' height, StartY = 143.
         StartY = M1.Y + (M2.Y - M1.Y) / 2 - Dimensione.Height / 2

@@ -107,15 +107,15 @@ Module DrawingHelpers
 
         End If
 
+        Dim MisStringa As SizeF = Gra.MeasureString(Testo, Fo1)
         ' Only the exact string "destra" starts the text 5 pixels right; any other value ends it
         ' 5 pixels left.
         If Pos = "destra" Then
             X = pI.X + 5
         Else
-            X = pI.X - 5 - Gra.MeasureString(Testo, Fo1).Width
+            X = pI.X - 5 - MisStringa.Width
         End If
 
-        Dim MisStringa As SizeF = Gra.MeasureString(Testo, Fo1)
         ' Centre the text vertically, e.g. pI.Y = 100, pF.Y = 300 and a height of 14 give Y = 193.
         Y = pI.Y + (pF.Y - pI.Y) / 2 - MisStringa.Height / 2
 
