@@ -20,8 +20,6 @@ Partial Public Class ELST_3_test
         Dim titleFont As New Font(My.Resources.Strings.ArialNarrow, 12, FontStyle.Regular, GraphicsUnit.Pixel)
         Dim labelFont As New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Regular, GraphicsUnit.Pixel)
         Dim pointFont As New Font(My.Resources.Strings.ArialNarrow, 10, FontStyle.Bold, GraphicsUnit.Pixel)
-        Dim redBrush As New SolidBrush(Color.Red)
-        Dim blueBrush As New SolidBrush(Color.Blue)
         g.DrawString(My.Resources.ELST_3_StringDisegnoModuloSoletta, titleFont, Brushes.Blue, 10, 5)
         Select Case diagramType
             Case 1
@@ -73,14 +71,14 @@ Partial Public Class ELST_3_test
         g.DrawLine(linePen, New Point(70, 10), New Point(30, 10))
         g.DrawLine(linePen, New Point(30, 10), New Point(20, 50))
 
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLb, labelFont, redBrush, 10, 62, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLt, labelFont, redBrush, 80, 62, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSp, labelFont, redBrush, 72, 18, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSs, labelFont, redBrush, 18, 18, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLb, labelFont, Brushes.Red, 10, 62, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoLt, labelFont, Brushes.Red, 80, 62, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSp, labelFont, Brushes.Red, 72, 18, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaTestoSs, labelFont, Brushes.Red, 18, 18, 20, 180)
 
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoC, pointFont, blueBrush, -10, 12, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoB, pointFont, blueBrush, 2, 83, 20, 180)
-        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoA, pointFont, blueBrush, 90, 12, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoC, pointFont, Brushes.Blue, -10, 12, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoB, pointFont, Brushes.Blue, 2, 83, 20, 180)
+        GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(g, My.Resources.Formule.ELST_1_StringaPuntoA, pointFont, Brushes.Blue, 90, 12, 20, 180)
         g.ResetTransform()
 
         g.DrawArc(linePen, New Rectangle(55, 135, 30, 30), 0, 305)
@@ -91,8 +89,6 @@ Partial Public Class ELST_3_test
         titleFont.Dispose()
         labelFont.Dispose()
         pointFont.Dispose()
-        redBrush.Dispose()
-        blueBrush.Dispose()
         mirror.Dispose()
 
 

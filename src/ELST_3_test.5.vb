@@ -243,8 +243,8 @@ Partial Public NotInheritable Class ELST_3_test
         e.FillPath(MainY, etichetta)
         e.DrawPath(pu, etichetta)
 
-        Using fnt As New Font(StringTable.StringTable.GetString(223038), 8), br As New SolidBrush(Color.Red)
-            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223004), fnt, br, UU + 35, VV + 20, X, Y)
+        Using fnt As New Font(StringTable.StringTable.GetString(223038), 8)
+            GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223004), fnt, Brushes.Red, UU + 35, VV + 20, X, Y)
         End Using
 
         pu.Dispose()
@@ -308,8 +308,8 @@ Partial Public NotInheritable Class ELST_3_test
                 Next
                 e.DrawLine(pt, CType(Math.Round(RipX(1) * Scala), Integer), CType(Math.Round((RipY(1) * Scala)), Integer), CType(Math.Round((RipX(2) * Scala)), Integer), CType(Math.Round(RipY(2) * Scala), Integer))
             Case Else
-                Using fnt As New Font(StringTable.StringTable.GetString(223122), 8), br As New SolidBrush(Color.Red)
-                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223052), fnt, br, 0, -40, X, Y)
+                Using fnt As New Font(StringTable.StringTable.GetString(223122), 8)
+                    GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223052), fnt, Brushes.Red, 0, -40, X, Y)
                 End Using
         End Select
 
@@ -322,25 +322,23 @@ Partial Public NotInheritable Class ELST_3_test
         y1 = CType(Math.Round(Me.Section.Baricentro.Y * Scala), Integer)
         e.DrawLine(pp, x1 - 6, y1, x1 + 6, y1)
         e.DrawLine(pp, x1, y1 - 6, x1, y1 + 6)
-        Using br As New SolidBrush(Color.Red)
-            e.FillEllipse(br, x1 - 2, y1 - 2, 4, 4)
-        End Using
+        e.FillEllipse(Brushes.Red, x1 - 2, y1 - 2, 4, 4)
 
         ' Places the two labels on opposite sides of the centroid, swapped when IsNonNegative is
         ' False.
         If IsNonNegative Then
-            Using fnt As New Font(StringTable.StringTable.GetString(223142), 8), br As New SolidBrush(Color.Red)
-                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223136), fnt, br, x1 + 3, y1 - 3, X, Y)
+            Using fnt As New Font(StringTable.StringTable.GetString(223142), 8)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223136), fnt, Brushes.Red, x1 + 3, y1 - 3, X, Y)
             End Using
-            Using fnt As New Font(StringTable.StringTable.GetString(223182), 8), br As New SolidBrush(Color.Red)
-                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223156), fnt, br, x1 + 6, y1 + 12, X, Y)
+            Using fnt As New Font(StringTable.StringTable.GetString(223182), 8)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223156), fnt, Brushes.Red, x1 + 6, y1 + 12, X, Y)
             End Using
         Else
-            Using fnt As New Font(StringTable.StringTable.GetString(223202), 8), br As New SolidBrush(Color.Red)
-                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223196), fnt, br, x1 + 3, y1 + 3, X, Y)
+            Using fnt As New Font(StringTable.StringTable.GetString(223202), 8)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223196), fnt, Brushes.Red, x1 + 3, y1 + 3, X, Y)
             End Using
-            Using fnt As New Font(StringTable.StringTable.GetString(223242), 8), br As New SolidBrush(Color.Red)
-                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223216), fnt, br, x1 + 6, y1 - 12, X, Y)
+            Using fnt As New Font(StringTable.StringTable.GetString(223242), 8)
+                GraphAnnotations.DrawingHelpers.DrawTextAtOrigin(e, StringTable.StringTable.GetString(223216), fnt, Brushes.Red, x1 + 6, y1 - 12, X, Y)
             End Using
         End If
 
