@@ -161,6 +161,9 @@ Partial Public Class ELST_2_VerSezT
             Case Else
                 stepValue = 10000
         End Select
+        Do While CInt(stepValue * scaleY) < 1
+            stepValue = stepValue * 10
+        Loop
         y = originY
         tickValue = 0
         Do While y >= margin
