@@ -66,9 +66,10 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
             Sov = 0
             'INTERPIANO
             If PosizioneImpalcato_1.Checked Then
-                ' sd holds one character, the leading character of the trimmed category. A
+                ' sd holds the leading character of the trimmed category, two for category 3. A
                 ' character with no matching branch returns 0.
                 sd = CATEGORIA_Interpiano.Text.Trim.Substring(0, 1)
+                If sd = "3" Then sd = CATEGORIA_Interpiano.Text.Trim.Substring(0, 2)
                 If sd = "1" Then
                     Return 0.5
                 ElseIf sd = "2" Then
@@ -92,6 +93,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
                 ' the category is read.
                 If Sovraccarico_I1.Checked Then Return 0
                 sd = Categoria_Sottotetto.Text.Trim.Substring(0, 1)
+                If sd = "3" Then sd = Categoria_Sottotetto.Text.Trim.Substring(0, 2)
                 If sd = "1" Then
                     Return 0.5
                 ElseIf sd = "2" Then
@@ -123,9 +125,10 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
             Sov = 0
             'INTERPIANO
             If PosizioneImpalcato_1.Checked Then
-                ' sd holds one character, the leading character of the trimmed category. A
+                ' sd holds the leading character of the trimmed category, two for category 3. A
                 ' character with no matching branch returns 0.
                 sd = CATEGORIA_Interpiano.Text.Trim.Substring(0, 1)
+                If sd = "3" Then sd = CATEGORIA_Interpiano.Text.Trim.Substring(0, 2)
                 If sd = "1" Then
                     Return 0.3
                 ElseIf sd = "2" Then
@@ -149,6 +152,7 @@ Public NotInheritable Class ELST_00_Carichi_Accidentali
                 ' the category is read.
                 If Sovraccarico_I1.Checked Then Return 0
                 sd = Categoria_Sottotetto.Text.Substring(0, 1)
+                If sd = "3" Then sd = Categoria_Sottotetto.Text.Substring(0, 2)
                 If sd = "1" Then
                     Return 0.3
                 ElseIf sd = "2" Then

@@ -27,9 +27,9 @@ Public Class ELST_00_Carichi_AccidentaliTests
     Public Sub PosizioniEFattoriDiCombinazione()
         Using d As New ELST_00_Carichi_Accidentali
             d.Show()
-            ' Only the first character of the category is compared: 3A falls to 0 for PSI_1 and PSI_2.
+            ' Category 3 is told apart by its letter: 3A gives 0.7 / 0.7 / 0.6.
             d.CATEGORIA_Interpiano.SelectedIndex = 4
-            Assert.Equal({3.0, 0.7, 0.0, 0.0}, {d.carico, d.PSI_0, d.PSI_1, d.PSI_2})
+            Assert.Equal({3.0, 0.7, 0.7, 0.6}, {d.carico, d.PSI_0, d.PSI_1, d.PSI_2})
             ' 4C leaves the load editable and the typed value counts.
             d.CATEGORIA_Interpiano.SelectedIndex = 10
             Assert.False(d.CaricoInterpiano.ReadOnly)
@@ -45,6 +45,9 @@ Public Class ELST_00_Carichi_AccidentaliTests
             d.Sovraccarico_I2.Checked = True
             d.Categoria_Sottotetto.SelectedIndex = 3
             Assert.Equal({3.0, 0.7, 0.5, 0.3}, {d.carico, d.PSI_0, d.PSI_1, d.PSI_2})
+            ' 3C on the attic gives 5 and 0.7 / 0.9 / 0.8.
+            d.Categoria_Sottotetto.SelectedIndex = 6
+            Assert.Equal({5.0, 0.7, 0.9, 0.8}, {d.carico, d.PSI_0, d.PSI_1, d.PSI_2})
             ' Roof: snow 0.5, other loads 6 (editable); the factors are always 0.
             d.PosizioneImpalcato_3.Checked = True
             d.Sovraccarico_H1.Checked = True
