@@ -27,8 +27,8 @@ Public NotInheritable Class ELST_00_Carichi_StrutturaRipartizione
     Public ReadOnly Property Carico() As Double
         Get
             If Opzione4.Checked Then
-                ' Opzione4 divides by 1000 rather than 100: 2 cm at 78.5 kN/mc gives 0.157.
-                Carico = Me.Spessore.Valore / 1000 * Peso.Valore
+                ' Opzione4 divides by 100 as well: 2 cm at 78.5 kN/mc gives 1.57.
+                Carico = Me.Spessore.Valore / 100 * Peso.Valore
             Else
                 ' Thickness in cm divided by 100 gives metres, and metres times kN/mc gives kN/m2.
                 ' Example: 4 cm at 20 kN/mc gives 0.8.

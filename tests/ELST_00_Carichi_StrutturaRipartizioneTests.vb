@@ -28,11 +28,11 @@ Public Class ELST_00_Carichi_StrutturaRipartizioneTests
             d.Spessore.Text = "3"
             Lascia(d.Spessore)
             Assert.Equal(0.75, d.Carico, 6)
-            ' The ceramic floor divides by 1000: 2 cm at 78.5 kN/mc.
+            ' The ceramic floor takes its thickness in cm too: 2 cm at 78.5 kN/mc.
             d.Opzione4.Checked = True
             Assert.Equal(78.5, d.Peso.Valore)
             d.Spessore.Text = "2"
-            Assert.Equal(0.157, d.Carico, 6)
+            Assert.Equal(1.57, d.Carico, 6)
             ' Picked again, the first layer brings back the thickness kept on leaving the box.
             d.Opzione1.Checked = True
             Assert.Equal(3.0, d.Spessore.Valore)
