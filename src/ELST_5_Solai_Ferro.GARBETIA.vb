@@ -477,7 +477,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
 
         'Calcolo R1
         reaction1 = (momentA + momentB) / span - pointForce / 2 - loadIntensity * span / 2
-        reaction2 = -reaction1 - pointForce - loadIntensity * span
+        reaction2 = reaction1 + pointForce + loadIntensity * span
 
         Dim position As Double
         'Calcolo TMax

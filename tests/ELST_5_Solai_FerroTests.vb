@@ -37,6 +37,22 @@ Public Class ELST_5_Solai_FerroTests
     End Sub
 
     <Fact>
+    Public Sub CampataIncastrataADestra_TaglioDallaReazioneDestra()
+        Dim f = Apri()
+        Try
+            f.g11C.Valore = 2
+            f.g23C.Valore = 1
+            f.q03C.Valore = 2
+            f.FixityRight.Valore = 100
+            f.CALCOLARE.PerformClick()
+            ' 6,7889 kN/m, pinned at the left and fixed at the right: R1 = 3qL/8, R2 = 5qL/8
+            Assert.Equal(5 * 6.7889 * 4.8 / 8, f.ValueBox03.Valore, 6)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SbalzoSinistro_CaricoDistribuitoEConcentratoInPunta()
         Dim f = Apri()
         Try
