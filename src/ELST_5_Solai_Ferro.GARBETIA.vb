@@ -444,7 +444,7 @@ Partial Public NotInheritable Class ELST_5_Solai_Ferro
         ' / 100 = 0.1. The three terms are the end-moment, point-load PL^3/(3EI) and uniform-load
         ' qL^4/(8EI) deflection terms. Stiffness here is elasticModulus times whatever
         ' GetInertia returns.
-        flexuralDeflection = endMoment * 100 * (length * 100) / (2 * stiffness) + pointLoad * (length * 100) ^ 3 / (3 * stiffness) + distributedLoad / 100 * (length * 100) ^ 4 / (8 * stiffness)
+        flexuralDeflection = endMoment * 100 * (length * 100) ^ 2 / (2 * stiffness) + pointLoad * (length * 100) ^ 3 / (3 * stiffness) + distributedLoad / 100 * (length * 100) ^ 4 / (8 * stiffness)
         ' The shear term scales the same loads by GetRelativeRatio / (shearModulus *
         ' GetArea). Because it is added to the flexural term, both must share the same
         ' units.
