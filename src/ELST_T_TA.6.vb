@@ -337,7 +337,7 @@ Partial Public Class ELST_T_TA
         Select Case NumErr
             Case 1, 2
                 SubtitleLabel.Text = T(156222)
-            Case 3
+            Case 3, 16
                 SubtitleLabel.Text = T(156224)
             Case 4
                 SubtitleLabel.Text = T(156225)

@@ -263,14 +263,14 @@ Partial Public NotInheritable Class ELST_T_TA1
             End If
             ' CShort(True) is -1 and CShort(False) is 0, so the threshold is 0.0025*Ac when
             ' _steelStressLimit is below 1900 and 0.0015*Ac otherwise. With Ac = 1200 that gives 3.0
-            ' or 1.8. Code 16 overrides every earlier code, and the Select below then leaves the
-            ' title empty.
+            ' or 1.8. Code 16 overrides every earlier code, and the Select below then gives it the
+            ' title of code 3.
             If tensionSteel < -0.0025 * concreteArea * CShort(_steelStressLimit < 1900) - 0.0015 * concreteArea * CShort(_steelStressLimit >= 1900) Then failureCode = 16
         End If
         Select Case failureCode
             Case 1, 2
                 TitleLabel.Text = " DA INCREMENTARE LE BARRE LONGITUDINALI IN MASSA O DIFFUSE"
-            Case 3
+            Case 3, 16
                 TitleLabel.Text = "%%c TROPPA POCA LA RESISTENZA DEL FERRO O TROPPO POCHE LE BARRE LONGITUDINALI"
             Case 4
                 TitleLabel.Text = "%%c RIDONDANTE LA VERIFICA: PILASTRO A COMPRESSIONE SEMPLICE"

@@ -153,6 +153,8 @@ Public Class ELST_T_TATests
             f.cboTipoDiFerro.SelectedItem = "Fe-430"
             Calcola(f, DialogResult.Yes)
             Assert.Equal(Color.LightGoldenrodYellow.ToArgb(), Fondo(f))
+            ' il verdetto 16 non mostra il sottotitolo della verifica superata
+            Assert.Equal(StringTable.StringTable.GetString(156224), f.SubtitleLabel.Text)
             ' senza momento la sezione è tutta tesa: contano anche i 2ø20 in alto
             f.InputBox1.Valore = 0
             Calcola(f, DialogResult.Yes)
