@@ -81,6 +81,8 @@ Module ELST_Modulo_SLU
 
             Case Is < 0
 
+                ' The section is given from its compressed edge, so a hogging moment is checked by its size.
+                FattoreSicurezza = FattoreSicurezza(CausaErrore, Sultima, Trapezi, Armature, -Ms, Ns, sigmaC_max, sigmaS_max, ESmodulus, ECmodulus, epsSmax, epsCmax, epsCrif, formaC, formaS, errore_su_N, nStriscie)
 
             Case Is > 0
 

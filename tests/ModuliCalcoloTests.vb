@@ -64,6 +64,19 @@ Public Class SezioniTests
     End Sub
 
     <Fact>
+    Public Sub MomentoNegativoVerificatoPerIlSuoValore()
+        ' The same section under a hogging moment of 100 kNm, given in the units of Calcolo_MdiN / 1000.
+        Dim trapezi(0, 2) As Double
+        trapezi(0, 0) = 300 : trapezi(0, 1) = 300 : trapezi(0, 2) = 500
+        Dim armature(7, 1) As Double
+        armature(0, 0) = 1000 : armature(0, 1) = 460
+        Dim errore As Integer, ultimo As Double
+        Dim fs As Double = ELST_Modulo_SLU.FattoreSicurezza(errore, ultimo, trapezi, armature, -100000, 0, 14.17, 391.3, 200000)
+        Assert.Equal(0, errore)
+        Assert.InRange(fs, 1.615 * 0.99, 1.615 * 1.01)
+    End Sub
+
+    <Fact>
     Public Sub LegameParabolaRettangoloDelCalcestruzzo()
         Assert.Equal(-0.75 * 14.17, ELST_Modulo_SLU.SigmaC(-0.001, 14.17, 1), 9)
         Assert.Equal(-14.17, ELST_Modulo_SLU.SigmaC(-0.003, 14.17, 1))
