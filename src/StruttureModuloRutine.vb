@@ -1252,7 +1252,7 @@ Module StruttureModuloRutine
                 ProfPut.Altezza = CDbl(Tipo)
                 ProfPut.Base = 58.0       'mm
                 ProfPut.Peso = 11.1   'kg/m
-                ProfPut.Wx = 25.5    'cm3
+                ProfPut.Wx = 54.5    'cm3
                 ProfPut.Area = 14.2
                 ProfPut.Anima = 5.1
                 ProfPut.Ala = 7.7

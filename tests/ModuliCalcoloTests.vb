@@ -27,6 +27,13 @@ Public Class MaterialiTests
         Assert.InRange(formula.ModuloElastico, tabella.ModuloElastico - 100, tabella.ModuloElastico + 100)
     End Sub
 
+    <Fact>
+    Public Sub ModuloDiResistenzaDellaPutrella120()
+        ' Wx = Jx / (h / 2), as in the rows above and below it: 327 / 6 = 54.5 cm3.
+        Dim p As StruttureModuloRutine.Profilatario = StruttureModuloRutine.Putrella("120")
+        Assert.Equal(p.Jx / (p.Altezza / 20), p.Wx, 1)
+    End Sub
+
 End Class
 
 Public Class MatriciTests
