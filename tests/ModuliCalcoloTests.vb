@@ -34,6 +34,16 @@ Public Class MaterialiTests
         Assert.Equal(p.Jx / (p.Altezza / 20), p.Wx, 1)
     End Sub
 
+    <Fact>
+    Public Sub AltezzaDelTavelloneDalleSuePrimeCifre()
+        Dim tavellone As New SteelCatalog.SectionCatalog.ProfileSeries
+        Assert.Equal(0.0, tavellone.Altezza)
+        tavellone.SetSeriesCode("8")
+        Assert.Equal(8.0, tavellone.Altezza)
+        tavellone.SetSeriesCode("06 Standard / 060")
+        Assert.Equal(6.0, tavellone.Altezza)
+    End Sub
+
 End Class
 
 Public Class MatriciTests

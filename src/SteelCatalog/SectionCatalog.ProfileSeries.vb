@@ -113,8 +113,8 @@ Public Class ProfileSeries
     ''' </summary>
     Public ReadOnly Property Altezza As Double
         Get
-            ' Substring throws if the code is unset or shorter than two characters.
-            Return Val(Me._seriesCode.Substring(0, 2))
+            ' An unset or one-character code is read as it stands, so an unset code gives 0.
+            Return Val(Left(Me._seriesCode, 2))
         End Get
     End Property
 End Class
