@@ -145,8 +145,8 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         Next
 
         GetComboDelta().SelectedIndex = 0
-        cboPietra_Lastra.SelectedIndex = 0
-        cboPietra_Mensole.SelectedIndex = 0
+        If nPietre > 0 Then cboPietra_Lastra.SelectedIndex = 0
+        If nPietre > 0 Then cboPietra_Mensole.SelectedIndex = 0
         ' Index 3 needs at least four items in cboPutrella, and index 1 needs two in
         ' cboTipoDiFerro. A shorter list throws ArgumentOutOfRangeException.
         cboPutrella.SelectedIndex = 3

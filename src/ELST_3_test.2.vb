@@ -155,9 +155,9 @@ Partial Public NotInheritable Class ELST_3_test
         Next CR
 
         optMETODO.SelectedIndex = 2
-        ' Setting SelectedIndex to 0 on an empty combo throws, so the catalogue must hold at least
+        ' Setting SelectedIndex to 0 on an empty combo throws, so it is skipped when there is not even
         ' one record.
-        cboPietra_Lastra.SelectedIndex = 0
+        If NumRighe > 0 Then cboPietra_Lastra.SelectedIndex = 0
         optTagliSemplici.Checked = True
         optPlC.Checked = True
         cmdSTAMPA.Enabled = False

@@ -75,6 +75,24 @@ Public Class ELST_3_1_BalconiPTests
     End Sub
 
     <Fact>
+    Public Sub UnCatalogoSenzaPietreApreLaFinestra()
+        Dim dati As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
+        Modali.NellaCartellaDiProva(Sub(cartella)
+                                        File.Copy(dati & "[188936]", cartella & "[188936]")
+                                        File.WriteAllText(cartella & "[188978]", String.Join(",", Enumerable.Repeat("""x""", 10)) & vbCrLf & "0,""*""" & vbCrLf)
+                                        Dim f As New ELST_3_1_BalconiP()
+                                        Try
+                                            Assert.Empty(Modali.Esegui(Sub() f.Show()))
+                                            Assert.True(f.Visible)
+                                            Assert.Empty(f.cboPietra_Lastra.Items)
+                                            Assert.False(f.ButtonCalculate.Enabled)
+                                        Finally
+                                            f.Close()
+                                        End Try
+                                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LastraSuMensoleVerificaAncheLaMensola()
         Dim f = Apri()
         Try

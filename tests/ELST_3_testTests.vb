@@ -147,6 +147,26 @@ Public Class ELST_3_testTests
     End Sub
 
     <Fact>
+    Public Sub UnCatalogoSenzaMaterialiApreLaFinestraSenzaPietre()
+        Dim dati As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
+        Modali.NellaCartellaDiProva(Sub(cartella)
+                                        Directory.CreateDirectory(cartella & "bmpELST")
+                                        Directory.CreateDirectory(cartella & "Database")
+                                        File.Copy(dati & "bmpELST/ELST.BMP", cartella & "bmpELST/ELST.BMP")
+                                        File.WriteAllText(cartella & "Database/Materiali.mat", String.Join(",", Enumerable.Repeat("""x""", 10)) & vbCrLf & "0,""*""" & vbCrLf)
+                                        Dim f As New ELST_3_test()
+                                        Try
+                                            Assert.Empty(Modali.Esegui(Sub() f.Show()))
+                                            Assert.True(f.Visible)
+                                            Assert.Empty(f.cboPietra_Lastra.Items)
+                                            Assert.False(f.cmdAzione1.Enabled)
+                                        Finally
+                                            f.Close()
+                                        End Try
+                                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LaStampaPassaLaRelazioneAlProgrammaDiStampa()
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "elst3_" & Guid.NewGuid().ToString("N")) & "/"
         Dim dati As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
