@@ -337,12 +337,13 @@ Partial Public NotInheritable Class ELST_3_test
 
     Private Sub OnResultTextChanged(sender As Object, e As EventArgs) Handles Label1.TextChanged
 
-        ' Colour and the print button are driven only by the trailing characters of the result
-        ' text. Print is enabled here and is disabled again only when the fixing type changes.
+        ' Only the passing verdict turns green and enables print; other texts take their colour from
+        ' their trailing characters, and OnCalculateClicked turns a failed check red and disables
+        ' print. Print is disabled again only by that or when the fixing type changes.
         If VStampa.Text <> "" Then
 
             Dim car As String = VStampa.Text.Substring((VStampa.Text.Length) - 1, 1)
-            If car = ChrW(&H31) Then
+            If car = ChrW(&H31) OrElse VStampa.Text <> " VERIFICA CONDOTTA AL LIVELLO DI SFRUTTAMENTE MASSIMO" Then
 
                 Dim car2 As String = VStampa.Text.Substring((VStampa.Text.Length) - 2, 1)
                 If car2 = ChrW(&H31) Then
@@ -433,6 +434,10 @@ Partial Public NotInheritable Class ELST_3_test
         If Verificato = False Then
             VStampa.Font = New Font("Courier New", 11.25F, FontStyle.Bold)
             VStampa.Text = " VERIFICA NON CONDOTTA AL LIVELLO DI SFRUTTAMENTE MASSIMO"
+            ' A failed check is shown red and cannot be printed, even after a passing one.
+            VStampa.BackColor = System.Drawing.Color.Red
+            VStampa.ForeColor = System.Drawing.Color.Yellow
+            cmdSTAMPA.Enabled = False
         Else
             VStampa.Font = New Font("Courier New", 11.25F, FontStyle.Bold)
             VStampa.Text = " VERIFICA CONDOTTA AL LIVELLO DI SFRUTTAMENTE MASSIMO"

@@ -72,6 +72,7 @@ Public Class ELST_3_testTests
             Assert.Equal(28.0, f.Txt1b.Valore)
             Assert.Equal(2600.0, f.Txt2g.Valore)
             Assert.Equal(Global.GARBETIA.My.Resources.Resources.ELST_3_MessaggioVerifiche2, f.Label1.Text)
+            Assert.False(f.cmdSTAMPA.Enabled)
             Modali.Esegui(Sub() f.cmdAzione1.PerformClick())
             ' q = 92.95 + 112 + 0.4·(92.95 + 0.3·112) = 255.57; V = 0.9·q + 13.72, M = 0.405·q + 12.348
             Assert.Equal(243.733, f.sR5c.Valore, 3)
@@ -80,6 +81,8 @@ Public Class ELST_3_testTests
             ' G = (15.524, 8.070), Jxx = 6843.67, Jyy = 18224.58, Jxy = -309.99 cm⁴: over σ amm 12.
             Assert.Equal(12.158, f.Tasd.Valore, 3)
             Assert.Equal(" VERIFICA NON CONDOTTA AL LIVELLO DI SFRUTTAMENTE MASSIMO", f.Label1.Text)
+            Assert.Equal(Color.Red, f.Label1.BackColor)
+            Assert.False(f.cmdSTAMPA.Enabled)
         Finally
             f.Close()
         End Try
