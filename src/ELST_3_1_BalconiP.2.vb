@@ -43,15 +43,15 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
     End Sub
 
     Private Sub OnStatusTextChanged(ByVal e As Object, ByVal o As EventArgs) Handles StatusLabel.TextChanged
-        ' An empty status gets neutral colours. Otherwise the last character picks the colours,
-        ' and a final "1" defers to the character before it.
+        ' An empty status gets neutral colours and the passing "ü" green. Any other status takes the
+        ' colours of the character before its last one.
         If GetStatusLabel().Text = "" Then
             GetStatusLabel().BackColor = Color.Linen
             GetStatusLabel().ForeColor = Color.Blue
         Else
             Dim i As String
             i = GetStatusLabel().Text.Substring(GetStatusLabel().Text.Length - 1, 1)
-            If i = "1" Then
+            If i = "1" OrElse GetStatusLabel().Text <> "ü" Then
                 Dim i1 As String
                 i1 = GetStatusLabel().Text.Substring(GetStatusLabel().Text.Length - 2, 1)
                 If i1 = "1" Then
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
             Else
                 GetStatusLabel().BackColor = Color.Green
                 GetStatusLabel().ForeColor = Color.Black
-                ' Any status not ending in "1" turns green and enables printing.
+                ' Only the passing status turns green and enables printing.
                 cmdSTAMPA.Enabled = True
             End If
         End If
@@ -166,6 +166,10 @@ Partial Public NotInheritable Class ELST_3_1_BalconiP
         If FST = False Then
             GetStatusLabel().Font = New Font("Wingdings", 11.25!, FontStyle.Bold)
             GetStatusLabel().Text = "˜˜˜˜"
+            ' A failed check is shown red and cannot be printed, even after a passing one.
+            GetStatusLabel().BackColor = Color.Red
+            GetStatusLabel().ForeColor = Color.Yellow
+            cmdSTAMPA.Enabled = False
         Else
             GetStatusLabel().Font = New Font("Monotype Corsiva", 11.25!, FontStyle.Bold)
             GetStatusLabel().Text = "ü"

@@ -75,6 +75,26 @@ Public Class ELST_3_1_BalconiPTests
     End Sub
 
     <Fact>
+    Public Sub UnaLastraNonVerificataNonSiStampa()
+        Dim f = Apri()
+        Try
+            Assert.False(f.cmdSTAMPA.Enabled)
+            LastraASbalzo(f)
+            Assert.False(f.cmdSTAMPA.Enabled)
+            Calcola(f)
+            Assert.Equal(Color.Green, f.StatusLabel.BackColor)
+            ' sbalzo 200 cm: σ lastra 37,6 kg/cm2 oltre i 15 del granito
+            f.LeaveNumericInput6.Valore = 200
+            Assert.Empty(Calcola(f))
+            Assert.True(f.SlabSigmaBox.Valore > 15)
+            Assert.Equal(Color.Red, f.StatusLabel.BackColor)
+            Assert.False(f.cmdSTAMPA.Enabled)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnCatalogoSenzaPietreApreLaFinestra()
         Dim dati As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
         Modali.NellaCartellaDiProva(Sub(cartella)
