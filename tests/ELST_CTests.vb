@@ -137,6 +137,23 @@ Public Class ELST_CTests
     End Sub
 
     <Fact>
+    Public Sub TrazioneSempliceEFlessioneSenzaSforzoSiDisegnano()
+        ' N 100000 di trazione su 6ø20 (18,85 cm²): σf 5305,16 e nessuna barra compressa, σf min 0
+        Dim f As ELST_C = Finestra(0, 100000)
+        Try
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Equal(5305.16, f.NumericBoxTenth.Valore, 2)
+            ' M 5000 daNm con N 0: asse neutro a 13,12 come con N 1, tensioni al lembo 0
+            f.NumericBoxFirst.Valore = 5000
+            f.NumericBoxSecond.Valore = 0
+            Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
+            Assert.Equal(13.12, f.NumericBoxFourth.Valore, 2)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AzioniNulleEArmaturaScarsaFermanoIlCalcolo()
         Dim f As ELST_C = Finestra(0, 0)
         Try
