@@ -114,7 +114,7 @@ Partial Public Class ELST_2_VerSezQ
         Do
             Try
                 ' The first pass (A = -1, B = C = 0) uses the whole contour.
-                If _planeB = 0 And _planeC = 0 Then
+                If _planeA = -1 And _planeB = 0 And _planeC = 0 Then
                     For ii = 1 To _vertexCount + 1
                         _clipX(ii) = _vertexU(ii)
                         _clipY(ii) = _vertexV(ii)

@@ -102,6 +102,24 @@ Public Class ELST_2_VerSezQTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LaTrazioneCentrataVaTuttaAiFerri()
+        ' N 30000 on the rectangle with 1F16 in all four corners: the bars alone carry it,
+        ' 30000 / (4 * 2.0106) = 3730.19, over the steel limit.
+        Dim f = Apri()
+        Try
+            Rettangolo(f)
+            f.ironBox3.Testo = "1F16" : f.ironBox4.Testo = "1F16"
+            f.stressBox1.Valore = 30000 : f.stressBox2.Valore = 0 : f.stressBox3.Valore = 0
+            Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
+            Circa(3730.19, f.resultBox3.Valore)
+            Assert.Equal(0.0, f.resultBox1.Valore)
+            Assert.Equal("[144640]", f.Label1.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     <Theory>
     <InlineData("antiorario", "[412340]")>
     <InlineData("intrecciato", "[412286]")>
