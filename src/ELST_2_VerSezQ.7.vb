@@ -267,6 +267,7 @@ Partial Public Class ELST_2_VerSezQ
         ' B = C = 0 means a uniform plane: the whole section lies on one side, and no distance to
         ' a zero line exists.
         If _planeC = 0 And _planeB = 0 Then
+            _tensileBarStress = 0 : _compressedBarStress = 0
             If _targetForces(0) < 0 Then
                 _concreteStress = PlaneValue(_planeA, _planeB, _planeC, _centroidX, _centroidY)
                 resultBox1.Valore = _concreteStress

@@ -115,6 +115,13 @@ Public Class ELST_2_VerSezQTests
             Circa(3730.19, f.resultBox3.Valore)
             Assert.Equal(0.0, f.resultBox1.Valore)
             Assert.Equal("[144640]", f.Label1.Text)
+            ' N -30000 next: uniform compression -30000 / (1500 + 15 * 8.04) = -18.51, no bar in
+            ' tension, and the bar stresses of the case before play no part.
+            f.stressBox1.Valore = -30000
+            Lascia(f.stressBox1)
+            Assert.Empty(Modali.Esegui(Sub() f.cmdCalcola.PerformClick()))
+            Circa(-18.511, f.resultBox1.Valore)
+            Assert.Equal("[144600]", f.Label1.Text)
         Finally
             f.Close()
         End Try
