@@ -143,11 +143,13 @@ Public Class ELST_CTests
         Try
             Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
             Assert.Equal(5305.16, f.NumericBoxTenth.Valore, 2)
-            ' M 5000 daNm con N 0: asse neutro a 13,12 come con N 1, tensioni al lembo 0
+            ' M 5000 daNm con N 0: flessione semplice, asse neutro e tensioni come con N 1
             f.NumericBoxFirst.Valore = 5000
             f.NumericBoxSecond.Valore = 0
             Modali.Esegui(Sub() f.cmdCalcola.PerformClick(), risposta:=DialogResult.Yes)
             Assert.Equal(13.12, f.NumericBoxFourth.Valore, 2)
+            Assert.Equal(-65.17, f.NumericBoxSeventh.Valore, 2)
+            Assert.Equal(1705.45, f.NumericBoxTenth.Valore, 2)
         Finally
             f.Close()
         End Try

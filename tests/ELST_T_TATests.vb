@@ -144,6 +144,20 @@ Public Class ELST_T_TATests
     End Sub
 
     <Fact>
+    Public Sub IlSoloMomentoSiCalcolaComeFlessioneSemplice()
+        Dim f As ELST_T_TA = Apri()
+        Try
+            ' M 1000 con N 0 (il valore di partenza): le tensioni di N 1, non tutte nulle, e la lavagna si disegna
+            Rettangolo(f, 1000, 0)
+            Calcola(f, DialogResult.Yes)
+            Assert.Equal(-6.95, f.InputBox7.Valore, 2)
+            Assert.Equal(-74.75, f.InputBox9.Valore, 2)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LaLavagnaRidisegnataMostraIlVerdettoDellArmaturaTesa()
         Dim f As ELST_T_TA = Apri()
         Try

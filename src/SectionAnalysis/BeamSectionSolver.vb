@@ -183,6 +183,10 @@ Namespace Global.SectionAnalysis
                 Exit Sub
             End If
 
+            ' A moment with no axial force is pure bending, which the branches below take as an axial
+            ' force of 1 (as ELST_2_VerSezQ does); with 0 every stress came out 0.
+            If axialForce = 0 Then axialForce = 1
+
             '******************* VALORI GENERALI **************************************
             concreteStatic = bottomWidth * height ^ 2 / 2 - (bottomWidth - webWidth) * (height - bottomThickness - topThickness) * (height - topThickness + bottomThickness) / 2 - (bottomWidth - topWidth) * topThickness * (height - topThickness / 2)
 
@@ -827,6 +831,10 @@ Namespace Global.SectionAnalysis
                 Next i
                 Exit Sub
             End If
+
+            ' A moment with no axial force is pure bending, which the branches below take as an axial
+            ' force of 1 (as ELST_2_VerSezQ does); with 0 every stress came out 0.
+            If axialForce = 0 Then axialForce = 1
 
             '******************** VALORI GENERALI **************************************
             concreteArea = (Math.PI * (diameter ^ 2 - innerDiameter ^ 2)) / 4
