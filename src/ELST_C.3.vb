@@ -140,7 +140,6 @@ Partial Public NotInheritable Class ELST_C
 
         'VISUALIZZAZIONE Q e Delta -------------------------------
         concreteScale = 150 / System.Math.Max(System.Math.Abs(Results(2)), System.Math.Abs(Results(3)))
-        If Results(2) = 0.0# AndAlso Results(3) = 0.0# Then concreteScale = 0.0#
         ' Results(17) * steelScale is 150 unless Results(17) is 0. The steel stress bar therefore has a fixed length,
         ' and only its colour and label show the value.
         steelScale = 150 / Results(17)

@@ -69,7 +69,6 @@ Partial Public Class ELST_T_TA
         Dim scalaN As Double = If(maxN > 0, 150.0 / maxN, 0.0)
         'carico verticale di mistura
         Dim scalaBT As Double = 150.0 / (Math.Abs(_resultValues(13)))
-        If _resultValues(13) = 0 Then scalaBT = 0.0
 
         Select Case _resultValues(1)
             Case Is >= 0
